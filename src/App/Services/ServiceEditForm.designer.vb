@@ -1,0 +1,69 @@
+Namespace App.Services
+Partial Class ServiceEditForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SolvaRex1 As SolvaRex.SolvaRexDataSet
+    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection
+    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents EmpAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents ServiceDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ServiceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Service_NumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DescriptionTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CostTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ServiceBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Service_IDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DurationTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents ColorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TaxableCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents IsPackageCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PackagePanel As System.Windows.Forms.Panel
+    Friend WithEvents PackagePartBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents PackageDataAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents btnMoveUP As System.Windows.Forms.Button
+    Friend WithEvents btnMoveDOWN As System.Windows.Forms.Button
+    Friend WithEvents DurationTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents DescriptionTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IsbreakCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PackageDS As SolvaRex.SolvaRexDataSet
+    Friend WithEvents PackageList As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents TagTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SurchargePctTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SurchargeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BackbarCheckBox As System.Windows.Forms.CheckBox
+End Class
+End Namespace

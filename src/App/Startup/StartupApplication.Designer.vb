@@ -1,0 +1,20 @@
+Namespace App.Startup
+
+    Partial Friend Class StartupApplication
+        Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = True
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Application.MyServices.Forms.Form1
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,69 @@
+Namespace Scheduling3
+Partial Class SchedulerForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SolvaRex As Global.SolvaRex.SolvaRexDataSet
+    Friend WithEvents OleDbCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection
+    Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents EmpAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand9 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand8 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents ApptAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbCommand10 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand7 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents EmailApptAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents ApptEmailBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ApptBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents EmployeeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OleDbInsertCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents ItemAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents ServiceBindingSource As System.Windows.Forms.BindingSource
+    Private WithEvents imageList1 As ImageList
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents ClientAdapter As OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbCommand11 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand12 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand13 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand14 As OleDb.OleDbCommand
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents EmpPanel As Panel
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents EditAppointmentToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DeleteAppointmentToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EmployeeList As ListView
+    Friend WithEvents Button4 As Button
+    Friend WithEvents btnEdit As Button
+    Friend WithEvents btnDelete As Button
+    Friend WithEvents btnFind As Button
+    Friend WithEvents btnCheckout As Button
+    Public WithEvents Calendar As ComponentGo.Calendars.DailyCalendar
+    Friend WithEvents Button5 As Button
+    Friend WithEvents CheckInToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CheckOutToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SendEmailToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PrintClientHistoryToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Button7 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents EmpScheduleAdapter As OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbCommand2 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand15 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand16 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand17 As OleDb.OleDbCommand
+    Friend WithEvents EmpWorkschedAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents MarkNotCheckedInToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip2 As ContextMenuStrip
+End Class
+End Namespace
