@@ -1,0 +1,1290 @@
+-- The program's database (SQLite, through the System.Data.OleDb stand-in in stubs/OleDb). Every table and column
+-- that the program's own code names in plain text. Text compares without case (COLLATE NOCASE), as Jet does; dates
+-- are text 'yyyy-MM-dd HH:mm:ss'; BOOLEAN holds -1/0. The one SysVals row is at DBVersionNumber 197
+-- (AppState.BuildNumber), so MainForm's upgrade loop runs no step; MainForm's start also reads the first EmailRules
+-- and PrinterPrefs rows.
+CREATE TABLE _Employees (
+  Hidden BOOLEAN
+);
+CREATE TABLE account_Client (
+  Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Reference_Id INT,
+  ParentID INT
+);
+CREATE TABLE Appointment (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Appt (
+  ApptID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Client_ID INT,
+  Emp_ID INT,
+  Service_ID INT,
+  Day_Date DATETIME,
+  ApptDate DATETIME,
+  IsPackagePart BOOLEAN,
+  PackagePart_ID INT,
+  uid INT
+);
+CREATE TABLE ApptEmail (
+  ApptID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Id INT,
+  Client_ID INT,
+  ClientName TEXT COLLATE NOCASE,
+  Day_Date DATETIME,
+  Name TEXT COLLATE NOCASE,
+  Employee TEXT COLLATE NOCASE,
+  Status TEXT COLLATE NOCASE,
+  ApptDate DATETIME,
+  Comments TEXT COLLATE NOCASE
+);
+CREATE TABLE ApptForm (
+  TicketNbr TEXT COLLATE NOCASE
+);
+CREATE TABLE ApptLog (
+  [Action] TEXT COLLATE NOCASE
+);
+CREATE TABLE AppTXN (
+  appname TEXT COLLATE NOCASE,
+  TXNDate DATETIME
+);
+CREATE TABLE BackBarTxnLine (
+  TxnLineID INTEGER PRIMARY KEY AUTOINCREMENT,
+  TranType TEXT COLLATE NOCASE,
+  TranDate DATETIME,
+  CreateDate DATETIME,
+  CreateEmpID TEXT COLLATE NOCASE,
+  Customer TEXT COLLATE NOCASE,
+  Amount CURRENCY,
+  SoldByEmp TEXT COLLATE NOCASE,
+  TxnID INT,
+  BackBarID INT,
+  RetailID INT
+);
+CREATE TABLE CancelLog (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE cash_Drawer (
+  CashDrawer_ID INT
+);
+CREATE TABLE CashDrawer (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Code INT,
+  cid INT,
+  Date DATETIME,
+  Emp_ID INT,
+  UID INT,
+  Reason TEXT COLLATE NOCASE,
+  AmountIn DOUBLE,
+  AmountOut DOUBLE,
+  AmountPOA CURRENCY,
+  ReceiptNo TEXT COLLATE NOCASE,
+  InternalUseOnly TEXT COLLATE NOCASE,
+  Cash NUMERIC,
+  CC NUMERIC,
+  [Check] NUMERIC,
+  ReferenceID TEXT COLLATE NOCASE,
+  AuthCode TEXT COLLATE NOCASE,
+  chkn TEXT COLLATE NOCASE,
+  closedate DATETIME,
+  cashref TEXT COLLATE NOCASE
+);
+CREATE TABLE CashDrawerMgt (
+  EodDate TEXT COLLATE NOCASE PRIMARY KEY,
+  CashDrawerMgtID INT,
+  Code INT,
+  Value INT,
+  Payment CURRENCY,
+  Tips DOUBLE,
+  OpBy TEXT COLLATE NOCASE,
+  Client_ID INT,
+  DrawerCount DOUBLE,
+  ExpectedTx TEXT COLLATE NOCASE,
+  ExpectedTips CURRENCY,
+  EnvelopeAmt CURRENCY,
+  DirtyCount DOUBLE,
+  SalesImported TEXT COLLATE NOCASE,
+  ID INT,
+  IsComplete BOOLEAN,
+  OpenAmount DOUBLE,
+  CashIn DOUBLE,
+  CcIn DOUBLE,
+  CheckIn DOUBLE,
+  CreditCardIn DOUBLE,
+  TipsIn DOUBLE,
+  CcChk DOUBLE,
+  CcTotal DOUBLE,
+  CashDrawerClose DOUBLE,
+  EndAmount DOUBLE,
+  PettyCashOut DOUBLE,
+  ChecksTotal DOUBLE,
+  PettyCashIn DOUBLE,
+  VendorSales DOUBLE,
+  ServiceTax DOUBLE,
+  GiftCardsSold DOUBLE,
+  LoyCardsSold DOUBLE,
+  CertSales DOUBLE,
+  PointsIn DOUBLE,
+  ServicesTotal DOUBLE,
+  RetailsTotal DOUBLE,
+  RetailTax DOUBLE,
+  CashOut DOUBLE,
+  CheckOut DOUBLE,
+  CashTotal DOUBLE,
+  BoothIn DOUBLE,
+  TotalIn CURRENCY,
+  CcFee CURRENCY,
+  ActualCheckin CURRENCY,
+  Addinfo TEXT COLLATE NOCASE,
+  C1000000_IN CURRENCY,
+  C1000000_OUT CURRENCY,
+  C100000_IN CURRENCY,
+  C10000_IN CURRENCY,
+  C1000_IN CURRENCY,
+  C1000_OUT CURRENCY,
+  C100_IN CURRENCY,
+  C100_OUT CURRENCY,
+  C10_OUT CURRENCY,
+  CCSurcharge CURRENCY,
+  CashSheetClosing TEXT COLLATE NOCASE,
+  CashSheetOpening TEXT COLLATE NOCASE,
+  CloseDate DATETIME,
+  ECash_IN CURRENCY,
+  NewCashIn CURRENCY,
+  OnAccountIn CURRENCY,
+  OpeningBalance CURRENCY,
+  OtherAdvance CURRENCY,
+  Reconciled BOOLEAN,
+  SalaryPayout CURRENCY
+);
+CREATE TABLE Certificate (
+  Client_ID INT,
+  CreationDate DATETIME,
+  ConsumedDate DATETIME,
+  CertificateNum TEXT COLLATE NOCASE,
+  Amount CURRENCY,
+  Price CURRENCY,
+  Description TEXT COLLATE NOCASE,
+  DeptID INT
+);
+CREATE TABLE CertQuery (
+  CertID TEXT COLLATE NOCASE PRIMARY KEY,
+  Client_ID INT,
+  ClientName TEXT COLLATE NOCASE,
+  CardNumber TEXT COLLATE NOCASE,
+  Notes TEXT COLLATE NOCASE,
+  ExpirationDate DATETIME,
+  OrigAmount DOUBLE,
+  Redeemed TEXT COLLATE NOCASE,
+  Balance CURRENCY,
+  CreateDate DATETIME,
+  TransNum TEXT COLLATE NOCASE,
+  Expr2 TEXT COLLATE NOCASE,
+  Expr1 TEXT COLLATE NOCASE,
+  Purchase DOUBLE
+);
+CREATE TABLE CertTran (
+  CertTranID INTEGER PRIMARY KEY AUTOINCREMENT,
+  TypeID INT,
+  TxnID INT,
+  TxnDate DATETIME,
+  Amount CURRENCY,
+  EmpID TEXT COLLATE NOCASE,
+  Total INT,
+  Remarks INT,
+  Branch_ID INT,
+  ClientCode TEXT COLLATE NOCASE
+);
+CREATE TABLE Client (
+  Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Emp_ID INT,
+  Lname TEXT COLLATE NOCASE,
+  Fname TEXT COLLATE NOCASE,
+  Address1 TEXT COLLATE NOCASE,
+  Address2 TEXT COLLATE NOCASE,
+  City TEXT COLLATE NOCASE,
+  State TEXT COLLATE NOCASE,
+  Zip TEXT COLLATE NOCASE,
+  Email TEXT COLLATE NOCASE,
+  Phone1 TEXT COLLATE NOCASE,
+  Phone2 TEXT COLLATE NOCASE,
+  HasPortal BOOLEAN,
+  FacebookID INT,
+  Suffix TEXT COLLATE NOCASE,
+  Initials TEXT COLLATE NOCASE,
+  Bphone TEXT COLLATE NOCASE,
+  Mobile TEXT COLLATE NOCASE,
+  Refer_ID TEXT COLLATE NOCASE,
+  ApptDate DATETIME,
+  ApptTime DATETIME,
+  DateCreated DATETIME,
+  EditDate DATETIME,
+  Address TEXT COLLATE NOCASE,
+  HomePhone TEXT COLLATE NOCASE,
+  WorkPhone INT,
+  CellPhone TEXT COLLATE NOCASE,
+  Fax TEXT COLLATE NOCASE,
+  BirthDate DATETIME,
+  FirstInDate DATETIME,
+  LastInDate DATETIME,
+  Client_Type INT,
+  Comments TEXT COLLATE NOCASE,
+  SendMail INT,
+  EmpID INT,
+  FirstName TEXT COLLATE NOCASE,
+  LastName TEXT COLLATE NOCASE,
+  hide BOOLEAN,
+  HPhoneCountryCode TEXT COLLATE NOCASE,
+  HPhone TEXT COLLATE NOCASE,
+  Phone TEXT COLLATE NOCASE,
+  PReference TEXT COLLATE NOCASE,
+  Client_Active TEXT COLLATE NOCASE,
+  ParentID INT,
+  FullName TEXT COLLATE NOCASE,
+  [Client Sl#] INT,
+  PastPhoneAc TEXT COLLATE NOCASE,
+  PastPhone TEXT COLLATE NOCASE,
+  FuturePhoneAc TEXT COLLATE NOCASE,
+  FuturePhone TEXT COLLATE NOCASE,
+  WorkphonePreAc TEXT COLLATE NOCASE,
+  WorkphonePre TEXT COLLATE NOCASE,
+  WorkPhoneAc DATETIME,
+  dpDOB DATETIME,
+  SpecialRemarks TEXT COLLATE NOCASE,
+  Loyalty INT,
+  Loyalty_Master TEXT COLLATE NOCASE,
+  Reg_Discount INT,
+  Promo_Disc TEXT COLLATE NOCASE,
+  Min_Disc INT,
+  Active BOOLEAN,
+  clientid INT,
+  Inactive BOOLEAN,
+  Id INT,
+  Name TEXT COLLATE NOCASE,
+  Notes TEXT COLLATE NOCASE
+);
+CREATE TABLE ClientJournal (
+  Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Type INT,
+  EnteredDate DATETIME,
+  FollowupDate DATETIME
+);
+CREATE TABLE ClientLedger (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE ClientPix (
+  Client_ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Clients (
+  clientid INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE ClientType (
+  RecId INTEGER PRIMARY KEY AUTOINCREMENT,
+  Client_Type INT,
+  LastVisit_Offset NUMERIC,
+  FirstVisit_Offset NUMERIC,
+  DateFrom TEXT COLLATE NOCASE,
+  DateTo TEXT COLLATE NOCASE,
+  Emp_ID TEXT COLLATE NOCASE,
+  BirthDate_Offset TEXT COLLATE NOCASE,
+  Set_BirthDate DATETIME,
+  Type_ID INT,
+  Type_Name TEXT COLLATE NOCASE,
+  Active BOOLEAN,
+  BeBack_Date DATETIME,
+  ReEval_Period TEXT COLLATE NOCASE,
+  Multi_Visit TEXT COLLATE NOCASE,
+  StartDate INT,
+  Description TEXT COLLATE NOCASE
+);
+CREATE TABLE Cloud_Certificates (
+  Trans TEXT COLLATE NOCASE
+);
+CREATE TABLE COID (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Company (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE DelTxn (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Department_Table (
+  Department_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Department_Name TEXT COLLATE NOCASE
+);
+CREATE TABLE Drug_Test (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE email (
+  Email_id INTEGER PRIMARY KEY AUTOINCREMENT,
+  issent BOOLEAN,
+  EmailType TEXT COLLATE NOCASE,
+  sdate DATETIME,
+  Entity_Id INT,
+  Entered_Date DATETIME,
+  enteredTime DATETIME,
+  Name TEXT COLLATE NOCASE
+);
+CREATE TABLE [Email Settings] (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  email_address TEXT COLLATE NOCASE,
+  smtp_server TEXT COLLATE NOCASE,
+  smtp_port TEXT COLLATE NOCASE,
+  user_name TEXT COLLATE NOCASE,
+  smtp_password TEXT COLLATE NOCASE,
+  smtp_email_subject TEXT COLLATE NOCASE,
+  zip TEXT COLLATE NOCASE,
+  automatic_login BOOLEAN,
+  enable_email BOOLEAN
+);
+CREATE TABLE Email_Settings (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  email_address TEXT COLLATE NOCASE,
+  smtp_server TEXT COLLATE NOCASE,
+  smtp_port TEXT COLLATE NOCASE,
+  user_name TEXT COLLATE NOCASE,
+  smtp_password TEXT COLLATE NOCASE,
+  smtp_email_subject TEXT COLLATE NOCASE,
+  zip TEXT COLLATE NOCASE,
+  automatic_login BOOLEAN,
+  enable_email BOOLEAN
+);
+CREATE TABLE EmailRules (
+  AutoDownload BOOLEAN,
+  CheckForProd BOOLEAN,
+  DownloadFolder TEXT COLLATE NOCASE,
+  EmailConfigured BOOLEAN,
+  LastEmailCheck DATETIME,
+  LastUpdateCheck DATETIME,
+  SkipUpdateCheck BOOLEAN,
+  TimerInterval INT
+);
+CREATE TABLE EmailSettings (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Email TEXT COLLATE NOCASE,
+  Partner TEXT COLLATE NOCASE,
+  Phone TEXT COLLATE NOCASE,
+  PortNumber TEXT COLLATE NOCASE,
+  SMTPAddress TEXT COLLATE NOCASE,
+  SMTPPort TEXT COLLATE NOCASE,
+  Netzip TEXT COLLATE NOCASE,
+  UsesSSL BOOLEAN,
+  MailSignature BOOLEAN,
+  Password TEXT COLLATE NOCASE,
+  ProcessingSMS TEXT COLLATE NOCASE,
+  NetPhone BOOLEAN,
+  Allowps BOOLEAN,
+  UserName BOOLEAN,
+  OwnerID TEXT COLLATE NOCASE,
+  SmtpUser TEXT COLLATE NOCASE,
+  SmtpPass TEXT COLLATE NOCASE,
+  AuthHost TEXT COLLATE NOCASE,
+  Fax TEXT COLLATE NOCASE,
+  FaxSvr TEXT COLLATE NOCASE,
+  FaxPass BOOLEAN,
+  LastMail BOOLEAN,
+  FaxSub TEXT COLLATE NOCASE,
+  FaxMsg TEXT COLLATE NOCASE,
+  DefaultFax BOOLEAN,
+  AuthLogin BOOLEAN,
+  UsePlain BOOLEAN,
+  UseEmail BOOLEAN,
+  LastDateReceived DATETIME,
+  EmailPass TEXT COLLATE NOCASE,
+  EmailServerAddress TEXT COLLATE NOCASE,
+  EmailUserName TEXT COLLATE NOCASE,
+  UseSecureEmail BOOLEAN
+);
+CREATE TABLE emp (
+  Id INTEGER PRIMARY KEY AUTOINCREMENT,
+  Name TEXT COLLATE NOCASE
+);
+CREATE TABLE Emp_Service_PriceLevel (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Employee_ID INT,
+  PriceLevelName INT,
+  PriceLevef INT,
+  price CURRENCY,
+  tier INT
+);
+CREATE TABLE Employee (
+  Emp_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Name TEXT COLLATE NOCASE,
+  FirstName TEXT COLLATE NOCASE,
+  LastName TEXT COLLATE NOCASE,
+  emp_active TEXT COLLATE NOCASE,
+  EmpCode TEXT COLLATE NOCASE,
+  Voidtxn BOOLEAN,
+  show BOOLEAN,
+  Account DOUBLE,
+  Active BOOLEAN,
+  EmpFullName TEXT COLLATE NOCASE,
+  Software BOOLEAN,
+  Attendance TEXT COLLATE NOCASE,
+  TimeEntry DATETIME,
+  Class TEXT COLLATE NOCASE,
+  RecId INT,
+  Password TEXT COLLATE NOCASE,
+  GroupMem TEXT COLLATE NOCASE,
+  REAPET TEXT COLLATE NOCASE,
+  NickName TEXT COLLATE NOCASE,
+  DispOrder TEXT COLLATE NOCASE,
+  Frequent INT,
+  ID INT,
+  Employee TEXT COLLATE NOCASE,
+  EmpId INT,
+  EmpName TEXT COLLATE NOCASE,
+  DeviceName TEXT COLLATE NOCASE,
+  DeviceLibrary TEXT COLLATE NOCASE,
+  HideFromApptScreen TEXT COLLATE NOCASE,
+  InactiveDate DATETIME,
+  Inactive BOOLEAN,
+  Deleted BOOLEAN,
+  Phone TEXT COLLATE NOCASE,
+  Cell NUMERIC,
+  Lic_Num TEXT COLLATE NOCASE,
+  StartDate INT,
+  Type INT,
+  Enddate TEXT COLLATE NOCASE,
+  Addr_1 TEXT COLLATE NOCASE,
+  date_hired BOOLEAN,
+  text TEXT COLLATE NOCASE,
+  Tip BOOLEAN,
+  Hrly_Wage INT
+);
+CREATE TABLE Employees (
+  empid INTEGER PRIMARY KEY AUTOINCREMENT,
+  Firstname TEXT COLLATE NOCASE,
+  Lastname TEXT COLLATE NOCASE,
+  ID INT,
+  Name TEXT COLLATE NOCASE,
+  EmpNumber DOUBLE,
+  EmpCode TEXT COLLATE NOCASE,
+  start DATETIME,
+  HomePhone TEXT COLLATE NOCASE,
+  CellPhone TEXT COLLATE NOCASE,
+  Email TEXT COLLATE NOCASE,
+  AllowSch BOOLEAN,
+  Notes TEXT COLLATE NOCASE,
+  PriceLevel INT,
+  InactiveBit BOOLEAN,
+  srvCommType INT,
+  retCommType INT,
+  srvCommScale1 DOUBLE,
+  srvCommPct1 DOUBLE,
+  rtlCommScale1 DOUBLE,
+  rtlCommPct1 DOUBLE,
+  srvCommScale2 DOUBLE,
+  srvCommPct2 DOUBLE,
+  rtlCommScale2 DOUBLE,
+  rtlCommPct2 DOUBLE,
+  srvCommScale3 DOUBLE,
+  srvCommPct3 DOUBLE,
+  rtlCommScale3 DOUBLE,
+  rtlCommPct3 DOUBLE,
+  srvCommScale4 DOUBLE,
+  srvCommPct4 DOUBLE,
+  rtlCommScale4 DOUBLE,
+  rtlCommPct4 DOUBLE,
+  srvCommScale5 DOUBLE,
+  srvCommPct5 DOUBLE,
+  rtlCommScale5 DOUBLE,
+  rtlCommPct5 DOUBLE,
+  ApptColor INT,
+  BoothRental DOUBLE,
+  sendSch BOOLEAN,
+  SchEmail TEXT COLLATE NOCASE,
+  BoothRenter BOOLEAN,
+  MiscDeduct CURRENCY
+);
+CREATE TABLE EmpSchedule (
+  ESID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Resource_ID INT,
+  Emp_Id INT,
+  ApptDate DATETIME,
+  Duration INT,
+  Appt_Type TEXT COLLATE NOCASE,
+  Status TEXT COLLATE NOCASE,
+  EmpName TEXT COLLATE NOCASE,
+  DayId INT,
+  Appt_Date DATETIME,
+  Addition_ID INT,
+  Notes TEXT COLLATE NOCASE
+);
+CREATE TABLE EmpTimeClock (
+  TimeClock_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Emp_ID INT,
+  ClockTime DATETIME,
+  INorOut TEXT COLLATE NOCASE,
+  uid INT
+);
+CREATE TABLE EmpWorkSchedule (
+  Resource_ID INT
+);
+CREATE TABLE EOD (
+  CCIn DOUBLE,
+  CCSurcharge CURRENCY,
+  CashIn DOUBLE,
+  CashOut DOUBLE,
+  Checkin DOUBLE,
+  EODDate DATETIME,
+  OnAccountIn CURRENCY,
+  OpeningBalance CURRENCY,
+  SalaryPayout CURRENCY
+);
+CREATE TABLE Facility (
+  Facility_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Name TEXT COLLATE NOCASE,
+  Salon_ID INT,
+  Fac_ID INT
+);
+CREATE TABLE GetPrePay (
+  PrePaySales_ID INT,
+  LastDate DATETIME,
+  ServiceCount DOUBLE,
+  LNameTextBox TEXT COLLATE NOCASE,
+  Facility_ID INT,
+  UnitPrice CURRENCY,
+  Service_ID INT,
+  Service_Number TEXT COLLATE NOCASE,
+  Description TEXT COLLATE NOCASE,
+  WaitHours DOUBLE,
+  Balance CURRENCY,
+  ExpDate DATETIME
+);
+CREATE TABLE GiftCardAdj (
+  clientid INT
+);
+CREATE TABLE GiftCert (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE GiftCerts (
+  GiftCert_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Cert_ID INT,
+  Emp_ID INT,
+  CardNumber TEXT COLLATE NOCASE,
+  Notes TEXT COLLATE NOCASE,
+  CreateDate DATETIME,
+  ExpirationDate DATETIME,
+  OrigAmount DOUBLE,
+  Client_ID INT,
+  ID INT,
+  Modifier TEXT COLLATE NOCASE,
+  CreateCustomerID INT,
+  SoldTxnID INT,
+  Code INT,
+  CanOtherStoresRedeem TEXT COLLATE NOCASE,
+  OldSysID INT,
+  CreateDate1 DATETIME
+);
+CREATE TABLE ijempoff (
+  Emp_ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE inetappt (
+  RTS BOOLEAN
+);
+CREATE TABLE Ingenico (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Inventory (
+  Retail_ID INT,
+  MFG_ID INT,
+  Vendor TEXT COLLATE NOCASE,
+  Description TEXT COLLATE NOCASE,
+  Department TEXT COLLATE NOCASE,
+  Qty_On_Hand DOUBLE,
+  Inactive BOOLEAN
+);
+CREATE TABLE Invoice (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Item (
+  MFG TEXT COLLATE NOCASE,
+  UniqueID INT,
+  retail INT,
+  RootMFG TEXT COLLATE NOCASE,
+  Style TEXT COLLATE NOCASE,
+  Price CURRENCY,
+  Item INT,
+  Manufacturer TEXT COLLATE NOCASE,
+  CreateDate DATETIME,
+  VendorItemNumber TEXT COLLATE NOCASE,
+  qty INT
+);
+CREATE TABLE lu_Alert (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE lu_SalesItemType (
+  SIType_Code TEXT COLLATE NOCASE
+);
+CREATE TABLE MerchantWare (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE MFG_Table (
+  MFG_ID INT,
+  MFG_Name TEXT COLLATE NOCASE
+);
+CREATE TABLE OnAccount (
+  client_id INT
+);
+CREATE TABLE PackagePart (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE PayMeta (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE PayPro (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE PIPayments (
+  Id INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE PO (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE PointTxn (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE PointTxnLine (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE POItem (
+  PO_id INTEGER PRIMARY KEY AUTOINCREMENT,
+  PONumber INT,
+  Retail INT,
+  Quantity INT,
+  QuantityReceived INT,
+  Amount CURRENCY
+);
+CREATE TABLE POItemSelect (
+  Id INTEGER PRIMARY KEY AUTOINCREMENT,
+  PONumber INT,
+  Retail INT,
+  Quantity INT,
+  QuantityReceived INT,
+  Amount CURRENCY,
+  ExtendedCost CURRENCY
+);
+CREATE TABLE POMaster (
+  Id INTEGER PRIMARY KEY AUTOINCREMENT,
+  Vendor TEXT COLLATE NOCASE,
+  PONumber TEXT COLLATE NOCASE,
+  PODate DATETIME,
+  DueDate DATETIME,
+  DateClosed DATETIME,
+  [PO Closed] BOOLEAN,
+  Address TEXT COLLATE NOCASE,
+  Amount INT,
+  QuantityReceived INT,
+  Shipping DOUBLE
+);
+CREATE TABLE PrePayredeem (
+  Redeem_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  PrePayRedeem_WID INT,
+  Wk_ID INT,
+  Emp_ID INT,
+  Daily_Code INT,
+  ServiceQty INT,
+  Emp_Code TEXT COLLATE NOCASE,
+  Daily_TranDate DATETIME,
+  UserID INT,
+  LastUpdate INT
+);
+CREATE TABLE PrePays (
+  id INTEGER PRIMARY KEY AUTOINCREMENT,
+  ServiceID INT,
+  Count INT,
+  Amount CURRENCY,
+  Description TEXT COLLATE NOCASE,
+  Commision BOOLEAN,
+  IsTimedService BOOLEAN,
+  WaitPeriod INT,
+  ExpirationMonths INT,
+  Taxable BOOLEAN,
+  TaxRate NUMERIC
+);
+CREATE TABLE PrePaySales (
+  PrePaySales_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  CustomerID INT,
+  PrePaySalesID INT,
+  LastDate DATETIME,
+  Expire TEXT COLLATE NOCASE,
+  Balance CURRENCY,
+  Comments TEXT COLLATE NOCASE,
+  PrePaysID INT,
+  Sextype TEXT COLLATE NOCASE,
+  Client_ID INT
+);
+CREATE TABLE PrePayTransactions (
+  PrePayRedeem_WID INT,
+  Wk_ID INT,
+  Emp_ID INT,
+  Daily_Code INT,
+  ServiceQty INT,
+  Emp_Code TEXT COLLATE NOCASE,
+  Daily_TranDate DATETIME,
+  UserID INT,
+  LastUpdate INT,
+  Redeem_ID INT
+);
+CREATE TABLE PrePayxn (
+  client_id INT
+);
+CREATE TABLE PrinterPrefs (
+  ConnectionID INT,
+  ComputerName TEXT COLLATE NOCASE,
+  HasDrawer BOOLEAN,
+  HasPrinter BOOLEAN,
+  Sequence TEXT COLLATE NOCASE,
+  AutoPrint BOOLEAN,
+  ShowNextAppt BOOLEAN,
+  NextApptHeader TEXT COLLATE NOCASE,
+  NextApptFooter TEXT COLLATE NOCASE,
+  ReceiptHeader TEXT COLLATE NOCASE,
+  ReceiptFooter TEXT COLLATE NOCASE,
+  ReceiptFooterMessage TEXT COLLATE NOCASE,
+  HasSerialCash BOOLEAN,
+  ComPort TEXT COLLATE NOCASE,
+  PrintLogo BOOLEAN,
+  LogoWidth TEXT COLLATE NOCASE,
+  LogoAlign INT,
+  LogoHeight DOUBLE,
+  CopyCount INT,
+  ForcePage BOOLEAN,
+  IsPos58 BOOLEAN,
+  ReceiptWidth BOOLEAN,
+  CreditReceiptFooter BLOB,
+  ShowCompanyName BOOLEAN,
+  LogoFile TEXT COLLATE NOCASE,
+  PrinterName TEXT COLLATE NOCASE,
+  Copies INT,
+  HasCashDrawer BOOLEAN,
+  POS58 BOOLEAN,
+  POS582 BOOLEAN,
+  Header TEXT COLLATE NOCASE,
+  Footer TEXT COLLATE NOCASE,
+  Upsell TEXT COLLATE NOCASE,
+  ApptHead TEXT COLLATE NOCASE,
+  ApptFoot TEXT COLLATE NOCASE,
+  NextAppt BOOLEAN
+);
+CREATE TABLE Retail (
+  Retail_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Item_Num TEXT COLLATE NOCASE,
+  Description TEXT COLLATE NOCASE,
+  Size CURRENCY,
+  Cost CURRENCY,
+  Price CURRENCY,
+  Backbar_Amount DOUBLE,
+  Retail_Amt_Per_Unit DOUBLE,
+  Retail_Units_Per_Backbar INT,
+  Retail_Vendor_Num TEXT COLLATE NOCASE,
+  Retail_Manf_Code TEXT COLLATE NOCASE,
+  Retail_Notes TEXT COLLATE NOCASE,
+  QtyonHand INT,
+  Backbar INT,
+  ManageStock BOOLEAN,
+  WholesaleCost INT,
+  manage BOOLEAN,
+  Departments TEXT COLLATE NOCASE,
+  Vendor_ID INT,
+  Id INT,
+  Abr TEXT COLLATE NOCASE,
+  Retail TEXT COLLATE NOCASE,
+  RetailID INT,
+  CreateDate DATETIME,
+  CreateEmpID TEXT COLLATE NOCASE,
+  Vendor TEXT COLLATE NOCASE,
+  Item TEXT COLLATE NOCASE,
+  Expr1 TEXT COLLATE NOCASE,
+  Expr2 TEXT COLLATE NOCASE,
+  Expr3 TEXT COLLATE NOCASE,
+  MFG TEXT COLLATE NOCASE,
+  Part_Number TEXT COLLATE NOCASE,
+  Employees_ID TEXT COLLATE NOCASE,
+  Stock TEXT COLLATE NOCASE,
+  CurrentStock TEXT COLLATE NOCASE,
+  Price2 DOUBLE,
+  mCost DOUBLE,
+  QtySold INT,
+  Max DOUBLE,
+  Min DOUBLE,
+  ReOrder INT,
+  Notes TEXT COLLATE NOCASE,
+  Taxable BOOLEAN,
+  Vendor_UID INT,
+  Inactive BOOLEAN,
+  Markup DOUBLE,
+  Category_UID INT
+);
+CREATE TABLE Retail1 (
+  RetailID INTEGER PRIMARY KEY AUTOINCREMENT,
+  CreateDate TEXT COLLATE NOCASE,
+  CreateEmpID TEXT COLLATE NOCASE,
+  Vendor CURRENCY,
+  Item INT
+);
+CREATE TABLE RetailCategory (
+  RetailCategory_UID INT,
+  RetailCategory TEXT COLLATE NOCASE
+);
+CREATE TABLE rules (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  confirmation BOOLEAN,
+  remind BOOLEAN,
+  bdaybefore BOOLEAN,
+  daysb4 INT,
+  thanks BOOLEAN,
+  daysbapp INT,
+  bdaydays INT,
+  d4appt BOOLEAN,
+  thanksdays INT,
+  thanksafterdays INT,
+  bdayafterdays INT,
+  alltime BOOLEAN,
+  bdayafter BOOLEAN,
+  welcome BOOLEAN,
+  longtimedays INT,
+  longtime BOOLEAN
+);
+CREATE TABLE sale_GiftCertificate (
+  Status TEXT COLLATE NOCASE,
+  Certificate_Number TEXT COLLATE NOCASE
+);
+CREATE TABLE sale_Transaction (
+  TotalAmount CURRENCY,
+  AddDate DATETIME
+);
+CREATE TABLE SalonService (
+  Service_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Service_Number TEXT COLLATE NOCASE,
+  Description TEXT COLLATE NOCASE,
+  Duration INT,
+  Cost INT,
+  Provider TEXT COLLATE NOCASE,
+  Commission TEXT COLLATE NOCASE,
+  Comments TEXT COLLATE NOCASE,
+  IsPackagePart BOOLEAN,
+  IsTaxable BOOLEAN,
+  PriceLevel INT,
+  active BOOLEAN
+);
+CREATE TABLE Screen (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Debit_Acc_Num TEXT COLLATE NOCASE,
+  Debit_Column_Num INT,
+  Screen TEXT COLLATE NOCASE,
+  Credit_Acc_Num INT,
+  Credit_Column_Num TEXT COLLATE NOCASE
+);
+CREATE TABLE Screen_Generator (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Debit_Acc_Num TEXT COLLATE NOCASE,
+  Debit_Column_Num INT,
+  Screen TEXT COLLATE NOCASE,
+  Credit_Acc_Num INT,
+  Credit_Column_Num TEXT COLLATE NOCASE
+);
+CREATE TABLE Service (
+  Service_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Service_Name TEXT COLLATE NOCASE,
+  Service_Nickname TEXT COLLATE NOCASE,
+  Price0 CURRENCY,
+  Service_Number TEXT COLLATE NOCASE,
+  Voidtxn BOOLEAN,
+  Description TEXT COLLATE NOCASE,
+  Cost INT,
+  ServiceID INT,
+  Name TEXT COLLATE NOCASE,
+  Price CURRENCY,
+  Example TEXT COLLATE NOCASE,
+  ServiceName TEXT COLLATE NOCASE,
+  SDescription TEXT COLLATE NOCASE
+);
+CREATE TABLE Service_List (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  F_Name TEXT COLLATE NOCASE,
+  L_Name TEXT COLLATE NOCASE,
+  I_ChkPay CURRENCY,
+  duration INT,
+  I_LvlChrgFlat INT,
+  Taxable BOOLEAN,
+  IsPackage BOOLEAN,
+  Inactive BOOLEAN,
+  SurchargePct DOUBLE,
+  Surcharge CURRENCY,
+  Backbar INT,
+  N_ID NUMERIC,
+  B_CheckoutApptsOnly BOOLEAN,
+  UseWeb BOOLEAN,
+  MobileApp_Access INT
+);
+CREATE TABLE Service_Package_Part (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  F_Name TEXT COLLATE NOCASE,
+  I_LvlChrgPct INT,
+  B_Service TEXT COLLATE NOCASE,
+  Isbreak BOOLEAN,
+  Tag INT,
+  L_Name TEXT COLLATE NOCASE,
+  duration INT
+);
+CREATE TABLE Service_PriceLevel (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  PriceLevelName INT,
+  price DOUBLE,
+  PriceLevef INT
+);
+CREATE TABLE ServiceGroup (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE ServiceGroupItem (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE ServicePriceLevel (
+  Service_id INTEGER PRIMARY KEY AUTOINCREMENT,
+  PricingLevel TEXT COLLATE NOCASE,
+  Amount CURRENCY
+);
+CREATE TABLE Services (
+  ServiceID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Name TEXT COLLATE NOCASE,
+  Price CURRENCY,
+  Description TEXT COLLATE NOCASE
+);
+CREATE TABLE SmsBlastMsgt (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE smsReport (
+  SmsRptDateTime DATETIME,
+  SmsRptGoodSms TEXT COLLATE NOCASE,
+  SmsRptbadSms TEXT COLLATE NOCASE,
+  SmsRptMsg TEXT COLLATE NOCASE
+);
+CREATE TABLE SMSText (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE system_users (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE SysVals (
+  SysField INTEGER PRIMARY KEY AUTOINCREMENT,
+  Keyword TEXT COLLATE NOCASE,
+  Reg TEXT COLLATE NOCASE,
+  PW TEXT COLLATE NOCASE,
+  Mgr TEXT COLLATE NOCASE,
+  Sup TEXT COLLATE NOCASE,
+  QickStart TEXT COLLATE NOCASE,
+  EnableNwStart INT,
+  EnableDspcZero TEXT COLLATE NOCASE,
+  EnablNonDspchCmmsions BOOLEAN,
+  EnableFixMerch TEXT COLLATE NOCASE,
+  EnaEmpCashAdvs TEXT COLLATE NOCASE,
+  EnaEmpHourChg TEXT COLLATE NOCASE,
+  ModRcptAmtDay NUMERIC,
+  ModRectAmt NUMERIC,
+  StartDate INT,
+  AllDataToBU INT,
+  Time1 DATETIME,
+  Time2 DATETIME,
+  Time3 DATETIME,
+  Time4 DATETIME,
+  Time5 DATETIME,
+  Time6 DATETIME,
+  Time7 DATETIME,
+  Time8 DATETIME,
+  Time9 DATETIME,
+  TrkTipsWthCCs BOOLEAN,
+  STrRecDistrDate DATETIME,
+  EndDate TEXT COLLATE NOCASE,
+  AllowZero BOOLEAN,
+  Email TEXT COLLATE NOCASE,
+  CloserPW TEXT COLLATE NOCASE,
+  DefCC TEXT COLLATE NOCASE,
+  UID INT,
+  EnableNonDspchCmmsions TEXT COLLATE NOCASE,
+  SysOption1 TEXT COLLATE NOCASE,
+  SysOption2 TEXT COLLATE NOCASE,
+  SysOption3 TEXT COLLATE NOCASE,
+  Value INT,
+  ID_sysvals INT,
+  date_format TEXT COLLATE NOCASE,
+  field_choices TEXT COLLATE NOCASE,
+  freq_choices TEXT COLLATE NOCASE,
+  gen_next_id1 TEXT COLLATE NOCASE,
+  gen_next_id2 NUMERIC,
+  gen_next_id3 NUMERIC,
+  impersonate_password INT,
+  impersonate_page INT,
+  sysvals_pages TEXT COLLATE NOCASE,
+  sysvals_questions TEXT COLLATE NOCASE,
+  sysvals_sections INT,
+  popup_warnings BOOLEAN,
+  type_choices TEXT COLLATE NOCASE,
+  src_choices TEXT COLLATE NOCASE,
+  state_choices TEXT COLLATE NOCASE,
+  DBVersionNumber INT,
+  DOW INT,
+  EndTime DATETIME,
+  StartTime DATETIME,
+  UName TEXT COLLATE NOCASE,
+  UsePoints BOOLEAN,
+  SysFlags TEXT COLLATE NOCASE,
+  SysFlags2 TEXT COLLATE NOCASE,
+  CompanyName TEXT COLLATE NOCASE,
+  Address TEXT COLLATE NOCASE,
+  DefaultCity TEXT COLLATE NOCASE,
+  DefaultState TEXT COLLATE NOCASE
+);
+CREATE TABLE tbl_Salon_Employee_Specifics (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE tblClient (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE tblClientAAASMS (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE tblclientEmail (
+  client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  CompanyID INT,
+  EmpID INT,
+  EmailAddress TEXT COLLATE NOCASE,
+  CateID INT
+);
+CREATE TABLE tblClientLoyalty (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE tblEmail (
+  appt_date DATETIME,
+  Client_ID INT,
+  last TEXT COLLATE NOCASE,
+  first TEXT COLLATE NOCASE,
+  emailtype TEXT COLLATE NOCASE,
+  appt_time DATETIME,
+  senddate DATETIME,
+  email TEXT COLLATE NOCASE,
+  Appt_ID INT
+);
+CREATE TABLE tblEmailRules (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE tblEmailText (
+  uid INT
+);
+CREATE TABLE tblSMS (
+  uid INT
+);
+CREATE TABLE Tel (
+  Entity_Id INT,
+  Entered_Date DATETIME,
+  enteredTime DATETIME,
+  Tel_No TEXT COLLATE NOCASE
+);
+CREATE TABLE temp1 (
+  Tickets TEXT COLLATE NOCASE,
+  Total INT,
+  Discount_Promo CURRENCY,
+  Subtotal CURRENCY,
+  Tax_Amount CURRENCY,
+  CashRegisterName TEXT COLLATE NOCASE,
+  CategoryName TEXT COLLATE NOCASE,
+  Total_Revenue CURRENCY
+);
+CREATE TABLE template (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  confirm TEXT COLLATE NOCASE,
+  reminder TEXT COLLATE NOCASE,
+  bday TEXT COLLATE NOCASE,
+  bdayafter TEXT COLLATE NOCASE,
+  welcome_msg TEXT COLLATE NOCASE,
+  thankyou TEXT COLLATE NOCASE,
+  longtime TEXT COLLATE NOCASE
+);
+CREATE TABLE TicketForm (
+  TicketNbr TEXT COLLATE NOCASE
+);
+CREATE TABLE tickets (
+  txnid INT,
+  Txndate DATETIME
+);
+CREATE TABLE TicketsLine (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Tkn (
+  EmpNbr TEXT COLLATE NOCASE,
+  ClientName TEXT COLLATE NOCASE,
+  Apptdate DATETIME,
+  Clocked_In CURRENCY,
+  TxnID INT,
+  EmpName TEXT COLLATE NOCASE,
+  WebStat TEXT COLLATE NOCASE,
+  TxnType INT
+);
+CREATE TABLE tokens (
+  client TEXT COLLATE NOCASE,
+  dept TEXT COLLATE NOCASE,
+  deptt TEXT COLLATE NOCASE,
+  caddr TEXT COLLATE NOCASE,
+  cadd1 TEXT COLLATE NOCASE
+);
+CREATE TABLE TransactionQuery (
+  id INTEGER PRIMARY KEY AUTOINCREMENT,
+  certid TEXT COLLATE NOCASE,
+  datetime DATETIME,
+  Purchase DOUBLE,
+  SaleDate DATETIME,
+  Balance CURRENCY,
+  Redeemed TEXT COLLATE NOCASE,
+  IDX INT,
+  IDAddress INT,
+  IDMember INT,
+  TxnDate DATETIME,
+  Description TEXT COLLATE NOCASE
+);
+CREATE TABLE Transactions (
+  TranID INTEGER PRIMARY KEY AUTOINCREMENT,
+  TransDetail_ID INT,
+  Client_ID INT,
+  TransDate DATETIME,
+  Amount DOUBLE,
+  Notes TEXT COLLATE NOCASE,
+  Cert_ID INT,
+  Account DOUBLE,
+  line2 TEXT COLLATE NOCASE,
+  SaleDate DATETIME,
+  Purchase DOUBLE,
+  Redeemed TEXT COLLATE NOCASE,
+  id INT,
+  certid TEXT COLLATE NOCASE,
+  balance CURRENCY,
+  IDAddress INT,
+  IDMember INT,
+  TxnDate DATETIME,
+  Description TEXT COLLATE NOCASE,
+  IDX INT,
+  ClientID INT,
+  CertTranID INT,
+  Remarks INT,
+  Branch_ID INT,
+  ClientCode TEXT COLLATE NOCASE
+);
+CREATE TABLE TreatmentForm (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Txn (
+  TxnID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Client_id INT,
+  Txndate DATETIME,
+  Description TEXT COLLATE NOCASE,
+  Amount CURRENCY,
+  AmountTendered CURRENCY,
+  ChangeAmount CURRENCY,
+  TxnType INT,
+  ReferenceID TEXT COLLATE NOCASE,
+  CashApplied CURRENCY,
+  CheckApplied CURRENCY,
+  CCApplied CURRENCY,
+  VoucherApplied CURRENCY,
+  ChargeApplied CURRENCY,
+  OtherApplied CURRENCY,
+  Cashier TEXT COLLATE NOCASE,
+  CashDrawer TEXT COLLATE NOCASE,
+  PrePayment CURRENCY,
+  OnAccount CURRENCY,
+  TxnNum INT,
+  OpenTime INT,
+  OpenEmployee DATETIME,
+  CloseTime TEXT COLLATE NOCASE,
+  Total CURRENCY,
+  TipTotal INT,
+  Customer TEXT COLLATE NOCASE,
+  TenderType TEXT COLLATE NOCASE,
+  Change INT,
+  UpdateTime TEXT COLLATE NOCASE,
+  Category CURRENCY,
+  GiftCert CURRENCY,
+  Coupon CURRENCY,
+  Discount CURRENCY,
+  Disc4 CURRENCY,
+  Surcharge CURRENCY,
+  PrepayUsed CURRENCY,
+  CustID INT,
+  Txn_PayClientID INT,
+  Branch_ID INT,
+  CertID TEXT COLLATE NOCASE,
+  PrePaidAmt INT,
+  PCopy TEXT COLLATE NOCASE,
+  Tendered CURRENCY,
+  Cash CURRENCY,
+  [Check] CURRENCY,
+  CC CURRENCY,
+  Account DOUBLE
+);
+CREATE TABLE Txn3 (
+  Retail_ID INT
+);
+CREATE TABLE TxnLine (
+  TxnLineID INTEGER PRIMARY KEY AUTOINCREMENT,
+  TxnNum INT,
+  ApptNum INT,
+  ServiceNum TEXT COLLATE NOCASE,
+  Type INT,
+  TipValue TEXT COLLATE NOCASE,
+  ProductNum INT,
+  SalePrice CURRENCY,
+  Total CURRENCY,
+  Sequence CURRENCY,
+  TxnLineNum INT,
+  TxnID INT,
+  PackageID TEXT COLLATE NOCASE,
+  EmpID TEXT COLLATE NOCASE,
+  Qty INT,
+  AdjID INT,
+  ItemID CURRENCY,
+  Description INT,
+  Disc1 CURRENCY,
+  Discount2 CURRENCY,
+  Discount4 CURRENCY,
+  Discount CURRENCY,
+  OrigPrice CURRENCY,
+  Amount CURRENCY,
+  ItemType INT,
+  ClientCode TEXT COLLATE NOCASE,
+  NoTrack INT,
+  TotalAmount CURRENCY,
+  Rate CURRENCY
+);
+CREATE TABLE UnifiedTransV201 (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Updates (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Vendor (
+  Id INTEGER PRIMARY KEY AUTOINCREMENT,
+  Name TEXT COLLATE NOCASE,
+  Address TEXT COLLATE NOCASE,
+  Phone TEXT COLLATE NOCASE,
+  CellPhone TEXT COLLATE NOCASE,
+  Email TEXT COLLATE NOCASE,
+  Notes TEXT COLLATE NOCASE,
+  Website TEXT COLLATE NOCASE,
+  OnRolodex BOOLEAN,
+  VendorListOnly BOOLEAN,
+  Inactive BOOLEAN,
+  Vendor_UID INT,
+  Vendor TEXT COLLATE NOCASE
+);
+CREATE TABLE Visit (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE VisitStatus (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+
+INSERT INTO SysVals (DBVersionNumber) VALUES (197);
+INSERT INTO EmailRules (AutoDownload, CheckForProd, DownloadFolder, EmailConfigured, LastEmailCheck, LastUpdateCheck, SkipUpdateCheck, TimerInterval)
+  VALUES (0, 0, '', 0, '2000-01-01 00:00:00', '2000-01-01 00:00:00', 0, 5);
+INSERT INTO PrinterPrefs (HasPrinter, PrinterName, AutoPrint, ComPort, Copies, ForcePage, HasCashDrawer, HasSerialCash, Sequence, POS58, POS582, PrintLogo, LogoFile)
+  VALUES (0, '', 0, '', 1, 0, 0, 0, '', 0, 0, 0, '');

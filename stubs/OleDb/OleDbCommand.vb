@@ -1,0 +1,115 @@
+' Stands in for System.Data.OleDb.OleDbCommand (Mono's OleDb throws on every call). The Jet SQL text goes through
+' JetSql.Translate and runs on the connection's SQLite file; "?" parameters are bound by position.
+Imports System.Data.Common
+Imports Mono.Data.Sqlite
+
+Namespace System.Data.OleDb
+
+    Public NotInheritable Class OleDbCommand
+        Inherits DbCommand
+
+        Private ReadOnly _parameters As New OleDbParameterCollection
+        Private _transaction As DbTransaction
+
+        Public Sub New()
+        End Sub
+        Public Sub New(cmdText As String)
+            CommandText = cmdText
+        End Sub
+        Public Sub New(cmdText As String, connection As OleDbConnection)
+            CommandText = cmdText : Me.Connection = connection
+        End Sub
+
+        Public Overrides Property CommandText As String = ""
+        Public Overrides Property CommandTimeout As Integer = 30
+        Public Overrides Property CommandType As CommandType = CommandType.Text
+        Public Overrides Property DesignTimeVisible As Boolean = True
+        Public Overrides Property UpdatedRowSource As UpdateRowSource = UpdateRowSource.Both
+        Public Shadows Property Connection As OleDbConnection
+
+        Protected Overrides Property DbConnection As DbConnection
+            Get
+                Return Connection
+            End Get
+            Set(value As DbConnection)
+                Connection = DirectCast(value, OleDbConnection)
+            End Set
+        End Property
+        Protected Overrides Property DbTransaction As DbTransaction
+            Get
+                Return _transaction
+            End Get
+            Set(value As DbTransaction)
+                _transaction = value
+            End Set
+        End Property
+        Public Shadows ReadOnly Property Parameters As OleDbParameterCollection
+            Get
+                Return _parameters
+            End Get
+        End Property
+        Protected Overrides ReadOnly Property DbParameterCollection As DbParameterCollection
+            Get
+                Return _parameters
+            End Get
+        End Property
+
+        Public Overrides Sub Cancel()
+        End Sub
+        Public Overrides Sub Prepare()
+        End Sub
+        Protected Overrides Function CreateDbParameter() As DbParameter
+            Return New OleDbParameter()
+        End Function
+        Public Shadows Function CreateParameter() As OleDbParameter
+            Return New OleDbParameter()
+        End Function
+
+        ' Builds the SQLite command: translated text, one @pN per "?" with the N-th parameter's value.
+        Private Function Build() As SqliteCommand
+            If Connection Is Nothing OrElse Connection.State <> ConnectionState.Open Then
+                Throw New InvalidOperationException("The command requires an open and available Connection. The connection's current state is closed.")
+            End If
+            If String.IsNullOrEmpty(CommandText) Then Throw New InvalidOperationException("The command's CommandText property has not been initialized.")
+            Dim likeParameters As New List(Of Integer)
+            Dim count As Integer
+            Dim text As String = If(CommandType = CommandType.TableDirect, "SELECT * FROM [" & CommandText & "]", CommandText)
+            Dim cmd As SqliteCommand = Connection.Inner.CreateCommand()
+            cmd.CommandText = JetSql.Translate(text, likeParameters, count)
+            cmd.CommandTimeout = CommandTimeout
+            If count > _parameters.Count Then Throw New OleDbException("No value given for one or more required parameters.")
+            For i As Integer = 0 To count - 1
+                cmd.Parameters.Add(New SqliteParameter("@p" & i, JetSql.ToSqlite(_parameters(i).Value, likeParameters.Contains(i), _parameters(i).OleDbType = OleDbType.Date)))
+            Next
+            Return cmd
+        End Function
+
+        Public Overrides Function ExecuteNonQuery() As Integer
+            Try
+                Using cmd As SqliteCommand = Build()
+                    Return cmd.ExecuteNonQuery()
+                End Using
+            Catch ex As SqliteException
+                Throw New OleDbException(ex.Message, ex)
+            End Try
+        End Function
+
+        Public Overrides Function ExecuteScalar() As Object
+            Try
+                Using cmd As SqliteCommand = Build()
+                    Return cmd.ExecuteScalar()
+                End Using
+            Catch ex As SqliteException
+                Throw New OleDbException(ex.Message, ex)
+            End Try
+        End Function
+
+        Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
+            Try
+                Return Build().ExecuteReader(behavior)
+            Catch ex As SqliteException
+                Throw New OleDbException(ex.Message, ex)
+            End Try
+        End Function
+    End Class
+End Namespace
