@@ -26,7 +26,7 @@ Partial Class ClientEmailForm
         Me.components = New System.ComponentModel.Container
         Dim InvoiceLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ClientEmailForm))
-        Me.SolvaRex = New Global.SolvaRex3.SolvaRexDataSet
+        Me.SolvaRex = New Global.SolvaRex.SolvaRexDataSet
         Me.ApptEmailBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ApptEmailDataGridView = New System.Windows.Forms.DataGridView
         Me.EditButton = New System.Windows.Forms.DataGridViewButtonColumn
@@ -439,7 +439,7 @@ Partial Class ClientEmailForm
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents SolvaRex As Global.SolvaRex3.SolvaRexDataSet
+    Friend WithEvents SolvaRex As Global.SolvaRex.SolvaRexDataSet
     Friend WithEvents ApptEmailBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ApptEmailDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection

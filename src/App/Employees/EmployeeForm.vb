@@ -34,7 +34,6 @@ Partial Public Class EmployeeForm
     Friend WithEvents _insertCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents _updateCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents _deleteCommand As System.Data.OleDb.OleDbCommand
-    Friend WithEvents _empAdapter As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents _bindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _bindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents _addNewButton As System.Windows.Forms.ToolStripButton
@@ -57,12 +56,6 @@ Partial Public Class EmployeeForm
     Friend WithEvents _employeeGrid As System.Windows.Forms.DataGridView
     Friend WithEvents _captionLabel19 As System.Windows.Forms.Label
     Friend WithEvents _toolbarButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _empCodeTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _notesTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _allowApptCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _emailTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _cellPhoneTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _homePhoneTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _startDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents _scheduleButton As System.Windows.Forms.Button
     Friend WithEvents _empIdTextBox As System.Windows.Forms.TextBox
@@ -73,9 +66,7 @@ Partial Public Class EmployeeForm
     Friend WithEvents _cellPhoneColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents _captionLabel2 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel3 As System.Windows.Forms.Label
-    Friend WithEvents _inactiveCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _refreshButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _pricingLevelComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents _mainPanel As System.Windows.Forms.Panel
     Friend WithEvents _retailCommPct5TextBox As System.Windows.Forms.TextBox
     Friend WithEvents _retailCommPct4TextBox As System.Windows.Forms.TextBox
@@ -118,7 +109,6 @@ Partial Public Class EmployeeForm
     Friend WithEvents _captionLabel11 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel10 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel9 As System.Windows.Forms.Label
-    Friend WithEvents _boothRentalTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents _captionLabel20 As System.Windows.Forms.Label
     Friend WithEvents _sendScheduleCheckBox As System.Windows.Forms.CheckBox
@@ -127,7 +117,6 @@ Partial Public Class EmployeeForm
     Friend WithEvents _boothRadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents _boothRadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents _boothRenterCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _miscDeductTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _secondActionButton As System.Windows.Forms.Button
 
     ''' <summary>

@@ -31,7 +31,6 @@ Partial Public Class ServiceEditForm
     Friend WithEvents _secondTabPage As System.Windows.Forms.TabPage
     Friend WithEvents _nameLabel As System.Windows.Forms.Label
     Friend WithEvents _serviceGrid As System.Windows.Forms.DataGridView
-    Friend WithEvents _serviceBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _serviceNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents _descriptionBox As System.Windows.Forms.TextBox
     Friend WithEvents _costBox As System.Windows.Forms.TextBox
@@ -54,10 +53,6 @@ Partial Public Class ServiceEditForm
     Friend WithEvents _colorDialog As System.Windows.Forms.ColorDialog
     Friend WithEvents _colorBox As System.Windows.Forms.TextBox
     Friend WithEvents _pickColorButton As System.Windows.Forms.Button
-    Friend WithEvents _taxableCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _isPackageCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _packagePanel As System.Windows.Forms.Panel
-    Friend WithEvents _packagePartBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _packageSelectCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents _packageInsertCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents _packageUpdateCommand As System.Data.OleDb.OleDbCommand
@@ -70,26 +65,17 @@ Partial Public Class ServiceEditForm
     Friend WithEvents _packageNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents _packageAddNewButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents _packageDeleteButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _isBreakCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _packageDs As SolvaRex.SolvaRexDataSet
-    Friend WithEvents _packageList As System.Windows.Forms.ListView
     Friend WithEvents _packageHeaderOne As System.Windows.Forms.ColumnHeader
     Friend WithEvents _packageHeaderTwo As System.Windows.Forms.ColumnHeader
     Friend WithEvents _packageHeaderThree As System.Windows.Forms.ColumnHeader
     Friend WithEvents _tagBox As System.Windows.Forms.TextBox
     Friend WithEvents _surchargePctBox As System.Windows.Forms.TextBox
     Friend WithEvents _surchargeBox As System.Windows.Forms.TextBox
-    Friend WithEvents _backbarCheckBox As System.Windows.Forms.CheckBox
 
-    Friend WithEvents _inactiveCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _taxPanel As System.Windows.Forms.Panel
     Friend WithEvents _taxRateBox As System.Windows.Forms.TextBox
-    Friend WithEvents _waitPanel As System.Windows.Forms.Panel
     Friend WithEvents _waitHoursBox As System.Windows.Forms.TextBox
     Friend WithEvents _commissionCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _isTimedServiceCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _prePayGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents _priceDs As SolvaRex.SolvaRexDataSet
     Friend WithEvents _priceAdapter As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents _priceSelectCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents _priceInsertCommand As System.Data.OleDb.OleDbCommand
@@ -97,7 +83,6 @@ Partial Public Class ServiceEditForm
     Friend WithEvents _priceDeleteCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents _priceLevelPanel As System.Windows.Forms.Panel
     Friend WithEvents _servicePriceLevelGrid As System.Windows.Forms.DataGridView
-    Friend WithEvents _servicePriceLevelBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _priceLevelAmountColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents _priceLevelNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents _employeePriceLevelGrid As System.Windows.Forms.DataGridView
@@ -120,8 +105,6 @@ Partial Public Class ServiceEditForm
     Friend WithEvents _toolTip As System.Windows.Forms.ToolTip
     Friend WithEvents _bookSoonPictureBox As System.Windows.Forms.PictureBox
     Friend WithEvents _prepaidQtyBox As System.Windows.Forms.TextBox
-    Friend WithEvents _prepaidCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _prepaidPanel As System.Windows.Forms.Panel
     Friend WithEvents _prepaidRateBox As System.Windows.Forms.TextBox
     Friend WithEvents _prepaidUnitBox As System.Windows.Forms.TextBox
     Friend WithEvents _numberColumn As System.Windows.Forms.DataGridViewTextBoxColumn
