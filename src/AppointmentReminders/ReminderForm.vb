@@ -26,9 +26,9 @@ Public Class ReminderForm
                     ' sending.
                     If AppointmentUtilities.ImportAppointmentsFromServer(True) = False Then
                         If AppState.CurrentSession Is Nothing = False Then
-                            AppState.CurrentSession.AppCanceled = True
+                            AppState.CurrentSession.ForceClose = True
                         End If
-                        AppState.ReportSettings.AppCanceled = True
+                        AppState.ReportSettings.BypassExitChecks = True
                         AppState.ReportSettings.Close()
                         AppointmentUtilities.CloseOtherForms(Me)
                         Me.Close()
@@ -76,7 +76,7 @@ Public Class ReminderForm
             Finally
                 ' Runs after success or failure, so the form always closes after one pass from
                 ' Load.
-                AppState.ReportSettings.RefreshData()
+                AppState.ReportSettings.ResetPopupGuard()
                 System.Diagnostics.Debug.WriteLine(SysCnst.DbgWriteExitBO)
                 Me.Close()
             End Try

@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
-Imports App2
-Imports Billing
+Imports Utilities
+Imports Session
 Imports ClientSelection
-Imports Scheduling6
+Imports Scheduling3
 
 Namespace App.ClientAppointments
 Public Class ClientEmailForm

@@ -124,6 +124,28 @@ Partial Public Class ServiceEditForm
     ''' </summary>
     Friend WithEvents _colorsetColumn As System.Windows.Forms.DataGridViewButtonColumn
     Friend WithEvents _colorpixColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CostLabel As System.Windows.Forms.Label
+    Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
+    Friend WithEvents DescriptionLabel1 As System.Windows.Forms.Label
+    Friend WithEvents DurationLabel As System.Windows.Forms.Label
+    Friend WithEvents DurationLabel1 As System.Windows.Forms.Label
+    Friend WithEvents DurationUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents EmpPriceLevelsLabel As System.Windows.Forms.Label
+    Friend WithEvents IsPackageLabel As System.Windows.Forms.Label
+    Friend WithEvents IsbreakLabel As System.Windows.Forms.Label
+    Friend WithEvents PackageHeaderLabel As System.Windows.Forms.Label
+    Friend WithEvents PackageTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents PrepaidQtyLabel As System.Windows.Forms.Label
+    Friend WithEvents PrepaidRateLabel As System.Windows.Forms.Label
+    Friend WithEvents PrepaidUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents PriceLevelsLabel As System.Windows.Forms.Label
+    Friend WithEvents ReminderWeeksLabel As System.Windows.Forms.Label
+    Friend WithEvents ServiceNumberLabel As System.Windows.Forms.Label
+    Friend WithEvents SurchargeLabel As System.Windows.Forms.Label
+    Friend WithEvents SurchargePctLabel As System.Windows.Forms.Label
+    Friend WithEvents TaxRateLabel As System.Windows.Forms.Label
+    Friend WithEvents TaxableLabel As System.Windows.Forms.Label
+    Friend WithEvents WaitHoursLabel As System.Windows.Forms.Label
     Friend WithEvents _menuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents _serviceGroupsMenuItem As System.Windows.Forms.ToolStripMenuItem
 
