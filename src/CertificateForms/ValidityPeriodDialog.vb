@@ -47,19 +47,19 @@ Public Class ValidityPeriodDialog
         ' These three choice rows are added before Fill so they head the list ahead of the fetched
         ' employees. Callers tell them apart by Emp_ID -2, -1 and 0.
         Dim row As Global.SolvaRex.SolvaRexDataSet.CommissionRow
-        row = Me.SolvaRex.Employee.ptc()
+        row = Me.SolvaRex.Employee.NewEmployeeRow()
         row.Emp_ID = -2
         row.Name = "Visi Darbuotojai"
-        Me.SolvaRex.Employee.psx(row)
-        row = Me.SolvaRex.Employee.ptc()
+        Me.SolvaRex.Employee.AddEmployeeRow(row)
+        row = Me.SolvaRex.Employee.NewEmployeeRow()
 
         row.Emp_ID = -1
         row.Name = "Visi įprastiniai darbuotojai"
-        Me.SolvaRex.Employee.psx(row)
-        row = Me.SolvaRex.Employee.ptc()
+        Me.SolvaRex.Employee.AddEmployeeRow(row)
+        row = Me.SolvaRex.Employee.NewEmployeeRow()
         row.Emp_ID = 0
         row.Name = "Neparinktas darbuotojas"
-        Me.SolvaRex.Employee.psx(row)
+        Me.SolvaRex.Employee.AddEmployeeRow(row)
 
 
         Dim adapter As New OleDb.OleDbDataAdapter(query, Me.OleDbConnection1)

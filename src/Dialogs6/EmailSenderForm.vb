@@ -22,10 +22,10 @@ Public Class EmailSenderForm
             Dim m1 As SolvaRex.SolvaRexDataSet.CertificateRow6 = SolvaRex1.EmailSettings.Rows(0)
             ' The four checks are ORed, so any one returning True sends the user to the settings
             ' screen.
-            Dim sqlTestValid As Boolean = m1.wxy()
-            sqlTestValid = sqlTestValid Or m1.wya()
-            sqlTestValid = sqlTestValid Or m1.wye()
-            sqlTestValid = sqlTestValid Or m1.wyg()
+            Dim sqlTestValid As Boolean = m1.IsEmailNull()
+            sqlTestValid = sqlTestValid Or m1.IssmtpNull()
+            sqlTestValid = sqlTestValid Or m1.IsuserNull()
+            sqlTestValid = sqlTestValid Or m1.IspwdNull()
             If sqlTestValid Then
                 If Utilities.AppointmentUtilities.FindOpenForm("Send Email") Is Nothing Then
                     Utilities.AppointmentUtilities.CloseFormByName(Session.AppState.PrintService)

@@ -74,7 +74,7 @@ Public Class TransactionForm
         End If
 
         Me.TransAdapter.Fill(ds)
-        ds.Transactions.pxh(CurrentCardId, StoreId, Today(), CDec(AmountTextBox.Text), "Redeem", 0, "", "", 0, 0)
+        ds.Transactions.AddTransactionsRow(CurrentCardId, StoreId, Today(), CDec(AmountTextBox.Text), "Redeem", 0, "", "", 0, 0)
 
 
         i = Me.TransAdapter.Update(ds)

@@ -44,7 +44,7 @@ Public Class CertQueryForm
         ' "No Description Available", and that exact text later decides ShowPrePaidQty, so both
         ' places must change together.
         For Each rr As Global.SolvaRex.SolvaRexDataSet.CertificateDataRow In Me.SolvaRex.CertQuery.Rows
-            If Not rr.uub() Then
+            If Not rr.IsDescriptionNull() Then
                 rr.Description = Utilities.AppointmentUtilities.GetServiceDescription(rr.Service_ID, 0)
                 If rr.Description.Trim.Length = 0 Then rr.Description = "No Description Available"
             End If

@@ -109,7 +109,7 @@ Partial Public Class SmsBlastForm
 
 
         ' Inserted at index 0 so this entry comes first in the client types.
-        SolvaRex.ClientType.Insert(0, ResourceStrings.MsgE(139778))
+        SolvaRex.ClientType.AddClientTypeRow(0, ResourceStrings.MsgE(139778))
 
         SolvaRex.Merge(DatabaseHelper.FillPbDataSet(ResourceStrings.MsgE(64038), ResourceStrings.MsgE(64090)))
 

@@ -21,9 +21,9 @@ Partial Public Class ClientMergeForm
                 ' with the current time. Modes 2, 4 and 5 change the caption and run the second
                 ' command.
                 If InactiveRb3.Checked = True Or InactiveRb1.Checked = True Then
-                    DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.GetString(193484) & Format(Now, Localization.ResourceStrings.GetString(131056)) & Localization.ResourceStrings.GetString(193580) & dr.Client_ID)
+                    Global.DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.GetString(193484) & Format(Now, Localization.ResourceStrings.GetString(131056)) & Localization.ResourceStrings.GetString(193580) & dr.Client_ID)
                 Else
-                    DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.GetString(193618) & dr.Client_ID)
+                    Global.DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.GetString(193618) & dr.Client_ID)
                 End If
             End If
         Next
@@ -85,13 +85,13 @@ Partial Public Class ClientMergeForm
             cmdDeactivate.Text = Localization.ResourceStrings.GetString(193110)
         End If
         Dim x As New Global.SolvaRex.SolvaRexDataSet()
-        x.Merge(DataAccess.DatabaseHelper.FillPbDataSet(instr, Localization.ResourceStrings.GetString(1960)))
+        x.Merge(Global.DataAccess.DatabaseHelper.FillPbDataSet(instr, Localization.ResourceStrings.GetString(1960)))
         ' The bar gets one step per loaded row and is reset to zero after the loop.
         SetProgressMaximum(x.Client.Rows.Count)
         For Each dr In x.Client.Rows
             dr.FullName = dr.Lname & Localization.ResourceStrings.GetString(24690) & dr.Fname
             ' IsAccount is true when at least one matching record is found.
-            dr.IsAccount = DataAccess.DatabaseHelper.CountRecords(Localization.ResourceStrings.GetString(177178), Localization.ResourceStrings.GetString(64876) & dr.Client_ID) > 0
+            dr.IsAccount = Global.DataAccess.DatabaseHelper.CountRecords(Localization.ResourceStrings.GetString(177178), Localization.ResourceStrings.GetString(64876) & dr.Client_ID) > 0
             If InactiveRb1.Checked = True Then
                 ' In mode 1, clients with an account are dropped. AcceptChanges below removes
                 ' deleted rows, so they never reach the listed table.

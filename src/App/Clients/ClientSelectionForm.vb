@@ -22,14 +22,14 @@ Public Class ClientSelectionForm
         For Each service As SolvaRexDataSet.CertRow In Me.SolvaRex.Retail.Rows
             ' Rows where vef() is true, and rows with a blank or all-space description, get no
             ' list entry.
-            If service.vef() Then Continue For
+            If service.IsDescriptionNull() Then Continue For
             If service.Description.Trim.Length > 0 Then
                 Dim listitem As New ListViewItem(service.Description)
                 listitem.Tag = service.Retail_ID
                 Me.LVRetail.Items.Add(listitem)
             End If
         Next
-        Me.SolvaRex.ClientType.tzv(0, ResourceStrings.aced(139778))
+        Me.SolvaRex.ClientType.AddClientTypeRow(0, ResourceStrings.aced(139778))
         Me.SolvaRex.Merge(DatabaseHelper.FillPbDataSet(ResourceStrings.aced(64038), ResourceStrings.aced(64090)))
         Me.SolvaRex.Merge(DatabaseHelper.FillPbDataSet(ResourceStrings.aced(398498), ResourceStrings.aced(27014)))
         For Each employee As SolvaRexDataSet.CommissionRow In Me.SolvaRex.Employee.Rows
@@ -147,7 +147,7 @@ Public Class ClientSelectionForm
         ' In phone mode, SMS clients get their phone number in the Email column. Otherwise, rows
         ' whose Email lacks the required text are deleted.
         For Each c As SolvaRexDataSet.CertificateRow In Me.SolvaRex.Client.Rows
-            If c.vah() Then c.Email = ""
+            If c.IsEmailNull() Then c.Email = ""
             If c.UseSMS Then
                 c.SMS = ResourceStrings.aced(142588)
                 If Me.ShowEmails Then c.Email = AppointmentUtilities.GetSmsPhoneNumber(c.Client_ID)
