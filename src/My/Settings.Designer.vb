@@ -38,10 +38,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("0.25")>
         Public Property LabelOffsetX() As Decimal
             Get
-                Return CType(Me(""), Decimal)
+                Return CType(Me("LabelOffsetX"), Decimal)
             End Get
             Set(ByVal value As Decimal)
-                Me("") = value
+                Me("LabelOffsetX") = value
             End Set
         End Property
 
@@ -50,10 +50,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("0.5")>
         Public Property LabelOffsetY() As Decimal
             Get
-                Return CType(Me(""), Decimal)
+                Return CType(Me("LabelOffsetY"), Decimal)
             End Get
             Set(ByVal value As Decimal)
-                Me("") = value
+                Me("LabelOffsetY") = value
             End Set
         End Property
 
@@ -62,10 +62,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property SkinFile() As String
             Get
-                Return CType(Me(""), String)
+                Return CType(Me("SkinFile"), String)
             End Get
             Set(ByVal value As String)
-                Me("") = value
+                Me("SkinFile") = value
             End Set
         End Property
 
@@ -74,10 +74,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property SkinActive() As Boolean
             Get
-                Return CType(Me(""), Boolean)
+                Return CType(Me("SkinActive"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("") = value
+                Me("SkinActive") = value
             End Set
         End Property
 
@@ -86,10 +86,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\uniquegift.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")>
         Public Property uniquegiftConnectionString() As String
             Get
-                Return CType(Me(""), String)
+                Return CType(Me("uniquegiftConnectionString"), String)
             End Get
             Set(ByVal value As String)
-                Me("") = value
+                Me("uniquegiftConnectionString") = value
             End Set
         End Property
 
@@ -98,10 +98,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("0")>
         Public Property ReceiptOffsetX() As Decimal
             Get
-                Return CType(Me(""), Decimal)
+                Return CType(Me("ReceiptOffsetX"), Decimal)
             End Get
             Set(ByVal value As Decimal)
-                Me("") = value
+                Me("ReceiptOffsetX") = value
             End Set
         End Property
 
@@ -110,10 +110,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("0")>
         Public Property ReceiptOffsetY() As Decimal
             Get
-                Return CType(Me(""), Decimal)
+                Return CType(Me("ReceiptOffsetY"), Decimal)
             End Get
             Set(ByVal value As Decimal)
-                Me("") = value
+                Me("ReceiptOffsetY") = value
             End Set
         End Property
 
@@ -122,10 +122,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("c:\program files\xcharge")>
         Public Property XChargePath() As String
             Get
-                Return CType(Me(""), String)
+                Return CType(Me("XChargePath"), String)
             End Get
             Set(ByVal value As String)
-                Me("") = value
+                Me("XChargePath") = value
             End Set
         End Property
 
@@ -134,10 +134,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("0.25")>
         Public Property barcodeOffsetX() As Decimal
             Get
-                Return CType(Me(""), Decimal)
+                Return CType(Me("barcodeOffsetX"), Decimal)
             End Get
             Set(ByVal value As Decimal)
-                Me("") = value
+                Me("barcodeOffsetX") = value
             End Set
         End Property
 
@@ -146,10 +146,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("0.5")>
         Public Property barcodeOffsetY() As Decimal
             Get
-                Return CType(Me(""), Decimal)
+                Return CType(Me("barcodeOffsetY"), Decimal)
             End Get
             Set(ByVal value As Decimal)
-                Me("") = value
+                Me("barcodeOffsetY") = value
             End Set
         End Property
 
@@ -158,10 +158,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property uniquegiftConnectionString1() As String
             Get
-                Return CType(Me(""), String)
+                Return CType(Me("uniquegiftConnectionString1"), String)
             End Get
             Set(ByVal value As String)
-                Me("") = value
+                Me("uniquegiftConnectionString1") = value
             End Set
         End Property
 
@@ -170,10 +170,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property HasPrinter() As Boolean
             Get
-                Return CType(Me(""), Boolean)
+                Return CType(Me("HasPrinter"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("") = value
+                Me("HasPrinter") = value
             End Set
         End Property
 
@@ -182,10 +182,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property PrinterName() As String
             Get
-                Return CType(Me(""), String)
+                Return CType(Me("PrinterName"), String)
             End Get
             Set(ByVal value As String)
-                Me("") = value
+                Me("PrinterName") = value
             End Set
         End Property
 
@@ -194,10 +194,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property HasCashDrawer() As Boolean
             Get
-                Return CType(Me(""), Boolean)
+                Return CType(Me("HasCashDrawer"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("") = value
+                Me("HasCashDrawer") = value
             End Set
         End Property
 
@@ -206,10 +206,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property AutoPrint() As Boolean
             Get
-                Return CType(Me(""), Boolean)
+                Return CType(Me("AutoPrint"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("") = value
+                Me("AutoPrint") = value
             End Set
         End Property
 
@@ -218,10 +218,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property ForcePage() As Boolean
             Get
-                Return CType(Me(""), Boolean)
+                Return CType(Me("ForcePage"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("") = value
+                Me("ForcePage") = value
             End Set
         End Property
 
@@ -230,10 +230,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property HasSerialCash() As Boolean
             Get
-                Return CType(Me(""), Boolean)
+                Return CType(Me("HasSerialCash"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("") = value
+                Me("HasSerialCash") = value
             End Set
         End Property
 
@@ -242,10 +242,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property ComPort() As String
             Get
-                Return CType(Me(""), String)
+                Return CType(Me("ComPort"), String)
             End Get
             Set(ByVal value As String)
-                Me("") = value
+                Me("ComPort") = value
             End Set
         End Property
 
@@ -254,10 +254,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("1")>
         Public Property Copies() As Integer
             Get
-                Return CType(Me(""), Integer)
+                Return CType(Me("Copies"), Integer)
             End Get
             Set(ByVal value As Integer)
-                Me("") = value
+                Me("Copies") = value
             End Set
         End Property
 
@@ -266,10 +266,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property Pos58() As Boolean
             Get
-                Return CType(Me(""), Boolean)
+                Return CType(Me("Pos58"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("") = value
+                Me("Pos58") = value
             End Set
         End Property
 
@@ -278,10 +278,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Sequence() As String
             Get
-                Return CType(Me(""), String)
+                Return CType(Me("Sequence"), String)
             End Get
             Set(ByVal value As String)
-                Me("") = value
+                Me("Sequence") = value
             End Set
         End Property
 
@@ -290,10 +290,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property Pos582() As Boolean
             Get
-                Return CType(Me(""), Boolean)
+                Return CType(Me("Pos582"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("") = value
+                Me("Pos582") = value
             End Set
         End Property
 
@@ -302,10 +302,10 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("False")>
         Public Property PrintLogo() As Boolean
             Get
-                Return CType(Me(""), Boolean)
+                Return CType(Me("PrintLogo"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("") = value
+                Me("PrintLogo") = value
             End Set
         End Property
     End Class
