@@ -266,14 +266,7 @@ Partial Class AccountReportForm
             '
             'OleDbConnection1
             '
-            Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Quattro\Ssw.mdb;Password="""";User ID" & _
-                "=Admin;Data Source=C:\Quattro\Ssw.mdb;Mode=Share Deny None;Persist Security Info" & _
-                "=False;Jet OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Datab" & _
-                "ase Password="""";Jet OLEDB:Engine Type=4;Jet OLEDB:Database Locking Mode=1;Jet O" & _
-                "LEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:Ne" & _
-                "w Database Password="""";Jet OLEDB:Create System Database=False;Jet OLEDB:Encrypt" & _
-                " Database=False;Jet OLEDB:Don't Copy Locale on Compact=False;Jet OLEDB:Compact Wi" & _
-                "thout Replica Repair=False;Jet OLEDB:SFP=False"
+            Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
             '
             'AccountReportForm
             '

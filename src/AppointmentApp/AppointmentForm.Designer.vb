@@ -670,7 +670,7 @@ Partial Class AppointmentForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = ""
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'ApptAdapter
         '
@@ -678,7 +678,7 @@ Partial Class AppointmentForm
         Me.ApptAdapter.DeleteCommand = Me.OleDbCommand6
         Me.ApptAdapter.InsertCommand = Me.OleDbCommand8
         Me.ApptAdapter.SelectCommand = Me.OleDbCommand9
-        Me.ApptAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("Client_ID", "Client_ID"), New System.Data.Common.DataColumnMapping("Emp_ID", "Emp_ID"), New System.Data.Common.DataColumnMapping("Service_ID", "Service_ID"), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", "")})})
+        Me.ApptAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Appt", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Client_ID", "Client_ID"), New System.Data.Common.DataColumnMapping("Emp_ID", "Emp_ID"), New System.Data.Common.DataColumnMapping("Service_ID", "Service_ID")})})
         Me.ApptAdapter.UpdateCommand = Me.OleDbCommand10
         '
         'OleDbCommand6
@@ -796,7 +796,7 @@ Partial Class AppointmentForm
         '
         Me.EmpAdapter.DeleteCommand = Me.OleDbCommand1
         Me.EmpAdapter.SelectCommand = Me.OleDbCommand4
-        Me.EmpAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Employee", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Emp_ID", "Emp_ID"), New System.Data.Common.DataColumnMapping("Name", "Name"), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", "")})})
+        Me.EmpAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Employee", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Emp_ID", "Emp_ID"), New System.Data.Common.DataColumnMapping("Name", "Name")})})
         Me.EmpAdapter.UpdateCommand = Me.OleDbCommand5
         '
         'OleDbCommand1
@@ -841,19 +841,16 @@ Partial Class AppointmentForm
         '
         Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "")
-        Me.ImageList1.Images.SetKeyName(1, "")
-        Me.ImageList1.Images.SetKeyName(2, "")
-        Me.ImageList1.Images.SetKeyName(3, "")
         '
         'ImageList2
         '
         Me.ImageList2.ImageStream = CType(resources.GetObject("ImageList2.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList2.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList2.Images.SetKeyName(0, "")
-        Me.ImageList2.Images.SetKeyName(1, "")
-        Me.ImageList2.Images.SetKeyName(2, "")
-        Me.ImageList2.Images.SetKeyName(3, "")
+        For Each statusColor As System.Drawing.Color In {System.Drawing.Color.Green, System.Drawing.Color.Red, System.Drawing.Color.Gold, System.Drawing.Color.Gray}
+            Dim statusIcon As New System.Drawing.Bitmap(16, 16)
+            System.Drawing.Graphics.FromImage(statusIcon).Clear(statusColor)
+            Me.ImageList2.Images.Add(statusIcon)
+        Next
         '
         'AppointmentForm
         '

@@ -151,7 +151,7 @@ Public Class AppointmentForm
             c.FullName = ""
             .Client.AddCertificateRow(c)
 
-            .Merge(DatabaseHelper.FillPbDataSet("", "Client"))
+            .Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM Client", "Client"))
             Dim r As SolvaRexDataSet.CertificateRow
             For Each r In .Client.Rows
                 If r.IsFnameNull Then
@@ -186,20 +186,21 @@ Public Class AppointmentForm
         InSub = True
         If AppState.CurrentSession Is Nothing Then
             AppState.CurrentSession = New SchedulerForm
+            AppState.CurrentSession.Show()
         End If
         Do While AppState.CurrentSession.AutoRefresh = False
             Sleep(1000)
         Loop
 
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("", "inetappt"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM inetappt WHERE deleted = False", "inetappt"))
         Me.ResetIneAppDataToolStripMenuItem.Visible = AppState.IsExpanded
         ' The placeholder rows are added before the client merge and the employee fill so that
         ' each one takes index 0 in its combo box.
         AddBlank()
         PictureBox2.Image = AppointmentUtilities.MakeImageTransparent(PictureBox2.Image, Color.Transparent)
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("", "Client"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM Client", "Client"))
 
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("", ""))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM Service", "Service"))
 
         With SolvaRex
             Dim r As SolvaRexDataSet.CertificateRow
@@ -547,7 +548,7 @@ Public Class AppointmentForm
         InsideTimer = True
         Try
             Dim waiting As Integer = AppointmentUtilities.SyncAppointments()
-            SolvaRex.Merge(DatabaseHelper.FillPbDataSet("", "inetappt"))
+            SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM inetappt WHERE deleted = False", "inetappt"))
 
             PopulateTable()
         Catch ex As Exception
@@ -569,7 +570,7 @@ Public Class AppointmentForm
         Me.Cursor = Cursors.WaitCursor
         Dim b As Boolean = AppointmentUtilities.SyncAppointments()
 
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("", "inetappt"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM inetappt WHERE deleted = False", "inetappt"))
 
         PopulateTable()
         If b Then
@@ -711,7 +712,7 @@ Public Class AppointmentForm
     Private Sub ResetIneAppDataToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ResetIneAppDataToolStripMenuItem.Click
         DatabaseHelper.TryExecuteCommand("delete from inetappt where load=true")
         SolvaRex.inetappt.Clear()
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("", "inetappt"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM inetappt WHERE deleted = False", "inetappt"))
         PopulateTable()
 
     End Sub
@@ -724,7 +725,7 @@ Public Class AppointmentForm
         AppointmentUtilities.ShowStatusWindow(False)
         Dim b As Boolean = AppointmentUtilities.SyncAppointments()
 
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("", "inetappt"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM inetappt WHERE deleted = False", "inetappt"))
 
         PopulateTable()
         Me.Cursor = Cursors.Default
@@ -764,7 +765,7 @@ Public Class AppointmentForm
                 If MsgBox("Are you sure you want to overwrite this with the client - " & InetapptBindingSource.Current("APPT_NAME") & "" & FullNameComboBox.Text & "?", vbYesNo) = vbYes Then
                     'then update record
                     InSub = True
-                    DatabaseHelper.TryExecuteCommand("update inetappt set Client_ID=" + CStr(CInt(InetapptBindingSource.Current("Client_ID"))) + " connected=true where ID=" + CStr(CInt(FullNameComboBox.SelectedValue)))
+                    DatabaseHelper.TryExecuteCommand("update inetappt set Client_ID=" + CStr(CInt(FullNameComboBox.SelectedValue)) + ", connected=true where ID=" + CStr(CInt(InetapptBindingSource.Current("ID"))))
                     so = SolvaRex.Client.Select("Client_ID=" + CStr(FullNameComboBox.SelectedValue))
                     so(0).Salon_Client_ID = CInt(CStr(InetapptBindingSource.Current("Client_ID")))
 

@@ -573,18 +573,18 @@ myexit:
 
             Dim mstr() As String = New String(12) {}
             mstr(0) = "Insert into Client (Fname,LName,HPhoneCountryCode,HPhone,Phone,Email,PReference) values ('"
-            mstr(1) = LName
+            mstr(1) = Fname
             mstr(2) = "','"
-            mstr(3) = Fname
+            mstr(3) = LName
             mstr(4) = "','"
             mstr(5) = lastAreaCode.Replace("'", "''")
             mstr(6) = "','"
             mstr(7) = lastPhone.Replace("'", "''")
             mstr(8) = "','"
             mstr(9) = aclientemail.Replace("'", "''")
-            mstr(10) = "',"
+            mstr(10) = "','"
             mstr(11) = areacode
-            mstr(12) = ",'PICKUP LANE-dev.example')"
+            mstr(12) = "','PICKUP LANE-dev.example')"
 
             DatabaseHelper.TryExecuteCommand(String.Concat(mstr))
 

@@ -86,8 +86,7 @@ Namespace CardPayment
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "Provider=""Microsoft.Jet.OLEDB.4.0"";Persist Security Info=True;Data Source=C:\Docu" &
-    "ments and Settings\SalonUser\Desktop\Uniquesalonware\SalonDemo.mdb"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'ReceiptReport
         '

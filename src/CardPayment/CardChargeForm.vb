@@ -145,11 +145,11 @@ Public Class CardChargeForm
                     ' The tip entry is offered only when the payment is not a manual payment.
                     If AppState.IsMaster = False Then
 
-                        Dim InputForm As New Tipping.TipCalculatorForm
-                        InputForm.BillAmount = AppointmentUtilities.ParseDecimal(CCTextBox.Text)
+                        Dim InputForm As New TipCalculator.TipCalculatorDialog
+                        InputForm._billAmount = AppointmentUtilities.ParseDecimal(CCTextBox.Text)
                         InputForm.ShowDialog()
                         ' For example, 1234.5 is shown as "1,234.50".
-                        CCTextBox.Text = Format(InputForm.FinalAmount, "##,##0.00")
+                        CCTextBox.Text = Format(InputForm._finalTotal, "##,##0.00")
                     End If
 
                 Catch ex As Exception

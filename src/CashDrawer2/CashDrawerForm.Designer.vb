@@ -269,8 +269,7 @@ Partial Class CashDrawerForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Program Files\3 Salons\Recorrido" & _
-    ";Persist Security Info=False;Data Source=Full"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'EmployeeBindingSource
         '
@@ -443,7 +442,7 @@ Partial Class CashDrawerForm
         'OleDbInsertCommand1
         '
         Me.OleDbInsertCommand1.CommandText = "INSERT INTO CashDrawer(`Date`, Emp_ID, Reason, AmountIn, AmountOut, Code, cid, Ca" & _
-    "sh, CC, `Check`, ReferenceID, AuthCode) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
+    "sh, CC, ReferenceID, AuthCode, `Check`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
     "?)"
         Me.OleDbInsertCommand1.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Date", System.Data.OleDb.OleDbType.[Date], 0, "Date"), New System.Data.OleDb.OleDbParameter("Emp_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Emp_ID"), New System.Data.OleDb.OleDbParameter("Reason", System.Data.OleDb.OleDbType.VarWChar, 0, "Reason"), New System.Data.OleDb.OleDbParameter("AmountIn", System.Data.OleDb.OleDbType.[Double], 0, "AmountIn"), New System.Data.OleDb.OleDbParameter("AmountOut", System.Data.OleDb.OleDbType.[Double], 0, "AmountOut"), New System.Data.OleDb.OleDbParameter("Code", System.Data.OleDb.OleDbType.[Integer], 0, "Code"), New System.Data.OleDb.OleDbParameter("cid", System.Data.OleDb.OleDbType.[Integer], 0, "cid"), New System.Data.OleDb.OleDbParameter("Cash", System.Data.OleDb.OleDbType.[Numeric], 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "Cash", System.Data.DataRowVersion.Current, Nothing), New System.Data.OleDb.OleDbParameter("CC", System.Data.OleDb.OleDbType.[Numeric], 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "CC", System.Data.DataRowVersion.Current, Nothing), New System.Data.OleDb.OleDbParameter("ReferenceID", System.Data.OleDb.OleDbType.VarWChar, 0, "ReferenceID"), New System.Data.OleDb.OleDbParameter("AuthCode", System.Data.OleDb.OleDbType.VarWChar, 0, "AuthCode"), New System.Data.OleDb.OleDbParameter("Check", System.Data.OleDb.OleDbType.[Numeric], 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "Check", System.Data.DataRowVersion.Current, Nothing)})

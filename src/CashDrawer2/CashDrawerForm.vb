@@ -26,12 +26,15 @@ Public Class CashDrawerForm
                     AmountOutTextBox.Text = TextBox1.Text
                     If MsgBox("Are You Sure You Want To PayOut These Cash ? ", vbYesNo) = MsgBoxResult.Yes Then
                         Print_Receipts(strText, AmountOutTextBox.Text, ReasonTextBox.Text)
-
+                    Else
+                        Exit Sub
                     End If
                 Case 2, 4
                     AmountInTextBox.Text = TextBox1.Text
-                    If MsgBox("Are You Sure You Want To PayOut These Cash ? ", vbYesNo) = MsgBoxResult.Yes Then
+                    If MsgBox("Are You Sure You Want To Deposit These Cash ? ", vbYesNo) = MsgBoxResult.Yes Then
                         Print_Receipts(strText, AmountInTextBox.Text, ReasonTextBox.Text)
+                    Else
+                        Exit Sub
                     End If
                 Case 6
                     AmountInTextBox.Text = TextBox1.Text
@@ -42,8 +45,7 @@ Public Class CashDrawerForm
                     End If
             End Select
             CashDrawerBindingSource.EndEdit()
-            ' The Yes/No answers above only decide whether a receipt prints. The row is saved here
-            ' either way, once EndEdit has pushed the bound text boxes into the new row.
+            ' EndEdit pushes the bound text boxes into the new row before it is saved.
             CashDrawerAdapter.Update(Me.SolvaRex)
 
         Else
@@ -206,12 +208,12 @@ Public Class CashDrawerForm
             _transactionMode = 3
             TexttOut = "PettyCash Witdrawl -3"
             ' strText is the receipt label and TexttOut fills Reason; the two are set separately.
-            strText = "PettyCash Witdrawl -1"
+            strText = "PettyCash Witdrawl -3"
         End If
         If rbPettyCashDeposit.Checked Then
             _transactionMode = 4
             TexttOut = "PettyCash Deposit -4"
-            strText = "PettyCash Deposit -3"
+            strText = "PettyCash Deposit -4"
         End If
         If rbVendorPayment.Checked Then
             _transactionMode = 5

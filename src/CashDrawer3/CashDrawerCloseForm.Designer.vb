@@ -483,7 +483,7 @@ Partial Class CashDrawerCloseForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "YOUR_CONNECTION_STRING"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'EndAmountTextBox
         '

@@ -32,7 +32,7 @@ Public Class CashDrawerCloseForm
         ' With no drawer row for the day, the day is reloaded before the open-drawer dialog and,
         ' if the table is still empty, once more after it. The dialog's result is not used.
         If SolvaRex.CashDrawerMgt.Rows.Count = 0 Then
-            DatabaseHelper.TryExecuteCommand("CDM record not made for " & AppState.Balance & " on:  " & Format(DateTimePicker1.Value, "MM/dd/yyyy") & " When trying to CloseDrawer")
+            AppointmentUtilities.LogMessage("CDM record not made for " & AppState.Balance & " on:  " & Format(DateTimePicker1.Value, "MM/dd/yyyy") & " When trying to CloseDrawer")
             SolvaRex.CashDrawerMgt.Clear()
             SolvaRex.Merge(AppointmentUtilities.LoadDailyTransactions(DateTimePicker1.Value).CashDrawerMgt)
             Dim op As New CashDrawerForm()
@@ -41,7 +41,7 @@ Public Class CashDrawerCloseForm
             Else
             End If
             If SolvaRex.CashDrawerMgt.Rows.Count = 0 Then
-                DatabaseHelper.TryExecuteCommand("CDM record not made on:  " & Format(DateTimePicker1.Value, "MM/dd/yyyy") & " When trying to CloseDrawer")
+                AppointmentUtilities.LogMessage("CDM record not made on:  " & Format(DateTimePicker1.Value, "MM/dd/yyyy") & " When trying to CloseDrawer")
                 SolvaRex.CashDrawerMgt.Clear()
                 SolvaRex.Merge(AppointmentUtilities.LoadDailyTransactions(DateTimePicker1.Value).CashDrawerMgt)
             End If

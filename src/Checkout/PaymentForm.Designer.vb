@@ -264,8 +264,7 @@ Partial Class PaymentForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = " Data Source=.\SQLEXPRESS;Initial Catalog=hairnewSalon0415;Integrated Security=T" &
-"rue"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'txnlineAdapter
         '

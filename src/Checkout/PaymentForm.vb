@@ -20,7 +20,7 @@ Public Class PaymentForm
     Private filexists As Boolean
 
 
-    Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Cardname.Text = ""
         GiftBalance = 0
@@ -370,7 +370,7 @@ Public Class PaymentForm
     Private Sub tbTendered_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbTendered.TextChanged
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim cardform As New GiftCertificates4.CertificateLookupForm
         cardform._certId = RegisterId
         cardform.LoadCertsById()

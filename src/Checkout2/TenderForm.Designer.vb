@@ -273,11 +273,7 @@ Partial Class TenderForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C:\Data\Sa" &
-    "lon\SalonDbUnique.mdb;Mode=Share Deny None;Extended Properties="""";Jet OLEDB:Sys" &
-    "tem database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Database Password="""";Jet " &
-    "OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global Partial B" &
-    "ulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Database Password="""""
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'txnlineAdapter
         '

@@ -37,7 +37,17 @@ Public Class TenderForm
         End If
     End Sub
 
-    Private Sub TenderForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub New(ByVal parentForm As PointOfSale2.CheckoutForm)
+        InitializeComponent()
+        _parentForm = parentForm
+        For Each t As DataTable In New DataTable() {parentForm.SolvaRex.Txn, parentForm.SolvaRex.TxnLine, parentForm.SolvaRex.Employee, parentForm.SolvaRex.BackBarTxnLine, parentForm.SolvaRex.Transactions}
+            SolvaRex.Merge(t)
+        Next
+        parentForm.SetTableCommands(TxnAdapter, SolvaRex.Txn.Columns, "Txn", "TxnID", OleDbCommand6, OleDbCommand9, OleDbCommand5)
+        parentForm.SetTableCommands(txnlineAdapter, SolvaRex.TxnLine.Columns, "TxnLine", "TxnLineID", OleDbCommand12, OleDbCommand14, OleDbCommand10)
+    End Sub
+
+    Private Sub TenderForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Dim cd2 As SolvaRexDataSet.CertificateRow()
         Dim rw As SolvaRexDataSet.TransactionLineRow
         If AppState.CurrentCertId > 0 Then
@@ -132,10 +142,10 @@ Public Class TenderForm
             c.Cancel_Button.Visible = True
             c.ManagerButton.Visible = True
 
-            If AppState.CanEdit Then
-                ' When CanEdit is set, cashback is a percentage of the card amount. A card amount
-                ' of 80.00 at a TotalAmount of 3 gives 2.40. Otherwise a fixed BalanceAmount is
-                ' offered.
+            If Not AppState.CanEdit Then
+                ' CanEdit set means a flat surcharge, so without it cashback is a percentage of the
+                ' card amount. A card amount of 80.00 at a TotalAmount of 3 gives 2.40. Otherwise a
+                ' fixed BalanceAmount is offered.
                 cashback = CDec(CDbl(CCTextBox.Text) * CDbl(AppState.TotalAmount) / 100)
             Else
                 cashback = AppState.BalanceAmount
@@ -225,10 +235,10 @@ Public Class TenderForm
                 Me.Cursor = Cursors.Default
                 Exit Sub
             Else
-                Dim nt As New Tipping.TipCalculatorForm()
-                nt.BillAmount = valdec(CCTextBox.Text)
+                Dim nt As New TipCalculator.TipCalculatorDialog()
+                nt._billAmount = valdec(CCTextBox.Text)
                 nt.ShowDialog()
-                CCTextBox.Text = Format(nt.FinalAmount, "0.00")
+                CCTextBox.Text = Format(nt._finalTotal, "0.00")
                 tbTendered.Text = updatetendered()
                 tbChange.Text = Format(Decimal.Negate(valdec(tbTendered.Text) - valdec(AmountTextBox.Text)), "0.00")
             End If
@@ -237,11 +247,11 @@ Public Class TenderForm
         ' processor or prepaid mode applies.
         If (Not AppState.NeedsRefresh) And (Not AppState.IsSaved) And (Not _hasTerminal) And (valdec(CCTextBox.Text) = valdec(tbTendered.Text)) And (Not AppState.IsLocked) Then
             If Not AppState.SkipTipPrompt Then
-                Dim c As New Tipping.TipCalculatorForm
-                c.BillAmount = valdec(CCTextBox.Text)
+                Dim c As New TipCalculator.TipCalculatorDialog
+                c._billAmount = valdec(CCTextBox.Text)
                 c.btnCancel.Visible = True
                 If c.ShowDialog = DialogResult.OK Then
-                    CCTextBox.Text = Format(c.FinalAmount, "0.00")
+                    CCTextBox.Text = Format(c._finalTotal, "0.00")
                     tbTendered.Text = updatetendered()
                     tbChange.Text = Format(Decimal.Negate(valdec(tbTendered.Text) - valdec(AmountTextBox.Text)), "0.00")
                 Else
@@ -440,10 +450,10 @@ Public Class TenderForm
                 ' included in the posted amount.
                 If s1.IsCredit Then
                     Try
-                        Dim ne As New Tipping.TipCalculatorForm
-                        ne.BillAmount = valdec(Me.CCTextBox.Text)
+                        Dim ne As New TipCalculator.TipCalculatorDialog
+                        ne._billAmount = valdec(Me.CCTextBox.Text)
                         ne.ShowDialog()
-                        Me.CCTextBox.Text = Format(ne.FinalAmount, "0.00")
+                        Me.CCTextBox.Text = Format(ne._finalTotal, "0.00")
                         tbTendered.Text = updatetendered()
                         tbChange.Text = Format(Decimal.Negate(valdec(tbTendered.Text) - valdec(AmountTextBox.Text)), "0.00")
                         If CDec(tbChange.Text) < 0 Then PreAmount = PreAmount - CDec(tbChange.Text)
@@ -534,10 +544,10 @@ Public Class TenderForm
                     End Try
 
                     If Not AppState.IsMaster Then
-                        Dim nt As New Tipping.TipCalculatorForm
-                        nt.BillAmount = valdec(Me.CCTextBox.Text)
+                        Dim nt As New TipCalculator.TipCalculatorDialog
+                        nt._billAmount = valdec(Me.CCTextBox.Text)
                         nt.ShowDialog()
-                        Me.CCTextBox.Text = Format(nt.FinalAmount, "0.00")
+                        Me.CCTextBox.Text = Format(nt._finalTotal, "0.00")
                     End If
 
                     tbTendered.Text = updatetendered()
@@ -671,10 +681,10 @@ Public Class TenderForm
                     ' A line whose employee is not in the Employee table falls back to the
                     ' employee chosen on the parent form. That employee must exist, or ee(0)
                     ' fails.
-                    Dim ee() As SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select("empid=" & rwt.EmployeeId)
+                    Dim ee() As SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select("Emp_ID=" & rwt.EmployeeId)
                     If ee.Length = 0 Then
                         rwt.EmployeeId = CInt(Me._parentForm.EmployeeComboBox.SelectedValue)
-                        ee = Me.SolvaRex.Employee.Select("empid=" & rwt.EmployeeId)
+                        ee = Me.SolvaRex.Employee.Select("Emp_ID=" & rwt.EmployeeId)
                     End If
 
                     rwt.EmpCode = ee(0).EmpCode

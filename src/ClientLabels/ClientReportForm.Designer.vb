@@ -403,8 +403,7 @@ Partial Class ClientReportForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\UniqueGift\UniqueGift.mdb;Persist" &
-    " Security Info=False"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbCommand7
         '

@@ -4,6 +4,9 @@ Imports SolvaRex
 
 Namespace ClientLabels
 Public Class ClientReportForm
+    ' The address file's field quote and field separator.
+    Private Const quote As String = """"
+    Private Const ditto As String = ","
     Private Sub ClientReportForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The offsets are saved on close and restored in Load, so label alignment carries over
         ' between sessions.
@@ -21,7 +24,7 @@ Public Class ClientReportForm
             OffsetY.Value = My.MySettings.Default.LabelOffsetY
             combolabel.Text = "Selected"
             ComboBox1.Items.Add("All Employees")
-            EmpNameAdapter.Fill(SolvaRex)
+            SolvaRex.Merge(DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM Employee", "Employee"))
             ' This row gives the client type list a no-filter choice with ID 0.
             SolvaRex.ClientType.AddClientTypeRow(0, "All Visitors")
             SolvaRex.Merge(DataAccess.DatabaseHelper.FillPbDataSet(My.Resources.ClientTypeQuery, "ClientType"))
@@ -250,7 +253,7 @@ Public Class ClientReportForm
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button4.Click
         PrintLabels()
     End Sub
 
@@ -288,7 +291,7 @@ Public Class ClientReportForm
         C1PrintPreview1.PreviewPane.Print()
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ExportLabels()
     End Sub
 End Class

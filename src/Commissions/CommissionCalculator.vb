@@ -237,13 +237,13 @@ Namespace Commissions
             ' Get the scale value and the commission rows
             If (apred = 0) Then
                 scommval = RetrieveEmployeeCommType(0, empID)
-                ' Select with an empty filter returns every row, sorted by ascending scale. Merge
+                ' Select with an empty filter returns every row, highest scale first. Merge
                 ' copies them into ecom in that order, which is the order both calculation loops
                 ' read.
-                ecom.Merge(RetrieveEmployeeCommission(empID).Select("", "CommScale Asc"))
+                ecom.Merge(RetrieveEmployeeCommission(empID).Select("", "CommScale Desc"))
             Else
                 scommval = RetrieveEmployeeCommType(1, empID)
-                ecom.Merge(RetrieveEmployeeCommRetail(empID).Select("", "CommScale Asc"))
+                ecom.Merge(RetrieveEmployeeCommRetail(empID).Select("", "CommScale Desc"))
             End If
 
             If scommval = 0 Then

@@ -6,24 +6,47 @@
 CREATE TABLE _Employees (
   Hidden BOOLEAN
 );
+CREATE TABLE Account (
+  CompName TEXT COLLATE NOCASE,
+  Phone TEXT COLLATE NOCASE
+);
 CREATE TABLE account_Client (
   Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
   Reference_Id INT,
   ParentID INT
 );
+CREATE TABLE account_ClientLogon (
+  ClientLogon_ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE acct_Reference (
+  Reference_ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
 CREATE TABLE Appointment (
   ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE Appt (
-  ApptID INTEGER PRIMARY KEY AUTOINCREMENT,
+  uid INTEGER PRIMARY KEY AUTOINCREMENT,
   Client_ID INT,
   Emp_ID INT,
   Service_ID INT,
   Day_Date DATETIME,
+  ApptID INT,
+  AppDateTime DATETIME,
   ApptDate DATETIME,
   IsPackagePart BOOLEAN,
   PackagePart_ID INT,
-  uid INT
+  ApptType TEXT COLLATE NOCASE,
+  EdittedBy TEXT COLLATE NOCASE,
+  Facility_Name TEXT COLLATE NOCASE,
+  IsStandingApp BOOLEAN,
+  ParentAppt INT,
+  CreateDate DATETIME,
+  EditDate DATETIME,
+  Facility_ID INT,
+  Notes TEXT COLLATE NOCASE,
+  OrigEntryBy TEXT COLLATE NOCASE,
+  Status INT,
+  duration INT
 );
 CREATE TABLE ApptEmail (
   ApptID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -35,13 +58,35 @@ CREATE TABLE ApptEmail (
   Employee TEXT COLLATE NOCASE,
   Status TEXT COLLATE NOCASE,
   ApptDate DATETIME,
-  Comments TEXT COLLATE NOCASE
+  Comments TEXT COLLATE NOCASE,
+  Area3 TEXT COLLATE NOCASE,
+  CreateDate DATETIME,
+  DelDate DATETIME,
+  Description TEXT COLLATE NOCASE,
+  ESymbol TEXT COLLATE NOCASE,
+  Email TEXT COLLATE NOCASE,
+  Fname TEXT COLLATE NOCASE,
+  LastIn DATETIME,
+  Lname TEXT COLLATE NOCASE,
+  OrigEntryBy TEXT COLLATE NOCASE,
+  OrigEntryByEmp TEXT COLLATE NOCASE,
+  Phone3 TEXT COLLATE NOCASE,
+  UseSMS BOOLEAN,
+  duration INT,
+  pdesc TEXT COLLATE NOCASE,
+  sequence TEXT COLLATE NOCASE,
+  uid INT
 );
 CREATE TABLE ApptForm (
-  TicketNbr TEXT COLLATE NOCASE
+  TicketNbr TEXT COLLATE NOCASE,
+  ApptDate DATETIME
 );
 CREATE TABLE ApptLog (
+  LogID INTEGER PRIMARY KEY AUTOINCREMENT,
   [Action] TEXT COLLATE NOCASE
+);
+CREATE TABLE appttickets (
+  appt_id INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE AppTXN (
   appname TEXT COLLATE NOCASE,
@@ -58,7 +103,13 @@ CREATE TABLE BackBarTxnLine (
   SoldByEmp TEXT COLLATE NOCASE,
   TxnID INT,
   BackBarID INT,
-  RetailID INT
+  RetailID INT,
+  Emp_ID INT,
+  Retail_ID INT,
+  Cost INT,
+  WholesaleCost BOOLEAN,
+  Qty INT,
+  TxnDate DATETIME
 );
 CREATE TABLE CancelLog (
   ID INTEGER PRIMARY KEY AUTOINCREMENT
@@ -86,14 +137,19 @@ CREATE TABLE CashDrawer (
   AuthCode TEXT COLLATE NOCASE,
   chkn TEXT COLLATE NOCASE,
   closedate DATETIME,
-  cashref TEXT COLLATE NOCASE
+  cashref TEXT COLLATE NOCASE,
+  Amount CURRENCY,
+  ClientName TEXT COLLATE NOCASE,
+  Client_ID INT,
+  CodeName TEXT COLLATE NOCASE,
+  Operation TEXT COLLATE NOCASE
 );
 CREATE TABLE CashDrawerMgt (
   EodDate TEXT COLLATE NOCASE PRIMARY KEY,
   CashDrawerMgtID INT,
   Code INT,
   Value INT,
-  Payment CURRENCY,
+  Payment BOOLEAN,
   Tips DOUBLE,
   OpBy TEXT COLLATE NOCASE,
   Client_ID INT,
@@ -144,7 +200,7 @@ CREATE TABLE CashDrawerMgt (
   C100_IN CURRENCY,
   C100_OUT CURRENCY,
   C10_OUT CURRENCY,
-  CCSurcharge CURRENCY,
+  CCSurcharge DOUBLE,
   CashSheetClosing TEXT COLLATE NOCASE,
   CashSheetOpening TEXT COLLATE NOCASE,
   CloseDate DATETIME,
@@ -154,7 +210,19 @@ CREATE TABLE CashDrawerMgt (
   OpeningBalance CURRENCY,
   OtherAdvance CURRENCY,
   Reconciled BOOLEAN,
-  SalaryPayout CURRENCY
+  SalaryPayout CURRENCY,
+  Closed BOOLEAN,
+  OpenDate DATETIME
+);
+CREATE TABLE CCData (
+  Account INT,
+  Amount CURRENCY,
+  AuthCode TEXT COLLATE NOCASE,
+  CopyName TEXT COLLATE NOCASE,
+  ExpDate DATETIME,
+  Invoice TEXT COLLATE NOCASE,
+  Name TEXT COLLATE NOCASE,
+  TxnID INT
 );
 CREATE TABLE Certificate (
   Client_ID INT,
@@ -165,6 +233,9 @@ CREATE TABLE Certificate (
   Price CURRENCY,
   Description TEXT COLLATE NOCASE,
   DeptID INT
+);
+CREATE TABLE CertPrepaidBuys (
+  certprepaidbuy_id INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE CertQuery (
   CertID TEXT COLLATE NOCASE PRIMARY KEY,
@@ -180,7 +251,12 @@ CREATE TABLE CertQuery (
   TransNum TEXT COLLATE NOCASE,
   Expr2 TEXT COLLATE NOCASE,
   Expr1 TEXT COLLATE NOCASE,
-  Purchase DOUBLE
+  Purchase DOUBLE,
+  Amount CURRENCY,
+  Description TEXT COLLATE NOCASE,
+  OrigQty INT,
+  PrePaidQty INT,
+  Service_ID INT
 );
 CREATE TABLE CertTran (
   CertTranID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -193,6 +269,19 @@ CREATE TABLE CertTran (
   Remarks INT,
   Branch_ID INT,
   ClientCode TEXT COLLATE NOCASE
+);
+CREATE TABLE ChartData (
+  Total0 CURRENCY,
+  Total1 CURRENCY,
+  Total2 CURRENCY,
+  Total3 CURRENCY,
+  Total4 CURRENCY
+);
+CREATE TABLE CheckedServiceList (
+  Service_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Checked BOOLEAN,
+  Description TEXT COLLATE NOCASE,
+  Service_Number TEXT COLLATE NOCASE
 );
 CREATE TABLE Client (
   Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -220,7 +309,7 @@ CREATE TABLE Client (
   EditDate DATETIME,
   Address TEXT COLLATE NOCASE,
   HomePhone TEXT COLLATE NOCASE,
-  WorkPhone INT,
+  WorkPhone TEXT COLLATE NOCASE,
   CellPhone TEXT COLLATE NOCASE,
   Fax TEXT COLLATE NOCASE,
   BirthDate DATETIME,
@@ -229,15 +318,17 @@ CREATE TABLE Client (
   Client_Type INT,
   Comments TEXT COLLATE NOCASE,
   SendMail INT,
-  EmpID INT,
-  FirstName TEXT COLLATE NOCASE,
+  EmpID TEXT COLLATE NOCASE,
   LastName TEXT COLLATE NOCASE,
+  FirstNAme TEXT COLLATE NOCASE,
   hide BOOLEAN,
   HPhoneCountryCode TEXT COLLATE NOCASE,
   HPhone TEXT COLLATE NOCASE,
   Phone TEXT COLLATE NOCASE,
   PReference TEXT COLLATE NOCASE,
-  Client_Active TEXT COLLATE NOCASE,
+  Client_Active BOOLEAN,
+  AllowText BOOLEAN,
+  InvClient BOOLEAN,
   ParentID INT,
   FullName TEXT COLLATE NOCASE,
   [Client Sl#] INT,
@@ -260,7 +351,33 @@ CREATE TABLE Client (
   Inactive BOOLEAN,
   Id INT,
   Name TEXT COLLATE NOCASE,
-  Notes TEXT COLLATE NOCASE
+  Notes TEXT COLLATE NOCASE,
+  Lastin DATETIME,
+  PointBalance DOUBLE,
+  Appt_ID INT,
+  Area1 TEXT COLLATE NOCASE,
+  Area2 TEXT COLLATE NOCASE,
+  Area3 TEXT COLLATE NOCASE,
+  Checked BOOLEAN,
+  ClientType TEXT COLLATE NOCASE,
+  DOB DATETIME,
+  EmpName TEXT COLLATE NOCASE,
+  Firstin CURRENCY,
+  IsAccount INT,
+  IsExcluded BOOLEAN,
+  IsOptedOut BOOLEAN,
+  Phone3 TEXT COLLATE NOCASE,
+  ReferredName TEXT COLLATE NOCASE,
+  SMS TEXT COLLATE NOCASE,
+  Salon_Client_ID INT,
+  TotalRetail CURRENCY,
+  TotalService CURRENCY,
+  TotalVisits CURRENCY,
+  UseSMS BOOLEAN,
+  AREACODE1 TEXT COLLATE NOCASE,
+  AREACODE2 TEXT COLLATE NOCASE,
+  AREACODE3 TEXT COLLATE NOCASE,
+  Phone5 TEXT COLLATE NOCASE
 );
 CREATE TABLE ClientJournal (
   Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -269,10 +386,21 @@ CREATE TABLE ClientJournal (
   FollowupDate DATETIME
 );
 CREATE TABLE ClientLedger (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ClientVisit_ClientID INT,
+  CL_TxnID INT
 );
 CREATE TABLE ClientPix (
   Client_ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE ClientReferral (
+  Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  ClientName TEXT COLLATE NOCASE,
+  LastVisit TEXT COLLATE NOCASE,
+  ReferredBy TEXT COLLATE NOCASE,
+  fname TEXT COLLATE NOCASE,
+  lname TEXT COLLATE NOCASE,
+  rfname TEXT COLLATE NOCASE,
+  rlname TEXT COLLATE NOCASE
 );
 CREATE TABLE Clients (
   clientid INTEGER PRIMARY KEY AUTOINCREMENT
@@ -293,17 +421,45 @@ CREATE TABLE ClientType (
   BeBack_Date DATETIME,
   ReEval_Period TEXT COLLATE NOCASE,
   Multi_Visit TEXT COLLATE NOCASE,
-  StartDate INT,
+  StartDate DATETIME,
   Description TEXT COLLATE NOCASE
 );
 CREATE TABLE Cloud_Certificates (
   Trans TEXT COLLATE NOCASE
 );
 CREATE TABLE COID (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ClientVisit_ClientID INT
+);
+CREATE TABLE Commision (
+  CommPct CURRENCY,
+  CommScale CURRENCY
+);
+CREATE TABLE CommisionPoints (
+  PointsUsed DOUBLE,
+  TxnID INT
 );
 CREATE TABLE Company (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  CompanyID INTEGER PRIMARY KEY AUTOINCREMENT,
+  ImageData TEXT COLLATE NOCASE
+);
+CREATE TABLE customer (
+  customerid INTEGER PRIMARY KEY AUTOINCREMENT,
+  title TEXT COLLATE NOCASE,
+  CreateDate DATETIME,
+  AttrDate DATETIME,
+  CreateDat TEXT COLLATE NOCASE
+);
+CREATE TABLE DailySales (
+  CCFee CURRENCY,
+  Retail TEXT COLLATE NOCASE,
+  Service CURRENCY,
+  Tips DOUBLE,
+  TxnDate DATETIME
+);
+CREATE TABLE DeletedGiftCerts (
+  Fname TEXT COLLATE NOCASE,
+  Lname TEXT COLLATE NOCASE,
+  Name TEXT COLLATE NOCASE
 );
 CREATE TABLE DelTxn (
   ID INTEGER PRIMARY KEY AUTOINCREMENT
@@ -313,17 +469,37 @@ CREATE TABLE Department_Table (
   Department_Name TEXT COLLATE NOCASE
 );
 CREATE TABLE Drug_Test (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ClientVisit_ClientID INT
 );
 CREATE TABLE email (
   Email_id INTEGER PRIMARY KEY AUTOINCREMENT,
   issent BOOLEAN,
   EmailType TEXT COLLATE NOCASE,
-  sdate DATETIME,
+  sdate TEXT COLLATE NOCASE,
   Entity_Id INT,
   Entered_Date DATETIME,
   enteredTime DATETIME,
-  Name TEXT COLLATE NOCASE
+  Name TEXT COLLATE NOCASE,
+  client_email TEXT COLLATE NOCASE,
+  CliPhoneNumber TEXT COLLATE NOCASE,
+  id INT,
+  recipient TEXT COLLATE NOCASE,
+  FirstName TEXT COLLATE NOCASE,
+  LastName TEXT COLLATE NOCASE,
+  ApNo DATETIME,
+  TimeCreated DATETIME,
+  Appt_ID INT,
+  Client_ID INT,
+  RefDate DATETIME,
+  RefServiceID INT,
+  SMS TEXT COLLATE NOCASE,
+  appt_date DATETIME,
+  appt_time DATETIME,
+  email TEXT COLLATE NOCASE,
+  first TEXT COLLATE NOCASE,
+  last TEXT COLLATE NOCASE,
+  senddate DATETIME,
+  uid INT
 );
 CREATE TABLE [Email Settings] (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -357,7 +533,37 @@ CREATE TABLE EmailRules (
   LastEmailCheck DATETIME,
   LastUpdateCheck DATETIME,
   SkipUpdateCheck BOOLEAN,
-  TimerInterval INT
+  TimerInterval INT,
+  AutoEmpSend1 BOOLEAN,
+  AutoEmpSend2 BOOLEAN,
+  AutoEmpSend3 BOOLEAN,
+  DaysToSend TEXT COLLATE NOCASE,
+  DaysToSend2 TEXT COLLATE NOCASE,
+  EmpSendTime DATETIME,
+  EmpSendTime1 DATETIME,
+  EmpSendTime2 DATETIME,
+  EmpSendTime3 DATETIME,
+  SenReminder TEXT COLLATE NOCASE,
+  SendAfterBDay BOOLEAN,
+  SendBeforeBDay BOOLEAN,
+  SendConfirmation BOOLEAN,
+  SendLongTime BOOLEAN,
+  SendThankYou BOOLEAN,
+  SendWelcome BOOLEAN,
+  auid INT,
+  buid INT,
+  cuid INT,
+  ltDays INT,
+  luid INT,
+  ruid INT,
+  sbDays INT,
+  scDays INT,
+  scNow TEXT COLLATE NOCASE,
+  skDays INT,
+  srDays INT,
+  swDays INT,
+  tuid INT,
+  wuid INT
 );
 CREATE TABLE EmailSettings (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -393,7 +599,17 @@ CREATE TABLE EmailSettings (
   EmailPass TEXT COLLATE NOCASE,
   EmailServerAddress TEXT COLLATE NOCASE,
   EmailUserName TEXT COLLATE NOCASE,
-  UseSecureEmail BOOLEAN
+  UseSecureEmail BOOLEAN,
+  EmailPort INT,
+  port TEXT COLLATE NOCASE,
+  pwd TEXT COLLATE NOCASE,
+  smtp TEXT COLLATE NOCASE,
+  user TEXT COLLATE NOCASE
+);
+CREATE TABLE EmailText (
+  HtmlFile TEXT COLLATE NOCASE,
+  SubLine TEXT COLLATE NOCASE,
+  message TEXT COLLATE NOCASE
 );
 CREATE TABLE emp (
   Id INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -407,11 +623,36 @@ CREATE TABLE Emp_Service_PriceLevel (
   price CURRENCY,
   tier INT
 );
+CREATE TABLE EmpAptListing (
+  Client TEXT COLLATE NOCASE,
+  Emp TEXT COLLATE NOCASE,
+  Notes TEXT COLLATE NOCASE,
+  Service CURRENCY,
+  Tme TEXT COLLATE NOCASE
+);
+CREATE TABLE EmpCommision (
+  BoothRental CURRENCY,
+  Emp_ID INT,
+  ItemType INT,
+  MiscDeduct CURRENCY,
+  Name TEXT COLLATE NOCASE,
+  PreDiscountTotal CURRENCY,
+  RetailCommision CURRENCY,
+  RetailTotal CURRENCY,
+  ServiceCommision CURRENCY,
+  ServiceTotal CURRENCY,
+  Surcharge CURRENCY,
+  SurchargePct DOUBLE,
+  Tips DOUBLE,
+  TotalAmount CURRENCY,
+  TotalSurcharge CURRENCY,
+  TotalTips CURRENCY
+);
 CREATE TABLE Employee (
   Emp_ID INTEGER PRIMARY KEY AUTOINCREMENT,
   Name TEXT COLLATE NOCASE,
-  FirstName TEXT COLLATE NOCASE,
   LastName TEXT COLLATE NOCASE,
+  FirstNAme TEXT COLLATE NOCASE,
   emp_active TEXT COLLATE NOCASE,
   EmpCode TEXT COLLATE NOCASE,
   Voidtxn BOOLEAN,
@@ -443,14 +684,55 @@ CREATE TABLE Employee (
   Phone TEXT COLLATE NOCASE,
   Cell NUMERIC,
   Lic_Num TEXT COLLATE NOCASE,
-  StartDate INT,
+  StartDate DATETIME,
   Type INT,
   Enddate TEXT COLLATE NOCASE,
   Addr_1 TEXT COLLATE NOCASE,
   date_hired BOOLEAN,
   text TEXT COLLATE NOCASE,
   Tip BOOLEAN,
-  Hrly_Wage INT
+  Hrly_Wage INT,
+  srvCommType INT,
+  retCommType INT,
+  srvCommScale1 DOUBLE,
+  srvCommScale2 DOUBLE,
+  srvCommScale3 DOUBLE,
+  srvCommScale4 DOUBLE,
+  srvCommScale5 DOUBLE,
+  srvCommPct1 DOUBLE,
+  srvCommPct2 DOUBLE,
+  srvCommPct3 DOUBLE,
+  srvCommPct4 DOUBLE,
+  srvCommPct5 DOUBLE,
+  rtlCommScale1 DOUBLE,
+  rtlCommScale2 DOUBLE,
+  rtlCommScale3 DOUBLE,
+  rtlCommScale4 DOUBLE,
+  rtlCommScale5 DOUBLE,
+  rtlCommPct1 DOUBLE,
+  rtlCommPct2 DOUBLE,
+  rtlCommPct3 DOUBLE,
+  rtlCommPct4 DOUBLE,
+  rtlCommPct5 DOUBLE,
+  MiscDeduct CURRENCY,
+  BoothRental CURRENCY,
+  BoothRenter BOOLEAN,
+  Email TEXT COLLATE NOCASE,
+  HomePhone TEXT COLLATE NOCASE,
+  PricingLevel INT,
+  RefIndex INT,
+  SendSch BOOLEAN
+);
+CREATE TABLE EmployeeAppointment (
+  ApptDate DATETIME,
+  Description TEXT COLLATE NOCASE,
+  Emp_ID INT,
+  Fname TEXT COLLATE NOCASE,
+  Lname TEXT COLLATE NOCASE,
+  Name TEXT COLLATE NOCASE,
+  duration INT,
+  notes TEXT COLLATE NOCASE,
+  pdesc TEXT COLLATE NOCASE
 );
 CREATE TABLE Employees (
   empid INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -491,7 +773,7 @@ CREATE TABLE Employees (
   rtlCommScale5 DOUBLE,
   rtlCommPct5 DOUBLE,
   ApptColor INT,
-  BoothRental DOUBLE,
+  BoothRental CURRENCY,
   sendSch BOOLEAN,
   SchEmail TEXT COLLATE NOCASE,
   BoothRenter BOOLEAN,
@@ -499,8 +781,7 @@ CREATE TABLE Employees (
 );
 CREATE TABLE EmpSchedule (
   ESID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Resource_ID INT,
-  Emp_Id INT,
+  Emp_ID INT,
   ApptDate DATETIME,
   Duration INT,
   Appt_Type TEXT COLLATE NOCASE,
@@ -509,34 +790,71 @@ CREATE TABLE EmpSchedule (
   DayId INT,
   Appt_Date DATETIME,
   Addition_ID INT,
-  Notes TEXT COLLATE NOCASE
+  Notes TEXT COLLATE NOCASE,
+  SchType TEXT COLLATE NOCASE,
+  StartDate DATETIME,
+  uid INT
+);
+CREATE TABLE EmpServicePriceLevel (
+  Service_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Amount CURRENCY,
+  Duration INT,
+  Emp_ID INT,
+  Name TEXT COLLATE NOCASE,
+  PriceLevel INT
 );
 CREATE TABLE EmpTimeClock (
   TimeClock_ID INTEGER PRIMARY KEY AUTOINCREMENT,
   Emp_ID INT,
   ClockTime DATETIME,
   INorOut TEXT COLLATE NOCASE,
-  uid INT
+  uid INT,
+  ClockTimeIsNull DATETIME,
+  EmpName TEXT COLLATE NOCASE,
+  InTime DATETIME,
+  OUTuid INT,
+  OUTuidIsNull TEXT COLLATE NOCASE,
+  OutTime DATETIME,
+  OutTimeIsNull DATETIME,
+  TotalTime INT,
+  TotalTimeDisplay DATETIME,
+  uidIsNull TEXT COLLATE NOCASE
 );
 CREATE TABLE EmpWorkSchedule (
-  Resource_ID INT
+  Emp_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  DOW INT,
+  DayOff TEXT COLLATE NOCASE,
+  StartMin CURRENCY,
+  EndMin CURRENCY
+);
+CREATE TABLE ent_calendar (
+  class_id INT,
+  product_id INT,
+  cal_date DATETIME
 );
 CREATE TABLE EOD (
   CCIn DOUBLE,
-  CCSurcharge CURRENCY,
+  CCSurcharge DOUBLE,
   CashIn DOUBLE,
   CashOut DOUBLE,
   Checkin DOUBLE,
   EODDate DATETIME,
   OnAccountIn CURRENCY,
   OpeningBalance CURRENCY,
-  SalaryPayout CURRENCY
+  SalaryPayout CURRENCY,
+  CouponIn TEXT COLLATE NOCASE,
+  GiftIn TEXT COLLATE NOCASE
+);
+CREATE TABLE Expenses (
+  Expense CURRENCY,
+  ItemType INT
 );
 CREATE TABLE Facility (
   Facility_ID INTEGER PRIMARY KEY AUTOINCREMENT,
   Name TEXT COLLATE NOCASE,
   Salon_ID INT,
-  Fac_ID INT
+  Fac_ID INT,
+  DispOrder INT
 );
 CREATE TABLE GetPrePay (
   PrePaySales_ID INT,
@@ -556,7 +874,8 @@ CREATE TABLE GiftCardAdj (
   clientid INT
 );
 CREATE TABLE GiftCert (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ClientVisit_ClientID INT,
+  CL_TxnID INT
 );
 CREATE TABLE GiftCerts (
   GiftCert_ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -575,16 +894,68 @@ CREATE TABLE GiftCerts (
   Code INT,
   CanOtherStoresRedeem TEXT COLLATE NOCASE,
   OldSysID INT,
-  CreateDate1 DATETIME
+  CreateDate1 DATETIME,
+  CertID TEXT COLLATE NOCASE,
+  ExpireDate DATETIME,
+  PrePaid INT,
+  Qty INT,
+  Rate CURRENCY,
+  Service_ID INT
 );
 CREATE TABLE ijempoff (
   Emp_ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
+CREATE TABLE ImportAppt (
+  ApptDate DATETIME,
+  ApptStat TEXT COLLATE NOCASE,
+  ClientName TEXT COLLATE NOCASE,
+  Client_ID INT,
+  Email TEXT COLLATE NOCASE,
+  EmpName TEXT COLLATE NOCASE,
+  Emp_ID INT,
+  EventText TEXT COLLATE NOCASE,
+  Phone TEXT COLLATE NOCASE,
+  Price CURRENCY,
+  RDate DATETIME,
+  Service_ID INT,
+  WebStat TEXT COLLATE NOCASE,
+  duration INT,
+  notes TEXT COLLATE NOCASE
+);
 CREATE TABLE inetappt (
-  RTS BOOLEAN
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  deleted BOOLEAN,
+  Client_ID INT,
+  load BOOLEAN,
+  RTS BOOLEAN,
+  APPT_EMP TEXT COLLATE NOCASE,
+  APPT_FNAME TEXT COLLATE NOCASE,
+  APPT_LNAME TEXT COLLATE NOCASE,
+  APPT_NAME TEXT COLLATE NOCASE,
+  AREA_CODE1 TEXT COLLATE NOCASE,
+  AREA_CODE2 TEXT COLLATE NOCASE,
+  ApptReqDate DATETIME,
+  EMAIL_ADDR TEXT COLLATE NOCASE,
+  FullAddress TEXT COLLATE NOCASE,
+  HM_PHONE1 TEXT COLLATE NOCASE,
+  OTH_PHONE TEXT COLLATE NOCASE,
+  Service_Desc TEXT COLLATE NOCASE,
+  StatImage BLOB,
+  StatMsg TEXT COLLATE NOCASE,
+  StatValue INT,
+  rtm TEXT COLLATE NOCASE,
+  ADDRESS TEXT COLLATE NOCASE,
+  APPT_DATE DATETIME,
+  APPT_ID INT,
+  APPT_TIME TEXT COLLATE NOCASE,
+  City TEXT COLLATE NOCASE,
+  EMP_ID INT,
+  STATE TEXT COLLATE NOCASE,
+  Service_ID INT,
+  zip TEXT COLLATE NOCASE
 );
 CREATE TABLE Ingenico (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ClientVisit_ClientID INT
 );
 CREATE TABLE Inventory (
   Retail_ID INT,
@@ -593,15 +964,16 @@ CREATE TABLE Inventory (
   Description TEXT COLLATE NOCASE,
   Department TEXT COLLATE NOCASE,
   Qty_On_Hand DOUBLE,
-  Inactive BOOLEAN
+  Inactive BOOLEAN,
+  REMARKS INT
 );
 CREATE TABLE Invoice (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  CurrentInvNo TEXT COLLATE NOCASE
 );
 CREATE TABLE Item (
   MFG TEXT COLLATE NOCASE,
   UniqueID INT,
-  retail INT,
+  retail TEXT COLLATE NOCASE,
   RootMFG TEXT COLLATE NOCASE,
   Style TEXT COLLATE NOCASE,
   Price CURRENCY,
@@ -612,54 +984,84 @@ CREATE TABLE Item (
   qty INT
 );
 CREATE TABLE lu_Alert (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  TxnDate DATETIME,
+  Client_ID INT,
+  Type_ID INT,
+  Txn_ID INT
 );
 CREATE TABLE lu_SalesItemType (
   SIType_Code TEXT COLLATE NOCASE
 );
+CREATE TABLE lu_ServiceComponent (
+  ServiceComponent_ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
 CREATE TABLE MerchantWare (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ClientVisit_ClientID INT
 );
 CREATE TABLE MFG_Table (
   MFG_ID INT,
   MFG_Name TEXT COLLATE NOCASE
 );
 CREATE TABLE OnAccount (
-  client_id INT
+  client_id INT,
+  TxnID INT,
+  InvBalance CURRENCY,
+  TxStr TEXT COLLATE NOCASE,
+  Voided BOOLEAN
 );
 CREATE TABLE PackagePart (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  PackagePart_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Description TEXT COLLATE NOCASE,
+  Duration INT,
+  PP_ID INT,
+  Sequence TEXT COLLATE NOCASE,
+  ServiceId INT,
+  Service_ID INT,
+  Tag INT,
+  isbreak BOOLEAN
 );
 CREATE TABLE PayMeta (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  WebStat TEXT COLLATE NOCASE,
+  DayStamp TEXT COLLATE NOCASE
 );
 CREATE TABLE PayPro (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ClientVisit_ClientID INT
 );
 CREATE TABLE PIPayments (
   Id INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE PO (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  PO_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  IsActive BOOLEAN,
+  org_id INT
 );
 CREATE TABLE PointTxn (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  PointTxnID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE PointTxnLine (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  PointTxnID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE POItem (
-  PO_id INTEGER PRIMARY KEY AUTOINCREMENT,
+  PO_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  IsActive BOOLEAN,
   PONumber INT,
   Retail INT,
   Quantity INT,
   QuantityReceived INT,
-  Amount CURRENCY
+  Amount CURRENCY,
+  Description TEXT COLLATE NOCASE,
+  ExtendedPrice CURRENCY,
+  IsRowDeleted BOOLEAN,
+  Part_Number TEXT COLLATE NOCASE,
+  Price CURRENCY,
+  QtyOrdered DOUBLE,
+  QtyReceived DOUBLE,
+  Retail_ID INT
 );
 CREATE TABLE POItemSelect (
   Id INTEGER PRIMARY KEY AUTOINCREMENT,
   PONumber INT,
-  Retail INT,
+  Retail TEXT COLLATE NOCASE,
   Quantity INT,
   QuantityReceived INT,
   Amount CURRENCY,
@@ -691,7 +1093,7 @@ CREATE TABLE PrePayredeem (
   LastUpdate INT
 );
 CREATE TABLE PrePays (
-  id INTEGER PRIMARY KEY AUTOINCREMENT,
+  PrePaysID INTEGER PRIMARY KEY AUTOINCREMENT,
   ServiceID INT,
   Count INT,
   Amount CURRENCY,
@@ -701,10 +1103,12 @@ CREATE TABLE PrePays (
   WaitPeriod INT,
   ExpirationMonths INT,
   Taxable BOOLEAN,
-  TaxRate NUMERIC
+  TaxRate NUMERIC,
+  id INT
 );
 CREATE TABLE PrePaySales (
   PrePaySales_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  TxnID INT,
   CustomerID INT,
   PrePaySalesID INT,
   LastDate DATETIME,
@@ -712,8 +1116,23 @@ CREATE TABLE PrePaySales (
   Balance CURRENCY,
   Comments TEXT COLLATE NOCASE,
   PrePaysID INT,
+  PrePayNumber TEXT COLLATE NOCASE,
+  sbPrePaysID INT,
   Sextype TEXT COLLATE NOCASE,
-  Client_ID INT
+  Client_ID INT,
+  Service_ID INT,
+  Description TEXT COLLATE NOCASE,
+  Taxable BOOLEAN,
+  PrePay_Number TEXT COLLATE NOCASE,
+  TxnLineID INT,
+  TxnDate DATETIME,
+  Tax CURRENCY,
+  ExpDate DATETIME,
+  Price CURRENCY,
+  Renewal TEXT COLLATE NOCASE,
+  ServiceQty INT,
+  UnitPrice CURRENCY,
+  WaitHours DOUBLE
 );
 CREATE TABLE PrePayTransactions (
   PrePayRedeem_WID INT,
@@ -725,7 +1144,9 @@ CREATE TABLE PrePayTransactions (
   Daily_TranDate DATETIME,
   UserID INT,
   LastUpdate INT,
-  Redeem_ID INT
+  Redeem_ID INT,
+  Facility TEXT COLLATE NOCASE,
+  UsageMinutes INT
 );
 CREATE TABLE PrePayxn (
   client_id INT
@@ -755,8 +1176,8 @@ CREATE TABLE PrinterPrefs (
   ReceiptWidth BOOLEAN,
   CreditReceiptFooter BLOB,
   ShowCompanyName BOOLEAN,
-  LogoFile TEXT COLLATE NOCASE,
-  PrinterName TEXT COLLATE NOCASE,
+  LogoFile BOOLEAN,
+  PrinterName BOOLEAN,
   Copies INT,
   HasCashDrawer BOOLEAN,
   POS58 BOOLEAN,
@@ -782,9 +1203,9 @@ CREATE TABLE Retail (
   Retail_Manf_Code TEXT COLLATE NOCASE,
   Retail_Notes TEXT COLLATE NOCASE,
   QtyonHand INT,
-  Backbar INT,
+  Backbar BOOLEAN,
   ManageStock BOOLEAN,
-  WholesaleCost INT,
+  WholesaleCost BOOLEAN,
   manage BOOLEAN,
   Departments TEXT COLLATE NOCASE,
   Vendor_ID INT,
@@ -815,7 +1236,10 @@ CREATE TABLE Retail (
   Vendor_UID INT,
   Inactive BOOLEAN,
   Markup DOUBLE,
-  Category_UID INT
+  Category_UID INT,
+  ToPrint INT,
+  Visible BOOLEAN,
+  donotsell BOOLEAN
 );
 CREATE TABLE Retail1 (
   RetailID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -852,8 +1276,10 @@ CREATE TABLE sale_GiftCertificate (
   Certificate_Number TEXT COLLATE NOCASE
 );
 CREATE TABLE sale_Transaction (
-  TotalAmount CURRENCY,
-  AddDate DATETIME
+  Amount CURRENCY,
+  SIType_ID INT,
+  AddDate DATETIME,
+  TotalAmount CURRENCY
 );
 CREATE TABLE SalonService (
   Service_ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -869,27 +1295,20 @@ CREATE TABLE SalonService (
   PriceLevel INT,
   active BOOLEAN
 );
+CREATE TABLE SavedImports (
+  ApptStat TEXT COLLATE NOCASE,
+  LastExcelDate TEXT COLLATE NOCASE
+);
 CREATE TABLE Screen (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Debit_Acc_Num TEXT COLLATE NOCASE,
-  Debit_Column_Num INT,
   Screen TEXT COLLATE NOCASE,
-  Credit_Acc_Num INT,
-  Credit_Column_Num TEXT COLLATE NOCASE
-);
-CREATE TABLE Screen_Generator (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Debit_Acc_Num TEXT COLLATE NOCASE,
-  Debit_Column_Num INT,
-  Screen TEXT COLLATE NOCASE,
-  Credit_Acc_Num INT,
-  Credit_Column_Num TEXT COLLATE NOCASE
+  Level INT
 );
 CREATE TABLE Service (
   Service_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  price0 CURRENCY,
   Service_Name TEXT COLLATE NOCASE,
   Service_Nickname TEXT COLLATE NOCASE,
-  Price0 CURRENCY,
   Service_Number TEXT COLLATE NOCASE,
   Voidtxn BOOLEAN,
   Description TEXT COLLATE NOCASE,
@@ -899,7 +1318,19 @@ CREATE TABLE Service (
   Price CURRENCY,
   Example TEXT COLLATE NOCASE,
   ServiceName TEXT COLLATE NOCASE,
-  SDescription TEXT COLLATE NOCASE
+  SDescription TEXT COLLATE NOCASE,
+  TaxRate DOUBLE,
+  Taxable BOOLEAN,
+  PCoption TEXT COLLATE NOCASE,
+  Color TEXT COLLATE NOCASE,
+  FIxedPriceFlag CURRENCY,
+  IsPackage BOOLEAN,
+  ReminderWeeks TEXT COLLATE NOCASE,
+  Selected TEXT COLLATE NOCASE,
+  Surcharge CURRENCY,
+  SurchargePct DOUBLE,
+  duration INT,
+  IsTimed BOOLEAN
 );
 CREATE TABLE Service_List (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -913,7 +1344,7 @@ CREATE TABLE Service_List (
   Inactive BOOLEAN,
   SurchargePct DOUBLE,
   Surcharge CURRENCY,
-  Backbar INT,
+  Backbar BOOLEAN,
   N_ID NUMERIC,
   B_CheckoutApptsOnly BOOLEAN,
   UseWeb BOOLEAN,
@@ -936,15 +1367,20 @@ CREATE TABLE Service_PriceLevel (
   PriceLevef INT
 );
 CREATE TABLE ServiceGroup (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  org_id INT
 );
 CREATE TABLE ServiceGroupItem (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  Group_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Service_ID INT,
+  sequence TEXT COLLATE NOCASE
 );
 CREATE TABLE ServicePriceLevel (
   Service_id INTEGER PRIMARY KEY AUTOINCREMENT,
   PricingLevel TEXT COLLATE NOCASE,
-  Amount CURRENCY
+  Amount CURRENCY,
+  Name TEXT COLLATE NOCASE,
+  UID INT
 );
 CREATE TABLE Services (
   ServiceID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -964,27 +1400,42 @@ CREATE TABLE smsReport (
 CREATE TABLE SMSText (
   ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
+CREATE TABLE staff_LaborContract (
+  LaborContract_ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE staff_Staff (
+  Staff_ID INTEGER PRIMARY KEY AUTOINCREMENT
+);
+CREATE TABLE Status (
+  statusid INTEGER PRIMARY KEY AUTOINCREMENT,
+  Quantity INT,
+  OrigQty DOUBLE,
+  Item INT,
+  retail TEXT COLLATE NOCASE
+);
 CREATE TABLE system_users (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  user_id INTEGER PRIMARY KEY AUTOINCREMENT,
+  brand TEXT COLLATE NOCASE,
+  Report_Brand TEXT COLLATE NOCASE
 );
 CREATE TABLE SysVals (
   SysField INTEGER PRIMARY KEY AUTOINCREMENT,
-  Keyword TEXT COLLATE NOCASE,
-  Reg TEXT COLLATE NOCASE,
-  PW TEXT COLLATE NOCASE,
-  Mgr TEXT COLLATE NOCASE,
-  Sup TEXT COLLATE NOCASE,
-  QickStart TEXT COLLATE NOCASE,
-  EnableNwStart INT,
-  EnableDspcZero TEXT COLLATE NOCASE,
-  EnablNonDspchCmmsions BOOLEAN,
-  EnableFixMerch TEXT COLLATE NOCASE,
-  EnaEmpCashAdvs TEXT COLLATE NOCASE,
-  EnaEmpHourChg TEXT COLLATE NOCASE,
-  ModRcptAmtDay NUMERIC,
-  ModRectAmt NUMERIC,
-  StartDate INT,
-  AllDataToBU INT,
+  Keyword TEXT COLLATE NOCASE DEFAULT '',
+  Reg TEXT COLLATE NOCASE DEFAULT '',
+  PW TEXT COLLATE NOCASE DEFAULT '',
+  Mgr TEXT COLLATE NOCASE DEFAULT '',
+  Sup TEXT COLLATE NOCASE DEFAULT '',
+  QickStart TEXT COLLATE NOCASE DEFAULT '',
+  EnableNwStart INT DEFAULT 0,
+  EnableDspcZero TEXT COLLATE NOCASE DEFAULT '',
+  EnablNonDspchCmmsions BOOLEAN DEFAULT 0,
+  EnableFixMerch TEXT COLLATE NOCASE DEFAULT '',
+  EnaEmpCashAdvs TEXT COLLATE NOCASE DEFAULT '',
+  EnaEmpHourChg TEXT COLLATE NOCASE DEFAULT '',
+  ModRcptAmtDay NUMERIC DEFAULT 0,
+  ModRectAmt NUMERIC DEFAULT 0,
+  StartDate DATETIME,
+  AllDataToBU INT DEFAULT 0,
   Time1 DATETIME,
   Time2 DATETIME,
   Time3 DATETIME,
@@ -994,61 +1445,127 @@ CREATE TABLE SysVals (
   Time7 DATETIME,
   Time8 DATETIME,
   Time9 DATETIME,
-  TrkTipsWthCCs BOOLEAN,
+  TrkTipsWthCCs BOOLEAN DEFAULT 0,
   STrRecDistrDate DATETIME,
-  EndDate TEXT COLLATE NOCASE,
-  AllowZero BOOLEAN,
-  Email TEXT COLLATE NOCASE,
-  CloserPW TEXT COLLATE NOCASE,
-  DefCC TEXT COLLATE NOCASE,
-  UID INT,
-  EnableNonDspchCmmsions TEXT COLLATE NOCASE,
-  SysOption1 TEXT COLLATE NOCASE,
-  SysOption2 TEXT COLLATE NOCASE,
-  SysOption3 TEXT COLLATE NOCASE,
-  Value INT,
-  ID_sysvals INT,
-  date_format TEXT COLLATE NOCASE,
-  field_choices TEXT COLLATE NOCASE,
-  freq_choices TEXT COLLATE NOCASE,
-  gen_next_id1 TEXT COLLATE NOCASE,
-  gen_next_id2 NUMERIC,
-  gen_next_id3 NUMERIC,
-  impersonate_password INT,
-  impersonate_page INT,
-  sysvals_pages TEXT COLLATE NOCASE,
-  sysvals_questions TEXT COLLATE NOCASE,
-  sysvals_sections INT,
-  popup_warnings BOOLEAN,
-  type_choices TEXT COLLATE NOCASE,
-  src_choices TEXT COLLATE NOCASE,
-  state_choices TEXT COLLATE NOCASE,
+  EndDate TEXT COLLATE NOCASE DEFAULT '',
+  AllowZero BOOLEAN DEFAULT 0,
+  Email TEXT COLLATE NOCASE DEFAULT '',
+  CloserPW TEXT COLLATE NOCASE DEFAULT '',
+  DefCC TEXT COLLATE NOCASE DEFAULT '',
+  UID INT DEFAULT 0,
+  EnableNonDspchCmmsions TEXT COLLATE NOCASE DEFAULT '',
+  SysOption1 TEXT COLLATE NOCASE DEFAULT '',
+  SysOption2 TEXT COLLATE NOCASE DEFAULT '',
+  SysOption3 TEXT COLLATE NOCASE DEFAULT '',
+  Value INT DEFAULT 0,
+  ID_sysvals INT DEFAULT 0,
+  date_format TEXT COLLATE NOCASE DEFAULT '',
+  field_choices TEXT COLLATE NOCASE DEFAULT '',
+  freq_choices TEXT COLLATE NOCASE DEFAULT '',
+  gen_next_id1 TEXT COLLATE NOCASE DEFAULT '',
+  gen_next_id2 NUMERIC DEFAULT 0,
+  gen_next_id3 NUMERIC DEFAULT 0,
+  impersonate_password INT DEFAULT 0,
+  impersonate_page INT DEFAULT 0,
+  sysvals_pages TEXT COLLATE NOCASE DEFAULT '',
+  sysvals_questions TEXT COLLATE NOCASE DEFAULT '',
+  sysvals_sections INT DEFAULT 0,
+  popup_warnings BOOLEAN DEFAULT 0,
+  type_choices TEXT COLLATE NOCASE DEFAULT '',
+  src_choices TEXT COLLATE NOCASE DEFAULT '',
+  state_choices TEXT COLLATE NOCASE DEFAULT '',
   DBVersionNumber INT,
-  DOW INT,
-  EndTime DATETIME,
-  StartTime DATETIME,
+  DOW INT DEFAULT 0,
+  EndTime DATETIME DEFAULT '1899-12-30 18:00:00',
+  StartTime DATETIME DEFAULT '1899-12-30 09:00:00',
   UName TEXT COLLATE NOCASE,
-  UsePoints BOOLEAN,
-  SysFlags TEXT COLLATE NOCASE,
-  SysFlags2 TEXT COLLATE NOCASE,
-  CompanyName TEXT COLLATE NOCASE,
-  Address TEXT COLLATE NOCASE,
-  DefaultCity TEXT COLLATE NOCASE,
-  DefaultState TEXT COLLATE NOCASE
+  UsePoints BOOLEAN DEFAULT 0,
+  SysFlags TEXT COLLATE NOCASE DEFAULT 'FFFFFFFFFFFF',
+  SysFlags2 TEXT COLLATE NOCASE DEFAULT 'FFFFFFFFFFFF',
+  CompanyName TEXT COLLATE NOCASE DEFAULT '',
+  Address TEXT COLLATE NOCASE DEFAULT '',
+  AreaCode TEXT COLLATE NOCASE DEFAULT '',
+  Phone TEXT COLLATE NOCASE DEFAULT '',
+  DefaultCity TEXT COLLATE NOCASE DEFAULT '',
+  DefaultState TEXT COLLATE NOCASE DEFAULT '',
+  Zip TEXT COLLATE NOCASE DEFAULT '',
+  ServiceTax DOUBLE DEFAULT 0,
+  RetailTax DOUBLE DEFAULT 0,
+  PointsPercent DOUBLE DEFAULT 0,
+  PointCalc DOUBLE DEFAULT 0,
+  PointMax DOUBLE DEFAULT 0,
+  UseApptType BOOLEAN DEFAULT 0,
+  XChargeFile TEXT COLLATE NOCASE DEFAULT '',
+  CCSurcharge DOUBLE DEFAULT 0,
+  CCSurchargePct DOUBLE DEFAULT 0,
+  CCSurchargeFlat CURRENCY DEFAULT 0,
+  CCIsSurchargePct CURRENCY DEFAULT 0,
+  POSRetailDefaultTab INT DEFAULT 0,
+  UseIngenico BOOLEAN DEFAULT 0,
+  IngenicoIP TEXT COLLATE NOCASE DEFAULT '',
+  IngenicoAuthOnly TEXT COLLATE NOCASE DEFAULT '',
+  DisableTip BOOLEAN DEFAULT 0,
+  UsePayPro BOOLEAN DEFAULT 0,
+  UseMerchantWare BOOLEAN DEFAULT 0,
+  ServicePriceIncludesTax CURRENCY DEFAULT 0,
+  DisplayNewAppointmentStatus BOOLEAN DEFAULT 0,
+  PriceChangePassword TEXT COLLATE NOCASE DEFAULT '',
+  SendImmediateThanks BOOLEAN DEFAULT 0,
+  EmployeeTimeClockPassword TEXT COLLATE NOCASE DEFAULT '',
+  PopUpDOB BOOLEAN DEFAULT 0,
+  DisableTipValidation BOOLEAN DEFAULT 0,
+  AskForPreBook BOOLEAN DEFAULT 0,
+  UseDefaultWalkin BOOLEAN DEFAULT 0,
+  UsePOSEmployeePass BOOLEAN DEFAULT 0,
+  UseEmployeePass BOOLEAN DEFAULT 0,
+  LogRepairedByEmployee BOOLEAN DEFAULT 0,
+  HoldTicketMode BOOLEAN DEFAULT 0,
+  DailyCashDefault CURRENCY DEFAULT 0,
+  EnableTextMsg BOOLEAN DEFAULT 0,
+  PromptForTextMsg BOOLEAN DEFAULT 0,
+  ShowDailyConflict BOOLEAN DEFAULT 0,
+  PrintGiftTxn BOOLEAN DEFAULT 0,
+  Scanner BOOLEAN DEFAULT 0,
+  IncTimeRepo BOOLEAN DEFAULT 0,
+  AutoPrePay BOOLEAN DEFAULT 0,
+  PreventVolumeDiscount BOOLEAN DEFAULT 0,
+  ShowWaitList BOOLEAN DEFAULT 0,
+  CancelLogging BOOLEAN DEFAULT 0,
+  PayCommDiscount BOOLEAN DEFAULT 0,
+  PayRetCommDiscount BOOLEAN DEFAULT 0,
+  AutoServNumber BOOLEAN DEFAULT 0,
+  UseTicketNumber BOOLEAN DEFAULT 0,
+  UseEmailThanks BOOLEAN DEFAULT 0,
+  TrackReferral BOOLEAN DEFAULT 0,
+  CashMgt BOOLEAN DEFAULT 0,
+  CloudApptTimer INT DEFAULT 0,
+  EnableCloudAppt BOOLEAN DEFAULT 0,
+  EnableAutoPoints BOOLEAN DEFAULT 0,
+  body DOUBLE DEFAULT 0,
+  AutoLoyalty BOOLEAN DEFAULT 0,
+  EanbleCloudAppt BOOLEAN DEFAULT 0,
+  EmailEnabled BOOLEAN DEFAULT 0,
+  TipMgt BOOLEAN DEFAULT 0,
+  UseMW BOOLEAN DEFAULT 0,
+  UseServiceReminder BOOLEAN DEFAULT 0
 );
 CREATE TABLE tbl_Salon_Employee_Specifics (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  sLoginCode TEXT COLLATE NOCASE
 );
 CREATE TABLE tblClient (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  IsInActive BOOLEAN,
+  Loyalty INT
 );
 CREATE TABLE tblClientAAASMS (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  SMS TEXT COLLATE NOCASE,
+  DoNotSend TEXT COLLATE NOCASE
 );
 CREATE TABLE tblclientEmail (
   client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
   CompanyID INT,
-  EmpID INT,
+  EmpID TEXT COLLATE NOCASE,
   EmailAddress TEXT COLLATE NOCASE,
   CateID INT
 );
@@ -1056,13 +1573,15 @@ CREATE TABLE tblClientLoyalty (
   ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE tblEmail (
+  confirm TEXT COLLATE NOCASE,
+  senddate BOOLEAN,
   appt_date DATETIME,
+  uid INT,
   Client_ID INT,
   last TEXT COLLATE NOCASE,
   first TEXT COLLATE NOCASE,
   emailtype TEXT COLLATE NOCASE,
   appt_time DATETIME,
-  senddate DATETIME,
   email TEXT COLLATE NOCASE,
   Appt_ID INT
 );
@@ -1105,6 +1624,7 @@ CREATE TABLE TicketForm (
   TicketNbr TEXT COLLATE NOCASE
 );
 CREATE TABLE tickets (
+  xfr_txnid INT,
   txnid INT,
   Txndate DATETIME
 );
@@ -1121,12 +1641,45 @@ CREATE TABLE Tkn (
   WebStat TEXT COLLATE NOCASE,
   TxnType INT
 );
+CREATE TABLE TknLine (
+  Amount CURRENCY,
+  ApplyDiscount INT,
+  AverageCost CURRENCY,
+  CertID TEXT COLLATE NOCASE,
+  Client_ID INT,
+  Description TEXT COLLATE NOCASE,
+  DiscountRate DOUBLE,
+  EmpCode TEXT COLLATE NOCASE,
+  EmpID TEXT COLLATE NOCASE,
+  Item INT,
+  ItemNumber INT,
+  ItemType INT,
+  Item_ID INT,
+  Qty INT,
+  Rate CURRENCY,
+  Tax CURRENCY,
+  TaxRate DOUBLE,
+  Taxable BOOLEAN,
+  TotalTax CURRENCY,
+  TranID INT,
+  TxnID INT
+);
 CREATE TABLE tokens (
   client TEXT COLLATE NOCASE,
   dept TEXT COLLATE NOCASE,
   deptt TEXT COLLATE NOCASE,
   caddr TEXT COLLATE NOCASE,
-  cadd1 TEXT COLLATE NOCASE
+  cadd1 TEXT COLLATE NOCASE,
+  Amount CURRENCY,
+  Client_ID INT,
+  Department TEXT COLLATE NOCASE,
+  PaymentType BOOLEAN,
+  Points DOUBLE,
+  TicketNumber INT,
+  TxnDate DATETIME,
+  TxnID INT,
+  TxnID2 INT,
+  WebStat TEXT COLLATE NOCASE
 );
 CREATE TABLE TransactionQuery (
   id INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1140,7 +1693,8 @@ CREATE TABLE TransactionQuery (
   IDAddress INT,
   IDMember INT,
   TxnDate DATETIME,
-  Description TEXT COLLATE NOCASE
+  Description TEXT COLLATE NOCASE,
+  PrePaidQty INT
 );
 CREATE TABLE Transactions (
   TranID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1150,31 +1704,37 @@ CREATE TABLE Transactions (
   Amount DOUBLE,
   Notes TEXT COLLATE NOCASE,
   Cert_ID INT,
+  id INT,
   Account DOUBLE,
   line2 TEXT COLLATE NOCASE,
   SaleDate DATETIME,
   Purchase DOUBLE,
   Redeemed TEXT COLLATE NOCASE,
-  id INT,
   certid TEXT COLLATE NOCASE,
   balance CURRENCY,
-  IDAddress INT,
-  IDMember INT,
-  TxnDate DATETIME,
-  Description TEXT COLLATE NOCASE,
   IDX INT,
+  IDAddress INT,
+  TxnDate DATETIME,
+  IDMember INT,
+  Description TEXT COLLATE NOCASE,
   ClientID INT,
   CertTranID INT,
   Remarks INT,
   Branch_ID INT,
-  ClientCode TEXT COLLATE NOCASE
+  ClientCode TEXT COLLATE NOCASE,
+  AmountTendered CURRENCY,
+  EmpCode TEXT COLLATE NOCASE,
+  Fname TEXT COLLATE NOCASE,
+  Lname TEXT COLLATE NOCASE,
+  PaymentType BOOLEAN,
+  TxnID INT
 );
 CREATE TABLE TreatmentForm (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  TicketNbr TEXT COLLATE NOCASE
 );
 CREATE TABLE Txn (
   TxnID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Client_id INT,
+  Client_ID INT,
   Txndate DATETIME,
   Description TEXT COLLATE NOCASE,
   Amount CURRENCY,
@@ -1192,13 +1752,13 @@ CREATE TABLE Txn (
   CashDrawer TEXT COLLATE NOCASE,
   PrePayment CURRENCY,
   OnAccount CURRENCY,
-  TxnNum INT,
   OpenTime INT,
   OpenEmployee DATETIME,
   CloseTime TEXT COLLATE NOCASE,
   Total CURRENCY,
   TipTotal INT,
   Customer TEXT COLLATE NOCASE,
+  TxnNum INT,
   TenderType TEXT COLLATE NOCASE,
   Change INT,
   UpdateTime TEXT COLLATE NOCASE,
@@ -1219,14 +1779,42 @@ CREATE TABLE Txn (
   Cash CURRENCY,
   [Check] CURRENCY,
   CC CURRENCY,
-  Account DOUBLE
+  Account DOUBLE,
+  AppliedToTip CURRENCY,
+  AuthCode TEXT COLLATE NOCASE,
+  Cardnumber TEXT COLLATE NOCASE,
+  Comments TEXT COLLATE NOCASE,
+  Department TEXT COLLATE NOCASE,
+  Gift TEXT COLLATE NOCASE,
+  PTerminal TEXT COLLATE NOCASE,
+  Password TEXT COLLATE NOCASE,
+  Points DOUBLE,
+  PointsUsed DOUBLE,
+  PrePaid INT,
+  TicketNumber TEXT COLLATE NOCASE,
+  Tip BOOLEAN,
+  CCSurcharge DOUBLE,
+  EntryEmployee TEXT COLLATE NOCASE,
+  EntryEmployeeName TEXT COLLATE NOCASE,
+  SortDate DATETIME,
+  Tips DOUBLE,
+  WebStat TEXT COLLATE NOCASE
 );
 CREATE TABLE Txn3 (
   Retail_ID INT
 );
 CREATE TABLE TxnLine (
   TxnLineID INTEGER PRIMARY KEY AUTOINCREMENT,
-  TxnNum INT,
+  Amount CURRENCY,
+  Client_ID INT,
+  ItemType INT,
+  TxnID INT,
+  Description TEXT COLLATE NOCASE,
+  Qty INT,
+  ClientCode TEXT COLLATE NOCASE,
+  NoTrack INT,
+  TotalAmount CURRENCY,
+  Rate CURRENCY,
   ApptNum INT,
   ServiceNum TEXT COLLATE NOCASE,
   Type INT,
@@ -1235,25 +1823,36 @@ CREATE TABLE TxnLine (
   SalePrice CURRENCY,
   Total CURRENCY,
   Sequence CURRENCY,
+  TxnNum INT,
   TxnLineNum INT,
-  TxnID INT,
   PackageID TEXT COLLATE NOCASE,
   EmpID TEXT COLLATE NOCASE,
-  Qty INT,
   AdjID INT,
   ItemID CURRENCY,
-  Description INT,
   Disc1 CURRENCY,
   Discount2 CURRENCY,
   Discount4 CURRENCY,
   Discount CURRENCY,
   OrigPrice CURRENCY,
-  Amount CURRENCY,
-  ItemType INT,
-  ClientCode TEXT COLLATE NOCASE,
-  NoTrack INT,
-  TotalAmount CURRENCY,
-  Rate CURRENCY
+  Item INT,
+  Tax CURRENCY,
+  Taxable BOOLEAN,
+  TaxRate DOUBLE,
+  Item_ID INT,
+  EmployeeId INT,
+  EmpName TEXT COLLATE NOCASE,
+  EmpCode TEXT COLLATE NOCASE,
+  ClientName TEXT COLLATE NOCASE,
+  ItemNumber TEXT COLLATE NOCASE,
+  AddInfo TEXT COLLATE NOCASE,
+  DiscountRate DOUBLE,
+  ApplyDiscount CURRENCY,
+  CertID TEXT COLLATE NOCASE,
+  TranID INT,
+  ServiceLevel INT,
+  IsNoTrack BOOLEAN,
+  TotalSold CURRENCY,
+  isNullProduct BOOLEAN
 );
 CREATE TABLE UnifiedTransV201 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT
@@ -1262,7 +1861,7 @@ CREATE TABLE Updates (
   ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE Vendor (
-  Id INTEGER PRIMARY KEY AUTOINCREMENT,
+  Vendor_ID INTEGER PRIMARY KEY AUTOINCREMENT,
   Name TEXT COLLATE NOCASE,
   Address TEXT COLLATE NOCASE,
   Phone TEXT COLLATE NOCASE,
@@ -1272,15 +1871,24 @@ CREATE TABLE Vendor (
   Website TEXT COLLATE NOCASE,
   OnRolodex BOOLEAN,
   VendorListOnly BOOLEAN,
+  Id INT,
+  Vendor TEXT COLLATE NOCASE,
   Inactive BOOLEAN,
-  Vendor_UID INT,
-  Vendor TEXT COLLATE NOCASE
+  Vendor_UID INT
 );
 CREATE TABLE Visit (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  VisitID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Client_ID INT,
+  Client_Name TEXT COLLATE NOCASE,
+  Client_Status TEXT COLLATE NOCASE,
+  ClientVisit_ClientID INT,
+  Visit_Selector TEXT COLLATE NOCASE
+);
+CREATE TABLE Visits (
+  Visits TEXT COLLATE NOCASE
 );
 CREATE TABLE VisitStatus (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ClientVisit_ClientID INT
 );
 
 INSERT INTO SysVals (DBVersionNumber) VALUES (197);

@@ -152,6 +152,10 @@ Namespace DataAccess
             End Try
             Return intRecNum
         End Function
+        ' True while the program is in read-only mode (AppState.IsReadOnly); the scheduler then skips its edits.
+        Public Function NoViewOnly() As Boolean
+            Return Session.AppState.IsReadOnly
+        End Function
         Public Function ExecuteCommandRows(ByVal nSql As String) As Integer
             Dim intRecNum As Integer = 0
             Try

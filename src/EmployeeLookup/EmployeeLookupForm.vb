@@ -12,7 +12,7 @@ Public Class EmployeeLookupForm
         NameListBox.Visible = True
         ' The panel sits exactly over the list so the two can swap in the same space.
         EntryPanel.Left = NameListBox.Left : EntryPanel.Top = NameListBox.Top
-        Me.SolvaRex.Merge(DataAccess.DatabaseHelper.FillPbDataSet("", "sEmpName"))
+        Me.SolvaRex.Merge(DataAccess.DatabaseHelper.FillPbDataSet("SELECT iEmployeeCode, sLoginCode, sEmpName, iSalonCode FROM tbl_Salon_Employee_Specifics ORDER BY sEmpName", "Employee"))
     End Sub
 
     Private Sub KeyPadEntry(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Pass1.KeyPress, Pass2.KeyPress, Pass3.KeyPress, Pass4.KeyPress, Pass5.KeyPress
@@ -25,14 +25,13 @@ Public Class EmployeeLookupForm
         If aPasscode.Length <> 5 Then Exit Function
         ' True means no Employee row in this salon already uses the code, so the PIN is free; the
         ' name reads the other way round.
-        Dim arrResults() As Global.SolvaRex.SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select("sLoginCode=" & aPasscode & "and iSalonCode=" & CStr(EmployeeBindingSource.Current(0)))
+        Dim arrResults() As Global.SolvaRex.SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select("sLoginCode=" & aPasscode & " and iSalonCode=" & CStr(EmployeeBindingSource.Current("iSalonCode")))
         EmployeeExists = (arrResults.Length = 0)
     End Function
 
     Private Sub ActUponPasscodeValidity(ByVal NewPasscode As Object)
-        ' Column 1 holds the login code read on double-click, and column 0 is the key used below.
-        EmployeeBindingSource.Current(1) = NewPasscode
-        Dim aQuery As String = "UPDATE tbl_Salon_Employee_Specifics SET sLoginCode='" & Replace(CStr(NewPasscode), "'", "''") & "' where iEmployeeCode=" & CStr(EmployeeBindingSource.Current(0))
+        EmployeeBindingSource.Current("sLoginCode") = NewPasscode
+        Dim aQuery As String = "UPDATE tbl_Salon_Employee_Specifics SET sLoginCode='" & Replace(CStr(NewPasscode), "'", "''") & "' where iEmployeeCode=" & CStr(EmployeeBindingSource.Current("iEmployeeCode"))
         DataAccess.DatabaseHelper.TryExecuteCommand(aQuery)
     End Sub
 
@@ -75,7 +74,7 @@ Public Class EmployeeLookupForm
     End Sub
 
     Private Sub NameListBox_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NameListBox.MouseDoubleClick
-        loginCode = EmployeeBindingSource.Current(1) & ""
+        loginCode = EmployeeBindingSource.Current("sLoginCode") & ""
         ' Appending "" turns a Nothing value into an empty string, and any code shorter than five
         ' is shown as 11111.
         If loginCode.Length < 5 Then loginCode = "11111"

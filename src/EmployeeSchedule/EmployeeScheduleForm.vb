@@ -51,7 +51,7 @@ Public Class EmployeeScheduleForm
         If dateCB.Checked = True Then
             ' The dates are put into the SQL text, not added as parameters, so the positional
             ' parameter order is unchanged. Both ends of the range are inclusive.
-            SelCon = " AND Appt_Date >= '" & Format(StartDate.Value, "yyyy/MM/dd") & "' AND Appt_Date <= '" & _
+            SelCon = " AND ApptDate >= '" & Format(StartDate.Value, "yyyy/MM/dd") & "' AND ApptDate <= '" & _
                        Format(EndDate.Value, "yyyy/MM/dd") & "'"
             LogString += " From: " & Format(StartDate.Value, "MM/dd/yy") & " To: " & Format(EndDate.Value, "MM/dd/yy")
         End If
@@ -145,7 +145,7 @@ Public Class EmployeeScheduleForm
                     ' Update returns.
                     If MsgBox(LogString, vbYesNo) = MsgBoxResult.Yes Then
                         EmpScheduleAdapter.Update(SolvaRex.EmpSchedule)
-                        Utilities.AppointmentUtilities.IncrementUpdateCounter("SCHEDULE CHANGES")
+                        Utilities.AppointmentUtilities.IncrementUpdateCounter("EmployeeSchedule")
                         Me.DialogResult = DialogResult.OK
                         Me.Close()
                     Else

@@ -39,7 +39,7 @@ Partial Public Class EmployeeScheduleForm
 
         For Each erow As SolvaRexDataSet.CommissionRow In SolvaRex.Employee.Rows
             nEmpIndex = empindex(erow.Emp_ID)
-            For Each t As SolvaRexDataSet.AnyContentRow In DirectCast(SolvaRex.EmpWorkSchedule.Select("EmpID=" & erow.Emp_ID), SolvaRexDataSet.AnyContentRow())
+            For Each t As SolvaRexDataSet.AnyContentRow In DirectCast(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & erow.Emp_ID), SolvaRexDataSet.AnyContentRow())
                 If t.DayOff Then
                     d = dt
                     ' d starts 14 days before today and steps 7 days while it is below today plus
@@ -65,7 +65,7 @@ Partial Public Class EmployeeScheduleForm
                         d = d.AddDays(7)
                     Loop
                 Else
-                    If Not t.xze() Then 'start min 
+                    If Not t.IsStartMinNull() Then 'start min 
                         If t.StartMin.Length > 0 Then
                             d = dt
                             Do While d < dt.AddDays(365)
@@ -88,7 +88,7 @@ Partial Public Class EmployeeScheduleForm
                             Loop
                         End If
                     End If
-                    If Not t.xzg() Then 'end min
+                    If Not t.IsEndMinNull() Then 'end min
                         If t.EndMin.Length > 0 Then
                             d = dt
                             Do While d < dt.AddDays(365)
@@ -134,7 +134,7 @@ Partial Public Class EmployeeScheduleForm
 
         For Each esrow In SolvaRex.EmpSchedule.Rows
 
-            If esrow.xuu Then esrow.SchType = 0
+            If esrow.IsSchTypeNull Then esrow.SchType = 0
 
             If esrow.SchType = 0 Then
                 a = New ComponentGo.Calendars.Appointment
@@ -174,7 +174,7 @@ Partial Public Class EmployeeScheduleForm
     Private Sub EmpGrid_FormClosing(ByVal sender As Object, _
         ByVal e As System.Windows.Forms.FormClosingEventArgs) _
         Handles Me.FormClosing
-        If lwas Then Utilities.AppointmentUtilities.IncrementUpdateCounter("Closing form Employee schedule")
+        If lwas Then Utilities.AppointmentUtilities.IncrementUpdateCounter("EmployeeSchedule")
     End Sub
     Private Sub EmpGrid_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim er As SolvaRexDataSet.CommissionRow
@@ -424,8 +424,8 @@ Partial Public Class EmployeeScheduleForm
         Dim drw() As SolvaRexDataSet.AnyContentRow
         Dim nr As Integer
         ec = New Scheduling2.AppointmentForm
-        ec.Record = SolvaRex.EmpSchedule.rmz()
-        If Format(cal.SelectedDateBegin, "MM/dd/yyyy") = "12:00:00 AM" Then
+        ec.Record = SolvaRex.EmpSchedule.NewEmpScheduleRow()
+        If Format(cal.SelectedDateBegin, "MM/dd/yyyy") = "01/01/0001" Then
             ec.ApptDateDateTimePicker.Value = CDate(Format(cal.FirstDate, "MM/dd/yyyy") & " 9:00 AM")
         Else
             ec.ApptDateDateTimePicker.Value = cal.SelectedDateBegin
@@ -437,7 +437,7 @@ Partial Public Class EmployeeScheduleForm
         ec.tbEmployee.Text = GetEmpIdFromResource(cal.SelectedResource)
         ec.CurrentAppointment = na
         ec.Record.Emp_ID = GetIDFromResource(cal.SelectedResource)
-        drw = CType(SolvaRex.EmpWorkSchedule.Select("EmpID=" & ec.Record.Emp_ID & " AND DOW=" & ec.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.AnyContentRow())
+        drw = CType(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & ec.Record.Emp_ID & " AND DOW=" & ec.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.AnyContentRow())
         If drw.Length > 0 Then
             dr = drw(0)
             ec.StartTimeText = dr.StartMin
@@ -445,14 +445,14 @@ Partial Public Class EmployeeScheduleForm
         End If
         If ec.ShowDialog() = Windows.Forms.DialogResult.OK Then
             nr = 0
-            SolvaRex.EmpSchedule.rmu(ec.Record)
+            SolvaRex.EmpSchedule.AddEmpScheduleRow(ec.Record)
             Me.EmpScheduleBindingSource.EndEdit()
             ' Update returns the number of rows written. Any positive count makes the close
             ' handler bump the update counter.
             nr = Me.EmpScheduleAdapter.Update(Me.SolvaRex.EmpSchedule)
             lwas = lwas Or nr > 0
-            If SolvaRex.Appt.Rows.Count = 1 Then
-                SolvaRex.Appt.Clear()
+            If SolvaRex.EmpSchedule.Rows.Count = 1 Then
+                SolvaRex.EmpSchedule.Clear()
                 EmpScheduleAdapter.Fill(SolvaRex)
                 ec.Record = CType(SolvaRex.EmpSchedule.Rows(0), SolvaRexDataSet.CertRecordRow3)
             End If
@@ -468,13 +468,13 @@ Partial Public Class EmployeeScheduleForm
                 Dim d As Date = na.Start
                 d = d.AddDays(7 * ec.RecurWeeks)
                 Do While d <= ec.RecurUntil
-                    nrow = SolvaRex.EmpSchedule.rmz()
+                    nrow = SolvaRex.EmpSchedule.NewEmpScheduleRow()
                     nrow.Emp_ID = ec.Record.Emp_ID
                     nrow.duration = ec.Record.duration
                     nrow.ApptDate = d
                     nrow.Notes = ec.Record.Notes
                     nrow.SchType = 0
-                    SolvaRex.EmpSchedule.rmu(nrow)
+                    SolvaRex.EmpSchedule.AddEmpScheduleRow(nrow)
                     Me.EmpScheduleBindingSource.EndEdit()
                     nr = Me.EmpScheduleAdapter.Update(Me.SolvaRex.EmpSchedule)
                     lwas = lwas Or nr > 0
@@ -511,7 +511,7 @@ Partial Public Class EmployeeScheduleForm
         If sel Is Nothing Then Exit Sub
         Dim oc As New Scheduling2.AppointmentForm
         nr = 0
-        drw = CType(SolvaRex.EmpSchedule.Select("emSchid=" & sel.Tag), SolvaRexDataSet.CertRecordRow3())
+        drw = CType(SolvaRex.EmpSchedule.Select("uid=" & sel.Tag), SolvaRexDataSet.CertRecordRow3())
         If drw.Length > 0 Then
             dr = drw(0)
             dr.SchType = 0
@@ -581,12 +581,12 @@ Partial Public Class EmployeeScheduleForm
         Dim nc As Integer
 
         If e.ProposalDbAction = ComponentGo.Calendars.ProposalDbAction.ReqDel Then
-            Dim s() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select("ApptIndex=" & ap.Tag), SolvaRexDataSet.SchemaRow())
+            Dim s() As SolvaRexDataSet.CertRecordRow3 = CType(SolvaRex.EmpSchedule.Select("uid=" & ap.Tag), SolvaRexDataSet.CertRecordRow3())
             If s.Length > 0 Then s(0).Delete()
             selectcount()
         Else
             If e.ProposalDbAction <> ComponentGo.Calendars.ProposalDbAction.ReqAdd Then
-                Dim s() As SolvaRexDataSet.CertRecordRow3 = CType(SolvaRex.EmpSchedule.Select("ApptIndex=" & ap.Tag), SolvaRexDataSet.CertRecordRow3())
+                Dim s() As SolvaRexDataSet.CertRecordRow3 = CType(SolvaRex.EmpSchedule.Select("uid=" & ap.Tag), SolvaRexDataSet.CertRecordRow3())
                 CopyAppointmentToSchedule(ap, s(0))
             End If
         End If
@@ -615,7 +615,7 @@ Partial Public Class EmployeeScheduleForm
 
             Dim oc As New Scheduling2.AppointmentForm
             Dim nr As Integer = 0
-            drw = CType(SolvaRex.EmpSchedule.Select("emSchid=" & e.Appointment.Tag), SolvaRexDataSet.CertRecordRow3())
+            drw = CType(SolvaRex.EmpSchedule.Select("uid=" & e.Appointment.Tag), SolvaRexDataSet.CertRecordRow3())
             If drw.Length > 0 Then
                 dr = drw(0)
                 oc.Record = dr
@@ -653,13 +653,13 @@ Partial Public Class EmployeeScheduleForm
         If CType(e, Windows.Forms.MouseEventArgs).Clicks = 2 And e.ResourceIndex >= 0 Then
             Dim ec As New Scheduling2.AppointmentForm
             Dim nr As Integer = 0
-            ec.Record = SolvaRex.EmpSchedule.rmz()
+            ec.Record = SolvaRex.EmpSchedule.NewEmpScheduleRow()
             ec.ApptDateDateTimePicker.Value = e.DateTime
             newappt = New ComponentGo.Calendars.Appointment
             ec.tbEmployee.Text = GetEmpIdFromResource(e.ResourceIndex)
             ec.CurrentAppointment = newappt
             ec.Record.Emp_ID = GetIDFromResource(cal.SelectedResource)
-            drw = CType(SolvaRex.EmpWorkSchedule.Select("EmpID=" & ec.Record.Emp_ID & " AND DOW=" & ec.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.AnyContentRow())
+            drw = CType(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & ec.Record.Emp_ID & " AND DOW=" & ec.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.AnyContentRow())
             If drw.Length > 0 Then
                 dr = drw(0)
                 ec.StartTimeText = dr.StartMin
@@ -667,14 +667,14 @@ Partial Public Class EmployeeScheduleForm
             End If
 
             If ec.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                SolvaRex.EmpSchedule.rmu(ec.Record)
+                SolvaRex.EmpSchedule.AddEmpScheduleRow(ec.Record)
                 Me.EmpScheduleBindingSource.EndEdit()
                 nr = Me.EmpScheduleAdapter.Update(Me.SolvaRex.EmpSchedule)
                 lwas = lwas Or nr > 0
-                If SolvaRex.Appt.Rows.Count = 1 Then
-                    SolvaRex.Appt.Clear()
+                If SolvaRex.EmpSchedule.Rows.Count = 1 Then
+                    SolvaRex.EmpSchedule.Clear()
                     EmpScheduleAdapter.Fill(SolvaRex)
-                    ec.Record = CType(SolvaRex.Appt.Rows(0), SolvaRexDataSet.CertRecordRow3)
+                    ec.Record = CType(SolvaRex.EmpSchedule.Rows(0), SolvaRexDataSet.CertRecordRow3)
                 End If
                 Me.EmpScheduleBindingSource.ResumeBinding()
                 CopyScheduleToAppointment(ec.Record, newappt, empindexb(ec.Record.Emp_ID))
@@ -684,12 +684,12 @@ Partial Public Class EmployeeScheduleForm
                     Dim d As Date = newappt.Start
                     d = d.AddDays(7 * ec.RecurWeeks)
                     Do While d <= ec.RecurUntil
-                        nrow = SolvaRex.EmpSchedule.rmz()
+                        nrow = SolvaRex.EmpSchedule.NewEmpScheduleRow()
                         nrow.Emp_ID = ec.Record.Emp_ID
                         nrow.duration = ec.Record.duration
                         nrow.ApptDate = d
                         nrow.Notes = ec.Record.Notes
-                        SolvaRex.EmpSchedule.rmu(nrow)
+                        SolvaRex.EmpSchedule.AddEmpScheduleRow(nrow)
                         Me.EmpScheduleBindingSource.EndEdit()
                         nr = Me.EmpScheduleAdapter.Update(Me.SolvaRex.EmpSchedule)
                         lwas = lwas Or nr > 0

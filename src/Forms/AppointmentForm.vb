@@ -100,7 +100,7 @@ Public Class AppointmentForm
         FacilityAdapter.Fill(SolvaRex)
         ' A row with Facility_ID 0 named "Room 1" is put first, so the room list always has an
         ' entry with value 0.
-        qp = SolvaRex.Facility.sqx()
+        qp = SolvaRex.Facility.NewFacilityRow()
         qp.Facility_ID = 0
         qp.Name = "Room 1"
         SolvaRex.Facility.Rows.InsertAt(qp, 0)
@@ -214,7 +214,7 @@ Public Class AppointmentForm
                 Dim Service As SolvaRexDataSet.CertificateRow2
                 For Each Service In s
                     Service.cost = epr.Amount
-                    If Not epr.zxi() Then
+                    If Not epr.IsDurationNull() Then
                         ' A zero employee duration keeps the service's own duration; the cost is
                         ' always replaced.
                         If epr.Duration <> 0 Then Service.duration = epr.Duration
@@ -481,7 +481,7 @@ Public Class AppointmentForm
             End If
             ' Rows where vol() is true are forced to 30 before summing. Two services of 45 and 60
             ' give a total of 105.
-            If s.vol() Then s.duration = 30
+            If s.IsdurationNull() Then s.duration = 30
 
             duration = duration + s.duration
         Next
@@ -499,7 +499,7 @@ Public Class AppointmentForm
         s = CType(SolvaRex.Service.Select("Service_ID=" & ServiceComboBox.SelectedValue), SolvaRexDataSet.CertificateRow2())
         If s.Length > 0 Then
             lblService.Text = s(0).Description
-            If s(0).vol() Then s(0).duration = 30
+            If s(0).IsdurationNull() Then s(0).duration = 30
 
             ' Setting DurationTextBox raises TextChanged, which re-runs the Book check.
             If Not bEntry Then DurationTextBox.Text = CStr(s(0).duration)

@@ -40,11 +40,11 @@ Public Class CertQueryForm
 
     End Sub
     Private Sub fillPrevious()
-        ' Rows for which uub() is false get a service description. An empty lookup result becomes
+        ' Rows with a Service_ID get its service description. An empty lookup result becomes
         ' "No Description Available", and that exact text later decides ShowPrePaidQty, so both
         ' places must change together.
         For Each rr As Global.SolvaRex.SolvaRexDataSet.CertificateDataRow In Me.SolvaRex.CertQuery.Rows
-            If Not rr.IsDescriptionNull() Then
+            If Not rr.IsNull("Service_ID") Then
                 rr.Description = Utilities.AppointmentUtilities.GetServiceDescription(rr.Service_ID, 0)
                 If rr.Description.Trim.Length = 0 Then rr.Description = "No Description Available"
             End If

@@ -283,7 +283,7 @@ Partial Class OnAccountForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.JET.OLEDB.4.0;Data Source=m:\solvarex.mdb"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbInsertCommand1
         '

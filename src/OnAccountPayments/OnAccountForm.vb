@@ -136,6 +136,7 @@ Partial Public Class OnAccountForm
 
         dinvoice.TerminalId = _accountNumber
         dinvoice.RegisterId = _clientId
+        dinvoice.AmountTextBox.Text = Amount.Text
         If dinvoice.ShowDialog() = Windows.Forms.DialogResult.OK Then
             _cashAmount = dinvoice.CashTendered
             _ccAmount = dinvoice.CreditTendered

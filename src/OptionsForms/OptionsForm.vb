@@ -377,19 +377,19 @@ Public Class OptionsForm
         lblTwillo2.Text = "Secondary Twillo:" & Session.AppState.CompanyName
         lblTwillo.Text = "Twillo Number:" & Session.AppState.ProductName
 
-        chkboxFlag12.Checked = Session.AppState.SystemFlags.Substring(11, 1) <> 0
-        chkboxFlag11.Checked = Session.AppState.SystemFlags.Substring(10, 1) <> 0
-        chkboxFlag13.Checked = Session.AppState.SystemFlags.Substring(9, 1) <> 0
-        chkboxFlag14.Checked = Session.AppState.SystemFlags.Substring(8, 1) <> 0
-        chkboxFlag15.Checked = Session.AppState.SystemFlags.Substring(7, 1) <> 0
-        chkboxFlag16.Checked = Session.AppState.SystemFlags.Substring(6, 1) <> 0
-        chkboxFlag17.Checked = Session.AppState.SystemFlags.Substring(5, 1) <> 0
-        chkboxFlag18.Checked = Session.AppState.SystemFlags.Substring(4, 1) <> 0
-        chkboxFlag19.Checked = Session.AppState.SystemFlags.Substring(3, 1) <> 0
-        chkboxFlag20.Checked = Session.AppState.SystemFlags.Substring(2, 1) <> 0
-        chkboxFlag21.Checked = Session.AppState.SystemFlags.Substring(1, 1) <> 0
-        chkboxFlag22.Checked = Session.AppState.SystemFlags.Substring(0, 1) <> 0
-        chkboxFlag23.Checked = Session.AppState.SystemFlags2.Substring(11, 1) <> 0
+        chkboxFlag12.Checked = Session.AppState.SystemFlags.Substring(11, 1) = "T"
+        chkboxFlag11.Checked = Session.AppState.SystemFlags.Substring(10, 1) = "T"
+        chkboxFlag13.Checked = Session.AppState.SystemFlags.Substring(9, 1) = "T"
+        chkboxFlag14.Checked = Session.AppState.SystemFlags.Substring(8, 1) = "T"
+        chkboxFlag15.Checked = Session.AppState.SystemFlags.Substring(7, 1) = "T"
+        chkboxFlag16.Checked = Session.AppState.SystemFlags.Substring(6, 1) = "T"
+        chkboxFlag17.Checked = Session.AppState.SystemFlags.Substring(5, 1) = "T"
+        chkboxFlag18.Checked = Session.AppState.SystemFlags.Substring(4, 1) = "T"
+        chkboxFlag19.Checked = Session.AppState.SystemFlags.Substring(3, 1) = "T"
+        chkboxFlag20.Checked = Session.AppState.SystemFlags.Substring(2, 1) = "T"
+        chkboxFlag21.Checked = Session.AppState.SystemFlags.Substring(1, 1) = "T"
+        chkboxFlag22.Checked = Session.AppState.SystemFlags.Substring(0, 1) = "T"
+        chkboxFlag23.Checked = Session.AppState.SystemFlags2.Substring(11, 1) = "T"
 
     End Sub
 
@@ -402,7 +402,7 @@ Public Class OptionsForm
     End Sub
 
     Private Sub btnClientMDBImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClientMDBImport.Click
-        Dim F As New ClientManagement3.ClientForm()
+        Dim F As New ClientManagement.ClientForm()
         My.Forms.MDB_Import.ShowDialog()
     End Sub
 

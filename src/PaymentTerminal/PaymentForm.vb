@@ -13,7 +13,7 @@ Public Class PaymentForm
     Public _sourceTag As Object
     Public _prtNumValue As Object
     Public _request As System.Net.HttpWebRequest
-    Private MyDs As DataSet
+    Private MyDs As New DataSet
 
     Public _isApproved As Boolean
     Public _authCode As String
@@ -26,7 +26,7 @@ Public Class PaymentForm
     Public _amountDue As Decimal
     Public _transactionXml As String
     Public myguid As String
-    Public _terminal As UniqueIngenico.IngenicoInterface
+    Public _terminal As New UniqueIngenico.IngenicoInterface
 
     Private Sub PaymentForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Width = 540

@@ -28,7 +28,7 @@ Public Class PaymentForm
     Private Sub tbChange_KeyPress(sender As Object, e As KeyPressEventArgs)
 
     End Sub
-    Private Sub Change_MakeApp_Load(sender As Object, e As EventArgs)
+    Private Sub Change_MakeApp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CalcChange()
         ChangePanel.Top = 239
         ChangePanel.Left = 6

@@ -236,7 +236,7 @@ Partial Public Class CheckoutForm
 
                 End If
 
-                PosTab.OwnerForm = Me
+                PosTab._mainForm = Me
 
                 AppointmentUtilities.ShowClientInfo(ClientId)
             Else

@@ -155,7 +155,7 @@ Partial Public Class CheckoutForm
                         End If
                     End If
                 Else
-                    Dim PrintPreview As New aq.PreviewForm
+                    Dim PrintPreview As New Reports2.ReportPreviewForm
                     PrintPreview.C1PrintPreviewControl1.Document = ReceiptReport
                     ReceiptReport.Render()
                     PrintPreview.ShowDialog()
@@ -506,7 +506,7 @@ Partial Public Class CheckoutForm
                         End If
                     End If
                 Else
-                    Dim PrintPreview As New aq.PreviewForm
+                    Dim PrintPreview As New Reports2.ReportPreviewForm
                     PrintPreview.C1PrintPreviewControl1.Document = Progress
                     Progress.Render()
                     PrintPreview.ShowDialog()

@@ -108,7 +108,7 @@ Partial Public Class CheckoutForm
     End Sub
 
 
-    Private Overloads Sub RouteAction(TabName As String) Handles PosTab.acvb
+    Private Overloads Sub RouteAction(TabName As String) Handles PosTab.StatusChanged
 
         Select Case TabName
 
@@ -126,14 +126,14 @@ Partial Public Class CheckoutForm
     End Sub
 
 
-    Private Sub InitializePosTab() Handles PosTab.acvc
-        AddTxnLine(PosTab.lth, PosTab.lti, PosTab.ltj, CDec(PosTab.ltk), PosTab.lts, PosTab.ltv)
+    Private Sub InitializePosTab() Handles PosTab.ItemAdded
+        AddTxnLine(PosTab._selectedKind, PosTab._selectedItemId, PosTab._quantity, CDec(PosTab._unitPrice), PosTab._selectedSupplier, PosTab._selectedLots)
 
         AcceptButton = btnsave
         btnsave.Focus()
     End Sub
     Private Sub OnResetClicked(sender As Object, e As EventArgs) Handles PosTab.LostFocus
-        PosTab.lun()
+        PosTab.CloseList()
     End Sub
 
     Private Sub OnSearchCustomerClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientSearchButton.Click
@@ -144,14 +144,14 @@ Partial Public Class CheckoutForm
         End If
     End Sub
 
-    Private Sub ShowAdPanel() Handles PosTab.acve
+    Private Sub ShowAdPanel() Handles PosTab.CloseRequested
         AcceptButton = btnsave
         AdPix.Visible = True
         learnmorepix.Visible = True
 
     End Sub
 
-    Private Sub HideAdPanel() Handles PosTab.acvd
+    Private Sub HideAdPanel() Handles PosTab.TabChanged
 
         ' Clearing AcceptButton stops Enter from triggering btnsave while the panel is hidden.
         AcceptButton = Nothing
@@ -186,7 +186,7 @@ Partial Public Class CheckoutForm
     End Sub
 
     Private Sub OnEmployeeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeComboBox.SelectedIndexChanged
-        PosTab.luk(EmployeeComboBox.SelectedValue)
+        PosTab.ReloadServicePrices(EmployeeComboBox.SelectedValue)
 
     End Sub
     Private Sub OnPromoClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnScanLoyalty.Click

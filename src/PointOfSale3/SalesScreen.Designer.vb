@@ -733,7 +733,7 @@ Partial Class SalesScreen
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=P:\Documents\Database1.accdb"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'ItemAdapter
         '

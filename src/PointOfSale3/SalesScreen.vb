@@ -31,13 +31,13 @@ Public Class SalesScreen
 
     Public _selectedSupplier As SolvaRex.SolvaRexDataSet.CertificateRow17
     Public _mainForm As PointOfSale2.CheckoutForm
-    Private xdata As SolvaRex.SolvaRexDataSet
+    Private xdata As New SolvaRex.SolvaRexDataSet
     Friend _selectedLots() As Utilities.AppointmentUtilities.Tally
     Private iScanHold As Integer
     Public _suppressTabSwitch As Boolean
     Public _focusPending As Boolean
 
-    Private Sub Point_of_Sale_Load(sender As Object, e As EventArgs)
+    Private Sub Point_of_Sale_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The control starts collapsed to the top strip. The tab control height is Height - 65,
         ' which keeps its bottom edge on the control's bottom as OpenList resizes it.
         Me.Height = Me.TopPanel.Height
@@ -50,6 +50,23 @@ Public Class SalesScreen
         TabButtonRetail.Text = "Retail"
         ' Services only shows above tier 2, the same tier the prepaid buttons require.
         btnServices.Visible = Session.AppState.Tier > 2
+    End Sub
+
+    Public IsOnLoad As Boolean
+    Public IsFromInitialLoad As Boolean
+
+    ''' <summary>
+    ''' Loads the lists. A ticket taken up again or an appointment's lines keep the list closed.
+    ''' </summary>
+    Public Sub Initialize()
+        RefreshData()
+        _focusPending = IsOnLoad Or IsFromInitialLoad
+    End Sub
+    Public Sub SetCurrentEmp(empid As Integer)
+        ReloadServicePrices(empid)
+    End Sub
+    Public Sub ShowCheckoutPromotions()
+        CloseList()
     End Sub
 
     Public Sub RefreshData()
@@ -742,7 +759,7 @@ PrePaidsTab.MouseMove, GiftCardTab.MouseMove
             Dim g = New App.PrePaySales.PrePaySalesForm()
             g._selectedClientId = _mainForm.ClientId
             If g.ShowDialog() = DialogResult.OK Then
-                _selectedSupplier = g.mac
+                _selectedSupplier = g.PrePaySales
                 _pendingReference = g._prePaidNumber
                 _selectedKind = 4
                 _selectedItemId = g._selectedServiceId

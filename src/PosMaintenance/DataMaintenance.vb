@@ -889,6 +889,7 @@ Module DataMaintenance
    ''' </summary>
    Public Function RunMigrationStep(ByVal version As Integer, ByVal connection As System.Data.OleDb.OleDbConnection) As Integer
       Dim sql As String
+      Dim startVersion As Integer = version
       migrationConnection = connection
       sql = ""
 
@@ -2199,6 +2200,9 @@ Module DataMaintenance
 
       End Select
 
+      ' A step that cannot advance (failed, or no such step) ends this run's upgrade: the stored version
+      ' stays, so the next start tries it again, and MainForm's loop does not run forever.
+      If version = startVersion Then Return Session.AppState.BuildNumber
       Return version
    End Function
 

@@ -436,12 +436,12 @@ Public Class ReceiptSettingsForm
         Return True
     End Function
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HasPrinterCheckBox.CheckedChanged
         printerpanel.Enabled = HasPrinterCheckBox.Checked
         ComPortComboBox.Enabled = usbDrawer.Checked
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_1(sender As Object, e As EventArgs)
+    Private Sub CheckBox1_CheckedChanged_1(sender As Object, e As EventArgs) Handles usbDrawer.CheckedChanged
         ComPortComboBox.Enabled = usbDrawer.Checked
         printerpanel.Enabled = HasPrinterCheckBox.Checked
     End Sub

@@ -61,8 +61,7 @@ Partial Class ReceiptForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\SalonOne\UniquePOS.mdb;Jet OLEDB:" & _
-    "System database=c:\SalonOne\System.mdw; USer Id=ReportUser;Password=<password>"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbInsertCommand
         '

@@ -21,8 +21,8 @@ Public Class ReceiptForm
     ''' Runs on Load, so ReceiptNumber must be set before the form is shown.
     ''' </summary>
     Private Sub Report_Activate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TxnLineAdapter.SelectCommand.CommandText = "SELECT * FROM TxnLine where TxnLine.TxnNum = " & ReceiptNumber & " ORDER BY TxnLineNum;"
-        TxnAdapter.SelectCommand.CommandText = "SELECT * From Txn WHERE Txn.TxnNum = " & ReceiptNumber
+        TxnLineAdapter.SelectCommand.CommandText = "SELECT * FROM TxnLine where TxnLine.TxnID = " & ReceiptNumber & " ORDER BY TxnLineID;"
+        TxnAdapter.SelectCommand.CommandText = "SELECT * From Txn WHERE Txn.TxnID = " & ReceiptNumber
         TxnLineAdapter.Fill(SolvaRex)
         TxnAdapter.Fill(SolvaRex)
         ReceiptReport.DataSource.Recordset = SolvaRex.Txn

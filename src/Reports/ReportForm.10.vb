@@ -404,13 +404,13 @@ Namespace Reports
             ' The checked sort button selects which report layout is shown. The SQL is the same
             ' for all three.
             If SortButton0.Checked Then
-                ApptReport.DataSource.Recordset = SolvaRex.ApptEmail
+                delappt.DataSource.Recordset = SolvaRex.ApptEmail
                 ShowReport(delappt)
             ElseIf SortButton1.Checked Then
-                ApptNameReport.DataSource.Recordset = SolvaRex.ApptEmail
+                delApptNameReport.DataSource.Recordset = SolvaRex.ApptEmail
                 ShowReport(delApptNameReport)
             Else
-                ApptEmpReport.DataSource.Recordset = SolvaRex.ApptEmail
+                DeletedApptEmpReport.DataSource.Recordset = SolvaRex.ApptEmail
                 ShowReport(DeletedApptEmpReport)
             End If
             _hasDateFilter = False
@@ -490,13 +490,13 @@ Namespace Reports
                 FillOriginalEntryNames()
             End If
             If SortButton0.Checked Then
-                ApptReport.DataSource.Recordset = SolvaRex.ApptEmail
+                makeappt2.DataSource.Recordset = SolvaRex.ApptEmail
                 ShowReport(makeappt2)
             ElseIf SortButton1.Checked Then
-                ApptNameReport.DataSource.Recordset = SolvaRex.ApptEmail
+                Makeappt3.DataSource.Recordset = SolvaRex.ApptEmail
                 ShowReport(Makeappt3)
             Else
-                ApptEmpReport.DataSource.Recordset = SolvaRex.ApptEmail
+                makeappt.DataSource.Recordset = SolvaRex.ApptEmail
                 ShowReport(makeappt)
             End If
             _hasDateFilter = False

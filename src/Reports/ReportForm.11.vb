@@ -68,7 +68,7 @@ Partial Public Class ReportForm
         End If
         appointmentAdaptercommandText = "SELECT CAST(NULL AS INT) AS HOME, CAST(NULL AS INT) AS WORK, CAST(NULL AS INT) AS MOBILE,"
         appointmentAdaptercommandText = "SELECT CAST(NULL AS INT) AS HOME, CAST(NULL AS INT) AS WORK, CAST(NULL AS INT) AS MOBILE, a.Appointment_ID, a.Client_ID, a.ApptDate, a.ApptTime, a.ApptDuration, a.Service_ID, a.CreateDate As AppEntryDate, a.Emp_ID, CAST(NULL AS DATETIME) AS CreateDate, CAST(NULL AS DATETIME) AS DelDate, s.Service, e.FirstName, e.LastName, c.Fname, c.Lname, c.Email1,"
-        appointmentAdaptercommandText += " c.HomePhone, c.WorkPhone, c.CellPhone FROM ((((Appointment a INNER JOIN  Client c on a.Client_ID = c.Client_ID) INNER JOIN  Employee e on a.Emp_ID = e.Emp_ID) INNER JOIN  Service s ON s.Service_ID = a.Service_ID)"
+        appointmentAdaptercommandText += " c.HomePhone, c.WorkPhone, c.CellPhone FROM (((Appointment a INNER JOIN  Client c on a.Client_ID = c.Client_ID) INNER JOIN  Employee e on a.Emp_ID = e.Emp_ID) INNER JOIN  Service s ON s.Service_ID = a.Service_ID)"
         ' The end test is ApptDate before the day after EndDate, so the whole end day is included.
         ' Example: 03/01 to 03/05 selects ApptDate >= #03/01# and < #03/06#. The #...# literals
         ' are written month first.
@@ -152,7 +152,7 @@ Partial Public Class ReportForm
         appointmentAdaptercommandText = ""
         appointmentAdaptercommandText = "SELECT CAST(NULL AS INT) AS HOME, CAST(NULL AS INT) AS WORK, CAST(NULL AS INT) AS MOBILE,"
         appointmentAdaptercommandText = "SELECT CAST(NULL AS INT) AS HOME, CAST(NULL AS INT) AS WORK, CAST(NULL AS INT) AS MOBILE, a.Appointment_ID, a.Client_ID, a.ApptDate, a.ApptTime, a.ApptDuration, a.Service_ID, a.CreateDate As AppEntryDate, a.Emp_ID, CAST(NULL AS DATETIME) AS CreateDate, CAST(NULL AS DATETIME) AS DelDate, s.Service, e.FirstName, e.LastName, c.Fname, c.Lname, c.Email1,"
-        appointmentAdaptercommandText += " c.HomePhone, c.WorkPhone, c.CellPhone FROM ((((Appointment a INNER JOIN  Client c on a.Client_ID = c.Client_ID) INNER JOIN  Employee e on a.Emp_ID = e.Emp_ID) INNER JOIN  Service s ON s.Service_ID = a.Service_ID)"
+        appointmentAdaptercommandText += " c.HomePhone, c.WorkPhone, c.CellPhone FROM (((Appointment a INNER JOIN  Client c on a.Client_ID = c.Client_ID) INNER JOIN  Employee e on a.Emp_ID = e.Emp_ID) INNER JOIN  Service s ON s.Service_ID = a.Service_ID)"
         appointmentAdaptercommandText = appointmentAdaptercommandText + " WHERE (a.ApptDate >= #" & Format(StartDate.Value, "MM/dd/yyyy") & "#"
         appointmentAdaptercommandText = appointmentAdaptercommandText + " AND a.ApptDate < #" & Format(EndDate.Value.AddDays(1), "MM/dd/yyyy") & "#)"
         appointmentAdaptercommandText = appointmentAdaptercommandText + " order by a.CreateDate"
@@ -207,7 +207,7 @@ Partial Public Class ReportForm
         Dim appointmentAdaptercommandText As String = ""
         appointmentAdaptercommandText = "SELECT DATEPART(month, ApptDate) AS ApptMonth,"
         appointmentAdaptercommandText += " a.Appointment_ID, a.Client_ID, a.ApptDate, a.ApptTime, a.ApptDuration, a.Service_ID, a.CreateDate As AppEntryDate, a.Emp_ID, s.Service, e.FirstName, e.LastName, c.Fname, c.Lname, c.Email1,"
-        appointmentAdaptercommandText += " c.HomePhone, c.WorkPhone, c.CellPhone FROM ((((Appointment a INNER JOIN  Client c on a.Client_ID = c.Client_ID) INNER JOIN  Employee e on a.Emp_ID = e.Emp_ID) INNER JOIN  Service s ON s.Service_ID = a.Service_ID)"
+        appointmentAdaptercommandText += " c.HomePhone, c.WorkPhone, c.CellPhone FROM (((Appointment a INNER JOIN  Client c on a.Client_ID = c.Client_ID) INNER JOIN  Employee e on a.Emp_ID = e.Emp_ID) INNER JOIN  Service s ON s.Service_ID = a.Service_ID)"
         ' The filter is on CreateDate, the booking date, not ApptDate. Only a lower bound is
         ' applied.
         appointmentAdaptercommandText = appointmentAdaptercommandText + " WHERE a.CreateDate >= #" & Format(StartDate.Value, "MM/dd/yyyy") & "#"
@@ -255,7 +255,7 @@ Partial Public Class ReportForm
         clientadaptercommandtext = clientadaptercommandtext + " Where (cr.EntryDate>= #" & Format(StartDate.Value, "MM/dd/yyyy") & "# AND cr.EntryDate < #" & Format(EndDate.Value.AddDays(1), "MM/dd/yyyy") & "#)"
         clientadaptercommandtext = clientadaptercommandtext + " GROUP BY cr.Client_ID, c.Fname, c.Lname, c.Email1, cr.ReferredClients_ID, cc.Fname, cc.Lname  ORDER BY c.Lname "
         ClientAdapter.SelectCommand.CommandText = clientadaptercommandtext
-        ClientAdapter.Fill(SolvaRex, "ClientReferralTable")
+        ClientAdapter.Fill(SolvaRex, SolvaRex.ClientReferral.TableName)
         ' Null name parts become empty strings before they are joined. Trim drops the space left
         ' when one part is empty.
         For Each CurrentRow In SolvaRex.ClientReferral.Rows
@@ -300,7 +300,7 @@ Partial Public Class ReportForm
         clientadaptercommandtext = clientadaptercommandtext + " Where (cr.EntryDate>= #" & Format(StartDate.Value, "MM/dd/yyyy") & "# AND cr.EntryDate < #" & Format(EndDate.Value.AddDays(1), "MM/dd/yyyy") & "#)"
         clientadaptercommandtext = clientadaptercommandtext + " GROUP BY cr.Client_ID, c.Fname, c.Lname, c.Email1 , cr.ReferredClients_ID, cc.Fname, cc.Lname, c.Emp_ID ORDER BY c.Lname"
         ClientAdapter.SelectCommand.CommandText = clientadaptercommandtext
-        ClientAdapter.Fill(SolvaRex, "ClientReferralTable")
+        ClientAdapter.Fill(SolvaRex, SolvaRex.ClientReferral.TableName)
         For Each CurrentRow In SolvaRex.ClientReferral.Rows
             If CurrentRow.IslnameNull Then CurrentRow.lname = ""
             If CurrentRow.IsfnameNull Then CurrentRow.fname = ""
@@ -383,7 +383,7 @@ Partial Public Class ReportForm
         PrePaySalesCommandText = PrePaySalesCommandText + " SUM(s.ServiceQty) AS Balance, 0 AS PrepayQty,	            st.Description as Description, s.PrePayTxn_Id AS TxnId, s.ServiceQty, 0 AS UsageMinutes"
         ' The LEFT JOIN keeps accounts that have no Sales rows. For those, s.PrePayTxn_ID is null
         ' and the WHERE clause still keeps them.
-        PrePaySalesCommandText = PrePaySalesCommandText + " FROM (((((PrePaySales p INNER JOIN CommissionPkg cmp ON p.CommPkg_ID = cmp.CommPkg_ID)  INNER JOIN ServiceTxnType st ON st.TxnType_ID=p.TxnType_ID)  INNER JOIN Client cl ON p.Client_ID = cl.Client_ID) LEFT JOIN Sales s ON s.PrePaySales_ID=p.PrePaySales_ID)"
+        PrePaySalesCommandText = PrePaySalesCommandText + " FROM ((((PrePaySales p INNER JOIN CommissionPkg cmp ON p.CommPkg_ID = cmp.CommPkg_ID)  INNER JOIN ServiceTxnType st ON st.TxnType_ID=p.TxnType_ID)  INNER JOIN Client cl ON p.Client_ID = cl.Client_ID) LEFT JOIN Sales s ON s.PrePaySales_ID=p.PrePaySales_ID)"
         PrePaySalesCommandText = PrePaySalesCommandText + " WHERE (p.PrePaySales_ID>1 or s.PrePayTxn_ID is null or s.PrePayTxn_ID>1)  GROUP BY p.PrePaySales_ID, p.TxnDate, Cmp.Description, cl.Fname, cl.Lname, st.Description, s.PrePayTxn_Id, s.ServiceQty HAVING (-Sum(s.ServiceQty)<>0 or p.PrePaySales_ID>1 or s.PrePayTxn_Id>1) order by name, type"
 
         myprepaysales = New System.Data.OleDb.OleDbDataAdapter(PrePaySalesCommandText, OleDbConnection1)
@@ -429,7 +429,7 @@ Partial Public Class ReportForm
 
         PrePaySalesCommandText = "SELECT p.PrePaySales_ID, p.TxnDate, (cmp.Description + ' - ' + cl.Fname + ' ' + cl.Lname) AS name, ('SALES ACCT - ' + cmp.Description) AS [Type],"
         PrePaySalesCommandText = PrePaySalesCommandText + " SUM(s.ServiceQty) AS Balance, 0 AS PrepayQty,	            st.Description as Description, s.PrePayTxn_Id AS TxnId, s.ServiceQty, 0 AS UsageMinutes"
-        PrePaySalesCommandText = PrePaySalesCommandText + " FROM (((((PrePaySales p INNER JOIN CommissionPkg cmp ON p.CommPkg_ID = cmp.CommPkg_ID)  INNER JOIN ServiceTxnType st ON st.TxnType_ID=p.TxnType_ID)  INNER JOIN Client cl ON p.Client_ID = cl.Client_ID) LEFT JOIN Sales s ON s.PrePaySales_ID=p.PrePaySales_ID)"
+        PrePaySalesCommandText = PrePaySalesCommandText + " FROM ((((PrePaySales p INNER JOIN CommissionPkg cmp ON p.CommPkg_ID = cmp.CommPkg_ID)  INNER JOIN ServiceTxnType st ON st.TxnType_ID=p.TxnType_ID)  INNER JOIN Client cl ON p.Client_ID = cl.Client_ID) LEFT JOIN Sales s ON s.PrePaySales_ID=p.PrePaySales_ID)"
         Dim ClientIdNumber As Integer = 0
         ' With no client selected there is nothing to query, so the empty report is shown.
         If ComboBox1.SelectedIndex > -1 Then
@@ -439,7 +439,7 @@ Partial Public Class ReportForm
             selectedRow = SolvaRex2.Client.Select("FullName='" & ComboBox1.Text.Replace("'", "''") & "'")
 
             ClientIdNumber = selectedRow(0).Client_ID
-            PrePaySalesCommandText = PrePaySalesCommandText + " WHERE (s.ClientFromSales_ID=" & CStr(ClientIdNumber)
+            PrePaySalesCommandText = PrePaySalesCommandText + " WHERE s.ClientFromSales_ID=" & CStr(ClientIdNumber)
         Else
             ShowReport(PrePayAcctReport)
             Exit Sub

@@ -27,7 +27,7 @@ Partial Class ReportForm
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ClrChkBtn As System.Windows.Forms.Button
     Friend WithEvents CheckedServiceListBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ControlData As ControlDataModel
+    Friend WithEvents ControlData As fa.ControlDataModel
     Friend WithEvents rbSerSort2 As System.Windows.Forms.RadioButton
     Friend WithEvents rbSerSort1 As System.Windows.Forms.RadioButton
     Friend WithEvents SalesSummaryReport2 As C1.C1Report.C1Report

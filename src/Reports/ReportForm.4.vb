@@ -39,7 +39,7 @@ Partial Public Class ReportForm
             ClientTypePanel.Left = 0
             ClientTypePanel.Top = PanelClient.Top + PanelClient.Height
             ' This row is given 0, the value the client-type test below treats as no filter.
-            SolvaRex2.ClientType.Newrow(0, My.Resources.All_Client_Types)
+            SolvaRex2.ClientType.AddClientTypeRow(0, My.Resources.All_Client_Types)
             SolvaRex2.Merge(DatabaseHelper.FillPbDataSet(My.Resources.ClientTypeQuery, My.Resources.ClientTypeTable))
         End If
 

@@ -185,10 +185,10 @@ Namespace Reports
                     End If
                 Next
                 For Each empr As SolvaRexDataSet.CertRow2 In SolvaRex.EmpCommision.Rows
-                    If empr.ItemzeroedSurcharge() Then
+                    If empr.IsSurchargeNull() Then
                         empr.Surcharge = 0
                     End If
-                    If empr.ItemzeroedSurchargepct() Then
+                    If empr.IsSurchargePctNull() Then
                         empr.SurchargePct = 0
                     End If
                     ' Example: Surcharge 5 and SurchargePct 2 give TotalSurcharge 7. A service
@@ -470,10 +470,10 @@ Namespace Reports
             Next
 
             For Each empr As SolvaRexDataSet.CertRow2 In SolvaRex.EmpCommision.Rows
-                If empr.ItemzeroedSurcharge() Then
+                If empr.IsSurchargeNull() Then
                     empr.Surcharge = 0
                 End If
-                If empr.ItemzeroedSurchargepct() Then
+                If empr.IsSurchargePctNull() Then
                     empr.SurchargePct = 0
                 End If
                 empr.TotalSurcharge = empr.Surcharge + empr.SurchargePct

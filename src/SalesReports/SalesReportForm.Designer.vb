@@ -74,8 +74,7 @@ Partial Class SalesReportForm
     '
     'OleDbConnection1
     '
-    Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=""C:\UniqueMerch\DatabaseD.accdb"";Pe" & _
-    "rsist Security Info=False;"
+    Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
     '
     'SolvaRex
     '

@@ -129,7 +129,7 @@ Partial Class AppointmentForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=""C:\Users\SampleUser\Documents\DradaVel.master.mdb"""
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'SolvaRex
         '

@@ -16,7 +16,7 @@ Partial Public Class SchedulerForm
     ''' <summary>
     ''' Closing normally only hides the form, keeping this instance and its loaded data for reuse.
     ''' </summary>
-    Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If ForceClose = False Then
             e.Cancel = True
             Hide()

@@ -398,7 +398,7 @@ Partial Public Class SchedulerForm
 
     End Sub
 
-    Private Sub OnFormLoad(sender As Object, e As System.EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         Dim missingSetup As Boolean
 
@@ -462,6 +462,8 @@ Partial Public Class SchedulerForm
         End If
 
         EmployeeList.Items.Clear()
+        RangeStart = Today.AddDays(-14)
+        RangeEnd = Today.AddDays(14)
 
         ' Runs before AutoRefresh is set, so the first load takes the full path and builds the
         ' resources.
@@ -478,6 +480,7 @@ Partial Public Class SchedulerForm
         btnApptNet.Visible = AppState.SkipIntro
 
         AutoRefresh = True
+        DateEditSynced = True
 
         DispDate.Text = Format(Now, "M/dd/yyyy hh:mm tt")
 

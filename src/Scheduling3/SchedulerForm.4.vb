@@ -28,7 +28,7 @@ Partial Public Class SchedulerForm
 
                 RefreshCalendar(True)   'refresh the calendar
 
-                Session.AppState.ActiveTheme.bly()
+                Session.AppState.ActiveTheme.DeleteCurrentAppointment()
                 Exit Sub
             Else
 
@@ -82,7 +82,7 @@ Partial Public Class SchedulerForm
                 ' Negative tags have no appointment row, so they go to NotifyCancellation instead
                 ' of a row delete.
                 If myAppointment.Tag < 0 Then
-                    NotifyCancellation(CInt(myAppointment.Tag))
+                    If myAppointment.Tag < -1 Then NotifyCancellation(CInt(myAppointment.Tag))
                 Else
                     Dim dDel() As SolvaRexDataSet.SchemaRow = SolvaRex.Appt.Select(Localization.ResourceStrings.aced(332324) & myAppointment.Tag)
 
@@ -289,13 +289,13 @@ Partial Public Class SchedulerForm
         ' An unknown client gives an empty message.
         If d.Length = 0 Then Return sReturn
 
-        If Not d(0).vab Then
+        If Not d(0).IsFirstinNull Then
             sReturn = Localization.ResourceStrings.aced(178964) & Format(d(0).Firstin, Localization.ResourceStrings.aced(24666)) & Localization.ResourceStrings.aced(16418)
         End If
-        If Not d(0).vad Then
+        If Not d(0).IsLastinNull Then
             sReturn = sReturn & Localization.ResourceStrings.aced(178992) & Format(d(0).Lastin, Localization.ResourceStrings.aced(24666)) & Localization.ResourceStrings.aced(16418)
         End If
-        If Not d(0).vaf Then
+        If Not d(0).IsDOBNull Then
             sReturn = sReturn & Localization.ResourceStrings.aced(179018) & Format(d(0).DOB, Localization.ResourceStrings.aced(179042))
         End If
 
@@ -320,13 +320,13 @@ Partial Public Class SchedulerForm
 
         ' Flagged contact fields are blanked on the cached row itself, so later reads of this
         ' client also see them empty.
-        If d(0).uzp Then d(0).Phone1 = ""
-        If d(0).uzn Then d(0).Area1 = ""
-        If d(0).uzt Then d(0).Phone2 = ""
-        If d(0).uzr Then d(0).Area2 = ""
-        If d(0).uzx Then d(0).Phone3 = ""
-        If d(0).uzv Then d(0).Area3 = ""
-        If d(0).vah Then d(0).Email = ""
+        If d(0).IsPhone1Null Then d(0).Phone1 = ""
+        If d(0).IsArea1Null Then d(0).Area1 = ""
+        If d(0).IsPhone2Null Then d(0).Phone2 = ""
+        If d(0).IsArea2Null Then d(0).Area2 = ""
+        If d(0).IsPhone3Null Then d(0).Phone3 = ""
+        If d(0).IsArea3Null Then d(0).Area3 = ""
+        If d(0).IsEmailNull Then d(0).Email = ""
 
         Dim s1 As String = ""
         Dim sPhone As String = ""
@@ -569,8 +569,8 @@ Partial Public Class SchedulerForm
             sReturn = ""
 
             ' These flags clear package part and status on the row itself, not only in the text.
-            If e.xcs Then e.PackagePart_ID = 0
-            If e.xco Then e.Status = 0
+            If e.IsPackagePart_IDNull Then e.PackagePart_ID = 0
+            If e.IsStatusNull Then e.Status = 0
             If Session.AppState.IsPrinting = False Then
                 sReturn = Utilities.AppointmentUtilities.GetStatusLabel(e.Status) & GetClientDisplayName(e.Client_ID, True, True) & Localization.ResourceStrings.aced(16418) & GetServiceLabel(e.Service_ID, e.PackagePart_ID) & Localization.ResourceStrings.aced(16418) & e.Notes
             Else
@@ -590,11 +590,11 @@ Partial Public Class SchedulerForm
         If Localization.ResourceStrings.acec(2916) = False Then Exit Sub
         Debug.WriteLine(s.Start)
 
-        If e.xco Then e.Status = 0
-        If e.xby Then e.ApptType = ""
+        If e.IsStatusNull Then e.Status = 0
+        If e.IsApptTypeNull Then e.ApptType = ""
 
         s.Text = BuildAppointmentText(e)
-        If e.xcy Then e.Facility_ID = 0
+        If e.IsFacility_IDNull Then e.Facility_ID = 0
         If e.Facility_ID > 0 Then
             s.Text = s.Text & Localization.ResourceStrings.aced(440582) & Utilities.AppointmentUtilities.GetFacilityName(e.Facility_ID) & Localization.ResourceStrings.aced(440592)
         End If

@@ -334,6 +334,7 @@ Partial Public Class SchedulerForm
 
         End If
         appb = New AppointmentForm
+        appb._isServiceMode = True
         appb._appointment = SolvaRex.Appt.NewRow
 
         'the timeslot defaults to the start time of the selected timeslot.

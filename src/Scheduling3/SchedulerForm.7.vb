@@ -314,7 +314,7 @@ Partial Public Class SchedulerForm
         AppState.ReportSettings.SkinUI1.Active = My.MySettings.Default.SkinActive
     End Sub
 
-    Private Sub NoOpHandlerA(sender As Object, e As EventArgs) Handles clEmp.SelectedIndexChanged
+    Private Sub NoOpHandlerA(sender As Object, e As EventArgs) Handles EmployeeList.SelectedIndexChanged
 
     End Sub
 

@@ -17,7 +17,7 @@ Partial Public Class SchedulerForm
         Dim v As New Point
 
         v = MousePosition
-        Diagnostics.Debug.WriteLine(cal.HitResourceTest(v))
+        Diagnostics.Debug.WriteLine(Calendar.HitResourceTest(v))
 
 
     End Sub
@@ -25,7 +25,7 @@ Partial Public Class SchedulerForm
 
     Private Sub OpenClientForSelected(ByVal sender As Object, ByVal e As EventArgs) Handles ViewClientInformationToolStripMenuItem.Click
         Dim Selected As Appointment = Nothing
-        For Each i In cal.Appointments
+        For Each i In Calendar.Appointments
 
             If i.Selected Then
                 Selected = i
@@ -37,7 +37,7 @@ Partial Public Class SchedulerForm
 
         Dim cliid As Integer = 0
 
-        Dim s() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select("ApptID=" & Selected.Tag), SolvaRexDataSet.SchemaRow())
+        Dim s() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select("uid=" & Selected.Tag), SolvaRexDataSet.SchemaRow())
 
         If s.Length > 0 Then
             cliid = s(0).Client_ID
@@ -102,7 +102,7 @@ Partial Public Class SchedulerForm
         Dim emt As New Scheduling2.AppointmentForm
         Dim id As Integer = 0
 
-        Dim apptemp As SolvaRexDataSet.CertRecordRow3 = SolvaRex.EmpSchedule.MakeAppt
+        Dim apptemp As SolvaRexDataSet.CertRecordRow3 = SolvaRex.EmpSchedule.NewEmpScheduleRow
 
         emt.Record = apptemp
 
@@ -119,11 +119,11 @@ Partial Public Class SchedulerForm
         If emt.ShowDialog = DialogResult.OK Then
             apptemp = emt.Record
             DatabaseHelper.TryExecuteCommand("CreateEmpTimeOff " & apptemp.Emp_ID & "," & Format((apptemp.ApptDate), "M/d/yy h:mmtt") & "," & apptemp.duration & "," & apptemp.Notes & "," & "")
-            AppointmentUtilities.IncrementUpdateCounter("")
+            AppointmentUtilities.IncrementUpdateCounter("EmployeeSchedule")
 
             Dim NewAppt As Appointment = New Appointment
             Dim s() As SolvaRexDataSet.CommissionRow
-            s = CType(SolvaRex.Employee.Select("ID=" & apptemp.Emp_ID), SolvaRexDataSet.CommissionRow())
+            s = CType(SolvaRex.Employee.Select("Emp_ID=" & apptemp.Emp_ID), SolvaRexDataSet.CommissionRow())
             If s.Length > 0 Then
                 NewAppt.ResourceIndex = s(0).RefIndex
 
@@ -134,7 +134,7 @@ Partial Public Class SchedulerForm
                 NewAppt.Tag = -AppointmentUtilities.GetEmpScheduleValue(apptemp.Emp_ID, Format((apptemp.ApptDate), "M/d/yy h:mmtt"))
                 NewAppt.BusyColor = Color.Black
                 NewAppt.BackColor = Color.DarkGray
-                cal.Appointments.Add(NewAppt)
+                Calendar.Appointments.Add(NewAppt)
 
 
                 Dim co As Color
@@ -187,7 +187,7 @@ Partial Public Class SchedulerForm
     Private Sub NotifyCancellation(ByVal ApptID As Integer)
 
         DatabaseHelper.TryExecuteCommand("DeleteAppt " & CStr(-ApptID))
-        AppointmentUtilities.IncrementUpdateCounter("")
+        AppointmentUtilities.IncrementUpdateCounter("EmployeeSchedule")
 
     End Sub
     Private Sub DeleteAppointment(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteEmployeeTimeOffToolStripMenuItem.Click
@@ -196,7 +196,7 @@ Partial Public Class SchedulerForm
 
         Dim i As Appointment = Nothing
         Dim Selected As Appointment = Nothing
-        For Each i In cal.Appointments
+        For Each i In Calendar.Appointments
 
             If i.Selected = True Then
 
@@ -210,7 +210,7 @@ Partial Public Class SchedulerForm
 
         NotifyCancellation(Selected.Tag)
 
-        cal.Appointments.Remove(i)
+        Calendar.Appointments.Remove(i)
 
     End Sub
 
@@ -219,11 +219,11 @@ Partial Public Class SchedulerForm
 
 
         Dim Selected As SolvaRexDataSet.SchemaRow = Nothing
-        For Each i In cal.Appointments
+        For Each i In Calendar.Appointments
 
             If i.Selected Then
 
-                Dim s() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select("ApptID=" & i.Tag), SolvaRexDataSet.SchemaRow())
+                Dim s() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select("uid=" & i.Tag), SolvaRexDataSet.SchemaRow())
 
                 If s.Length > 0 Then
                     Selected = s(0)
@@ -271,7 +271,7 @@ Partial Public Class SchedulerForm
 
         Dim i As Appointment = Nothing
         Dim Selected As Appointment = Nothing
-        For Each i In cal.Appointments
+        For Each i In Calendar.Appointments
 
             If i.Selected = True Then
 
@@ -318,7 +318,7 @@ Partial Public Class SchedulerForm
         End If
 
 
-        AppointmentUtilities.IncrementUpdateCounter("")
+        AppointmentUtilities.IncrementUpdateCounter("EmployeeSchedule")
 
     End Sub
 

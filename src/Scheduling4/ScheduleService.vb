@@ -44,7 +44,7 @@ Module ScheduleService
         ' month-first, hence MM/dd/yyyy.
         sql &= "WHERE ApptDate >= cdate(#" & Format(startTime, "MM/dd/yyyy HH:mm:ss") & "#) "
         sql &= "AND ApptDate < cdate(#" & Format(startTime.AddDays(1), "MM/dd/yyyy HH:mm:ss") & "#) "
-        sql &= "AND Resource_ID = " & resourceId & " "
+        sql &= "AND Facility_ID = " & resourceId & " "
         ' The caller passes the uid of the booking being edited so it is not reported as
         ' overlapping itself. The default 0 excludes only uid 0.
         sql &= "AND uid <> " & excludeUid & " "
@@ -142,7 +142,7 @@ Module ScheduleService
         sql &= "WHERE ApptDate >= cdate(#" & Format(startTime, "MM/dd/yyyy HH:mm:ss") & "#) "
         sql &= "AND ApptDate < cdate(#" & Format(startTime.AddDays(1), "MM/dd/yyyy HH:mm:ss") & "#) "
         sql &= "AND Resource_ID = " & resourceId & " "
-        sql &= "AND uid <> " & excludeUid & ""
+        sql &= "AND uid <> " & excludeUid & " "
         sql += "ORDER BY ApptDate"
         Dim overlaps As Boolean = False
         Dim dataSet As SolvaRex.SolvaRexDataSet
@@ -219,7 +219,7 @@ Module ScheduleService
         ' dayNumber must use the same numbering as Date.DayOfWeek, with Sunday = 0, as the callers
         ' below pass it. Any matching row with DayOff set makes the whole day off. No rows means a
         ' working day.
-        Dim sql As String = "SELECT * FROM EmpWorkSchedule WHERE Resource_ID = " & resourceId & " AND dayofweek = " & dayNumber
+        Dim sql As String = "SELECT * FROM EmpWorkSchedule WHERE Emp_ID = " & resourceId & " AND DOW = " & dayNumber
         Dim schedule = FillDataSet(sql, "EmpWorkSchedule")
 
         Dim workRows() As SolvaRex.SolvaRexDataSet.AnyContentRow
@@ -238,8 +238,8 @@ Module ScheduleService
         Dim dayOff As Boolean = False
         Dim startTime As Date = appointment.Start
         Dim dayNumber As Integer = startTime.DayOfWeek
-        Dim resourceId = Session.AppState.CurrentSession.jyd(appointment.ResourceIndex)
-        Dim sql As String = "SELECT * FROM EmpWorkSchedule WHERE Resource_ID = " & resourceId & " AND dayofweek = " & dayNumber
+        Dim resourceId = Session.AppState.CurrentSession.GetEmployeeId(appointment.ResourceIndex)
+        Dim sql As String = "SELECT * FROM EmpWorkSchedule WHERE Emp_ID = " & resourceId & " AND DOW = " & dayNumber
         Dim schedule = FillDataSet(sql, "EmpWorkSchedule")
         Dim selectedRows() As SolvaRex.SolvaRexDataSet.AnyContentRow
         Dim workRows() As SolvaRex.SolvaRexDataSet.AnyContentRow
@@ -270,7 +270,7 @@ Module ScheduleService
 
         dayNumber = startTime.DayOfWeek
 
-        Dim sql As String = "SELECT * FROM EmpWorkSchedule WHERE Resource_ID = " & resourceId & " AND dayofweek = " & dayNumber
+        Dim sql As String = "SELECT * FROM EmpWorkSchedule WHERE Emp_ID = " & resourceId & " AND DOW = " & dayNumber
         Dim schedule = FillDataSet(sql, "EmpWorkSchedule")
 
         workRows = schedule.EmpWorkSchedule.Select
@@ -283,8 +283,8 @@ Module ScheduleService
             ' These assignments change only the freshly filled local row, which is never saved.
             ' When xze or xzg is set, or the text is empty, the defaults from
             ' Session.AppState.Caption and LastMessage are used.
-            If workRow.xze Then workRow.StartMin = Session.AppState.Caption
-            If workRow.xzg Then workRow.EndMin = Session.AppState.LastMessage
+            If workRow.IsStartMinNull Then workRow.StartMin = Session.AppState.Caption
+            If workRow.IsEndMinNull Then workRow.EndMin = Session.AppState.LastMessage
 
             If workRow.StartMin.Length = 0 Then workRow.StartMin = Session.AppState.Caption
             If workRow.EndMin.Length = 0 Then workRow.EndMin = Session.AppState.LastMessage
@@ -312,7 +312,7 @@ Module ScheduleService
 
             ' Unlike the work-hours check, this window is whole calendar days, because fromDate
             ' and toDate carry no time.
-            sql = "select * from  EmpSchedule where Resource_ID = " & resourceId & " and ApptDate >= cdate(#" & fromDate & "#) and ApptDate < cdate(#" & toDate & "#) "
+            sql = "select * from  EmpSchedule where Emp_ID = " & resourceId & " and ApptDate >= cdate(#" & fromDate & "#) and ApptDate < cdate(#" & toDate & "#) "
 
             schedule = FillDataSet(sql, "EmpSchedule")
 
@@ -365,9 +365,9 @@ Module ScheduleService
 
 
         dayNumber = appointment.Start.DayOfWeek
-        resourceId = Session.AppState.CurrentSession.jyd(appointment.ResourceIndex)
+        resourceId = Session.AppState.CurrentSession.GetEmployeeId(appointment.ResourceIndex)
 
-        sql = "SELECT * FROM EmpWorkSchedule WHERE Resource_ID = " & resourceId & " AND dayofweek = " & dayNumber
+        sql = "SELECT * FROM EmpWorkSchedule WHERE Emp_ID = " & resourceId & " AND DOW = " & dayNumber
         schedule = FillDataSet(sql, "EmpWorkSchedule")
 
         workRows = schedule.EmpWorkSchedule.Select
@@ -377,8 +377,8 @@ Module ScheduleService
 
         For Each workRow In workRows
 
-            If workRow.xze Then workRow.StartMin = Session.AppState.Caption
-            If workRow.xzg Then workRow.EndMin = Session.AppState.LastMessage
+            If workRow.IsStartMinNull Then workRow.StartMin = Session.AppState.Caption
+            If workRow.IsEndMinNull Then workRow.EndMin = Session.AppState.LastMessage
 
             If workRow.StartMin.Length = 0 Then workRow.StartMin = Session.AppState.Caption
             If workRow.EndMin.Length = 0 Then workRow.EndMin = Session.AppState.LastMessage
@@ -400,7 +400,7 @@ Module ScheduleService
             Dim fromDate As String = Format(appointment.Start, "MM/dd/yyyy")
             Dim toDate As String = Format(appointment.Start.AddDays(1), "MM/dd/yyyy")
 
-            sql = "select * from  EmpSchedule where Resource_ID = " & resourceId & " and ApptDate >= cdate(#" & fromDate & "#) and ApptDate < cdate(#" & toDate & "#) "
+            sql = "select * from  EmpSchedule where Emp_ID = " & resourceId & " and ApptDate >= cdate(#" & fromDate & "#) and ApptDate < cdate(#" & toDate & "#) "
 
             schedule = FillDataSet(sql, "EmpSchedule")
 

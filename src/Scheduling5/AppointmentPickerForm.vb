@@ -121,8 +121,8 @@ Public Class AppointmentPickerForm
     Private Function getSalonerName(ByVal salonerId As Integer) As String
         Dim employeeRow As Global.SolvaRex.SolvaRexDataSet.CommissionRow()
         Dim res As String = ""
-        ' Emp_ID is an Integer, so the filter needs no quoting.
-        employeeRow = CType(SolvaRex.Employee.Select("Emp_ID=" & salonerId), Global.SolvaRex.SolvaRexDataSet.CommissionRow())
+        ' The argument is a calendar column (RefIndex), as the callers pass it.
+        employeeRow = CType(SolvaRex.Employee.Select("RefIndex=" & salonerId), Global.SolvaRex.SolvaRexDataSet.CommissionRow())
         If employeeRow.Length > 0 Then
             res = employeeRow(0).Name
 
@@ -131,12 +131,12 @@ Public Class AppointmentPickerForm
         Return res
     End Function
     ''' <summary>
-    ''' This returns the given id when a matching row exists, and 0 otherwise.
+    ''' Returns the Emp_ID of the employee in that calendar column, and 0 otherwise.
     ''' </summary>
     Private Function getSalonerId(ByVal salonerId As Integer) As Integer
         Dim employeeRow As Global.SolvaRex.SolvaRexDataSet.CommissionRow()
         Dim res As Integer = 0
-        employeeRow = CType(SolvaRex.Employee.Select("Emp_ID=" & salonerId), Global.SolvaRex.SolvaRexDataSet.CommissionRow())
+        employeeRow = CType(SolvaRex.Employee.Select("RefIndex=" & salonerId), Global.SolvaRex.SolvaRexDataSet.CommissionRow())
         If employeeRow.Length > 0 Then
             res = employeeRow(0).Emp_ID
 

@@ -94,7 +94,7 @@ Partial Class ServiceGroupForm
         Me.ServiceGroupBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.ServiceGroupBindingNavigator.BindingSource = Me.ServiceGroupBindingSource
         Me.ServiceGroupBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.ServiceGroupBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.ServiceGroupBindingNavigator.DeleteItem = Nothing
         Me.ServiceGroupBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ServiceGroupBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem})
         Me.ServiceGroupBindingNavigator.Location = New System.Drawing.Point(0, 394)
@@ -232,7 +232,7 @@ Partial Class ServiceGroupForm
         Me.DataGridViewTextBoxColumn5.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.DataGridViewTextBoxColumn5.DataPropertyName = "Service_ID"
         Me.DataGridViewTextBoxColumn5.DataSource = Me.ServiceBindingSource
-        Me.DataGridViewTextBoxColumn5.DisplayMember = "name"
+        Me.DataGridViewTextBoxColumn5.DisplayMember = "Description"
         Me.DataGridViewTextBoxColumn5.HeaderText = "Service"
         Me.DataGridViewTextBoxColumn5.Name = "Service"
         Me.DataGridViewTextBoxColumn5.Resizable = System.Windows.Forms.DataGridViewTriState.[True]

@@ -6,7 +6,6 @@ Public Class ServiceGroupForm
     Dim ServiceGroupItemAdapter As New OleDb.OleDbDataAdapter
 
     Private Sub ServiceGroup_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Closing always saves, so Cancel, which only closes, keeps changes too.
         updatedatabase()
     End Sub
 
@@ -55,6 +54,7 @@ Public Class ServiceGroupForm
     End Sub
 
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
+        RemoveHandler Me.FormClosing, AddressOf ServiceGroup_FormClosing
         Me.Close()
     End Sub
     Private Sub updatedatabase()
@@ -130,6 +130,7 @@ Public Class ServiceGroupForm
             Me.ServiceGroupBindingSource.EndEdit()
             Me.ServiceGroupItemBindingSource.EndEdit()
             SingleGroupAlias = Me.ServiceGroupBindingSource.Current("alias")
+            Me.ServiceGroupBindingSource.RemoveCurrent()
             CancelEdit = "cancel edit because column changed. alias =" + SingleGroupAlias
             Me.ServiceGroupAdapter.Update(Me.SolvaRex.ServiceGroup)
             Me.SolvaRex.ServiceGroup.Clear()
@@ -137,7 +138,6 @@ Public Class ServiceGroupForm
             CancelEdit = "after load" + SingleGroupAlias
             Me.ServiceGroupItemAdapter.Update(Me.SolvaRex.ServiceGroupItem)
             Me.SolvaRex.ServiceGroupItem.Clear()
-            Me.ServiceGroupAdapter.Fill(Me.SolvaRex.ServiceGroup)
             Me.ServiceGroupItemAdapter.Fill(Me.SolvaRex, "ServiceGroupItem")
         End If
     End Sub

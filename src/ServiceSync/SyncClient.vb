@@ -251,7 +251,7 @@ Public Class SyncClient
                 Dim matchedservice = CType(soft.Service.Select(Localization.ResourceStrings.aced(162324) & st.Service_ID), SalonWeb.SalonDataSet.ServiceRow())
                 ' The duration is changed only in the in-memory row. Both a vol row and a zero
                 ' duration go out as 15.
-                If st.vol Then st.duration = 15 'default
+                If st.IsdurationNull Then st.duration = 15 'default
                 If st.duration = 0 Then st.duration = 15
                 If matchedservice.Length = 0 Then 'this is a new record
                     ' Text fields go through fn_Esc so spaces and symbols do not break the query

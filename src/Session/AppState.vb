@@ -45,10 +45,10 @@ Namespace Session
         Public ExportCount As Integer = 0
         Public PendingCount As Integer = 0
         Public IsBusy As Boolean = False
-        Public DefaultTheme As gd.AppointmentForm
+        Public DefaultTheme As AppointmentApp.AppointmentForm
         Public HasUpdate As Boolean = False
         Public CurrentSession As Scheduling3.SchedulerForm
-        Public ActiveTheme As gd.AppointmentForm
+        Public ActiveTheme As AppointmentApp.AppointmentForm
         Public Timeout As Integer = 0
         Public ConnectionSettings As LicenseActivation.ActivationForm
         Public IsFirstRun As Boolean = False
@@ -164,7 +164,7 @@ Namespace Session
         Public IsCaseSensitive As Boolean = False
         Public IsWordMatch As Boolean = False
         Public IsRegex As Boolean = False
-        Public Format As String = ""
+        Public ComPort As String = ""
         Public UseFixedWidth As Boolean = False
         Public IsMultiline As Boolean = False
         Public IsWrapped As Boolean = False
@@ -206,7 +206,7 @@ Namespace Session
         Public Summary As String = ""
         Public Details As String = ""
         Public IsExpired As Boolean = False
-        Public ExpiryDate As Date = CDate("")
+        Public ExpiryDate As Date
         Public IsTrial As Boolean = False
         Public IsSecure As Boolean = False
         Public IsHighContrast As Boolean = False
@@ -232,6 +232,12 @@ Namespace Session
         Public SysFlag2 As Boolean = True
         Public SysFlag1 As Boolean = False
         Public SysFlag0 As Boolean = False
+        Public AutoPrintReport As Boolean = False
+        Public IsCustomized As Boolean = False
+        Public CurrentCertId As Integer = 0
+        Public SkipTipPrompt As Boolean = False
+        Public ForcePage As Boolean = False
+        Public PrintMxReports As Boolean = False
 
         ''' <summary>
         ''' Maps CurrentLevel to Tier and feature switches. For example, level 10 gives Tier 4 with
@@ -282,7 +288,7 @@ Namespace Session
         ''' </summary>
         Public Sub LoadSystemFlags()
             Dim ds As New SolvaRex.SolvaRexDataSet()
-            ds = DataAccess.DatabaseHelper.FillPbDataSet("", "")
+            ds = DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM SysVals", "SysVals")
             Dim sysRows As SolvaRex.SolvaRexDataSet.CertificateRow3() = CType(ds.SysVals.Select(), SolvaRex.SolvaRexDataSet.CertificateRow3())
             ' With no SysVals row, both strings keep whatever they held from the previous load or
             ' save, and the flags are derived from those values.
@@ -292,20 +298,20 @@ Namespace Session
             End If
             ' SystemFlags must hold at least 12 characters, or Substring throws
             ' ArgumentOutOfRangeException before any flag below is set.
-            SysFlag11 = SystemFlags.Substring(11, 1) <> ""
-            SysFlag10 = SystemFlags.Substring(10, 1) <> ""
-            SysFlag9 = SystemFlags.Substring(9, 1) <> ""
-            SysFlag8 = SystemFlags.Substring(8, 1) <> ""
-            SysFlag7 = SystemFlags.Substring(7, 1) <> ""
-            SysFlag6 = SystemFlags.Substring(6, 1) <> ""
-            SysFlag5 = SystemFlags.Substring(5, 1) <> ""
-            SysFlag4 = SystemFlags.Substring(4, 1) <> ""
-            SysFlag3 = SystemFlags.Substring(3, 1) <> ""
-            SysFlag2 = SystemFlags.Substring(2, 1) <> ""
-            SysFlag1 = SystemFlags.Substring(1, 1) <> ""
-            SysFlag0 = SystemFlags.Substring(0, 1) <> ""
+            SysFlag11 = SystemFlags.Substring(11, 1) = "T"
+            SysFlag10 = SystemFlags.Substring(10, 1) = "T"
+            SysFlag9 = SystemFlags.Substring(9, 1) = "T"
+            SysFlag8 = SystemFlags.Substring(8, 1) = "T"
+            SysFlag7 = SystemFlags.Substring(7, 1) = "T"
+            SysFlag6 = SystemFlags.Substring(6, 1) = "T"
+            SysFlag5 = SystemFlags.Substring(5, 1) = "T"
+            SysFlag4 = SystemFlags.Substring(4, 1) = "T"
+            SysFlag3 = SystemFlags.Substring(3, 1) = "T"
+            SysFlag2 = SystemFlags.Substring(2, 1) = "T"
+            SysFlag1 = SystemFlags.Substring(1, 1) = "T"
+            SysFlag0 = SystemFlags.Substring(0, 1) = "T"
             ' SystemFlags2 also needs at least 12 characters, and only its position 11 is read.
-            SysFlag2Eleven = SystemFlags2.Substring(11, 1) <> ""
+            SysFlag2Eleven = SystemFlags2.Substring(11, 1) = "T"
         End Sub
 
         ''' <summary>
@@ -315,8 +321,8 @@ Namespace Session
         Public Sub SaveSystemFlags()
             ' Single quotes are doubled so the value stays inside a quoted SQL string literal. For
             ' example, it'x becomes it''x.
-            DataAccess.DatabaseHelper.TryExecuteCommand("" & Replace(SystemFlags, "'", "''") & "")
-            DataAccess.DatabaseHelper.TryExecuteCommand("" & Replace(SystemFlags2, "'", "''") & "")
+            DataAccess.DatabaseHelper.TryExecuteCommand("UPDATE SysVals SET SysFlags = '" & Replace(SystemFlags, "'", "''") & "'")
+            DataAccess.DatabaseHelper.TryExecuteCommand("UPDATE SysVals SET SysFlags2 = '" & Replace(SystemFlags2, "'", "''") & "'")
             ' The reload runs even if a write did not succeed, so the booleans follow what was
             ' read back from the database, not the strings as written.
             LoadSystemFlags()

@@ -185,8 +185,7 @@ Partial Class TenderDialog
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=I:\Unique\UniqueSalon.Mdb;Persist Se" &
-    "curity Info=False"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'TxnBindingSource
         '
@@ -203,7 +202,7 @@ Partial Class TenderDialog
         Me.Panel4.Controls.Add(Me.AmountTextBox)
         Me.Panel4.Controls.Add(Label5)
         Me.Panel4.Location = New System.Drawing.Point(274, 86)
-        Me.Panel4.Name = ""
+        Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(310, 111)
         Me.Panel4.TabIndex = 57
         '
@@ -211,16 +210,16 @@ Partial Class TenderDialog
         '
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel1.Location = New System.Drawing.Point(94, 66)
-        Me.Panel1.Name = ""
+        Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(172, 1)
         Me.Panel1.TabIndex = 50
         '
         'tbTendered
         '
-        Me.tbTendered.DataBindings.Add(New System.Windows.Forms.Binding("", Me.TxnBindingSource, "Tendered", True))
+        Me.tbTendered.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TxnBindingSource, "Tendered", True))
         Me.tbTendered.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tbTendered.Location = New System.Drawing.Point(153, 37)
-        Me.tbTendered.Name = ""
+        Me.tbTendered.Name = "tbTendered"
         Me.tbTendered.ReadOnly = True
         Me.tbTendered.Size = New System.Drawing.Size(112, 26)
         Me.tbTendered.TabIndex = 48
@@ -233,7 +232,7 @@ Partial Class TenderDialog
         Me.tbChange.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tbChange.ForeColor = System.Drawing.Color.White
         Me.tbChange.Location = New System.Drawing.Point(148, 73)
-        Me.tbChange.Name = ""
+        Me.tbChange.Name = "tbChange"
         Me.tbChange.ReadOnly = True
         Me.tbChange.Size = New System.Drawing.Size(116, 29)
         Me.tbChange.TabIndex = 47
@@ -242,10 +241,10 @@ Partial Class TenderDialog
         '
         'AmountTextBox
         '
-        Me.AmountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.TxnBindingSource, "", True))
+        Me.AmountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TxnBindingSource, "Amount", True))
         Me.AmountTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AmountTextBox.Location = New System.Drawing.Point(153, 11)
-        Me.AmountTextBox.Name = ""
+        Me.AmountTextBox.Name = "AmountTextBox"
         Me.AmountTextBox.ReadOnly = True
         Me.AmountTextBox.Size = New System.Drawing.Size(111, 26)
         Me.AmountTextBox.TabIndex = 11
@@ -254,10 +253,10 @@ Partial Class TenderDialog
         '
         'CashTextBox
         '
-        Me.CashTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.TxnBindingSource, "Cash", True))
+        Me.CashTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TxnBindingSource, "Cash", True))
         Me.CashTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CashTextBox.Location = New System.Drawing.Point(132, 94)
-        Me.CashTextBox.Name = ""
+        Me.CashTextBox.Name = "CashTextBox"
         Me.CashTextBox.Size = New System.Drawing.Size(122, 29)
         Me.CashTextBox.TabIndex = 0
         Me.CashTextBox.Text = "0"
@@ -265,10 +264,10 @@ Partial Class TenderDialog
         '
         'CCTextBox
         '
-        Me.CCTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.TxnBindingSource, "CC", True))
+        Me.CCTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TxnBindingSource, "CC", True))
         Me.CCTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CCTextBox.Location = New System.Drawing.Point(132, 169)
-        Me.CCTextBox.Name = ""
+        Me.CCTextBox.Name = "CCTextBox"
         Me.CCTextBox.Size = New System.Drawing.Size(122, 29)
         Me.CCTextBox.TabIndex = 55
         Me.CCTextBox.Text = "0"
@@ -276,10 +275,10 @@ Partial Class TenderDialog
         '
         'CheckTextBox
         '
-        Me.CheckTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.TxnBindingSource, "Check", True))
+        Me.CheckTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TxnBindingSource, "Check", True))
         Me.CheckTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckTextBox.Location = New System.Drawing.Point(132, 131)
-        Me.CheckTextBox.Name = ""
+        Me.CheckTextBox.Name = "CheckTextBox"
         Me.CheckTextBox.Size = New System.Drawing.Size(122, 29)
         Me.CheckTextBox.TabIndex = 54
         Me.CheckTextBox.Text = "0"
@@ -290,7 +289,7 @@ Partial Class TenderDialog
         Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(159, 0)
-        Me.Label1.Name = ""
+        Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(303, 37)
         Me.Label1.TabIndex = 58
         Me.Label1.Text = ""
@@ -300,101 +299,103 @@ Partial Class TenderDialog
         Me.txnlineAdapter.DeleteCommand = Me.OleDbCommand10
         Me.txnlineAdapter.InsertCommand = Me.OleDbCommand12
         Me.txnlineAdapter.SelectCommand = Me.OleDbCommand13
-        Me.txnlineAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("", "", New System.Data.Common.DataColumnMapping() {
-            New System.Data.Common.DataColumnMapping("", ""),
-            New System.Data.Common.DataColumnMapping("", ""),
-            New System.Data.Common.DataColumnMapping("", ""),
-            New System.Data.Common.DataColumnMapping("", ""),
-            New System.Data.Common.DataColumnMapping("", ""),
-            New System.Data.Common.DataColumnMapping("", ""),
-            New System.Data.Common.DataColumnMapping("", ""),
-            New System.Data.Common.DataColumnMapping("", ""),
-            New System.Data.Common.DataColumnMapping("", ""),
-            New System.Data.Common.DataColumnMapping("", "")})})
+        Me.txnlineAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "TxnLine", New System.Data.Common.DataColumnMapping() {
+            New System.Data.Common.DataColumnMapping("TxnLineID", "TxnLineID"),
+            New System.Data.Common.DataColumnMapping("TxnID", "TxnID"),
+            New System.Data.Common.DataColumnMapping("ItemType", "ItemType"),
+            New System.Data.Common.DataColumnMapping("Description", "Description"),
+            New System.Data.Common.DataColumnMapping("Qty", "Qty"),
+            New System.Data.Common.DataColumnMapping("ClientCode", "ClientCode"),
+            New System.Data.Common.DataColumnMapping("NoTrack", "NoTrack"),
+            New System.Data.Common.DataColumnMapping("TotalAmount", "TotalAmount"),
+            New System.Data.Common.DataColumnMapping("Amount", "Amount"),
+            New System.Data.Common.DataColumnMapping("Rate", "Rate")})})
         Me.txnlineAdapter.UpdateCommand = Me.OleDbCommand14
         '
         'OleDbCommand10
         '
-        Me.OleDbCommand10.CommandText = resources.GetString("")
+        Me.OleDbCommand10.CommandText = resources.GetString("OleDbCommand10.CommandText")
         Me.OleDbCommand10.Connection = Me.dbconn
         Me.OleDbCommand10.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("Original_TxnLineID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TxnLineID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_TxnID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "TxnID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_TxnID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TxnID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ItemType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ItemType", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ItemType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ItemType", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Description", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Description", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Qty", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Qty", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Qty", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Qty", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ClientCode", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ClientCode", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ClientCode", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ClientCode", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_NoTrack", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "NoTrack", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_NoTrack", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "NoTrack", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_TotalAmount", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "TotalAmount", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_TotalAmount", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TotalAmount", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Amount", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Amount", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Rate", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Rate", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Rate", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Rate", System.Data.DataRowVersion.Original, Nothing)})
         '
         'OleDbCommand12
         '
-        Me.OleDbCommand12.CommandText = ""
+        Me.OleDbCommand12.CommandText = "INSERT INTO [TxnLine] ([TxnID], [ItemType], [Description], [Qty], [ClientCode], [NoTra" &
+    "ck], [TotalAmount], [Amount], [Rate]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbCommand12.Connection = Me.dbconn
         Me.OleDbCommand12.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.VarWChar, 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.VarWChar, 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, "")})
+            New System.Data.OleDb.OleDbParameter("TxnID", System.Data.OleDb.OleDbType.[Integer], 0, "TxnID"),
+            New System.Data.OleDb.OleDbParameter("ItemType", System.Data.OleDb.OleDbType.[Integer], 0, "ItemType"),
+            New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"),
+            New System.Data.OleDb.OleDbParameter("Qty", System.Data.OleDb.OleDbType.[Integer], 0, "Qty"),
+            New System.Data.OleDb.OleDbParameter("ClientCode", System.Data.OleDb.OleDbType.VarWChar, 0, "ClientCode"),
+            New System.Data.OleDb.OleDbParameter("NoTrack", System.Data.OleDb.OleDbType.[Integer], 0, "NoTrack"),
+            New System.Data.OleDb.OleDbParameter("TotalAmount", System.Data.OleDb.OleDbType.Currency, 0, "TotalAmount"),
+            New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.Currency, 0, "Amount"),
+            New System.Data.OleDb.OleDbParameter("Rate", System.Data.OleDb.OleDbType.Currency, 0, "Rate")})
         '
         'OleDbCommand13
         '
-        Me.OleDbCommand13.CommandText = ""
+        Me.OleDbCommand13.CommandText = "SELECT TxnLineID, TxnID, ItemType, Description, Qty, ClientCode, NoTrack, TotalAm" &
+    "ount, Amount, Rate FROM TxnLine"
         Me.OleDbCommand13.Connection = Me.dbconn
         '
         'OleDbCommand14
         '
-        Me.OleDbCommand14.CommandText = resources.GetString("")
+        Me.OleDbCommand14.CommandText = resources.GetString("OleDbCommand14.CommandText")
         Me.OleDbCommand14.Connection = Me.dbconn
         Me.OleDbCommand14.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.VarWChar, 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.VarWChar, 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, ""),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("TxnID", System.Data.OleDb.OleDbType.[Integer], 0, "TxnID"),
+            New System.Data.OleDb.OleDbParameter("ItemType", System.Data.OleDb.OleDbType.[Integer], 0, "ItemType"),
+            New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"),
+            New System.Data.OleDb.OleDbParameter("Qty", System.Data.OleDb.OleDbType.[Integer], 0, "Qty"),
+            New System.Data.OleDb.OleDbParameter("ClientCode", System.Data.OleDb.OleDbType.VarWChar, 0, "ClientCode"),
+            New System.Data.OleDb.OleDbParameter("NoTrack", System.Data.OleDb.OleDbType.[Integer], 0, "NoTrack"),
+            New System.Data.OleDb.OleDbParameter("TotalAmount", System.Data.OleDb.OleDbType.Currency, 0, "TotalAmount"),
+            New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.Currency, 0, "Amount"),
+            New System.Data.OleDb.OleDbParameter("Rate", System.Data.OleDb.OleDbType.Currency, 0, "Rate"),
+            New System.Data.OleDb.OleDbParameter("Original_TxnLineID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TxnLineID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_TxnID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "TxnID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_TxnID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TxnID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ItemType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ItemType", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ItemType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ItemType", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Description", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Description", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Qty", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Qty", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Qty", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Qty", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ClientCode", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ClientCode", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ClientCode", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ClientCode", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_NoTrack", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "NoTrack", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_NoTrack", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "NoTrack", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_TotalAmount", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "TotalAmount", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_TotalAmount", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TotalAmount", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Amount", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Amount", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Rate", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Rate", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Rate", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Rate", System.Data.DataRowVersion.Original, Nothing)})
         '
         'TxnLineBindingSource
         '
-        Me.TxnLineBindingSource.DataMember = ""
+        Me.TxnLineBindingSource.DataMember = "TxnLine"
         Me.TxnLineBindingSource.DataSource = Me.SolvaRex
         '
         'TenderDialog

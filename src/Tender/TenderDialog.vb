@@ -2,6 +2,20 @@ Namespace Tender
 Public Class TenderDialog
     Public _sourceForm As PointOfSale2.CheckoutForm
     Public _txnDataAdapter As OleDb.OleDbDataAdapter
+
+    Public Sub New(ByVal sourceForm As PointOfSale2.CheckoutForm)
+        InitializeComponent()
+        _sourceForm = sourceForm
+        _txnDataAdapter = sourceForm.TxnAdapter
+        For Each t As DataTable In New DataTable() {sourceForm.SolvaRex.Txn, sourceForm.SolvaRex.TxnLine, sourceForm.SolvaRex.Employee, sourceForm.SolvaRex.BackBarTxnLine}
+            SolvaRex.Merge(t)
+        Next
+        sourceForm.SetTableCommands(txnlineAdapter, SolvaRex.TxnLine.Columns, "TxnLine", "TxnLineID", OleDbCommand12, OleDbCommand14, OleDbCommand10)
+        AddHandler CashTextBox.GotFocus, AddressOf CashTextBox_GotFocus
+        For Each c As Control In New Control() {CashTextBox, CheckTextBox, CCTextBox, OK_Button}
+            AddHandler c.KeyPress, AddressOf checkKeyPress
+        Next
+    End Sub
     Private Sub doProcess()
         ' update SolvaRex
         TxnBindingSource.EndEdit()
@@ -29,12 +43,12 @@ Public Class TenderDialog
         For Each TxnLineRow As Global.SolvaRex.SolvaRexDataSet.TransactionLineRow In SolvaRex.TxnLine.Rows
             ' Fields of a deleted row can't be read, so those rows are skipped.
             If Not TxnLineRow.RowState = DataRowState.Deleted Then
-                empRowArray = SolvaRex.Employee.Select("EmpID=" & TxnLineRow.EmployeeId)
+                empRowArray = SolvaRex.Employee.Select("Emp_ID=" & TxnLineRow.EmployeeId)
                 ' When no employee matches, the checkout's selected employee is used, and it must
                 ' exist in Employee for empRowArray(0) to have a row.
                 If empRowArray.Length = 0 Then
                     TxnLineRow.EmployeeId = _sourceForm.EmployeeComboBox.SelectedValue
-                    empRowArray = SolvaRex.Employee.Select("EmpID=" & TxnLineRow.EmployeeId)
+                    empRowArray = SolvaRex.Employee.Select("Emp_ID=" & TxnLineRow.EmployeeId)
                 End If
                 TxnLineRow.EmpCode = empRowArray(0).EmpCode
                 If Session.AppState.HasUpdate Then

@@ -177,9 +177,7 @@ Partial Class TicketListForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\SolvaRex.mdf;use" &
-    "r id=;password=;Database=SolvaRex;Password=;User ID=; Persist Security Info=T" &
-    "rue"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'BtnDelete
         '

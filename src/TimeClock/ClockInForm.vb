@@ -73,11 +73,11 @@ Public Class ClockInForm
                 EmpPanel.Visible = True
                 EmpPanel.Left = EmpDropDownPanel.Left
                 EmpPanel.Top = EmpDropDownPanel.Top
-                EmpDataAdapter.SelectCommand.CommandText = "SELECT Employee.Emp_ID, Employee.EmpFullName, Employee.Software, Employee.Attendance, Employee.TimeEntry, Employee.Class FROM Employee Where Class = " & CStr(t.EmployeeId)
+                EmpDataAdapter.SelectCommand.CommandText = "SELECT Employee.Emp_ID, Employee.Name AS EmpFullName, Employee.Software, Employee.Attendance, Employee.TimeEntry, Employee.Class FROM Employee Where Class = " & CStr(t.EmployeeId)
             End If
 
         Else
-            EmpDataAdapter.SelectCommand.CommandText = "SELECT Employee.Emp_ID, Employee.EmpFullName, Employee.Software, Employee.Attendance, Employee.TimeEntry, Employee.Class FROM Employee"
+            EmpDataAdapter.SelectCommand.CommandText = "SELECT Employee.Emp_ID, Employee.Name AS EmpFullName, Employee.Software, Employee.Attendance, Employee.TimeEntry, Employee.Class FROM Employee"
         End If
 
         ' Employees must be filled before AddNew so the new row binds against a loaded name list.
@@ -88,6 +88,9 @@ Public Class ClockInForm
 
         Label1.Text = Format(Now, "hh:mm tt")
         Label2.Text = Format(Now, "MM/dd/yy")
+        ' The hidden picker gets its window here so that its binding is live under Mono, which binds only
+        ' created controls; the punch time then reaches the row.
+        Dim pickerHandle As IntPtr = ClockTimeDateTimePicker.Handle
         ClockTimeDateTimePicker.Value = Now
 
         If ClassChecked = True Then

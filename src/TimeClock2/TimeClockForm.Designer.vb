@@ -145,7 +145,7 @@ Partial Class TimeClockForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "your_connection_string_here"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'SolvaRex
         '
@@ -328,7 +328,7 @@ Partial Class TimeClockForm
         'InTimeDateTimePicker
         '
         Me.InTimeDateTimePicker.CustomFormat = "h:mm tt"
-        Me.InTimeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.EmpTimeClockBindingSource, "InTime", True))
+        Me.InTimeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.EmpTimeClockBindingSource, "InTime", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
         Me.InTimeDateTimePicker.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InTimeDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.InTimeDateTimePicker.Location = New System.Drawing.Point(50, 77)
@@ -340,7 +340,7 @@ Partial Class TimeClockForm
         'OutTimeDateTimePicker
         '
         Me.OutTimeDateTimePicker.CustomFormat = "h:mm tt"
-        Me.OutTimeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.EmpTimeClockBindingSource, "OutTime", True))
+        Me.OutTimeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.EmpTimeClockBindingSource, "OutTime", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
         Me.OutTimeDateTimePicker.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OutTimeDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.OutTimeDateTimePicker.Location = New System.Drawing.Point(50, 109)
@@ -428,7 +428,7 @@ Partial Class TimeClockForm
         '
         'ClockTimeDateTimePicker
         '
-        Me.ClockTimeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.EmpTimeClockBindingSource, "ClockTime", True))
+        Me.ClockTimeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.EmpTimeClockBindingSource, "ClockTime", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
         Me.ClockTimeDateTimePicker.Enabled = False
         Me.ClockTimeDateTimePicker.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClockTimeDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]

@@ -22,7 +22,7 @@ Public Class TimeClockForm
     End Sub
 
     Private Sub _Each_Employee_TimeClock_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        EmpAdapter.SelectCommand.CommandText = "Select * From _Employees where Hidden = False"
+        EmpAdapter.SelectCommand.CommandText = "Select * From Employee where Hidden = False"
         EmpAdapter.Fill(SolvaRex)
         ' With no visible employees SelectedValue is Nothing, which stores 0 here.
         miEmpID = EmployeeComboBox.SelectedValue
@@ -254,6 +254,8 @@ Public Class TimeClockForm
         EditPanel.Visible = True
         mbAdding = True
         EmpTimeClockBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new row is the last one.
+        EmpTimeClockBindingSource.MoveLast()
         ' The new row has no employee otherwise, so Emp_ID is set right after AddNew.
         EmpTimeClockBindingSource.Current.Item("Emp_ID") = miEmpID
 

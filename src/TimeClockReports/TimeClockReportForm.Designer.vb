@@ -303,7 +303,7 @@ Partial Class TimeClockReportForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = Global.My.Resources.Resources2.dpe
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'EmpTimeClockAdapter
         '

@@ -102,7 +102,7 @@ Partial Class TimeOffReportForm
         'FullNameComboBox
         '
         Me.FullNameComboBox.DataSource = Me.EmployeeBindingSource
-        Me.FullNameComboBox.DisplayMember = "FullName"
+        Me.FullNameComboBox.DisplayMember = "Name"
         Me.FullNameComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.FullNameComboBox.FormattingEnabled = True
         Me.FullNameComboBox.Location = New System.Drawing.Point(434, 25)
@@ -270,8 +270,7 @@ Partial Class TimeOffReportForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=.\Yorkshire\SolvaRex.accdb;Persi" & _
-            "st Security Info=False;"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'EmployeeTimeOff_Preview
         '

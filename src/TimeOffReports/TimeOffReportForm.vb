@@ -12,6 +12,8 @@ Public Class TimeOffReportForm
     End Sub
 
     Dim m_DesignMode As Boolean = False
+    ' Date format of the range (screen and SQL).
+    Private Const gCxb As String = "MM/dd/yyyy"
     Private Sub EmployeeTimeOff_Preview_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Adds an "All" entry with Emp_ID 0 before the real employees so it is listed first;
         ' RefreshReport reads 0 as "no employee filter".
@@ -81,7 +83,7 @@ Public Class TimeOffReportForm
         Sql = Sql & "WHERE EmpSchedule.Status in ('Sched Off','Sick Day','Personal Day', 'Vacation') "
 
         ' Adding a day to the end date keeps appointments at any time on the last chosen day.
-        Sql = Sql & "AND EmpSchedule.ApptDate Between " & Format(StartDate.Value, gCxb) & " And " & Format(EndDate.Value.AddDays(1), gCxb) & " "
+        Sql = Sql & "AND EmpSchedule.ApptDate Between #" & Format(StartDate.Value, gCxb) & "# And #" & Format(EndDate.Value.AddDays(1), gCxb) & "# "
         If FullNameComboBox.SelectedValue <> 0 Then
             Sql = Sql & " And EmpSchedule.Emp_Id = " & CStr(FullNameComboBox.SelectedValue) & " "
         End If

@@ -9,7 +9,6 @@ Imports AppointmentMail
 
 Namespace Utilities
 Partial Friend Module AppointmentUtilities
-    Public LastTxnId As Integer
 
     Structure Tally
         Dim Quantity As Integer
@@ -99,7 +98,7 @@ Partial Friend Module AppointmentUtilities
         If TicketNumber > 0 Then
             DR = dstickets.Tokens.Rows(0)
         Else
-            DR = dstickets.Tokens.ucy()
+            DR = dstickets.Tokens.NewTokensRow()
         End If
 
         Dim rh As SolvaRexDataSet.CertRow3
@@ -118,7 +117,7 @@ Partial Friend Module AppointmentUtilities
         DR.TicketNumber = rh.TicketNumber
 
         If TicketNumber = 0 Then
-            dstickets.Tokens.uct(DR)
+            dstickets.Tokens.AddTokensRow(DR)
         End If
 
         Dim c As Integer = DAETickets.Update(dstickets.Tokens)
@@ -152,11 +151,11 @@ Partial Friend Module AppointmentUtilities
         For Each rows As SolvaRexDataSet.TransactionLineRow In Cash.TxnLine.Rows
             Dim RL As SolvaRexDataSet.CertificateRow21
 
-            If rows.wju() = True Then
+            If rows.IsEmployeeIdNull() = True Then
             Else
                 rows.EmpCode = GetEmployeeName2(rows.EmployeeId)
             End If
-            RL = dstickets.TknLine.ugc()
+            RL = dstickets.TknLine.NewTknLineRow()
 
             RL.EmpID = rows.EmployeeId
             RL.TxnID = DR.TxnID
@@ -172,13 +171,13 @@ Partial Friend Module AppointmentUtilities
             RL.DiscountRate = rows.DiscountRate
             RL.CertID = rows.CertID ''certificate sold
             RL.TranID = rows.TranID ''certificateredeemed/giftcert
-            If rows.wkq() Then
+            If rows.IsItem_IDNull() Then
                 rows.Item_ID = 0
             End If
 
             RL.Item_ID = rows.Item_ID
             RL.Client_ID = rows.Client_ID
-            dstickets.TknLine.ufx(RL)
+            dstickets.TknLine.AddTknLineRow(RL)
         Next
         DAETickets.Update(dstickets.TknLine)
 
@@ -207,7 +206,7 @@ Partial Friend Module AppointmentUtilities
         If TicketNumber > 0 Then
             DR = dstickets.Tokens.Rows(0)
         Else
-            DR = dstickets.Tokens.ucy()
+            DR = dstickets.Tokens.NewTokensRow()
         End If
 
         Dim rh As SolvaRexDataSet.CertRow3
@@ -232,7 +231,7 @@ Partial Friend Module AppointmentUtilities
 
 
         If TicketNumber = 0 Then
-            dstickets.Tokens.uct(DR)
+            dstickets.Tokens.AddTokensRow(DR)
         End If
 
         Dim c As Integer = DAETickets.Update(dstickets.Tokens)
@@ -266,11 +265,11 @@ Partial Friend Module AppointmentUtilities
         For Each rows As SolvaRexDataSet.TransactionLineRow In Cash.TxnLine.Rows
             Dim RL As SolvaRexDataSet.CertificateRow21
 
-            If rows.wju() = True Then
+            If rows.IsEmployeeIdNull() = True Then
             Else
                 rows.EmpCode = GetEmployeeName2(rows.EmployeeId)
             End If
-            RL = dstickets.TknLine.ugc()
+            RL = dstickets.TknLine.NewTknLineRow()
 
             RL.EmpID = rows.EmployeeId
             RL.TxnID = DR.TxnID
@@ -286,7 +285,7 @@ Partial Friend Module AppointmentUtilities
             RL.DiscountRate = rows.DiscountRate
             RL.CertID = rows.CertID ''certificate sold
             RL.TranID = rows.TranID ''certificateredeemed/giftcert
-            If rows.wkq() Then
+            If rows.IsItem_IDNull() Then
                 rows.Item_ID = 0
             End If
 
@@ -294,7 +293,7 @@ Partial Friend Module AppointmentUtilities
             RL.Client_ID = rows.Client_ID
             RL.ItemNumber = rows.ItemNumber
 
-            dstickets.TknLine.ufx(RL)
+            dstickets.TknLine.AddTknLineRow(RL)
         Next
         DAETickets.Update(dstickets.TknLine)
 
@@ -317,7 +316,7 @@ Partial Friend Module AppointmentUtilities
             SR = ds.Service.Rows(0)
             TLRow.Taxable = SR.Taxable
 
-            If SR.vor() Then
+            If SR.IsTaxRateNull() Then
                 SR.TaxRate = 0
             End If
             TLRow.TaxRate = SR.TaxRate
@@ -454,8 +453,8 @@ Partial Friend Module AppointmentUtilities
             End If
         End If
         If IO.File.Exists(importPath) = True Then
-            Dim sysdf As New ec.AppointmentImportForm
-            sysdf.bhy(importPath)
+            Dim sysdf As New ApptImport.AppointmentImportForm
+            sysdf.ImportWorkbook(importPath)
             sysdf.Close()
             DeleteExportFiles()
         Else
@@ -497,7 +496,7 @@ Partial Friend Module AppointmentUtilities
 
 
             For Each MGDR In MGDS.Email.Rows
-                If MGDR.wpc() Then
+                If MGDR.IsemailNull() Then
                     MGDR.email = ""
                 End If
                 If MGDR.email = "" And MGDR.SMS = False Then
@@ -507,7 +506,7 @@ Partial Friend Module AppointmentUtilities
                     System.Diagnostics.Debug.WriteLine("")
                     Continue For
                 End If
-                MGR = NewDS.Email.qpa()
+                MGR = NewDS.Email.NewEmailRow()
                 For Each dc In NewDS.Email.Columns
                     If dc.ColumnName <> "emailID" Then
                         MGR(dc.ColumnName) = MGDR(dc.ColumnName)
@@ -517,7 +516,7 @@ Partial Friend Module AppointmentUtilities
                 MGR.senddate = Today
                 MGR.Appt_ID = 0
                 InsertEmailRecord(MGR)
-                NewDS.Email.qov(MGR)
+                NewDS.Email.AddEmailRow(MGR)
             Next
 
 
@@ -569,7 +568,7 @@ Partial Friend Module AppointmentUtilities
         Dim DR As SolvaRexDataSet.PairRow
         If ds.Visits.Rows.Count > 0 Then
             DR = ds.Visits.Rows(0)
-            If DR.ydn() Then
+            If DR.IsVisitsNull() Then
                 DR.Visits = 0
             End If
             Visits = DR.Visits

@@ -111,6 +111,11 @@ Namespace Utilities
             Return link.DoLink()
         End Function
 
+        ' The activation key check (Activation.ActivationForm): its algorithm is not in the code, so no key passes.
+        Public Function VerifyCodeChecksum(ByVal programKey As String, ByVal activationKey As String) As Boolean
+            Return False
+        End Function
+
         Public Function LoadAllRecords() As SolvaRexDataSet
             Dim adapter As OleDbDataAdapter
             Dim result As New SolvaRexDataSet
@@ -317,14 +322,14 @@ Namespace Utilities
                 AppState.UseFixedWidth = My.Settings.HasCashDrawer
                 AppState.IsMultiline = My.Settings.AutoPrint
                 AppState.IsRegex = My.Settings.HasSerialCash
-                AppState.Format = My.Settings.ComPort
+                AppState.ComPort = My.Settings.ComPort
                 AppState.Version = My.Settings.Copies
                 AppState.IsReviewed = My.Settings.Pos58
                 AppState.IsArchived = My.Settings.Pos582
             Else
                 AppState.Region = My.Settings.Sequence
                 AppState.IsRegex = My.Settings.HasSerialCash
-                AppState.Format = My.Settings.ComPort
+                AppState.ComPort = My.Settings.ComPort
                 AppState.IsWordMatch = My.Settings.HasPrinter
                 AppState.Version = My.Settings.Copies
             End If

@@ -285,7 +285,7 @@ Partial Module AppointmentUtilities
         Try
             ' The port name comes from Format, and the line runs at 9600 baud; the bytes sent come
             ' from Region.
-            Dim drawerPort As IO.Ports.SerialPort = New IO.Ports.SerialPort(AppState.Format, 9600)
+            Dim drawerPort As IO.Ports.SerialPort = New IO.Ports.SerialPort(AppState.ComPort, 9600)
             drawerPort.Open()
             drawerPort.Write(AppState.Region)
             drawerPort.Close()

@@ -203,10 +203,10 @@ Partial Module AppointmentUtilities
         strSrcFile = ResourceStrings.aced(401610) & strAppPath & ResourceStrings.aced(418976)
         strDestFile = ResourceStrings.aced(401610) & strAppPath & ResourceStrings.aced(419086)
         ' The wait cursor is put back once the compaction call returns.
-        Application.MyServices.Forms.Screen.Cursor = Cursors.WaitCursor
+        My.Forms.ScreenForm.Cursor = Cursors.WaitCursor
         jroEngine.CompactDatabase(strSrcFile, strDestFile) ' Looks like that did it
         ' Looks like that worked.  Now to prepare for the switch.
-        Application.MyServices.Forms.Screen.Cursor = Cursors.Default
+        My.Forms.ScreenForm.Cursor = Cursors.Default
         ' The order matters: delete the old file, copy the compacted file into its name, then
         ' delete the temp file. Deleting the temp file first would leave nothing to copy.
         Kill(strAppPath & ResourceStrings.aced(418792))
@@ -222,7 +222,7 @@ ErrorHandler:
                 Exit Function
             End If
         End If
-        Application.MyServices.Forms.Screen.Cursor = Cursors.Default
+        My.Forms.ScreenForm.Cursor = Cursors.Default
         Debug.Print(Err.Description)
         Return False
     End Function
@@ -472,8 +472,8 @@ ErrorHandler:
             dapCommand.Fill(datCMM, ResourceStrings.aced(782))
             If datCMM.Client.Rows.Count > 0 Then
                 With CType(datCMM.Client.Rows(0), SolvaRexDataSet.CertificateRow)
-                    If .uzx() Then .Phone3 = ""
-                    If .uzv() Then .Area3 = ""
+                    If .IsPhone3Null() Then .Phone3 = ""
+                    If .IsArea3Null() Then .Area3 = ""
                     ' And does not short-circuit, so both trims run. True only when the area and
                     ' the phone number are both non-blank.
                     strMBK = .Area3.Trim.Length > 0 And .Phone3.Trim.Length > 0
@@ -535,7 +535,7 @@ ErrorHandler:
             dapCommand.Fill(datCMM, ResourceStrings.aced(782))
             If datCMM.Client.Rows.Count > 0 Then
                 With CType(datCMM.Client.Rows(0), SolvaRexDataSet.CertificateRow)
-                    If Not .vah() Then
+                    If Not .IsEmailNull() Then
                         strMBK = .Email
                     End If
                 End With
@@ -622,10 +622,10 @@ ErrorHandler:
             dapCommand.Fill(datClient, ResourceStrings.aced(782))
             If datClient.Client.Rows.Count > 0 Then
                 With CType(datClient.Client.Rows(0), SolvaRexDataSet.CertificateRow)
-                    If .uzd() Then .Lname = ""
-                    If .uzb() Then .Fname = ""
-                    If .uzv() Then .Area3 = ""
-                    If .uzx() Then .Phone3 = ""
+                    If .IsLnameNull() Then .Lname = ""
+                    If .IsFnameNull() Then .Fname = ""
+                    If .IsArea3Null() Then .Area3 = ""
+                    If .IsPhone3Null() Then .Phone3 = ""
                     ' Quote characters are stripped from both names before they are joined.
                     strAddress = .Fname.Replace(ResourceStrings.aced(26240), "") & ResourceStrings.aced(131050) _
                     & .Lname.Replace(ResourceStrings.aced(26240), "") & ResourceStrings.aced(131050)
@@ -653,8 +653,8 @@ ErrorHandler:
             dapCommand.Fill(datCMM, ResourceStrings.aced(782))
             If datCMM.Client.Rows.Count > 0 Then
                 With CType(datCMM.Client.Rows(0), SolvaRexDataSet.CertificateRow)
-                    If .uzv() Then .Area3 = ""
-                    If .uzx() Then .Phone3 = ""
+                    If .IsArea3Null() Then .Area3 = ""
+                    If .IsPhone3Null() Then .Phone3 = ""
                     strMBK = .Area3 & .Phone3.Replace(ResourceStrings.aced(26352), "")
                 End With
             End If

@@ -91,9 +91,9 @@ Partial Friend Module AppointmentUtilities
 
             ' This opens the log form when none is open yet, before any time is checked, so
             ' calling this can show a window even when nothing is due.
-            If AppState.IsExpanded AndAlso AppState.hyj Is Nothing Then
-                AppState.hyj = New df.LogForm()
-                AppState.hyj.Show()
+            If AppState.IsExpanded AndAlso AppState.LogWindow Is Nothing Then
+                AppState.LogWindow = New df.LogForm()
+                AppState.LogWindow.Show()
             End If
 
             ' EmpSendTime is checked whether or not any auto flag is set. Times 1 to 3 count only

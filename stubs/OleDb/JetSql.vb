@@ -18,7 +18,7 @@ Namespace System.Data.OleDb
         End Function
 
         ' TOP n, #date#, & and + on text, ? and @name parameters, @@IDENTITY, dbo., LIKE wildcards, True/False,
-        ' DISTINCTROW, Mod, Left( and Right( (keywords in SQLite), "text", DELETE <fields> FROM, a m/d/yyyy text compared
+        ' DISTINCTROW, Mod, Left( and Right( and the column name Check (keywords in SQLite), "text", DELETE <fields> FROM, a m/d/yyyy text compared
         ' (as Jet turns it into a date) and Date()/Now() plus or minus days.
         Friend Shared Function Translate(sql As String, likeParameters As List(Of Integer), ByRef count As Integer) As String
             Dim o As New StringBuilder
@@ -90,6 +90,8 @@ Namespace System.Data.OleDb
                         o.Append("DISTINCT")
                     ElseIf (up = "LEFT" OrElse up = "RIGHT") AndAlso i < n AndAlso sql(i) = "("c Then
                         o.Append("Jet").Append(word)
+                    ElseIf up = "CHECK" Then
+                        o.Append("["c).Append(word).Append("]"c)
                     ElseIf up = "MOD" Then
                         o.Append("%"c)
                     ElseIf up = "DELETE" Then

@@ -74,6 +74,7 @@ Namespace System.Data.OleDb
 
         Public Overrides Sub Open()
             If State = ConnectionState.Open Then Throw New InvalidOperationException("The connection was not closed. The connection's current state is open.")
+            If Key("Data Source") = "" Then Throw New InvalidOperationException("The ConnectionString property has not been initialized.")
             Dim file As String = DataSource
             Dim schema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Schema.sql")
             Dim create As Boolean = Not IO.File.Exists(file)
@@ -96,6 +97,17 @@ Namespace System.Data.OleDb
             Inner = Nothing
             OnStateChange(New StateChangeEventArgs(ConnectionState.Open, ConnectionState.Closed))
         End Sub
+
+        ' The command builder asks how parameters are written: "?" markers only, as Jet has.
+        Public Overrides Function GetSchema(collectionName As String) As DataTable
+            If Not String.Equals(collectionName, DbMetaDataCollectionNames.DataSourceInformation, StringComparison.OrdinalIgnoreCase) Then Return MyBase.GetSchema(collectionName)
+            Dim t As New DataTable(DbMetaDataCollectionNames.DataSourceInformation)
+            t.Columns.Add(DbMetaDataColumnNames.ParameterMarkerFormat, GetType(String))
+            t.Columns.Add(DbMetaDataColumnNames.ParameterNamePattern, GetType(String))
+            t.Columns.Add(DbMetaDataColumnNames.ParameterNameMaxLength, GetType(Integer))
+            t.Rows.Add("?", "", 0)
+            Return t
+        End Function
 
         Protected Overrides Function BeginDbTransaction(isolationLevel As IsolationLevel) As DbTransaction
             Return Inner.BeginTransaction()

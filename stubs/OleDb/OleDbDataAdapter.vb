@@ -118,6 +118,15 @@ Namespace System.Data.OleDb
         Public Shadows Function GetDeleteCommand() As OleDbCommand
             Return DirectCast(MyBase.GetDeleteCommand(), OleDbCommand)
         End Function
+        Public Shadows Function GetInsertCommand(useColumnsForParameterNames As Boolean) As OleDbCommand
+            Return DirectCast(MyBase.GetInsertCommand(useColumnsForParameterNames), OleDbCommand)
+        End Function
+        Public Shadows Function GetUpdateCommand(useColumnsForParameterNames As Boolean) As OleDbCommand
+            Return DirectCast(MyBase.GetUpdateCommand(useColumnsForParameterNames), OleDbCommand)
+        End Function
+        Public Shadows Function GetDeleteCommand(useColumnsForParameterNames As Boolean) As OleDbCommand
+            Return DirectCast(MyBase.GetDeleteCommand(useColumnsForParameterNames), OleDbCommand)
+        End Function
 
         Protected Overrides Sub ApplyParameterInfo(parameter As DbParameter, datarow As DataRow, statementType As StatementType, whereClause As Boolean)
         End Sub

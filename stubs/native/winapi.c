@@ -14,9 +14,17 @@
 /* ---- INI files ---- */
 typedef struct { char **v; int n; } lines_t;
 
+/* Windows file names take '\\' as a separator too */
+static FILE *open_file(const char *file, const char *mode) {
+    char path[4096];
+    snprintf(path, sizeof path, "%s", file);
+    for (char *p = path; *p; p++) if (*p == '\\') *p = '/';
+    return fopen(path, mode);
+}
+
 static void read_lines(const char *file, lines_t *l) {
     l->v = NULL; l->n = 0;
-    FILE *f = fopen(file, "r");
+    FILE *f = open_file(file, "r");
     if (!f) return;
     char buf[4096];
     while (fgets(buf, sizeof buf, f)) {
@@ -100,7 +108,7 @@ int WritePrivateProfileStringA(const char *section, const char *key, const char 
     if (!file) return 0;
     if (!section) return 1;
     lines_t l; read_lines(file, &l);
-    FILE *f = fopen(file, "w");
+    FILE *f = open_file(file, "w");
     if (!f) { free_lines(&l); return 0; }
     char name[4096]; int in = 0, seen = 0, done = 0;
     for (int i = 0; i < l.n; i++) {
@@ -130,20 +138,11 @@ int WritePrivateProfileStringA(const char *section, const char *key, const char 
 /* ---- winspool: raw bytes to a file standing for the printer port ---- */
 typedef struct { uint16_t *name; uint16_t *output; uint16_t *type; } DOC_INFO_1W;
 
-static void utf16_to_utf8(const uint16_t *w, char *out, size_t size) {
-    size_t k = 0;
-    for (; w && *w && k + 4 < size; w++) {
-        unsigned c = *w;
-        if (c < 0x80) out[k++] = (char)c;
-        else if (c < 0x800) { out[k++] = (char)(0xC0 | c >> 6); out[k++] = (char)(0x80 | (c & 0x3F)); }
-        else { out[k++] = (char)(0xE0 | c >> 12); out[k++] = (char)(0x80 | ((c >> 6) & 0x3F)); out[k++] = (char)(0x80 | (c & 0x3F)); }
-    }
-    out[k] = 0;
-}
-
-int OpenPrinterW(const uint16_t *printer, void **handle, int64_t defaults) {
+/* The printer name is a VB Declare string (ByVal String = VBByRefStr), which Mono passes as UTF-8 even for
+ * Declare Unicode. */
+int OpenPrinterW(const char *printer, void **handle, int64_t defaults) {
     char name[1024], path[2048];
-    utf16_to_utf8(printer, name, sizeof name);
+    snprintf(name, sizeof name, "%s", printer ? printer : "");
     if (!*name || !handle) return 0;
     for (char *p = name; *p; p++) if (*p == '/' || *p == '\\' || *p == ':') *p = '_';
     const char *dir = getenv("WINSPOOL_DIR");

@@ -49,7 +49,7 @@ Partial Public Class EmployeeForm
     Friend WithEvents MiscDeductTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Button2 As System.Windows.Forms.Button
 
-    Private Sub SaveOnFormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub SaveOnFormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' An exception anywhere in this block ends the save without cancelling the close.
         Try
@@ -61,11 +61,11 @@ Partial Public Class EmployeeForm
 
                 ' A DBNull value is replaced with an empty string first so the late-bound Length
                 ' check below does not fail on DBNull.
-                If IsDBNull(Me.BindingSource1.Current("Emp_Hour_Status")) = True Then
-                    Me.BindingSource1.Current("Emp_Hour_Status") = ""
+                If IsDBNull(Me.BindingSource1.Current("EmpCode")) = True Then
+                    Me.BindingSource1.Current("EmpCode") = ""
                 End If
 
-                If Me.BindingSource1.Current("Emp_Hour_Status").Length = 0 Then
+                If Me.BindingSource1.Current("EmpCode").Length = 0 Then
                     MsgBox("Employee Code Cannot be Empty", , )
                     Me.EmpCodeTextBox.Focus()
                     ' Cancelling the close keeps the form open with the unsaved edits so the user
@@ -74,11 +74,11 @@ Partial Public Class EmployeeForm
                     Exit Sub
                 End If
 
-                If IsDBNull(Me.BindingSource1.Current("Comp_Summary")) = True Then
-                    Me.BindingSource1.Current("Comp_Summary") = ""
+                If IsDBNull(Me.BindingSource1.Current("Name")) = True Then
+                    Me.BindingSource1.Current("Name") = ""
                 End If
 
-                If Me.BindingSource1.Current("Comp_Summary").Length = 0 Then
+                If Me.BindingSource1.Current("Name").Length = 0 Then
                     MsgBox("Comment Cannot be Empty", MsgBoxStyle.Information, )
                     Me.TextBox1.Focus()
                     e.Cancel = True
@@ -104,7 +104,7 @@ Partial Public Class EmployeeForm
 
     End Sub
 
-    Private Sub LoadForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The access check runs before any data is loaded, so a refused user never fills the
         ' dataset.
@@ -345,9 +345,9 @@ Partial Public Class EmployeeForm
 
     Private Sub ApplyNewRowDefaultCode(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles BindingSource1.AddingNew
 
-        ' The default is set before the row is created, so the new row's Emp_ID takes the next
+        ' The default is set before the row is created, so the new row's EmpCode takes the next
         ' code.
-        SolvaRex1.Employee.Columns.Item("Emp_ID").DefaultValue = NextEmployeeCode()
+        SolvaRex1.Employee.Columns.Item("EmpCode").DefaultValue = NextEmployeeCode()
 
     End Sub
 

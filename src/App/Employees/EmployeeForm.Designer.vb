@@ -230,7 +230,7 @@ Partial Class EmployeeForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "provider=Microsoft.Jet.OLEDB.4.0; Data Source=OneCheckCom.mdb"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbInsertCommand1
         '
@@ -241,14 +241,14 @@ Partial Class EmployeeForm
             New System.Data.OleDb.OleDbParameter("EmpNumber", System.Data.OleDb.OleDbType.[Double], 0, "EmpNumber"),
             New System.Data.OleDb.OleDbParameter("EmpID", System.Data.OleDb.OleDbType.[Double], 0, "EmpID"),
             New System.Data.OleDb.OleDbParameter("EmpCode", System.Data.OleDb.OleDbType.VarWChar, 0, "EmpCode"),
-            New System.Data.OleDb.OleDbParameter("start", System.Data.OleDb.OleDbType.[Date], 0, "start"),
+            New System.Data.OleDb.OleDbParameter("StartDate", System.Data.OleDb.OleDbType.[Date], 0, "StartDate"),
             New System.Data.OleDb.OleDbParameter("HomePhone", System.Data.OleDb.OleDbType.VarWChar, 0, "HomePhone"),
             New System.Data.OleDb.OleDbParameter("CellPhone", System.Data.OleDb.OleDbType.VarWChar, 0, "CellPhone"),
             New System.Data.OleDb.OleDbParameter("Email", System.Data.OleDb.OleDbType.VarWChar, 0, "Email"),
             New System.Data.OleDb.OleDbParameter("AllowSch", System.Data.OleDb.OleDbType.[Boolean], 0, "AllowSch"),
             New System.Data.OleDb.OleDbParameter("Notes", System.Data.OleDb.OleDbType.LongVarWChar, 0, "Notes"),
-            New System.Data.OleDb.OleDbParameter("PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, "PriceLevel"),
-            New System.Data.OleDb.OleDbParameter("InactiveBit", System.Data.OleDb.OleDbType.[Boolean], 0, "InactiveBit"),
+            New System.Data.OleDb.OleDbParameter("PricingLevel", System.Data.OleDb.OleDbType.[Integer], 0, "PricingLevel"),
+            New System.Data.OleDb.OleDbParameter("Inactive", System.Data.OleDb.OleDbType.[Boolean], 0, "Inactive"),
             New System.Data.OleDb.OleDbParameter("srvCommType", System.Data.OleDb.OleDbType.[Integer], 0, "srvCommType"),
             New System.Data.OleDb.OleDbParameter("retCommType", System.Data.OleDb.OleDbType.[Integer], 0, "retCommType"),
             New System.Data.OleDb.OleDbParameter("srvCommScale1", System.Data.OleDb.OleDbType.[Double], 0, "srvCommScale1"),
@@ -287,14 +287,14 @@ Partial Class EmployeeForm
             New System.Data.OleDb.OleDbParameter("EmpNumber", System.Data.OleDb.OleDbType.[Double], 0, "EmpNumber"),
             New System.Data.OleDb.OleDbParameter("EmpID", System.Data.OleDb.OleDbType.[Double], 0, "EmpID"),
             New System.Data.OleDb.OleDbParameter("EmpCode", System.Data.OleDb.OleDbType.VarWChar, 0, "EmpCode"),
-            New System.Data.OleDb.OleDbParameter("start", System.Data.OleDb.OleDbType.[Date], 0, "start"),
+            New System.Data.OleDb.OleDbParameter("StartDate", System.Data.OleDb.OleDbType.[Date], 0, "StartDate"),
             New System.Data.OleDb.OleDbParameter("HomePhone", System.Data.OleDb.OleDbType.VarWChar, 0, "HomePhone"),
             New System.Data.OleDb.OleDbParameter("CellPhone", System.Data.OleDb.OleDbType.VarWChar, 0, "CellPhone"),
             New System.Data.OleDb.OleDbParameter("Email", System.Data.OleDb.OleDbType.VarWChar, 0, "Email"),
             New System.Data.OleDb.OleDbParameter("AllowSch", System.Data.OleDb.OleDbType.[Boolean], 0, "AllowSch"),
             New System.Data.OleDb.OleDbParameter("Notes", System.Data.OleDb.OleDbType.LongVarWChar, 0, "Notes"),
-            New System.Data.OleDb.OleDbParameter("PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, "PriceLevel"),
-            New System.Data.OleDb.OleDbParameter("InactiveBit", System.Data.OleDb.OleDbType.[Boolean], 0, "InactiveBit"),
+            New System.Data.OleDb.OleDbParameter("PricingLevel", System.Data.OleDb.OleDbType.[Integer], 0, "PricingLevel"),
+            New System.Data.OleDb.OleDbParameter("Inactive", System.Data.OleDb.OleDbType.[Boolean], 0, "Inactive"),
             New System.Data.OleDb.OleDbParameter("srvCommType", System.Data.OleDb.OleDbType.[Integer], 0, "srvCommType"),
             New System.Data.OleDb.OleDbParameter("retCommType", System.Data.OleDb.OleDbType.[Integer], 0, "retCommType"),
             New System.Data.OleDb.OleDbParameter("srvCommScale1", System.Data.OleDb.OleDbType.[Double], 0, "srvCommScale1"),
@@ -323,7 +323,7 @@ Partial Class EmployeeForm
             New System.Data.OleDb.OleDbParameter("SchEmail", System.Data.OleDb.OleDbType.VarWChar, 0, "SchEmail"),
             New System.Data.OleDb.OleDbParameter("BoothRenter", System.Data.OleDb.OleDbType.[Boolean], 0, "BoothRenter"),
             New System.Data.OleDb.OleDbParameter("MiscDeduct", System.Data.OleDb.OleDbType.Currency, 0, "MiscDeduct"),
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Emp_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_EmpNumber", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "EmpNumber", System.Data.DataRowVersion.Original, True, Nothing),
@@ -332,8 +332,8 @@ Partial Class EmployeeForm
             New System.Data.OleDb.OleDbParameter("Original_EmpID", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "EmpID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_EmpCode", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "EmpCode", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_EmpCode", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "EmpCode", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_start", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "start", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_start", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "start", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_start", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "StartDate", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_start", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "StartDate", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_HomePhone", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "HomePhone", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_HomePhone", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "HomePhone", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_CellPhone", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "CellPhone", System.Data.DataRowVersion.Original, True, Nothing),
@@ -342,10 +342,10 @@ Partial Class EmployeeForm
             New System.Data.OleDb.OleDbParameter("Original_Email", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Email", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_AllowSch", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "AllowSch", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_AllowSch", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AllowSch", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PriceLevel", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriceLevel", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_InactiveBit", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "InactiveBit", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_InactiveBit", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "InactiveBit", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PricingLevel", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PricingLevel", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_InactiveBit", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Inactive", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_InactiveBit", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inactive", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_srvCommType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "srvCommType", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_srvCommType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "srvCommType", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_retCommType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "retCommType", System.Data.DataRowVersion.Original, True, Nothing),
@@ -408,7 +408,7 @@ Partial Class EmployeeForm
         Me.OleDbDeleteCommand1.CommandText = resources.GetString("OleDbDeleteCommand1.CommandText")
         Me.OleDbDeleteCommand1.Connection = Me.OleDbConnection1
         Me.OleDbDeleteCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Emp_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_EmpNumber", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "EmpNumber", System.Data.DataRowVersion.Original, True, Nothing),
@@ -417,8 +417,8 @@ Partial Class EmployeeForm
             New System.Data.OleDb.OleDbParameter("Original_EmpID", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "EmpID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_EmpCode", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "EmpCode", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_EmpCode", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "EmpCode", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_start", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "start", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_start", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "start", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_start", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "StartDate", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_start", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "StartDate", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_HomePhone", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "HomePhone", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_HomePhone", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "HomePhone", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_CellPhone", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "CellPhone", System.Data.DataRowVersion.Original, True, Nothing),
@@ -427,10 +427,10 @@ Partial Class EmployeeForm
             New System.Data.OleDb.OleDbParameter("Original_Email", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Email", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_AllowSch", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "AllowSch", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_AllowSch", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AllowSch", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PriceLevel", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriceLevel", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_InactiveBit", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "InactiveBit", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_InactiveBit", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "InactiveBit", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PricingLevel", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_PriceLevel", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PricingLevel", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_InactiveBit", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Inactive", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_InactiveBit", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inactive", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_srvCommType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "srvCommType", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_srvCommType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "srvCommType", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_retCommType", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "retCommType", System.Data.DataRowVersion.Original, True, Nothing),
@@ -493,20 +493,20 @@ Partial Class EmployeeForm
         Me.EmpAdapter.DeleteCommand = Me.OleDbDeleteCommand1
         Me.EmpAdapter.InsertCommand = Me.OleDbInsertCommand1
         Me.EmpAdapter.SelectCommand = Me.OleDbSelectCommand1
-        Me.EmpAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Employees", New System.Data.Common.DataColumnMapping() {
-            New System.Data.Common.DataColumnMapping("ID", "ID"),
+        Me.EmpAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Employee", New System.Data.Common.DataColumnMapping() {
+            New System.Data.Common.DataColumnMapping("Emp_ID", "Emp_ID"),
             New System.Data.Common.DataColumnMapping("Name", "Name"),
             New System.Data.Common.DataColumnMapping("EmpNumber", "EmpNumber"),
             New System.Data.Common.DataColumnMapping("EmpID", "EmpID"),
             New System.Data.Common.DataColumnMapping("EmpCode", "EmpCode"),
-            New System.Data.Common.DataColumnMapping("start", "start"),
+            New System.Data.Common.DataColumnMapping("StartDate", "StartDate"),
             New System.Data.Common.DataColumnMapping("HomePhone", "HomePhone"),
             New System.Data.Common.DataColumnMapping("CellPhone", "CellPhone"),
             New System.Data.Common.DataColumnMapping("Email", "Email"),
             New System.Data.Common.DataColumnMapping("AllowSch", "AllowSch"),
             New System.Data.Common.DataColumnMapping("Notes", "Notes"),
-            New System.Data.Common.DataColumnMapping("PriceLevel", "PriceLevel"),
-            New System.Data.Common.DataColumnMapping("InactiveBit", "InactiveBit"),
+            New System.Data.Common.DataColumnMapping("PricingLevel", "PricingLevel"),
+            New System.Data.Common.DataColumnMapping("Inactive", "Inactive"),
             New System.Data.Common.DataColumnMapping("srvCommType", "srvCommType"),
             New System.Data.Common.DataColumnMapping("retCommType", "retCommType"),
             New System.Data.Common.DataColumnMapping("srvCommScale1", "srvCommScale1"),
@@ -570,7 +570,7 @@ Partial Class EmployeeForm
         '
         'BindingSource1
         '
-        Me.BindingSource1.DataMember = "Employees"
+        Me.BindingSource1.DataMember = "Employee"
         Me.BindingSource1.DataSource = Me.SolvaRex1
         Me.BindingSource1.Filter = "InactiveBit = False"
         Me.BindingSource1.Sort = ""
@@ -752,8 +752,8 @@ Partial Class EmployeeForm
         '
         'EmpIDDataGridViewTextBoxColumn
         '
-        Me.EmpIDDataGridViewTextBoxColumn.DataPropertyName = "ID"
-        Me.EmpIDDataGridViewTextBoxColumn.HeaderText = "ID"
+        Me.EmpIDDataGridViewTextBoxColumn.DataPropertyName = "Emp_ID"
+        Me.EmpIDDataGridViewTextBoxColumn.HeaderText = "Emp_ID"
         Me.EmpIDDataGridViewTextBoxColumn.Name = "EmpIDDataGridViewTextBoxColumn"
         Me.EmpIDDataGridViewTextBoxColumn.ReadOnly = True
         Me.EmpIDDataGridViewTextBoxColumn.Visible = False
@@ -842,7 +842,7 @@ Partial Class EmployeeForm
         'BoothRenter
         '
         Me.BoothRenter.AutoSize = True
-        Me.BoothRenter.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "BoothRenter", True))
+        Me.BoothRenter.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "BoothRenter", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.BoothRenter.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BoothRenter.ForeColor = System.Drawing.Color.Red
         Me.BoothRenter.Location = New System.Drawing.Point(61, 8)
@@ -856,7 +856,7 @@ Partial Class EmployeeForm
         'SendSchCheckBox
         '
         Me.SendSchCheckBox.AutoSize = True
-        Me.SendSchCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "sendSch", True))
+        Me.SendSchCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "sendSch", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.SendSchCheckBox.Location = New System.Drawing.Point(350, 129)
         Me.SendSchCheckBox.Name = "SendSchCheckBox"
         Me.SendSchCheckBox.Size = New System.Drawing.Size(99, 17)
@@ -1353,14 +1353,14 @@ Partial Class EmployeeForm
         'InactiveCheckBox
         '
         Me.InactiveCheckBox.AutoSize = True
-        Me.InactiveCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "InactiveBit", True))
+        Me.InactiveCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "Inactive", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.InactiveCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InactiveCheckBox.ForeColor = System.Drawing.Color.Red
         Me.InactiveCheckBox.Location = New System.Drawing.Point(562, 10)
         Me.InactiveCheckBox.Name = "InactiveCheckBox"
         Me.InactiveCheckBox.Size = New System.Drawing.Size(72, 17)
         Me.InactiveCheckBox.TabIndex = 51
-        Me.InactiveCheckBox.Text = "InactiveBit"
+        Me.InactiveCheckBox.Text = "Inactive"
         Me.InactiveCheckBox.UseVisualStyleBackColor = True
         '
         'Label3
@@ -1383,7 +1383,7 @@ Partial Class EmployeeForm
         '
         'Emp_IDTextBox
         '
-        Me.Emp_IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "ID", True))
+        Me.Emp_IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "Emp_ID", True))
         Me.Emp_IDTextBox.Location = New System.Drawing.Point(0, -21)
         Me.Emp_IDTextBox.Name = "Emp_IDTextBox"
         Me.Emp_IDTextBox.Size = New System.Drawing.Size(100, 20)
@@ -1409,7 +1409,7 @@ Partial Class EmployeeForm
         '
         'AllowApptCheckBox
         '
-        Me.AllowApptCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "AllowSch", True))
+        Me.AllowApptCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "AllowSch", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.AllowApptCheckBox.Location = New System.Drawing.Point(567, 57)
         Me.AllowApptCheckBox.Name = "AllowApptCheckBox"
         Me.AllowApptCheckBox.Size = New System.Drawing.Size(35, 24)
@@ -1443,7 +1443,7 @@ Partial Class EmployeeForm
         '
         'StartDateDateTimePicker
         '
-        Me.StartDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BindingSource1, "start", True))
+        Me.StartDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BindingSource1, "StartDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.StartDateDateTimePicker.Location = New System.Drawing.Point(123, 150)
         Me.StartDateDateTimePicker.Name = "StartDateDateTimePicker"
         Me.StartDateDateTimePicker.Size = New System.Drawing.Size(200, 20)
@@ -1560,7 +1560,7 @@ Partial Class EmployeeForm
         Me.MinimizeBox = False
         Me.Name = "xfrmEmployees"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Employees"
+        Me.Text = "Employee"
         CType(Me.BindingNavigator1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.BindingNavigator1.ResumeLayout(False)
         Me.BindingNavigator1.PerformLayout()

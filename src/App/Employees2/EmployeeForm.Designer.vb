@@ -138,10 +138,7 @@ Partial Class EmployeeForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Projects\Unique\NewSolvaRex.mdb;"& _
-    "Persist Security Info=False;Mode=Share Deny None;Jet OLEDB:System database="""";Je"& _
-    "t OLEDB:Database Password=YOUR_DB_PASSWORD;User ID=Admin;Jet OLEDB:Engine Type=5;Jet OLE"& _
-    "DB:Database Locking Mode=1"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbInsertCommand1
         '

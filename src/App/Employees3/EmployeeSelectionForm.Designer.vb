@@ -93,8 +93,7 @@ Partial Class EmployeeSelectionForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=D:\New Uniquve\UniqueSalon\SalonData" &
-    "base\SalonData.mdb"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'EmployeeBindingSource
         '

@@ -16,7 +16,7 @@ Public Class EmployeeSelectionForm
 
     Private Sub Employee_Use_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim cert2 As New Global.SolvaRex.SolvaRexDataSet
-        OleDbDataAdapter1.SelectCommand.CommandText = "SELECT EmpId, EmpName FROM Employee order by EmpName"
+        OleDbDataAdapter1.SelectCommand.CommandText = "SELECT Emp_ID AS EmpId, Name AS EmpName FROM Employee order by Name"
         OleDbDataAdapter1.Fill(cert2)
         Me.SolvaRex.Merge(cert2.Employee)
         ' Clears the automatic first-row selection so no name starts out chosen.

@@ -15,13 +15,13 @@ Public Class ErrorReporter
             ' ErrDate, so the first description is kept.
             Dim rows() As dz.ErrorDataSet.EmailErrorRow = errorData.EmailErrors.[Select]("uid = " & uid & " and  ErrNumber = " & errNumber)
             If rows.Length = 0 Then
-                Dim row As dz.ErrorDataSet.EmailErrorRow = errorData.EmailErrors.gvr()
+                Dim row As dz.ErrorDataSet.EmailErrorRow = errorData.EmailErrors.NewRow()
                 row.uid = uid
                 row.ErrDate = Now
                 row.ErrNumber = errNumber
                 row.Description = description
                 row.Count = 1
-                errorData.EmailErrors.gvn(row)
+                errorData.EmailErrors.Rows.Add(row)
             Else
                 For Each row In rows
                     row.Count += 1

@@ -203,7 +203,7 @@ Partial Class SettingsForm
         CompanyNameLabel.Name = "CompanyNameLabel"
         CompanyNameLabel.Size = New System.Drawing.Size(25, 13)
         CompanyNameLabel.TabIndex = 43
-        CompanyNameLabel.Text = "Zip:"
+        CompanyNameLabel.Text = "Company name"
         '
         'AddressLabel
         '
@@ -212,7 +212,7 @@ Partial Class SettingsForm
         AddressLabel.Name = "AddressLabel"
         AddressLabel.Size = New System.Drawing.Size(41, 13)
         AddressLabel.TabIndex = 41
-        AddressLabel.Text = "Phone:"
+        AddressLabel.Text = "Home:"
         '
         'ZipLabel
         '
@@ -221,7 +221,7 @@ Partial Class SettingsForm
         ZipLabel.Name = "ZipLabel"
         ZipLabel.Size = New System.Drawing.Size(60, 13)
         ZipLabel.TabIndex = 39
-        ZipLabel.Text = "Home State:"
+        ZipLabel.Text = "Zip:"
         '
         'DefaultCityLabel
         '
@@ -230,7 +230,7 @@ Partial Class SettingsForm
         DefaultCityLabel.Name = "DefaultCityLabel"
         DefaultCityLabel.Size = New System.Drawing.Size(35, 13)
         DefaultCityLabel.TabIndex = 36
-        DefaultCityLabel.Text = "Home:"
+        DefaultCityLabel.Text = "City:"
         '
         'DefaultStateLabel
         '
@@ -239,7 +239,7 @@ Partial Class SettingsForm
         DefaultStateLabel.Name = "DefaultStateLabel"
         DefaultStateLabel.Size = New System.Drawing.Size(27, 13)
         DefaultStateLabel.TabIndex = 33
-        DefaultStateLabel.Text = "City:"
+        DefaultStateLabel.Text = "Home State:"
         '
         'PhoneLabel
         '
@@ -248,7 +248,7 @@ Partial Class SettingsForm
         PhoneLabel.Name = "PhoneLabel"
         PhoneLabel.Size = New System.Drawing.Size(85, 13)
         PhoneLabel.TabIndex = 31
-        PhoneLabel.Text = "Company name"
+        PhoneLabel.Text = "Phone:"
         '
         'Label9
         '
@@ -471,7 +471,7 @@ Partial Class SettingsForm
         '
         'DisableTipCheckBox
         '
-        Me.DisableTipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "firekingomega", true))
+        Me.DisableTipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "DisableTip", true))
         Me.DisableTipCheckBox.Location = New System.Drawing.Point(564, 469)
         Me.DisableTipCheckBox.Name = "DisableTipCheckBox"
         Me.DisableTipCheckBox.Size = New System.Drawing.Size(169, 24)
@@ -491,7 +491,7 @@ Partial Class SettingsForm
         '
         'POSRetailDefaultTabCheckBox
         '
-        Me.POSRetailDefaultTabCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "rageangryyou", true))
+        Me.POSRetailDefaultTabCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "POSRetailDefaultTab", true))
         Me.POSRetailDefaultTabCheckBox.Location = New System.Drawing.Point(367, 532)
         Me.POSRetailDefaultTabCheckBox.Name = "POSRetailDefaultTabCheckBox"
         Me.POSRetailDefaultTabCheckBox.Size = New System.Drawing.Size(178, 24)
@@ -525,7 +525,7 @@ Partial Class SettingsForm
         '
         'CCIsSurchargePctCheckBox
         '
-        Me.CCIsSurchargePctCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "firewednesday", true))
+        Me.CCIsSurchargePctCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "CCIsSurchargePct", true))
         Me.CCIsSurchargePctCheckBox.Location = New System.Drawing.Point(9, 23)
         Me.CCIsSurchargePctCheckBox.Name = "CCIsSurchargePctCheckBox"
         Me.CCIsSurchargePctCheckBox.Size = New System.Drawing.Size(70, 20)
@@ -535,7 +535,7 @@ Partial Class SettingsForm
         '
         'CCSurchargeFlatTextBox
         '
-        Me.CCSurchargeFlatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.CCSurchargeFlatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "CCSurchargeFlat", true))
         Me.CCSurchargeFlatTextBox.Location = New System.Drawing.Point(163, 23)
         Me.CCSurchargeFlatTextBox.Name = "CCSurchargeFlatTextBox"
         Me.CCSurchargeFlatTextBox.Size = New System.Drawing.Size(61, 20)
@@ -544,7 +544,7 @@ Partial Class SettingsForm
         '
         'CCSurchargePctTextBox
         '
-        Me.CCSurchargePctTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.CCSurchargePctTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "CCSurchargePct", true))
         Me.CCSurchargePctTextBox.Location = New System.Drawing.Point(163, 1)
         Me.CCSurchargePctTextBox.Name = "CCSurchargePctTextBox"
         Me.CCSurchargePctTextBox.Size = New System.Drawing.Size(61, 20)
@@ -553,7 +553,7 @@ Partial Class SettingsForm
         '
         'CCSurchargeCheckBox
         '
-        Me.CCSurchargeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "earth48hours", true))
+        Me.CCSurchargeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "CCSurcharge", true))
         Me.CCSurchargeCheckBox.Location = New System.Drawing.Point(10, -1)
         Me.CCSurchargeCheckBox.Name = "CCSurchargeCheckBox"
         Me.CCSurchargeCheckBox.Size = New System.Drawing.Size(183, 24)
@@ -563,7 +563,7 @@ Partial Class SettingsForm
         '
         'ServicePriceIncludesTaxCheckBox
         '
-        Me.ServicePriceIncludesTaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "clark48Minutes", true))
+        Me.ServicePriceIncludesTaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "ServicePriceIncludesTax", true))
         Me.ServicePriceIncludesTaxCheckBox.Location = New System.Drawing.Point(33, 256)
         Me.ServicePriceIncludesTaxCheckBox.Name = "ServicePriceIncludesTaxCheckBox"
         Me.ServicePriceIncludesTaxCheckBox.Size = New System.Drawing.Size(174, 24)
@@ -573,7 +573,7 @@ Partial Class SettingsForm
         '
         'DisplayNewAppointmentStatusCheckBox
         '
-        Me.DisplayNewAppointmentStatusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "statesx", true))
+        Me.DisplayNewAppointmentStatusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "DisplayNewAppointmentStatus", true))
         Me.DisplayNewAppointmentStatusCheckBox.Location = New System.Drawing.Point(366, 231)
         Me.DisplayNewAppointmentStatusCheckBox.Name = "DisplayNewAppointmentStatusCheckBox"
         Me.DisplayNewAppointmentStatusCheckBox.Size = New System.Drawing.Size(197, 24)
@@ -583,7 +583,7 @@ Partial Class SettingsForm
         '
         'PriceChangePasswordCheckBox
         '
-        Me.PriceChangePasswordCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "goatreallyfunny", true))
+        Me.PriceChangePasswordCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "PriceChangePassword", true))
         Me.PriceChangePasswordCheckBox.Location = New System.Drawing.Point(562, 180)
         Me.PriceChangePasswordCheckBox.Name = "PriceChangePasswordCheckBox"
         Me.PriceChangePasswordCheckBox.Size = New System.Drawing.Size(171, 32)
@@ -593,7 +593,7 @@ Partial Class SettingsForm
         '
         'SendImmediateThanksCheckBox
         '
-        Me.SendImmediateThanksCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "laptops60minutes", true))
+        Me.SendImmediateThanksCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "SendImmediateThanks", true))
         Me.SendImmediateThanksCheckBox.Location = New System.Drawing.Point(367, 511)
         Me.SendImmediateThanksCheckBox.Name = "SendImmediateThanksCheckBox"
         Me.SendImmediateThanksCheckBox.Size = New System.Drawing.Size(224, 24)
@@ -603,7 +603,7 @@ Partial Class SettingsForm
         '
         'EmployeeTimeClockPasswordCheckBox
         '
-        Me.EmployeeTimeClockPasswordCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "firekingomega", true))
+        Me.EmployeeTimeClockPasswordCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "EmployeeTimeClockPassword", true))
         Me.EmployeeTimeClockPasswordCheckBox.Location = New System.Drawing.Point(367, 491)
         Me.EmployeeTimeClockPasswordCheckBox.Name = "EmployeeTimeClockPasswordCheckBox"
         Me.EmployeeTimeClockPasswordCheckBox.Size = New System.Drawing.Size(260, 24)
@@ -613,7 +613,7 @@ Partial Class SettingsForm
         '
         'PopUpDOBCheckBox
         '
-        Me.PopUpDOBCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "diverup", true))
+        Me.PopUpDOBCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "PopUpDOB", true))
         Me.PopUpDOBCheckBox.Location = New System.Drawing.Point(564, 450)
         Me.PopUpDOBCheckBox.Name = "PopUpDOBCheckBox"
         Me.PopUpDOBCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -623,7 +623,7 @@ Partial Class SettingsForm
         '
         'DisableTipValidationCheckBox
         '
-        Me.DisableTipValidationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "Goat", true))
+        Me.DisableTipValidationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "DisableTipValidation", true))
         Me.DisableTipValidationCheckBox.Location = New System.Drawing.Point(367, 470)
         Me.DisableTipValidationCheckBox.Name = "DisableTipValidationCheckBox"
         Me.DisableTipValidationCheckBox.Size = New System.Drawing.Size(154, 24)
@@ -633,7 +633,7 @@ Partial Class SettingsForm
         '
         'AskForPreBookCheckBox
         '
-        Me.AskForPreBookCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "goateggs", true))
+        Me.AskForPreBookCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "AskForPreBook", true))
         Me.AskForPreBookCheckBox.Location = New System.Drawing.Point(367, 450)
         Me.AskForPreBookCheckBox.Name = "AskForPreBookCheckBox"
         Me.AskForPreBookCheckBox.Size = New System.Drawing.Size(176, 24)
@@ -667,7 +667,7 @@ Partial Class SettingsForm
         'UseDefaultWalkinRadioButton
         '
         Me.UseDefaultWalkinRadioButton.AutoSize = true
-        Me.UseDefaultWalkinRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "angrywizards", true))
+        Me.UseDefaultWalkinRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "UseDefaultWalkin", true))
         Me.UseDefaultWalkinRadioButton.Location = New System.Drawing.Point(18, 23)
         Me.UseDefaultWalkinRadioButton.Name = "UseDefaultWalkinRadioButton"
         Me.UseDefaultWalkinRadioButton.Size = New System.Drawing.Size(87, 17)
@@ -678,7 +678,7 @@ Partial Class SettingsForm
         '
         'UsePOSEmployeePassCheckBox
         '
-        Me.UsePOSEmployeePassCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "employeeproblems", true))
+        Me.UsePOSEmployeePassCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "UsePOSEmployeePass", true))
         Me.UsePOSEmployeePassCheckBox.Location = New System.Drawing.Point(563, 152)
         Me.UsePOSEmployeePassCheckBox.Name = "UsePOSEmployeePassCheckBox"
         Me.UsePOSEmployeePassCheckBox.Size = New System.Drawing.Size(141, 24)
@@ -688,7 +688,7 @@ Partial Class SettingsForm
         '
         'UseEmployeePassCheckBox
         '
-        Me.UseEmployeePassCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "representatives", true))
+        Me.UseEmployeePassCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "UseEmployeePass", true))
         Me.UseEmployeePassCheckBox.Location = New System.Drawing.Point(366, 152)
         Me.UseEmployeePassCheckBox.Name = "UseEmployeePassCheckBox"
         Me.UseEmployeePassCheckBox.Size = New System.Drawing.Size(172, 24)
@@ -699,7 +699,7 @@ Partial Class SettingsForm
         'CheckBox3
         '
         Me.CheckBox3.AutoSize = true
-        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "Angry48Hours", true))
+        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "LogRepairedByEmployee", true))
         Me.CheckBox3.Location = New System.Drawing.Point(563, 296)
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(146, 17)
@@ -708,7 +708,7 @@ Partial Class SettingsForm
         '
         'HoldTicketModeCheckBox
         '
-        Me.HoldTicketModeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "clark48Minutes", true))
+        Me.HoldTicketModeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "HoldTicketMode", true))
         Me.HoldTicketModeCheckBox.Location = New System.Drawing.Point(366, 292)
         Me.HoldTicketModeCheckBox.Name = "HoldTicketModeCheckBox"
         Me.HoldTicketModeCheckBox.Size = New System.Drawing.Size(154, 24)
@@ -718,7 +718,7 @@ Partial Class SettingsForm
         '
         'DailyCashDefaultTextBox
         '
-        Me.DailyCashDefaultTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.DailyCashDefaultTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "DailyCashDefault", true))
         Me.DailyCashDefaultTextBox.Location = New System.Drawing.Point(537, 337)
         Me.DailyCashDefaultTextBox.Name = "DailyCashDefaultTextBox"
         Me.DailyCashDefaultTextBox.Size = New System.Drawing.Size(94, 20)
@@ -728,7 +728,7 @@ Partial Class SettingsForm
         'EnableTextMsgCheckBox
         '
         Me.EnableTextMsgCheckBox.AutoSize = true
-        Me.EnableTextMsgCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "firefermiprogram", true))
+        Me.EnableTextMsgCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "EnableTextMsg", true))
         Me.EnableTextMsgCheckBox.Location = New System.Drawing.Point(367, 431)
         Me.EnableTextMsgCheckBox.Name = "EnableTextMsgCheckBox"
         Me.EnableTextMsgCheckBox.Size = New System.Drawing.Size(137, 17)
@@ -740,7 +740,7 @@ Partial Class SettingsForm
         'PromptForTextMsgCheckBox
         '
         Me.PromptForTextMsgCheckBox.AutoSize = true
-        Me.PromptForTextMsgCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "elephant48hours", true))
+        Me.PromptForTextMsgCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "PromptForTextMsg", true))
         Me.PromptForTextMsgCheckBox.Location = New System.Drawing.Point(564, 431)
         Me.PromptForTextMsgCheckBox.Name = "PromptForTextMsgCheckBox"
         Me.PromptForTextMsgCheckBox.Size = New System.Drawing.Size(154, 17)
@@ -751,7 +751,7 @@ Partial Class SettingsForm
         '
         'ShowDailyConflictCheckBox
         '
-        Me.ShowDailyConflictCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "kermitrulesacross", true))
+        Me.ShowDailyConflictCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "ShowDailyConflict", true))
         Me.ShowDailyConflictCheckBox.Location = New System.Drawing.Point(367, 411)
         Me.ShowDailyConflictCheckBox.Name = "ShowDailyConflictCheckBox"
         Me.ShowDailyConflictCheckBox.Size = New System.Drawing.Size(301, 20)
@@ -761,7 +761,7 @@ Partial Class SettingsForm
         '
         'PrintGiftTxnCheckBox
         '
-        Me.PrintGiftTxnCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "laptops8gb", true))
+        Me.PrintGiftTxnCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "PrintGiftTxn", true))
         Me.PrintGiftTxnCheckBox.Location = New System.Drawing.Point(563, 371)
         Me.PrintGiftTxnCheckBox.Name = "PrintGiftTxnCheckBox"
         Me.PrintGiftTxnCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -771,7 +771,7 @@ Partial Class SettingsForm
         '
         'ScannerCheckBox
         '
-        Me.ScannerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "cloud48hours", true))
+        Me.ScannerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "Scanner", true))
         Me.ScannerCheckBox.Location = New System.Drawing.Point(563, 391)
         Me.ScannerCheckBox.Name = "ScannerCheckBox"
         Me.ScannerCheckBox.Size = New System.Drawing.Size(135, 24)
@@ -782,7 +782,7 @@ Partial Class SettingsForm
         'IncTimeRepoCheckBox
         '
         Me.IncTimeRepoCheckBox.AutoSize = true
-        Me.IncTimeRepoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "clark48Minutes", true))
+        Me.IncTimeRepoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "IncTimeRepo", true))
         Me.IncTimeRepoCheckBox.Location = New System.Drawing.Point(366, 273)
         Me.IncTimeRepoCheckBox.Name = "IncTimeRepoCheckBox"
         Me.IncTimeRepoCheckBox.Size = New System.Drawing.Size(254, 17)
@@ -792,7 +792,7 @@ Partial Class SettingsForm
         '
         'AutoPrePayCheckBox
         '
-        Me.AutoPrePayCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "goateverywhere", true))
+        Me.AutoPrePayCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "AutoPrePay", true))
         Me.AutoPrePayCheckBox.Location = New System.Drawing.Point(367, 391)
         Me.AutoPrePayCheckBox.Name = "AutoPrePayCheckBox"
         Me.AutoPrePayCheckBox.Size = New System.Drawing.Size(163, 24)
@@ -803,7 +803,7 @@ Partial Class SettingsForm
         'CheckBox2
         '
         Me.CheckBox2.AutoSize = true
-        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "pandaskis", true))
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "PreventVolumeDiscount", true))
         Me.CheckBox2.Location = New System.Drawing.Point(563, 219)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(187, 17)
@@ -814,7 +814,7 @@ Partial Class SettingsForm
         'ShowWaitListCheckBox
         '
         Me.ShowWaitListCheckBox.AutoSize = true
-        Me.ShowWaitListCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "firefoxesdrink", true))
+        Me.ShowWaitListCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "ShowWaitList", true))
         Me.ShowWaitListCheckBox.Location = New System.Drawing.Point(366, 216)
         Me.ShowWaitListCheckBox.Name = "ShowWaitListCheckBox"
         Me.ShowWaitListCheckBox.Size = New System.Drawing.Size(167, 17)
@@ -825,7 +825,7 @@ Partial Class SettingsForm
         'CancelLoggingCheckBox
         '
         Me.CancelLoggingCheckBox.AutoSize = true
-        Me.CancelLoggingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "laptopswithdrives", true))
+        Me.CancelLoggingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "CancelLogging", true))
         Me.CancelLoggingCheckBox.Location = New System.Drawing.Point(366, 178)
         Me.CancelLoggingCheckBox.Name = "CancelLoggingCheckBox"
         Me.CancelLoggingCheckBox.Size = New System.Drawing.Size(199, 17)
@@ -836,7 +836,7 @@ Partial Class SettingsForm
         'PayCommDiscountCheckBox
         '
         Me.PayCommDiscountCheckBox.AutoSize = true
-        Me.PayCommDiscountCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "diethard", true))
+        Me.PayCommDiscountCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "PayCommDiscount", true))
         Me.PayCommDiscountCheckBox.Location = New System.Drawing.Point(366, 198)
         Me.PayCommDiscountCheckBox.Name = "PayCommDiscountCheckBox"
         Me.PayCommDiscountCheckBox.Size = New System.Drawing.Size(196, 17)
@@ -846,7 +846,7 @@ Partial Class SettingsForm
         '
         'CheckBox1
         '
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "firekingomega", true))
+        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "UseEmailThanks", true))
         Me.CheckBox1.Location = New System.Drawing.Point(366, 253)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(191, 19)
@@ -855,7 +855,7 @@ Partial Class SettingsForm
         '
         'cbTrackReferral
         '
-        Me.cbTrackReferral.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "snailupdater", true))
+        Me.cbTrackReferral.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "TrackReferral", true))
         Me.cbTrackReferral.Location = New System.Drawing.Point(367, 371)
         Me.cbTrackReferral.Name = "cbTrackReferral"
         Me.cbTrackReferral.Size = New System.Drawing.Size(176, 18)
@@ -867,7 +867,7 @@ Partial Class SettingsForm
         '
         Me.CashMgtCheckBox.Checked = true
         Me.CashMgtCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CashMgtCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "firefermiprogram", true))
+        Me.CashMgtCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "CashMgt", true))
         Me.CashMgtCheckBox.Location = New System.Drawing.Point(366, 314)
         Me.CashMgtCheckBox.Name = "CashMgtCheckBox"
         Me.CashMgtCheckBox.Size = New System.Drawing.Size(210, 24)
@@ -877,7 +877,7 @@ Partial Class SettingsForm
         'UseApptTypeCheckBox
         '
         Me.UseApptTypeCheckBox.AutoSize = true
-        Me.UseApptTypeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "worldpeace", true))
+        Me.UseApptTypeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "UseApptType", true))
         Me.UseApptTypeCheckBox.Location = New System.Drawing.Point(563, 238)
         Me.UseApptTypeCheckBox.Name = "UseApptTypeCheckBox"
         Me.UseApptTypeCheckBox.Size = New System.Drawing.Size(170, 17)
@@ -898,7 +898,7 @@ Partial Class SettingsForm
         '
         'CloudApptTimerTextBox
         '
-        Me.CloudApptTimerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.CloudApptTimerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "CloudApptTimer", true))
         Me.CloudApptTimerTextBox.Location = New System.Drawing.Point(178, 25)
         Me.CloudApptTimerTextBox.Name = "CloudApptTimerTextBox"
         Me.CloudApptTimerTextBox.Size = New System.Drawing.Size(36, 20)
@@ -906,7 +906,7 @@ Partial Class SettingsForm
         '
         'EnableCloudApptCheckBox
         '
-        Me.EnableCloudApptCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "firefermiprogram", true))
+        Me.EnableCloudApptCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "EnableCloudAppt", true))
         Me.EnableCloudApptCheckBox.Location = New System.Drawing.Point(18, 3)
         Me.EnableCloudApptCheckBox.Name = "EnableCloudApptCheckBox"
         Me.EnableCloudApptCheckBox.Size = New System.Drawing.Size(174, 22)
@@ -916,7 +916,7 @@ Partial Class SettingsForm
         '
         'UsePointsCheckBox
         '
-        Me.UsePointsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "warmtea", true))
+        Me.UsePointsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "UsePoints", true))
         Me.UsePointsCheckBox.Location = New System.Drawing.Point(34, 274)
         Me.UsePointsCheckBox.Name = "UsePointsCheckBox"
         Me.UsePointsCheckBox.Size = New System.Drawing.Size(170, 33)
@@ -943,7 +943,7 @@ Partial Class SettingsForm
         'EnableAutoPointsCheckBox
         '
         Me.EnableAutoPointsCheckBox.AutoSize = true
-        Me.EnableAutoPointsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "snailupdater", true))
+        Me.EnableAutoPointsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "EnableAutoPoints", true))
         Me.EnableAutoPointsCheckBox.Location = New System.Drawing.Point(18, 91)
         Me.EnableAutoPointsCheckBox.Name = "EnableAutoPointsCheckBox"
         Me.EnableAutoPointsCheckBox.Size = New System.Drawing.Size(116, 17)
@@ -953,7 +953,7 @@ Partial Class SettingsForm
         '
         'PointsPercentComboBox
         '
-        Me.PointsPercentComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.PointsPercentComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "PointsPercent", true))
         Me.PointsPercentComboBox.FormattingEnabled = true
         Me.PointsPercentComboBox.Items.AddRange(New Object() {"5", "10", "15", "20", "25", "30"})
         Me.PointsPercentComboBox.Location = New System.Drawing.Point(154, 69)
@@ -963,7 +963,7 @@ Partial Class SettingsForm
         '
         'TextBox1
         '
-        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "PointMax", true))
         Me.TextBox1.Location = New System.Drawing.Point(154, 43)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(66, 20)
@@ -973,7 +973,7 @@ Partial Class SettingsForm
         '
         'PointCalcTextBox
         '
-        Me.PointCalcTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.PointCalcTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "PointCalc", true))
         Me.PointCalcTextBox.Location = New System.Drawing.Point(154, 17)
         Me.PointCalcTextBox.Name = "PointCalcTextBox"
         Me.PointCalcTextBox.Size = New System.Drawing.Size(66, 20)
@@ -983,7 +983,7 @@ Partial Class SettingsForm
         '
         'RetailTaxTextBox
         '
-        Me.RetailTaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "0"))
+        Me.RetailTaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "RetailTax", true, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "0"))
         Me.RetailTaxTextBox.Location = New System.Drawing.Point(93, 228)
         Me.RetailTaxTextBox.Name = "RetailTaxTextBox"
         Me.RetailTaxTextBox.Size = New System.Drawing.Size(100, 20)
@@ -993,7 +993,7 @@ Partial Class SettingsForm
         '
         'ServiceTaxTextBox
         '
-        Me.ServiceTaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "0"))
+        Me.ServiceTaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "ServiceTax", true, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "0"))
         Me.ServiceTaxTextBox.Location = New System.Drawing.Point(95, 198)
         Me.ServiceTaxTextBox.Name = "ServiceTaxTextBox"
         Me.ServiceTaxTextBox.Size = New System.Drawing.Size(100, 20)
@@ -1024,7 +1024,7 @@ Partial Class SettingsForm
         '
         'AddressTextBox
         '
-        Me.AddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.AddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "Address", true))
         Me.AddressTextBox.Location = New System.Drawing.Point(102, 38)
         Me.AddressTextBox.Name = "AddressTextBox"
         Me.AddressTextBox.Size = New System.Drawing.Size(208, 20)
@@ -1032,7 +1032,7 @@ Partial Class SettingsForm
         '
         'ZipTextBox
         '
-        Me.ZipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.ZipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "Zip", true))
         Me.ZipTextBox.Location = New System.Drawing.Point(176, 90)
         Me.ZipTextBox.Name = "ZipTextBox"
         Me.ZipTextBox.Size = New System.Drawing.Size(100, 20)
@@ -1040,7 +1040,7 @@ Partial Class SettingsForm
         '
         'CompanyNameTextBox
         '
-        Me.CompanyNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.CompanyNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "CompanyName", true))
         Me.CompanyNameTextBox.Location = New System.Drawing.Point(102, 12)
         Me.CompanyNameTextBox.MaxLength = 99
         Me.CompanyNameTextBox.Name = "CompanyNameTextBox"
@@ -1049,7 +1049,7 @@ Partial Class SettingsForm
         '
         'DefaultCityTextBox
         '
-        Me.DefaultCityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.DefaultCityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "DefaultCity", true))
         Me.DefaultCityTextBox.Location = New System.Drawing.Point(102, 64)
         Me.DefaultCityTextBox.MaxLength = 49
         Me.DefaultCityTextBox.Name = "DefaultCityTextBox"
@@ -1058,7 +1058,7 @@ Partial Class SettingsForm
         '
         'PhoneTextBox
         '
-        Me.PhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.PhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "Phone", true))
         Me.PhoneTextBox.Location = New System.Drawing.Point(102, 142)
         Me.PhoneTextBox.MaxLength = 8
         Me.PhoneTextBox.Name = "PhoneTextBox"
@@ -1068,7 +1068,7 @@ Partial Class SettingsForm
         'DefaultStateTextBox
         '
         Me.DefaultStateTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.DefaultStateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.DefaultStateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "DefaultState", true))
         Me.DefaultStateTextBox.Location = New System.Drawing.Point(102, 90)
         Me.DefaultStateTextBox.MaxLength = 2
         Me.DefaultStateTextBox.Name = "DefaultStateTextBox"
@@ -1077,7 +1077,7 @@ Partial Class SettingsForm
         '
         'AreaCodeTextBox
         '
-        Me.AreaCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.AreaCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "AreaCode", true))
         Me.AreaCodeTextBox.Location = New System.Drawing.Point(102, 116)
         Me.AreaCodeTextBox.MaxLength = 3
         Me.AreaCodeTextBox.Name = "AreaCodeTextBox"
@@ -1243,7 +1243,7 @@ Partial Class SettingsForm
         '
         'cbIngenico
         '
-        Me.cbIngenico.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "goatwhy", true))
+        Me.cbIngenico.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "UseIngenico", true))
         Me.cbIngenico.Location = New System.Drawing.Point(9, 13)
         Me.cbIngenico.Name = "cbIngenico"
         Me.cbIngenico.Size = New System.Drawing.Size(259, 18)
@@ -1272,7 +1272,7 @@ Partial Class SettingsForm
         '
         'cbPayPro
         '
-        Me.cbPayPro.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "goatwhy", true))
+        Me.cbPayPro.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "UsePayPro", true))
         Me.cbPayPro.Location = New System.Drawing.Point(9, 13)
         Me.cbPayPro.Name = "cbPayPro"
         Me.cbPayPro.Size = New System.Drawing.Size(259, 18)
@@ -1301,7 +1301,7 @@ Partial Class SettingsForm
         '
         'cbMW
         '
-        Me.cbMW.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "goatwhy", true))
+        Me.cbMW.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysValsBindingSource, "UseMerchantWare", true))
         Me.cbMW.Location = New System.Drawing.Point(9, 13)
         Me.cbMW.Name = "cbMW"
         Me.cbMW.Size = New System.Drawing.Size(264, 18)
@@ -1328,7 +1328,7 @@ Partial Class SettingsForm
         '
         'XChargeFileTextBox
         '
-        Me.XChargeFileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "chickencoop", true))
+        Me.XChargeFileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "XChargeFile", true))
         Me.XChargeFileTextBox.Location = New System.Drawing.Point(94, 50)
         Me.XChargeFileTextBox.Name = "XChargeFileTextBox"
         Me.XChargeFileTextBox.ReadOnly = true
@@ -1373,7 +1373,7 @@ Partial Class SettingsForm
         '
         'tbIPAddress2
         '
-        Me.tbIPAddress2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "earth48hours", true))
+        Me.tbIPAddress2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysValsBindingSource, "IngenicoIP", true))
         Me.tbIPAddress2.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tbIPAddress2.Location = New System.Drawing.Point(199, 341)
         Me.tbIPAddress2.Name = "tbIPAddress2"

@@ -20,13 +20,13 @@ Public Class SettingsForm
         ' SysVals must hold at least one row; only Rows(0) is read or written. FindStringExact
         ' returns the first match, so a stored "1:00 AM" selects index 2 in the first half of the
         ' list. An unmatched value returns -1, which leaves nothing selected.
-        cbStart.SelectedIndex = cbStart.FindStringExact(SolvaRex.SysVals.Rows(0)("earth"))
-        cbEnd.SelectedIndex = cbEnd.FindStringExact(SolvaRex.SysVals.Rows(0)("water"))
+        cbStart.SelectedIndex = cbStart.FindStringExact(SolvaRex.SysVals.Rows(0)("StartTime"))
+        cbEnd.SelectedIndex = cbEnd.FindStringExact(SolvaRex.SysVals.Rows(0)("EndTime"))
         ' Appending "" turns a DBNull into an empty string, which SetCbs treats as no working
         ' days.
-        SetCbs(SolvaRex.SysVals.Rows(0)("snow") & "")
+        SetCbs(SolvaRex.SysVals.Rows(0)("DOW") & "")
         ' The loyalty panel follows the stored points flag until UsePointsCheckBox changes it.
-        loyalpanel.Enabled = SolvaRex.SysVals.Rows(0)("warmtea")
+        loyalpanel.Enabled = SolvaRex.SysVals.Rows(0)("UsePoints")
         mwPanel.Visible = (True)
         cbTrackReferral.Visible = AppState.IsExpanded Or AppState.IsHidden
         PayProPanel.Visible = True
@@ -174,20 +174,20 @@ Public Class SettingsForm
         ' stays 4.
         SolvaRex.SysVals.Rows(0).Item("body") = CInt(SolvaRex.SysVals.Rows(0).Item("body") - 0.5)
         ' Stores the current server name on every save.
-        SolvaRex.SysVals.Rows(0).Item("hours") = AppState.ServerName
-        SolvaRex.SysVals.Rows(0).Item("water") = cbEnd.Text
-        SolvaRex.SysVals.Rows(0).Item("earth") = cbStart.Text
-        SolvaRex.SysVals.Rows(0).Item("snow") = GetCbs()
-        SolvaRex.SysVals.Rows(0).Item("worldpeace") = UseApptTypeCheckBox.Checked
-        SolvaRex.SysVals.Rows(0).Item("warmtea") = UsePointsCheckBox.Checked
-        SolvaRex.SysVals.Rows(0).Item("chickencoop") = XChargeFileTextBox.Text
-        SolvaRex.SysVals.Rows(0).Item("fire") = CCSurchargeCheckBox.Checked
+        SolvaRex.SysVals.Rows(0).Item("UName") = AppState.ServerName
+        SolvaRex.SysVals.Rows(0).Item("EndTime") = cbEnd.Text
+        SolvaRex.SysVals.Rows(0).Item("StartTime") = cbStart.Text
+        SolvaRex.SysVals.Rows(0).Item("DOW") = GetCbs()
+        SolvaRex.SysVals.Rows(0).Item("UseApptType") = UseApptTypeCheckBox.Checked
+        SolvaRex.SysVals.Rows(0).Item("UsePoints") = UsePointsCheckBox.Checked
+        SolvaRex.SysVals.Rows(0).Item("XChargeFile") = XChargeFileTextBox.Text
+        SolvaRex.SysVals.Rows(0).Item("CCSurcharge") = CCSurchargeCheckBox.Checked
 
 
-        ' Turning the surcharge off stores zero in the surcharge column.
+        ' Turning the surcharge off stores zero in both surcharge columns.
         If Not CCSurchargeCheckBox.Checked Then
-            SolvaRex.SysVals.Rows(0).Item("earth48hours") = 0
-            SolvaRex.SysVals.Rows(0).Item("earth48hours") = 0
+            SolvaRex.SysVals.Rows(0).Item("CCSurchargePct") = 0
+            SolvaRex.SysVals.Rows(0).Item("CCSurchargeFlat") = 0
         End If
         ' Writes only changed rows back through the adapter's commands; ra is the count of rows
         ' written.
@@ -345,7 +345,7 @@ Public Class SettingsForm
             ' Cards tab is shown again only on OK, and the password is asked every time it is
             ' selected.
             Me.TabControl1.SelectedIndex = 0
-            Dim popup As PasswordDialog = New PasswordDialog()
+            Dim popup As Global.Prompts.PasswordDialog = New Global.Prompts.PasswordDialog()
             If popup.ShowDialog <> Windows.Forms.DialogResult.OK Then
                 Me.TabControl1.SelectedIndex = 0
             Else

@@ -16,7 +16,7 @@ Partial Public Class MainForm
         Me.Close()
     End Sub
 
-    Private Sub ConfirmFormClosing(ByVal e As Object, ByVal s As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub ConfirmFormClosing(ByVal e As Object, ByVal s As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' When this flag is set, closing skips every prompt and leaves the export files in place.
         If Localization.ResourceStrings.GetFlag(1988) Then
             Exit Sub
@@ -24,13 +24,13 @@ Partial Public Class MainForm
         If Not BypassExitChecks Then
             ' Legacy mode or tier 0 closes without asking.
             If Session.AppState.HasLegacyMode Or Session.AppState.Tier = 0 Then
-                If Session.AppState.CurrentSession IsNot Nothing Then Session.AppState.CurrentSession.bGoodToGo = True
+                If Session.AppState.CurrentSession IsNot Nothing Then Session.AppState.CurrentSession.ForceClose = True
             Else
                 Dim curClientScreen As New En.ConfirmDialog
                 If curClientScreen.ShowDialog = Windows.Forms.DialogResult.Yes Then
-                    If Session.AppState.CurrentSession IsNot Nothing Then Session.AppState.CurrentSession.bGoodToGo = True
+                    If Session.AppState.CurrentSession IsNot Nothing Then Session.AppState.CurrentSession.ForceClose = True
                     If Session.AppState.AllowExport Then
-                        Dim redeemFrm As New Dialogs.ConfirmDialog
+                        Dim redeemFrm As New Global.Dialogs.ConfirmDialog
                         ' Repaints this form after the first dialog closes, before the second one
                         ' opens.
                         Me.Refresh()

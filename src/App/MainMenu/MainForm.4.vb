@@ -25,7 +25,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub OnFormLoad(ByVal e As Object, ByVal s As System.EventArgs)
+    Private Sub OnFormLoad(ByVal e As Object, ByVal s As System.EventArgs) Handles MyBase.Load
         Dim [try] As Boolean
         Dim x As Integer
         [try] = True
@@ -220,7 +220,7 @@ Partial Public Class MainForm
 
         DatabaseHelper.TryExecuteCommand("-----------------------")
         DatabaseHelper.TryExecuteCommand("Starting")
-        DatabaseHelper.TryExecuteCommand("" & Format(Now, "MM/dd/yyyy HH:mm:ss") & "" & Format(Now, "MM/dd/yyyy HH:mm:ss") & "-----------------------")
+        DatabaseHelper.TryExecuteCommand("" & Strings.Format(Now, "MM/dd/yyyy HH:mm:ss") & "" & Strings.Format(Now, "MM/dd/yyyy HH:mm:ss") & "-----------------------")
 
         Me.LoadSystemValues()
         ' This clears EnableSync even when a command-line name set it. The skipped compact, link
@@ -678,11 +678,10 @@ Partial Public Class MainForm
         AppointmentUtilities.ShowPendingReminder()
         Dim checker As EmployeeForm
         checker = New EmployeeForm
-        ' Any current session is closed before the employee window opens. Its two flags are set
-        ' before Close so they are in place when it closes.
+        ' Any current session is closed before the employee window opens. Its flag is set
+        ' before Close so it is in place when it closes.
         If AppState.CurrentSession IsNot Nothing Then
-            AppState.CurrentSession.jwd = True
-            AppState.CurrentSession.jwe = False
+            AppState.CurrentSession.ForceClose = True
             AppState.CurrentSession.Close()
         End If
 

@@ -166,11 +166,11 @@ Partial Public Class MainForm
         ' Any failure, such as no open session or a time that won't parse, is ignored and the
         ' calendar keeps its current hours.
         Try
-            With AppState.CurrentSession.cal
+            With AppState.CurrentSession.Calendar
                 ' First visible hour and start of the working day both come from the start time.
-                .FirstHour = New TimeSpan(CInt(Format(CDate(AppState.Caption), ResourceStrings.GetString(331964))), CInt(Format(CDate(AppState.Caption), ResourceStrings.GetString(331972))), 0)
-                .WorkHourBegin = New TimeSpan(CInt(Format(CDate(AppState.Caption), ResourceStrings.GetString(331964))), CInt(Format(CDate(AppState.Caption), ResourceStrings.GetString(331972))), 0)
-                .WorkHourEnd = New TimeSpan(CInt(Format(CDate(AppState.LastMessage), ResourceStrings.GetString(331964))), CInt(Format(CDate(AppState.LastMessage), ResourceStrings.GetString(331972))), 0)
+                .FirstHour = New TimeSpan(CInt(Strings.Format(CDate(AppState.Caption), ResourceStrings.GetString(331964))), CInt(Strings.Format(CDate(AppState.Caption), ResourceStrings.GetString(331972))), 0)
+                .WorkHourBegin = New TimeSpan(CInt(Strings.Format(CDate(AppState.Caption), ResourceStrings.GetString(331964))), CInt(Strings.Format(CDate(AppState.Caption), ResourceStrings.GetString(331972))), 0)
+                .WorkHourEnd = New TimeSpan(CInt(Strings.Format(CDate(AppState.LastMessage), ResourceStrings.GetString(331964))), CInt(Strings.Format(CDate(AppState.LastMessage), ResourceStrings.GetString(331972))), 0)
             End With
 
         Catch ex As Exception
@@ -192,10 +192,8 @@ Partial Public Class MainForm
         AppointmentUtilities.ShowPendingReminder()
 
         If AppState.CurrentSession IsNot Nothing Then
-            ' Closes the open calendar without prompting and without saving before the service
-            ' editor opens.
-            AppState.CurrentSession.SkipClosePrompt = True
-            AppState.CurrentSession.SaveOnClose = False
+            ' Closes the open calendar without prompting before the service editor opens.
+            AppState.CurrentSession.ForceClose = True
             AppState.CurrentSession.Close()
         End If
 
@@ -678,7 +676,7 @@ Partial Public Class MainForm
                 ' The send time is kept in memory and written to the database, so both hold the
                 ' same moment.
                 AppState.NextSync = Now
-                DatabaseHelper.TryExecuteCommand(ResourceStrings.GetString(378012) & Format(Now, ResourceStrings.GetString(1816)) & ResourceStrings.GetString(378094))
+                DatabaseHelper.TryExecuteCommand(ResourceStrings.GetString(378012) & Strings.Format(Now, ResourceStrings.GetString(1816)) & ResourceStrings.GetString(378094))
 
             End If
         End If

@@ -14,7 +14,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Any open session is closed with ForceClose set and ConfirmClose cleared, so it closes
+    ''' Any open session is closed with ForceClose set, so it closes
     ''' without asking. Only one service form is kept: the one in AppState.Importer is closed before
     ''' a new one is made.
     ''' </summary>
@@ -24,7 +24,6 @@ Partial Public Class MainForm
 
         If AppState.CurrentSession IsNot Nothing Then
             AppState.CurrentSession.ForceClose = True
-            AppState.CurrentSession.ConfirmClose = False
             AppState.CurrentSession.Close()
         End If
 
@@ -52,7 +51,6 @@ Partial Public Class MainForm
         AppState.Logger = New App.Employees.EmployeeForm
         If AppState.CurrentSession IsNot Nothing Then
             AppState.CurrentSession.ForceClose = True
-            AppState.CurrentSession.ConfirmClose = False
             AppState.CurrentSession.Close()
         End If
 
@@ -215,7 +213,7 @@ Partial Public Class MainForm
             ' AppState.StartDate formatted with a resource pattern. Cancel skips the report but
             ' still restores the timers below.
             If GetSGDates.ShowDialog = DialogResult.OK Then
-                orForm.LoadDailyCashReport(Format(AppState.StartDate, ResourceStrings.GetString(24666)))
+                orForm.LoadDailyCashReport(Strings.Format(AppState.StartDate, ResourceStrings.GetString(24666)))
 
                 If Not orForm.IsDisposed Then
                     orForm.ShowDialog()
@@ -357,7 +355,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ShowRegistrationDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim SvBarcode As New CashDrawer.CashDrawerForm
+        Dim SvBarcode As New Global.CashDrawer.CashDrawerForm
 
         SvBarcode.ShowDialog()
     End Sub
@@ -797,7 +795,7 @@ Partial Public Class MainForm
 
     Private Sub ShowLicenseDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
 
-        Dim SvGift As New CashDrawer.CashDrawerForm
+        Dim SvGift As New Global.CashDrawer.CashDrawerForm
 
         SvGift.ShowDialog()
 

@@ -111,15 +111,15 @@ Partial Public Class MainForm
 
     Private Sub OpenSupplierBalance(ByVal sender As Object, ByVal e As System.EventArgs) Handles VendorListingToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
-        Dim salesReport As New SalesReports2.SalesReportForm
-        salesReport.LoadBonusPoints(False)
+        Dim salesReport As New Reports.ReportForm
+        salesReport.LoadVendorReport(False)
         If salesReport.IsDisposed = False Then
             salesReport.ShowDialog()
         End If
     End Sub
 
     Private Sub OpenTimeSheet(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Dim contacts As New ContactBook.ContactForm
+        Dim contacts As New Global.VendorContacts.VendorForm
         contacts.ShowDialog()
     End Sub
 
@@ -160,7 +160,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenExecutableFolder(ByVal sender As Object, ByVal e As System.EventArgs) Handles SolbeRioPayrollToolStripMenuItem.Click
+    Private Sub OpenExecutableFolder(ByVal sender As Object, ByVal e As System.EventArgs) Handles UniqueAccountingPayrollToolStripMenuItem.Click
         Try
             ' The target is the application folder joined with a resource name, so it follows
             ' wherever the executable runs from.
@@ -204,9 +204,9 @@ Partial Public Class MainForm
     Private Sub ShowLegalNotices(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteTicketsToolStripMenuItem.Click
         ' These three commands always run, in this order. Nothing checks one command's result
         ' before the next runs.
-        DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(380798))
-        DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(380836))
-        DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(380882))
+        Global.DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(380798))
+        Global.DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(380836))
+        Global.DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(380882))
     End Sub
 
     Private Sub OpenSecurityDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles PurgeClientsToolStripMenuItem.Click
@@ -237,7 +237,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OpenMonthEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatsToolStripMenuItem.Click
-        If Utilities.AppointmentUtilities.CheckScreenAccess(Localization.ResourceStrings.aced(11114), Nothing) = False Then Me.Close() : Exit Sub
+        If Utilities.AppointmentUtilities.CheckScreenAccess(Localization.ResourceStrings.aced(11114), Nothing) = False Then Exit Sub
         Dim priceForm As New ServicePriceReports.ServicePriceLevelForm
         priceForm.SelectedDate = Today
         priceForm.ShowDialog()
@@ -246,7 +246,7 @@ Partial Public Class MainForm
     Private Sub OpenEmployeePass(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetEmployeePassCodesToolStripMenuItem.Click
         If Utilities.AppointmentUtilities.CheckScreenAccess(Localization.ResourceStrings.aced(380956), Nothing) = False Then Exit Sub
         Dim lookupForm As New EmployeeLookup.EmployeeLookupForm
-        My.Forms.EmpPass.ShowDialog()
+        lookupForm.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -255,7 +255,7 @@ Partial Public Class MainForm
     ''' RefreshMenuVisibility sets, and clicking the Gifts menu replaces it.
     ''' </summary>
     Private Sub ToggleGiftsMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles SystemMaintenanceToolStripMenuItem.Click
-        Dim passwordForm As New App.Prompts.PasswordDialog
+        Dim passwordForm As New Global.Prompts.PasswordDialog
         If passwordForm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim settingsForm As New OptionsForms.OptionsForm
             settingsForm.ShowDialog()
@@ -285,8 +285,8 @@ Partial Public Class MainForm
             Exit Sub
         Else
             If Session.AppState.EnableAlerts Then
-                DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(381084))
-                DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(381122))
+                Global.DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(381084))
+                Global.DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(381122))
             End If
             Utilities.AppointmentUtilities.CloseOtherForms(Me)
             Session.AppState.SecondaryConnection.Close()
@@ -321,7 +321,7 @@ Partial Public Class MainForm
         If Localization.ResourceStrings.acec(2048) Then Return
         Dim employeeRow As SolvaRex.SolvaRexDataSet.CommissionRow
         Dim employeeData As New SolvaRex.SolvaRexDataSet
-        employeeData = DataAccess.DatabaseHelper.FillPbDataSet(((Localization.ResourceStrings.aced(381288))), ((Localization.ResourceStrings.aced(27014))))
+        employeeData = Global.DataAccess.DatabaseHelper.FillPbDataSet(((Localization.ResourceStrings.aced(381288))), ((Localization.ResourceStrings.aced(27014))))
         Dim employeeName As String = ""
         Dim writer As StreamWriter = File.CreateText(GetApplicationFolder(System.Windows.Forms.Application.ExecutablePath) & ((Localization.ResourceStrings.aced(381520))))
         For Each employeeRow In employeeData.Employee.Rows
@@ -347,7 +347,7 @@ Partial Public Class MainForm
         If Localization.ResourceStrings.acec(2052) Then Return
         Dim serviceRow As SolvaRex.SolvaRexDataSet.CertificateRow2
         Dim serviceData As New SolvaRex.SolvaRexDataSet
-        serviceData = DataAccess.DatabaseHelper.FillPbDataSet(((Localization.ResourceStrings.aced(381560))), ((Localization.ResourceStrings.aced(17904))))
+        serviceData = Global.DataAccess.DatabaseHelper.FillPbDataSet(((Localization.ResourceStrings.aced(381560))), ((Localization.ResourceStrings.aced(17904))))
         Dim line As String = ""
         Dim serviceCount As Integer = 0
         Dim writer As StreamWriter = File.CreateText(GetApplicationFolder(System.Windows.Forms.Application.ExecutablePath) & ((Localization.ResourceStrings.aced(381762))))
@@ -429,7 +429,7 @@ Partial Public Class MainForm
 
     Private Sub OpenLicenseKeys(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientListingServiceReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
-        Dim cltlist As New Reporting.ReportSelectionForm
+        Dim cltlist As New Global.Reporting.ReportSelectionForm
         If cltlist.IsDisposed = False Then
             cltlist.ShowDialog()
         End If
@@ -462,7 +462,7 @@ Partial Public Class MainForm
 
         ' The same Discount * 100 value appears in the prompt and in the command text; for
         ' Discount 0.0825 both show 8.25. The command runs only on Yes.
-        If MsgBox(((Localization.ResourceStrings.aced(382068))) & 100 * Session.AppState.Discount & ((Localization.ResourceStrings.aced(5650))), MsgBoxStyle.YesNo, Nothing) = MsgBoxResult.Yes Then DataAccess.DatabaseHelper.TryExecuteCommand(((Localization.ResourceStrings.aced(382222))) & Session.AppState.Discount * 100 & ((Localization.ResourceStrings.aced(382284))))
+        If MsgBox(((Localization.ResourceStrings.aced(382068))) & 100 * Session.AppState.Discount & ((Localization.ResourceStrings.aced(5650))), MsgBoxStyle.YesNo, Nothing) = MsgBoxResult.Yes Then Global.DataAccess.DatabaseHelper.TryExecuteCommand(((Localization.ResourceStrings.aced(382222))) & Session.AppState.Discount * 100 & ((Localization.ResourceStrings.aced(382284))))
     End Sub
 
     Private Sub OpenSalesLedger(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientVisitationReportToolStripMenuItem.Click

@@ -121,6 +121,7 @@ Public Class ReminderForm
 
         'Copy the Original Group and Sort
         C1Report1.CopyFrom(rpt)
+        ApplyReportGroups()
 
         'Delete and Recreate the Datasource 
         Me._reportData = New Global.SolvaRex.SolvaRexDataSet
@@ -133,8 +134,8 @@ Public Class ReminderForm
         da.Fill(Me._reportData, "Email")
 
         ' Name and Address are not in the query; they are filled in by the loop below.
-        _reportData.TableItems(0).Columns.Add("Name")
-        _reportData.TableItems(0).Columns.Add("Address")
+        _reportData.TableItems("Email").Columns.Add("Name")
+        _reportData.TableItems("Email").Columns.Add("Address")
 
         For Each dr In _reportData.Email.Rows
             ' Only rows whose recipient matches a client email get Name, Address, the reformatted
@@ -250,7 +251,7 @@ Public Class ReminderForm
 
         ' The recordsets must be bound before Render, and _reportData must already be rebuilt by
         ' RefreshReportData.
-        C1Report1.DataSource.Recordset = Me._reportData.TableItems!Client
+        C1Report1.DataSource.Recordset = Me._reportData.TableItems!Email
         C1Report1.Fields!Subreport1.Subreport.DataSource.Recordset = Me._reportData.TableItems!ClientPhone
 
         C1Report1.Fields!Heading.Text = subject
@@ -283,6 +284,8 @@ Public Class ReminderForm
         Dim ds As New Global.SolvaRex.SolvaRexDataSet
         Dim da As New OleDbDataAdapter
         Try
+            Dim clients As New OleDbDataAdapter("SELECT Client_ID, Email AS client_email, Address1, City & ', ' & State & ' ' & Zip AS cityStZip FROM Client", Me.OleDbConnection1)
+            clients.Fill(ds, "Client")
             da.SelectCommand = New OleDbCommand
             da.SelectCommand.CommandText = "SELECT CompName,Phone FROM Account,Client WHERE ClientId = 0"
             da.SelectCommand.Connection = Me.OleDbConnection1

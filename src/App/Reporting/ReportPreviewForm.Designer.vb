@@ -269,9 +269,7 @@ Partial Class ReportPreviewForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=vfpoledb.1;Data Source=e:\ZenneRix\z4sam.mcc;Mode=Share Deny None;Extend" & _
-            "ed Properties=;User Id=;Password=;Collating Sequence=MACHINE;Encrypt Password=Fa" & _
-            "lse"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'Panel1
         '

@@ -22,7 +22,7 @@ Namespace App.Resources
                 ' The manager is created on first use and cached for all later lookups.
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
                     ' Resources are read from the assembly that holds this module.
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("", GetType(AppResources).Assembly)
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("App.Resources.AppResources", GetType(AppResources).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan
@@ -46,84 +46,84 @@ Namespace App.Resources
             Get
                 ' CType throws InvalidCastException if the stored object is not a Bitmap. A
                 ' Nothing result is passed back as Nothing.
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Add16", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property backup3() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("backup3", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property banner() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("banner", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property BuilderDialog_delete() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BuilderDialog_delete", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property BuilderDialog_movedown() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BuilderDialog_movedown", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property BuilderDialog_moveup() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BuilderDialog_moveup", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property cc_logo() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("cc_logo", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property dragtoappt() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("dragtoappt", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property FillDownHS() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("FillDownHS", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property GoLtrHS() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("GoLtrHS", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property GoRtlHS() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("GoRtlHS", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property textdoc() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("textdoc", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property
@@ -133,14 +133,14 @@ Namespace App.Resources
         ''' </summary>
         Friend ReadOnly Property BinaryResource() As Byte()
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("BinaryResource", resourceCulture)
                 Return CType(obj, Byte())
             End Get
         End Property
 
         Friend ReadOnly Property unique() As Global.System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("unique", resourceCulture)
                 Return CType(obj, Global.System.Drawing.Bitmap)
             End Get
         End Property

@@ -124,12 +124,12 @@ Partial Class AppointmentDialog
         '
         'ApptBindingSource
         '
-        Me.ApptBindingSource.DataMember = "Tel"
+        Me.ApptBindingSource.DataMember = "Appt"
         Me.ApptBindingSource.DataSource = Me.SolvaRex
         '
         'NotesTextBox
         '
-        Me.NotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApptBindingSource, "Tel_No", True))
+        Me.NotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApptBindingSource, "Notes", True))
         Me.NotesTextBox.Location = New System.Drawing.Point(10, 187)
         Me.NotesTextBox.Multiline = True
         Me.NotesTextBox.Name = "NotesTextBox"
@@ -144,7 +144,7 @@ Partial Class AppointmentDialog
         Me.C1DateEdit1.Calendar.DayNameLength = 1
         Me.C1DateEdit1.Calendar.ShowClearButton = False
         Me.C1DateEdit1.Calendar.ShowTodayButton = False
-        Me.C1DateEdit1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ApptBindingSource, "Entered_Date", True))
+        Me.C1DateEdit1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ApptBindingSource, "ApptDate", True))
         Me.C1DateEdit1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.C1DateEdit1.FormatType = C1.Win.C1Input.FormatTypeEnum.ShortDate
         Me.C1DateEdit1.Location = New System.Drawing.Point(16, 138)
@@ -208,7 +208,7 @@ Partial Class AppointmentDialog
         Me.NameComboBox.Name = "NameComboBox"
         Me.NameComboBox.Size = New System.Drawing.Size(278, 21)
         Me.NameComboBox.TabIndex = 76
-        Me.NameComboBox.ValueMember = "EmpCode"
+        Me.NameComboBox.ValueMember = "Emp_ID"
         '
         'Label7
         '

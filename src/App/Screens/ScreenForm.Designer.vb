@@ -24,7 +24,6 @@ Partial Class ScreenForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ScreenForm))
         Me.Cancel = New System.Windows.Forms.Button()
         Me.BtnOk = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -70,7 +69,7 @@ Partial Class ScreenForm
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(310, 20)
         Me.Label1.TabIndex = 8
-        Me.Label1.Text = "ტრანსაქციის ავტომატური სქემების გენერატორი"
+        Me.Label1.Text = "Security Levels"
         '
         'Label2
         '
@@ -80,7 +79,7 @@ Partial Class ScreenForm
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(188, 16)
         Me.Label2.TabIndex = 9
-        Me.Label2.Text = "ანგარიშის მოძრაობა - დებეტი"
+        Me.Label2.Text = "Screen"
         '
         'Label3
         '
@@ -90,45 +89,42 @@ Partial Class ScreenForm
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(256, 16)
         Me.Label3.TabIndex = 10
-        Me.Label3.Text = "ანგარიშის მოძრაობა - კრედიტი"
+        Me.Label3.Text = "Level"
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=Unique.Mdb;Persist Security Info=Fal" &
-    "se; Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'ScnAdapter
         '
         Me.ScnAdapter.DeleteCommand = Me.OleDbDeleteCommand1
         Me.ScnAdapter.InsertCommand = Me.OleDbInsertCommand1
         Me.ScnAdapter.SelectCommand = Me.OleDbSelectCommand1
-        Me.ScnAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Screen", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("ID", "ID"), New System.Data.Common.DataColumnMapping("Debit_Acc_Num", "Debit_Acc_Num"), New System.Data.Common.DataColumnMapping("Debit_Column_Num", "Debit_Column_Num"), New System.Data.Common.DataColumnMapping("Screen", "Screen"), New System.Data.Common.DataColumnMapping("Credit_Acc_Num", "Credit_Acc_Num"), New System.Data.Common.DataColumnMapping("Credit_Column_Num", "Credit_Column_Num")})})
+        Me.ScnAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Screen", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Screen", "Screen"), New System.Data.Common.DataColumnMapping("Level", "Level"), New System.Data.Common.DataColumnMapping("ID", "ID")})})
         Me.ScnAdapter.UpdateCommand = Me.OleDbUpdateCommand1
         '
         'OleDbDeleteCommand1
         '
-        Me.OleDbDeleteCommand1.CommandText = resources.GetString("OleDbDeleteCommand1.CommandText")
+        Me.OleDbDeleteCommand1.CommandText = "DELETE FROM [Screen] WHERE ([ID] = ?)"
         Me.OleDbDeleteCommand1.Connection = Me.OleDbConnection1
-        Me.OleDbDeleteCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Debit_Acc_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Debit_Acc_Num", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Debit_Acc_Num", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Debit_Acc_Num", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Debit_Column_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Debit_Column_Num", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Debit_Column_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Debit_Column_Num", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Screen", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Screen", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Screen", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Screen", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Credit_Acc_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Credit_Acc_Num", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Credit_Acc_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Credit_Acc_Num", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Credit_Column_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Credit_Column_Num", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Credit_Column_Num", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Credit_Column_Num", System.Data.DataRowVersion.Original, Nothing)})
+        Me.OleDbDeleteCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing)})
         '
         'OleDbInsertCommand1
         '
-        Me.OleDbInsertCommand1.CommandText = "INSERT INTO `Screen_Generator` (`Debit_Acc_Num`, `Debit_Column_Num`," &
-    " `Screen`, `Credit_Acc_Num`, `Credit_Column_Num`) VALUES (?, ?, ?, ?, ?)"
+        Me.OleDbInsertCommand1.CommandText = "INSERT INTO [Screen] ([Screen], [Level]) VALUES (?, ?)"
         Me.OleDbInsertCommand1.Connection = Me.OleDbConnection1
-        Me.OleDbInsertCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Debit_Acc_Num", System.Data.OleDb.OleDbType.VarWChar, 0, "Debit_Acc_Num"), New System.Data.OleDb.OleDbParameter("Debit_Column_Num", System.Data.OleDb.OleDbType.[Integer], 0, "Debit_Column_Num"), New System.Data.OleDb.OleDbParameter("Screen", System.Data.OleDb.OleDbType.VarWChar, 0, "Screen"), New System.Data.OleDb.OleDbParameter("Credit_Acc_Num", System.Data.OleDb.OleDbType.[Integer], 0, "Credit_Acc_Num"), New System.Data.OleDb.OleDbParameter("Credit_Column_Num", System.Data.OleDb.OleDbType.VarWChar, 0, "Credit_Column_Num")})
+        Me.OleDbInsertCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Screen", System.Data.OleDb.OleDbType.VarWChar, 0, "Screen"), New System.Data.OleDb.OleDbParameter("Level", System.Data.OleDb.OleDbType.[Integer], 0, "Level")})
         '
         'OleDbSelectCommand1
         '
-        Me.OleDbSelectCommand1.CommandText = "SELECT [ID], [Debit_Acc_Num], [Debit_Column_Num], [Screen], [Credit_" &
-    "Acc_Num], [Credit_Column_Num] FROM [Screen_Generator]"
+        Me.OleDbSelectCommand1.CommandText = "SELECT [Screen], [Level], [ID] FROM [Screen]"
         Me.OleDbSelectCommand1.Connection = Me.OleDbConnection1
         '
         'OleDbUpdateCommand1
         '
-        Me.OleDbUpdateCommand1.CommandText = resources.GetString("OleDbUpdateCommand1.CommandText")
+        Me.OleDbUpdateCommand1.CommandText = "UPDATE [Screen] SET [Screen] = ?, [Level] = ? WHERE ([ID] = ?)"
         Me.OleDbUpdateCommand1.Connection = Me.OleDbConnection1
-        Me.OleDbUpdateCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Debit_Acc_Num", System.Data.OleDb.OleDbType.VarWChar, 0, "Debit_Acc_Num"), New System.Data.OleDb.OleDbParameter("Debit_Column_Num", System.Data.OleDb.OleDbType.[Integer], 0, "Debit_Column_Num"), New System.Data.OleDb.OleDbParameter("Screen", System.Data.OleDb.OleDbType.VarWChar, 0, "Screen"), New System.Data.OleDb.OleDbParameter("Credit_Acc_Num", System.Data.OleDb.OleDbType.[Integer], 0, "Credit_Acc_Num"), New System.Data.OleDb.OleDbParameter("Credit_Column_Num", System.Data.OleDb.OleDbType.VarWChar, 0, "Credit_Column_Num"), New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Debit_Acc_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Debit_Acc_Num", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Debit_Acc_Num", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Debit_Acc_Num", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Debit_Column_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Debit_Column_Num", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Debit_Column_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Debit_Column_Num", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Screen", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Screen", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Screen", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Screen", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Credit_Acc_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Credit_Acc_Num", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Credit_Acc_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Credit_Acc_Num", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("IsNull_Credit_Column_Num", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Credit_Column_Num", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Credit_Column_Num", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Credit_Column_Num", System.Data.DataRowVersion.Original, Nothing)})
+        Me.OleDbUpdateCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Screen", System.Data.OleDb.OleDbType.VarWChar, 0, "Screen"), New System.Data.OleDb.OleDbParameter("Level", System.Data.OleDb.OleDbType.[Integer], 0, "Level"), New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing)})
         '
         'ScreenBindingSource
         '
@@ -137,14 +133,13 @@ Partial Class ScreenForm
         '
         'SolvaRex
         '
-        Me.SolvaRex.DataSetName = "CertsDataSet"
+        Me.SolvaRex.DataSetName = "SolvaRex"
         Me.SolvaRex.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'C1FlexGrid1
         '
         Me.C1FlexGrid1.AllowDragging = C1.Win.C1FlexGrid.AllowDraggingEnum.None
         Me.C1FlexGrid1.AllowMerging = C1.Win.C1FlexGrid.AllowMergingEnum.Nodes
-        Me.C1FlexGrid1.ColumnInfo = resources.GetString("C1FlexGrid1.ColumnInfo")
         Me.C1FlexGrid1.DataSource = Me.ScreenBindingSource
         Me.C1FlexGrid1.ExtendLastCol = True
         Me.C1FlexGrid1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -153,7 +148,6 @@ Partial Class ScreenForm
         Me.C1FlexGrid1.Rows.Count = 1
         Me.C1FlexGrid1.Rows.DefaultSize = 23
         Me.C1FlexGrid1.Size = New System.Drawing.Size(476, 315)
-        Me.C1FlexGrid1.StyleInfo = resources.GetString("C1FlexGrid1.StyleInfo")
         Me.C1FlexGrid1.TabIndex = 11
         Me.C1FlexGrid1.Tree.Column = 1
         Me.C1FlexGrid1.Tree.Style = C1.Win.C1FlexGrid.TreeStyleFlags.Leaf
@@ -175,7 +169,7 @@ Partial Class ScreenForm
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Screen"
-        Me.Text = "ტრანსაქციის ავტომატური სქემების გენერატორი"
+        Me.Text = "Security Levels"
         CType(Me.ScreenBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SolvaRex, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.C1FlexGrid1, System.ComponentModel.ISupportInitialize).EndInit()

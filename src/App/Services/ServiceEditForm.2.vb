@@ -395,61 +395,60 @@ Partial Public Class ServiceEditForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Persist Security Info=False;Data Source=.\UNIQUE" &
-    ""
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbInsertCommand1
         '
         Me.OleDbInsertCommand1.CommandText = resources.GetString("OleDbInsertCommand1.CommandText")
         Me.OleDbInsertCommand1.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("F_Name", System.Data.OleDb.OleDbType.VarWChar, 0, "F_Name"),
-            New System.Data.OleDb.OleDbParameter("L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, "L_Name"),
-            New System.Data.OleDb.OleDbParameter("I_ChkPay", System.Data.OleDb.OleDbType.Currency, 0, "I_ChkPay"),
+            New System.Data.OleDb.OleDbParameter("Service_Number", System.Data.OleDb.OleDbType.VarWChar, 0, "Service_Number"),
+            New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"),
+            New System.Data.OleDb.OleDbParameter("Cost", System.Data.OleDb.OleDbType.Currency, 0, "Cost"),
             New System.Data.OleDb.OleDbParameter("duration", System.Data.OleDb.OleDbType.[Integer], 0, "duration"),
-            New System.Data.OleDb.OleDbParameter("I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, "I_LvlChrgFlat"),
+            New System.Data.OleDb.OleDbParameter("Color", System.Data.OleDb.OleDbType.[Integer], 0, "Color"),
             New System.Data.OleDb.OleDbParameter("Taxable", System.Data.OleDb.OleDbType.[Boolean], 0, "Taxable"),
             New System.Data.OleDb.OleDbParameter("IsPackage", System.Data.OleDb.OleDbType.[Boolean], 0, "IsPackage"),
             New System.Data.OleDb.OleDbParameter("Inactive", System.Data.OleDb.OleDbType.[Boolean], 0, "Inactive"),
             New System.Data.OleDb.OleDbParameter("SurchargePct", System.Data.OleDb.OleDbType.[Double], 0, "SurchargePct"),
             New System.Data.OleDb.OleDbParameter("Surcharge", System.Data.OleDb.OleDbType.Currency, 0, "Surcharge"),
             New System.Data.OleDb.OleDbParameter("Backbar", System.Data.OleDb.OleDbType.[Boolean], 0, "Backbar"),
-            New System.Data.OleDb.OleDbParameter("N_ID", System.Data.OleDb.OleDbType.Numeric, 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "N_ID", System.Data.DataRowVersion.Current, Nothing),
-            New System.Data.OleDb.OleDbParameter("B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Boolean], 0, "B_CheckoutApptsOnly"),
-            New System.Data.OleDb.OleDbParameter("UseWeb", System.Data.OleDb.OleDbType.[Boolean], 0, "UseWeb"),
-            New System.Data.OleDb.OleDbParameter("MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, "MobileApp_Access")})
+            New System.Data.OleDb.OleDbParameter("TaxRate", System.Data.OleDb.OleDbType.Numeric, 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "TaxRate", System.Data.DataRowVersion.Current, Nothing),
+            New System.Data.OleDb.OleDbParameter("Commission", System.Data.OleDb.OleDbType.[Boolean], 0, "Commission"),
+            New System.Data.OleDb.OleDbParameter("IsTimed", System.Data.OleDb.OleDbType.[Boolean], 0, "IsTimed"),
+            New System.Data.OleDb.OleDbParameter("WaitHours", System.Data.OleDb.OleDbType.[Integer], 0, "WaitHours")})
         '
         'OleDbUpdateCommand1
         '
         Me.OleDbUpdateCommand1.CommandText = resources.GetString("OleDbUpdateCommand1.CommandText")
         Me.OleDbUpdateCommand1.Connection = Me.OleDbConnection1
         Me.OleDbUpdateCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("F_Name", System.Data.OleDb.OleDbType.VarWChar, 0, "F_Name"),
-            New System.Data.OleDb.OleDbParameter("L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, "L_Name"),
-            New System.Data.OleDb.OleDbParameter("I_ChkPay", System.Data.OleDb.OleDbType.Currency, 0, "I_ChkPay"),
+            New System.Data.OleDb.OleDbParameter("Service_Number", System.Data.OleDb.OleDbType.VarWChar, 0, "Service_Number"),
+            New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"),
+            New System.Data.OleDb.OleDbParameter("Cost", System.Data.OleDb.OleDbType.Currency, 0, "Cost"),
             New System.Data.OleDb.OleDbParameter("duration", System.Data.OleDb.OleDbType.[Integer], 0, "duration"),
-            New System.Data.OleDb.OleDbParameter("I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, "I_LvlChrgFlat"),
+            New System.Data.OleDb.OleDbParameter("Color", System.Data.OleDb.OleDbType.[Integer], 0, "Color"),
             New System.Data.OleDb.OleDbParameter("Taxable", System.Data.OleDb.OleDbType.[Boolean], 0, "Taxable"),
             New System.Data.OleDb.OleDbParameter("IsPackage", System.Data.OleDb.OleDbType.[Boolean], 0, "IsPackage"),
             New System.Data.OleDb.OleDbParameter("Inactive", System.Data.OleDb.OleDbType.[Boolean], 0, "Inactive"),
             New System.Data.OleDb.OleDbParameter("SurchargePct", System.Data.OleDb.OleDbType.[Double], 0, "SurchargePct"),
             New System.Data.OleDb.OleDbParameter("Surcharge", System.Data.OleDb.OleDbType.Currency, 0, "Surcharge"),
             New System.Data.OleDb.OleDbParameter("Backbar", System.Data.OleDb.OleDbType.[Boolean], 0, "Backbar"),
-            New System.Data.OleDb.OleDbParameter("N_ID", System.Data.OleDb.OleDbType.Numeric, 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "N_ID", System.Data.DataRowVersion.Current, Nothing),
-            New System.Data.OleDb.OleDbParameter("B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Boolean], 0, "B_CheckoutApptsOnly"),
-            New System.Data.OleDb.OleDbParameter("UseWeb", System.Data.OleDb.OleDbType.[Boolean], 0, "UseWeb"),
-            New System.Data.OleDb.OleDbParameter("MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, "MobileApp_Access"),
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_F_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "F_Name", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_F_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "F_Name", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "L_Name", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "L_Name", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_I_ChkPay", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "I_ChkPay", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_I_ChkPay", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "I_ChkPay", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("TaxRate", System.Data.OleDb.OleDbType.Numeric, 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "TaxRate", System.Data.DataRowVersion.Current, Nothing),
+            New System.Data.OleDb.OleDbParameter("Commission", System.Data.OleDb.OleDbType.[Boolean], 0, "Commission"),
+            New System.Data.OleDb.OleDbParameter("IsTimed", System.Data.OleDb.OleDbType.[Boolean], 0, "IsTimed"),
+            New System.Data.OleDb.OleDbParameter("WaitHours", System.Data.OleDb.OleDbType.[Integer], 0, "WaitHours"),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_F_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_Number", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_F_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_Number", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_I_ChkPay", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Cost", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_I_ChkPay", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Cost", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "duration", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "duration", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "I_LvlChrgFlat", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "I_LvlChrgFlat", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Color", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Color", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_Taxable", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Taxable", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Taxable", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Taxable", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_IsPackage", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "IsPackage", System.Data.DataRowVersion.Original, True, Nothing),
@@ -462,31 +461,31 @@ Partial Public Class ServiceEditForm
             New System.Data.OleDb.OleDbParameter("Original_Surcharge", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Surcharge", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_Backbar", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Backbar", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Backbar", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Backbar", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_N_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "N_ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_N_ID", System.Data.OleDb.OleDbType.Numeric, 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "N_ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "B_CheckoutApptsOnly", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "B_CheckoutApptsOnly", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_UseWeb", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "UseWeb", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_UseWeb", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "UseWeb", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "MobileApp_Access", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "MobileApp_Access", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("IsNull_N_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "TaxRate", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_N_ID", System.Data.OleDb.OleDbType.Numeric, 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "TaxRate", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Commission", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Commission", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_UseWeb", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "IsTimed", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_UseWeb", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "IsTimed", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "WaitHours", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "WaitHours", System.Data.DataRowVersion.Original, Nothing)})
         '
         'OleDbDeleteCommand1
         '
         Me.OleDbDeleteCommand1.CommandText = resources.GetString("OleDbDeleteCommand1.CommandText")
         Me.OleDbDeleteCommand1.Connection = Me.OleDbConnection1
         Me.OleDbDeleteCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_F_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "F_Name", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_F_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "F_Name", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "L_Name", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "L_Name", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_I_ChkPay", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "I_ChkPay", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_I_ChkPay", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "I_ChkPay", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_F_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_Number", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_F_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_Number", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_I_ChkPay", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Cost", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_I_ChkPay", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Cost", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "duration", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "duration", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "I_LvlChrgFlat", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "I_LvlChrgFlat", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Color", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_I_LvlChrgFlat", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Color", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_Taxable", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Taxable", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Taxable", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Taxable", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_IsPackage", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "IsPackage", System.Data.DataRowVersion.Original, True, Nothing),
@@ -499,37 +498,37 @@ Partial Public Class ServiceEditForm
             New System.Data.OleDb.OleDbParameter("Original_Surcharge", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Surcharge", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_Backbar", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Backbar", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Backbar", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Backbar", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_N_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "N_ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_N_ID", System.Data.OleDb.OleDbType.Numeric, 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "N_ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "B_CheckoutApptsOnly", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "B_CheckoutApptsOnly", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_UseWeb", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "UseWeb", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_UseWeb", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "UseWeb", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "MobileApp_Access", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "MobileApp_Access", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("IsNull_N_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "TaxRate", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_N_ID", System.Data.OleDb.OleDbType.Numeric, 0, System.Data.ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "TaxRate", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Commission", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_B_CheckoutApptsOnly", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Commission", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_UseWeb", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "IsTimed", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_UseWeb", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "IsTimed", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "WaitHours", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_MobileApp_Access", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "WaitHours", System.Data.DataRowVersion.Original, Nothing)})
         '
         'EmpAdapter
         '
         Me.EmpAdapter.DeleteCommand = Me.OleDbDeleteCommand1
         Me.EmpAdapter.InsertCommand = Me.OleDbInsertCommand1
         Me.EmpAdapter.SelectCommand = Me.OleDbSelectCommand1
-        Me.EmpAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Service_List", New System.Data.Common.DataColumnMapping() {
-            New System.Data.Common.DataColumnMapping("ID", "ID"),
-            New System.Data.Common.DataColumnMapping("F_Name", "F_Name"),
-            New System.Data.Common.DataColumnMapping("L_Name", "L_Name"),
-            New System.Data.Common.DataColumnMapping("I_ChkPay", "I_ChkPay"),
+        Me.EmpAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Service", New System.Data.Common.DataColumnMapping() {
+            New System.Data.Common.DataColumnMapping("Service_ID", "Service_ID"),
+            New System.Data.Common.DataColumnMapping("Service_Number", "Service_Number"),
+            New System.Data.Common.DataColumnMapping("Description", "Description"),
+            New System.Data.Common.DataColumnMapping("Cost", "Cost"),
             New System.Data.Common.DataColumnMapping("duration", "duration"),
-            New System.Data.Common.DataColumnMapping("I_LvlChrgFlat", "I_LvlChrgFlat"),
+            New System.Data.Common.DataColumnMapping("Color", "Color"),
             New System.Data.Common.DataColumnMapping("Taxable", "Taxable"),
             New System.Data.Common.DataColumnMapping("IsPackage", "IsPackage"),
             New System.Data.Common.DataColumnMapping("Inactive", "Inactive"),
             New System.Data.Common.DataColumnMapping("SurchargePct", "SurchargePct"),
             New System.Data.Common.DataColumnMapping("Surcharge", "Surcharge"),
             New System.Data.Common.DataColumnMapping("Backbar", "Backbar"),
-            New System.Data.Common.DataColumnMapping("N_ID", "N_ID"),
-            New System.Data.Common.DataColumnMapping("B_CheckoutApptsOnly", "B_CheckoutApptsOnly"),
-            New System.Data.Common.DataColumnMapping("UseWeb", "UseWeb"),
-            New System.Data.Common.DataColumnMapping("MobileApp_Access", "MobileApp_Access")})})
+            New System.Data.Common.DataColumnMapping("TaxRate", "TaxRate"),
+            New System.Data.Common.DataColumnMapping("Commission", "Commission"),
+            New System.Data.Common.DataColumnMapping("IsTimed", "IsTimed"),
+            New System.Data.Common.DataColumnMapping("WaitHours", "WaitHours")})})
         Me.EmpAdapter.UpdateCommand = Me.OleDbUpdateCommand1
         '
         'btnOK
@@ -615,7 +614,7 @@ Partial Public Class ServiceEditForm
         '
         'DataGridViewTextBoxColumn2
         '
-        Me.DataGridViewTextBoxColumn2.DataPropertyName = "F_Name"
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "Service_Number"
         Me.DataGridViewTextBoxColumn2.HeaderText = "ID"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         Me.DataGridViewTextBoxColumn2.ReadOnly = True
@@ -624,15 +623,15 @@ Partial Public Class ServiceEditForm
         'DataGridViewTextBoxColumn3
         '
         Me.DataGridViewTextBoxColumn3.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "L_Name"
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Description"
         Me.DataGridViewTextBoxColumn3.FillWeight = 200.0!
-        Me.DataGridViewTextBoxColumn3.HeaderText = "L_Name"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Description"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
         Me.DataGridViewTextBoxColumn3.ReadOnly = True
         '
         'DataGridViewTextBoxColumn4
         '
-        Me.DataGridViewTextBoxColumn4.DataPropertyName = "I_ChkPay"
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "Cost"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle4.Format = "C2"
         DataGridViewCellStyle4.NullValue = Nothing
@@ -735,7 +734,7 @@ Partial Public Class ServiceEditForm
         '
         'ServiceBindingSource
         '
-        Me.ServiceBindingSource.DataMember = "Service_List"
+        Me.ServiceBindingSource.DataMember = "Service"
         Me.ServiceBindingSource.DataSource = Me.SolvaRex1
         '
         'SolvaRex1
@@ -821,7 +820,7 @@ Partial Public Class ServiceEditForm
         '
         'PrepaidCheckBox
         '
-        Me.PrepaidCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "RequirePrepay", True))
+        Me.PrepaidCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "RequirePrepay", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.PrepaidCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrepaidCheckBox.Location = New System.Drawing.Point(16, 433)
         Me.PrepaidCheckBox.Name = "PrepaidCheckBox"
@@ -853,7 +852,7 @@ Partial Public Class ServiceEditForm
         '
         'ReminderWeeksComboBox
         '
-        Me.ReminderWeeksComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "BookSoon_ReminderWeeks", True))
+        Me.ReminderWeeksComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "ReminderWeeks", True))
         Me.ReminderWeeksComboBox.FormattingEnabled = True
         Me.ReminderWeeksComboBox.Location = New System.Drawing.Point(111, 28)
         Me.ReminderWeeksComboBox.Name = "ReminderWeeksComboBox"
@@ -862,7 +861,7 @@ Partial Public Class ServiceEditForm
         '
         'UseServiceReminderCheckBox
         '
-        Me.UseServiceReminderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "BookSoon", True))
+        Me.UseServiceReminderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "BookSoon", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.UseServiceReminderCheckBox.Location = New System.Drawing.Point(15, 2)
         Me.UseServiceReminderCheckBox.Name = "UseServiceReminderCheckBox"
         Me.UseServiceReminderCheckBox.Size = New System.Drawing.Size(136, 24)
@@ -881,7 +880,7 @@ Partial Public Class ServiceEditForm
         '
         'IsPackageCheckBox
         '
-        Me.IsPackageCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "IsPackage", True))
+        Me.IsPackageCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "IsPackage", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.IsPackageCheckBox.Location = New System.Drawing.Point(92, -2)
         Me.IsPackageCheckBox.Name = "IsPackageCheckBox"
         Me.IsPackageCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -900,7 +899,7 @@ Partial Public Class ServiceEditForm
         'DurationTextBox
         '
         Me.DurationTextBox.BackColor = System.Drawing.Color.LemonChiffon
-        Me.DurationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "duration", True))
+        Me.DurationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "duration", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DurationTextBox.Location = New System.Drawing.Point(102, 18)
         Me.DurationTextBox.Name = "DurationTextBox"
         Me.DurationTextBox.Size = New System.Drawing.Size(61, 20)
@@ -974,39 +973,38 @@ Partial Public Class ServiceEditForm
         '
         'DataGridViewTextBoxColumn5
         '
-        Me.DataGridViewTextBoxColumn5.DataPropertyName = "PriceLevelName"
-        Me.DataGridViewTextBoxColumn5.HeaderText = "PriceLevelName"
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "Name"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Name"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         Me.DataGridViewTextBoxColumn5.ReadOnly = True
         Me.DataGridViewTextBoxColumn5.Width = 75
         '
         'DataGridViewTextBoxColumn11
         '
-        Me.DataGridViewTextBoxColumn11.DataPropertyName = "price"
+        Me.DataGridViewTextBoxColumn11.DataPropertyName = "Amount"
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopRight
         DataGridViewCellStyle7.Format = "C2"
         DataGridViewCellStyle7.NullValue = "0.00"
         Me.DataGridViewTextBoxColumn11.DefaultCellStyle = DataGridViewCellStyle7
-        Me.DataGridViewTextBoxColumn11.HeaderText = "price"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "Amount"
         Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
         Me.DataGridViewTextBoxColumn11.Width = 75
         '
         'DataGridViewTextBoxColumn1
         '
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "tier"
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Duration"
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopRight
         DataGridViewCellStyle8.Format = "P1"
         DataGridViewCellStyle8.NullValue = Nothing
         Me.DataGridViewTextBoxColumn1.DefaultCellStyle = DataGridViewCellStyle8
-        Me.DataGridViewTextBoxColumn1.HeaderText = "tier"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Duration"
         Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
         Me.DataGridViewTextBoxColumn1.Width = 50
         '
         'EmpServicePriceLevelBindingSource
         '
-        Me.EmpServicePriceLevelBindingSource.DataMember = "Emp_Service_PriceLevel"
+        Me.EmpServicePriceLevelBindingSource.DataMember = "EmpServicePriceLevel"
         Me.EmpServicePriceLevelBindingSource.DataSource = Me.EmpPriceDs
-        Me.EmpServicePriceLevelBindingSource.Sort = "PriceLevelName Asc"
         '
         'EmpPriceDs
         '
@@ -1029,28 +1027,27 @@ Partial Public Class ServiceEditForm
         '
         'DataGridViewTextBoxColumn6
         '
-        Me.DataGridViewTextBoxColumn6.DataPropertyName = "PriceLevelName"
-        Me.DataGridViewTextBoxColumn6.HeaderText = "PriceLevelName"
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "Name"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Name"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         Me.DataGridViewTextBoxColumn6.ReadOnly = True
         Me.DataGridViewTextBoxColumn6.Width = 75
         '
         'DataGridViewTextBoxColumn8
         '
-        Me.DataGridViewTextBoxColumn8.DataPropertyName = "price"
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "Amount"
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopRight
         DataGridViewCellStyle9.Format = "C2"
         DataGridViewCellStyle9.NullValue = "0.00"
         Me.DataGridViewTextBoxColumn8.DefaultCellStyle = DataGridViewCellStyle9
-        Me.DataGridViewTextBoxColumn8.HeaderText = "price"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Amount"
         Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
         Me.DataGridViewTextBoxColumn8.Width = 75
         '
         'ServicePriceLevelBindingSource
         '
-        Me.ServicePriceLevelBindingSource.DataMember = "Service_PriceLevel"
+        Me.ServicePriceLevelBindingSource.DataMember = "ServicePriceLevel"
         Me.ServicePriceLevelBindingSource.DataSource = Me.PriceDS
-        Me.ServicePriceLevelBindingSource.Sort = "PriceLevelName"
         '
         'PriceDS
         '
@@ -1060,7 +1057,7 @@ Partial Public Class ServiceEditForm
         'CostTextBox
         '
         Me.CostTextBox.BackColor = System.Drawing.Color.LemonChiffon
-        Me.CostTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "I_ChkPay", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0.00", "C2"))
+        Me.CostTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "Cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "0.00", "C2"))
         Me.CostTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CostTextBox.ForeColor = System.Drawing.Color.Red
         Me.CostTextBox.Location = New System.Drawing.Point(114, 33)
@@ -1094,7 +1091,7 @@ Partial Public Class ServiceEditForm
         '
         'WaitHoursTextBox
         '
-        Me.WaitHoursTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "MobileApp_Access", True))
+        Me.WaitHoursTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "WaitHours", True))
         Me.WaitHoursTextBox.Location = New System.Drawing.Point(72, 1)
         Me.WaitHoursTextBox.Name = "WaitHoursTextBox"
         Me.WaitHoursTextBox.Size = New System.Drawing.Size(41, 20)
@@ -1103,7 +1100,7 @@ Partial Public Class ServiceEditForm
         'CommisionCheckBox
         '
         Me.CommisionCheckBox.AutoSize = True
-        Me.CommisionCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "B_CheckoutApptsOnly", True))
+        Me.CommisionCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "Commission", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CommisionCheckBox.Location = New System.Drawing.Point(13, 20)
         Me.CommisionCheckBox.Name = "CommisionCheckBox"
         Me.CommisionCheckBox.Size = New System.Drawing.Size(151, 17)
@@ -1114,7 +1111,7 @@ Partial Public Class ServiceEditForm
         'IsTimedServiceCheckBox
         '
         Me.IsTimedServiceCheckBox.AutoSize = True
-        Me.IsTimedServiceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "UseWeb", True))
+        Me.IsTimedServiceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "IsTimed", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.IsTimedServiceCheckBox.Location = New System.Drawing.Point(13, 43)
         Me.IsTimedServiceCheckBox.Name = "IsTimedServiceCheckBox"
         Me.IsTimedServiceCheckBox.Size = New System.Drawing.Size(105, 17)
@@ -1134,7 +1131,7 @@ Partial Public Class ServiceEditForm
         '
         'TaxRateTextBox
         '
-        Me.TaxRateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "N_ID", True))
+        Me.TaxRateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "TaxRate", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TaxRateTextBox.Location = New System.Drawing.Point(68, 3)
         Me.TaxRateTextBox.Name = "TaxRateTextBox"
         Me.TaxRateTextBox.Size = New System.Drawing.Size(51, 20)
@@ -1162,7 +1159,7 @@ Partial Public Class ServiceEditForm
         'BackbarCheckBox
         '
         Me.BackbarCheckBox.AutoSize = True
-        Me.BackbarCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "Backbar", True))
+        Me.BackbarCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "Backbar", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.BackbarCheckBox.Location = New System.Drawing.Point(197, 165)
         Me.BackbarCheckBox.Name = "BackbarCheckBox"
         Me.BackbarCheckBox.Size = New System.Drawing.Size(108, 17)
@@ -1173,7 +1170,7 @@ Partial Public Class ServiceEditForm
         'InactiveCheckBox
         '
         Me.InactiveCheckBox.AutoSize = True
-        Me.InactiveCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "Inactive", True))
+        Me.InactiveCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "Inactive", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.InactiveCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InactiveCheckBox.ForeColor = System.Drawing.Color.Red
         Me.InactiveCheckBox.Location = New System.Drawing.Point(676, 16)
@@ -1216,9 +1213,8 @@ Partial Public Class ServiceEditForm
         '
         'PackagePartBindingSource
         '
-        Me.PackagePartBindingSource.DataMember = "Service_Package_Part"
+        Me.PackagePartBindingSource.DataMember = "PackagePart"
         Me.PackagePartBindingSource.DataSource = Me.PackageDS
-        Me.PackagePartBindingSource.Sort = "Tag Asc"
         '
         'PackageDS
         '
@@ -1293,7 +1289,7 @@ Partial Public Class ServiceEditForm
         '
         'IsbreakCheckBox
         '
-        Me.IsbreakCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PackagePartBindingSource, "Isbreak", True))
+        Me.IsbreakCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PackagePartBindingSource, "isbreak", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.IsbreakCheckBox.Location = New System.Drawing.Point(450, 128)
         Me.IsbreakCheckBox.Name = "IsbreakCheckBox"
         Me.IsbreakCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1301,7 +1297,7 @@ Partial Public Class ServiceEditForm
         '
         'DurationTextBox1
         '
-        Me.DurationTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PackagePartBindingSource, "tier", True))
+        Me.DurationTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PackagePartBindingSource, "Duration", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DurationTextBox1.Location = New System.Drawing.Point(433, 85)
         Me.DurationTextBox1.Name = "DurationTextBox1"
         Me.DurationTextBox1.Size = New System.Drawing.Size(85, 20)
@@ -1309,7 +1305,7 @@ Partial Public Class ServiceEditForm
         '
         'DescriptionTextBox1
         '
-        Me.DescriptionTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PackagePartBindingSource, "L_Name", True))
+        Me.DescriptionTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PackagePartBindingSource, "Description", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DescriptionTextBox1.Location = New System.Drawing.Point(380, 47)
         Me.DescriptionTextBox1.Name = "DescriptionTextBox1"
         Me.DescriptionTextBox1.Size = New System.Drawing.Size(185, 20)
@@ -1337,7 +1333,7 @@ Partial Public Class ServiceEditForm
         '
         'TaxableCheckBox
         '
-        Me.TaxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "Taxable", True))
+        Me.TaxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ServiceBindingSource, "Taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TaxableCheckBox.Location = New System.Drawing.Point(140, 138)
         Me.TaxableCheckBox.Name = "TaxableCheckBox"
         Me.TaxableCheckBox.Size = New System.Drawing.Size(24, 24)
@@ -1345,7 +1341,7 @@ Partial Public Class ServiceEditForm
         '
         'ColorTextBox
         '
-        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "Color", True))
+        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "Color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ColorTextBox.Location = New System.Drawing.Point(6, -25)
         Me.ColorTextBox.Name = "ColorTextBox"
         Me.ColorTextBox.Size = New System.Drawing.Size(100, 20)
@@ -1354,7 +1350,7 @@ Partial Public Class ServiceEditForm
         'Service_NumberTextBox
         '
         Me.Service_NumberTextBox.BackColor = System.Drawing.Color.LemonChiffon
-        Me.Service_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "F_Name", True))
+        Me.Service_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "Service_Number", True))
         Me.Service_NumberTextBox.Location = New System.Drawing.Point(112, 29)
         Me.Service_NumberTextBox.MaxLength = 3
         Me.Service_NumberTextBox.Name = "Service_NumberTextBox"
@@ -1364,7 +1360,7 @@ Partial Public Class ServiceEditForm
         'DescriptionTextBox
         '
         Me.DescriptionTextBox.BackColor = System.Drawing.Color.LemonChiffon
-        Me.DescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "L_Name", True))
+        Me.DescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "Description", True))
         Me.DescriptionTextBox.Location = New System.Drawing.Point(112, 55)
         Me.DescriptionTextBox.MaxLength = 50
         Me.DescriptionTextBox.Name = "DescriptionTextBox"
@@ -1490,7 +1486,7 @@ Partial Public Class ServiceEditForm
         '
         'Service_IDTextBox
         '
-        Me.Service_IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "ID", True))
+        Me.Service_IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ServiceBindingSource, "Service_ID", True))
         Me.Service_IDTextBox.Location = New System.Drawing.Point(0, -40)
         Me.Service_IDTextBox.Name = "Service_IDTextBox"
         Me.Service_IDTextBox.Size = New System.Drawing.Size(100, 20)
@@ -1502,67 +1498,65 @@ Partial Public Class ServiceEditForm
         '
         'OleDbSelectCommand2
         '
-        Me.OleDbSelectCommand2.CommandText = "SELECT ID, F_Name, I_LvlChrgPct, B_Service, Isbreak, Tag FROM Service_Package_Par" &
-    "t ORDER BY Tag"
+        Me.OleDbSelectCommand2.CommandText = "SELECT * FROM PackagePart ORDER BY Sequence"
         Me.OleDbSelectCommand2.Connection = Me.OleDbConnection1
         '
         'OleDbInsertCommand2
         '
-        Me.OleDbInsertCommand2.CommandText = "INSERT INTO Service_Package_Part(ID, F_Name, I_LvlChrgPct, B_Service, Isbreak) V" &
-    "ALUES (@ID, @F_Name, @I_LvlChrgPct, @B_Service, @Isbreak)"
+        Me.OleDbInsertCommand2.CommandText = "INSERT INTO PackagePart (Service_ID, Description, Sequence, Duration, isbreak) VALUES (?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand2.Connection = Me.OleDbConnection1
         Me.OleDbInsertCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("ID", System.Data.OleDb.OleDbType.[Integer], 0, "ID"),
-            New System.Data.OleDb.OleDbParameter("L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, "L_Name"),
-            New System.Data.OleDb.OleDbParameter("I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, "I_LvlChrgPct"),
-            New System.Data.OleDb.OleDbParameter("duration", System.Data.OleDb.OleDbType.[Integer], 0, "duration"),
-            New System.Data.OleDb.OleDbParameter("Isbreak", System.Data.OleDb.OleDbType.[Boolean], 0, "Isbreak")})
+            New System.Data.OleDb.OleDbParameter("Service_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Service_ID"),
+            New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"),
+            New System.Data.OleDb.OleDbParameter("Sequence", System.Data.OleDb.OleDbType.[Integer], 0, "Sequence"),
+            New System.Data.OleDb.OleDbParameter("Duration", System.Data.OleDb.OleDbType.[Integer], 0, "Duration"),
+            New System.Data.OleDb.OleDbParameter("isbreak", System.Data.OleDb.OleDbType.[Boolean], 0, "isbreak")})
         '
         'OleDbUpdateCommand2
         '
         Me.OleDbUpdateCommand2.CommandText = resources.GetString("OleDbUpdateCommand2.CommandText")
         Me.OleDbUpdateCommand2.Connection = Me.OleDbConnection1
         Me.OleDbUpdateCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("ID", System.Data.OleDb.OleDbType.[Integer], 0, "ID"),
-            New System.Data.OleDb.OleDbParameter("L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, "L_Name"),
-            New System.Data.OleDb.OleDbParameter("I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, "I_LvlChrgPct"),
-            New System.Data.OleDb.OleDbParameter("duration", System.Data.OleDb.OleDbType.[Integer], 0, "duration"),
-            New System.Data.OleDb.OleDbParameter("Isbreak", System.Data.OleDb.OleDbType.[Boolean], 0, "Isbreak"),
-            New System.Data.OleDb.OleDbParameter("Original_Tag", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Tag", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "L_Name", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "L_Name", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "I_LvlChrgPct", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "I_LvlChrgPct", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "duration", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "duration", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_Isbreak", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Isbreak", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Isbreak", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Isbreak", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("Service_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Service_ID"),
+            New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"),
+            New System.Data.OleDb.OleDbParameter("Sequence", System.Data.OleDb.OleDbType.[Integer], 0, "Sequence"),
+            New System.Data.OleDb.OleDbParameter("Duration", System.Data.OleDb.OleDbType.[Integer], 0, "Duration"),
+            New System.Data.OleDb.OleDbParameter("isbreak", System.Data.OleDb.OleDbType.[Boolean], 0, "isbreak"),
+            New System.Data.OleDb.OleDbParameter("Original_Tag", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PP_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Sequence", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Sequence", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Duration", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Duration", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Isbreak", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "isbreak", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Isbreak", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "isbreak", System.Data.DataRowVersion.Original, Nothing)})
         '
         'OleDbDeleteCommand2
         '
         Me.OleDbDeleteCommand2.CommandText = resources.GetString("OleDbDeleteCommand2.CommandText")
         Me.OleDbDeleteCommand2.Connection = Me.OleDbConnection1
         Me.OleDbDeleteCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("Original_Tag", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Tag", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "L_Name", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "L_Name", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "I_LvlChrgPct", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "I_LvlChrgPct", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "duration", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "duration", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_Isbreak", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Isbreak", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Isbreak", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Isbreak", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("Original_Tag", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PP_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_L_Name", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Sequence", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_I_LvlChrgPct", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Sequence", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Duration", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_duration", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Duration", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Isbreak", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "isbreak", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Isbreak", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "isbreak", System.Data.DataRowVersion.Original, Nothing)})
         '
         'PackageDataAdapter
         '
         Me.PackageDataAdapter.DeleteCommand = Me.OleDbDeleteCommand2
         Me.PackageDataAdapter.InsertCommand = Me.OleDbInsertCommand2
         Me.PackageDataAdapter.SelectCommand = Me.OleDbSelectCommand2
-        Me.PackageDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Service_Package_Part", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Tag", "Tag"), New System.Data.Common.DataColumnMapping("ID", "ID"), New System.Data.Common.DataColumnMapping("L_Name", "L_Name"), New System.Data.Common.DataColumnMapping("I_LvlChrgPct", "I_LvlChrgPct"), New System.Data.Common.DataColumnMapping("duration", "duration"), New System.Data.Common.DataColumnMapping("Isbreak", "Isbreak")})})
+        Me.PackageDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "PackagePart", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Tag", "Tag"), New System.Data.Common.DataColumnMapping("Service_ID", "Service_ID"), New System.Data.Common.DataColumnMapping("Description", "Description"), New System.Data.Common.DataColumnMapping("Sequence", "Sequence"), New System.Data.Common.DataColumnMapping("Duration", "Duration"), New System.Data.Common.DataColumnMapping("isbreak", "isbreak")})})
         Me.PackageDataAdapter.UpdateCommand = Me.OleDbUpdateCommand2
         '
         'PriceDataAdapter
@@ -1570,7 +1564,7 @@ Partial Public Class ServiceEditForm
         Me.PriceDataAdapter.DeleteCommand = Me.OleDbCommand1
         Me.PriceDataAdapter.InsertCommand = Me.OleDbCommand2
         Me.PriceDataAdapter.SelectCommand = Me.OleDbCommand3
-        Me.PriceDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Service_PriceLevel", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("PriceLevef", "PriceLevef"), New System.Data.Common.DataColumnMapping("ID", "ID"), New System.Data.Common.DataColumnMapping("PriceLevelName", "PriceLevelName"), New System.Data.Common.DataColumnMapping("price", "price")})})
+        Me.PriceDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "ServicePriceLevel", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("UID", "UID"), New System.Data.Common.DataColumnMapping("Service_ID", "Service_ID"), New System.Data.Common.DataColumnMapping("Name", "Name"), New System.Data.Common.DataColumnMapping("Amount", "Amount")})})
         Me.PriceDataAdapter.UpdateCommand = Me.OleDbCommand4
         '
         'OleDbCommand1
@@ -1578,25 +1572,23 @@ Partial Public Class ServiceEditForm
         Me.OleDbCommand1.CommandText = resources.GetString("OleDbCommand1.CommandText")
         Me.OleDbCommand1.Connection = Me.OleDbConnection1
         Me.OleDbCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("Original_PriceLevef", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriceLevef", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PriceLevelName", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriceLevelName", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_price", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "price", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_price", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "price", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("Original_PriceLevef", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "UID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_price", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_price", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing)})
         '
         'OleDbCommand2
         '
-        Me.OleDbCommand2.CommandText = "INSERT INTO Service_PriceLevel(ID, PriceLevelName, price) VALUES (?, ?, ?)"
+        Me.OleDbCommand2.CommandText = "INSERT INTO ServicePriceLevel (Service_ID, Name, Amount) VALUES (?, ?, ?)"
         Me.OleDbCommand2.Connection = Me.OleDbConnection1
-        Me.OleDbCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("ID", System.Data.OleDb.OleDbType.[Integer], 0, "ID"), New System.Data.OleDb.OleDbParameter("PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, "PriceLevelName"), New System.Data.OleDb.OleDbParameter("price", System.Data.OleDb.OleDbType.[Double], 0, "price")})
+        Me.OleDbCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Service_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Service_ID"), New System.Data.OleDb.OleDbParameter("Name", System.Data.OleDb.OleDbType.[Integer], 0, "Name"), New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.[Double], 0, "Amount")})
         '
         'OleDbCommand3
         '
-        Me.OleDbCommand3.CommandText = "SELECT Service_PriceLevel.PriceLevef, Service_PriceLevel.ID, Service_PriceLevel." &
-    "PriceLevelName, Service_PriceLevel.price FROM Service_PriceLevel WHERE (Service_" &
-    "PriceLevel.ID = @ID)"
+        Me.OleDbCommand3.CommandText = "SELECT * FROM ServicePriceLevel"
         Me.OleDbCommand3.Connection = Me.OleDbConnection1
         '
         'OleDbCommand4
@@ -1604,23 +1596,23 @@ Partial Public Class ServiceEditForm
         Me.OleDbCommand4.CommandText = resources.GetString("OleDbCommand4.CommandText")
         Me.OleDbCommand4.Connection = Me.OleDbConnection1
         Me.OleDbCommand4.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("ID", System.Data.OleDb.OleDbType.[Integer], 0, "ID"),
-            New System.Data.OleDb.OleDbParameter("PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, "PriceLevelName"),
-            New System.Data.OleDb.OleDbParameter("price", System.Data.OleDb.OleDbType.[Double], 0, "price"),
-            New System.Data.OleDb.OleDbParameter("Original_PriceLevef", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriceLevef", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PriceLevelName", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriceLevelName", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_price", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "price", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_price", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "price", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("Service_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Service_ID"),
+            New System.Data.OleDb.OleDbParameter("Name", System.Data.OleDb.OleDbType.[Integer], 0, "Name"),
+            New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.[Double], 0, "Amount"),
+            New System.Data.OleDb.OleDbParameter("Original_PriceLevef", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "UID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_PriceLevelName", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_price", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_price", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing)})
         '
         'EmpPriceDataAdapter
         '
         Me.EmpPriceDataAdapter.DeleteCommand = Me.OleDbCommand5
         Me.EmpPriceDataAdapter.InsertCommand = Me.OleDbCommand6
         Me.EmpPriceDataAdapter.SelectCommand = Me.OleDbCommand7
-        Me.EmpPriceDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Emp_Service_PriceLevel", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("PriceLevef", "PriceLevef"), New System.Data.Common.DataColumnMapping("Employee_ID", "Employee_ID"), New System.Data.Common.DataColumnMapping("ID", "ID"), New System.Data.Common.DataColumnMapping("price", "price"), New System.Data.Common.DataColumnMapping("tier", "tier")})})
+        Me.EmpPriceDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "EmpServicePriceLevel", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("UID", "UID"), New System.Data.Common.DataColumnMapping("Emp_ID", "Emp_ID"), New System.Data.Common.DataColumnMapping("Service_ID", "Service_ID"), New System.Data.Common.DataColumnMapping("Amount", "Amount"), New System.Data.Common.DataColumnMapping("Duration", "Duration")})})
         Me.EmpPriceDataAdapter.UpdateCommand = Me.OleDbCommand8
         '
         'OleDbCommand5
@@ -1628,28 +1620,25 @@ Partial Public Class ServiceEditForm
         Me.OleDbCommand5.CommandText = resources.GetString("OleDbCommand5.CommandText")
         Me.OleDbCommand5.Connection = Me.OleDbConnection1
         Me.OleDbCommand5.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("Original_PriceLevef", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriceLevef", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Employee_ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Employee_ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_price", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "price", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_price", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "price", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_tier", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "tier", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_tier", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "tier", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("Original_PriceLevef", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "UID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Emp_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Emp_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_price", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_price", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_tier", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Duration", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_tier", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Duration", System.Data.DataRowVersion.Original, Nothing)})
         '
         'OleDbCommand6
         '
-        Me.OleDbCommand6.CommandText = "INSERT INTO Emp_Service_PriceLevel(Employee_ID, ID, PriceLevelName) VALUES (?, ?," &
-    " ?)"
+        Me.OleDbCommand6.CommandText = "INSERT INTO EmpServicePriceLevel (Emp_ID, Service_ID, Amount, Duration) VALUES (?, ?, ?, ?)"
         Me.OleDbCommand6.Connection = Me.OleDbConnection1
-        Me.OleDbCommand6.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Employee_ID"), New System.Data.OleDb.OleDbParameter("ID", System.Data.OleDb.OleDbType.[Integer], 0, "ID"), New System.Data.OleDb.OleDbParameter("price", System.Data.OleDb.OleDbType.[Double], 0, "price"), New System.Data.OleDb.OleDbParameter("tier", System.Data.OleDb.OleDbType.[Integer], 0, "tier")})
+        Me.OleDbCommand6.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Emp_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Emp_ID"), New System.Data.OleDb.OleDbParameter("Service_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Service_ID"), New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.[Double], 0, "Amount"), New System.Data.OleDb.OleDbParameter("Duration", System.Data.OleDb.OleDbType.[Integer], 0, "Duration")})
         '
         'OleDbCommand7
         '
-        Me.OleDbCommand7.CommandText = "SELECT Emp_Service_PriceLevel.PriceLevef, Emp_Service_PriceLevel.Employee_ID, Emp" &
-    "_Service_PriceLevel.ID, Emp_Service_PriceLevel.price, Emp_Service_PriceLevel.Pri" &
-    "ceLevelName FROM Emp_Service_PriceLevel WHERE (Emp_Service_PriceLevel.ID = @ID)"
+        Me.OleDbCommand7.CommandText = "SELECT Employee.[Name], EmpServicePriceLevel.* FROM EmpServicePriceLevel INNER JOIN Employee ON EmpServicePriceLevel.Emp_ID = Employee.Emp_ID"
         Me.OleDbCommand7.Connection = Me.OleDbConnection1
         '
         'OleDbCommand8
@@ -1657,19 +1646,19 @@ Partial Public Class ServiceEditForm
         Me.OleDbCommand8.CommandText = resources.GetString("OleDbCommand8.CommandText")
         Me.OleDbCommand8.Connection = Me.OleDbConnection1
         Me.OleDbCommand8.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Employee_ID"),
-            New System.Data.OleDb.OleDbParameter("ID", System.Data.OleDb.OleDbType.[Integer], 0, "ID"),
-            New System.Data.OleDb.OleDbParameter("price", System.Data.OleDb.OleDbType.[Double], 0, "price"),
-            New System.Data.OleDb.OleDbParameter("tier", System.Data.OleDb.OleDbType.[Integer], 0, "tier"),
-            New System.Data.OleDb.OleDbParameter("Original_PriceLevef", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriceLevef", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Employee_ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Employee_ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ID", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_price", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "price", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_price", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "price", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("IsNull_tier", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "tier", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_tier", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "tier", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("Emp_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Emp_ID"),
+            New System.Data.OleDb.OleDbParameter("Service_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Service_ID"),
+            New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.[Double], 0, "Amount"),
+            New System.Data.OleDb.OleDbParameter("Duration", System.Data.OleDb.OleDbType.[Integer], 0, "Duration"),
+            New System.Data.OleDb.OleDbParameter("Original_PriceLevef", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "UID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Emp_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Employee_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Emp_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_price", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_price", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("IsNull_tier", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Duration", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_tier", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Duration", System.Data.DataRowVersion.Original, Nothing)})
         '
         'ToolTip1
         '
@@ -1764,6 +1753,9 @@ Partial Public Class ServiceEditForm
         Me.BindingNavigator1.ResumeLayout(False)
         Me.BindingNavigator1.PerformLayout()
         CType(Me.ServiceBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.EmpServicePriceLevelBindingSource.Sort = "Name Asc"
+        Me.ServicePriceLevelBindingSource.Sort = "Name"
+        Me.PackagePartBindingSource.Sort = "Tag Asc"
         Me.ServiceBindingNavigator.ResumeLayout(False)
         Me.ServiceBindingNavigator.PerformLayout()
         Me.MenuStrip1.ResumeLayout(False)

@@ -82,7 +82,7 @@ Partial Public Class ServiceEditForm
     ''' The access check runs before any data is loaded, so a refused user never fills the adapters;
     ''' the form closes and the rest is skipped.
     ''' </summary>
-    Private Sub LoadForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i, RowIndex As Integer
         Dim ToolTipText As String
         Dim TheConfig As IniFile
@@ -93,7 +93,7 @@ Partial Public Class ServiceEditForm
         ServiceGroupsToolStripMenuItem.Visible = AppState.IsHidden Or AppState.IsExpanded
         _isLoading = True 'this flag prevents change events from firing when the form is being initialized
         EmpAdapter = DatabaseHelper.CreateAdapterWithAllCommands(ResourceStrings.aced(524136))
-        EmpAdapter.Fill(SolvaRex1, "EmployeeBase")
+        EmpAdapter.Fill(SolvaRex1, "Service")
         ' With no services, a blank row is added and the second tab opened, so the binding source
         ' has a current row for the details load below.
         If SolvaRex1.Service.Rows.Count = 0 Then

@@ -18,12 +18,12 @@ Partial Public Class ServiceEditForm
                 Service_NumberTextBox.Focus()
             Else
                 ' The package duration is the sum of its parts, for example 15 + 15 + 15 = 45.
-                ' This runs before the Try, so a list tag with no matching PP_ID row throws out of
+                ' This runs before the Try, so a list tag with no matching Tag row throws out of
                 ' the handler.
                 If Me.IsPackageCheckBox.Checked Then
                     Dim dur As Integer = 0
                     For Each li As ListViewItem In PackageList.Items
-                        Dim ps As SolvaRexDataSet.EntryRow3() = Me.PackageDS.PackagePart.Select("PP_ID=" & CStr(li.Tag))
+                        Dim ps As SolvaRexDataSet.EntryRow3() = Me.PackageDS.PackagePart.Select("Tag=" & CStr(li.Tag))
                         dur += ps(0).Duration
                     Next
                     Me.DurationTextBox.Text = dur
@@ -47,7 +47,7 @@ Partial Public Class ServiceEditForm
                     ' until then, and a second save would insert it again.
                     LoadServiceDetails(Me.ServiceBindingSource.Current.item("Service_ID"))
                     If Not AppState.CurrentSession Is Nothing Then
-                        AppState.CurrentSession.RefreshForm()
+                        AppState.CurrentSession.RefreshCalendar()
                     End If
                 Catch ex As Exception
                     ' One message covers every step. Steps that already reached the database are
@@ -59,14 +59,14 @@ Partial Public Class ServiceEditForm
     End Sub
 
     Private Sub PickCellColor(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ServiceDataGridView.CellContentClick
-        If e.ColumnIndex = ServiceDataGridView.Columns("SelectColor").Index Then
+        If e.ColumnIndex = ServiceDataGridView.Columns("Colorset").Index Then
             Me.ColorDialog1.Color = Me.PictureBox1.BackColor
             If Me.ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim ServiceColor As Color = Me.ColorDialog1.Color
                 ' The colour is stored as an ARGB integer. Setting Value also raises
                 ' CellValueChanged, which repaints the same cell.
                 ServiceDataGridView.Item(ServiceDataGridView.Columns("Color").Index, e.RowIndex).Value = ServiceColor.ToArgb
-                ServiceDataGridView.Item(ServiceDataGridView.Columns("BackColor").Index, e.RowIndex).Style.BackColor = ToDisplayColor(ServiceDataGridView.Item(ServiceDataGridView.Columns("Color").Index, e.RowIndex).Value)
+                ServiceDataGridView.Item(ServiceDataGridView.Columns("Colorpix").Index, e.RowIndex).Style.BackColor = ToDisplayColor(ServiceDataGridView.Item(ServiceDataGridView.Columns("Color").Index, e.RowIndex).Value)
             End If
         End If
     End Sub
@@ -93,7 +93,7 @@ Partial Public Class ServiceEditForm
     Private Sub ResetColorTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         TabControl1.SelectedIndex = 1
         ' Blue is stored as its ARGB integer, -16776961. The text change repaints PictureBox1.
-        Me.ColorTextBox.Text = Color.Blue.ToArgb
+        Me.ColorTextBox.Text = Drawing.Color.Blue.ToArgb
     End Sub
     Private Sub DeleteService()
         ' The database row is deleted first, then the matching local row. Binding is suspended
@@ -138,7 +138,7 @@ Partial Public Class ServiceEditForm
             Exit Sub
         Else
             If e.ColumnIndex = ServiceDataGridView.Columns("Color").Index Then
-                ServiceDataGridView.Item(ServiceDataGridView.Columns("BackColor").Index, e.RowIndex).Style.BackColor = ToDisplayColor(ServiceDataGridView.Item(ServiceDataGridView.Columns("Color").Index, e.RowIndex).Value)
+                ServiceDataGridView.Item(ServiceDataGridView.Columns("Colorpix").Index, e.RowIndex).Style.BackColor = ToDisplayColor(ServiceDataGridView.Item(ServiceDataGridView.Columns("Color").Index, e.RowIndex).Value)
             End If
         End If
     End Sub
@@ -176,7 +176,7 @@ Partial Public Class ServiceEditForm
         If Not SolvaRex1.Service.GetChanges Is Nothing Then
             If SolvaRex1.Service.GetChanges.Rows.Count > 0 Then
                 For i As Integer = 0 To ServiceDataGridView.RowCount - 1
-                    ServiceDataGridView.Item(Me.ServiceDataGridView.Columns("BackColor").Index, i).Style.BackColor = ToDisplayColor(Me.ServiceDataGridView.Item(Me.ServiceDataGridView.Columns("Color").Index, i).Value)
+                    ServiceDataGridView.Item(Me.ServiceDataGridView.Columns("Colorpix").Index, i).Style.BackColor = ToDisplayColor(Me.ServiceDataGridView.Item(Me.ServiceDataGridView.Columns("Color").Index, i).Value)
                 Next
             End If
             ' Leaving a row that has pending changes saves it through the same path as the OK
@@ -230,7 +230,7 @@ Partial Public Class ServiceEditForm
     Private Sub FillPackageTable(ByVal ID As Integer)
         Dim SqlStr As String
         SqlStr = "SELECT * FROM PackagePart"
-        SqlStr = SqlStr + " WHERE [Pkg_id]=" + CStr(ID)
+        SqlStr = SqlStr + " WHERE [Service_ID]=" + CStr(ID) + " ORDER BY Sequence"
         ' Clearing first stops rows of the previously shown service from staying in the table.
         Me.PackageDS.PackagePart.Clear()
 
@@ -251,11 +251,11 @@ Partial Public Class ServiceEditForm
             _priceLevelIndex = CInt(Service_IDTextBox.Text)
             Dim SqlStr As String
             SqlStr = "SELECT * FROM PackagePart"
-            SqlStr = SqlStr + " WHERE [Pkg_id]=" + CStr(ID)
+            SqlStr = SqlStr + " WHERE [Service_ID]=" + CStr(ID) + " ORDER BY Sequence"
             Me.PackageDS.PackagePart.Clear()
             ' Parts are fetched only for packages. For other services the table stays empty and
             ' the list ends up empty.
-            If Me.ServiceBindingSource.Current.item("Is_Package") Then
+            If Me.ServiceBindingSource.Current.item("IsPackage") Then
                 Me.PackageDataAdapter.SelectCommand.CommandText = SqlStr
 
                 Me.PackageDataAdapter.Fill(Me.PackageDS)
@@ -288,7 +288,7 @@ Partial Public Class ServiceEditForm
                 ' the up/down moves are stored.
                 Dim i As Integer = 1
                 For Each li As ListViewItem In PackageList.Items
-                    Dim part() As SolvaRexDataSet.EntryRow3 = Me.PackageDS.PackagePart.Select("PP_ID=" + CStr(li.Tag))
+                    Dim part() As SolvaRexDataSet.EntryRow3 = Me.PackageDS.PackagePart.Select("Tag=" + CStr(li.Tag))
                     part(0).Sequence = i
                     ' Parts without a Service_ID take _currentServiceId.
                     If part(0).IsServiceIdNull() Then part(0).Service_ID = _currentServiceId
@@ -342,7 +342,7 @@ Partial Public Class ServiceEditForm
         If Not Me.EmpPriceDs.GetChanges Is Nothing Then
             Me.EmpServicePriceLevelBindingSource.EndEdit()
             Dim ret As Integer = Me.EmpPriceDataAdapter.Update(Me.EmpPriceDs)
-            DatabaseHelper.TryExecuteCommand("Employee Service prices updated.")
+            AppointmentUtilities.LogMessage("Employee Service prices updated.")
         End If
     End Sub
     Private Sub SaveServicePriceLevels()
@@ -366,7 +366,7 @@ Partial Public Class ServiceEditForm
                 End If
                 DatabaseHelper.TryExecuteCommand(s)
             Next
-            DatabaseHelper.TryExecuteCommand("Service prices updated.")
+            AppointmentUtilities.LogMessage("Service prices updated.")
 
         End If
     End Sub
@@ -417,15 +417,15 @@ Partial Public Class ServiceEditForm
     Private Sub ApplyColorFromText()
         ' The text must convert to an Integer ARGB value; any other text throws from this
         ' TextChanged handler.
-        Dim ServiceColor As Color = Color.FromArgb(ColorTextBox.Text)
+        Dim ServiceColor As Color = Drawing.Color.FromArgb(ColorTextBox.Text)
         Me.PictureBox1.BackColor = ServiceColor
     End Sub
     Private Function ToDisplayColor(ByVal Col As Integer) As Color
         ' ARGB 0 is fully transparent black, so 0 is shown as blue instead.
         If Col = 0 Then
-            Return Color.Blue
+            Return Drawing.Color.Blue
         Else
-            Dim mycolor As Color = Color.FromArgb(Col)
+            Dim mycolor As Color = Drawing.Color.FromArgb(Col)
             Return mycolor
         End If
     End Function
@@ -560,7 +560,7 @@ Partial Public Class ServiceEditForm
         ' The binding position is moved only when the selected item is not already the current
         ' part. Moving it fires PositionChanged, which reselects list items.
         If LI.Tag <> TagTextBox.Text Then
-            PackagePartBindingSource.Position = PackagePartBindingSource.Find("PP_ID", PackageList.SelectedItems(0).Tag)
+            PackagePartBindingSource.Position = PackagePartBindingSource.Find("Tag", PackageList.SelectedItems(0).Tag)
         End If
 
     End Sub

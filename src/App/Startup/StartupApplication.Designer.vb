@@ -1,6 +1,6 @@
-Namespace App.Startup
+Namespace My
 
-    Partial Friend Class StartupApplication
+    Partial Friend Class MyApplication
         Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
@@ -14,7 +14,7 @@ Namespace App.Startup
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Application.MyServices.Forms.Form1
+            Me.MainForm = Global.My.MyProject.Forms.App_MainMenu_MainForm
         End Sub
     End Class
 End Namespace

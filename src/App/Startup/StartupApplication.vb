@@ -1,6 +1,6 @@
-Namespace App.Startup
+Namespace My
 
-    Partial Friend Class StartupApplication
+    Partial Friend Class MyApplication
 
         Private Sub StartupApplication_NetworkAvailabilityChanged(sender As Object, e As Microsoft.VisualBasic.Devices.NetworkAvailableEventArgs) Handles Me.NetworkAvailabilityChanged
             ' Keeps the shared flag in step with each network availability change.

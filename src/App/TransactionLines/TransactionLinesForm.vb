@@ -25,7 +25,7 @@ Public Class TransactionLinesForm
         ' Lines sharing amount and description show as one row.
         query += "GROUP BY tx.[Amount], tx.descrip"
         ' "TxnLine" must match the binding source's DataMember.
-        Me.SolvaRex.Merge(DataAccess.DatabaseHelper.FillPbDataSet(query, "TxnLine"))
+        Me.SolvaRex.Merge(Global.DataAccess.DatabaseHelper.FillPbDataSet(query, "TxnLine"))
     End Sub
 End Class
 End Namespace

@@ -1,0 +1,9767 @@
+Namespace SolvaRex
+Partial Public Class SolvaRexDataSet
+
+    Public Sub New()
+        MyBase.New()
+        Me.BeginInit()
+        Me.InitClass()
+        Me.EndInit()
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "SolvaRexDataSet"
+        Me._ryTable = New PrimaryTable()
+        MyBase.Tables.Add(Me._ryTable)
+        Me._rzTable = New LookupDataTable()
+        MyBase.Tables.Add(Me._rzTable)
+        Me._certificateDataTable = New CertificateDataTable()
+        MyBase.Tables.Add(Me._certificateDataTable)
+        Me._certTable = New CertTable()
+        MyBase.Tables.Add(Me._certTable)
+        Me._commissionTable = New CommissionTable()
+        MyBase.Tables.Add(Me._commissionTable)
+        Me._certificateTable = New CertificateTable()
+        MyBase.Tables.Add(Me._certificateTable)
+        Me._certRecordTable = New CertRecordTable()
+        MyBase.Tables.Add(Me._certRecordTable)
+        Me._certificateTable2 = New CertificateTable2()
+        MyBase.Tables.Add(Me._certificateTable2)
+        Me._secondaryTable = New SecondaryTable()
+        MyBase.Tables.Add(Me._secondaryTable)
+        Me._transactionLineTable = New TransactionLineTable()
+        MyBase.Tables.Add(Me._transactionLineTable)
+        Me._certificateTable3 = New CertificateTable3()
+        MyBase.Tables.Add(Me._certificateTable3)
+        Me._certRecordTable2 = New CertRecordTable2()
+        MyBase.Tables.Add(Me._certRecordTable2)
+        Me._certificateDataTable2 = New CertificateDataTable2()
+        MyBase.Tables.Add(Me._certificateDataTable2)
+        Me._certificateTable4 = New CertificateTable4()
+        MyBase.Tables.Add(Me._certificateTable4)
+        Me._contentTable = New ContentTable()
+        MyBase.Tables.Add(Me._contentTable)
+        Me._certSchemaTable = New CertSchemaTable()
+        MyBase.Tables.Add(Me._certSchemaTable)
+        Me._certificateTable5 = New CertificateTable5()
+        MyBase.Tables.Add(Me._certificateTable5)
+        Me._certTable2 = New CertTable2()
+        MyBase.Tables.Add(Me._certTable2)
+        Me._certTable3 = New CertTable3()
+        MyBase.Tables.Add(Me._certTable3)
+        Me._certificateDataTable3 = New CertificateDataTable3()
+        MyBase.Tables.Add(Me._certificateDataTable3)
+        Me._certRecordTable3 = New CertRecordTable3()
+        MyBase.Tables.Add(Me._certRecordTable3)
+        Me._amountTable = New AmountTable()
+        MyBase.Tables.Add(Me._amountTable)
+        Me._anyContentTable = New AnyContentTable()
+        MyBase.Tables.Add(Me._anyContentTable)
+        Me._valroLixTable2 = New ValroLixTable2()
+        MyBase.Tables.Add(Me._valroLixTable2)
+        Me._certificateTable6 = New CertificateTable6()
+        MyBase.Tables.Add(Me._certificateTable6)
+        Me._amountTable2 = New AmountTable2()
+        MyBase.Tables.Add(Me._amountTable2)
+        Me._pairTable = New PairTable()
+        MyBase.Tables.Add(Me._pairTable)
+        Me._certificateTable7 = New CertificateTable7()
+        MyBase.Tables.Add(Me._certificateTable7)
+        Me._detailTable = New DetailTable()
+        MyBase.Tables.Add(Me._detailTable)
+        Me._certificateTable8 = New CertificateTable8()
+        MyBase.Tables.Add(Me._certificateTable8)
+        Me._cashReportTable = New CashReportTable()
+        MyBase.Tables.Add(Me._cashReportTable)
+        Me._certificateTable9 = New CertificateTable9()
+        MyBase.Tables.Add(Me._certificateTable9)
+        Me._entryTable = New EntryTable()
+        MyBase.Tables.Add(Me._entryTable)
+        Me._certificateTable10 = New CertificateTable10()
+        MyBase.Tables.Add(Me._certificateTable10)
+        Me._entryTable2 = New EntryTable2()
+        MyBase.Tables.Add(Me._entryTable2)
+        Me._entryTable3 = New EntryTable3()
+        MyBase.Tables.Add(Me._entryTable3)
+        Me._appointmentTable = New AppointmentTable()
+        MyBase.Tables.Add(Me._appointmentTable)
+        Me._certDetailTable2 = New CertDetailTable2()
+        MyBase.Tables.Add(Me._certDetailTable2)
+        Me._itemTable = New ItemTable()
+        MyBase.Tables.Add(Me._itemTable)
+        Me._ledgerTable = New LedgerTable()
+        MyBase.Tables.Add(Me._ledgerTable)
+        Me._certificateTable11 = New CertificateTable11()
+        MyBase.Tables.Add(Me._certificateTable11)
+        Me._certificateInfoTable = New CertificateInfoTable()
+        MyBase.Tables.Add(Me._certificateInfoTable)
+        Me._certDetailTable3 = New CertDetailTable3()
+        MyBase.Tables.Add(Me._certDetailTable3)
+        Me._certificateTable12 = New CertificateTable12()
+        MyBase.Tables.Add(Me._certificateTable12)
+        Me._certificateSummaryTable = New CertificateSummaryTable()
+        MyBase.Tables.Add(Me._certificateSummaryTable)
+        Me._certificateDetailTable = New CertificateDetailTable()
+        MyBase.Tables.Add(Me._certificateDetailTable)
+        Me._keyTable2 = New KeyTable2()
+        MyBase.Tables.Add(Me._keyTable2)
+        Me._certificateRecordTable = New CertificateRecordTable()
+        MyBase.Tables.Add(Me._certificateRecordTable)
+        Me._certificateDataTable4 = New CertificateDataTable4()
+        MyBase.Tables.Add(Me._certificateDataTable4)
+        Me._recordDataTable = New RecordDataTable()
+        MyBase.Tables.Add(Me._recordDataTable)
+        Me._certificateTable14 = New CertificateTable14()
+        MyBase.Tables.Add(Me._certificateTable14)
+        Me._certificateTable15 = New CertificateTable15()
+        MyBase.Tables.Add(Me._certificateTable15)
+        Me._anyContentTable2 = New AnyContentTable2()
+        MyBase.Tables.Add(Me._anyContentTable2)
+        Me._amountTable3 = New AmountTable3()
+        MyBase.Tables.Add(Me._amountTable3)
+        Me._certDeletionTable = New CertDeletionTable()
+        MyBase.Tables.Add(Me._certDeletionTable)
+        Me._certificateTable16 = New CertificateTable16()
+        MyBase.Tables.Add(Me._certificateTable16)
+        Me._rowChangeTable = New RowChangeTable()
+        MyBase.Tables.Add(Me._rowChangeTable)
+        Me._certificateTable17 = New CertificateTable17()
+        MyBase.Tables.Add(Me._certificateTable17)
+        Me._keyValueTable = New KeyValueTable()
+        MyBase.Tables.Add(Me._keyValueTable)
+        Me._tokenTable = New CertChangeTable()
+        MyBase.Tables.Add(Me._tokenTable)
+        Me._tokenLineTable = New CertificateDataTable5()
+        MyBase.Tables.Add(Me._tokenLineTable)
+        Me._onAccountTable = New CertificateTable18()
+        MyBase.Tables.Add(Me._onAccountTable)
+        Me._transactionTable = New CertificateTable19()
+        MyBase.Tables.Add(Me._transactionTable)
+        Me._smsTextTable = New SmsTextTable()
+        MyBase.Tables.Add(Me._smsTextTable)
+        Me._serviceGroupTable = New CertificateTable20()
+        MyBase.Tables.Add(Me._serviceGroupTable)
+        Me._serviceGroupItemTable = New ItemTable2()
+        MyBase.Tables.Add(Me._serviceGroupItemTable)
+        Me._invoiceTable = New CertPairTable()
+        MyBase.Tables.Add(Me._invoiceTable)
+        Me._retailCategoryTable = New NameTable()
+        MyBase.Tables.Add(Me._retailCategoryTable)
+        Me._smsBlastMessageTable = New CertificateDataTable6()
+        MyBase.Tables.Add(Me._smsBlastMessageTable)
+    End Sub
+
+    Public ReadOnly Property CertQuery() As PrimaryTable
+        Get
+            Return Me._ryTable
+        End Get
+    End Property
+
+    Public ReadOnly Property TransactionQuery() As LookupDataTable
+        Get
+            Return Me._rzTable
+        End Get
+    End Property
+
+    Public ReadOnly Property Client() As CertificateDataTable
+        Get
+            Return Me._certificateDataTable
+        End Get
+    End Property
+
+    Public ReadOnly Property Retail() As CertTable
+        Get
+            Return Me._certTable
+        End Get
+    End Property
+
+    Public ReadOnly Property Employee() As CommissionTable
+        Get
+            Return Me._commissionTable
+        End Get
+    End Property
+
+    Public ReadOnly Property Service() As CertificateTable
+        Get
+            Return Me._certificateTable
+        End Get
+    End Property
+
+    Public ReadOnly Property GiftCerts() As CertRecordTable
+        Get
+            Return Me._certRecordTable
+        End Get
+    End Property
+
+    Public ReadOnly Property SysVals() As CertificateTable2
+        Get
+            Return Me._certificateTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property ClientPix() As SecondaryTable
+        Get
+            Return Me._secondaryTable
+        End Get
+    End Property
+
+    Public ReadOnly Property TxnLine() As TransactionLineTable
+        Get
+            Return Me._transactionLineTable
+        End Get
+    End Property
+
+    Public ReadOnly Property DelTxn() As CertificateTable3
+        Get
+            Return Me._certificateTable3
+        End Get
+    End Property
+
+    Public ReadOnly Property Email() As CertRecordTable2
+        Get
+            Return Me._certRecordTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property EmailRules() As CertificateDataTable2
+        Get
+            Return Me._certificateDataTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property EmailSettings() As CertificateTable4
+        Get
+            Return Me._certificateTable4
+        End Get
+    End Property
+
+    Public ReadOnly Property EmailTemplate() As ContentTable
+        Get
+            Return Me._contentTable
+        End Get
+    End Property
+
+    Public ReadOnly Property Appt() As CertSchemaTable
+        Get
+            Return Me._certSchemaTable
+        End Get
+    End Property
+
+    Public ReadOnly Property ApptEmail() As CertificateTable5
+        Get
+            Return Me._certificateTable5
+        End Get
+    End Property
+
+    Public ReadOnly Property EmpCommision() As CertTable2
+        Get
+            Return Me._certTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property Txn() As CertTable3
+        Get
+            Return Me._certTable3
+        End Get
+    End Property
+
+    Public ReadOnly Property PrinterPrefs() As CertificateDataTable3
+        Get
+            Return Me._certificateDataTable3
+        End Get
+    End Property
+
+    Public ReadOnly Property EmpSchedule() As CertRecordTable3
+        Get
+            Return Me._certRecordTable3
+        End Get
+    End Property
+
+    Public ReadOnly Property CashDrawer() As AmountTable
+        Get
+            Return Me._amountTable
+        End Get
+    End Property
+
+    Public ReadOnly Property EmpWorkSchedule() As AnyContentTable
+        Get
+            Return Me._anyContentTable
+        End Get
+    End Property
+
+    Public ReadOnly Property EmpTimeClock() As ValroLixTable2
+        Get
+            Return Me._valroLixTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property EmployeeAppointment() As CertificateTable6
+        Get
+            Return Me._certificateTable6
+        End Get
+    End Property
+
+    Public ReadOnly Property Expenses() As AmountTable2
+        Get
+            Return Me._amountTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property Visits() As PairTable
+        Get
+            Return Me._pairTable
+        End Get
+    End Property
+
+    Public ReadOnly Property EmpAptListing() As CertificateTable7
+        Get
+            Return Me._certificateTable7
+        End Get
+    End Property
+
+    Public ReadOnly Property CommisionPoints() As DetailTable
+        Get
+            Return Me._detailTable
+        End Get
+    End Property
+
+    Public ReadOnly Property DailySales() As CertificateTable8
+        Get
+            Return Me._certificateTable8
+        End Get
+    End Property
+
+    Public ReadOnly Property CashDrawerMgt() As CashReportTable
+        Get
+            Return Me._cashReportTable
+        End Get
+    End Property
+
+    Public ReadOnly Property EOD() As CertificateTable9
+        Get
+            Return Me._certificateTable9
+        End Get
+    End Property
+
+    Public ReadOnly Property EmailText() As EntryTable
+        Get
+            Return Me._entryTable
+        End Get
+    End Property
+
+    Public ReadOnly Property ChartData() As CertificateTable10
+        Get
+            Return Me._certificateTable10
+        End Get
+    End Property
+
+    Public ReadOnly Property ClientReferral() As EntryTable2
+        Get
+            Return Me._entryTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property PackagePart() As EntryTable3
+        Get
+            Return Me._entryTable3
+        End Get
+    End Property
+
+    Public ReadOnly Property DelAppt() As AppointmentTable
+        Get
+            Return Me._appointmentTable
+        End Get
+    End Property
+
+    Public ReadOnly Property CancelLog() As CertDetailTable2
+        Get
+            Return Me._certDetailTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property Facility() As ItemTable
+        Get
+            Return Me._itemTable
+        End Get
+    End Property
+
+    Public ReadOnly Property Tips() As LedgerTable
+        Get
+            Return Me._ledgerTable
+        End Get
+    End Property
+
+    Public ReadOnly Property PO() As CertificateTable11
+        Get
+            Return Me._certificateTable11
+        End Get
+    End Property
+
+    Public ReadOnly Property POItem() As CertificateInfoTable
+        Get
+            Return Me._certificateInfoTable
+        End Get
+    End Property
+
+    Public ReadOnly Property CCData() As CertDetailTable3
+        Get
+            Return Me._certDetailTable3
+        End Get
+    End Property
+
+    Public ReadOnly Property Vendor() As CertificateTable12
+        Get
+            Return Me._certificateTable12
+        End Get
+    End Property
+
+    Public ReadOnly Property GiftCardUsage() As CertificateSummaryTable
+        Get
+            Return Me._certificateSummaryTable
+        End Get
+    End Property
+
+    Public ReadOnly Property GiftCardUsageDetail() As CertificateDetailTable
+        Get
+            Return Me._certificateDetailTable
+        End Get
+    End Property
+
+    Public ReadOnly Property PrePays() As KeyTable2
+        Get
+            Return Me._keyTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property PrePayTransactions() As CertificateRecordTable
+        Get
+            Return Me._certificateRecordTable
+        End Get
+    End Property
+
+    Public ReadOnly Property PrePaySales() As CertificateDataTable4
+        Get
+            Return Me._certificateDataTable4
+        End Get
+    End Property
+
+    Public ReadOnly Property Screen() As RecordDataTable
+        Get
+            Return Me._recordDataTable
+        End Get
+    End Property
+
+    Public ReadOnly Property BackBarTxnLine() As CertificateTable14
+        Get
+            Return Me._certificateTable14
+        End Get
+    End Property
+
+    Public ReadOnly Property LoyaltyPointAdj() As CertificateTable15
+        Get
+            Return Me._certificateTable15
+        End Get
+    End Property
+
+    Public ReadOnly Property EmpServicePriceLevel() As AnyContentTable2
+        Get
+            Return Me._anyContentTable2
+        End Get
+    End Property
+
+    Public ReadOnly Property Commision() As AmountTable3
+        Get
+            Return Me._amountTable3
+        End Get
+    End Property
+
+    Public ReadOnly Property DeletedGiftCerts() As CertDeletionTable
+        Get
+            Return Me._certDeletionTable
+        End Get
+    End Property
+
+    Public ReadOnly Property ServicePriceLevel() As CertificateTable16
+        Get
+            Return Me._certificateTable16
+        End Get
+    End Property
+
+    Public ReadOnly Property Carrier() As RowChangeTable
+        Get
+            Return Me._rowChangeTable
+        End Get
+    End Property
+
+    Public ReadOnly Property inetappt() As CertificateTable17
+        Get
+            Return Me._certificateTable17
+        End Get
+    End Property
+
+    Public ReadOnly Property ClientType() As KeyValueTable
+        Get
+            Return Me._keyValueTable
+        End Get
+    End Property
+
+    Public Delegate Sub CertificateRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub CertificateRowChangeEventHandler2(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub CertificateRowChangeEventHandler3(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub CertificateRowChangeEventHandler7(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub CertificateRowChangeEventHandler14(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub CertificateRowChangeEventHandler15(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub CertificateRowChangeHandler5(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub CertRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub RecordRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub TransactionLineRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub KeyRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub KeyValueRowChangeHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+
+    Public Class CertificateRowChangeEvent14
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class CertificateRowChangeEvent19
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class CertificateRowChangeEvent2
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class CertificateRowChangeEvent4
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class CertificateRowChangeEventArgs2
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class KeyRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class KeyValueRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class RowChangeEvent2
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class TransactionLineRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class ValroLixRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class ValroLixRowChangeEvent2
+        Inherits Global.System.Data.DataRowChangeEventArgs
+
+        Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+
+    Public Class SecondaryRelation
+        Inherits Global.System.Data.DataColumn
+    End Class
+
+
+    ''' <summary>Adds each (name, type) pair that the table does not hold yet; the typed tables call it for their plain-named columns.</summary>
+    Friend Shared Sub AddColumns(ByVal table As Global.System.Data.DataTable, ByVal ParamArray columns() As Object)
+        For i As Integer = 0 To columns.Length - 2 Step 2
+            If Not table.Columns.Contains(CStr(columns(i))) Then table.Columns.Add(CStr(columns(i)), CType(columns(i + 1), Global.System.Type))
+        Next
+    End Sub
+
+    ''' <summary>What every typed table written here shares: Count, Item, and rows of type TRow (so Select returns TRow arrays).</summary>
+    Public MustInherit Class TypedTable(Of TRow As Global.System.Data.DataRow)
+        Inherits Global.System.Data.TypedTableBase(Of TRow)
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As TRow
+            Get
+                Return CType(Me.Rows(index), TRow)
+            End Get
+        End Property
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return CType(Global.System.Activator.CreateInstance(GetType(TRow), Global.System.Reflection.BindingFlags.Instance Or Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Public, Nothing, New Object() {builder}, Nothing), Global.System.Data.DataRow)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(TRow)
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return CType(Global.System.Activator.CreateInstance(Me.GetType()), Global.System.Data.DataTable)
+        End Function
+    End Class
+
+    Partial Public Class PrimaryTable
+        Inherits TypedTable(Of CertificateDataRow)
+
+        Public Sub New()
+            Me.TableName = "CertQuery"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Amount", GetType(Decimal), "Balance", GetType(Decimal), "CardNumber", GetType(String), "CertID", GetType(String), "Client_ID", GetType(Integer), "Clientname", GetType(String), "CreateDate", GetType(Date), "Description", GetType(String), "ExpirationDate", GetType(Date), "Expr1", GetType(String), "Expr2", GetType(String), "Notes", GetType(String), "OrigAmount", GetType(Decimal), "OrigQty", GetType(Integer), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Service_ID", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddCertQueryRow(ByVal row As CertificateDataRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewCertQueryRow() As CertificateDataRow
+            Return CType(Me.NewRow(), CertificateDataRow)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateDataRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property Balance() As Decimal
+            Get
+                Return CType(Me("Balance"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Balance") = value
+            End Set
+        End Property
+
+        Public Property CardNumber() As String
+            Get
+                Return CType(Me("CardNumber"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CardNumber") = value
+            End Set
+        End Property
+
+        Public Property CertID() As String
+            Get
+                Return CType(Me("CertID"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CertID") = value
+            End Set
+        End Property
+
+        Public Property Clientname() As String
+            Get
+                Return CType(Me("Clientname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Clientname") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property ExpirationDate() As Date
+            Get
+                Return CType(Me("ExpirationDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ExpirationDate") = value
+            End Set
+        End Property
+
+        Public Property Notes() As String
+            Get
+                Return CType(Me("Notes"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Notes") = value
+            End Set
+        End Property
+
+        Public Property OrigAmount() As Decimal
+            Get
+                Return CType(Me("OrigAmount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("OrigAmount") = value
+            End Set
+        End Property
+
+        Public Property OrigQty() As Integer
+            Get
+                Return CType(Me("OrigQty"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("OrigQty") = value
+            End Set
+        End Property
+
+        Public Property PrePaidQty() As Integer
+            Get
+                Return CType(Me("PrePaidQty"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PrePaidQty") = value
+            End Set
+        End Property
+
+        Public Property Redeemed() As Decimal
+            Get
+                Return CType(Me("Redeemed"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Redeemed") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Function IsDescriptionNull() As Boolean
+            Return Me.IsNull("Description")
+        End Function
+
+    End Class
+
+    Partial Public Class LookupDataTable
+        Inherits TypedTable(Of LookupRow)
+
+        Public Sub New()
+            Me.TableName = "TransactionQuery"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Balance", GetType(Decimal), "Description", GetType(String), "IDAddress", GetType(Integer), "IDMember", GetType(Integer), "IDX", GetType(Integer), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "SaleDate", GetType(Date), "TxnDate", GetType(Date), "certid", GetType(String), "datetime", GetType(Date), "id", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class LookupRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Balance() As Decimal
+            Get
+                Return CType(Me("Balance"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Balance") = value
+            End Set
+        End Property
+
+        Public Property PrePaidQty() As Integer
+            Get
+                Return CType(Me("PrePaidQty"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PrePaidQty") = value
+            End Set
+        End Property
+
+        Public Property Purchase() As Decimal
+            Get
+                Return CType(Me("Purchase"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Purchase") = value
+            End Set
+        End Property
+
+        Public Property Redeemed() As Decimal
+            Get
+                Return CType(Me("Redeemed"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Redeemed") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateDataTable
+        Public Sub New()
+            Me.TableName = "Client"
+            Me.AddPlainColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub AddPlainColumns()
+            AddColumns(Me, "AREACODE1", GetType(String), "AREACODE2", GetType(String), "AREACODE3", GetType(String), "Address", GetType(String), "Address1", GetType(String), "Address2", GetType(String), "ApptDate", GetType(Date), "ApptTime", GetType(Date), "Appt_ID", GetType(Integer), "Area1", GetType(String), "Area2", GetType(String), "Area3", GetType(String), "BirthDate", GetType(Date), "CellPhone", GetType(String), "Checked", GetType(Boolean), "City", GetType(String), "ClientType", GetType(String), "Client_ID", GetType(Integer), "Client_Type", GetType(Integer), "Comments", GetType(String), "DOB", GetType(Date), "DateCreated", GetType(Date), "Email", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "Emp_ID", GetType(Integer), "Fax", GetType(String), "FirstInDate", GetType(Date), "FirstName", GetType(String), "Firstin", GetType(Date), "Fname", GetType(String), "FullName", GetType(String), "FuturePhone", GetType(String), "FuturePhoneAc", GetType(String), "HPhoneCountryCode", GetType(String), "HomePhone", GetType(String), "Id", GetType(Integer), "IsAccount", GetType(Integer), "IsExcluded", GetType(Boolean), "IsOptedOut", GetType(Boolean), "LastInDate", GetType(Date), "LastName", GetType(String), "Lastin", GetType(Date), "Lname", GetType(String), "Loyalty", GetType(String), "Loyalty_Master", GetType(String), "Min_Disc", GetType(Integer), "Mobile", GetType(String), "Name", GetType(String), "ParentID", GetType(Integer), "PastPhone", GetType(String), "PastPhoneAc", GetType(String), "Phone", GetType(String), "Phone1", GetType(String), "Phone2", GetType(String), "Phone3", GetType(String), "Phone5", GetType(String), "PointBalance", GetType(Decimal), "Promo_Disc", GetType(String), "Refer_ID", GetType(String), "ReferredName", GetType(String), "Reg_Discount", GetType(Integer), "SMS", GetType(String), "Salon_Client_ID", GetType(Integer), "SendMail", GetType(Integer), "SpecialRemarks", GetType(String), "State", GetType(String), "TotalRetail", GetType(Decimal), "TotalService", GetType(Decimal), "TotalVisits", GetType(Decimal), "UseSMS", GetType(Boolean), "WorkPhone", GetType(String), "WorkPhoneAc", GetType(Date), "WorkphonePre", GetType(String), "WorkphonePreAc", GetType(String), "Zip", GetType(String), "client_email", GetType(String), "code", GetType(String), "dpDOB", GetType(Date), "notes", GetType(String))
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow
+            Get
+                Return CType(Me.Rows(index), CertificateRow)
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CertificateDataTable()
+        End Function
+
+        Public Overloads Sub AddCertificateRow(ByVal row As CertificateRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Sub AddClientRow(ByVal row As CertificateRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewClientRow() As CertificateRow
+            Return CType(Me.NewRow(), CertificateRow)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Address() As String
+            Get
+                Return CType(Me("Address"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Address") = value
+            End Set
+        End Property
+
+        Public Property ApptDate() As Date
+            Get
+                Return CType(Me("ApptDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ApptDate") = value
+            End Set
+        End Property
+
+        Public Property Appt_ID() As Integer
+            Get
+                Return CType(Me("Appt_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Appt_ID") = value
+            End Set
+        End Property
+
+        Public Property Area1() As String
+            Get
+                Return CType(Me("Area1"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Area1") = value
+            End Set
+        End Property
+
+        Public Property Area2() As String
+            Get
+                Return CType(Me("Area2"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Area2") = value
+            End Set
+        End Property
+
+        Public Property Area3() As String
+            Get
+                Return CType(Me("Area3"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Area3") = value
+            End Set
+        End Property
+
+        Public Property Checked() As Boolean
+            Get
+                Return CType(Me("Checked"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Checked") = value
+            End Set
+        End Property
+
+        Public Property City() As String
+            Get
+                Return CType(Me("City"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("City") = value
+            End Set
+        End Property
+
+        Public Property ClientType() As String
+            Get
+                Return CType(Me("ClientType"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ClientType") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property DOB() As Date
+            Get
+                Return CType(Me("DOB"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("DOB") = value
+            End Set
+        End Property
+
+        Public Property Email() As String
+            Get
+                Return CType(Me("Email"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Email") = value
+            End Set
+        End Property
+
+        Public Property EmpName() As String
+            Get
+                Return CType(Me("EmpName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EmpName") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property Firstin() As Date
+            Get
+                Return CType(Me("Firstin"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("Firstin") = value
+            End Set
+        End Property
+
+        Public Property Fname() As String
+            Get
+                Return CType(Me("Fname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Fname") = value
+            End Set
+        End Property
+
+        Public Property FullName() As String
+            Get
+                Return CType(Me("FullName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("FullName") = value
+            End Set
+        End Property
+
+        Public Property IsAccount() As Integer
+            Get
+                Return CType(Me("IsAccount"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("IsAccount") = value
+            End Set
+        End Property
+
+        Public Property IsExcluded() As Boolean
+            Get
+                Return CType(Me("IsExcluded"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("IsExcluded") = value
+            End Set
+        End Property
+
+        Public Property IsOptedOut() As Boolean
+            Get
+                Return CType(Me("IsOptedOut"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("IsOptedOut") = value
+            End Set
+        End Property
+
+        Public Property Lastin() As Date
+            Get
+                Return CType(Me("Lastin"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("Lastin") = value
+            End Set
+        End Property
+
+        Public Property Lname() As String
+            Get
+                Return CType(Me("Lname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Lname") = value
+            End Set
+        End Property
+
+        Public Property Loyalty() As String
+            Get
+                Return CType(Me("Loyalty"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Loyalty") = value
+            End Set
+        End Property
+
+        Public Property ParentID() As Integer
+            Get
+                Return CType(Me("ParentID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ParentID") = value
+            End Set
+        End Property
+
+        Public Property Phone1() As String
+            Get
+                Return CType(Me("Phone1"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Phone1") = value
+            End Set
+        End Property
+
+        Public Property Phone2() As String
+            Get
+                Return CType(Me("Phone2"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Phone2") = value
+            End Set
+        End Property
+
+        Public Property Phone3() As String
+            Get
+                Return CType(Me("Phone3"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Phone3") = value
+            End Set
+        End Property
+
+        Public Property PointBalance() As Decimal
+            Get
+                Return CType(Me("PointBalance"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("PointBalance") = value
+            End Set
+        End Property
+
+        Public Property ReferredName() As String
+            Get
+                Return CType(Me("ReferredName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ReferredName") = value
+            End Set
+        End Property
+
+        Public Property SMS() As String
+            Get
+                Return CType(Me("SMS"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SMS") = value
+            End Set
+        End Property
+
+        Public Property Salon_Client_ID() As Integer
+            Get
+                Return CType(Me("Salon_Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Salon_Client_ID") = value
+            End Set
+        End Property
+
+        Public Property State() As String
+            Get
+                Return CType(Me("State"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("State") = value
+            End Set
+        End Property
+
+        Public Property TotalRetail() As Decimal
+            Get
+                Return CType(Me("TotalRetail"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TotalRetail") = value
+            End Set
+        End Property
+
+        Public Property TotalService() As Decimal
+            Get
+                Return CType(Me("TotalService"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TotalService") = value
+            End Set
+        End Property
+
+        Public Property TotalVisits() As Decimal
+            Get
+                Return CType(Me("TotalVisits"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TotalVisits") = value
+            End Set
+        End Property
+
+        Public Property UseSMS() As Boolean
+            Get
+                Return CType(Me("UseSMS"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("UseSMS") = value
+            End Set
+        End Property
+
+        Public Property Zip() As String
+            Get
+                Return CType(Me("Zip"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Zip") = value
+            End Set
+        End Property
+
+        Public Property notes() As String
+            Get
+                Return CType(Me("notes"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("notes") = value
+            End Set
+        End Property
+
+        Public Function IsAddressNull() As Boolean
+            Return Me.IsNull("Address")
+        End Function
+
+        Public Function IsApptDateNull() As Boolean
+            Return Me.IsNull("ApptDate")
+        End Function
+
+        Public Function IsAppt_IDNull() As Boolean
+            Return Me.IsNull("Appt_ID")
+        End Function
+
+        Public Function IsArea1Null() As Boolean
+            Return Me.IsNull("Area1")
+        End Function
+
+        Public Function IsArea2Null() As Boolean
+            Return Me.IsNull("Area2")
+        End Function
+
+        Public Function IsArea3Null() As Boolean
+            Return Me.IsNull("Area3")
+        End Function
+
+        Public Function IsCheckedNull() As Boolean
+            Return Me.IsNull("Checked")
+        End Function
+
+        Public Function IsCityNull() As Boolean
+            Return Me.IsNull("City")
+        End Function
+
+        Public Function IsDOBNull() As Boolean
+            Return Me.IsNull("DOB")
+        End Function
+
+        Public Function IsEmailNull() As Boolean
+            Return Me.IsNull("Email")
+        End Function
+
+        Public Function IsEmp_IDNull() As Boolean
+            Return Me.IsNull("Emp_ID")
+        End Function
+
+        Public Function IsFirstinNull() As Boolean
+            Return Me.IsNull("Firstin")
+        End Function
+
+        Public Function IsFnameNull() As Boolean
+            Return Me.IsNull("Fname")
+        End Function
+
+        Public Function IsLastinNull() As Boolean
+            Return Me.IsNull("Lastin")
+        End Function
+
+        Public Function IsLnameNull() As Boolean
+            Return Me.IsNull("Lname")
+        End Function
+
+        Public Function IsLoyaltyNull() As Boolean
+            Return Me.IsNull("Loyalty")
+        End Function
+
+        Public Function IsParentIDNull() As Boolean
+            Return Me.IsNull("ParentID")
+        End Function
+
+        Public Function IsPhone1Null() As Boolean
+            Return Me.IsNull("Phone1")
+        End Function
+
+        Public Function IsPhone2Null() As Boolean
+            Return Me.IsNull("Phone2")
+        End Function
+
+        Public Function IsPhone3Null() As Boolean
+            Return Me.IsNull("Phone3")
+        End Function
+
+        Public Function IsReferredNameNull() As Boolean
+            Return Me.IsNull("ReferredName")
+        End Function
+
+        Public Function IsStateNull() As Boolean
+            Return Me.IsNull("State")
+        End Function
+
+        Public Function IsZipNull() As Boolean
+            Return Me.IsNull("Zip")
+        End Function
+
+    End Class
+
+    Partial Public Class CertTable
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Abr", GetType(String), "Backbar", GetType(Boolean), "Backbar_Amount", GetType(Decimal), "Category_UID", GetType(Integer), "Checked", GetType(String), "Cost", GetType(Decimal), "CreateDate", GetType(Date), "CreateEmpID", GetType(String), "Description", GetType(String), "Employees_ID", GetType(String), "Expr1", GetType(String), "Expr2", GetType(String), "Expr3", GetType(String), "FIxedPriceFlag", GetType(String), "Id", GetType(Integer), "Inactive", GetType(Boolean), "Item", GetType(String), "Item_Num", GetType(String), "MFG", GetType(String), "ManageStock", GetType(Boolean), "Markup", GetType(Decimal), "Max", GetType(Decimal), "Min", GetType(Decimal), "Notes", GetType(String), "Part_Number", GetType(String), "Price", GetType(Decimal), "Price2", GetType(Decimal), "QtySold", GetType(Integer), "QtyonHand", GetType(Integer), "ReOrder", GetType(Integer), "Retail", GetType(String), "RetailCategory", GetType(String), "RetailCategory_UID", GetType(Integer), "RetailID", GetType(Integer), "Retail_Amt_Per_Unit", GetType(Decimal), "Retail_ID", GetType(Integer), "Retail_Manf_Code", GetType(String), "Retail_Notes", GetType(String), "Retail_Units_Per_Backbar", GetType(Integer), "Retail_Vendor_Num", GetType(String), "Size", GetType(Decimal), "Taxable", GetType(Boolean), "ToPrint", GetType(Integer), "Vendor", GetType(String), "Vendor_ID", GetType(Integer), "Vendor_UID", GetType(Integer), "Visible", GetType(Boolean), "WholesaleCost", GetType(Boolean), "donotsell", GetType(Boolean), "mCost", GetType(Decimal))
+        End Sub
+
+        Private Sub InitClass()
+            Me.InitVars()
+        End Sub
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CertTable()
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CertRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CertRow)
+        End Function
+
+        Public Overloads Sub AddCertRow(ByVal row As CertRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Sub AddRetailRow(ByVal row As CertRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewCertRow() As CertRow
+            Return CType(Me.NewRow(), CertRow)
+        End Function
+
+        Public Function NewRetailRow() As CertRow
+            Return CType(Me.NewRow(), CertRow)
+        End Function
+
+    End Class
+
+    Partial Public Class CertRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Backbar() As Boolean
+            Get
+                Return CType(Me("Backbar"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Backbar") = value
+            End Set
+        End Property
+
+        Public Property Checked() As String
+            Get
+                Return CType(Me("Checked"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Checked") = value
+            End Set
+        End Property
+
+        Public Property Cost() As Decimal
+            Get
+                Return CType(Me("Cost"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Cost") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property FIxedPriceFlag() As String
+            Get
+                Return CType(Me("FIxedPriceFlag"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("FIxedPriceFlag") = value
+            End Set
+        End Property
+
+        Public Property MFG() As String
+            Get
+                Return CType(Me("MFG"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("MFG") = value
+            End Set
+        End Property
+
+        Public Property Max() As Decimal
+            Get
+                Return CType(Me("Max"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Max") = value
+            End Set
+        End Property
+
+        Public Property Part_Number() As String
+            Get
+                Return CType(Me("Part_Number"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Part_Number") = value
+            End Set
+        End Property
+
+        Public Property QtyonHand() As Integer
+            Get
+                Return CType(Me("QtyonHand"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("QtyonHand") = value
+            End Set
+        End Property
+
+        Public Property RetailCategory() As String
+            Get
+                Return CType(Me("RetailCategory"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("RetailCategory") = value
+            End Set
+        End Property
+
+        Public Property RetailCategory_UID() As Integer
+            Get
+                Return CType(Me("RetailCategory_UID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("RetailCategory_UID") = value
+            End Set
+        End Property
+
+        Public Property Retail_ID() As Integer
+            Get
+                Return CType(Me("Retail_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Retail_ID") = value
+            End Set
+        End Property
+
+        Public Property Taxable() As Boolean
+            Get
+                Return CType(Me("Taxable"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Taxable") = value
+            End Set
+        End Property
+
+        Public Property ToPrint() As Integer
+            Get
+                Return CType(Me("ToPrint"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ToPrint") = value
+            End Set
+        End Property
+
+        Public Property Vendor() As String
+            Get
+                Return CType(Me("Vendor"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Vendor") = value
+            End Set
+        End Property
+
+        Public Property Vendor_ID() As Integer
+            Get
+                Return CType(Me("Vendor_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Vendor_ID") = value
+            End Set
+        End Property
+
+        Public Property WholesaleCost() As Boolean
+            Get
+                Return CType(Me("WholesaleCost"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("WholesaleCost") = value
+            End Set
+        End Property
+
+        Public Property donotsell() As Boolean
+            Get
+                Return CType(Me("donotsell"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("donotsell") = value
+            End Set
+        End Property
+
+        Public Function IsCostNull() As Boolean
+            Return Me.IsNull("Cost")
+        End Function
+
+        Public Function IsDescriptionNull() As Boolean
+            Return Me.IsNull("Description")
+        End Function
+
+        Public Function IsMFGNull() As Boolean
+            Return Me.IsNull("MFG")
+        End Function
+
+        Public Function IsManageStockNull() As Boolean
+            Return Me.IsNull("ManageStock")
+        End Function
+
+        Public Function IsPart_NumberNull() As Boolean
+            Return Me.IsNull("Part_Number")
+        End Function
+
+        Public Function IsQtyonHandNull() As Boolean
+            Return Me.IsNull("QtyonHand")
+        End Function
+
+        Public Function IsToPrintNull() As Boolean
+            Return Me.IsNull("ToPrint")
+        End Function
+
+        Public Function IsVendorNull() As Boolean
+            Return Me.IsNull("Vendor")
+        End Function
+
+        Public Function IsVisibleNull() As Boolean
+            Return Me.IsNull("Visible")
+        End Function
+
+    End Class
+
+    Partial Public Class CommissionTable
+        Public Sub New()
+            Me.TableName = "Employee"
+            Me.AddPlainColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub AddPlainColumns()
+            AddColumns(Me, "Active", GetType(Boolean), "Addr_1", GetType(String), "AllowSch", GetType(String), "ApptColor", GetType(String), "BoothRental", GetType(Decimal), "BoothRenter", GetType(Boolean), "Cell", GetType(Decimal), "CellPhone", GetType(String), "DispOrder", GetType(String), "Email", GetType(String), "EmpCode", GetType(String), "EmpFullName", GetType(String), "EmpID", GetType(Integer), "EmpName", GetType(String), "EmpNumber", GetType(Integer), "Emp_ID", GetType(Integer), "Employee", GetType(String), "Enddate", GetType(String), "Frequent", GetType(Integer), "FullName", GetType(String), "HomePhone", GetType(String), "Hrly_Wage", GetType(Integer), "ID", GetType(Integer), "Inactive", GetType(Boolean), "Lic_Num", GetType(String), "MiscDeduct", GetType(Decimal), "Name", GetType(String), "Notes", GetType(String), "Phone", GetType(String), "PricingLevel", GetType(Integer), "RefIndex", GetType(Integer), "RetCommType", GetType(Integer), "RtlCommPct1", GetType(Decimal), "RtlCommPct2", GetType(Decimal), "RtlCommPct3", GetType(Decimal), "RtlCommPct4", GetType(Decimal), "RtlCommPct5", GetType(Decimal), "RtlCommScale1", GetType(Decimal), "RtlCommScale2", GetType(Decimal), "RtlCommScale3", GetType(Decimal), "RtlCommScale4", GetType(Decimal), "RtlCommScale5", GetType(Decimal), "SchEmail", GetType(String), "SendSch", GetType(Boolean), "Software", GetType(Boolean), "SrvCommPct1", GetType(Decimal), "SrvCommPct2", GetType(Decimal), "SrvCommPct3", GetType(Decimal), "SrvCommPct4", GetType(Decimal), "SrvCommPct5", GetType(Decimal), "SrvCommScale1", GetType(Decimal), "SrvCommScale2", GetType(Decimal), "SrvCommScale3", GetType(Decimal), "SrvCommScale4", GetType(Decimal), "SrvCommScale5", GetType(Decimal), "SrvCommType", GetType(Integer), "StartDate", GetType(Date), "Tip", GetType(Boolean), "Type", GetType(Integer), "date_hired", GetType(Boolean), "sLoginCode", GetType(String), "text", GetType(String))
+        End Sub
+
+        Public Overloads Sub AddEmployeeRow(ByVal row As CommissionRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewEmployeeRow() As CommissionRow
+            Return CType(Me.NewRow(), CommissionRow)
+        End Function
+
+    End Class
+
+    Partial Public Class CommissionRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property BoothRental() As Decimal
+            Get
+                Return CType(Me("BoothRental"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("BoothRental") = value
+            End Set
+        End Property
+
+        Public Property BoothRenter() As Boolean
+            Get
+                Return CType(Me("BoothRenter"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("BoothRenter") = value
+            End Set
+        End Property
+
+        Public Property DispOrder() As String
+            Get
+                Return CType(Me("DispOrder"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DispOrder") = value
+            End Set
+        End Property
+
+        Public Property Email() As String
+            Get
+                Return CType(Me("Email"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Email") = value
+            End Set
+        End Property
+
+        Public Property EmpCode() As String
+            Get
+                Return CType(Me("EmpCode"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EmpCode") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property HomePhone() As String
+            Get
+                Return CType(Me("HomePhone"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("HomePhone") = value
+            End Set
+        End Property
+
+        Public Property Inactive() As Boolean
+            Get
+                Return CType(Me("Inactive"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Inactive") = value
+            End Set
+        End Property
+
+        Public Property MiscDeduct() As Decimal
+            Get
+                Return CType(Me("MiscDeduct"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("MiscDeduct") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property PricingLevel() As Integer
+            Get
+                Return CType(Me("PricingLevel"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PricingLevel") = value
+            End Set
+        End Property
+
+        Public Property RefIndex() As Integer
+            Get
+                Return CType(Me("RefIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("RefIndex") = value
+            End Set
+        End Property
+
+        Public Property RetCommType() As Integer
+            Get
+                Return CType(Me("RetCommType"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("RetCommType") = value
+            End Set
+        End Property
+
+        Public Property RtlCommPct1() As Decimal
+            Get
+                Return CType(Me("RtlCommPct1"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommPct1") = value
+            End Set
+        End Property
+
+        Public Property RtlCommPct2() As Decimal
+            Get
+                Return CType(Me("RtlCommPct2"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommPct2") = value
+            End Set
+        End Property
+
+        Public Property RtlCommPct3() As Decimal
+            Get
+                Return CType(Me("RtlCommPct3"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommPct3") = value
+            End Set
+        End Property
+
+        Public Property RtlCommPct4() As Decimal
+            Get
+                Return CType(Me("RtlCommPct4"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommPct4") = value
+            End Set
+        End Property
+
+        Public Property RtlCommPct5() As Decimal
+            Get
+                Return CType(Me("RtlCommPct5"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommPct5") = value
+            End Set
+        End Property
+
+        Public Property RtlCommScale1() As Decimal
+            Get
+                Return CType(Me("RtlCommScale1"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommScale1") = value
+            End Set
+        End Property
+
+        Public Property RtlCommScale2() As Decimal
+            Get
+                Return CType(Me("RtlCommScale2"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommScale2") = value
+            End Set
+        End Property
+
+        Public Property RtlCommScale3() As Decimal
+            Get
+                Return CType(Me("RtlCommScale3"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommScale3") = value
+            End Set
+        End Property
+
+        Public Property RtlCommScale4() As Decimal
+            Get
+                Return CType(Me("RtlCommScale4"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommScale4") = value
+            End Set
+        End Property
+
+        Public Property RtlCommScale5() As Decimal
+            Get
+                Return CType(Me("RtlCommScale5"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RtlCommScale5") = value
+            End Set
+        End Property
+
+        Public Property SendSch() As Boolean
+            Get
+                Return CType(Me("SendSch"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("SendSch") = value
+            End Set
+        End Property
+
+        Public Property SrvCommPct1() As Decimal
+            Get
+                Return CType(Me("SrvCommPct1"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommPct1") = value
+            End Set
+        End Property
+
+        Public Property SrvCommPct2() As Decimal
+            Get
+                Return CType(Me("SrvCommPct2"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommPct2") = value
+            End Set
+        End Property
+
+        Public Property SrvCommPct3() As Decimal
+            Get
+                Return CType(Me("SrvCommPct3"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommPct3") = value
+            End Set
+        End Property
+
+        Public Property SrvCommPct4() As Decimal
+            Get
+                Return CType(Me("SrvCommPct4"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommPct4") = value
+            End Set
+        End Property
+
+        Public Property SrvCommPct5() As Decimal
+            Get
+                Return CType(Me("SrvCommPct5"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommPct5") = value
+            End Set
+        End Property
+
+        Public Property SrvCommScale1() As Decimal
+            Get
+                Return CType(Me("SrvCommScale1"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommScale1") = value
+            End Set
+        End Property
+
+        Public Property SrvCommScale2() As Decimal
+            Get
+                Return CType(Me("SrvCommScale2"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommScale2") = value
+            End Set
+        End Property
+
+        Public Property SrvCommScale3() As Decimal
+            Get
+                Return CType(Me("SrvCommScale3"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommScale3") = value
+            End Set
+        End Property
+
+        Public Property SrvCommScale4() As Decimal
+            Get
+                Return CType(Me("SrvCommScale4"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommScale4") = value
+            End Set
+        End Property
+
+        Public Property SrvCommScale5() As Decimal
+            Get
+                Return CType(Me("SrvCommScale5"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SrvCommScale5") = value
+            End Set
+        End Property
+
+        Public Property SrvCommType() As Integer
+            Get
+                Return CType(Me("SrvCommType"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("SrvCommType") = value
+            End Set
+        End Property
+
+        Public Function IsBoothRentalNull() As Boolean
+            Return Me.IsNull("BoothRental")
+        End Function
+
+        Public Function IsEmailNull() As Boolean
+            Return Me.IsNull("Email")
+        End Function
+
+        Public Function IsMiscDeductNull() As Boolean
+            Return Me.IsNull("MiscDeduct")
+        End Function
+
+        Public Function IsNameNull() As Boolean
+            Return Me.IsNull("Name")
+        End Function
+
+        Public Function IsPricingLevelNull() As Boolean
+            Return Me.IsNull("PricingLevel")
+        End Function
+
+        Public Function IsRetCommTypeNull() As Boolean
+            Return Me.IsNull("RetCommType")
+        End Function
+
+        Public Function IsRtlCommPct1Null() As Boolean
+            Return Me.IsNull("RtlCommPct1")
+        End Function
+
+        Public Function IsRtlCommPct2Null() As Boolean
+            Return Me.IsNull("RtlCommPct2")
+        End Function
+
+        Public Function IsRtlCommPct3Null() As Boolean
+            Return Me.IsNull("RtlCommPct3")
+        End Function
+
+        Public Function IsRtlCommPct4Null() As Boolean
+            Return Me.IsNull("RtlCommPct4")
+        End Function
+
+        Public Function IsRtlCommPct5Null() As Boolean
+            Return Me.IsNull("RtlCommPct5")
+        End Function
+
+        Public Function IsRtlCommScale1Null() As Boolean
+            Return Me.IsNull("RtlCommScale1")
+        End Function
+
+        Public Function IsRtlCommScale2Null() As Boolean
+            Return Me.IsNull("RtlCommScale2")
+        End Function
+
+        Public Function IsRtlCommScale3Null() As Boolean
+            Return Me.IsNull("RtlCommScale3")
+        End Function
+
+        Public Function IsRtlCommScale4Null() As Boolean
+            Return Me.IsNull("RtlCommScale4")
+        End Function
+
+        Public Function IsRtlCommScale5Null() As Boolean
+            Return Me.IsNull("RtlCommScale5")
+        End Function
+
+        Public Function IsSrvCommPct1Null() As Boolean
+            Return Me.IsNull("SrvCommPct1")
+        End Function
+
+        Public Function IsSrvCommPct2Null() As Boolean
+            Return Me.IsNull("SrvCommPct2")
+        End Function
+
+        Public Function IsSrvCommPct3Null() As Boolean
+            Return Me.IsNull("SrvCommPct3")
+        End Function
+
+        Public Function IsSrvCommPct4Null() As Boolean
+            Return Me.IsNull("SrvCommPct4")
+        End Function
+
+        Public Function IsSrvCommPct5Null() As Boolean
+            Return Me.IsNull("SrvCommPct5")
+        End Function
+
+        Public Function IsSrvCommScale1Null() As Boolean
+            Return Me.IsNull("SrvCommScale1")
+        End Function
+
+        Public Function IsSrvCommScale2Null() As Boolean
+            Return Me.IsNull("SrvCommScale2")
+        End Function
+
+        Public Function IsSrvCommScale3Null() As Boolean
+            Return Me.IsNull("SrvCommScale3")
+        End Function
+
+        Public Function IsSrvCommScale4Null() As Boolean
+            Return Me.IsNull("SrvCommScale4")
+        End Function
+
+        Public Function IsSrvCommScale5Null() As Boolean
+            Return Me.IsNull("SrvCommScale5")
+        End Function
+
+        Public Function IsSrvCommTypeNull() As Boolean
+            Return Me.IsNull("SrvCommType")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateTable
+        Inherits TypedTable(Of CertificateRow2)
+
+        Public Sub New()
+            Me.TableName = "Service"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Backbar", GetType(String), "Color", GetType(String), "Commission", GetType(Decimal), "Description", GetType(String), "Example", GetType(String), "FIxedPriceFlag", GetType(Decimal), "Inactive", GetType(Boolean), "IsPackage", GetType(Boolean), "IsTimed", GetType(Boolean), "Name", GetType(String), "Price", GetType(Decimal), "ReminderWeeks", GetType(String), "SDescription", GetType(String), "Selected", GetType(String), "ServiceID", GetType(Integer), "ServiceName", GetType(String), "Service_ID", GetType(Integer), "Service_Name", GetType(String), "Service_Number", GetType(String), "Surcharge", GetType(Decimal), "SurchargePct", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "WaitHours", GetType(String), "cost", GetType(Integer), "duration", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddServiceRow(ByVal row As CertificateRow2)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewServiceRow() As CertificateRow2
+            Return CType(Me.NewRow(), CertificateRow2)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow2
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Color() As String
+            Get
+                Return CType(Me("Color"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Color") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property FIxedPriceFlag() As Decimal
+            Get
+                Return CType(Me("FIxedPriceFlag"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("FIxedPriceFlag") = value
+            End Set
+        End Property
+
+        Public Property IsPackage() As Boolean
+            Get
+                Return CType(Me("IsPackage"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("IsPackage") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property ReminderWeeks() As String
+            Get
+                Return CType(Me("ReminderWeeks"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ReminderWeeks") = value
+            End Set
+        End Property
+
+        Public Property Selected() As String
+            Get
+                Return CType(Me("Selected"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Selected") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Property Service_Number() As String
+            Get
+                Return CType(Me("Service_Number"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Service_Number") = value
+            End Set
+        End Property
+
+        Public Property Surcharge() As Decimal
+            Get
+                Return CType(Me("Surcharge"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Surcharge") = value
+            End Set
+        End Property
+
+        Public Property SurchargePct() As Decimal
+            Get
+                Return CType(Me("SurchargePct"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SurchargePct") = value
+            End Set
+        End Property
+
+        Public Property TaxRate() As Decimal
+            Get
+                Return CType(Me("TaxRate"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TaxRate") = value
+            End Set
+        End Property
+
+        Public Property Taxable() As Boolean
+            Get
+                Return CType(Me("Taxable"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Taxable") = value
+            End Set
+        End Property
+
+        Public Property cost() As Integer
+            Get
+                Return CType(Me("cost"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("cost") = value
+            End Set
+        End Property
+
+        Public Property duration() As Integer
+            Get
+                Return CType(Me("duration"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("duration") = value
+            End Set
+        End Property
+
+        Public Function IsService_NumberNull() As Boolean
+            Return Me.IsNull("Service_Number")
+        End Function
+
+        Public Function IsTaxRateNull() As Boolean
+            Return Me.IsNull("TaxRate")
+        End Function
+
+        Public Function IscostNull() As Boolean
+            Return Me.IsNull("cost")
+        End Function
+
+        Public Function IsdurationNull() As Boolean
+            Return Me.IsNull("duration")
+        End Function
+
+    End Class
+
+    Partial Public Class ValroLixTable
+        Inherits TypedTable(Of ValroLixRow)
+
+        Public Sub New()
+            Me.TableName = "ValroLixTable"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "Amount", GetType(Decimal), "Balance", GetType(Decimal), "CertID", GetType(Integer), "Description", GetType(String), "Fname", GetType(String), "Lname", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class ValroLixRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property Balance() As Decimal
+            Get
+                Return CType(Me("Balance"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Balance") = value
+            End Set
+        End Property
+
+        Public Property CertID() As Integer
+            Get
+                Return CType(Me("CertID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("CertID") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property Fname() As String
+            Get
+                Return CType(Me("Fname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Fname") = value
+            End Set
+        End Property
+
+        Public Property Lname() As String
+            Get
+                Return CType(Me("Lname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Lname") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertRecordTable
+        Inherits TypedTable(Of CertRecordRow)
+
+        Public Sub New()
+            Me.TableName = "GiftCerts"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "CanOtherStoresRedeem", GetType(String), "CardNumber", GetType(String), "CertID", GetType(String), "Cert_ID", GetType(Integer), "Client_ID", GetType(Integer), "Code", GetType(Integer), "CreateCustomerID", GetType(Integer), "CreateDate", GetType(Date), "CreateDate1", GetType(Date), "Emp_ID", GetType(Integer), "ExpirationDate", GetType(Date), "ExpireDate", GetType(Date), "GiftCert_ID", GetType(Integer), "ID", GetType(Integer), "Modifier", GetType(String), "Notes", GetType(String), "OldSysID", GetType(Integer), "OrigAmount", GetType(Decimal), "PrePaid", GetType(Integer), "Qty", GetType(Integer), "Rate", GetType(Decimal), "Service_ID", GetType(Integer), "SoldTxnID", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddGiftCertsRow(ByVal row As CertRecordRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewGiftCertsRow() As CertRecordRow
+            Return CType(Me.NewRow(), CertRecordRow)
+        End Function
+
+        Public Sub RemoveGiftCertsRow(ByVal row As CertRecordRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertRecordRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property CardNumber() As String
+            Get
+                Return CType(Me("CardNumber"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CardNumber") = value
+            End Set
+        End Property
+
+        Public Property CertID() As String
+            Get
+                Return CType(Me("CertID"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CertID") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property CreateDate() As Date
+            Get
+                Return CType(Me("CreateDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("CreateDate") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property ExpirationDate() As Date
+            Get
+                Return CType(Me("ExpirationDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ExpirationDate") = value
+            End Set
+        End Property
+
+        Public Property Notes() As String
+            Get
+                Return CType(Me("Notes"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Notes") = value
+            End Set
+        End Property
+
+        Public Property OrigAmount() As Decimal
+            Get
+                Return CType(Me("OrigAmount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("OrigAmount") = value
+            End Set
+        End Property
+
+        Public Property PrePaid() As Integer
+            Get
+                Return CType(Me("PrePaid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PrePaid") = value
+            End Set
+        End Property
+
+        Public Property Qty() As Integer
+            Get
+                Return CType(Me("Qty"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Qty") = value
+            End Set
+        End Property
+
+        Public Property Rate() As Decimal
+            Get
+                Return CType(Me("Rate"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Rate") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Function IsExpireDateNull() As Boolean
+            Return Me.IsNull("ExpireDate")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateTable2
+        Public Sub New()
+            Me.TableName = "SysVals"
+            Me.InitClass()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitClass()
+            AddColumns(Me, "Address", GetType(String), "AllDataToBU", GetType(Integer), "AreaCode", GetType(String), "AskForPreBook", GetType(Boolean), "AutoLoyalty", GetType(Boolean), "AutoPrePay", GetType(Boolean), "AutoServNumber", GetType(Boolean), "CCIsSurchargePct", GetType(Decimal), "CCSurcharge", GetType(Decimal), "CCSurchargeFlat", GetType(Decimal), "CCSurchargePct", GetType(Decimal), "CancelLogging", GetType(Boolean), "CashMgt", GetType(Boolean), "CloserPW", GetType(String), "CloudApptTimer", GetType(Integer), "CompanyName", GetType(String), "DBVersionNumber", GetType(Integer), "DOW", GetType(String), "DailyCashDefault", GetType(Decimal), "DefCC", GetType(String), "DefaultCity", GetType(String), "DefaultState", GetType(String), "DisableTip", GetType(Boolean), "DisableTipValidation", GetType(Boolean), "EanbleCloudAppt", GetType(Boolean), "Email", GetType(String), "EmailEnabled", GetType(Boolean), "EmployeeTimeClockPassword", GetType(Boolean), "EnaEmpCashAdvs", GetType(String), "EnaEmpHourChg", GetType(String), "EnableAutoPoints", GetType(Boolean), "EnableDspcZero", GetType(String), "EnableFixMerch", GetType(String), "EnableNonDspchCmmsions", GetType(String), "EnableNwStart", GetType(Integer), "EnableTextMsg", GetType(Boolean), "EndTime", GetType(String), "HoldTicketMode", GetType(Boolean), "IncTimeRepo", GetType(Boolean), "IngenicoAuthOnly", GetType(String), "IngenicoIP", GetType(String), "Keyword", GetType(String), "Mgr", GetType(String), "ModRcptAmtDay", GetType(Decimal), "ModRectAmt", GetType(Decimal), "POSRetailDefaultTab", GetType(Integer), "PW", GetType(String), "PayCommDiscount", GetType(Boolean), "PayRetCommDiscount", GetType(Boolean), "Phone", GetType(String), "PointCalc", GetType(Integer), "PointMax", GetType(String), "PointsPercent", GetType(Decimal), "PrintGiftTxn", GetType(Boolean), "PromptForTextMsg", GetType(Boolean), "QickStart", GetType(String), "Reg", GetType(String), "RetailTax", GetType(Decimal), "Scanner", GetType(Boolean), "ServiceTax", GetType(Decimal), "ShowDailyConflict", GetType(Boolean), "ShowWaitList", GetType(Boolean), "StartDate", GetType(Date), "StartTime", GetType(String), "Sup", GetType(String), "SysField", GetType(Integer), "SysFlags", GetType(String), "SysFlags2", GetType(String), "SysOption1", GetType(String), "SysOption2", GetType(String), "SysOption3", GetType(String), "TipMgt", GetType(Boolean), "TrackReferral", GetType(Boolean), "TrkTipsWthCCs", GetType(Boolean), "UID", GetType(Integer), "UName", GetType(String), "UseApptType", GetType(Boolean), "UseDefaultWalkin", GetType(Boolean), "UseEmployeePass", GetType(Boolean), "UseIngenico", GetType(Boolean), "UseMW", GetType(Boolean), "UsePOSEmployeePass", GetType(Boolean), "UsePayPro", GetType(Boolean), "UsePoints", GetType(Boolean), "UseServiceReminder", GetType(Boolean), "UseTicketNumber", GetType(Boolean), "Value", GetType(Integer), "XChargeFile", GetType(String), "Zip", GetType(String))
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow3
+            Get
+                Return CType(Me.Rows(index), CertificateRow3)
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CertificateTable2()
+        End Function
+
+        Public ReadOnly Property DetailColumn15() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("AreaCode")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn16() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("Phone")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn17() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("Zip")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn18() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("ServiceTax")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn19() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("RetailTax")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn20() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("PointCalc")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn21() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("PointMax")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn22() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("EmailEnabled")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn23() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("StartTime")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn24() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("EndTime")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn25() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("DOW")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn26() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("UseApptType")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn27() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("PointsPercent")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn28() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("CashMgt")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn29() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("TipMgt")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn30() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("XChargeFile")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn31() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("UseMW")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn32() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("UsePayPro")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn33() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("UsePoints")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn34() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("TrackReferral")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn35() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("ShowWaitList")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn36() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("AutoServNumber")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn37() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("PayCommDiscount")
+            End Get
+        End Property
+
+        Public ReadOnly Property DetailColumn38() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("PayRetCommDiscount")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn39() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("CancelLogging")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn40() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("AutoPrePay")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn41() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("IncTimeRepo")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn42() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("Scanner")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn43() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("PrintGiftTxn")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn44() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("ShowDailyConflict")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn45() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("PromptForTextMsg")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn46() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("EnableTextMsg")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn47() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("EanbleCloudAppt")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn48() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("CloudApptTimer")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn49() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("EnableAutoPoints")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn50() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("AutoLoyalty")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn51() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("DailyCashDefault")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn52() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("UseTicketNumber")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn53() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("HoldTicketMode")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn54() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("UsePOSEmployeePass")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn55() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("UseEmployeePass")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn56() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("UseServiceReminder")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn57() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("UseDefaultWalkin")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn58() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("AskForPreBook")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn59() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("DisableTipValidation")
+            End Get
+        End Property
+
+        Public ReadOnly Property CertColumn60() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("EmployeeTimeClockPassword")
+            End Get
+        End Property
+
+        Public Overloads Sub AddSysValsRow(ByVal row As CertificateRow3)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewSysValsRow() As CertificateRow3
+            Return CType(Me.NewRow(), CertificateRow3)
+        End Function
+
+        Private _certColumn01 As Global.System.Data.DataColumn
+        Private _certColumn02 As Global.System.Data.DataColumn
+        Private _certColumn03 As Global.System.Data.DataColumn
+        Private _certColumn04 As Global.System.Data.DataColumn
+        Private _certColumn05 As Global.System.Data.DataColumn
+        Private _certColumn06 As Global.System.Data.DataColumn
+        Private _certColumn07 As Global.System.Data.DataColumn
+        Private _certColumn08 As Global.System.Data.DataColumn
+        Private _certColumn09 As Global.System.Data.DataColumn
+        Private _certColumn10 As Global.System.Data.DataColumn
+        Private _certColumn11 As Global.System.Data.DataColumn
+        Private _certColumn12 As Global.System.Data.DataColumn
+        Private _certColumn13 As Global.System.Data.DataColumn
+        Private _certColumn14 As Global.System.Data.DataColumn
+        Private _certColumn15 As Global.System.Data.DataColumn
+        Private _certColumn16 As Global.System.Data.DataColumn
+        Private _certColumn17 As Global.System.Data.DataColumn
+        Private _certColumn18 As Global.System.Data.DataColumn
+        Private _certColumn19 As Global.System.Data.DataColumn
+        Private _certColumn20 As Global.System.Data.DataColumn
+        Private _certColumn21 As Global.System.Data.DataColumn
+        Private _certColumn22 As Global.System.Data.DataColumn
+        Private _certColumn23 As Global.System.Data.DataColumn
+        Private _certColumn24 As Global.System.Data.DataColumn
+        Private _certColumn25 As Global.System.Data.DataColumn
+        Private _certColumn26 As Global.System.Data.DataColumn
+        Private _certColumn27 As Global.System.Data.DataColumn
+        Private _certColumn28 As Global.System.Data.DataColumn
+        Private _certColumn29 As Global.System.Data.DataColumn
+        Private _certColumn30 As Global.System.Data.DataColumn
+        Private _certColumn31 As Global.System.Data.DataColumn
+        Private _certColumn32 As Global.System.Data.DataColumn
+        Private _certColumn33 As Global.System.Data.DataColumn
+        Private _certColumn34 As Global.System.Data.DataColumn
+        Private _certColumn35 As Global.System.Data.DataColumn
+        Private _certColumn36 As Global.System.Data.DataColumn
+        Private _certColumn37 As Global.System.Data.DataColumn
+        Private _certColumn38 As Global.System.Data.DataColumn
+        Private _certColumn39 As Global.System.Data.DataColumn
+        Private _certColumn40 As Global.System.Data.DataColumn
+        Private _certColumn41 As Global.System.Data.DataColumn
+        Private _certColumn42 As Global.System.Data.DataColumn
+        Private _certColumn43 As Global.System.Data.DataColumn
+        Private _certColumn44 As Global.System.Data.DataColumn
+        Private _certColumn45 As Global.System.Data.DataColumn
+        Private _certColumn46 As Global.System.Data.DataColumn
+        Private _certColumn47 As Global.System.Data.DataColumn
+        Private _certColumn48 As Global.System.Data.DataColumn
+        Private _certColumn49 As Global.System.Data.DataColumn
+        Private _certColumn50 As Global.System.Data.DataColumn
+        Private _certColumn51 As Global.System.Data.DataColumn
+        Private _certColumn52 As Global.System.Data.DataColumn
+        Private _certColumn53 As Global.System.Data.DataColumn
+        Private _certColumn54 As Global.System.Data.DataColumn
+        Private _certColumn55 As Global.System.Data.DataColumn
+        Private _certColumn56 As Global.System.Data.DataColumn
+        Private _certColumn57 As Global.System.Data.DataColumn
+        Private _certColumn58 As Global.System.Data.DataColumn
+        Private _certColumn59 As Global.System.Data.DataColumn
+        Private _certColumn60 As Global.System.Data.DataColumn
+        Private _certColumn61 As Global.System.Data.DataColumn
+        Private _certColumn62 As Global.System.Data.DataColumn
+        Private _certColumn63 As Global.System.Data.DataColumn
+        Private _certColumn64 As Global.System.Data.DataColumn
+        Private _certColumn65 As Global.System.Data.DataColumn
+        Private _certColumn66 As Global.System.Data.DataColumn
+        Private _certColumn67 As Global.System.Data.DataColumn
+        Private _certColumn68 As Global.System.Data.DataColumn
+        Private _certColumn69 As Global.System.Data.DataColumn
+        Private _certColumn70 As Global.System.Data.DataColumn
+        Private _certColumn71 As Global.System.Data.DataColumn
+        Private _certColumn72 As Global.System.Data.DataColumn
+        Private _certColumn73 As Global.System.Data.DataColumn
+        Private _certColumn74 As Global.System.Data.DataColumn
+        Private _certColumn75 As Global.System.Data.DataColumn
+        Private _certColumn76 As Global.System.Data.DataColumn
+        Private _certColumn77 As Global.System.Data.DataColumn
+        Private _certColumn78 As Global.System.Data.DataColumn
+        Private _detailLink1 As CertificateRowChangeEventHandler3
+        Private _detailLink2 As CertificateRowChangeEventHandler3
+        Private _detailLink3 As CertificateRowChangeEventHandler3
+        Private _detailLink4 As CertificateRowChangeEventHandler3
+
+    End Class
+
+    Partial Public Class CertificateRow3
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me._table = CType(Me.Table, CertificateTable2)
+        End Sub
+
+        Public Property Address() As String
+            Get
+                Return CType(Me("Address"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Address") = value
+            End Set
+        End Property
+
+        Public Property CCIsSurchargePct() As Decimal
+            Get
+                Return CType(Me("CCIsSurchargePct"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CCIsSurchargePct") = value
+            End Set
+        End Property
+
+        Public Property CCSurcharge() As Decimal
+            Get
+                Return CType(Me("CCSurcharge"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CCSurcharge") = value
+            End Set
+        End Property
+
+        Public Property CCSurchargeFlat() As Decimal
+            Get
+                Return CType(Me("CCSurchargeFlat"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CCSurchargeFlat") = value
+            End Set
+        End Property
+
+        Public Property CCSurchargePct() As Decimal
+            Get
+                Return CType(Me("CCSurchargePct"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CCSurchargePct") = value
+            End Set
+        End Property
+
+        Public Property CompanyName() As String
+            Get
+                Return CType(Me("CompanyName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CompanyName") = value
+            End Set
+        End Property
+
+        Public Property DefaultCity() As String
+            Get
+                Return CType(Me("DefaultCity"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DefaultCity") = value
+            End Set
+        End Property
+
+        Public Property DefaultState() As String
+            Get
+                Return CType(Me("DefaultState"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DefaultState") = value
+            End Set
+        End Property
+
+        Public Property DisableTip() As Boolean
+            Get
+                Return CType(Me("DisableTip"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("DisableTip") = value
+            End Set
+        End Property
+
+        Public Property IngenicoAuthOnly() As String
+            Get
+                Return CType(Me("IngenicoAuthOnly"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("IngenicoAuthOnly") = value
+            End Set
+        End Property
+
+        Public Property IngenicoIP() As String
+            Get
+                Return CType(Me("IngenicoIP"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("IngenicoIP") = value
+            End Set
+        End Property
+
+        Public Property POSRetailDefaultTab() As Integer
+            Get
+                Return CType(Me("POSRetailDefaultTab"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("POSRetailDefaultTab") = value
+            End Set
+        End Property
+
+        Public Property SysFlags() As String
+            Get
+                Return CType(Me("SysFlags"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SysFlags") = value
+            End Set
+        End Property
+
+        Public Property SysFlags2() As String
+            Get
+                Return CType(Me("SysFlags2"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SysFlags2") = value
+            End Set
+        End Property
+
+        Public Property UID() As Integer
+            Get
+                Return CType(Me("UID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("UID") = value
+            End Set
+        End Property
+
+        Public Property UseIngenico() As Boolean
+            Get
+                Return CType(Me("UseIngenico"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("UseIngenico") = value
+            End Set
+        End Property
+
+        Public Function IsAreaCodeNull() As Boolean
+            Return Me.IsNull("AreaCode")
+        End Function
+
+        Public Function IsCCIsSurchargePctNull() As Boolean
+            Return Me.IsNull("CCIsSurchargePct")
+        End Function
+
+        Public Function IsCCSurchargeNull() As Boolean
+            Return Me.IsNull("CCSurcharge")
+        End Function
+
+        Public Function IsCCSurchargeFlatNull() As Boolean
+            Return Me.IsNull("CCSurchargeFlat")
+        End Function
+
+        Public Function IsCCSurchargePctNull() As Boolean
+            Return Me.IsNull("CCSurchargePct")
+        End Function
+
+        Public Function IsDOWNull() As Boolean
+            Return Me.IsNull("DOW")
+        End Function
+
+        Public Function IsDisableTipNull() As Boolean
+            Return Me.IsNull("DisableTip")
+        End Function
+
+        Public Function IsEndTimeNull() As Boolean
+            Return Me.IsNull("EndTime")
+        End Function
+
+        Public Function IsIngenicoAuthOnlyNull() As Boolean
+            Return Me.IsNull("IngenicoAuthOnly")
+        End Function
+
+        Public Function IsIngenicoIPNull() As Boolean
+            Return Me.IsNull("IngenicoIP")
+        End Function
+
+        Public Function IsPOSRetailDefaultTabNull() As Boolean
+            Return Me.IsNull("POSRetailDefaultTab")
+        End Function
+
+        Public Function IsPhoneNull() As Boolean
+            Return Me.IsNull("Phone")
+        End Function
+
+        Public Function IsPointMaxNull() As Boolean
+            Return Me.IsNull("PointMax")
+        End Function
+
+        Public Function IsRetailTaxNull() As Boolean
+            Return Me.IsNull("RetailTax")
+        End Function
+
+        Public Function IsServiceTaxNull() As Boolean
+            Return Me.IsNull("ServiceTax")
+        End Function
+
+        Public Function IsStartTimeNull() As Boolean
+            Return Me.IsNull("StartTime")
+        End Function
+
+        Public Function IsUseIngenicoNull() As Boolean
+            Return Me.IsNull("UseIngenico")
+        End Function
+
+        Public Function IsXChargeFileNull() As Boolean
+            Return Me.IsNull("XChargeFile")
+        End Function
+
+        Public Function IsZipNull() As Boolean
+            Return Me.IsNull("Zip")
+        End Function
+
+    End Class
+
+    Partial Public Class SecondaryTable
+        Public Sub New()
+            Me.TableName = "ClientPix"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Client_ID", GetType(Integer))
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As SecondaryRow
+            Get
+                Return CType(Me.Rows(index), SecondaryRow)
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New SecondaryTable()
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New SecondaryRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(SecondaryRow)
+        End Function
+
+    End Class
+
+    Partial Public Class SecondaryRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class TransactionLineTable
+        Public Sub New()
+            Me.TableName = "TxnLine"
+            Me.AddPlainColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub AddPlainColumns()
+            AddColumns(Me, "AddInfo", GetType(String), "AdjID", GetType(Integer), "Amount", GetType(Decimal), "ApplyDiscount", GetType(Decimal), "ApptNum", GetType(Integer), "AverageCost", GetType(Decimal), "CertID", GetType(String), "ClientCode", GetType(String), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Description", GetType(String), "Disc1", GetType(Decimal), "DiscountRate", GetType(Decimal), "EmpCode", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "EmployeeId", GetType(Integer), "IsNoTrack", GetType(Boolean), "IsRowDeleted", GetType(Boolean), "Item", GetType(String), "ItemID", GetType(Decimal), "ItemNumber", GetType(String), "ItemType", GetType(Integer), "Item_ID", GetType(Integer), "NoTrack", GetType(Integer), "PackageID", GetType(String), "ProductNum", GetType(Integer), "Qty", GetType(Integer), "Rate", GetType(Decimal), "SalePrice", GetType(Decimal), "Sequence", GetType(Decimal), "ServiceNum", GetType(String), "Tax", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "TipValue", GetType(String), "Total", GetType(Decimal), "TotalAmount", GetType(Decimal), "TotalSold", GetType(Decimal), "TotalTax", GetType(Decimal), "TranID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "TxnLineNum", GetType(Integer), "TxnNum", GetType(Integer), "Type", GetType(Integer), "isNullProduct", GetType(Boolean))
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As TransactionLineRow
+            Get
+                Return CType(Me.Rows(index), TransactionLineRow)
+            End Get
+        End Property
+
+        Public Overloads Sub AddTxnLineRow(ByVal row As TransactionLineRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewTxnLineRow() As TransactionLineRow
+            Return CType(Me.NewRow(), TransactionLineRow)
+        End Function
+
+    End Class
+
+    Partial Public Class TransactionLineRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property AddInfo() As String
+            Get
+                Return CType(Me("AddInfo"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("AddInfo") = value
+            End Set
+        End Property
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property ApplyDiscount() As Decimal
+            Get
+                Return CType(Me("ApplyDiscount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("ApplyDiscount") = value
+            End Set
+        End Property
+
+        Public Property AverageCost() As Decimal
+            Get
+                Return CType(Me("AverageCost"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("AverageCost") = value
+            End Set
+        End Property
+
+        Public Property CertID() As String
+            Get
+                Return CType(Me("CertID"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CertID") = value
+            End Set
+        End Property
+
+        Public Property ClientName() As String
+            Get
+                Return CType(Me("ClientName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ClientName") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property DiscountRate() As Decimal
+            Get
+                Return CType(Me("DiscountRate"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("DiscountRate") = value
+            End Set
+        End Property
+
+        Public Property EmpCode() As String
+            Get
+                Return CType(Me("EmpCode"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EmpCode") = value
+            End Set
+        End Property
+
+        Public Property EmpName() As String
+            Get
+                Return CType(Me("EmpName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EmpName") = value
+            End Set
+        End Property
+
+        Public Property EmployeeId() As Integer
+            Get
+                Return CType(Me("EmployeeId"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("EmployeeId") = value
+            End Set
+        End Property
+
+        Public Property IsNoTrack() As Boolean
+            Get
+                Return CType(Me("IsNoTrack"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("IsNoTrack") = value
+            End Set
+        End Property
+
+        Public Property IsRowDeleted() As Boolean
+            Get
+                Return CType(Me("IsRowDeleted"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("IsRowDeleted") = value
+            End Set
+        End Property
+
+        Public Overloads Property Item() As String
+            Get
+                Return CType(Me("Item"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Item") = value
+            End Set
+        End Property
+
+        Public Property ItemNumber() As String
+            Get
+                Return CType(Me("ItemNumber"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ItemNumber") = value
+            End Set
+        End Property
+
+        Public Property ItemType() As Integer
+            Get
+                Return CType(Me("ItemType"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ItemType") = value
+            End Set
+        End Property
+
+        Public Property Item_ID() As Integer
+            Get
+                Return CType(Me("Item_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Item_ID") = value
+            End Set
+        End Property
+
+        Public Property Qty() As Integer
+            Get
+                Return CType(Me("Qty"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Qty") = value
+            End Set
+        End Property
+
+        Public Property Rate() As Decimal
+            Get
+                Return CType(Me("Rate"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Rate") = value
+            End Set
+        End Property
+
+        Public Property Tax() As Decimal
+            Get
+                Return CType(Me("Tax"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Tax") = value
+            End Set
+        End Property
+
+        Public Property TaxRate() As Decimal
+            Get
+                Return CType(Me("TaxRate"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TaxRate") = value
+            End Set
+        End Property
+
+        Public Property Taxable() As Boolean
+            Get
+                Return CType(Me("Taxable"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Taxable") = value
+            End Set
+        End Property
+
+        Public Property TotalAmount() As Decimal
+            Get
+                Return CType(Me("TotalAmount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TotalAmount") = value
+            End Set
+        End Property
+
+        Public Property TotalSold() As Decimal
+            Get
+                Return CType(Me("TotalSold"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TotalSold") = value
+            End Set
+        End Property
+
+        Public Property TotalTax() As Decimal
+            Get
+                Return CType(Me("TotalTax"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TotalTax") = value
+            End Set
+        End Property
+
+        Public Property TranID() As Integer
+            Get
+                Return CType(Me("TranID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TranID") = value
+            End Set
+        End Property
+
+        Public Property TxnDate() As Date
+            Get
+                Return CType(Me("TxnDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("TxnDate") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+        Public Property TxnLineID() As Integer
+            Get
+                Return CType(Me("TxnLineID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnLineID") = value
+            End Set
+        End Property
+
+        Public Property isNullProduct() As Boolean
+            Get
+                Return CType(Me("isNullProduct"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("isNullProduct") = value
+            End Set
+        End Property
+
+        Public Function IsDescriptionNull() As Boolean
+            Return Me.IsNull("Description")
+        End Function
+
+        Public Function IsEmployeeIdNull() As Boolean
+            Return Me.IsNull("EmployeeId")
+        End Function
+
+        Public Function IsItem_IDNull() As Boolean
+            Return Me.IsNull("Item_ID")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateTable3
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "ID", GetType(Integer))
+        End Sub
+
+        Private Sub InitClass()
+            Me.InitVars()
+        End Sub
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CertificateTable3()
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CertificateRow4(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CertificateRow4)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow4
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertRecordTable2
+        Inherits TypedTable(Of CertRecordRow2)
+
+        Public Sub New()
+            Me.TableName = "Email"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Appt_ID", GetType(Integer), "Client_ID", GetType(Integer), "RefDate", GetType(Date), "RefServiceID", GetType(Integer), "SMS", GetType(String), "appt_date", GetType(Date), "appt_time", GetType(String), "email", GetType(String), "emailtype", GetType(String), "first", GetType(String), "last", GetType(String), "senddate", GetType(Date), "uid", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddEmailRow(ByVal row As CertRecordRow2)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewEmailRow() As CertRecordRow2
+            Return CType(Me.NewRow(), CertRecordRow2)
+        End Function
+
+    End Class
+
+    Partial Public Class CertRecordRow2
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Appt_ID() As Integer
+            Get
+                Return CType(Me("Appt_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Appt_ID") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property RefDate() As Date
+            Get
+                Return CType(Me("RefDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("RefDate") = value
+            End Set
+        End Property
+
+        Public Property RefServiceID() As Integer
+            Get
+                Return CType(Me("RefServiceID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("RefServiceID") = value
+            End Set
+        End Property
+
+        Public Property SMS() As String
+            Get
+                Return CType(Me("SMS"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SMS") = value
+            End Set
+        End Property
+
+        Public Property appt_date() As Date
+            Get
+                Return CType(Me("appt_date"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("appt_date") = value
+            End Set
+        End Property
+
+        Public Property appt_time() As String
+            Get
+                Return CType(Me("appt_time"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("appt_time") = value
+            End Set
+        End Property
+
+        Public Property email() As String
+            Get
+                Return CType(Me("email"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("email") = value
+            End Set
+        End Property
+
+        Public Property emailtype() As String
+            Get
+                Return CType(Me("emailtype"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("emailtype") = value
+            End Set
+        End Property
+
+        Public Property first() As String
+            Get
+                Return CType(Me("first"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("first") = value
+            End Set
+        End Property
+
+        Public Property last() As String
+            Get
+                Return CType(Me("last"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("last") = value
+            End Set
+        End Property
+
+        Public Property senddate() As Date
+            Get
+                Return CType(Me("senddate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("senddate") = value
+            End Set
+        End Property
+
+        Public Property uid() As Integer
+            Get
+                Return CType(Me("uid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("uid") = value
+            End Set
+        End Property
+
+        Public Function IsAppt_IDNull() As Boolean
+            Return Me.IsNull("Appt_ID")
+        End Function
+
+        Public Function Isappt_timeNull() As Boolean
+            Return Me.IsNull("appt_time")
+        End Function
+
+        Public Function IsemailNull() As Boolean
+            Return Me.IsNull("email")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateDataTable2
+        Public Sub New()
+            Me.TableName = "EmailRules"
+            Me.AddPlainColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub AddPlainColumns()
+            AddColumns(Me, "AutoDownload", GetType(Boolean), "AutoEmpSend1", GetType(Boolean), "AutoEmpSend2", GetType(Boolean), "AutoEmpSend3", GetType(Boolean), "CheckForProd", GetType(Boolean), "DaysToSend", GetType(String), "DaysToSend2", GetType(String), "DownloadFolder", GetType(String), "EmailConfigured", GetType(Boolean), "EmpSendTime", GetType(Date), "EmpSendTime1", GetType(Date), "EmpSendTime2", GetType(Date), "EmpSendTime3", GetType(Date), "LastEmailCheck", GetType(Date), "LastUpdateCheck", GetType(Date), "SenReminder", GetType(String), "SendAfterBDay", GetType(Boolean), "SendBeforeBDay", GetType(Boolean), "SendConfirmation", GetType(Boolean), "SendLongTime", GetType(Boolean), "SendThankYou", GetType(Boolean), "SendWelcome", GetType(Boolean), "SkipUpdateCheck", GetType(Boolean), "TimerInterval", GetType(Integer), "auid", GetType(Integer), "buid", GetType(Integer), "cuid", GetType(Integer), "ltDays", GetType(Integer), "luid", GetType(Integer), "ruid", GetType(Integer), "sbDays", GetType(Integer), "scDays", GetType(Integer), "scNow", GetType(String), "skDays", GetType(Integer), "srDays", GetType(Integer), "swDays", GetType(Integer), "tuid", GetType(Integer), "wuid", GetType(Integer))
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow5
+            Get
+                Return CType(Me.Rows(index), CertificateRow5)
+            End Get
+        End Property
+
+        Public Shadows Event RowChanging As CertificateRowChangeEventHandler2
+        Public Shadows Event RowChanged As CertificateRowChangeEventHandler2
+        Public Shadows Event RowDeleting As CertificateRowChangeEventHandler2
+        Public Shadows Event RowDeleted As CertificateRowChangeEventHandler2
+
+    End Class
+
+    Partial Public Class CertificateRow5
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property AutoEmpSend1() As Boolean
+            Get
+                Return CType(Me("AutoEmpSend1"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("AutoEmpSend1") = value
+            End Set
+        End Property
+
+        Public Property AutoEmpSend2() As Boolean
+            Get
+                Return CType(Me("AutoEmpSend2"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("AutoEmpSend2") = value
+            End Set
+        End Property
+
+        Public Property AutoEmpSend3() As Boolean
+            Get
+                Return CType(Me("AutoEmpSend3"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("AutoEmpSend3") = value
+            End Set
+        End Property
+
+        Public Property DaysToSend() As String
+            Get
+                Return CType(Me("DaysToSend"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DaysToSend") = value
+            End Set
+        End Property
+
+        Public Property DaysToSend2() As String
+            Get
+                Return CType(Me("DaysToSend2"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DaysToSend2") = value
+            End Set
+        End Property
+
+        Public Property EmpSendTime() As Date
+            Get
+                Return CType(Me("EmpSendTime"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("EmpSendTime") = value
+            End Set
+        End Property
+
+        Public Property EmpSendTime1() As Date
+            Get
+                Return CType(Me("EmpSendTime1"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("EmpSendTime1") = value
+            End Set
+        End Property
+
+        Public Property EmpSendTime2() As Date
+            Get
+                Return CType(Me("EmpSendTime2"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("EmpSendTime2") = value
+            End Set
+        End Property
+
+        Public Property EmpSendTime3() As Date
+            Get
+                Return CType(Me("EmpSendTime3"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("EmpSendTime3") = value
+            End Set
+        End Property
+
+        Public Property SenReminder() As String
+            Get
+                Return CType(Me("SenReminder"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SenReminder") = value
+            End Set
+        End Property
+
+        Public Property SendAfterBDay() As Boolean
+            Get
+                Return CType(Me("SendAfterBDay"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("SendAfterBDay") = value
+            End Set
+        End Property
+
+        Public Property SendBeforeBDay() As Boolean
+            Get
+                Return CType(Me("SendBeforeBDay"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("SendBeforeBDay") = value
+            End Set
+        End Property
+
+        Public Property SendConfirmation() As Boolean
+            Get
+                Return CType(Me("SendConfirmation"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("SendConfirmation") = value
+            End Set
+        End Property
+
+        Public Property SendLongTime() As Boolean
+            Get
+                Return CType(Me("SendLongTime"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("SendLongTime") = value
+            End Set
+        End Property
+
+        Public Property SendThankYou() As Boolean
+            Get
+                Return CType(Me("SendThankYou"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("SendThankYou") = value
+            End Set
+        End Property
+
+        Public Property SendWelcome() As Boolean
+            Get
+                Return CType(Me("SendWelcome"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("SendWelcome") = value
+            End Set
+        End Property
+
+        Public Property auid() As Integer
+            Get
+                Return CType(Me("auid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("auid") = value
+            End Set
+        End Property
+
+        Public Property buid() As Integer
+            Get
+                Return CType(Me("buid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("buid") = value
+            End Set
+        End Property
+
+        Public Property cuid() As Integer
+            Get
+                Return CType(Me("cuid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("cuid") = value
+            End Set
+        End Property
+
+        Public Property ltDays() As Integer
+            Get
+                Return CType(Me("ltDays"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ltDays") = value
+            End Set
+        End Property
+
+        Public Property luid() As Integer
+            Get
+                Return CType(Me("luid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("luid") = value
+            End Set
+        End Property
+
+        Public Property ruid() As Integer
+            Get
+                Return CType(Me("ruid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ruid") = value
+            End Set
+        End Property
+
+        Public Property sbDays() As Integer
+            Get
+                Return CType(Me("sbDays"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("sbDays") = value
+            End Set
+        End Property
+
+        Public Property scDays() As Integer
+            Get
+                Return CType(Me("scDays"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("scDays") = value
+            End Set
+        End Property
+
+        Public Property scNow() As String
+            Get
+                Return CType(Me("scNow"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("scNow") = value
+            End Set
+        End Property
+
+        Public Property skDays() As Integer
+            Get
+                Return CType(Me("skDays"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("skDays") = value
+            End Set
+        End Property
+
+        Public Property srDays() As Integer
+            Get
+                Return CType(Me("srDays"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("srDays") = value
+            End Set
+        End Property
+
+        Public Property swDays() As Integer
+            Get
+                Return CType(Me("swDays"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("swDays") = value
+            End Set
+        End Property
+
+        Public Property tuid() As Integer
+            Get
+                Return CType(Me("tuid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("tuid") = value
+            End Set
+        End Property
+
+        Public Property wuid() As Integer
+            Get
+                Return CType(Me("wuid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("wuid") = value
+            End Set
+        End Property
+
+        Public Function IsSendLongTimeNull() As Boolean
+            Return Me.IsNull("SendLongTime")
+        End Function
+
+        Public Function IsSendThankYouNull() As Boolean
+            Return Me.IsNull("SendThankYou")
+        End Function
+
+        Public Function IsSendWelcomeNull() As Boolean
+            Return Me.IsNull("SendWelcome")
+        End Function
+
+        Public Function IsltDaysNull() As Boolean
+            Return Me.IsNull("ltDays")
+        End Function
+
+        Public Function IsskDaysNull() As Boolean
+            Return Me.IsNull("skDays")
+        End Function
+
+        Public Function IsswDaysNull() As Boolean
+            Return Me.IsNull("swDays")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateTable4
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Allowps", GetType(Boolean), "AuthHost", GetType(String), "AuthLogin", GetType(Boolean), "DefaultFax", GetType(Boolean), "Email", GetType(String), "EmailPass", GetType(String), "EmailServerAddress", GetType(String), "EmailUserName", GetType(String), "Fax", GetType(String), "FaxMsg", GetType(String), "FaxPass", GetType(Boolean), "FaxSub", GetType(String), "FaxSvr", GetType(String), "ID", GetType(Integer), "LastDateReceived", GetType(Date), "LastMail", GetType(Boolean), "MailSignature", GetType(Boolean), "NetPhone", GetType(String), "Netzip", GetType(String), "OwnerID", GetType(String), "Partner", GetType(String), "Password", GetType(String), "Phone", GetType(String), "PortNumber", GetType(String), "ProcessingSMS", GetType(String), "SMTPAddress", GetType(String), "SMTPPort", GetType(String), "SmtpPass", GetType(String), "SmtpUser", GetType(String), "UseEmail", GetType(Boolean), "UsePlain", GetType(Boolean), "UseSecureEmail", GetType(Boolean), "UserName", GetType(Boolean), "UsesSSL", GetType(Boolean), "port", GetType(String), "pwd", GetType(String), "smtp", GetType(String), "user", GetType(String))
+        End Sub
+
+        Private Sub CreateColumns()
+            Me.InitVars()
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow6
+            Get
+                Return CType(Me.Rows(index), CertificateRow6)
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CertificateTable4()
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CertificateRow6(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CertificateRow6)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow6
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Email() As String
+            Get
+                Return CType(Me("Email"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Email") = value
+            End Set
+        End Property
+
+        Public Property NetPhone() As String
+            Get
+                Return CType(Me("NetPhone"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("NetPhone") = value
+            End Set
+        End Property
+
+        Public Property Netzip() As String
+            Get
+                Return CType(Me("Netzip"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Netzip") = value
+            End Set
+        End Property
+
+        Public Property port() As String
+            Get
+                Return CType(Me("port"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("port") = value
+            End Set
+        End Property
+
+        Public Property pwd() As String
+            Get
+                Return CType(Me("pwd"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("pwd") = value
+            End Set
+        End Property
+
+        Public Property smtp() As String
+            Get
+                Return CType(Me("smtp"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("smtp") = value
+            End Set
+        End Property
+
+        Public Property user() As String
+            Get
+                Return CType(Me("user"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("user") = value
+            End Set
+        End Property
+
+        Public Function IsEmailNull() As Boolean
+            Return Me.IsNull("Email")
+        End Function
+
+        Public Function IsportNull() As Boolean
+            Return Me.IsNull("port")
+        End Function
+
+        Public Function IspwdNull() As Boolean
+            Return Me.IsNull("pwd")
+        End Function
+
+        Public Function IssmtpNull() As Boolean
+            Return Me.IsNull("smtp")
+        End Function
+
+        Public Function IsuserNull() As Boolean
+            Return Me.IsNull("user")
+        End Function
+
+    End Class
+
+    Partial Public Class ContentTable
+        Inherits TypedTable(Of ContentRow)
+
+        Public Sub New()
+            Me.TableName = "EmailTemplate"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me)
+        End Sub
+
+    End Class
+
+    Partial Public Class ContentRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertSchemaTable
+        Inherits TypedTable(Of SchemaRow)
+
+        Public Sub New()
+            Me.TableName = "Appt"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "ApptDate", GetType(Date), "ApptID", GetType(Integer), "ApptType", GetType(String), "Client_ID", GetType(Integer), "CreateDate", GetType(Date), "Day_Date", GetType(Date), "EditDate", GetType(Date), "EdittedBy", GetType(String), "Emp_ID", GetType(Integer), "Facility_ID", GetType(Integer), "Facility_Name", GetType(String), "Firstin", GetType(Date), "IsPackagePart", GetType(Boolean), "IsStandingApp", GetType(Boolean), "Notes", GetType(String), "OrigEntryBy", GetType(String), "PackagePart_ID", GetType(Integer), "ParentAppt", GetType(Integer), "Service_ID", GetType(Integer), "Status", GetType(Integer), "duration", GetType(Integer), "uid", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddApptRow(ByVal row As SchemaRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewApptRow() As SchemaRow
+            Return CType(Me.NewRow(), SchemaRow)
+        End Function
+
+    End Class
+
+    Partial Public Class SchemaRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property ApptDate() As Date
+            Get
+                Return CType(Me("ApptDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ApptDate") = value
+            End Set
+        End Property
+
+        Public Property ApptType() As String
+            Get
+                Return CType(Me("ApptType"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ApptType") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property CreateDate() As Date
+            Get
+                Return CType(Me("CreateDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("CreateDate") = value
+            End Set
+        End Property
+
+        Public Property EditDate() As Date
+            Get
+                Return CType(Me("EditDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("EditDate") = value
+            End Set
+        End Property
+
+        Public Property EdittedBy() As String
+            Get
+                Return CType(Me("EdittedBy"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EdittedBy") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property Facility_ID() As Integer
+            Get
+                Return CType(Me("Facility_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Facility_ID") = value
+            End Set
+        End Property
+
+        Public Property Facility_Name() As String
+            Get
+                Return CType(Me("Facility_Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Facility_Name") = value
+            End Set
+        End Property
+
+        Public Property Firstin() As Date
+            Get
+                Return CType(Me("Firstin"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("Firstin") = value
+            End Set
+        End Property
+
+        Public Property IsPackagePart() As Boolean
+            Get
+                Return CType(Me("IsPackagePart"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("IsPackagePart") = value
+            End Set
+        End Property
+
+        Public Property IsStandingApp() As Boolean
+            Get
+                Return CType(Me("IsStandingApp"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("IsStandingApp") = value
+            End Set
+        End Property
+
+        Public Property Notes() As String
+            Get
+                Return CType(Me("Notes"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Notes") = value
+            End Set
+        End Property
+
+        Public Property OrigEntryBy() As String
+            Get
+                Return CType(Me("OrigEntryBy"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("OrigEntryBy") = value
+            End Set
+        End Property
+
+        Public Property PackagePart_ID() As Integer
+            Get
+                Return CType(Me("PackagePart_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PackagePart_ID") = value
+            End Set
+        End Property
+
+        Public Property ParentAppt() As Integer
+            Get
+                Return CType(Me("ParentAppt"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ParentAppt") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Property Status() As Integer
+            Get
+                Return CType(Me("Status"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Status") = value
+            End Set
+        End Property
+
+        Public Property duration() As Integer
+            Get
+                Return CType(Me("duration"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("duration") = value
+            End Set
+        End Property
+
+        Public Property uid() As Integer
+            Get
+                Return CType(Me("uid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("uid") = value
+            End Set
+        End Property
+
+        Public Function IsApptDateNull() As Boolean
+            Return Me.IsNull("ApptDate")
+        End Function
+
+        Public Function IsApptTypeNull() As Boolean
+            Return Me.IsNull("ApptType")
+        End Function
+
+        Public Function IsEditDateNull() As Boolean
+            Return Me.IsNull("EditDate")
+        End Function
+
+        Public Function IsFacility_IDNull() As Boolean
+            Return Me.IsNull("Facility_ID")
+        End Function
+
+        Public Function IsPackagePart_IDNull() As Boolean
+            Return Me.IsNull("PackagePart_ID")
+        End Function
+
+        Public Function IsParentApptNull() As Boolean
+            Return Me.IsNull("ParentAppt")
+        End Function
+
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull("Status")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateTable5
+        Public Sub New()
+            Me.TableName = "ApptEmail"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "ApptDate", GetType(Date), "ApptID", GetType(Integer), "Area3", GetType(String), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Comments", GetType(String), "CreateDate", GetType(Date), "Day_Date", GetType(Date), "DelDate", GetType(Date), "Description", GetType(String), "ESymbol", GetType(String), "Email", GetType(String), "Employee", GetType(String), "Fname", GetType(String), "Id", GetType(Integer), "LastIn", GetType(Date), "Lname", GetType(String), "Name", GetType(String), "OrigEntryBy", GetType(String), "OrigEntryByEmp", GetType(String), "Phone3", GetType(String), "Status", GetType(String), "UseSMS", GetType(Boolean), "duration", GetType(Integer), "pdesc", GetType(String), "sequence", GetType(String), "uid", GetType(Integer))
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow7
+            Get
+                Return CType(Me.Rows(index), CertificateRow7)
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CertificateTable5()
+        End Function
+
+        Public Overloads Sub AddApptEmailRow(ByVal row As CertificateRow7)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Sub AddRow(ByVal row As CertificateRow7)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewApptEmailRow() As CertificateRow7
+            Return CType(Me.NewRow(), CertificateRow7)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow7
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property ApptDate() As Date
+            Get
+                Return CType(Me("ApptDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ApptDate") = value
+            End Set
+        End Property
+
+        Public Property Area3() As String
+            Get
+                Return CType(Me("Area3"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Area3") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property CreateDate() As Date
+            Get
+                Return CType(Me("CreateDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("CreateDate") = value
+            End Set
+        End Property
+
+        Public Property DelDate() As Date
+            Get
+                Return CType(Me("DelDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("DelDate") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property ESymbol() As String
+            Get
+                Return CType(Me("ESymbol"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ESymbol") = value
+            End Set
+        End Property
+
+        Public Property Email() As String
+            Get
+                Return CType(Me("Email"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Email") = value
+            End Set
+        End Property
+
+        Public Property Fname() As String
+            Get
+                Return CType(Me("Fname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Fname") = value
+            End Set
+        End Property
+
+        Public Property LastIn() As Date
+            Get
+                Return CType(Me("LastIn"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("LastIn") = value
+            End Set
+        End Property
+
+        Public Property Lname() As String
+            Get
+                Return CType(Me("Lname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Lname") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property OrigEntryBy() As String
+            Get
+                Return CType(Me("OrigEntryBy"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("OrigEntryBy") = value
+            End Set
+        End Property
+
+        Public Property OrigEntryByEmp() As String
+            Get
+                Return CType(Me("OrigEntryByEmp"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("OrigEntryByEmp") = value
+            End Set
+        End Property
+
+        Public Property Phone3() As String
+            Get
+                Return CType(Me("Phone3"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Phone3") = value
+            End Set
+        End Property
+
+        Public Property UseSMS() As Boolean
+            Get
+                Return CType(Me("UseSMS"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("UseSMS") = value
+            End Set
+        End Property
+
+        Public Property duration() As Integer
+            Get
+                Return CType(Me("duration"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("duration") = value
+            End Set
+        End Property
+
+        Public Property pdesc() As String
+            Get
+                Return CType(Me("pdesc"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("pdesc") = value
+            End Set
+        End Property
+
+        Public Property sequence() As String
+            Get
+                Return CType(Me("sequence"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("sequence") = value
+            End Set
+        End Property
+
+        Public Property uid() As Integer
+            Get
+                Return CType(Me("uid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("uid") = value
+            End Set
+        End Property
+
+        Public Function IsArea3Null() As Boolean
+            Return Me.IsNull("Area3")
+        End Function
+
+        Public Function IsDescriptionNull() As Boolean
+            Return Me.IsNull("Description")
+        End Function
+
+        Public Function IsEmailNull() As Boolean
+            Return Me.IsNull("Email")
+        End Function
+
+        Public Function IsLastInNull() As Boolean
+            Return Me.IsNull("LastIn")
+        End Function
+
+        Public Function IsPhone3Null() As Boolean
+            Return Me.IsNull("Phone3")
+        End Function
+
+        Public Function IssequenceNull() As Boolean
+            Return Me.IsNull("sequence")
+        End Function
+
+    End Class
+
+    Partial Public Class KeyTable
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub AddPlainColumns()
+            AddColumns(Me)
+        End Sub
+
+        Public Overrides Sub EndInit()
+            MyBase.EndInit()
+            Me.AddPlainColumns()
+        End Sub
+
+    End Class
+
+    Partial Public Class KeyRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertTable2
+        Inherits TypedTable(Of CertRow2)
+
+        Public Sub New()
+            Me.TableName = "EmpCommision"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "BoothRental", GetType(Decimal), "Emp_ID", GetType(Integer), "ItemType", GetType(Integer), "MiscDeduct", GetType(Decimal), "Name", GetType(String), "PreDiscountTotal", GetType(Decimal), "RetailCommision", GetType(Decimal), "RetailTotal", GetType(Decimal), "ServiceCommision", GetType(Decimal), "ServiceTotal", GetType(Decimal), "Surcharge", GetType(Decimal), "SurchargePct", GetType(Decimal), "Tips", GetType(Decimal), "TotalAmount", GetType(Decimal), "TotalSurcharge", GetType(Decimal), "TotalTips", GetType(Decimal))
+        End Sub
+
+        Public Overloads Function AddEmpCommision(ByVal Emp_ID As Integer, ByVal Name As String, ByVal ItemType As Integer, ByVal TotalAmount As Decimal, ByVal PreDiscountTotal As Decimal, ByVal ServiceTotal As Decimal, ByVal RetailTotal As Decimal, ByVal RetailCommision As Decimal, ByVal BoothRental As Decimal, ByVal MiscDeduct As Decimal, ByVal ServiceCommision As Decimal, ByVal Tips As Decimal, ByVal Surcharge As Decimal, ByVal SurchargePct As Decimal, ByVal TotalSurcharge As Decimal, ByVal TotalTips As Decimal) As CertRow2
+            Dim row As CertRow2 = CType(Me.NewRow(), CertRow2)
+            row("Emp_ID") = Emp_ID
+            row("Name") = Name
+            row("ItemType") = ItemType
+            row("TotalAmount") = TotalAmount
+            row("PreDiscountTotal") = PreDiscountTotal
+            row("ServiceTotal") = ServiceTotal
+            row("RetailTotal") = RetailTotal
+            row("RetailCommision") = RetailCommision
+            row("BoothRental") = BoothRental
+            row("MiscDeduct") = MiscDeduct
+            row("ServiceCommision") = ServiceCommision
+            row("Tips") = Tips
+            row("Surcharge") = Surcharge
+            row("SurchargePct") = SurchargePct
+            row("TotalSurcharge") = TotalSurcharge
+            row("TotalTips") = TotalTips
+            Me.Rows.Add(row)
+            Return row
+        End Function
+
+    End Class
+
+    Partial Public Class CertRow2
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property BoothRental() As Decimal
+            Get
+                Return CType(Me("BoothRental"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("BoothRental") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property ItemType() As Integer
+            Get
+                Return CType(Me("ItemType"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ItemType") = value
+            End Set
+        End Property
+
+        Public Property MiscDeduct() As Decimal
+            Get
+                Return CType(Me("MiscDeduct"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("MiscDeduct") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property PreDiscountTotal() As Decimal
+            Get
+                Return CType(Me("PreDiscountTotal"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("PreDiscountTotal") = value
+            End Set
+        End Property
+
+        Public Property RetailCommision() As Decimal
+            Get
+                Return CType(Me("RetailCommision"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RetailCommision") = value
+            End Set
+        End Property
+
+        Public Property RetailTotal() As Decimal
+            Get
+                Return CType(Me("RetailTotal"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("RetailTotal") = value
+            End Set
+        End Property
+
+        Public Property ServiceCommision() As Decimal
+            Get
+                Return CType(Me("ServiceCommision"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("ServiceCommision") = value
+            End Set
+        End Property
+
+        Public Property ServiceTotal() As Decimal
+            Get
+                Return CType(Me("ServiceTotal"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("ServiceTotal") = value
+            End Set
+        End Property
+
+        Public Property Surcharge() As Decimal
+            Get
+                Return CType(Me("Surcharge"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Surcharge") = value
+            End Set
+        End Property
+
+        Public Property SurchargePct() As Decimal
+            Get
+                Return CType(Me("SurchargePct"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("SurchargePct") = value
+            End Set
+        End Property
+
+        Public Property Tips() As Decimal
+            Get
+                Return CType(Me("Tips"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Tips") = value
+            End Set
+        End Property
+
+        Public Property TotalAmount() As Decimal
+            Get
+                Return CType(Me("TotalAmount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TotalAmount") = value
+            End Set
+        End Property
+
+        Public Property TotalSurcharge() As Decimal
+            Get
+                Return CType(Me("TotalSurcharge"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TotalSurcharge") = value
+            End Set
+        End Property
+
+        Public Function IsSurchargeNull() As Boolean
+            Return Me.IsNull("Surcharge")
+        End Function
+
+        Public Function IsSurchargePctNull() As Boolean
+            Return Me.IsNull("SurchargePct")
+        End Function
+
+    End Class
+
+    Partial Public Class CertTable3
+        Inherits TypedTable(Of CertRow3)
+
+        Public Sub New()
+            Me.TableName = "Txn"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "Account", GetType(Decimal), "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "AppliedToTip", GetType(Decimal), "Branch_ID", GetType(Integer), "CC", GetType(Decimal), "CCApplied", GetType(Decimal), "CCSurcharge", GetType(Decimal), "Cash", GetType(Decimal), "CashApplied", GetType(Decimal), "CashDrawer", GetType(String), "Cashier", GetType(String), "Category", GetType(Decimal), "CertID", GetType(String), "Change", GetType(Integer), "ChangeAmount", GetType(Decimal), "ChargeApplied", GetType(Decimal), "Check", GetType(Decimal), "CheckApplied", GetType(Decimal), "Client_ID", GetType(Integer), "CloseTime", GetType(String), "Coupon", GetType(Decimal), "CustID", GetType(Integer), "Customer", GetType(String), "Department", GetType(String), "Description", GetType(String), "Disc4", GetType(Decimal), "Discount", GetType(Decimal), "EntryEmployee", GetType(String), "EntryEmployeeName", GetType(String), "Gift", GetType(String), "GiftCert", GetType(Decimal), "OnAccount", GetType(Decimal), "OpenEmployee", GetType(Date), "OpenTime", GetType(Integer), "OtherApplied", GetType(Decimal), "PCopy", GetType(String), "Points", GetType(Decimal), "PointsUsed", GetType(Decimal), "PrePaidAmt", GetType(Integer), "PrePayment", GetType(Decimal), "PrepayUsed", GetType(Decimal), "ReferenceID", GetType(String), "SortDate", GetType(Date), "Surcharge", GetType(Decimal), "TenderType", GetType(String), "Tendered", GetType(Decimal), "TicketNumber", GetType(String), "TipTotal", GetType(Integer), "Tips", GetType(Decimal), "Total", GetType(Decimal), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnNum", GetType(Integer), "TxnType", GetType(Integer), "UpdateTime", GetType(String), "VoucherApplied", GetType(Decimal), "WebStat", GetType(String))
+        End Sub
+
+        Public ReadOnly Property TxnIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("TxnID")
+            End Get
+        End Property
+
+        Public Overloads Sub AddTxnRow(ByVal row As CertRow3)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewTxnRow() As CertRow3
+            Return CType(Me.NewRow(), CertRow3)
+        End Function
+
+    End Class
+
+    Partial Public Class CertRow3
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property AmountTendered() As Decimal
+            Get
+                Return CType(Me("AmountTendered"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("AmountTendered") = value
+            End Set
+        End Property
+
+        Public Property AppliedToTip() As Decimal
+            Get
+                Return CType(Me("AppliedToTip"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("AppliedToTip") = value
+            End Set
+        End Property
+
+        Public Property CC() As Decimal
+            Get
+                Return CType(Me("CC"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CC") = value
+            End Set
+        End Property
+
+        Public Property CCSurcharge() As Decimal
+            Get
+                Return CType(Me("CCSurcharge"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CCSurcharge") = value
+            End Set
+        End Property
+
+        Public Property Cash() As Decimal
+            Get
+                Return CType(Me("Cash"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Cash") = value
+            End Set
+        End Property
+
+        Public Property Change() As Integer
+            Get
+                Return CType(Me("Change"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Change") = value
+            End Set
+        End Property
+
+        Public Property Check() As Decimal
+            Get
+                Return CType(Me("Check"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Check") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property Coupon() As Decimal
+            Get
+                Return CType(Me("Coupon"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Coupon") = value
+            End Set
+        End Property
+
+        Public Property Department() As String
+            Get
+                Return CType(Me("Department"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Department") = value
+            End Set
+        End Property
+
+        Public Property EntryEmployee() As String
+            Get
+                Return CType(Me("EntryEmployee"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EntryEmployee") = value
+            End Set
+        End Property
+
+        Public Property EntryEmployeeName() As String
+            Get
+                Return CType(Me("EntryEmployeeName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EntryEmployeeName") = value
+            End Set
+        End Property
+
+        Public Property Gift() As String
+            Get
+                Return CType(Me("Gift"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Gift") = value
+            End Set
+        End Property
+
+        Public Property OnAccount() As Decimal
+            Get
+                Return CType(Me("OnAccount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("OnAccount") = value
+            End Set
+        End Property
+
+        Public Property Points() As Decimal
+            Get
+                Return CType(Me("Points"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Points") = value
+            End Set
+        End Property
+
+        Public Property PointsUsed() As Decimal
+            Get
+                Return CType(Me("PointsUsed"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("PointsUsed") = value
+            End Set
+        End Property
+
+        Public Property SortDate() As Date
+            Get
+                Return CType(Me("SortDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("SortDate") = value
+            End Set
+        End Property
+
+        Public Property TicketNumber() As String
+            Get
+                Return CType(Me("TicketNumber"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("TicketNumber") = value
+            End Set
+        End Property
+
+        Public Property Tips() As Decimal
+            Get
+                Return CType(Me("Tips"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Tips") = value
+            End Set
+        End Property
+
+        Public Property TxnDate() As Date
+            Get
+                Return CType(Me("TxnDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("TxnDate") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+        Public Property WebStat() As String
+            Get
+                Return CType(Me("WebStat"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("WebStat") = value
+            End Set
+        End Property
+
+        Public Function IsAppliedToTipNull() As Boolean
+            Return Me.IsNull("AppliedToTip")
+        End Function
+
+        Public Function IsCCNull() As Boolean
+            Return Me.IsNull("CC")
+        End Function
+
+        Public Function IsCCSurchargeNull() As Boolean
+            Return Me.IsNull("CCSurcharge")
+        End Function
+
+        Public Function IsCashNull() As Boolean
+            Return Me.IsNull("Cash")
+        End Function
+
+        Public Function IsCheckNull() As Boolean
+            Return Me.IsNull("Check")
+        End Function
+
+        Public Function IsCouponNull() As Boolean
+            Return Me.IsNull("Coupon")
+        End Function
+
+        Public Function IsEntryEmployeeNull() As Boolean
+            Return Me.IsNull("EntryEmployee")
+        End Function
+
+        Public Function IsGiftNull() As Boolean
+            Return Me.IsNull("Gift")
+        End Function
+
+        Public Function IsOnAccountNull() As Boolean
+            Return Me.IsNull("OnAccount")
+        End Function
+
+        Public Function IsPointsUsedNull() As Boolean
+            Return Me.IsNull("PointsUsed")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateDataTable3
+        Inherits TypedTable(Of CertificateRow8)
+
+        Public Sub New()
+            Me.TableName = "PrinterPrefs"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "ApptFoot", GetType(String), "ApptHead", GetType(String), "AutoPrint", GetType(Boolean), "ComPort", GetType(String), "ComputerName", GetType(String), "ConnectionID", GetType(Integer), "Copies", GetType(Integer), "CopyCount", GetType(Integer), "CreditReceiptFooter", GetType(Byte()), "Footer", GetType(String), "ForcePage", GetType(Boolean), "HasCashDrawer", GetType(Boolean), "HasDrawer", GetType(Boolean), "HasPrinter", GetType(Boolean), "HasSerialCash", GetType(Boolean), "Header", GetType(String), "IsPos58", GetType(Boolean), "LogoAlign", GetType(Integer), "LogoFile", GetType(String), "LogoHeight", GetType(Decimal), "LogoWidth", GetType(String), "NextAppt", GetType(Boolean), "NextApptFooter", GetType(String), "NextApptHeader", GetType(String), "POS58", GetType(Boolean), "POS582", GetType(Boolean), "PrintLogo", GetType(Boolean), "PrinterName", GetType(Boolean), "ReceiptFooter", GetType(String), "ReceiptFooterMessage", GetType(String), "ReceiptHeader", GetType(String), "ReceiptWidth", GetType(Boolean), "Sequence", GetType(String), "ShowCompanyName", GetType(Boolean), "ShowNextAppt", GetType(Boolean), "Upsell", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateRow8
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property ApptFoot() As String
+            Get
+                Return CType(Me("ApptFoot"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ApptFoot") = value
+            End Set
+        End Property
+
+        Public Property ApptHead() As String
+            Get
+                Return CType(Me("ApptHead"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ApptHead") = value
+            End Set
+        End Property
+
+        Public Property AutoPrint() As Boolean
+            Get
+                Return CType(Me("AutoPrint"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("AutoPrint") = value
+            End Set
+        End Property
+
+        Public Property ComPort() As String
+            Get
+                Return CType(Me("ComPort"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ComPort") = value
+            End Set
+        End Property
+
+        Public Property Copies() As Integer
+            Get
+                Return CType(Me("Copies"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Copies") = value
+            End Set
+        End Property
+
+        Public Property Footer() As String
+            Get
+                Return CType(Me("Footer"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Footer") = value
+            End Set
+        End Property
+
+        Public Property ForcePage() As Boolean
+            Get
+                Return CType(Me("ForcePage"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("ForcePage") = value
+            End Set
+        End Property
+
+        Public Property HasCashDrawer() As Boolean
+            Get
+                Return CType(Me("HasCashDrawer"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("HasCashDrawer") = value
+            End Set
+        End Property
+
+        Public Property HasPrinter() As Boolean
+            Get
+                Return CType(Me("HasPrinter"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("HasPrinter") = value
+            End Set
+        End Property
+
+        Public Property HasSerialCash() As Boolean
+            Get
+                Return CType(Me("HasSerialCash"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("HasSerialCash") = value
+            End Set
+        End Property
+
+        Public Property Header() As String
+            Get
+                Return CType(Me("Header"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Header") = value
+            End Set
+        End Property
+
+        Public Property LogoAlign() As Integer
+            Get
+                Return CType(Me("LogoAlign"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("LogoAlign") = value
+            End Set
+        End Property
+
+        Public Property LogoFile() As String
+            Get
+                Return CType(Me("LogoFile"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("LogoFile") = value
+            End Set
+        End Property
+
+        Public Property LogoHeight() As Decimal
+            Get
+                Return CType(Me("LogoHeight"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("LogoHeight") = value
+            End Set
+        End Property
+
+        Public Property NextAppt() As Boolean
+            Get
+                Return CType(Me("NextAppt"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("NextAppt") = value
+            End Set
+        End Property
+
+        Public Property POS58() As Boolean
+            Get
+                Return CType(Me("POS58"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("POS58") = value
+            End Set
+        End Property
+
+        Public Property POS582() As Boolean
+            Get
+                Return CType(Me("POS582"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("POS582") = value
+            End Set
+        End Property
+
+        Public Property PrintLogo() As Boolean
+            Get
+                Return CType(Me("PrintLogo"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("PrintLogo") = value
+            End Set
+        End Property
+
+        Public Property PrinterName() As Boolean
+            Get
+                Return CType(Me("PrinterName"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("PrinterName") = value
+            End Set
+        End Property
+
+        Public Property Sequence() As String
+            Get
+                Return CType(Me("Sequence"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Sequence") = value
+            End Set
+        End Property
+
+        Public Property Upsell() As String
+            Get
+                Return CType(Me("Upsell"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Upsell") = value
+            End Set
+        End Property
+
+        Public Function IsAutoPrintNull() As Boolean
+            Return Me.IsNull("AutoPrint")
+        End Function
+
+        Public Function IsComPortNull() As Boolean
+            Return Me.IsNull("ComPort")
+        End Function
+
+        Public Function IsCopiesNull() As Boolean
+            Return Me.IsNull("Copies")
+        End Function
+
+        Public Function IsForcePageNull() As Boolean
+            Return Me.IsNull("ForcePage")
+        End Function
+
+        Public Function IsHasCashDrawerNull() As Boolean
+            Return Me.IsNull("HasCashDrawer")
+        End Function
+
+        Public Function IsHasPrinterNull() As Boolean
+            Return Me.IsNull("HasPrinter")
+        End Function
+
+        Public Function IsHasSerialCashNull() As Boolean
+            Return Me.IsNull("HasSerialCash")
+        End Function
+
+        Public Function IsPOS58Null() As Boolean
+            Return Me.IsNull("POS58")
+        End Function
+
+        Public Function IsPrintLogoNull() As Boolean
+            Return Me.IsNull("PrintLogo")
+        End Function
+
+        Public Function IsPrinterNameNull() As Boolean
+            Return Me.IsNull("PrinterName")
+        End Function
+
+        Public Function IsSequenceNull() As Boolean
+            Return Me.IsNull("Sequence")
+        End Function
+
+    End Class
+
+    Partial Public Class CertRecordTable3
+        Inherits TypedTable(Of CertRecordRow3)
+
+        Public Sub New()
+            Me.TableName = "EmpSchedule"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Addition_ID", GetType(Integer), "ApptDate", GetType(Date), "Emp_ID", GetType(Integer), "Notes", GetType(String), "SchType", GetType(String), "StartDate", GetType(Date), "duration", GetType(Integer), "uid", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddEmpScheduleRow(ByVal row As CertRecordRow3)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewEmpScheduleRow() As CertRecordRow3
+            Return CType(Me.NewRow(), CertRecordRow3)
+        End Function
+
+    End Class
+
+    Partial Public Class CertRecordRow3
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property ApptDate() As Date
+            Get
+                Return CType(Me("ApptDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ApptDate") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property Notes() As String
+            Get
+                Return CType(Me("Notes"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Notes") = value
+            End Set
+        End Property
+
+        Public Property SchType() As String
+            Get
+                Return CType(Me("SchType"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SchType") = value
+            End Set
+        End Property
+
+        Public Property StartDate() As Date
+            Get
+                Return CType(Me("StartDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("StartDate") = value
+            End Set
+        End Property
+
+        Public Property duration() As Integer
+            Get
+                Return CType(Me("duration"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("duration") = value
+            End Set
+        End Property
+
+        Public Property uid() As Integer
+            Get
+                Return CType(Me("uid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("uid") = value
+            End Set
+        End Property
+
+        Public Function IsSchTypeNull() As Boolean
+            Return Me.IsNull("SchType")
+        End Function
+
+        Public Function IsdurationNull() As Boolean
+            Return Me.IsNull("duration")
+        End Function
+
+    End Class
+
+    Partial Public Class AmountTable
+        Inherits TypedTable(Of AmountRow)
+
+        Public Sub New()
+            Me.TableName = "CashDrawer"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Amount", GetType(Decimal), "AmountIn", GetType(Decimal), "AmountOut", GetType(Decimal), "AuthCode", GetType(String), "CC", GetType(Decimal), "Cash", GetType(Decimal), "Check", GetType(Decimal), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Code", GetType(Integer), "CodeName", GetType(String), "Date", GetType(Date), "Emp_ID", GetType(Integer), "ID", GetType(Integer), "Operation", GetType(String), "Reason", GetType(String), "ReferenceID", GetType(String), "cid", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class AmountRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property AmountIn() As Decimal
+            Get
+                Return CType(Me("AmountIn"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("AmountIn") = value
+            End Set
+        End Property
+
+        Public Property AmountOut() As Decimal
+            Get
+                Return CType(Me("AmountOut"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("AmountOut") = value
+            End Set
+        End Property
+
+        Public Property AuthCode() As String
+            Get
+                Return CType(Me("AuthCode"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("AuthCode") = value
+            End Set
+        End Property
+
+        Public Property CC() As Decimal
+            Get
+                Return CType(Me("CC"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CC") = value
+            End Set
+        End Property
+
+        Public Property Cash() As Decimal
+            Get
+                Return CType(Me("Cash"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Cash") = value
+            End Set
+        End Property
+
+        Public Property Check() As Decimal
+            Get
+                Return CType(Me("Check"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Check") = value
+            End Set
+        End Property
+
+        Public Property ClientName() As String
+            Get
+                Return CType(Me("ClientName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ClientName") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property Code() As Integer
+            Get
+                Return CType(Me("Code"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Code") = value
+            End Set
+        End Property
+
+        Public Property CodeName() As String
+            Get
+                Return CType(Me("CodeName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CodeName") = value
+            End Set
+        End Property
+
+        Public Property Operation() As String
+            Get
+                Return CType(Me("Operation"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Operation") = value
+            End Set
+        End Property
+
+        Public Property ReferenceID() As String
+            Get
+                Return CType(Me("ReferenceID"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ReferenceID") = value
+            End Set
+        End Property
+
+        Public Function IsAmountInNull() As Boolean
+            Return Me.IsNull("AmountIn")
+        End Function
+
+        Public Function IsAmountOutNull() As Boolean
+            Return Me.IsNull("AmountOut")
+        End Function
+
+    End Class
+
+    Partial Public Class AnyContentTable
+        Inherits TypedTable(Of AnyContentRow)
+
+        Public Sub New()
+            Me.TableName = "EmpWorkSchedule"
+            Me.InitCertificateColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitCertificateColumns()
+            AddColumns(Me, "DOW", GetType(Integer), "DayOff", GetType(String), "EmpId", GetType(Integer), "Emp_ID", GetType(Integer), "EndMin", GetType(String), "StartMin", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class AnyContentRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property DOW() As Integer
+            Get
+                Return CType(Me("DOW"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("DOW") = value
+            End Set
+        End Property
+
+        Public Property DayOff() As String
+            Get
+                Return CType(Me("DayOff"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DayOff") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property EndMin() As String
+            Get
+                Return CType(Me("EndMin"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EndMin") = value
+            End Set
+        End Property
+
+        Public Property StartMin() As String
+            Get
+                Return CType(Me("StartMin"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("StartMin") = value
+            End Set
+        End Property
+
+        Public Function IsEndMinNull() As Boolean
+            Return Me.IsNull("EndMin")
+        End Function
+
+        Public Function IsStartMinNull() As Boolean
+            Return Me.IsNull("StartMin")
+        End Function
+
+    End Class
+
+    Partial Public Class ValroLixTable2
+        Inherits TypedTable(Of ValroLixRow3)
+
+        Public Sub New()
+            Me.TableName = "EmpTimeClock"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "ClockTime", GetType(Date), "ClockTimeIsNull", GetType(Date), "EmpName", GetType(String), "Emp_ID", GetType(Integer), "INorOut", GetType(String), "InTime", GetType(Date), "OUTuid", GetType(Integer), "OUTuidIsNull", GetType(String), "OutTime", GetType(Date), "OutTimeIsNull", GetType(Date), "TotalTime", GetType(Integer), "TotalTimeDisplay", GetType(Date), "uid", GetType(Integer), "uidIsNull", GetType(String))
+        End Sub
+
+        Public Overloads Sub AddEmpTimeClockRow(ByVal row As ValroLixRow3)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewEmpTimeClockRow() As ValroLixRow3
+            Return CType(Me.NewRow(), ValroLixRow3)
+        End Function
+
+    End Class
+
+    Partial Public Class ValroLixRow3
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property ClockTime() As Date
+            Get
+                Return CType(Me("ClockTime"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ClockTime") = value
+            End Set
+        End Property
+
+        Public Property ClockTimeIsNull() As Date
+            Get
+                Return CType(Me("ClockTimeIsNull"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ClockTimeIsNull") = value
+            End Set
+        End Property
+
+        Public Property EmpName() As String
+            Get
+                Return CType(Me("EmpName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EmpName") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property INorOut() As String
+            Get
+                Return CType(Me("INorOut"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("INorOut") = value
+            End Set
+        End Property
+
+        Public Property InTime() As Date
+            Get
+                Return CType(Me("InTime"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("InTime") = value
+            End Set
+        End Property
+
+        Public Property OUTuid() As Integer
+            Get
+                Return CType(Me("OUTuid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("OUTuid") = value
+            End Set
+        End Property
+
+        Public Property OUTuidIsNull() As String
+            Get
+                Return CType(Me("OUTuidIsNull"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("OUTuidIsNull") = value
+            End Set
+        End Property
+
+        Public Property OutTime() As Date
+            Get
+                Return CType(Me("OutTime"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("OutTime") = value
+            End Set
+        End Property
+
+        Public Property OutTimeIsNull() As Date
+            Get
+                Return CType(Me("OutTimeIsNull"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("OutTimeIsNull") = value
+            End Set
+        End Property
+
+        Public Property TotalTime() As Integer
+            Get
+                Return CType(Me("TotalTime"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TotalTime") = value
+            End Set
+        End Property
+
+        Public Property TotalTimeDisplay() As Date
+            Get
+                Return CType(Me("TotalTimeDisplay"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("TotalTimeDisplay") = value
+            End Set
+        End Property
+
+        Public Property uid() As Integer
+            Get
+                Return CType(Me("uid"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("uid") = value
+            End Set
+        End Property
+
+        Public Property uidIsNull() As String
+            Get
+                Return CType(Me("uidIsNull"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("uidIsNull") = value
+            End Set
+        End Property
+
+        Public Function IsClockTimeNull() As Boolean
+            Return Me.IsNull("ClockTime")
+        End Function
+
+        Public Function IsTotalTimeNull() As Boolean
+            Return Me.IsNull("TotalTime")
+        End Function
+
+    End Class
+
+    Partial Public Class CertDetailTable
+        Inherits TypedTable(Of CertDetailRow)
+
+        Public Sub New()
+            Me.TableName = "CertDetailTable"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "Level", GetType(Integer), "Screen", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class CertDetailRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Level() As Integer
+            Get
+                Return CType(Me("Level"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Level") = value
+            End Set
+        End Property
+
+        Public Property Screen() As String
+            Get
+                Return CType(Me("Screen"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Screen") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateTable6
+        Inherits TypedTable(Of CertificateRow9)
+
+        Public Sub New()
+            Me.TableName = "EmployeeAppointment"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "ApptDate", GetType(Date), "Description", GetType(String), "Emp_ID", GetType(Integer), "Fname", GetType(String), "Lname", GetType(String), "Name", GetType(String), "duration", GetType(Integer), "notes", GetType(String), "pdesc", GetType(String), "uid", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateRow9
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property ApptDate() As Date
+            Get
+                Return CType(Me("ApptDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ApptDate") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property Fname() As String
+            Get
+                Return CType(Me("Fname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Fname") = value
+            End Set
+        End Property
+
+        Public Property Lname() As String
+            Get
+                Return CType(Me("Lname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Lname") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property duration() As Integer
+            Get
+                Return CType(Me("duration"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("duration") = value
+            End Set
+        End Property
+
+        Public Property notes() As String
+            Get
+                Return CType(Me("notes"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("notes") = value
+            End Set
+        End Property
+
+        Public Property pdesc() As String
+            Get
+                Return CType(Me("pdesc"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("pdesc") = value
+            End Set
+        End Property
+
+        Public Function IsDescriptionNull() As Boolean
+            Return Me.IsNull("Description")
+        End Function
+
+    End Class
+
+    Partial Public Class AmountTable2
+        Inherits TypedTable(Of AmountRow2)
+
+        Public Sub New()
+            Me.TableName = "Expenses"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "Expense", GetType(Decimal), "ItemType", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class AmountRow2
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Expense() As Decimal
+            Get
+                Return CType(Me("Expense"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Expense") = value
+            End Set
+        End Property
+
+        Public Property ItemType() As Integer
+            Get
+                Return CType(Me("ItemType"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ItemType") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class PairTable
+        Inherits TypedTable(Of PairRow)
+
+        Public Sub New()
+            Me.TableName = "Visits"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "Visits", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class PairRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Visits() As String
+            Get
+                Return CType(Me("Visits"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Visits") = value
+            End Set
+        End Property
+
+        Public Function IsVisitsNull() As Boolean
+            Return Me.IsNull("Visits")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateTable7
+        Inherits TypedTable(Of CertificateRow10)
+
+        Public Sub New()
+            Me.TableName = "EmpAptListing"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "Client", GetType(String), "Emp", GetType(String), "Notes", GetType(String), "Service", GetType(Decimal), "Tme", GetType(String))
+        End Sub
+
+        Public Overloads Sub AddEmpAptListingRow(ByVal row As CertificateRow10)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewEmpAptListingRow() As CertificateRow10
+            Return CType(Me.NewRow(), CertificateRow10)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow10
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Client() As String
+            Get
+                Return CType(Me("Client"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Client") = value
+            End Set
+        End Property
+
+        Public Property Emp() As String
+            Get
+                Return CType(Me("Emp"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Emp") = value
+            End Set
+        End Property
+
+        Public Property Notes() As String
+            Get
+                Return CType(Me("Notes"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Notes") = value
+            End Set
+        End Property
+
+        Public Property Service() As Decimal
+            Get
+                Return CType(Me("Service"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Service") = value
+            End Set
+        End Property
+
+        Public Property Tme() As String
+            Get
+                Return CType(Me("Tme"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Tme") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class DetailTable
+        Inherits TypedTable(Of DetailRow)
+
+        Public Sub New()
+            Me.TableName = "CommisionPoints"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "PointsUsed", GetType(Decimal), "TxnID", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class DetailRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property PointsUsed() As Decimal
+            Get
+                Return CType(Me("PointsUsed"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("PointsUsed") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateTable8
+        Inherits TypedTable(Of EventRow)
+
+        Public Sub New()
+            Me.TableName = "DailySales"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "CCFee", GetType(Decimal), "Retail", GetType(Decimal), "Service", GetType(Decimal), "Tips", GetType(Decimal), "TxnDate", GetType(Date))
+        End Sub
+
+        Public Overloads Sub AddDailySalesRow(ByVal row As EventRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddDailySalesRow(ByVal TxnDate As Date, ByVal Service As Decimal, ByVal Retail As Decimal, ByVal Tips As Decimal, ByVal CCFee As Decimal) As EventRow
+            Dim row As EventRow = CType(Me.NewRow(), EventRow)
+            row("TxnDate") = TxnDate
+            row("Service") = Service
+            row("Retail") = Retail
+            row("Tips") = Tips
+            row("CCFee") = CCFee
+            Me.Rows.Add(row)
+            Return row
+        End Function
+
+    End Class
+
+    Partial Public Class EventRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property CCFee() As Decimal
+            Get
+                Return CType(Me("CCFee"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CCFee") = value
+            End Set
+        End Property
+
+        Public Property Retail() As Decimal
+            Get
+                Return CType(Me("Retail"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Retail") = value
+            End Set
+        End Property
+
+        Public Property Service() As Decimal
+            Get
+                Return CType(Me("Service"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Service") = value
+            End Set
+        End Property
+
+        Public Property Tips() As Decimal
+            Get
+                Return CType(Me("Tips"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Tips") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CashReportTable
+        Public Sub New()
+            Me.TableName = "CashDrawerMgt"
+            Me.AddPlainColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub AddPlainColumns()
+            AddColumns(Me, "ActualCheckin", GetType(Decimal), "Addinfo", GetType(String), "BoothIn", GetType(Decimal), "C1000000_IN", GetType(Decimal), "C1000000_OUT", GetType(Decimal), "C100000_IN", GetType(Decimal), "C10000_IN", GetType(Decimal), "C1000_IN", GetType(Decimal), "C1000_OUT", GetType(Decimal), "C100_IN", GetType(Decimal), "C100_OUT", GetType(Decimal), "C10_OUT", GetType(Decimal), "CCIn", GetType(Decimal), "CCSurcharge", GetType(Decimal), "CashDrawerClose", GetType(Decimal), "CashIn", GetType(Decimal), "CashOut", GetType(Decimal), "CashSheetClosing", GetType(String), "CashSheetOpening", GetType(String), "CashTotal", GetType(Decimal), "CcChk", GetType(Decimal), "CcFee", GetType(Decimal), "CcTotal", GetType(Decimal), "CertSales", GetType(Decimal), "CheckIn", GetType(Decimal), "CheckOut", GetType(Decimal), "ChecksTotal", GetType(Decimal), "CloseDate", GetType(Date), "Closed", GetType(Boolean), "CreditCardIn", GetType(Decimal), "ECash_IN", GetType(Decimal), "EndAmount", GetType(Decimal), "EodDate", GetType(String), "ExpectedTips", GetType(Decimal), "GiftCardsSold", GetType(Decimal), "ID", GetType(Integer), "IsComplete", GetType(Boolean), "LoyCardsSold", GetType(Decimal), "NewCashIn", GetType(Decimal), "OnAccountIn", GetType(Decimal), "OpenAmount", GetType(Decimal), "OpenDate", GetType(Date), "OpeningBalance", GetType(Decimal), "OtherAdvance", GetType(Decimal), "PettyCashIn", GetType(Decimal), "PettyCashOut", GetType(Decimal), "PointsIn", GetType(Decimal), "Reconciled", GetType(Boolean), "RetailTax", GetType(Decimal), "RetailsTotal", GetType(Decimal), "SalaryPayout", GetType(Decimal), "ServiceTax", GetType(Decimal), "ServicesTotal", GetType(Decimal), "Tips", GetType(Decimal), "TipsIn", GetType(Decimal), "TotalIn", GetType(Decimal), "VendorSales", GetType(Decimal))
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CashReportRow
+            Get
+                Return CType(Me.Rows(index), CashReportRow)
+            End Get
+        End Property
+
+        Public Overloads Sub AddCashDrawerMgtRow(ByVal row As CashReportRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewCashDrawerMgtRow() As CashReportRow
+            Return CType(Me.NewRow(), CashReportRow)
+        End Function
+
+    End Class
+
+    Partial Public Class CashReportRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Closed() As Boolean
+            Get
+                Return CType(Me("Closed"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Closed") = value
+            End Set
+        End Property
+
+        Public Property OpenDate() As Date
+            Get
+                Return CType(Me("OpenDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("OpenDate") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateTable9
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "CCIn", GetType(Decimal), "CCSurcharge", GetType(Decimal), "CashIn", GetType(Decimal), "CashOut", GetType(Decimal), "Checkin", GetType(Decimal), "CouponIn", GetType(String), "EODDate", GetType(Date), "GiftIn", GetType(String), "OnAccountIn", GetType(Decimal), "OpeningBalance", GetType(Decimal), "PointsIn", GetType(String), "SalaryPayout", GetType(Decimal))
+        End Sub
+
+        Private Sub InitClass()
+            Me.InitVars()
+        End Sub
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CertificateTable9()
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CertificateRow12(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CertificateRow12)
+        End Function
+
+        Public Overloads Sub AddEODRow(ByVal row As CertificateRow12)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewEODRow() As CertificateRow12
+            Return CType(Me.NewRow(), CertificateRow12)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow12
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property CCIn() As Decimal
+            Get
+                Return CType(Me("CCIn"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CCIn") = value
+            End Set
+        End Property
+
+        Public Property CCSurcharge() As Decimal
+            Get
+                Return CType(Me("CCSurcharge"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CCSurcharge") = value
+            End Set
+        End Property
+
+        Public Property CashIn() As Decimal
+            Get
+                Return CType(Me("CashIn"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CashIn") = value
+            End Set
+        End Property
+
+        Public Property CashOut() As Decimal
+            Get
+                Return CType(Me("CashOut"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CashOut") = value
+            End Set
+        End Property
+
+        Public Property Checkin() As Decimal
+            Get
+                Return CType(Me("Checkin"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Checkin") = value
+            End Set
+        End Property
+
+        Public Property CouponIn() As String
+            Get
+                Return CType(Me("CouponIn"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CouponIn") = value
+            End Set
+        End Property
+
+        Public Property EODDate() As Date
+            Get
+                Return CType(Me("EODDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("EODDate") = value
+            End Set
+        End Property
+
+        Public Property GiftIn() As String
+            Get
+                Return CType(Me("GiftIn"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("GiftIn") = value
+            End Set
+        End Property
+
+        Public Property OnAccountIn() As Decimal
+            Get
+                Return CType(Me("OnAccountIn"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("OnAccountIn") = value
+            End Set
+        End Property
+
+        Public Property PointsIn() As String
+            Get
+                Return CType(Me("PointsIn"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("PointsIn") = value
+            End Set
+        End Property
+
+        Public Function IsCCInNull() As Boolean
+            Return Me.IsNull("CCIn")
+        End Function
+
+        Public Function IsCCSurchargeNull() As Boolean
+            Return Me.IsNull("CCSurcharge")
+        End Function
+
+        Public Function IsCashInNull() As Boolean
+            Return Me.IsNull("CashIn")
+        End Function
+
+        Public Function IsCashOutNull() As Boolean
+            Return Me.IsNull("CashOut")
+        End Function
+
+        Public Function IsCheckinNull() As Boolean
+            Return Me.IsNull("Checkin")
+        End Function
+
+        Public Function IsCouponInNull() As Boolean
+            Return Me.IsNull("CouponIn")
+        End Function
+
+        Public Function IsGiftInNull() As Boolean
+            Return Me.IsNull("GiftIn")
+        End Function
+
+        Public Function IsOnAccountInNull() As Boolean
+            Return Me.IsNull("OnAccountIn")
+        End Function
+
+        Public Function IsPointsInNull() As Boolean
+            Return Me.IsNull("PointsIn")
+        End Function
+
+    End Class
+
+    Partial Public Class EntryTable
+        Inherits TypedTable(Of EntryRow)
+
+        Public Sub New()
+            Me.TableName = "EmailText"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "HtmlFile", GetType(String), "SubLine", GetType(String), "message", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class EntryRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property HtmlFile() As String
+            Get
+                Return CType(Me("HtmlFile"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("HtmlFile") = value
+            End Set
+        End Property
+
+        Public Property SubLine() As String
+            Get
+                Return CType(Me("SubLine"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SubLine") = value
+            End Set
+        End Property
+
+        Public Property message() As String
+            Get
+                Return CType(Me("message"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("message") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateTable10
+        Inherits TypedTable(Of ChartDataRow)
+
+        Public Sub New()
+            Me.TableName = "ChartData"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "Total0", GetType(Decimal), "Total1", GetType(Decimal), "Total2", GetType(Decimal), "Total3", GetType(Decimal), "Total4", GetType(Decimal))
+        End Sub
+
+    End Class
+
+    Partial Public Class ChartDataRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Total0() As Decimal
+            Get
+                Return CType(Me("Total0"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Total0") = value
+            End Set
+        End Property
+
+        Public Property Total1() As Decimal
+            Get
+                Return CType(Me("Total1"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Total1") = value
+            End Set
+        End Property
+
+        Public Property Total2() As Decimal
+            Get
+                Return CType(Me("Total2"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Total2") = value
+            End Set
+        End Property
+
+        Public Property Total3() As Decimal
+            Get
+                Return CType(Me("Total3"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Total3") = value
+            End Set
+        End Property
+
+        Public Property Total4() As Decimal
+            Get
+                Return CType(Me("Total4"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Total4") = value
+            End Set
+        End Property
+
+        Public Function IsTotal0Null() As Boolean
+            Return Me.IsNull("Total0")
+        End Function
+
+        Public Function IsTotal1Null() As Boolean
+            Return Me.IsNull("Total1")
+        End Function
+
+        Public Function IsTotal2Null() As Boolean
+            Return Me.IsNull("Total2")
+        End Function
+
+        Public Function IsTotal3Null() As Boolean
+            Return Me.IsNull("Total3")
+        End Function
+
+        Public Function IsTotal4Null() As Boolean
+            Return Me.IsNull("Total4")
+        End Function
+
+    End Class
+
+    Partial Public Class EntryTable2
+        Inherits TypedTable(Of DetailRow2)
+
+        Public Sub New()
+            Me.TableName = "ClientReferral"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "ClientName", GetType(String), "Client_ID", GetType(Integer), "LastVisit", GetType(String), "ReferredBy", GetType(String), "fname", GetType(String), "lname", GetType(String), "rfname", GetType(String), "rlname", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class DetailRow2
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property ClientName() As String
+            Get
+                Return CType(Me("ClientName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ClientName") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property LastVisit() As String
+            Get
+                Return CType(Me("LastVisit"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("LastVisit") = value
+            End Set
+        End Property
+
+        Public Property ReferredBy() As String
+            Get
+                Return CType(Me("ReferredBy"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ReferredBy") = value
+            End Set
+        End Property
+
+        Public Property fname() As String
+            Get
+                Return CType(Me("fname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("fname") = value
+            End Set
+        End Property
+
+        Public Property lname() As String
+            Get
+                Return CType(Me("lname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("lname") = value
+            End Set
+        End Property
+
+        Public Property rfname() As String
+            Get
+                Return CType(Me("rfname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("rfname") = value
+            End Set
+        End Property
+
+        Public Property rlname() As String
+            Get
+                Return CType(Me("rlname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("rlname") = value
+            End Set
+        End Property
+
+        Public Function IsfnameNull() As Boolean
+            Return Me.IsNull("fname")
+        End Function
+
+        Public Function IslnameNull() As Boolean
+            Return Me.IsNull("lname")
+        End Function
+
+        Public Function IsrfnameNull() As Boolean
+            Return Me.IsNull("rfname")
+        End Function
+
+        Public Function IsrlnameNull() As Boolean
+            Return Me.IsNull("rlname")
+        End Function
+
+    End Class
+
+    Partial Public Class EntryTable3
+        Inherits TypedTable(Of EntryRow3)
+
+        Public Sub New()
+            Me.TableName = "PackagePart"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Description", GetType(String), "Duration", GetType(Integer), "PP_ID", GetType(Integer), "PackagePart_ID", GetType(Integer), "Sequence", GetType(Integer), "ServiceId", GetType(Integer), "Service_ID", GetType(Integer), "Tag", GetType(Integer), "isbreak", GetType(Boolean))
+        End Sub
+
+        Public Overloads Sub AddPackagePartRow(ByVal row As EntryRow3)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPackagePartRow(ByVal PP_ID As Integer, ByVal Service_ID As Integer, ByVal Description As String, ByVal Sequence As Integer, ByVal Duration As Integer, ByVal isbreak As Boolean, ByVal Tag As Integer) As EntryRow3
+            Dim row As EntryRow3 = CType(Me.NewRow(), EntryRow3)
+            row("PP_ID") = PP_ID
+            row("Service_ID") = Service_ID
+            row("Description") = Description
+            row("Sequence") = Sequence
+            row("Duration") = Duration
+            row("isbreak") = isbreak
+            row("Tag") = Tag
+            Me.Rows.Add(row)
+            Return row
+        End Function
+
+    End Class
+
+    Partial Public Class EntryRow3
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property Duration() As Integer
+            Get
+                Return CType(Me("Duration"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Duration") = value
+            End Set
+        End Property
+
+        Public Property PackagePart_ID() As Integer
+            Get
+                Return CType(Me("PackagePart_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PackagePart_ID") = value
+            End Set
+        End Property
+
+        Public Property Sequence() As Integer
+            Get
+                Return CType(Me("Sequence"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Sequence") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Property Tag() As Integer
+            Get
+                Return CType(Me("Tag"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Tag") = value
+            End Set
+        End Property
+
+        Public Property isbreak() As Boolean
+            Get
+                Return CType(Me("isbreak"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("isbreak") = value
+            End Set
+        End Property
+
+        Public Function IsServiceIdNull() As Boolean
+            Return Me.IsNull("ServiceId")
+        End Function
+
+    End Class
+
+    Partial Public Class AppointmentTable
+        Inherits TypedTable(Of AppointmentRow)
+
+        Public Sub New()
+            Me.TableName = "DelAppt"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "KeyID", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class AppointmentRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertDetailTable2
+        Inherits TypedTable(Of CertDetailRow2)
+
+        Public Sub New()
+            Me.TableName = "CancelLog"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "ID", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class CertDetailRow2
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class ItemTable
+        Inherits TypedTable(Of ItemRecord)
+
+        Public Sub New()
+            Me.TableName = "Facility"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "DispOrder", GetType(Integer), "Facility_ID", GetType(Integer), "Name", GetType(String), "Salon_ID", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddFacilityRow(ByVal row As ItemRecord)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewFacilityRow() As ItemRecord
+            Return CType(Me.NewRow(), ItemRecord)
+        End Function
+
+        Public Overloads Function AddFacilityRow(ByVal Facility_ID As Integer, ByVal Name As String, ByVal Salon_ID As Integer, ByVal DispOrder As Integer) As ItemRecord
+            Dim row As ItemRecord = CType(Me.NewRow(), ItemRecord)
+            row("Facility_ID") = Facility_ID
+            row("Name") = Name
+            row("Salon_ID") = Salon_ID
+            row("DispOrder") = DispOrder
+            Me.Rows.Add(row)
+            Return row
+        End Function
+
+    End Class
+
+    Partial Public Class ItemRecord
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property DispOrder() As Integer
+            Get
+                Return CType(Me("DispOrder"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("DispOrder") = value
+            End Set
+        End Property
+
+        Public Property Facility_ID() As Integer
+            Get
+                Return CType(Me("Facility_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Facility_ID") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class LedgerTable
+        Inherits TypedTable(Of LedgerRow)
+
+        Public Sub New()
+            Me.TableName = "Tips"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me)
+        End Sub
+
+    End Class
+
+    Partial Public Class LedgerRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateTable11
+        Inherits TypedTable(Of CertificateRow14)
+
+        Public Sub New()
+            Me.TableName = "PO"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "PO_ID", GetType(Integer), "org_id", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateRow14
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property PO_ID() As Integer
+            Get
+                Return CType(Me("PO_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PO_ID") = value
+            End Set
+        End Property
+
+        Public Property org_id() As Integer
+            Get
+                Return CType(Me("org_id"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("org_id") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateInfoTable
+        Inherits TypedTable(Of CertificateInfoRow)
+
+        Public Sub New()
+            Me.TableName = "POItem"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "Description", GetType(String), "ExtendedPrice", GetType(Decimal), "IsRowDeleted", GetType(Boolean), "PO_ID", GetType(Integer), "Part_Number", GetType(String), "Price", GetType(Decimal), "QtyOrdered", GetType(Decimal), "QtyReceived", GetType(Decimal), "Retail_ID", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddPOItemRow(ByVal row As CertificateInfoRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewPOItemRow() As CertificateInfoRow
+            Return CType(Me.NewRow(), CertificateInfoRow)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateInfoRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property ExtendedPrice() As Decimal
+            Get
+                Return CType(Me("ExtendedPrice"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("ExtendedPrice") = value
+            End Set
+        End Property
+
+        Public Property IsRowDeleted() As Boolean
+            Get
+                Return CType(Me("IsRowDeleted"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("IsRowDeleted") = value
+            End Set
+        End Property
+
+        Public Property PO_ID() As Integer
+            Get
+                Return CType(Me("PO_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PO_ID") = value
+            End Set
+        End Property
+
+        Public Property Part_Number() As String
+            Get
+                Return CType(Me("Part_Number"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Part_Number") = value
+            End Set
+        End Property
+
+        Public Property Price() As Decimal
+            Get
+                Return CType(Me("Price"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Price") = value
+            End Set
+        End Property
+
+        Public Property QtyOrdered() As Decimal
+            Get
+                Return CType(Me("QtyOrdered"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("QtyOrdered") = value
+            End Set
+        End Property
+
+        Public Property QtyReceived() As Decimal
+            Get
+                Return CType(Me("QtyReceived"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("QtyReceived") = value
+            End Set
+        End Property
+
+        Public Property Retail_ID() As Integer
+            Get
+                Return CType(Me("Retail_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Retail_ID") = value
+            End Set
+        End Property
+
+        Public Function IsPriceNull() As Boolean
+            Return Me.IsNull("Price")
+        End Function
+
+        Public Function IsQtyOrderedNull() As Boolean
+            Return Me.IsNull("QtyOrdered")
+        End Function
+
+        Public Function IsQtyReceivedNull() As Boolean
+            Return Me.IsNull("QtyReceived")
+        End Function
+
+    End Class
+
+    Partial Public Class CertDetailTable3
+        Inherits TypedTable(Of CertDetailRow3)
+
+        Public Sub New()
+            Me.TableName = "CCData"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "Account", GetType(Integer), "Amount", GetType(Decimal), "AuthCode", GetType(String), "CopyName", GetType(String), "ExpDate", GetType(Date), "Invoice", GetType(String), "Name", GetType(String), "TxnID", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddCCDataRow(ByVal row As CertDetailRow3)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewCCDataRow() As CertDetailRow3
+            Return CType(Me.NewRow(), CertDetailRow3)
+        End Function
+
+    End Class
+
+    Partial Public Class CertDetailRow3
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Account() As Integer
+            Get
+                Return CType(Me("Account"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Account") = value
+            End Set
+        End Property
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property AuthCode() As String
+            Get
+                Return CType(Me("AuthCode"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("AuthCode") = value
+            End Set
+        End Property
+
+        Public Property CopyName() As String
+            Get
+                Return CType(Me("CopyName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CopyName") = value
+            End Set
+        End Property
+
+        Public Property ExpDate() As Date
+            Get
+                Return CType(Me("ExpDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ExpDate") = value
+            End Set
+        End Property
+
+        Public Property Invoice() As String
+            Get
+                Return CType(Me("Invoice"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Invoice") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateTable12
+        Inherits TypedTable(Of CertificateRow15)
+
+        Public Sub New()
+            Me.TableName = "Vendor"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Address", GetType(String), "CellPhone", GetType(String), "Email", GetType(String), "Id", GetType(Integer), "Name", GetType(String), "Notes", GetType(String), "OnRolodex", GetType(Boolean), "Phone", GetType(String), "Vendor", GetType(String), "VendorListOnly", GetType(Boolean), "Vendor_ID", GetType(Integer), "Vendor_UID", GetType(Integer), "Website", GetType(String))
+        End Sub
+
+        Public Overloads Sub AddVendorRow(ByVal row As CertificateRow15)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewVendorRow() As CertificateRow15
+            Return CType(Me.NewRow(), CertificateRow15)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow15
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Address() As String
+            Get
+                Return CType(Me("Address"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Address") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property Vendor_ID() As Integer
+            Get
+                Return CType(Me("Vendor_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Vendor_ID") = value
+            End Set
+        End Property
+
+        Public Function IsNameNull() As Boolean
+            Return Me.IsNull("Name")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateSummaryTable
+        Inherits TypedTable(Of CertificateRow16)
+
+        Public Sub New()
+            Me.TableName = "GiftCardUsage"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateRow16
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateDetailTable
+        Inherits TypedTable(Of CertificateDetailRow)
+
+        Public Sub New()
+            Me.TableName = "GiftCardUsageDetail"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateDetailRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class KeyTable2
+        Inherits TypedTable(Of KeyRow2)
+
+        Public Sub New()
+            Me.TableName = "PrePays"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "Amount", GetType(Decimal), "Commision", GetType(Boolean), "Count", GetType(Integer), "Description", GetType(String), "ExpirationMonths", GetType(Integer), "IsTimedService", GetType(Boolean), "ServiceID", GetType(Integer), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "WaitPeriod", GetType(Integer), "id", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class KeyRow2
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateRecordTable
+        Inherits TypedTable(Of EntryRow4)
+
+        Public Sub New()
+            Me.TableName = "PrePayTransactions"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "Balance", GetType(Decimal), "Client_ID", GetType(Integer), "Daily_Code", GetType(Integer), "Daily_TranDate", GetType(Date), "Description", GetType(String), "Emp_Code", GetType(String), "Emp_ID", GetType(Integer), "Facility", GetType(String), "LastUpdate", GetType(Integer), "PrePayRedeem_WID", GetType(Integer), "PrePaySales_ID", GetType(Integer), "Redeem_ID", GetType(Integer), "ServiceQty", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "UsageMinutes", GetType(Integer), "UserID", GetType(Integer), "Wk_ID", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddPrePayTransactionsRow(ByVal row As EntryRow4)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewPrePayTransactionsRow() As EntryRow4
+            Return CType(Me.NewRow(), EntryRow4)
+        End Function
+
+    End Class
+
+    Partial Public Class EntryRow4
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Balance() As Decimal
+            Get
+                Return CType(Me("Balance"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Balance") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property Facility() As String
+            Get
+                Return CType(Me("Facility"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Facility") = value
+            End Set
+        End Property
+
+        Public Property PrePaySales_ID() As Integer
+            Get
+                Return CType(Me("PrePaySales_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PrePaySales_ID") = value
+            End Set
+        End Property
+
+        Public Property ServiceQty() As Integer
+            Get
+                Return CType(Me("ServiceQty"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ServiceQty") = value
+            End Set
+        End Property
+
+        Public Property TxnDate() As Date
+            Get
+                Return CType(Me("TxnDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("TxnDate") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+        Public Property UsageMinutes() As Integer
+            Get
+                Return CType(Me("UsageMinutes"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("UsageMinutes") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateDataTable4
+        Inherits TypedTable(Of CertificateRow17)
+
+        Public Sub New()
+            Me.TableName = "PrePaySales"
+            Me.InitializeColumnAccessors()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitializeColumnAccessors()
+            AddColumns(Me, "Balance", GetType(Decimal), "Client_ID", GetType(Integer), "Comments", GetType(String), "CustomerID", GetType(Integer), "Description", GetType(String), "ExpDate", GetType(Date), "Expire", GetType(String), "LastDate", GetType(Date), "PrePaySalesID", GetType(Integer), "PrePaySales_ID", GetType(Integer), "PrePay_Number", GetType(String), "PrePaysID", GetType(Integer), "Price", GetType(Decimal), "Renewal", GetType(String), "ServiceQty", GetType(Integer), "Service_ID", GetType(Integer), "Tax", GetType(Decimal), "Taxable", GetType(Boolean), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "UnitPrice", GetType(Decimal), "WaitHours", GetType(Decimal))
+        End Sub
+
+        Public Overloads Sub AddPrePaySalesRow(ByVal row As CertificateRow17)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewPrePaySalesRow() As CertificateRow17
+            Return CType(Me.NewRow(), CertificateRow17)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow17
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Balance() As Decimal
+            Get
+                Return CType(Me("Balance"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Balance") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property ExpDate() As Date
+            Get
+                Return CType(Me("ExpDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ExpDate") = value
+            End Set
+        End Property
+
+        Public Property LastDate() As Date
+            Get
+                Return CType(Me("LastDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("LastDate") = value
+            End Set
+        End Property
+
+        Public Property PrePaySales_ID() As Integer
+            Get
+                Return CType(Me("PrePaySales_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PrePaySales_ID") = value
+            End Set
+        End Property
+
+        Public Property PrePay_Number() As String
+            Get
+                Return CType(Me("PrePay_Number"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("PrePay_Number") = value
+            End Set
+        End Property
+
+        Public Property Price() As Decimal
+            Get
+                Return CType(Me("Price"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Price") = value
+            End Set
+        End Property
+
+        Public Property Renewal() As String
+            Get
+                Return CType(Me("Renewal"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Renewal") = value
+            End Set
+        End Property
+
+        Public Property ServiceQty() As Integer
+            Get
+                Return CType(Me("ServiceQty"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ServiceQty") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Property Tax() As Decimal
+            Get
+                Return CType(Me("Tax"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Tax") = value
+            End Set
+        End Property
+
+        Public Property Taxable() As Boolean
+            Get
+                Return CType(Me("Taxable"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Taxable") = value
+            End Set
+        End Property
+
+        Public Property TxnDate() As Date
+            Get
+                Return CType(Me("TxnDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("TxnDate") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+        Public Property TxnLineID() As Integer
+            Get
+                Return CType(Me("TxnLineID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnLineID") = value
+            End Set
+        End Property
+
+        Public Property UnitPrice() As Decimal
+            Get
+                Return CType(Me("UnitPrice"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("UnitPrice") = value
+            End Set
+        End Property
+
+        Public Property WaitHours() As Decimal
+            Get
+                Return CType(Me("WaitHours"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("WaitHours") = value
+            End Set
+        End Property
+
+        Public Function IsExpDateNull() As Boolean
+            Return Me.IsNull("ExpDate")
+        End Function
+
+        Public Function IsLastDateNull() As Boolean
+            Return Me.IsNull("LastDate")
+        End Function
+
+        Public Function IsPriceNull() As Boolean
+            Return Me.IsNull("Price")
+        End Function
+
+        Public Function IsServiceQtyNull() As Boolean
+            Return Me.IsNull("ServiceQty")
+        End Function
+
+        Public Function IsWaitHoursNull() As Boolean
+            Return Me.IsNull("WaitHours")
+        End Function
+
+    End Class
+
+    Partial Public Class RecordDataTable
+        Inherits TypedTable(Of RecordDataRow)
+
+        Public Sub New()
+            Me.TableName = "Screen"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "ID", GetType(Integer), "Level", GetType(Integer), "Screen", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class RecordDataRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateTable13
+        Inherits TypedTable(Of CertificateRow13)
+
+        Public Sub New()
+            Me.TableName = "CertificateTable13"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateRow13
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateTable14
+        Inherits TypedTable(Of CertificateRow18)
+
+        Public Sub New()
+            Me.TableName = "BackBarTxnLine"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Amount", GetType(Decimal), "BackBarID", GetType(Integer), "Cost", GetType(Integer), "CreateDate", GetType(Date), "CreateEmpID", GetType(String), "Customer", GetType(String), "Emp_ID", GetType(Integer), "Qty", GetType(Integer), "RetailID", GetType(Integer), "Retail_ID", GetType(Integer), "SoldByEmp", GetType(String), "TranDate", GetType(Date), "TranType", GetType(String), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "WholesaleCost", GetType(Boolean))
+        End Sub
+
+        Public Overloads Sub AddBackBarTxnLineRow(ByVal row As CertificateRow18)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewBackBarTxnLineRow() As CertificateRow18
+            Return CType(Me.NewRow(), CertificateRow18)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow18
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Cost() As Integer
+            Get
+                Return CType(Me("Cost"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Cost") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property Qty() As Integer
+            Get
+                Return CType(Me("Qty"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Qty") = value
+            End Set
+        End Property
+
+        Public Property Retail_ID() As Integer
+            Get
+                Return CType(Me("Retail_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Retail_ID") = value
+            End Set
+        End Property
+
+        Public Property TranType() As String
+            Get
+                Return CType(Me("TranType"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("TranType") = value
+            End Set
+        End Property
+
+        Public Property TxnDate() As Date
+            Get
+                Return CType(Me("TxnDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("TxnDate") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+        Public Property TxnLineID() As Integer
+            Get
+                Return CType(Me("TxnLineID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnLineID") = value
+            End Set
+        End Property
+
+        Public Property WholesaleCost() As Boolean
+            Get
+                Return CType(Me("WholesaleCost"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("WholesaleCost") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class DecimalTable
+        Inherits TypedTable(Of DecimalRow)
+
+        Public Sub New()
+            Me.TableName = "DecimalTable"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me)
+        End Sub
+
+    End Class
+
+    Partial Public Class DecimalRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateTable15
+        Inherits TypedTable(Of CertificateRow19)
+
+        Public Sub New()
+            Me.TableName = "LoyaltyPointAdj"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "Name", GetType(String), "fname", GetType(String), "lname", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateRow19
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property fname() As String
+            Get
+                Return CType(Me("fname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("fname") = value
+            End Set
+        End Property
+
+        Public Property lname() As String
+            Get
+                Return CType(Me("lname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("lname") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class AnyContentTable2
+        Inherits TypedTable(Of AnyContentRow2)
+
+        Public Sub New()
+            Me.TableName = "EmpServicePriceLevel"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "Amount", GetType(Decimal), "Duration", GetType(Integer), "Emp_ID", GetType(Integer), "Name", GetType(String), "PriceLevel", GetType(Integer), "Service_ID", GetType(Integer), "UID", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddEmpServicePriceLevelRow(ByVal row As AnyContentRow2)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewEmpServicePriceLevelRow() As AnyContentRow2
+            Return CType(Me.NewRow(), AnyContentRow2)
+        End Function
+
+    End Class
+
+    Partial Public Class AnyContentRow2
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property Duration() As Integer
+            Get
+                Return CType(Me("Duration"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Duration") = value
+            End Set
+        End Property
+
+        Public Property Emp_ID() As Integer
+            Get
+                Return CType(Me("Emp_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Function IsAmountNull() As Boolean
+            Return Me.IsNull("Amount")
+        End Function
+
+        Public Function IsDurationNull() As Boolean
+            Return Me.IsNull("Duration")
+        End Function
+
+        Public Function IsPriceLevelNull() As Boolean
+            Return Me.IsNull("PriceLevel")
+        End Function
+
+        Public Sub SetPriceLevelNull()
+            Me("PriceLevel") = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Partial Public Class AmountTable3
+        Inherits TypedTable(Of AmountRow3)
+
+        Public Sub New()
+            Me.TableName = "Commision"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "CommPct", GetType(Decimal), "CommScale", GetType(Decimal))
+        End Sub
+
+        Public Overloads Sub AddAmountRow(ByVal row As AmountRow3)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddAmountRow(ByVal CommPct As Decimal, ByVal CommScale As Decimal) As AmountRow3
+            Dim row As AmountRow3 = CType(Me.NewRow(), AmountRow3)
+            row("CommPct") = CommPct
+            row("CommScale") = CommScale
+            Me.Rows.Add(row)
+            Return row
+        End Function
+
+    End Class
+
+    Partial Public Class AmountRow3
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property CommPct() As Decimal
+            Get
+                Return CType(Me("CommPct"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CommPct") = value
+            End Set
+        End Property
+
+        Public Property CommScale() As Decimal
+            Get
+                Return CType(Me("CommScale"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("CommScale") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertDeletionTable
+        Inherits TypedTable(Of CertDeletionRow)
+
+        Public Sub New()
+            Me.TableName = "DeletedGiftCerts"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "Fname", GetType(String), "Lname", GetType(String), "Name", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class CertDeletionRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Fname() As String
+            Get
+                Return CType(Me("Fname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Fname") = value
+            End Set
+        End Property
+
+        Public Property Lname() As String
+            Get
+                Return CType(Me("Lname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Lname") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateTable16
+        Inherits TypedTable(Of CertRow4)
+
+        Public Sub New()
+            Me.TableName = "ServicePriceLevel"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Amount", GetType(Decimal), "Name", GetType(String), "PricingLevel", GetType(String), "Service_ID", GetType(Integer), "UID", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddServicePriceLevelRow(ByVal row As CertRow4)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewServicePriceLevelRow() As CertRow4
+            Return CType(Me.NewRow(), CertRow4)
+        End Function
+
+    End Class
+
+    Partial Public Class CertRow4
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property Name() As String
+            Get
+                Return CType(Me("Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Name") = value
+            End Set
+        End Property
+
+        Public Property PricingLevel() As String
+            Get
+                Return CType(Me("PricingLevel"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("PricingLevel") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Property UID() As Integer
+            Get
+                Return CType(Me("UID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("UID") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class RowChangeTable
+        Inherits TypedTable(Of RowChangeRow)
+
+        Public Sub New()
+            Me.TableName = "Carrier"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me)
+        End Sub
+
+    End Class
+
+    Partial Public Class RowChangeRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateTable17
+        Public Sub New()
+            Me.TableName = "inetappt"
+            Me.InitColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitColumns()
+            AddColumns(Me, "ADDRESS", GetType(String), "APPT_DATE", GetType(Date), "APPT_EMP", GetType(String), "APPT_FNAME", GetType(String), "APPT_ID", GetType(Integer), "APPT_LNAME", GetType(String), "APPT_NAME", GetType(String), "APPT_TIME", GetType(String), "AREA_CODE1", GetType(String), "AREA_CODE2", GetType(String), "ApptReqDate", GetType(Date), "City", GetType(String), "Client_ID", GetType(Integer), "EMAIL_ADDR", GetType(String), "EMP_ID", GetType(Integer), "FullAddress", GetType(String), "HM_PHONE1", GetType(String), "ID", GetType(Integer), "OTH_PHONE", GetType(String), "STATE", GetType(String), "Service_Desc", GetType(String), "Service_ID", GetType(Integer), "StatImage", GetType(Byte()), "StatMsg", GetType(String), "StatValue", GetType(Integer), "rtm", GetType(String), "zip", GetType(String))
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow20
+            Get
+                Return CType(Me.Rows(index), CertificateRow20)
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CertificateTable17()
+        End Function
+
+        Public Event UniqueAccountsRowChanging As CertificateRowChangeEventHandler7
+        Public Event UniqueAccountsRowChanged As CertificateRowChangeEventHandler7
+        Public Event UniqueAccountsRowDeleting As CertificateRowChangeEventHandler7
+        Public Event UniqueAccountsRowDeleted As CertificateRowChangeEventHandler7
+
+    End Class
+
+    Partial Public Class CertificateRow20
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property ADDRESS() As String
+            Get
+                Return CType(Me("ADDRESS"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ADDRESS") = value
+            End Set
+        End Property
+
+        Public Property APPT_DATE() As Date
+            Get
+                Return CType(Me("APPT_DATE"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("APPT_DATE") = value
+            End Set
+        End Property
+
+        Public Property APPT_EMP() As String
+            Get
+                Return CType(Me("APPT_EMP"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("APPT_EMP") = value
+            End Set
+        End Property
+
+        Public Property APPT_FNAME() As String
+            Get
+                Return CType(Me("APPT_FNAME"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("APPT_FNAME") = value
+            End Set
+        End Property
+
+        Public Property APPT_ID() As Integer
+            Get
+                Return CType(Me("APPT_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("APPT_ID") = value
+            End Set
+        End Property
+
+        Public Property APPT_LNAME() As String
+            Get
+                Return CType(Me("APPT_LNAME"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("APPT_LNAME") = value
+            End Set
+        End Property
+
+        Public Property APPT_NAME() As String
+            Get
+                Return CType(Me("APPT_NAME"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("APPT_NAME") = value
+            End Set
+        End Property
+
+        Public Property APPT_TIME() As String
+            Get
+                Return CType(Me("APPT_TIME"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("APPT_TIME") = value
+            End Set
+        End Property
+
+        Public Property AREA_CODE1() As String
+            Get
+                Return CType(Me("AREA_CODE1"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("AREA_CODE1") = value
+            End Set
+        End Property
+
+        Public Property AREA_CODE2() As String
+            Get
+                Return CType(Me("AREA_CODE2"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("AREA_CODE2") = value
+            End Set
+        End Property
+
+        Public Property ApptReqDate() As Date
+            Get
+                Return CType(Me("ApptReqDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("ApptReqDate") = value
+            End Set
+        End Property
+
+        Public Property City() As String
+            Get
+                Return CType(Me("City"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("City") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property EMAIL_ADDR() As String
+            Get
+                Return CType(Me("EMAIL_ADDR"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EMAIL_ADDR") = value
+            End Set
+        End Property
+
+        Public Property EMP_ID() As Integer
+            Get
+                Return CType(Me("EMP_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("EMP_ID") = value
+            End Set
+        End Property
+
+        Public Property FullAddress() As String
+            Get
+                Return CType(Me("FullAddress"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("FullAddress") = value
+            End Set
+        End Property
+
+        Public Property HM_PHONE1() As String
+            Get
+                Return CType(Me("HM_PHONE1"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("HM_PHONE1") = value
+            End Set
+        End Property
+
+        Public Property OTH_PHONE() As String
+            Get
+                Return CType(Me("OTH_PHONE"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("OTH_PHONE") = value
+            End Set
+        End Property
+
+        Public Property STATE() As String
+            Get
+                Return CType(Me("STATE"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("STATE") = value
+            End Set
+        End Property
+
+        Public Property Service_Desc() As String
+            Get
+                Return CType(Me("Service_Desc"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Service_Desc") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Property StatImage() As Byte()
+            Get
+                Return CType(Me("StatImage"), Byte())
+            End Get
+            Set(ByVal value As Byte())
+                Me("StatImage") = value
+            End Set
+        End Property
+
+        Public Property StatMsg() As String
+            Get
+                Return CType(Me("StatMsg"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("StatMsg") = value
+            End Set
+        End Property
+
+        Public Property StatValue() As Integer
+            Get
+                Return CType(Me("StatValue"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("StatValue") = value
+            End Set
+        End Property
+
+        Public Property rtm() As String
+            Get
+                Return CType(Me("rtm"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("rtm") = value
+            End Set
+        End Property
+
+        Public Property zip() As String
+            Get
+                Return CType(Me("zip"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("zip") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class KeyValueTable
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub AddPlainColumns()
+            AddColumns(Me, "Active", GetType(Boolean), "BirthDate_Offset", GetType(String), "Client_Type", GetType(Integer), "DateFrom", GetType(String), "DateTo", GetType(String), "Description", GetType(String), "Emp_ID", GetType(String), "FirstVisit_Offset", GetType(Decimal), "LastVisit_Offset", GetType(Decimal), "Multi_Visit", GetType(String), "RecId", GetType(Integer), "StartDate", GetType(Date), "Type_Name", GetType(String))
+        End Sub
+
+        Public Overrides Sub EndInit()
+            MyBase.EndInit()
+            Me.AddPlainColumns()
+        End Sub
+
+        Public Overloads Sub AddClientTypeRow(ByVal row As KeyValueRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddClientTypeRow(ByVal RecId As Integer, ByVal Description As String) As KeyValueRow
+            Dim row As KeyValueRow = CType(Me.NewRow(), KeyValueRow)
+            row("RecId") = RecId
+            row("Description") = Description
+            Me.Rows.Add(row)
+            Return row
+        End Function
+
+    End Class
+
+    Partial Public Class KeyValueRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertChangeTable
+        Inherits TypedTable(Of CertChangeRow)
+
+        Public Sub New()
+            Me.TableName = "Tokens"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "Amount", GetType(Decimal), "Client_ID", GetType(Integer), "Department", GetType(String), "PaymentType", GetType(Boolean), "Points", GetType(Decimal), "TicketNumber", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnID2", GetType(Integer), "WebStat", GetType(String))
+        End Sub
+
+        Public Overloads Sub AddTokensRow(ByVal row As CertChangeRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewTokensRow() As CertChangeRow
+            Return CType(Me.NewRow(), CertChangeRow)
+        End Function
+
+    End Class
+
+    Partial Public Class CertChangeRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property Department() As String
+            Get
+                Return CType(Me("Department"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Department") = value
+            End Set
+        End Property
+
+        Public Property PaymentType() As Boolean
+            Get
+                Return CType(Me("PaymentType"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("PaymentType") = value
+            End Set
+        End Property
+
+        Public Property Points() As Decimal
+            Get
+                Return CType(Me("Points"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Points") = value
+            End Set
+        End Property
+
+        Public Property TicketNumber() As Integer
+            Get
+                Return CType(Me("TicketNumber"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TicketNumber") = value
+            End Set
+        End Property
+
+        Public Property TxnDate() As Date
+            Get
+                Return CType(Me("TxnDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("TxnDate") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+        Public Property TxnID2() As Integer
+            Get
+                Return CType(Me("TxnID2"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID2") = value
+            End Set
+        End Property
+
+        Public Property WebStat() As String
+            Get
+                Return CType(Me("WebStat"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("WebStat") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateDataTable5
+        Public Sub New()
+            Me.TableName = "TknLine"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Amount", GetType(Decimal), "ApplyDiscount", GetType(Integer), "AverageCost", GetType(Decimal), "CertID", GetType(String), "Client_ID", GetType(Integer), "Description", GetType(String), "DiscountRate", GetType(Decimal), "EmpCode", GetType(String), "EmpID", GetType(String), "Item", GetType(String), "ItemNumber", GetType(Integer), "ItemType", GetType(Integer), "Item_ID", GetType(Integer), "Qty", GetType(Integer), "Rate", GetType(Decimal), "Tax", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "TotalTax", GetType(Decimal), "TranID", GetType(Integer), "TxnID", GetType(Integer))
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow21
+            Get
+                Return CType(Me.Rows(index), CertificateRow21)
+            End Get
+        End Property
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CertificateDataTable5()
+        End Function
+
+        Public Overloads Sub AddTknLineRow(ByVal row As CertificateRow21)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewTknLineRow() As CertificateRow21
+            Return CType(Me.NewRow(), CertificateRow21)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow21
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property ApplyDiscount() As Integer
+            Get
+                Return CType(Me("ApplyDiscount"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ApplyDiscount") = value
+            End Set
+        End Property
+
+        Public Property AverageCost() As Decimal
+            Get
+                Return CType(Me("AverageCost"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("AverageCost") = value
+            End Set
+        End Property
+
+        Public Property CertID() As String
+            Get
+                Return CType(Me("CertID"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("CertID") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property DiscountRate() As Decimal
+            Get
+                Return CType(Me("DiscountRate"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("DiscountRate") = value
+            End Set
+        End Property
+
+        Public Property EmpCode() As String
+            Get
+                Return CType(Me("EmpCode"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EmpCode") = value
+            End Set
+        End Property
+
+        Public Property EmpID() As String
+            Get
+                Return CType(Me("EmpID"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EmpID") = value
+            End Set
+        End Property
+
+        Public Overloads Property Item() As String
+            Get
+                Return CType(Me("Item"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Item") = value
+            End Set
+        End Property
+
+        Public Property ItemNumber() As Integer
+            Get
+                Return CType(Me("ItemNumber"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ItemNumber") = value
+            End Set
+        End Property
+
+        Public Property ItemType() As Integer
+            Get
+                Return CType(Me("ItemType"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ItemType") = value
+            End Set
+        End Property
+
+        Public Property Item_ID() As Integer
+            Get
+                Return CType(Me("Item_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Item_ID") = value
+            End Set
+        End Property
+
+        Public Property Qty() As Integer
+            Get
+                Return CType(Me("Qty"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Qty") = value
+            End Set
+        End Property
+
+        Public Property Rate() As Decimal
+            Get
+                Return CType(Me("Rate"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Rate") = value
+            End Set
+        End Property
+
+        Public Property Tax() As Decimal
+            Get
+                Return CType(Me("Tax"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Tax") = value
+            End Set
+        End Property
+
+        Public Property TaxRate() As Decimal
+            Get
+                Return CType(Me("TaxRate"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TaxRate") = value
+            End Set
+        End Property
+
+        Public Property Taxable() As Boolean
+            Get
+                Return CType(Me("Taxable"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Taxable") = value
+            End Set
+        End Property
+
+        Public Property TotalTax() As Decimal
+            Get
+                Return CType(Me("TotalTax"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("TotalTax") = value
+            End Set
+        End Property
+
+        Public Property TranID() As Integer
+            Get
+                Return CType(Me("TranID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TranID") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+        Public Function IsAmountNull() As Boolean
+            Return Me.IsNull("Amount")
+        End Function
+
+        Public Function IsApplyDiscountNull() As Boolean
+            Return Me.IsNull("ApplyDiscount")
+        End Function
+
+        Public Function IsAverageCostNull() As Boolean
+            Return Me.IsNull("AverageCost")
+        End Function
+
+        Public Function IsCertIDNull() As Boolean
+            Return Me.IsNull("CertID")
+        End Function
+
+        Public Function IsClient_IDNull() As Boolean
+            Return Me.IsNull("Client_ID")
+        End Function
+
+        Public Function IsDescriptionNull() As Boolean
+            Return Me.IsNull("Description")
+        End Function
+
+        Public Function IsDiscountRateNull() As Boolean
+            Return Me.IsNull("DiscountRate")
+        End Function
+
+        Public Function IsEmpCodeNull() As Boolean
+            Return Me.IsNull("EmpCode")
+        End Function
+
+        Public Function IsEmpIDNull() As Boolean
+            Return Me.IsNull("EmpID")
+        End Function
+
+        Public Function IsItemNull() As Boolean
+            Return Me.IsNull("Item")
+        End Function
+
+        Public Function IsItemNumberNull() As Boolean
+            Return Me.IsNull("ItemNumber")
+        End Function
+
+        Public Function IsItemTypeNull() As Boolean
+            Return Me.IsNull("ItemType")
+        End Function
+
+        Public Function IsItem_IDNull() As Boolean
+            Return Me.IsNull("Item_ID")
+        End Function
+
+        Public Function IsQtyNull() As Boolean
+            Return Me.IsNull("Qty")
+        End Function
+
+        Public Function IsRateNull() As Boolean
+            Return Me.IsNull("Rate")
+        End Function
+
+        Public Function IsTaxNull() As Boolean
+            Return Me.IsNull("Tax")
+        End Function
+
+        Public Function IsTaxRateNull() As Boolean
+            Return Me.IsNull("TaxRate")
+        End Function
+
+        Public Function IsTaxableNull() As Boolean
+            Return Me.IsNull("Taxable")
+        End Function
+
+        Public Function IsTotalTaxNull() As Boolean
+            Return Me.IsNull("TotalTax")
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateTable18
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub AddPlainColumns()
+            AddColumns(Me, "Amount", GetType(Decimal), "Balance", GetType(Decimal), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Description", GetType(String), "InvBalance", GetType(Decimal), "TxStr", GetType(String), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnType", GetType(String), "Voided", GetType(Boolean), "fname", GetType(String), "lname", GetType(String))
+        End Sub
+
+        Private Sub InitializeColumns()
+            Me.AddPlainColumns()
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CertificateRow22(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CertificateRow22)
+        End Function
+
+        Public Overloads Sub AddOnAccountRow(ByVal row As CertificateRow22)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function NewOnAccountRow() As CertificateRow22
+            Return CType(Me.NewRow(), CertificateRow22)
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow22
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Amount() As Decimal
+            Get
+                Return CType(Me("Amount"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Amount") = value
+            End Set
+        End Property
+
+        Public Property Balance() As Decimal
+            Get
+                Return CType(Me("Balance"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("Balance") = value
+            End Set
+        End Property
+
+        Public Property ClientName() As String
+            Get
+                Return CType(Me("ClientName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ClientName") = value
+            End Set
+        End Property
+
+        Public Property Client_ID() As Integer
+            Get
+                Return CType(Me("Client_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Client_ID") = value
+            End Set
+        End Property
+
+        Public Property Description() As String
+            Get
+                Return CType(Me("Description"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Description") = value
+            End Set
+        End Property
+
+        Public Property InvBalance() As Decimal
+            Get
+                Return CType(Me("InvBalance"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("InvBalance") = value
+            End Set
+        End Property
+
+        Public Property TxStr() As String
+            Get
+                Return CType(Me("TxStr"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("TxStr") = value
+            End Set
+        End Property
+
+        Public Property TxnDate() As Date
+            Get
+                Return CType(Me("TxnDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("TxnDate") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+        Public Property TxnType() As String
+            Get
+                Return CType(Me("TxnType"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("TxnType") = value
+            End Set
+        End Property
+
+        Public Property Voided() As Boolean
+            Get
+                Return CType(Me("Voided"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("Voided") = value
+            End Set
+        End Property
+
+        Public Property fname() As String
+            Get
+                Return CType(Me("fname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("fname") = value
+            End Set
+        End Property
+
+        Public Property lname() As String
+            Get
+                Return CType(Me("lname"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("lname") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertificateTable19
+        Inherits TypedTable(Of CertificateRow23)
+
+        Public Sub New()
+            Me.TableName = "Transactions"
+            Me.BindColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub BindColumns()
+            AddColumns(Me, "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "Balance", GetType(Decimal), "Branch_ID", GetType(Integer), "CertID", GetType(String), "CertTranID", GetType(Integer), "Cert_ID", GetType(Integer), "ClientCode", GetType(String), "ClientID", GetType(Integer), "Client_ID", GetType(Integer), "Description", GetType(String), "EmpCode", GetType(String), "Fname", GetType(String), "IDAddress", GetType(Integer), "IDMember", GetType(Integer), "IDX", GetType(Integer), "Lname", GetType(String), "Notes", GetType(String), "PaymentType", GetType(Boolean), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Remarks", GetType(Integer), "TranID", GetType(Integer), "TransDate", GetType(Date), "TransDetail_ID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer))
+        End Sub
+
+        Public Overloads Sub AddTransactionsRow(ByVal row As CertificateRow23)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTransactionsRow(ByVal IDAddress As Integer, ByVal IDMember As Integer, ByVal TxnDate As Date, ByVal Purchase As Decimal, ByVal Description As String, ByVal Redeemed As Decimal, ByVal Fname As String, ByVal Lname As String, ByVal Amount As Decimal, ByVal Balance As Decimal) As CertificateRow23
+            Dim row As CertificateRow23 = CType(Me.NewRow(), CertificateRow23)
+            row("IDAddress") = IDAddress
+            row("IDMember") = IDMember
+            row("TxnDate") = TxnDate
+            row("Purchase") = Purchase
+            row("Description") = Description
+            row("Redeemed") = Redeemed
+            row("Fname") = Fname
+            row("Lname") = Lname
+            row("Amount") = Amount
+            row("Balance") = Balance
+            Me.Rows.Add(row)
+            Return row
+        End Function
+
+    End Class
+
+    Partial Public Class CertificateRow23
+        Inherits ValroLixRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property AmountTendered() As Decimal
+            Get
+                Return CType(Me("AmountTendered"), Decimal)
+            End Get
+            Set(ByVal value As Decimal)
+                Me("AmountTendered") = value
+            End Set
+        End Property
+
+        Public Property EmpCode() As String
+            Get
+                Return CType(Me("EmpCode"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("EmpCode") = value
+            End Set
+        End Property
+
+        Public Property PaymentType() As Boolean
+            Get
+                Return CType(Me("PaymentType"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("PaymentType") = value
+            End Set
+        End Property
+
+        Public Property TxnID() As Integer
+            Get
+                Return CType(Me("TxnID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TxnID") = value
+            End Set
+        End Property
+
+        Public Function IsAmountTenderedNull() As Boolean
+            Return Me.IsNull("AmountTendered")
+        End Function
+
+    End Class
+
+    Partial Public Class SmsTextTable
+        Inherits TypedTable(Of SmsTextRow)
+
+        Public Sub New()
+            Me.TableName = "SMSText"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "ID", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class SmsTextRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateTable20
+        Inherits TypedTable(Of CertificateRow24)
+
+        Public Sub New()
+            Me.TableName = "ServiceGroup"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Group_ID", GetType(Integer), "org_id", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateRow24
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Group_ID() As Integer
+            Get
+                Return CType(Me("Group_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Group_ID") = value
+            End Set
+        End Property
+
+        Public Property org_id() As Integer
+            Get
+                Return CType(Me("org_id"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("org_id") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class ItemTable2
+        Inherits TypedTable(Of ItemRow)
+
+        Public Sub New()
+            Me.TableName = "ServiceGroupItem"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "Group_ID", GetType(Integer), "Service_ID", GetType(Integer), "sequence", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class ItemRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Group_ID() As Integer
+            Get
+                Return CType(Me("Group_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Group_ID") = value
+            End Set
+        End Property
+
+        Public Property Service_ID() As Integer
+            Get
+                Return CType(Me("Service_ID"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Service_ID") = value
+            End Set
+        End Property
+
+        Public Property sequence() As String
+            Get
+                Return CType(Me("sequence"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("sequence") = value
+            End Set
+        End Property
+
+    End Class
+
+    Partial Public Class CertPairTable
+        Inherits TypedTable(Of CertPairRow)
+
+        Public Sub New()
+            Me.TableName = "Invoice"
+            Me.InitPairColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitPairColumns()
+            AddColumns(Me, "CurrentInvNo", GetType(String))
+        End Sub
+
+    End Class
+
+    Partial Public Class CertPairRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class NameTable
+        Inherits TypedTable(Of NameRow)
+
+        Public Sub New()
+            Me.TableName = "RetailCategory"
+            Me.InitNameColumns()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitNameColumns()
+            AddColumns(Me, "RetailCategory", GetType(String), "RetailCategory_UID", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class NameRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+    Partial Public Class CertificateDataTable6
+        Inherits TypedTable(Of SmsBlastMsgtRow)
+
+        Public Sub New()
+            Me.TableName = "SmsBlastMsgt"
+            Me.InitVars()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.New()
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            AddColumns(Me, "ID", GetType(Integer))
+        End Sub
+
+    End Class
+
+    Partial Public Class SmsBlastMsgtRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+    End Class
+
+End Class
+End Namespace
