@@ -12,7 +12,7 @@ Public Class PrePayEntryForm
         Me.PrePayTransactionsBindingSource.EndEdit()
 
         If cbPrintReceipt.Checked Then
-            Dim rp = New Receipts2.ReceiptPrintForm
+            Dim rp = New Receipts.ReceiptPrintForm
             rp.CopyCount = CInt(Me.PrePaySalesBindingSource.Current("PrePaySales_ID"))
             rp.PrintReceipt()
             rp.Close()
@@ -179,7 +179,7 @@ Public Class PrePayEntryForm
             If PrePayGood And Now.Subtract(OneTimeDateTime).Seconds > 6 Then
                 Me.PrePayTransactionsBindingSource.EndEdit()
                 If cbPrintReceipt.Checked Then
-                    Dim rp = New Receipts2.ReceiptPrintForm
+                    Dim rp = New Receipts.ReceiptPrintForm
                     rp.CopyCount = CInt(Me.PrePaySalesBindingSource.Current("PrePaySales_ID"))
                     rp.PrintReceipt()
                     rp.Close()

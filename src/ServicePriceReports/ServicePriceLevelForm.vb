@@ -21,7 +21,7 @@ Public Class ServicePriceLevelForm
     End Sub
 
     Public Function LoadStats() As DataTable
-        Dim cmd As New OleDb.OleDbCommand("SELECT Service.Description, COUNT(Appt.ApptID) AS Appointments, SUM(Service.cost) AS Booked FROM Appt INNER JOIN Service ON Appt.Service_ID = Service.Service_ID WHERE Appt.Day_Date >= ? AND Appt.Day_Date < ? GROUP BY Service.Description", Session.AppState.SecondaryConnection)
+        Dim cmd As New OleDb.OleDbCommand("SELECT Service.Description, COUNT(*) AS Appointments, SUM(Service.cost) AS Booked FROM Appt INNER JOIN Service ON Appt.Service_ID = Service.Service_ID WHERE Appt.Day_Date >= ? AND Appt.Day_Date < ? GROUP BY Service.Description", Session.AppState.SecondaryConnection)
         cmd.Parameters.AddWithValue("From", SelectedDate.Date)
         cmd.Parameters.AddWithValue("To", SelectedDate.Date.AddDays(1))
         Dim dt As New DataTable

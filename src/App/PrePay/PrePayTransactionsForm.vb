@@ -69,7 +69,7 @@ Public Class PrePayTransactionsForm
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim frm As New bq.ReceiptPrintForm
+        Dim frm As New Global.Receipts.ReceiptPrintForm
         frm.CopyCount = CustomerId
         frm.PrintReceipt()
         frm.Close()

@@ -195,7 +195,7 @@ Partial Class PrePaySalesForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = Stuff.ACTIVE_DB_CONSTR
+        Me.dbconn.ConnectionString = Global.My.MySettings.Default.uniquegiftConnectionString
         '
         'PrePaid_NumberTextBox
         '
