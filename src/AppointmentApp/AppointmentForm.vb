@@ -360,18 +360,18 @@ Public Class AppointmentForm
         Else
             Dim sArea As String = Replace(AreaCode, "'", "''")
             Dim sPhone As String = Replace(Phone, "'", "''")
-            Dim sClientb As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("AREACODE1='" + sArea + "' and HMPHONE1='" + sPhone + "'")
+            Dim sClientb As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("Area1='" + sArea + "' and Phone1='" + sPhone + "'")
             Dim iClient_ID As Integer = 0
             If sClientb.Length > 0 Then
                 res = sClientb(0).FullName
                 iClient_ID = sClientb(0).Client_ID
             Else
-                Dim sClientc As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("AREACODE2='" + sArea + "' and OTHPHONE='" + sPhone + "'")
+                Dim sClientc As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("Area2='" + sArea + "' and Phone2='" + sPhone + "'")
                 If sClientc.Length > 0 Then
                     res = sClientc(0).FullName
                     iClient_ID = sClientc(0).Client_ID
                 Else
-                    Dim sClientd As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("AREACODE3='" + sArea + "' and HMPHONE3='" + sPhone + "'")
+                    Dim sClientd As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("Area3='" + sArea + "' and Phone3='" + sPhone + "'")
                     If sClientd.Length > 0 Then
                         res = sClientd(0).FullName
                         iClient_ID = sClientd(0).Client_ID

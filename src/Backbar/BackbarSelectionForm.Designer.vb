@@ -192,7 +192,7 @@ Partial Class BackbarSelectionForm
 		'
 		'dbconn
 		'
-		Me.dbconn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\My Documents\testdatabse.mdb"
+		Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
 		'
 		'ItemAdapter
 		'

@@ -57,7 +57,7 @@ Public Class BackbarSelectionForm
 			Me.ItemAdapter.SelectCommand.CommandText = "SELECT * From Retail"
 			Me.Text = "All Products Retail Items"
 		Else
-			Me.ItemAdapter.SelectCommand.CommandText = "Select *  from Retail where backbar =true  and manage = true"
+			Me.ItemAdapter.SelectCommand.CommandText = "Select *  from Retail where backbar =true  and ManageStock = true"
 		End If
 
 		' Rows are filled into a separate dataset and reset before merging, so no row starts

@@ -92,7 +92,7 @@ Partial Class CertificateSelectDialog
         Me.FullNameComboBox.Name = "FullNameComboBox"
         Me.FullNameComboBox.Size = New System.Drawing.Size(270, 21)
         Me.FullNameComboBox.TabIndex = 3
-        Me.FullNameComboBox.ValueMember = "ID"
+        Me.FullNameComboBox.ValueMember = "Client_ID"
         '
         'CertificateSelectDialog
         '

@@ -86,8 +86,7 @@ Partial Class ValidityPeriodDialog
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Persist Security Info=True;Data Source=D:\Unique" &
-    "_Programa\Programos\bin\Debug\UniqueDuomenuBaze.mdb"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'SolvaRex
         '

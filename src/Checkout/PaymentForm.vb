@@ -114,10 +114,10 @@ Public Class PaymentForm
                 Exit Sub
             End If
 
-            ' This branch matches "Approved" exactly, while the second gateway matches
-            ' case-insensitively. Any other result skips printing and posting and continues to the
-            ' tender totals.
-            If SP.Result = "Approved" Then
+            ' The processor answers "APPROVED", as the sale's tender form reads it; the second gateway
+            ' matches case-insensitively. Any other result skips printing and posting and continues to
+            ' the tender totals.
+            If SP.Result = "APPROVED" Then
                 AuthCode = SP.AuthCode
                 RefId = SP.RefID
 

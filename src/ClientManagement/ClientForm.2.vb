@@ -61,7 +61,7 @@ Partial Public Class ClientForm
 
     End Sub
 #Region " Tab Key Behavior "
-    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
 
         ' With flag 924 set, Enter gets the default handling.
         If Localization.ResourceStrings.GetFlag(924) Then
@@ -102,7 +102,7 @@ Partial Public Class ClientForm
         Dim Adapter As OleDbDataAdapter
         Dim RT As Boolean = True
         Dim LclDS As New SolvaRexDataSet
-        Adapter = New OleDbDataAdapter("SELECT * From Client WHERE ParentID = " & FamID & "" & FamID, Session.AppState.SecondaryConnection)
+        Adapter = New OleDbDataAdapter("SELECT * From Client WHERE ParentID = " & FamID, Session.AppState.SecondaryConnection)
         Adapter.Fill(LclDS, "Client")
         If LclDS.Client.Rows.Count > 0 Then
             For Each dr As SolvaRexDataSet.CertificateRow In LclDS.Client.Rows

@@ -9,13 +9,24 @@ Partial Public Class ClientForm
     Inherits System.Windows.Forms.Form
 
     Public GoToClient As Integer
+    ''' <summary>The client to show on load (the sale and booking screens set it under these names).</summary>
+    Public WriteOnly Property dot As Integer
+        Set(value As Integer)
+            GoToClient = value
+        End Set
+    End Property
+    Public WriteOnly Property ClientID As Integer
+        Set(value As Integer)
+            GoToClient = value
+        End Set
+    End Property
 
     ''' <summary>
     ''' Load order matters: the access check runs first so a refused user never triggers a fill.
     ''' Placeholder rows and column defaults are added before AddNew so a new client row picks them
     ''' up.
     ''' </summary>
-    Private Sub HandleFormLoad(sender As Object, e As System.EventArgs)
+    Private Sub HandleFormLoad(sender As Object, e As System.EventArgs) Handles MyBase.Load
         If (Utilities.AppointmentUtilities.CheckScreenAccess(Me.Name, Me)) = False Then
             Me.Close()
             Exit Sub
@@ -25,8 +36,8 @@ Partial Public Class ClientForm
         tb_none.Left = -20
 
         Dim cmdText2 As String
-        cmdText2 = ""
-        cmdText2 = cmdText2 + " ORDER BY [YEAR(DATEADDHIRED)] ASC, Name ASC "
+        cmdText2 = "SELECT * FROM Client WHERE Nz(InvClient, True) <> False"
+        cmdText2 = cmdText2 + " ORDER BY Lname ASC, Fname ASC "
 
         Me.ClientAdapter.SelectCommand.CommandText = cmdText2
         Me.ClientAdapter.Fill(Me.mCerts)
@@ -40,31 +51,31 @@ Partial Public Class ClientForm
         Me.EmployeeAdapter.Fill(Me.mCerts)
         Me.mCerts.ClientType.AddClientTypeRow(0, "")
 
-        mCerts.Merge(DataAccess.DatabaseHelper.FillPbDataSet("", ""))
+        mCerts.Merge(DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM ClientType", "ClientType"))
 
         ' These defaults must be set before AddNew below, or the new row is created without them.
-        Me.mCerts.Client.Columns("InvClient").DefaultValue = Session.AppState.Title
-        Me.mCerts.Client.Columns("AllowText").DefaultValue = Session.AppState.Subtitle
+        Me.mCerts.Client.Columns("City").DefaultValue = Session.AppState.Title
+        Me.mCerts.Client.Columns("State").DefaultValue = Session.AppState.Subtitle
         ResetReferralData()
 
         If IsAddingClient = True Then
             Me.BindingParent.AddNew()
             Me.BindingParent.MoveLast()
             If FillNewClientFields = True Then
-                Me.BindingParent.Current("First_Name") = ApptFormData.APPT_FNAME
-                Me.BindingParent.Current("Last_Name") = ApptFormData.APPT_LNAME
-                Me.BindingParent.Current("Address1") = ApptFormData.ADDRESS
+                Me.BindingParent.Current("Fname") = ApptFormData.APPT_FNAME
+                Me.BindingParent.Current("Lname") = ApptFormData.APPT_LNAME
+                Me.BindingParent.Current("Address") = ApptFormData.ADDRESS
                 Me.BindingParent.Current("City") = ApptFormData.City
                 Me.BindingParent.Current("State") = ApptFormData.STATE
                 Me.BindingParent.Current("Zip") = ApptFormData.zip
 
-                Me.BindingParent.Current("AREA_CODE1") = ApptFormData.AREA_CODE1
-                Me.BindingParent.Current("HM_PHONE1") = ApptFormData.HM_PHONE1
+                Me.BindingParent.Current("Area1") = ApptFormData.AREA_CODE1
+                Me.BindingParent.Current("Phone1") = ApptFormData.HM_PHONE1
 
-                Me.BindingParent.Current("AREA_CODE2") = ApptFormData.AREA_CODE2
-                Me.BindingParent.Current("OTH_PHONE") = ApptFormData.OTH_PHONE
+                Me.BindingParent.Current("Area2") = ApptFormData.AREA_CODE2
+                Me.BindingParent.Current("Phone2") = ApptFormData.OTH_PHONE
 
-                Me.BindingParent.Current("EmailAddress") = ApptFormData.Client_ID
+                Me.BindingParent.Current("Email") = ApptFormData.EMAIL_ADDR
             End If
 
         Else
@@ -224,9 +235,9 @@ Partial Public Class ClientForm
                 GoTo skipstep
             End If
 
-            ' An open frmApptService is focused instead of starting a second checkout.
-            If Not Utilities.AppointmentUtilities.FindOpenForm("frmApptService") Is Nothing Then
-                Utilities.AppointmentUtilities.FindOpenForm("frmApptService").Focus()
+            ' An open checkout is focused instead of starting a second checkout.
+            If Not Utilities.AppointmentUtilities.FindOpenForm("CheckoutForm") Is Nothing Then
+                Utilities.AppointmentUtilities.FindOpenForm("CheckoutForm").Focus()
             Else
 
                 If Session.AppState.Tier = 0 Then
@@ -249,7 +260,7 @@ Partial Public Class ClientForm
                 Dim appname As String
                 appname = Utilities.AppointmentUtilities.BuildClientIdList(CInt(Me.Client_IDTextBox.Text))
                 Dim NewAppt As New PointOfSale2.CheckoutForm
-                Me.ApptAdapter.SelectCommand.CommandText = "Select * From AppTXN WHERE appname=? AND TXNDate >='" & Format(Now, "") & "' AND txndate <='" & Format(Now.AddDays(1), "") & "' AND (closed = false or closed is null)ORDER BY Appt "
+                Me.ApptAdapter.SelectCommand.CommandText = "Select * From AppTXN WHERE appname=? AND TXNDate >='" & Format(Now, "MM/dd/yyyy") & "' AND txndate <='" & Format(Now.AddDays(1), "MM/dd/yyyy") & "' AND (closed = false or closed is null)ORDER BY Appt "
                 Me.ApptAdapter.SelectCommand.Parameters.Clear()
                 Me.ApptAdapter.SelectCommand.Parameters.AddWithValue("appname", appname)
                 Dim tempds As New SolvaRex.SolvaRexDataSet
@@ -261,14 +272,14 @@ Partial Public Class ClientForm
                 NewAppt.ClientId = Utilities.AppointmentUtilities.GetParentClientId(CInt(Me.Client_IDTextBox.Text))
                 ' PhoneNum is used as the employee ID only when it is not empty; CInt would throw
                 ' on "".
-                If drv.Item("PhoneNum").ToString.Length > 0 Then
-                    NewAppt.EmployeeId = CInt(drv.Item("PhoneNum"))
+                If drv.Item("Emp_ID").ToString.Length > 0 Then
+                    NewAppt.EmployeeId = CInt(drv.Item("Emp_ID"))
                 End If
                 ' Checkout holds this form so it can call RefreshPointBalance after a sale.
                 NewAppt.ClientRefresher = Me
                 ' An open ticket list is reused and pointed at the new checkout instead of opening
                 ' a second one.
-                Dim dl As TicketManagement.TicketListForm = Utilities.AppointmentUtilities.FindOpenForm("frmAppointment")
+                Dim dl As TicketManagement.TicketListForm = Utilities.AppointmentUtilities.FindOpenForm("BrowseAppts")
                 If dl Is Nothing Then dl = New TicketManagement.TicketListForm
                 dl._ticketForm = NewAppt
                 dl._selectedTxnId = Utilities.AppointmentUtilities.GetParentClientId(CInt(Me.Client_IDTextBox.Text))
@@ -322,7 +333,7 @@ skipstep:
 
         cmdtext = "SELECT *  " +
             " FROM TxnLine "
-        cmdtext = cmdtext + " WHERE([TxnLine].[Deduct] = False) AND (Txnline.ApptNum = " & CInt(eClientID) & ") "
+        cmdtext = cmdtext + " WHERE (TxnLine.Client_ID = " & CInt(eClientID) & ") "
         TxnLineAdapter.SelectCommand.CommandText = cmdtext
         TxnLineAdapter.Fill(tds)
         Dim pur, serv As Decimal
@@ -332,13 +343,13 @@ skipstep:
         For Each txdrcd In tds.TxnLine.Rows
             ' Type 0 rows feed tsPurchases and type 1 rows feed trPurchases; tbPurchases shows
             ' both together.
-            If txdrcd.ItemType = 0 Then serv = txdrcd.Amount
-            If txdrcd.ItemType = 1 Then pur = txdrcd.Amount
+            If txdrcd.ItemType = 0 Then serv += txdrcd.Amount
+            If txdrcd.ItemType = 1 Then pur += txdrcd.Amount
         Next
 
-        trPurchases.Text = Format(pur, "")
-        tsPurchases.Text = Format(serv, "")
-        tbPurchases.Text = Format(pur + serv, "")
+        trPurchases.Text = Format(pur, "0.00")
+        tsPurchases.Text = Format(serv, "0.00")
+        tbPurchases.Text = Format(pur + serv, "0.00")
 
     End Sub
 
@@ -390,18 +401,16 @@ skipstep:
     End Sub
 
     Private Sub LoadTransactions()
-        ' The "444" prefix keeps CInt from throwing on an empty ID box. An empty box yields
-        ' exactly "444", so nothing is loaded when no client is shown.
-        If CStr(CInt("444" & Client_IDTextBox.Text)) = "444" Then
+        ' The "0" prefix keeps CInt from throwing on an empty ID box. An empty box yields
+        ' exactly "0", so nothing is loaded when no client is shown.
+        If CStr(CInt("0" & Client_IDTextBox.Text)) = "0" Then
             Exit Sub
         End If
 
-        Dim cmdtext As String = "SELECT HISTORY.APPT_NO,history.APPTDATE as TXNDate,TxnLine.description,cast(history.POINTS_USED As money) as points,Txnline.ItemType,HISTORY.Empcode,employee.name As EmpName,history.Client_id As TxnID,Txnline.TxnLineID," & _
-                "HISTORY.APPTTIME as Time,  TXNLINE.PRICE * TXNLINE.UNITS As Amount, HISTORY.AMT_PAID as AmountTendered,HISTORY.PaymentCode,TXNLINE.REF_CODE as Reference,TXNLINE.INCOMEACCT  As ItemID,history.packageID "
-        cmdtext = cmdtext + "FROM history INNER JOIN (TxnLine  INNER JOIN Appt ON TxnLine.ApptNum = Appt.APPT_NO) ON " + _
-                "history.APPT_NO = TXNAPPT.APPT_NO "
-        cmdtext = cmdtext + " LEFT OUTER JOIN EMPLOYEE ON HISTORY.EMPCODE = EMPLOYEE.EMPCODE  WHERE (Client_ID = " & CInt("444" + Client_IDTextBox.Text) & ") "
-        cmdtext = cmdtext + " Order by history.apptdate desc"
+        Dim cmdtext As String = "SELECT Txn.TxnID, Txn.Txndate AS TxnDate, Txn.Department, Txn.Points, Txn.PointsUsed, Txn.Amount, Txn.AmountTendered, " &
+                "Nz((SELECT Max(EmployeeId) FROM TxnLine WHERE TxnLine.TxnID = Txn.TxnID), '') AS EmpCode, IIf(Nz(Txn.CC,0) <> 0, 1, IIf(Nz(Txn.[Check],0) <> 0, 2, 0)) AS PaymentType "
+        cmdtext = cmdtext + "FROM Txn WHERE (Txn.Client_ID = " & CInt("0" + Client_IDTextBox.Text) & ") "
+        cmdtext = cmdtext + " Order by Txn.Txndate desc"
         Me.TxnAdapter.SelectCommand.CommandText = cmdtext
         ' The table is cleared so rows from the previously shown client do not remain.
         Me.mCerts.Transactions.Clear()
@@ -415,7 +424,7 @@ skipstep:
             If Not dr.IsAmountTenderedNull() Then
                 txnsum = txnsum + dr.AmountTendered
             End If
-            dr.EmpCode = Utilities.AppointmentUtilities.GetEmployeeName2(CInt("444" + dr.EmpCode))
+            dr.EmpCode = Utilities.AppointmentUtilities.GetEmployeeName2(CInt("0" + dr.EmpCode))
             ' PaymentType is rewritten in place from a code to text: 1 Card, 2 Check, anything
             ' else Cash.
             If dr.PaymentType = 1 Then
@@ -434,15 +443,15 @@ skipstep:
 
         Next
         tbVisits.Text = txnCount
-        tbPurchases.Text = Format(txnsum, "")
+        tbPurchases.Text = Format(txnsum, "0.00")
         ' This runs after tbPurchases was set above, so the TxnLine total written there is the
         ' value that stays.
-        LoadTransactionTotals("444" + Client_IDTextBox.Text)
+        LoadTransactionTotals("0" + Client_IDTextBox.Text)
 
     End Sub
 
     Private Sub LoadClientPix()
-        Me.pixAdapter.SelectCommand.CommandText = "Select * from ClientPix Where Client_ID=" & CInt("444" + Client_IDTextBox.Text) & ""
+        Me.pixAdapter.SelectCommand.CommandText = "Select * from ClientPix Where Client_ID=" & CInt("0" + Client_IDTextBox.Text) & ""
         Me.mCerts.ClientPix.Clear()
         Me.pixAdapter.Fill(Me.mCerts)
     End Sub

@@ -113,8 +113,8 @@ Partial Public Class ClientForm
     Private Sub OnEmpNameSelected(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         EmpNameTextBox.Text = ComboBox1.Text
         If Not ComboBox1.SelectedValue Is Nothing Then
-            BindingParent.Current("refBusinessEmployees_Id") = ComboBox1.SelectedValue
-            BindingParent.Current("clientEmpName") = ComboBox1.Text
+            BindingParent.Current("Emp_ID") = ComboBox1.SelectedValue
+            BindingParent.Current("EmpName") = ComboBox1.Text
         End If
     End Sub
 
@@ -181,7 +181,7 @@ Partial Public Class ClientForm
 #Region " Tickets Form"
         Dim TicketsF As TicketListForm
         ' An open ticket list is reused rather than opening a second one.
-        TicketsF = CType(AppointmentUtilities.FindOpenForm("frmTicketList"), TicketListForm)
+        TicketsF = CType(AppointmentUtilities.FindOpenForm("BrowseAppts"), TicketListForm)
         If TicketsF Is Nothing Then
             TicketsF = New TicketListForm
         End If

@@ -569,7 +569,7 @@ Partial Class ClientEditForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source=Unique_Nails.mdb"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'ClientAdapter
         '

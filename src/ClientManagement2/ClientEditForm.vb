@@ -16,8 +16,8 @@ Public Class ClientEditForm
     Private Sub Ok_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim BookApp As ClientForm
 
-        ClientBindingSource.Current("Created_On") = Now
-        ClientBindingSource.Current("Created_With") = Now
+        ClientBindingSource.Current("DateCreated") = Now
+        ClientBindingSource.Current("EditDate") = Now
 
         ClientBindingSource.EndEdit()
         If Me.ClientAdapter.Update(SolvaRex.Client) > 0 Then
@@ -57,6 +57,8 @@ Public Class ClientEditForm
     Private Sub ClientEditForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.EmpAdapter.SelectCommand.CommandText = "SELECT empid, Firstname, Lastname FROM Employees ORDER BY Firstname"
         Me.EmpAdapter.Fill(Me.SolvaRex)
+        Me.EmployeeComboBox.DataSource = Me.SolvaRex.Tables("Employees")
+        Me.EmployeeComboBox.DisplayMember = "Firstname"
         ' Matches no rows, so the fill loads only the Client schema; the table stays empty and the
         ' one row added below is the only row Update sends.
         Me.ClientAdapter.SelectCommand.CommandText = "SELECT * FROM Client WHERE (1=0)"

@@ -136,9 +136,9 @@ Public Class SmsBlastForm
                 End If
 
                 If dr.checked Then
-                    ' Only a reply equal to "invalid phone number", in any letter case, counts as
-                    ' a failure. Every other return value is counted in c as sent.
-                    If smssend.SendAppointmentSms(dr, Utilities.AppointmentUtilities.GetClientPhoneDigits(dr.Client_ID), Me.SMSMsgTextBox.Text).ToLower <> "invalid phone number" Then
+                    ' Only a reply equal to "failed", in any letter case, counts as a failure.
+                    ' Every other return value is counted in c as sent.
+                    If smssend.SendAppointmentSms(dr, Utilities.AppointmentUtilities.GetClientPhoneDigits(dr.Client_ID), Me.SMSMsgTextBox.Text).ToLower <> "failed" Then
 
                         ' On tab 0 each log line also gets the client's last-visit date.
                         If _mainForm.TabControl1.SelectedIndex = 0 Then

@@ -109,14 +109,7 @@ Namespace ClientTypeUi
             '
             'OleDbConnection1
             '
-            Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;User ID=Admin;Data Source=""C:\Program Files (x86" & _
-        ")\UniqueCommSched2\UniqueCommSchedData.mdf"";Mode=Share Deny None;Extended Properti" & _
-        "es="""";Jet OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Engine Ty" & _
-        "pe=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OL" & _
-        "EDB:Global Bulk Transactions=1;Jet OLEDB:New Database Password="""";Jet OLEDB:Creat" & _
-        "e System Database=False;Jet OLEDB:encrypt Database=False;Jet OLEDB:Don't Copy Lo" & _
-        "cale on Compact=False;Jet OLEDB:Compact Without Replica Repair=False;Jet OLEDB:SF" & _
-        "P Password=;Persist Security Info=False"
+            Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
             '
             'OleDbInsertCommand1
             '

@@ -22,7 +22,18 @@ CREATE TABLE acct_Reference (
   Reference_ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE Appointment (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  Appointment_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Client_ID INT,
+  Emp_ID INT,
+  Service_ID INT,
+  ApptDate DATETIME,
+  ApptTime DATETIME,
+  ApptDuration INT,
+  CreateDate DATETIME,
+  Appointment_ClientID INT,
+  Appointment_Notes TEXT COLLATE NOCASE,
+  appointment_note TEXT COLLATE NOCASE,
+  appointment_datein INT
 );
 CREATE TABLE Appt (
   uid INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -106,8 +117,8 @@ CREATE TABLE BackBarTxnLine (
   RetailID INT,
   Emp_ID INT,
   Retail_ID INT,
-  Cost INT,
-  WholesaleCost BOOLEAN,
+  Cost CURRENCY,
+  WholesaleCost CURRENCY,
   Qty INT,
   TxnDate DATETIME
 );
@@ -245,7 +256,7 @@ CREATE TABLE CertQuery (
   Notes TEXT COLLATE NOCASE,
   ExpirationDate DATETIME,
   OrigAmount DOUBLE,
-  Redeemed TEXT COLLATE NOCASE,
+  Redeemed CURRENCY,
   Balance CURRENCY,
   CreateDate DATETIME,
   TransNum TEXT COLLATE NOCASE,
@@ -341,7 +352,7 @@ CREATE TABLE Client (
   WorkPhoneAc DATETIME,
   dpDOB DATETIME,
   SpecialRemarks TEXT COLLATE NOCASE,
-  Loyalty INT,
+  Loyalty TEXT COLLATE NOCASE,
   Loyalty_Master TEXT COLLATE NOCASE,
   Reg_Discount INT,
   Promo_Disc TEXT COLLATE NOCASE,
@@ -362,7 +373,7 @@ CREATE TABLE Client (
   ClientType TEXT COLLATE NOCASE,
   DOB DATETIME,
   EmpName TEXT COLLATE NOCASE,
-  Firstin CURRENCY,
+  Firstin DATETIME,
   IsAccount INT,
   IsExcluded BOOLEAN,
   IsOptedOut BOOLEAN,
@@ -377,7 +388,10 @@ CREATE TABLE Client (
   AREACODE1 TEXT COLLATE NOCASE,
   AREACODE2 TEXT COLLATE NOCASE,
   AREACODE3 TEXT COLLATE NOCASE,
-  Phone5 TEXT COLLATE NOCASE
+  Phone5 TEXT COLLATE NOCASE,
+  Client_Name TEXT COLLATE NOCASE,
+  Client_Status TEXT COLLATE NOCASE,
+  Email1 TEXT COLLATE NOCASE
 );
 CREATE TABLE ClientJournal (
   Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -386,7 +400,8 @@ CREATE TABLE ClientJournal (
   FollowupDate DATETIME
 );
 CREATE TABLE ClientLedger (
-  ClientVisit_ClientID INT,
+  CL_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  CL_VisitID INT,
   CL_TxnID INT
 );
 CREATE TABLE ClientPix (
@@ -428,7 +443,7 @@ CREATE TABLE Cloud_Certificates (
   Trans TEXT COLLATE NOCASE
 );
 CREATE TABLE COID (
-  ClientVisit_ClientID INT
+  COIDL_VisitID INT
 );
 CREATE TABLE Commision (
   CommPct CURRENCY,
@@ -451,7 +466,7 @@ CREATE TABLE customer (
 );
 CREATE TABLE DailySales (
   CCFee CURRENCY,
-  Retail TEXT COLLATE NOCASE,
+  Retail CURRENCY,
   Service CURRENCY,
   Tips DOUBLE,
   TxnDate DATETIME
@@ -469,7 +484,7 @@ CREATE TABLE Department_Table (
   Department_Name TEXT COLLATE NOCASE
 );
 CREATE TABLE Drug_Test (
-  ClientVisit_ClientID INT
+  DrugTest_VisitID INT
 );
 CREATE TABLE email (
   Email_id INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -501,31 +516,8 @@ CREATE TABLE email (
   senddate DATETIME,
   uid INT
 );
-CREATE TABLE [Email Settings] (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  email_address TEXT COLLATE NOCASE,
-  smtp_server TEXT COLLATE NOCASE,
-  smtp_port TEXT COLLATE NOCASE,
-  user_name TEXT COLLATE NOCASE,
-  smtp_password TEXT COLLATE NOCASE,
-  smtp_email_subject TEXT COLLATE NOCASE,
-  zip TEXT COLLATE NOCASE,
-  automatic_login BOOLEAN,
-  enable_email BOOLEAN
-);
-CREATE TABLE Email_Settings (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  email_address TEXT COLLATE NOCASE,
-  smtp_server TEXT COLLATE NOCASE,
-  smtp_port TEXT COLLATE NOCASE,
-  user_name TEXT COLLATE NOCASE,
-  smtp_password TEXT COLLATE NOCASE,
-  smtp_email_subject TEXT COLLATE NOCASE,
-  zip TEXT COLLATE NOCASE,
-  automatic_login BOOLEAN,
-  enable_email BOOLEAN
-);
 CREATE TABLE EmailRules (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
   AutoDownload BOOLEAN,
   CheckForProd BOOLEAN,
   DownloadFolder TEXT COLLATE NOCASE,
@@ -543,7 +535,7 @@ CREATE TABLE EmailRules (
   EmpSendTime1 DATETIME,
   EmpSendTime2 DATETIME,
   EmpSendTime3 DATETIME,
-  SenReminder TEXT COLLATE NOCASE,
+  SenReminder BOOLEAN,
   SendAfterBDay BOOLEAN,
   SendBeforeBDay BOOLEAN,
   SendConfirmation BOOLEAN,
@@ -558,27 +550,29 @@ CREATE TABLE EmailRules (
   ruid INT,
   sbDays INT,
   scDays INT,
-  scNow TEXT COLLATE NOCASE,
+  scNow BOOLEAN,
   skDays INT,
   srDays INT,
   swDays INT,
   tuid INT,
-  wuid INT
+  wuid INT,
+  d4appt BOOLEAN,
+  bdayafterdays INT
 );
 CREATE TABLE EmailSettings (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Email TEXT COLLATE NOCASE,
+  Email TEXT COLLATE NOCASE DEFAULT '',
   Partner TEXT COLLATE NOCASE,
   Phone TEXT COLLATE NOCASE,
   PortNumber TEXT COLLATE NOCASE,
   SMTPAddress TEXT COLLATE NOCASE,
   SMTPPort TEXT COLLATE NOCASE,
-  Netzip TEXT COLLATE NOCASE,
+  Netzip TEXT COLLATE NOCASE DEFAULT '',
   UsesSSL BOOLEAN,
   MailSignature BOOLEAN,
   Password TEXT COLLATE NOCASE,
   ProcessingSMS TEXT COLLATE NOCASE,
-  NetPhone BOOLEAN,
+  NetPhone TEXT COLLATE NOCASE DEFAULT '',
   Allowps BOOLEAN,
   UserName BOOLEAN,
   OwnerID TEXT COLLATE NOCASE,
@@ -601,10 +595,12 @@ CREATE TABLE EmailSettings (
   EmailUserName TEXT COLLATE NOCASE,
   UseSecureEmail BOOLEAN,
   EmailPort INT,
-  port TEXT COLLATE NOCASE,
-  pwd TEXT COLLATE NOCASE,
-  smtp TEXT COLLATE NOCASE,
-  user TEXT COLLATE NOCASE
+  port TEXT COLLATE NOCASE DEFAULT '',
+  pwd TEXT COLLATE NOCASE DEFAULT '',
+  smtp TEXT COLLATE NOCASE DEFAULT '',
+  user TEXT COLLATE NOCASE DEFAULT '',
+  smtp_email_subject TEXT COLLATE NOCASE,
+  automatic_login BOOLEAN
 );
 CREATE TABLE EmailText (
   HtmlFile TEXT COLLATE NOCASE,
@@ -721,19 +717,19 @@ CREATE TABLE Employee (
   HomePhone TEXT COLLATE NOCASE,
   PricingLevel INT,
   RefIndex INT,
-  SendSch BOOLEAN
+  SendSch BOOLEAN,
+  CellPhone TEXT COLLATE NOCASE,
+  AllowSch BOOLEAN,
+  Notes TEXT COLLATE NOCASE,
+  ApptColor INT,
+  SchEmail TEXT COLLATE NOCASE,
+  EmpNumber DOUBLE,
+  Hidden BOOLEAN DEFAULT 0
 );
-CREATE TABLE EmployeeAppointment (
-  ApptDate DATETIME,
-  Description TEXT COLLATE NOCASE,
-  Emp_ID INT,
-  Fname TEXT COLLATE NOCASE,
-  Lname TEXT COLLATE NOCASE,
-  Name TEXT COLLATE NOCASE,
-  duration INT,
-  notes TEXT COLLATE NOCASE,
-  pdesc TEXT COLLATE NOCASE
-);
+CREATE VIEW EmployeeAppointment AS SELECT a.uid, a.ApptDate, a.duration, a.Emp_ID, a.Emp_ID AS Resource_ID,
+  a.Facility_ID, a.Service_ID, a.Client_ID, c.Fname, c.Lname, s.Description, e.Name, a.Notes AS notes, '' AS pdesc
+  FROM ((Appt a LEFT JOIN Client c ON a.Client_ID = c.Client_ID) LEFT JOIN Service s ON a.Service_ID = s.Service_ID)
+  LEFT JOIN Employee e ON a.Emp_ID = e.Emp_ID;
 CREATE TABLE Employees (
   empid INTEGER PRIMARY KEY AUTOINCREMENT,
   Firstname TEXT COLLATE NOCASE,
@@ -780,52 +776,29 @@ CREATE TABLE Employees (
   MiscDeduct CURRENCY
 );
 CREATE TABLE EmpSchedule (
-  ESID INTEGER PRIMARY KEY AUTOINCREMENT,
+  uid INTEGER PRIMARY KEY AUTOINCREMENT,
   Emp_ID INT,
   ApptDate DATETIME,
-  Duration INT,
-  Appt_Type TEXT COLLATE NOCASE,
-  Status TEXT COLLATE NOCASE,
-  EmpName TEXT COLLATE NOCASE,
-  DayId INT,
-  Appt_Date DATETIME,
-  Addition_ID INT,
+  duration INT,
   Notes TEXT COLLATE NOCASE,
-  SchType TEXT COLLATE NOCASE,
+  SchType INT,
   StartDate DATETIME,
-  uid INT
+  Addition_ID INT,
+  Appt_Type TEXT COLLATE NOCASE,
+  Status TEXT COLLATE NOCASE
 );
 CREATE TABLE EmpServicePriceLevel (
-  Service_ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Amount CURRENCY,
-  Duration INT,
-  Emp_ID INT,
-  Name TEXT COLLATE NOCASE,
-  PriceLevel INT
+  UID INTEGER PRIMARY KEY AUTOINCREMENT, Emp_ID INT, Service_ID INT, PriceLevel INT, Amount CURRENCY, Duration INT
 );
 CREATE TABLE EmpTimeClock (
-  TimeClock_ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Emp_ID INT,
-  ClockTime DATETIME,
-  INorOut TEXT COLLATE NOCASE,
-  uid INT,
-  ClockTimeIsNull DATETIME,
-  EmpName TEXT COLLATE NOCASE,
-  InTime DATETIME,
-  OUTuid INT,
-  OUTuidIsNull TEXT COLLATE NOCASE,
-  OutTime DATETIME,
-  OutTimeIsNull DATETIME,
-  TotalTime INT,
-  TotalTimeDisplay DATETIME,
-  uidIsNull TEXT COLLATE NOCASE
+  uid INTEGER PRIMARY KEY AUTOINCREMENT, Emp_ID INT, ClockTime DATETIME, INorOut TEXT COLLATE NOCASE
 );
 CREATE TABLE EmpWorkSchedule (
-  Emp_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Emp_ID INT,
   DOW INT,
-  DayOff TEXT COLLATE NOCASE,
-  StartMin CURRENCY,
-  EndMin CURRENCY
+  DayOff BOOLEAN,
+  StartMin TEXT COLLATE NOCASE,
+  EndMin TEXT COLLATE NOCASE
 );
 CREATE TABLE ent_calendar (
   class_id INT,
@@ -874,18 +847,17 @@ CREATE TABLE GiftCardAdj (
   clientid INT
 );
 CREATE TABLE GiftCert (
-  ClientVisit_ClientID INT,
-  CL_TxnID INT
+  GiftCert_CrPayment INT
 );
 CREATE TABLE GiftCerts (
-  GiftCert_ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Cert_ID INT,
+  Cert_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  GiftCert_ID INT,
   Emp_ID INT,
   CardNumber TEXT COLLATE NOCASE,
   Notes TEXT COLLATE NOCASE,
   CreateDate DATETIME,
   ExpirationDate DATETIME,
-  OrigAmount DOUBLE,
+  OrigAmount CURRENCY,
   Client_ID INT,
   ID INT,
   Modifier TEXT COLLATE NOCASE,
@@ -907,7 +879,7 @@ CREATE TABLE ijempoff (
 );
 CREATE TABLE ImportAppt (
   ApptDate DATETIME,
-  ApptStat TEXT COLLATE NOCASE,
+  ApptStat INT,
   ClientName TEXT COLLATE NOCASE,
   Client_ID INT,
   Email TEXT COLLATE NOCASE,
@@ -952,10 +924,12 @@ CREATE TABLE inetappt (
   EMP_ID INT,
   STATE TEXT COLLATE NOCASE,
   Service_ID INT,
-  zip TEXT COLLATE NOCASE
+  zip TEXT COLLATE NOCASE,
+  APPT_NOTE1 TEXT COLLATE NOCASE,
+  connected BOOLEAN
 );
 CREATE TABLE Ingenico (
-  ClientVisit_ClientID INT
+  IngenicoResponse_VisitID INT
 );
 CREATE TABLE Inventory (
   Retail_ID INT,
@@ -996,7 +970,7 @@ CREATE TABLE lu_ServiceComponent (
   ServiceComponent_ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE MerchantWare (
-  ClientVisit_ClientID INT
+  MerchantResponse_VisitID INT
 );
 CREATE TABLE MFG_Table (
   MFG_ID INT,
@@ -1010,29 +984,31 @@ CREATE TABLE OnAccount (
   Voided BOOLEAN
 );
 CREATE TABLE PackagePart (
-  PackagePart_ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Description TEXT COLLATE NOCASE,
-  Duration INT,
-  PP_ID INT,
-  Sequence TEXT COLLATE NOCASE,
-  ServiceId INT,
-  Service_ID INT,
-  Tag INT,
-  isbreak BOOLEAN
+  PackagePart_ID INTEGER PRIMARY KEY AUTOINCREMENT, Service_ID INT, Description TEXT COLLATE NOCASE, Sequence INT, Duration INT, isbreak BOOLEAN, Tag INT
 );
 CREATE TABLE PayMeta (
   WebStat TEXT COLLATE NOCASE,
   DayStamp TEXT COLLATE NOCASE
 );
 CREATE TABLE PayPro (
-  ClientVisit_ClientID INT
+  PayProResponse_VisitID INT
 );
 CREATE TABLE PIPayments (
   Id INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE PO (
   PO_ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  IsActive BOOLEAN,
+  Vendor_ID INT,
+  Vendor TEXT COLLATE NOCASE,
+  PONumber TEXT COLLATE NOCASE,
+  PODate DATETIME,
+  DueDate DATETIME,
+  Address TEXT COLLATE NOCASE,
+  Amount CURRENCY,
+  Shipping CURRENCY,
+  PO_Close BOOLEAN DEFAULT 0,
+  CloseDate DATETIME,
+  IsActive BOOLEAN DEFAULT 1,
   org_id INT
 );
 CREATE TABLE PointTxn (
@@ -1042,13 +1018,9 @@ CREATE TABLE PointTxnLine (
   PointTxnID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE POItem (
-  PO_ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  IsActive BOOLEAN,
-  PONumber INT,
-  Retail INT,
-  Quantity INT,
-  QuantityReceived INT,
-  Amount CURRENCY,
+  POItem_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  PO_ID INT,
+  IsActive BOOLEAN DEFAULT 1,
   Description TEXT COLLATE NOCASE,
   ExtendedPrice CURRENCY,
   IsRowDeleted BOOLEAN,
@@ -1081,8 +1053,8 @@ CREATE TABLE POMaster (
   Shipping DOUBLE
 );
 CREATE TABLE PrePayredeem (
-  Redeem_ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  PrePayRedeem_WID INT,
+  PrePayRedeem_WID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Redeem_ID INT,
   Wk_ID INT,
   Emp_ID INT,
   Daily_Code INT,
@@ -1132,7 +1104,10 @@ CREATE TABLE PrePaySales (
   Renewal TEXT COLLATE NOCASE,
   ServiceQty INT,
   UnitPrice CURRENCY,
-  WaitHours DOUBLE
+  WaitHours DOUBLE,
+  ServiceCount INT,
+  Service_Number TEXT COLLATE NOCASE,
+  Exchange_Rate DOUBLE
 );
 CREATE TABLE PrePayTransactions (
   PrePayRedeem_WID INT,
@@ -1176,8 +1151,8 @@ CREATE TABLE PrinterPrefs (
   ReceiptWidth BOOLEAN,
   CreditReceiptFooter BLOB,
   ShowCompanyName BOOLEAN,
-  LogoFile BOOLEAN,
-  PrinterName BOOLEAN,
+  LogoFile TEXT COLLATE NOCASE,
+  PrinterName TEXT COLLATE NOCASE,
   Copies INT,
   HasCashDrawer BOOLEAN,
   POS58 BOOLEAN,
@@ -1205,8 +1180,7 @@ CREATE TABLE Retail (
   QtyonHand INT,
   Backbar BOOLEAN,
   ManageStock BOOLEAN,
-  WholesaleCost BOOLEAN,
-  manage BOOLEAN,
+  WholesaleCost CURRENCY,
   Departments TEXT COLLATE NOCASE,
   Vendor_ID INT,
   Id INT,
@@ -1233,10 +1207,9 @@ CREATE TABLE Retail (
   ReOrder INT,
   Notes TEXT COLLATE NOCASE,
   Taxable BOOLEAN,
-  Vendor_UID INT,
   Inactive BOOLEAN,
   Markup DOUBLE,
-  Category_UID INT,
+  RetailCategory_UID INT,
   ToPrint INT,
   Visible BOOLEAN,
   donotsell BOOLEAN
@@ -1249,27 +1222,8 @@ CREATE TABLE Retail1 (
   Item INT
 );
 CREATE TABLE RetailCategory (
-  RetailCategory_UID INT,
+  RetailCategory_UID INTEGER PRIMARY KEY AUTOINCREMENT,
   RetailCategory TEXT COLLATE NOCASE
-);
-CREATE TABLE rules (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  confirmation BOOLEAN,
-  remind BOOLEAN,
-  bdaybefore BOOLEAN,
-  daysb4 INT,
-  thanks BOOLEAN,
-  daysbapp INT,
-  bdaydays INT,
-  d4appt BOOLEAN,
-  thanksdays INT,
-  thanksafterdays INT,
-  bdayafterdays INT,
-  alltime BOOLEAN,
-  bdayafter BOOLEAN,
-  welcome BOOLEAN,
-  longtimedays INT,
-  longtime BOOLEAN
 );
 CREATE TABLE sale_GiftCertificate (
   Status TEXT COLLATE NOCASE,
@@ -1279,7 +1233,8 @@ CREATE TABLE sale_Transaction (
   Amount CURRENCY,
   SIType_ID INT,
   AddDate DATETIME,
-  TotalAmount CURRENCY
+  TotalAmount CURRENCY,
+  txntype_id INT
 );
 CREATE TABLE SalonService (
   Service_ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1296,7 +1251,7 @@ CREATE TABLE SalonService (
   active BOOLEAN
 );
 CREATE TABLE SavedImports (
-  ApptStat TEXT COLLATE NOCASE,
+  ApptStat INT,
   LastExcelDate TEXT COLLATE NOCASE
 );
 CREATE TABLE Screen (
@@ -1312,7 +1267,7 @@ CREATE TABLE Service (
   Service_Number TEXT COLLATE NOCASE,
   Voidtxn BOOLEAN,
   Description TEXT COLLATE NOCASE,
-  Cost INT,
+  Cost CURRENCY,
   ServiceID INT,
   Name TEXT COLLATE NOCASE,
   Price CURRENCY,
@@ -1322,15 +1277,24 @@ CREATE TABLE Service (
   TaxRate DOUBLE,
   Taxable BOOLEAN,
   PCoption TEXT COLLATE NOCASE,
-  Color TEXT COLLATE NOCASE,
+  Color INT,
   FIxedPriceFlag CURRENCY,
   IsPackage BOOLEAN,
-  ReminderWeeks TEXT COLLATE NOCASE,
+  ReminderWeeks INT,
   Selected TEXT COLLATE NOCASE,
   Surcharge CURRENCY,
   SurchargePct DOUBLE,
-  duration INT,
-  IsTimed BOOLEAN
+  duration INT DEFAULT 0,
+  IsTimed BOOLEAN,
+  Inactive BOOLEAN,
+  Backbar BOOLEAN,
+  Commission BOOLEAN,
+  WaitHours INT,
+  PrepaidQty INT,
+  PrepaidRate CURRENCY,
+  RequirePrepay BOOLEAN,
+  BookSoon BOOLEAN,
+  Service TEXT COLLATE NOCASE
 );
 CREATE TABLE Service_List (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1367,20 +1331,13 @@ CREATE TABLE Service_PriceLevel (
   PriceLevef INT
 );
 CREATE TABLE ServiceGroup (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  org_id INT
+  Group_ID INTEGER PRIMARY KEY AUTOINCREMENT, alias TEXT COLLATE NOCASE, org_id INT
 );
 CREATE TABLE ServiceGroupItem (
-  Group_ID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Service_ID INT,
-  sequence TEXT COLLATE NOCASE
+  ID INTEGER PRIMARY KEY AUTOINCREMENT, Group_ID INT, Service_ID INT, duration INT, sequence INT
 );
 CREATE TABLE ServicePriceLevel (
-  Service_id INTEGER PRIMARY KEY AUTOINCREMENT,
-  PricingLevel TEXT COLLATE NOCASE,
-  Amount CURRENCY,
-  Name TEXT COLLATE NOCASE,
-  UID INT
+  UID INTEGER PRIMARY KEY AUTOINCREMENT, Service_ID INT, PricingLevel INT, Amount CURRENCY, Name TEXT COLLATE NOCASE
 );
 CREATE TABLE Services (
   ServiceID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1389,7 +1346,9 @@ CREATE TABLE Services (
   Description TEXT COLLATE NOCASE
 );
 CREATE TABLE SmsBlastMsgt (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  SmsDescription TEXT COLLATE NOCASE,
+  SmsMsg TEXT COLLATE NOCASE
 );
 CREATE TABLE smsReport (
   SmsRptDateTime DATETIME,
@@ -1475,9 +1434,9 @@ CREATE TABLE SysVals (
   src_choices TEXT COLLATE NOCASE DEFAULT '',
   state_choices TEXT COLLATE NOCASE DEFAULT '',
   DBVersionNumber INT,
-  DOW INT DEFAULT 0,
-  EndTime DATETIME DEFAULT '1899-12-30 18:00:00',
-  StartTime DATETIME DEFAULT '1899-12-30 09:00:00',
+  DOW TEXT COLLATE NOCASE DEFAULT 'xxxxxxx',
+  EndTime TEXT COLLATE NOCASE DEFAULT '6:00 PM',
+  StartTime TEXT COLLATE NOCASE DEFAULT '9:00 AM',
   UName TEXT COLLATE NOCASE,
   UsePoints BOOLEAN DEFAULT 0,
   SysFlags TEXT COLLATE NOCASE DEFAULT 'FFFFFFFFFFFF',
@@ -1503,7 +1462,7 @@ CREATE TABLE SysVals (
   POSRetailDefaultTab INT DEFAULT 0,
   UseIngenico BOOLEAN DEFAULT 0,
   IngenicoIP TEXT COLLATE NOCASE DEFAULT '',
-  IngenicoAuthOnly TEXT COLLATE NOCASE DEFAULT '',
+  IngenicoAuthOnly BOOLEAN DEFAULT 0,
   DisableTip BOOLEAN DEFAULT 0,
   UsePayPro BOOLEAN DEFAULT 0,
   UseMerchantWare BOOLEAN DEFAULT 0,
@@ -1511,7 +1470,7 @@ CREATE TABLE SysVals (
   DisplayNewAppointmentStatus BOOLEAN DEFAULT 0,
   PriceChangePassword TEXT COLLATE NOCASE DEFAULT '',
   SendImmediateThanks BOOLEAN DEFAULT 0,
-  EmployeeTimeClockPassword TEXT COLLATE NOCASE DEFAULT '',
+  EmployeeTimeClockPassword BOOLEAN DEFAULT 0,
   PopUpDOB BOOLEAN DEFAULT 0,
   DisableTipValidation BOOLEAN DEFAULT 0,
   AskForPreBook BOOLEAN DEFAULT 0,
@@ -1550,7 +1509,7 @@ CREATE TABLE SysVals (
   UseServiceReminder BOOLEAN DEFAULT 0
 );
 CREATE TABLE tbl_Salon_Employee_Specifics (
-  sLoginCode TEXT COLLATE NOCASE
+  iEmployeeCode INTEGER PRIMARY KEY, sEmpName TEXT COLLATE NOCASE, sLoginCode TEXT COLLATE NOCASE, iSalonCode INT
 );
 CREATE TABLE tblClient (
   Client_ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1651,7 +1610,7 @@ CREATE TABLE TknLine (
   DiscountRate DOUBLE,
   EmpCode TEXT COLLATE NOCASE,
   EmpID TEXT COLLATE NOCASE,
-  Item INT,
+  Item TEXT COLLATE NOCASE,
   ItemNumber INT,
   ItemType INT,
   Item_ID INT,
@@ -1688,7 +1647,7 @@ CREATE TABLE TransactionQuery (
   Purchase DOUBLE,
   SaleDate DATETIME,
   Balance CURRENCY,
-  Redeemed TEXT COLLATE NOCASE,
+  Redeemed CURRENCY,
   IDX INT,
   IDAddress INT,
   IDMember INT,
@@ -1697,7 +1656,8 @@ CREATE TABLE TransactionQuery (
   PrePaidQty INT
 );
 CREATE TABLE Transactions (
-  TranID INTEGER PRIMARY KEY AUTOINCREMENT,
+  IDX INTEGER PRIMARY KEY AUTOINCREMENT,
+  TranID INT,
   TransDetail_ID INT,
   Client_ID INT,
   TransDate DATETIME,
@@ -1708,11 +1668,11 @@ CREATE TABLE Transactions (
   Account DOUBLE,
   line2 TEXT COLLATE NOCASE,
   SaleDate DATETIME,
-  Purchase DOUBLE,
-  Redeemed TEXT COLLATE NOCASE,
+  Purchase CURRENCY DEFAULT 0,
+  Redeemed CURRENCY DEFAULT 0,
+  PrePaidQty INT DEFAULT 0,
   certid TEXT COLLATE NOCASE,
   balance CURRENCY,
-  IDX INT,
   IDAddress INT,
   TxnDate DATETIME,
   IDMember INT,
@@ -1798,7 +1758,9 @@ CREATE TABLE Txn (
   EntryEmployeeName TEXT COLLATE NOCASE,
   SortDate DATETIME,
   Tips DOUBLE,
-  WebStat TEXT COLLATE NOCASE
+  WebStat TEXT COLLATE NOCASE,
+  Acct TEXT COLLATE NOCASE,
+  TxnTime DATETIME
 );
 CREATE TABLE Txn3 (
   Retail_ID INT
@@ -1834,7 +1796,7 @@ CREATE TABLE TxnLine (
   Discount4 CURRENCY,
   Discount CURRENCY,
   OrigPrice CURRENCY,
-  Item INT,
+  Item TEXT COLLATE NOCASE,
   Tax CURRENCY,
   Taxable BOOLEAN,
   TaxRate DOUBLE,
@@ -1858,7 +1820,13 @@ CREATE TABLE UnifiedTransV201 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE Updates (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Appt INT DEFAULT 0,
+  Client INT DEFAULT 0,
+  Service INT DEFAULT 0,
+  Retail INT DEFAULT 0,
+  Employee INT DEFAULT 0,
+  EmployeeSchedule INT DEFAULT 0
 );
 CREATE TABLE Vendor (
   Vendor_ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1871,28 +1839,38 @@ CREATE TABLE Vendor (
   Website TEXT COLLATE NOCASE,
   OnRolodex BOOLEAN,
   VendorListOnly BOOLEAN,
-  Id INT,
-  Vendor TEXT COLLATE NOCASE,
-  Inactive BOOLEAN,
-  Vendor_UID INT
+  Inactive BOOLEAN DEFAULT 0,
+  Master BOOLEAN
 );
 CREATE TABLE Visit (
   VisitID INTEGER PRIMARY KEY AUTOINCREMENT,
-  Client_ID INT,
-  Client_Name TEXT COLLATE NOCASE,
-  Client_Status TEXT COLLATE NOCASE,
   ClientVisit_ClientID INT,
+  ClientVisit_Date DATETIME,
   Visit_Selector TEXT COLLATE NOCASE
 );
 CREATE TABLE Visits (
   Visits TEXT COLLATE NOCASE
 );
 CREATE TABLE VisitStatus (
-  ClientVisit_ClientID INT
+  VisitStatus_VisitID INT
 );
 
+CREATE TABLE [Order] (
+  Order_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Order_ClientID INT,
+  Order_Date DATETIME
+);
+CREATE TABLE ClientReferrals (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Client_ID INT,
+  ReferredClients_ID INT,
+  EntryDate DATETIME
+);
 INSERT INTO SysVals (DBVersionNumber) VALUES (197);
+INSERT INTO Updates (ID) VALUES (1);
 INSERT INTO EmailRules (AutoDownload, CheckForProd, DownloadFolder, EmailConfigured, LastEmailCheck, LastUpdateCheck, SkipUpdateCheck, TimerInterval)
   VALUES (0, 0, '', 0, '2000-01-01 00:00:00', '2000-01-01 00:00:00', 0, 5);
-INSERT INTO PrinterPrefs (HasPrinter, PrinterName, AutoPrint, ComPort, Copies, ForcePage, HasCashDrawer, HasSerialCash, Sequence, POS58, POS582, PrintLogo, LogoFile)
-  VALUES (0, '', 0, '', 1, 0, 0, 0, '', 0, 0, 0, '');
+INSERT INTO template (ID) VALUES (1);
+INSERT INTO PrinterPrefs (HasPrinter, AutoPrint, ComPort, Copies, ForcePage, HasCashDrawer, HasSerialCash, Sequence, POS58, POS582, PrintLogo, LogoFile,
+  LogoAlign, Header, Footer, Upsell, ApptHead, ApptFoot, NextAppt, ReceiptHeader, ReceiptFooter, ReceiptFooterMessage, NextApptHeader, NextApptFooter, ShowNextAppt)
+  VALUES (0, 0, '', 1, 0, 0, 0, '', 0, 0, 0, '', 0, '', '', '', '', '', 0, '', '', '', '', '', 0);

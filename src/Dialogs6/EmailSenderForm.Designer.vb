@@ -124,8 +124,7 @@ Partial Class EmailSenderForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\Documents and Settings\tordara." &
-    "CONUS\UniqueSalon.accdb"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'EmailSettingsAdapter
         '
@@ -192,7 +191,7 @@ Partial Class EmailSenderForm
         'OleDbSelectCommand1
         '
         Me.OleDbSelectCommand1.CommandText = "SELECT ID, OwnerID, Email, SmtpUser, SmtpPass, AuthHost, Fax, FaxSvr, FaxPass, La" &
-    "stMail, FaxSub, FaxMsg, DefaultFax, AuthLogin, UsePlain FROM EmailSettings"
+    "stMail, FaxSub, FaxMsg, DefaultFax, AuthLogin, UsePlain, smtp, port, [user], pwd FROM EmailSettings"
         Me.OleDbSelectCommand1.Connection = Me.OleDbConnection1
         '
         'OleDbUpdateCommand1

@@ -75,9 +75,9 @@ Public Class EmailSenderForm
 
             Dim tx As New App.Messaging.SmsNotifier
             Dim ss2 As String = tx.SendSms(tbSendTo.Text, tbMessage.Text)
-            ' Only the exact string "Failed" counts as failure; any other result, even empty, is
+            ' Only the status "failed" counts as failure; any other result, even empty, is
             ' reported as sent.
-            If ss2 <> "Failed" Then
+            If ss2.ToLower <> "failed" Then
                 MsgBox("Text was sent Successfully")
             Else
                 MsgBox("Failed to send text")

@@ -57,7 +57,9 @@ Partial Public Class EmailSettingsForm
         ElseIf Len(pwd.Text) = 0 Then
             eResult.Text = eResult.Text & " *** Select a Server Login User Password ***"
         Else
-
+            EmailSettingsBindingSource.EndEdit()
+            Session.AppState.RowSet = SolvaRex1.EmailSettings.Rows(0)
+            SendTestEmail()
         End If
     End Sub
 
@@ -128,7 +130,7 @@ Partial Public Class EmailSettingsForm
         UpdateGroupStates()
     End Sub
 
-    Private Sub LoadSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         EmailTemplateAdapter.Fill(SolvaRex1)
         EmailSettingsAdapter.Fill(SolvaRex1)
         EmailRulesAdapter.Fill(SolvaRex1)

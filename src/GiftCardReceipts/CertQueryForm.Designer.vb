@@ -67,7 +67,7 @@ Partial Class CertQueryForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Database1.mdb"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'CertQueryBindingSource
         '

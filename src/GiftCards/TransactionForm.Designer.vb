@@ -264,8 +264,7 @@ Partial Class TransactionForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;User ID=Admin;Data Source=U:\db11.accdb;Persist S" &
-    "ecurity Info=False"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'lastcertAdapter
         '

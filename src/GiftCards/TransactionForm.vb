@@ -73,8 +73,11 @@ Public Class TransactionForm
             Exit Sub
         End If
 
+        Me.TransAdapter.SelectCommand.Parameters.Clear()
+        Me.TransAdapter.SelectCommand.Parameters.AddWithValue("IDAddress", CurrentCardId)
+        Me.TransAdapter.SelectCommand.Parameters.AddWithValue("IDMember", StoreId)
         Me.TransAdapter.Fill(ds)
-        ds.Transactions.AddTransactionsRow(CurrentCardId, StoreId, Today(), CDec(AmountTextBox.Text), "Redeem", 0, "", "", 0, 0)
+        ds.Transactions.AddTransactionsRow(CurrentCardId, StoreId, Today(), CDec(AmountTextBox.Text), "Purchase", 0, "", "", 0, 0)
 
 
         i = Me.TransAdapter.Update(ds)

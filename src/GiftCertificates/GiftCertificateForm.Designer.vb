@@ -153,7 +153,7 @@ Partial Class GiftCertificateForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = ""
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'TransactionAdapter
         '
@@ -306,7 +306,7 @@ Partial Class GiftCertificateForm
         '
         'FnameTextBox
         '
-        Me.FnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.GiftCertsBindingSource, "", True))
+        Me.FnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GiftCertsBindingSource, "Fname", True))
         Me.FnameTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FnameTextBox.Location = New System.Drawing.Point(161, 23)
         Me.FnameTextBox.Name = "FnameTextBox"
@@ -316,7 +316,7 @@ Partial Class GiftCertificateForm
         '
         'LnameTextBox
         '
-        Me.LnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.GiftCertsBindingSource, "", True))
+        Me.LnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GiftCertsBindingSource, "Lname", True))
         Me.LnameTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LnameTextBox.Location = New System.Drawing.Point(369, 23)
         Me.LnameTextBox.Name = "LnameTextBox"
@@ -326,7 +326,7 @@ Partial Class GiftCertificateForm
         '
         'EmpNameTextBox
         '
-        Me.EmpNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.GiftCertsBindingSource, "", True))
+        Me.EmpNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GiftCertsBindingSource, "EmpName", True))
         Me.EmpNameTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EmpNameTextBox.Location = New System.Drawing.Point(369, 49)
         Me.EmpNameTextBox.Name = "EmpNameTextBox"
@@ -336,7 +336,7 @@ Partial Class GiftCertificateForm
         '
         'NotesTextBox
         '
-        Me.NotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.GiftCertsBindingSource, "", True))
+        Me.NotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GiftCertsBindingSource, "Notes", True))
         Me.NotesTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NotesTextBox.Location = New System.Drawing.Point(56, 47)
         Me.NotesTextBox.Multiline = True
@@ -347,7 +347,7 @@ Partial Class GiftCertificateForm
         '
         'CardNumberTextBox
         '
-        Me.CardNumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.GiftCertsBindingSource, "", True))
+        Me.CardNumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GiftCertsBindingSource, "CardNumber", True))
         Me.CardNumberTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CardNumberTextBox.Location = New System.Drawing.Point(15, 23)
         Me.CardNumberTextBox.Name = "CardNumberTextBox"

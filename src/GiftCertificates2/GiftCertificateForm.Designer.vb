@@ -253,7 +253,7 @@ Partial Class GiftCertificateForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=<database path>"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbInsertCommand1
         '

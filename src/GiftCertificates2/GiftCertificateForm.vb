@@ -60,8 +60,8 @@ Public Class GiftCertificateForm
             Edr.Name = ""
             mCerts.Employee.AddEmployeeRow(Edr)
             mCerts.Merge(ed.Employee)
-            dbadapter = DatabaseHelper.CreateAdapterWithAllCommands("SELECT Cert_ID, Emp_ID, Client_ID, CardNumber, Notes, CreateDate, ExpirationDate,   OrigAmount FROM GiftCerts")
-            dbadapter.Fill(mCerts)
+            dbadapter = DatabaseHelper.CreateAdapterWithAllCommands("SELECT Cert_ID, Emp_ID, Client_ID, CardNumber, Notes, CreateDate, ExpirationDate,   OrigAmount, PrePaid, Service_ID, Qty, Rate FROM GiftCerts")
+            dbadapter.Fill(mCerts, "GiftCerts")
             Dim pdr As SolvaRexDataSet.CertificateRow
             ' Client_ID -1 marks the blank client row. The FullName loop below keeps its name
             ' empty.
@@ -71,7 +71,7 @@ Public Class GiftCertificateForm
             pdr.Lname = ""
             pdr.Fname = ""
             mCerts.Client.AddClientRow(pdr)
-            TransAdapter = DatabaseHelper.CreateAdapterWithAllCommands("SELECT TransDetail_ID, Client_ID, TransDate, Amount, Notes FROM Transactions")
+            TransAdapter = DatabaseHelper.CreateAdapterWithAllCommands("SELECT IDX, IDAddress, IDMember, TxnDate, Purchase, Description, Redeemed FROM Transactions")
 
             Dim clientds As New SolvaRexDataSet
             ClientAdapter.Fill(clientds)
@@ -181,9 +181,8 @@ Public Class GiftCertificateForm
                     mCerts.Transactions.AddTransactionsRow(NewCertID, certDr.Client_ID, Today, certDr.OrigAmount, notetext, 0, "", "", 0, 0)
                     x = TransAdapter.Update(mCerts.Transactions)
                     ds = New DataSet
-                    ' This replaces the adapter's query for the rest of the form's life, so any
-                    ' later Fill on it reads CertPrepaidBuys.
-                    lastcertAdapter.SelectCommand.CommandText = "Select Max(certprepaidbuy_id) as CertPrePd_ID from CertPrepaidBuys"
+                    ' The purchase transaction just saved; the sale line keeps it as its TranID.
+                    lastcertAdapter.SelectCommand.CommandText = "Select Max(IDX) as CertPrePd_ID from Transactions"
                     lastcertAdapter.Fill(ds)
                     If ds.Tables(0).Rows.Count > 0 Then
                         _lastCertId = ds.Tables(0).Rows(0).Item("CertPrePd_ID")
@@ -325,9 +324,11 @@ Public Class GiftCertificateForm
     End Sub
 
     Private Sub serviceBindingSource_PositionChanged(sender As Object, e As EventArgs) Handles serviceBindingSource.PositionChanged
+        ' Mono raises this while the empty list is first bound, with no current row.
+        If serviceBindingSource.Current Is Nothing Then Exit Sub
         ' A Qty of 0 shows a blank unit price rather than dividing by zero.
-        If serviceBindingSource.Current("Qty") <> 0 Then
-            tbPrepaidUnit.Text = Format(serviceBindingSource.Current("Price") / serviceBindingSource.Current("Qty"), "$0.00")
+        If Val(serviceBindingSource.Current("PrepaidQty") & "") <> 0 Then
+            tbPrepaidUnit.Text = Format(Val(serviceBindingSource.Current("Price") & "") / Val(serviceBindingSource.Current("PrepaidQty") & ""), "$0.00")
         Else
             tbPrepaidUnit.Text = ""
         End If

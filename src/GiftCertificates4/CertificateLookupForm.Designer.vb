@@ -75,8 +75,7 @@ Partial Class CertificateLookupForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\OPT\Unique\UniqueDB.mdb;Jet OLED" &
-    "B:Database Password=YOUR_DB_PASSWORD"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'TransactionAdapter
         '

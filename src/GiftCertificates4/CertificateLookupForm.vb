@@ -18,14 +18,14 @@ Partial Public Class CertificateLookupForm
         tbCardNumber.Text = cardnumber
     End Sub
 
-    Private Sub CertificateLookupForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CertificateLookupForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         tbCardNumber.Focus()
 
         btnCancel.Top = 3
         Label1.Top = 77
     End Sub
 
-    Private Sub CertificateLookupForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CertificateLookupForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not Utilities.AppointmentUtilities.CheckScreenAccess(Me.Name, Nothing) Then
             Me.Close()
         Else
@@ -54,7 +54,7 @@ Partial Public Class CertificateLookupForm
             Exit Sub
         End If
 
-        Dim m As Integer = CertQueryBindingSource.Current("certid")
+        Dim m As Integer = CertQueryBindingSource.Current("Service_ID")
         If m > 0 Then
             _hasPrepay = True
             _prepaidQty = m

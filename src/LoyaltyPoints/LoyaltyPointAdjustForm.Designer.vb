@@ -145,7 +145,7 @@ Partial Class LoyaltyPointAdjustForm
         '
         'PointBalanceLabel1
         '
-        Me.PointBalanceLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ClientBindingSource, "GiftCardBalance", True))
+        Me.PointBalanceLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ClientBindingSource, "PointBalance", True))
         Me.PointBalanceLabel1.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PointBalanceLabel1.Location = New System.Drawing.Point(209, 239)
         Me.PointBalanceLabel1.Name = "PointBalanceLabel1"

@@ -11,6 +11,11 @@ Public Class LoyaltyPointAdjustForm
             DataAccess.DatabaseHelper.TryExecuteCommand("Changed From " & Label3.Text & " To " & CStr(ClientId))
             DataAccess.DatabaseHelper.TryExecuteCommand(" Managers " & CStr(ClientId) & " " & Format(Now, "MMddyyyy") & " (" & TextBox1.Text & ") From Screen " & TextBox2.Text.Replace("'", "''") & "")
             NewBalance = CInt(Label3.Text)
+            Dim cmd As New OleDb.OleDbCommand("UPDATE Client SET PointBalance = ? WHERE Client_ID = ?", Session.AppState.SecondaryConnection)
+            cmd.Parameters.AddWithValue("PointBalance", NewBalance)
+            cmd.Parameters.AddWithValue("Client_ID", ClientId)
+            If Session.AppState.SecondaryConnection.State <> ConnectionState.Open Then Session.AppState.SecondaryConnection.Open()
+            cmd.ExecuteNonQuery()
         End If
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -24,7 +29,7 @@ Public Class LoyaltyPointAdjustForm
     End Sub
 
     Private Sub FillClientGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.SolvaRex.Merge(CType(DataAccess.DatabaseHelper.FillPbDataSet("Select * from Client where clientid = " & CStr(ClientId), "Client"), System.Data.DataSet))
+        Me.SolvaRex.Merge(CType(DataAccess.DatabaseHelper.FillPbDataSet("Select * from Client where Client_ID = " & CStr(ClientId), "Client"), System.Data.DataSet))
 
         Me.SolvaRex.Merge(CType(DataAccess.DatabaseHelper.FillPbDataSet("Select * from GiftCardAdj where clientid = " & CStr(ClientId) & " Order By Enterdate Desc ", "LoyaltyPointAdj"), System.Data.DataSet))
 

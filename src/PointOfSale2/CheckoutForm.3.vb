@@ -760,13 +760,13 @@ Namespace PointOfSale2
 
                     Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
-                    ' With LineItems set, the session analysis is updated and errors are ignored.
+                    ' With LineItems set, the book marks the checked-out appointments and errors are ignored.
                     ' Otherwise a follow-up note is entered for today with a follow-up date of
                     ' tomorrow.
                     If LineItems IsNot Nothing Then
 
                         Try
-                            AppState.CurrentSession.UpdateComAnalysis()
+                            AppState.CurrentSession.RefreshMarkedAppointments()
                         Catch ex4 As Exception
                             Debug.WriteLine("")
                         End Try

@@ -68,8 +68,8 @@ Partial Public Class CheckoutForm
             If Utilities.AppointmentUtilities.GetFirstClientId <> ClientId Then
                 Dim dd() As SolvaRexDataSet.CertificateRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & ClientId)
                 If dd.Length > 0 Then
-                    ' A row with vap set is never prompted, and LoyaltyApplied stays False.
-                    If Not dd(0).vap Then
+                    ' A client with no loyalty code is never prompted, and LoyaltyApplied stays False.
+                    If Not dd(0).IsLoyaltyNull() Then
 
                         Dim Code As String = dd(0).Loyalty
 

@@ -633,12 +633,24 @@ Partial Public Class CheckoutForm
         Me.ResumeLayout(False)
     End Sub
 
-    ' Insert, update and delete commands over the typed table's columns, with ? parameters. The tender
-    ' forms use it too: their designer adapters name fewer columns than the sale writes.
+    ' Insert, update and delete commands over the typed table's columns that the database table has, with ?
+    ' parameters. The tender forms use it too: their designer adapters name fewer columns than the sale writes.
     Friend Sub SetTableCommands(a As System.Data.OleDb.OleDbDataAdapter, cols As DataColumnCollection, table As String, key As String, ins As System.Data.OleDb.OleDbCommand, upd As System.Data.OleDb.OleDbCommand, del As System.Data.OleDb.OleDbCommand)
         Dim names As New List(Of String)
+        Dim stored As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        Try
+            Using cn As New System.Data.OleDb.OleDbConnection(Me.dbconn.ConnectionString)
+                cn.Open()
+                Using r As IDataReader = New System.Data.OleDb.OleDbCommand("SELECT * FROM [" & table & "] WHERE 1 = 0", cn).ExecuteReader()
+                    For i As Integer = 0 To r.FieldCount - 1
+                        stored.Add(r.GetName(i))
+                    Next
+                End Using
+            End Using
+        Catch ex As Exception
+        End Try
         For Each dc As DataColumn In cols
-            If dc.ColumnName <> key AndAlso dc.Expression.Length = 0 Then names.Add(dc.ColumnName)
+            If dc.ColumnName <> key AndAlso dc.Expression.Length = 0 AndAlso (stored.Count = 0 OrElse stored.Contains(dc.ColumnName)) Then names.Add(dc.ColumnName)
         Next
         ins.CommandText = "INSERT INTO [" & table & "] ([" & String.Join("], [", names) & "]) VALUES (" & String.Join(", ", names.Select(Function(x) "?")) & ")"
         upd.CommandText = "UPDATE [" & table & "] SET [" & String.Join("] = ?, [", names) & "] = ? WHERE [" & key & "] = ?"

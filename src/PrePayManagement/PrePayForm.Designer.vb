@@ -110,7 +110,7 @@ Partial Class PrePayForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\UniqueSuite\Database1.mdb"
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'SolvaRex1
         '

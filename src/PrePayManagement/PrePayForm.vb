@@ -15,7 +15,7 @@ Public Class PrePayForm
     ''' </summary>
     Dim LastDate As String = vbCrLf & "LastDate >= #" & Format(Now, "MM/dd/yyyy") & "#" & vbCrLf
     Private OldDate As String = vbCrLf & "LastDate < #" & Format(Now, "MM/dd/yyyy") & "#" & vbCrLf
-    Private twoRange As String = "Expires on or Before 30"
+    Private twoRange As String = "LastDate >= #" & Format(Now, "MM/dd/yyyy") & "# AND LastDate <= #" & Format(Now.AddDays(30), "MM/dd/yyyy") & "#"
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         DialogResult = Windows.Forms.DialogResult.OK

@@ -238,7 +238,7 @@ Partial Class PrePayRenewalDialog
     '
     'dbconn
     '
-    Me.dbconn.ConnectionString = ""
+    Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
     '
     'SolvaRex1
     '
@@ -247,12 +247,12 @@ Partial Class PrePayRenewalDialog
     '
     'PrePaySalesBindingSource
     '
-    Me.PrePaySalesBindingSource.DataMember = ""
+    Me.PrePaySalesBindingSource.DataMember = "PrePaySales"
     Me.PrePaySalesBindingSource.DataSource = Me.SolvaRex1
     '
     'ExpDateDateTimePicker
     '
-    Me.ExpDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.ExpDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PrePaySalesBindingSource, "ExpDate", True))
     Me.ExpDateDateTimePicker.Location = New System.Drawing.Point(105, 104)
     Me.ExpDateDateTimePicker.Name = "ExpDateDateTimePicker"
     Me.ExpDateDateTimePicker.Size = New System.Drawing.Size(200, 20)
@@ -261,7 +261,7 @@ Partial Class PrePayRenewalDialog
     '
     'OrgBalTextBox
     '
-    Me.OrgBalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.OrgBalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "Balance", True))
     Me.OrgBalTextBox.Location = New System.Drawing.Point(376, 107)
     Me.OrgBalTextBox.Name = "OrgBalTextBox"
     Me.OrgBalTextBox.ReadOnly = True
@@ -271,7 +271,7 @@ Partial Class PrePayRenewalDialog
     '
     'BalanceTextBox
     '
-    Me.BalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.BalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "ServiceCount", True))
     Me.BalanceTextBox.Font = New System.Drawing.Font("", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.BalanceTextBox.Location = New System.Drawing.Point(230, 160)
     Me.BalanceTextBox.Name = "BalanceTextBox"
@@ -282,7 +282,7 @@ Partial Class PrePayRenewalDialog
     '
     'LastDateDateTimePicker
     '
-    Me.LastDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.LastDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PrePaySalesBindingSource, "LastDate", True))
     Me.LastDateDateTimePicker.Enabled = False
     Me.LastDateDateTimePicker.Location = New System.Drawing.Point(105, 130)
     Me.LastDateDateTimePicker.Name = "LastDateDateTimePicker"
@@ -292,7 +292,7 @@ Partial Class PrePayRenewalDialog
     '
     'UnitPriceTextBox
     '
-    Me.UnitPriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.UnitPriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "UnitPrice", True))
     Me.UnitPriceTextBox.Location = New System.Drawing.Point(448, 78)
     Me.UnitPriceTextBox.Name = "UnitPriceTextBox"
     Me.UnitPriceTextBox.ReadOnly = True
@@ -303,7 +303,7 @@ Partial Class PrePayRenewalDialog
     '
     'DescriptionTextBox
     '
-    Me.DescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.DescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "Description", True))
     Me.DescriptionTextBox.Location = New System.Drawing.Point(239, 78)
     Me.DescriptionTextBox.Name = "DescriptionTextBox"
     Me.DescriptionTextBox.ReadOnly = True
@@ -313,7 +313,7 @@ Partial Class PrePayRenewalDialog
     '
     'Service_NumberTextBox
     '
-    Me.Service_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.Service_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "Service_Number", True))
     Me.Service_NumberTextBox.Location = New System.Drawing.Point(105, 78)
     Me.Service_NumberTextBox.Name = "Service_NumberTextBox"
     Me.Service_NumberTextBox.ReadOnly = True
@@ -323,7 +323,7 @@ Partial Class PrePayRenewalDialog
     '
     'FNameTextBox
     '
-    Me.FNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.FNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "Fname", True))
     Me.FNameTextBox.Location = New System.Drawing.Point(117, 52)
     Me.FNameTextBox.Name = "FNameTextBox"
     Me.FNameTextBox.ReadOnly = True
@@ -333,7 +333,7 @@ Partial Class PrePayRenewalDialog
     '
     'LNameTextBox
     '
-    Me.LNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.LNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "Lname", True))
     Me.LNameTextBox.Location = New System.Drawing.Point(328, 52)
     Me.LNameTextBox.Name = "LNameTextBox"
     Me.LNameTextBox.ReadOnly = True
@@ -344,7 +344,7 @@ Partial Class PrePayRenewalDialog
     'GetPrePayStatusAdapter
     '
     Me.GetPrePayStatusAdapter.SelectCommand = Me.OleDbSelectCommand1
-    Me.GetPrePayStatusAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("", "", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", ""), New System.Data.Common.DataColumnMapping("", "")})})
+    Me.GetPrePayStatusAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "PrePaySales")})
     '
     'OleDbSelectCommand1
     '
@@ -353,7 +353,7 @@ Partial Class PrePayRenewalDialog
     '
     'PrePay_NumberTextBox
     '
-    Me.PrePay_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("", Me.PrePaySalesBindingSource, "", True))
+    Me.PrePay_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "PrePay_Number", True))
     Me.PrePay_NumberTextBox.Font = New System.Drawing.Font("", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.PrePay_NumberTextBox.Location = New System.Drawing.Point(308, 12)
     Me.PrePay_NumberTextBox.Name = "PrePay_NumberTextBox"

@@ -355,7 +355,7 @@ Partial Class ServicePriceForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=U:\UniqueSalon\Data\Data.mdb"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbInsertCommand1
         '

@@ -314,7 +314,7 @@ Partial Class PrePayEntryForm
         '
         'dbconn
         '
-        Me.dbconn.ConnectionString = ""
+        Me.dbconn.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'PrePaySalesBindingSource
         '
@@ -385,7 +385,7 @@ Partial Class PrePayEntryForm
         '
         'LNameTextBox
         '
-        Me.LNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "LNameTextBox", True))
+        Me.LNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "Lname", True))
         Me.LNameTextBox.Location = New System.Drawing.Point(351, 126)
         Me.LNameTextBox.Name = "LNameTextBox"
         Me.LNameTextBox.ReadOnly = True
@@ -394,7 +394,7 @@ Partial Class PrePayEntryForm
         '
         'FNameTextBox
         '
-        Me.FNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "FNameTextBox", True))
+        Me.FNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "Fname", True))
         Me.FNameTextBox.Location = New System.Drawing.Point(140, 126)
         Me.FNameTextBox.Name = "FNameTextBox"
         Me.FNameTextBox.ReadOnly = True

@@ -105,10 +105,10 @@ Public Class PrePayEntryForm
     Private Sub GetPrePayData(ByVal thenum As String)
         Dim strCommandText As String = ""
         ''select stmt 1 Does this PrePay exist
-        strCommandText = "SELECT Client.Client_ID, Client.LastName "
-        strCommandText &= "FROM Client "
-        strCommandText &= "WHERE (Client.LastName <> '') "
-        strCommandText = strCommandText & "AND (Client.LastName = ?) "
+        strCommandText = "SELECT PrePaySales.*, Client.Fname, Client.Lname "
+        strCommandText &= "FROM PrePaySales LEFT JOIN Client ON PrePaySales.Client_ID = Client.Client_ID "
+        strCommandText &= "WHERE (PrePaySales.PrePay_Number <> '') "
+        strCommandText = strCommandText & "AND (PrePaySales.PrePay_Number = ?) "
         Me.GetPrePayStatusAdapter.SelectCommand.CommandText = strCommandText
         Me.GetPrePayStatusAdapter.SelectCommand.Parameters.Clear()
         Me.GetPrePayStatusAdapter.SelectCommand.Parameters.AddWithValue("LastName", thenum)
@@ -126,8 +126,8 @@ Public Class PrePayEntryForm
         strCommandText = "SELECT TOP (1) PrePaySales.LastDate "
         strCommandText &= "FROM Client INNER JOIN "
         strCommandText &= "PrePaySales ON Client.Client_ID = PrePaySales.Client_ID "
-        strCommandText &= "WHERE     (Client.LastName <> '') "
-        strCommandText = strCommandText & "AND (Client.LastName = ?) "
+        strCommandText &= "WHERE     (PrePaySales.PrePay_Number <> '') "
+        strCommandText = strCommandText & "AND (PrePaySales.PrePay_Number = ?) "
 
         strpply.Clear()
 
@@ -176,7 +176,7 @@ Public Class PrePayEntryForm
         Else
             autocloseLabel.Visible = True
             'OneTimeDateTime assigned in CheckPrePayValidations once a prepayment is verified
-            If PrePayGood And Now.Subtract(OneTimeDateTime).Seconds > 6 Then
+            If PrePayGood And Now.Subtract(OneTimeDateTime).TotalSeconds > 6 Then
                 Me.PrePayTransactionsBindingSource.EndEdit()
                 If cbPrintReceipt.Checked Then
                     Dim rp = New Receipts.ReceiptPrintForm

@@ -11,11 +11,11 @@ Partial Public Class PurchaseOrderForm
         SolvaRex.PO.Clear()
         PODataAdapter.Fill(SolvaRex)
 
-        ' Only orders with no close value are shown. ToggleFilter switches between this filter and
+        ' Only orders not closed are shown. ToggleFilter switches between this filter and
         ' no filter.
-        POBindingSource.Filter = "PO_Close IS NULL"
+        POBindingSource.Filter = "PO_Close = False"
 
-        POItemDataAdapter.SelectCommand.CommandText = "SELECT * FROM POItem WHERE PO_id = @PO_ID"
+        POItemDataAdapter.SelectCommand.CommandText = "SELECT * FROM POItem"
         POItemDataAdapter.Fill(SolvaRex)
 
         _isUpdating = False
@@ -27,7 +27,7 @@ Partial Public Class PurchaseOrderForm
         End If
     End Sub
 
-    Private Sub SavePurchaseOrders(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub SavePurchaseOrders(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         POBindingSource.EndEdit()
 
         For Each r As SolvaRexDataSet.CertificateRow14 In SolvaRex.PO.Rows
@@ -68,7 +68,7 @@ Partial Public Class PurchaseOrderForm
 
     End Sub
 
-    Private Sub LoadData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RetailAdapter.SelectCommand.CommandText = "SELECT * From Retail WHERE Departments LIKE '%Purchase Order%'"
         RetailAdapter1.SelectCommand.CommandText = "SELECT * From Retail WHERE Departments LIKE '%Purchase Order%'"
         RetailAdapter.Fill(SolvaRex)
@@ -124,7 +124,7 @@ Partial Public Class PurchaseOrderForm
             Button1.Text = "Show Open"
             Title.Text = "All Purchase Orders"
         Else
-            POBindingSource.Filter = "PO_Close IS NULL"
+            POBindingSource.Filter = "PO_Close = False"
             Button1.Text = "Show Closed"
             Title.Text = "Current Purchase Orders"
         End If

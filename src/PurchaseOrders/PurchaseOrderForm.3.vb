@@ -63,11 +63,11 @@ Partial Public Class PurchaseOrderForm
             ' Existing orders recompute the total from their items; closed orders become read-only
             ' and cannot be closed again from the menu or toolbar.
             AmountTextBox.Text = Format(CalculateOrderTotal(POBindingSource.Current("PO_ID")), "0.00")
-            CloseDateDateTimePicker.Visible = POBindingSource.Current("IsClosed")
-            CloseToolStripMenuItem.Enabled = Not POBindingSource.Current("IsClosed")
-            ToolStripButton1.Enabled = Not POBindingSource.Current("IsClosed")
-            CloseDateLabel.Visible = POBindingSource.Current("IsClosed")
-            Panel1.Enabled = Not POBindingSource.Current("IsClosed")
+            CloseDateDateTimePicker.Visible = POBindingSource.Current("PO_Close")
+            CloseToolStripMenuItem.Enabled = Not POBindingSource.Current("PO_Close")
+            ToolStripButton1.Enabled = Not POBindingSource.Current("PO_Close")
+            CloseDateLabel.Visible = POBindingSource.Current("PO_Close")
+            Panel1.Enabled = Not POBindingSource.Current("PO_Close")
         End If
         ' Runs after either branch, so an order with no items can never be closed, whatever its
         ' state.
@@ -86,11 +86,11 @@ Partial Public Class PurchaseOrderForm
     Private Sub DeletePurchaseOrder()
         ' Opens the connection only when it is not already open, and leaves it open afterwards.
         If OleDbConnection1.State <> ConnectionState.Open Then OleDbConnection1.Open()
-        Dim cmd As New OleDb.OleDbCommand("UPDATE PO SET IsActive = TRUE WHERE PO_ID = ?", OleDbConnection1)
+        Dim cmd As New OleDb.OleDbCommand("UPDATE PO SET IsActive = FALSE WHERE PO_ID = ?", OleDbConnection1)
         cmd.Parameters.AddWithValue("PO_ID", POBindingSource.Current("PO_ID"))
         cmd.ExecuteNonQuery()
 
-        cmd = New OleDb.OleDbCommand("UPDATE POItem SET IsActive = TRUE WHERE PO_ID = ?", OleDbConnection1)
+        cmd = New OleDb.OleDbCommand("UPDATE POItem SET IsActive = FALSE WHERE PO_ID = ?", OleDbConnection1)
         cmd.Parameters.AddWithValue("PO_ID", POBindingSource.Current("PO_ID"))
         cmd.ExecuteNonQuery()
 
@@ -128,7 +128,7 @@ Partial Public Class PurchaseOrderForm
             If Not POBindingSource.Current Is Nothing Then
                 ' The order is marked closed before inventory is adjusted, and the row edit is
                 ' committed only after the user confirms.
-                POBindingSource.Current("IsClosed") = True
+                POBindingSource.Current("PO_Close") = True
                 POBindingSource.Current("CloseDate") = Now
                 ' CInt keeps the filter a plain number comparison.
                 Dim PI() As SolvaRexDataSet.CertificateInfoRow = SolvaRex.POItem.Select("PO_ID" & " = " & CInt(POBindingSource.Current("PO_ID")))
@@ -343,7 +343,6 @@ Partial Public Class PurchaseOrderForm
         End If
 
         Dim BarcodeForm As New BarcodePrintForm
-        BarcodeForm.RetailId = POItemBindingSource.Current("PO_ID")
         BarcodeForm.ShowDialog()
     End Sub
 

@@ -453,8 +453,7 @@ Partial Class PurchaseOrderForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Program Files\Microsoft Office\OF" & _
-            "FICE11\SAMPLES\Northwind.mdb;Persist Security Info=True;"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbSelectCommand1
         '

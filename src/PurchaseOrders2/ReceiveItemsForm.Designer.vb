@@ -68,7 +68,7 @@ Partial Class ReceiveItemsForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=vfpoledb.1;Data Source=E:\My_Projects\SalonApp\SalonDB\dbd.dbc"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'RetailAdapter1
         '

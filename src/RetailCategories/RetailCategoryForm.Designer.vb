@@ -70,7 +70,7 @@ Partial Class RetailCategoryForm
         'DataGridViewTextBoxColumn2
         '
         Me.DataGridViewTextBoxColumn2.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.DataGridViewTextBoxColumn2.DataPropertyName = "name"
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "RetailCategory"
         Me.DataGridViewTextBoxColumn2.HeaderText = "Κατηγορίες Ειδών προς Πώληση"
         Me.DataGridViewTextBoxColumn2.Name = "Name"
         '

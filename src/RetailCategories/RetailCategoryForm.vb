@@ -30,7 +30,7 @@ Public Class RetailCategoryForm
     Private Sub RetailCategory_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Created on load, so OK cannot save before the grid is filled.
-        oledbDAdapter_RetailCategory = DataAccess.DatabaseHelper.CreateAdapterWithAllCommands("01063")
+        oledbDAdapter_RetailCategory = DataAccess.DatabaseHelper.CreateAdapterWithAllCommands("SELECT RetailCategory_UID, RetailCategory FROM RetailCategory")
 
         oledbDAdapter_RetailCategory.Fill(SolvaRex.RetailCategory)
 

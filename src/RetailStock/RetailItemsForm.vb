@@ -18,14 +18,14 @@ Private ReloadString As String = ""
         ' Prefixing "0" lets an empty selection convert to 0 instead of failing; "12" becomes
         ' "012", which is 12.
         ReloadString = "Select Inventory.Retail_ID,MFG_ID,Vendor,Inventory.Description,Inventory.Department,Qty_On_Hand, Inactive from Inventory where Inventory.Department=" & CInt("0" & ComboBox1.SelectedValue)
-        SolvaRex1.Merge(DatabaseHelper.FillPbDataSet(ReloadString, "Inventory"))
+        SolvaRex1.Merge(DatabaseHelper.FillPbDataSet(ReloadString, "Retail"))
 
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         SolvaRex1.Retail.Clear()
         ReloadString = "Select Inventory.Retail_ID,MFG_ID,Vendor,Inventory.Description,Inventory.Department,Qty_On_Hand, Inactive from Inventory where Inventory.MFG_ID=" & ComboBox2.SelectedValue & " Order By  MFG_ID"
-        SolvaRex1.Merge(DatabaseHelper.FillPbDataSet(ReloadString, "Inventory"))
+        SolvaRex1.Merge(DatabaseHelper.FillPbDataSet(ReloadString, "Retail"))
 
     End Sub
 
@@ -37,6 +37,8 @@ Private ReloadString As String = ""
 
         SolvaRex2.Merge(DatabaseHelper.FillPbDataSet("Select  Department_ID, Department_Name from Department_Table", "Inventory"))
         SolvaRex3.Merge(DatabaseHelper.FillPbDataSet("Select  MFG_ID, MFG_Table.MFG_Name from MFG_Table  Order By  MFG_ID", "Inventory"))
+        ComboBox1.DataSource = SolvaRex2.Tables("Inventory")
+        ComboBox2.DataSource = SolvaRex3.Tables("Inventory")
 
         ComboBox1.SelectedIndex = -1
         ComboBox2.SelectedIndex = -1
@@ -88,7 +90,7 @@ Private ReloadString As String = ""
             Next
             ' Reload so the grid shows the new Inactive values.
             SolvaRex1.Retail.Clear()
-            SolvaRex1.Merge(DatabaseHelper.FillPbDataSet(ReloadString, "Inventory"))
+            SolvaRex1.Merge(DatabaseHelper.FillPbDataSet(ReloadString, "Retail"))
         End If
     End Sub
 
@@ -106,7 +108,7 @@ Private ReloadString As String = ""
                     End If
                 Next
                 SolvaRex1.Retail.Clear()
-                SolvaRex1.Merge(DatabaseHelper.FillPbDataSet(ReloadString, "Inventory"))
+                SolvaRex1.Merge(DatabaseHelper.FillPbDataSet(ReloadString, "Retail"))
             End If
         End If
     End Sub

@@ -63,7 +63,7 @@ Partial Class ServiceHistoryDialog
         '
         'TxnBindingSource
         '
-        Me.TxnBindingSource.DataMember = "Txn"
+        Me.TxnBindingSource.DataMember = "Transactions"
         Me.TxnBindingSource.DataSource = Me.mCerts
         '
         'ServiceHistoryDataGridView

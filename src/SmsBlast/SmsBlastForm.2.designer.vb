@@ -258,7 +258,7 @@ Partial Class SmsBlastForm
         '
         'ClientBindingSource
         '
-        Me.ClientBindingSource.DataMember = "tblClient"
+        Me.ClientBindingSource.DataMember = "Client"
         Me.ClientBindingSource.DataSource = Me.SolvaRex
         '
         'SolvaRex
@@ -313,7 +313,7 @@ Partial Class SmsBlastForm
         '
         'SmsBlastMsgtBindingSource
         '
-        Me.SmsBlastMsgtBindingSource.DataMember = "tblSmsBlastMsg"
+        Me.SmsBlastMsgtBindingSource.DataMember = "SmsBlastMsgt"
         Me.SmsBlastMsgtBindingSource.DataSource = Me.SolvaRex
         '
         'CheckBox1
@@ -653,7 +653,7 @@ Partial Class SmsBlastForm
         '
         'ClientTypeBindingSource
         '
-        Me.ClientTypeBindingSource.DataMember = "tblClientType"
+        Me.ClientTypeBindingSource.DataMember = "ClientType"
         Me.ClientTypeBindingSource.DataSource = Me.SolvaRex
         '
         'Label2
@@ -1408,7 +1408,7 @@ Partial Class SmsBlastForm
         '
         'SMSMsgTextBox
         '
-        Me.SMSMsgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SmsBlastMsgtBindingSource, "MsgText", True))
+        Me.SMSMsgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SmsBlastMsgtBindingSource, "SmsMsg", True))
         Me.SMSMsgTextBox.Location = New System.Drawing.Point(10, 56)
         Me.SMSMsgTextBox.MaxLength = 160
         Me.SMSMsgTextBox.Multiline = True
@@ -1418,7 +1418,7 @@ Partial Class SmsBlastForm
         '
         'SMSTextBox
         '
-        Me.SMSTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SmsBlastMsgtBindingSource, "MsgName", True))
+        Me.SMSTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SmsBlastMsgtBindingSource, "SmsDescription", True))
         Me.SMSTextBox.Location = New System.Drawing.Point(163, 10)
         Me.SMSTextBox.Name = "SMSTextBox"
         Me.SMSTextBox.Size = New System.Drawing.Size(209, 22)
@@ -1427,7 +1427,7 @@ Partial Class SmsBlastForm
         'SMSComboBox
         '
         Me.SMSComboBox.DataSource = Me.SmsBlastMsgtBindingSource
-        Me.SMSComboBox.DisplayMember = "MsgName"
+        Me.SMSComboBox.DisplayMember = "SmsDescription"
         Me.SMSComboBox.FormattingEnabled = True
         Me.SMSComboBox.Location = New System.Drawing.Point(163, 10)
         Me.SMSComboBox.Name = "SMSComboBox"

@@ -8,7 +8,7 @@ Namespace SmsBlast
 Partial Public Class SmsBlastForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub LoadForm(sender As System.Object, e As System.EventArgs)
+    Private Sub LoadForm(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' When this flag is set nothing below runs, so the lists, balance and templates stay
         ' empty.

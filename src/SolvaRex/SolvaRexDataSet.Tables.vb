@@ -148,6 +148,8 @@ Partial Public Class SolvaRexDataSet
         MyBase.Tables.Add(Me._retailCategoryTable)
         Me._smsBlastMessageTable = New CertificateDataTable6()
         MyBase.Tables.Add(Me._smsBlastMessageTable)
+        Me.Relations.Add(New Global.System.Data.DataRelation("POMaster_POItem", Me._certificateTable11.Columns("PO_ID"), Me._certificateInfoTable.Columns("PO_ID"), False))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_ServiceGroupItem_ServiceGroup", Me._serviceGroupTable.Columns("Group_ID"), Me._serviceGroupItemTable.Columns("Group_ID"), False))
     End Sub
 
     Public ReadOnly Property CertQuery() As PrimaryTable
@@ -660,7 +662,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Amount", GetType(Decimal), "Balance", GetType(Decimal), "CardNumber", GetType(String), "CertID", GetType(String), "Client_ID", GetType(Integer), "Clientname", GetType(String), "CreateDate", GetType(Date), "Description", GetType(String), "ExpirationDate", GetType(Date), "Expr1", GetType(String), "Expr2", GetType(String), "Notes", GetType(String), "OrigAmount", GetType(Decimal), "OrigQty", GetType(Integer), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Service_ID", GetType(Integer))
+            AddColumns(Me, "Amount", GetType(Decimal), "Balance", GetType(Decimal), "CardNumber", GetType(String), "CertID", GetType(String), "Client_ID", GetType(Integer), "Clientname", GetType(String), "CreateDate", GetType(Date), "Description", GetType(String), "ExpirationDate", GetType(Date), "Expr1", GetType(String), "Expr2", GetType(String), "Notes", GetType(String), "OrigAmount", GetType(Decimal), "OrigQty", GetType(Integer), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Service_ID", GetType(Integer), "TransNum", GetType(String))
         End Sub
 
         Public Overloads Sub AddCertQueryRow(ByVal row As CertificateDataRow)
@@ -879,7 +881,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub AddPlainColumns()
-            AddColumns(Me, "AREACODE1", GetType(String), "AREACODE2", GetType(String), "AREACODE3", GetType(String), "Address", GetType(String), "Address1", GetType(String), "Address2", GetType(String), "ApptDate", GetType(Date), "ApptTime", GetType(Date), "Appt_ID", GetType(Integer), "Area1", GetType(String), "Area2", GetType(String), "Area3", GetType(String), "BirthDate", GetType(Date), "CellPhone", GetType(String), "Checked", GetType(Boolean), "City", GetType(String), "ClientType", GetType(String), "Client_ID", GetType(Integer), "Client_Type", GetType(Integer), "Comments", GetType(String), "DOB", GetType(Date), "DateCreated", GetType(Date), "Email", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "Emp_ID", GetType(Integer), "Fax", GetType(String), "FirstInDate", GetType(Date), "FirstName", GetType(String), "Firstin", GetType(Date), "Fname", GetType(String), "FullName", GetType(String), "FuturePhone", GetType(String), "FuturePhoneAc", GetType(String), "HPhoneCountryCode", GetType(String), "HomePhone", GetType(String), "Id", GetType(Integer), "IsAccount", GetType(Integer), "IsExcluded", GetType(Boolean), "IsOptedOut", GetType(Boolean), "LastInDate", GetType(Date), "LastName", GetType(String), "Lastin", GetType(Date), "Lname", GetType(String), "Loyalty", GetType(String), "Loyalty_Master", GetType(String), "Min_Disc", GetType(Integer), "Mobile", GetType(String), "Name", GetType(String), "ParentID", GetType(Integer), "PastPhone", GetType(String), "PastPhoneAc", GetType(String), "Phone", GetType(String), "Phone1", GetType(String), "Phone2", GetType(String), "Phone3", GetType(String), "Phone5", GetType(String), "PointBalance", GetType(Decimal), "Promo_Disc", GetType(String), "Refer_ID", GetType(String), "ReferredName", GetType(String), "Reg_Discount", GetType(Integer), "SMS", GetType(String), "Salon_Client_ID", GetType(Integer), "SendMail", GetType(Integer), "SpecialRemarks", GetType(String), "State", GetType(String), "TotalRetail", GetType(Decimal), "TotalService", GetType(Decimal), "TotalVisits", GetType(Decimal), "UseSMS", GetType(Boolean), "WorkPhone", GetType(String), "WorkPhoneAc", GetType(Date), "WorkphonePre", GetType(String), "WorkphonePreAc", GetType(String), "Zip", GetType(String), "client_email", GetType(String), "code", GetType(String), "dpDOB", GetType(Date), "notes", GetType(String))
+            AddColumns(Me, "AREACODE1", GetType(String), "AREACODE2", GetType(String), "AREACODE3", GetType(String), "Active", GetType(Boolean), "Address", GetType(String), "Address1", GetType(String), "Address2", GetType(String), "AllowText", GetType(Boolean), "ApptDate", GetType(Date), "ApptTime", GetType(Date), "Appt_ID", GetType(Integer), "Area1", GetType(String), "Area2", GetType(String), "Area3", GetType(String), "BirthDate", GetType(Date), "Bphone", GetType(String), "CellPhone", GetType(String), "Checked", GetType(Boolean), "City", GetType(String), "ClientType", GetType(String), "Client_Active", GetType(Boolean), "Client_ID", GetType(Integer), "Client_Name", GetType(String), "Client_Status", GetType(String), "Client_Type", GetType(Integer), "Comments", GetType(String), "DOB", GetType(Date), "DateCreated", GetType(Date), "EditDate", GetType(Date), "Email", GetType(String), "Email1", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "Emp_ID", GetType(Integer), "FacebookID", GetType(Integer), "Fax", GetType(String), "FirstInDate", GetType(Date), "FirstName", GetType(String), "Firstin", GetType(Date), "Fname", GetType(String), "FullName", GetType(String), "FuturePhone", GetType(String), "FuturePhoneAc", GetType(String), "HPhone", GetType(String), "HPhoneCountryCode", GetType(String), "HasPortal", GetType(Boolean), "HomePhone", GetType(String), "Id", GetType(Integer), "Inactive", GetType(Boolean), "Initials", GetType(String), "InvClient", GetType(Boolean), "IsAccount", GetType(Integer), "IsExcluded", GetType(Boolean), "IsOptedOut", GetType(Boolean), "LastInDate", GetType(Date), "LastName", GetType(String), "Lastin", GetType(Date), "Lname", GetType(String), "Loyalty", GetType(String), "Loyalty_Master", GetType(String), "Min_Disc", GetType(Integer), "Mobile", GetType(String), "Name", GetType(String), "PReference", GetType(String), "ParentID", GetType(Integer), "PastPhone", GetType(String), "PastPhoneAc", GetType(String), "Phone", GetType(String), "Phone1", GetType(String), "Phone2", GetType(String), "Phone3", GetType(String), "Phone5", GetType(String), "PointBalance", GetType(Decimal), "Promo_Disc", GetType(String), "Refer_ID", GetType(String), "ReferredName", GetType(String), "Reg_Discount", GetType(Integer), "SMS", GetType(String), "Salon_Client_ID", GetType(Integer), "SendMail", GetType(Integer), "SpecialRemarks", GetType(String), "State", GetType(String), "Suffix", GetType(String), "TotalRetail", GetType(Decimal), "TotalService", GetType(Decimal), "TotalVisits", GetType(Decimal), "UseSMS", GetType(Boolean), "WorkPhone", GetType(String), "WorkPhoneAc", GetType(Date), "WorkphonePre", GetType(String), "WorkphonePreAc", GetType(String), "Zip", GetType(String), "client_email", GetType(String), "clientid", GetType(Integer), "code", GetType(String), "dpDOB", GetType(Date), "hide", GetType(Boolean), "notes", GetType(String))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -1042,6 +1044,15 @@ Partial Public Class SolvaRexDataSet
             End Get
             Set(ByVal value As Integer)
                 Me("Emp_ID") = value
+            End Set
+        End Property
+
+        Public Property FirstName() As String
+            Get
+                Return CType(Me("FirstName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("FirstName") = value
             End Set
         End Property
 
@@ -1362,7 +1373,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Abr", GetType(String), "Backbar", GetType(Boolean), "Backbar_Amount", GetType(Decimal), "Category_UID", GetType(Integer), "Checked", GetType(String), "Cost", GetType(Decimal), "CreateDate", GetType(Date), "CreateEmpID", GetType(String), "Description", GetType(String), "Employees_ID", GetType(String), "Expr1", GetType(String), "Expr2", GetType(String), "Expr3", GetType(String), "FIxedPriceFlag", GetType(String), "Id", GetType(Integer), "Inactive", GetType(Boolean), "Item", GetType(String), "Item_Num", GetType(String), "MFG", GetType(String), "ManageStock", GetType(Boolean), "Markup", GetType(Decimal), "Max", GetType(Decimal), "Min", GetType(Decimal), "Notes", GetType(String), "Part_Number", GetType(String), "Price", GetType(Decimal), "Price2", GetType(Decimal), "QtySold", GetType(Integer), "QtyonHand", GetType(Integer), "ReOrder", GetType(Integer), "Retail", GetType(String), "RetailCategory", GetType(String), "RetailCategory_UID", GetType(Integer), "RetailID", GetType(Integer), "Retail_Amt_Per_Unit", GetType(Decimal), "Retail_ID", GetType(Integer), "Retail_Manf_Code", GetType(String), "Retail_Notes", GetType(String), "Retail_Units_Per_Backbar", GetType(Integer), "Retail_Vendor_Num", GetType(String), "Size", GetType(Decimal), "Taxable", GetType(Boolean), "ToPrint", GetType(Integer), "Vendor", GetType(String), "Vendor_ID", GetType(Integer), "Vendor_UID", GetType(Integer), "Visible", GetType(Boolean), "WholesaleCost", GetType(Boolean), "donotsell", GetType(Boolean), "mCost", GetType(Decimal))
+            AddColumns(Me, "Abr", GetType(String), "Backbar", GetType(Boolean), "Backbar_Amount", GetType(Decimal), "Category_UID", GetType(Integer), "Checked", GetType(String), "Cost", GetType(Decimal), "CreateDate", GetType(Date), "CreateEmpID", GetType(String), "CurrentStock", GetType(String), "Departments", GetType(String), "Description", GetType(String), "Employees_ID", GetType(String), "Expr1", GetType(String), "Expr2", GetType(String), "Expr3", GetType(String), "FIxedPriceFlag", GetType(String), "Id", GetType(Integer), "Inactive", GetType(Boolean), "Item", GetType(String), "Item_Num", GetType(String), "MFG", GetType(String), "ManageStock", GetType(Boolean), "Markup", GetType(Decimal), "Max", GetType(Decimal), "Min", GetType(Decimal), "Notes", GetType(String), "Part_Number", GetType(String), "Price", GetType(Decimal), "Price2", GetType(Decimal), "QtySold", GetType(Integer), "QtyonHand", GetType(Integer), "ReOrder", GetType(Integer), "Retail", GetType(String), "RetailCategory", GetType(String), "RetailCategory_UID", GetType(Integer), "RetailID", GetType(Integer), "Retail_Amt_Per_Unit", GetType(Decimal), "Retail_ID", GetType(Integer), "Retail_Manf_Code", GetType(String), "Retail_Notes", GetType(String), "Retail_Units_Per_Backbar", GetType(Integer), "Retail_Vendor_Num", GetType(String), "Size", GetType(Decimal), "Stock", GetType(String), "Taxable", GetType(Boolean), "ToPrint", GetType(Integer), "Vendor", GetType(String), "Vendor_ID", GetType(Integer), "Vendor_UID", GetType(Integer), "Visible", GetType(Boolean), "WholesaleCost", GetType(Decimal), "donotsell", GetType(Boolean), "mCost", GetType(Decimal))
         End Sub
 
         Private Sub InitClass()
@@ -1550,11 +1561,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property WholesaleCost() As Boolean
+        Public Property WholesaleCost() As Decimal
             Get
-                Return CType(Me("WholesaleCost"), Boolean)
+                Return CType(Me("WholesaleCost"), Decimal)
             End Get
-            Set(ByVal value As Boolean)
+            Set(ByVal value As Decimal)
                 Me("WholesaleCost") = value
             End Set
         End Property
@@ -1618,7 +1629,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub AddPlainColumns()
-            AddColumns(Me, "Active", GetType(Boolean), "Addr_1", GetType(String), "AllowSch", GetType(String), "ApptColor", GetType(String), "BoothRental", GetType(Decimal), "BoothRenter", GetType(Boolean), "Cell", GetType(Decimal), "CellPhone", GetType(String), "DispOrder", GetType(String), "Email", GetType(String), "EmpCode", GetType(String), "EmpFullName", GetType(String), "EmpID", GetType(Integer), "EmpName", GetType(String), "EmpNumber", GetType(Integer), "Emp_ID", GetType(Integer), "Employee", GetType(String), "Enddate", GetType(String), "Frequent", GetType(Integer), "FullName", GetType(String), "HomePhone", GetType(String), "Hrly_Wage", GetType(Integer), "ID", GetType(Integer), "Inactive", GetType(Boolean), "Lic_Num", GetType(String), "MiscDeduct", GetType(Decimal), "Name", GetType(String), "Notes", GetType(String), "Phone", GetType(String), "PricingLevel", GetType(Integer), "RefIndex", GetType(Integer), "RetCommType", GetType(Integer), "RtlCommPct1", GetType(Decimal), "RtlCommPct2", GetType(Decimal), "RtlCommPct3", GetType(Decimal), "RtlCommPct4", GetType(Decimal), "RtlCommPct5", GetType(Decimal), "RtlCommScale1", GetType(Decimal), "RtlCommScale2", GetType(Decimal), "RtlCommScale3", GetType(Decimal), "RtlCommScale4", GetType(Decimal), "RtlCommScale5", GetType(Decimal), "SchEmail", GetType(String), "SendSch", GetType(Boolean), "Software", GetType(Boolean), "SrvCommPct1", GetType(Decimal), "SrvCommPct2", GetType(Decimal), "SrvCommPct3", GetType(Decimal), "SrvCommPct4", GetType(Decimal), "SrvCommPct5", GetType(Decimal), "SrvCommScale1", GetType(Decimal), "SrvCommScale2", GetType(Decimal), "SrvCommScale3", GetType(Decimal), "SrvCommScale4", GetType(Decimal), "SrvCommScale5", GetType(Decimal), "SrvCommType", GetType(Integer), "StartDate", GetType(Date), "Tip", GetType(Boolean), "Type", GetType(Integer), "date_hired", GetType(Boolean), "sLoginCode", GetType(String), "text", GetType(String))
+            AddColumns(Me, "Account", GetType(Decimal), "Active", GetType(Boolean), "Addr_1", GetType(String), "AllowSch", GetType(Boolean), "ApptColor", GetType(Integer), "Attendance", GetType(String), "BoothRental", GetType(Decimal), "BoothRenter", GetType(Boolean), "Cell", GetType(Decimal), "CellPhone", GetType(String), "Class", GetType(String), "Deleted", GetType(Boolean), "DeviceLibrary", GetType(String), "DeviceName", GetType(String), "DispOrder", GetType(String), "Email", GetType(String), "EmpCode", GetType(String), "EmpFullName", GetType(String), "EmpID", GetType(Integer), "EmpName", GetType(String), "EmpNumber", GetType(Decimal), "Emp_ID", GetType(Integer), "Employee", GetType(String), "Enddate", GetType(String), "FirstNAme", GetType(String), "Frequent", GetType(Integer), "FullName", GetType(String), "GroupMem", GetType(String), "Hidden", GetType(Boolean), "HideFromApptScreen", GetType(String), "HomePhone", GetType(String), "Hrly_Wage", GetType(Integer), "ID", GetType(Integer), "Inactive", GetType(Boolean), "InactiveDate", GetType(Date), "LastName", GetType(String), "Lic_Num", GetType(String), "MiscDeduct", GetType(Decimal), "Name", GetType(String), "NickName", GetType(String), "Notes", GetType(String), "Password", GetType(String), "Phone", GetType(String), "PricingLevel", GetType(Integer), "REAPET", GetType(String), "RecId", GetType(Integer), "RefIndex", GetType(Integer), "RetCommType", GetType(Integer), "RtlCommPct1", GetType(Decimal), "RtlCommPct2", GetType(Decimal), "RtlCommPct3", GetType(Decimal), "RtlCommPct4", GetType(Decimal), "RtlCommPct5", GetType(Decimal), "RtlCommScale1", GetType(Decimal), "RtlCommScale2", GetType(Decimal), "RtlCommScale3", GetType(Decimal), "RtlCommScale4", GetType(Decimal), "RtlCommScale5", GetType(Decimal), "SchEmail", GetType(String), "SendSch", GetType(Boolean), "Software", GetType(Boolean), "SrvCommPct1", GetType(Decimal), "SrvCommPct2", GetType(Decimal), "SrvCommPct3", GetType(Decimal), "SrvCommPct4", GetType(Decimal), "SrvCommPct5", GetType(Decimal), "SrvCommScale1", GetType(Decimal), "SrvCommScale2", GetType(Decimal), "SrvCommScale3", GetType(Decimal), "SrvCommScale4", GetType(Decimal), "SrvCommScale5", GetType(Decimal), "SrvCommType", GetType(Integer), "StartDate", GetType(Date), "TimeEntry", GetType(Date), "Tip", GetType(Boolean), "Type", GetType(Integer), "Voidtxn", GetType(Boolean), "date_hired", GetType(Boolean), "emp_active", GetType(String), "sLoginCode", GetType(String), "show", GetType(Boolean), "text", GetType(String))
         End Sub
 
         Public Overloads Sub AddEmployeeRow(ByVal row As CommissionRow)
@@ -2077,7 +2088,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Backbar", GetType(String), "Color", GetType(String), "Commission", GetType(Decimal), "Description", GetType(String), "Example", GetType(String), "FIxedPriceFlag", GetType(Decimal), "Inactive", GetType(Boolean), "IsPackage", GetType(Boolean), "IsTimed", GetType(Boolean), "Name", GetType(String), "Price", GetType(Decimal), "ReminderWeeks", GetType(String), "SDescription", GetType(String), "Selected", GetType(String), "ServiceID", GetType(Integer), "ServiceName", GetType(String), "Service_ID", GetType(Integer), "Service_Name", GetType(String), "Service_Number", GetType(String), "Surcharge", GetType(Decimal), "SurchargePct", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "WaitHours", GetType(String), "cost", GetType(Integer), "duration", GetType(Integer))
+            AddColumns(Me, "Backbar", GetType(Boolean), "BookSoon", GetType(Boolean), "Color", GetType(Integer), "Commission", GetType(Boolean), "Description", GetType(String), "Example", GetType(String), "FIxedPriceFlag", GetType(Decimal), "Inactive", GetType(Boolean), "IsPackage", GetType(Boolean), "IsTimed", GetType(Boolean), "Name", GetType(String), "PCoption", GetType(String), "PrepaidQty", GetType(Integer), "PrepaidRate", GetType(Decimal), "Price", GetType(Decimal), "ReminderWeeks", GetType(Integer), "RequirePrepay", GetType(Boolean), "SDescription", GetType(String), "Selected", GetType(String), "Service", GetType(String), "ServiceID", GetType(Integer), "ServiceName", GetType(String), "Service_ID", GetType(Integer), "Service_Name", GetType(String), "Service_Nickname", GetType(String), "Service_Number", GetType(String), "Surcharge", GetType(Decimal), "SurchargePct", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "Voidtxn", GetType(Boolean), "WaitHours", GetType(Integer), "cost", GetType(Decimal), "duration", GetType(Integer), "price0", GetType(Decimal))
         End Sub
 
         Public Overloads Sub AddServiceRow(ByVal row As CertificateRow2)
@@ -2097,11 +2108,11 @@ Partial Public Class SolvaRexDataSet
             MyBase.New(rb)
         End Sub
 
-        Public Property Color() As String
+        Public Property Color() As Integer
             Get
-                Return CType(Me("Color"), String)
+                Return CType(Me("Color"), Integer)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Integer)
                 Me("Color") = value
             End Set
         End Property
@@ -2142,11 +2153,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property ReminderWeeks() As String
+        Public Property ReminderWeeks() As Integer
             Get
-                Return CType(Me("ReminderWeeks"), String)
+                Return CType(Me("ReminderWeeks"), Integer)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Integer)
                 Me("ReminderWeeks") = value
             End Set
         End Property
@@ -2214,11 +2225,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property cost() As Integer
+        Public Property cost() As Decimal
             Get
-                Return CType(Me("cost"), Integer)
+                Return CType(Me("cost"), Decimal)
             End Get
-            Set(ByVal value As Integer)
+            Set(ByVal value As Decimal)
                 Me("cost") = value
             End Set
         End Property
@@ -2496,7 +2507,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitClass()
-            AddColumns(Me, "Address", GetType(String), "AllDataToBU", GetType(Integer), "AreaCode", GetType(String), "AskForPreBook", GetType(Boolean), "AutoLoyalty", GetType(Boolean), "AutoPrePay", GetType(Boolean), "AutoServNumber", GetType(Boolean), "CCIsSurchargePct", GetType(Decimal), "CCSurcharge", GetType(Decimal), "CCSurchargeFlat", GetType(Decimal), "CCSurchargePct", GetType(Decimal), "CancelLogging", GetType(Boolean), "CashMgt", GetType(Boolean), "CloserPW", GetType(String), "CloudApptTimer", GetType(Integer), "CompanyName", GetType(String), "DBVersionNumber", GetType(Integer), "DOW", GetType(String), "DailyCashDefault", GetType(Decimal), "DefCC", GetType(String), "DefaultCity", GetType(String), "DefaultState", GetType(String), "DisableTip", GetType(Boolean), "DisableTipValidation", GetType(Boolean), "EanbleCloudAppt", GetType(Boolean), "Email", GetType(String), "EmailEnabled", GetType(Boolean), "EmployeeTimeClockPassword", GetType(Boolean), "EnaEmpCashAdvs", GetType(String), "EnaEmpHourChg", GetType(String), "EnableAutoPoints", GetType(Boolean), "EnableDspcZero", GetType(String), "EnableFixMerch", GetType(String), "EnableNonDspchCmmsions", GetType(String), "EnableNwStart", GetType(Integer), "EnableTextMsg", GetType(Boolean), "EndTime", GetType(String), "HoldTicketMode", GetType(Boolean), "IncTimeRepo", GetType(Boolean), "IngenicoAuthOnly", GetType(String), "IngenicoIP", GetType(String), "Keyword", GetType(String), "Mgr", GetType(String), "ModRcptAmtDay", GetType(Decimal), "ModRectAmt", GetType(Decimal), "POSRetailDefaultTab", GetType(Integer), "PW", GetType(String), "PayCommDiscount", GetType(Boolean), "PayRetCommDiscount", GetType(Boolean), "Phone", GetType(String), "PointCalc", GetType(Integer), "PointMax", GetType(String), "PointsPercent", GetType(Decimal), "PrintGiftTxn", GetType(Boolean), "PromptForTextMsg", GetType(Boolean), "QickStart", GetType(String), "Reg", GetType(String), "RetailTax", GetType(Decimal), "Scanner", GetType(Boolean), "ServiceTax", GetType(Decimal), "ShowDailyConflict", GetType(Boolean), "ShowWaitList", GetType(Boolean), "StartDate", GetType(Date), "StartTime", GetType(String), "Sup", GetType(String), "SysField", GetType(Integer), "SysFlags", GetType(String), "SysFlags2", GetType(String), "SysOption1", GetType(String), "SysOption2", GetType(String), "SysOption3", GetType(String), "TipMgt", GetType(Boolean), "TrackReferral", GetType(Boolean), "TrkTipsWthCCs", GetType(Boolean), "UID", GetType(Integer), "UName", GetType(String), "UseApptType", GetType(Boolean), "UseDefaultWalkin", GetType(Boolean), "UseEmployeePass", GetType(Boolean), "UseIngenico", GetType(Boolean), "UseMW", GetType(Boolean), "UsePOSEmployeePass", GetType(Boolean), "UsePayPro", GetType(Boolean), "UsePoints", GetType(Boolean), "UseServiceReminder", GetType(Boolean), "UseTicketNumber", GetType(Boolean), "Value", GetType(Integer), "XChargeFile", GetType(String), "Zip", GetType(String))
+            AddColumns(Me, "Address", GetType(String), "AllDataToBU", GetType(Integer), "AllowZero", GetType(Boolean), "AreaCode", GetType(String), "AskForPreBook", GetType(Boolean), "AutoLoyalty", GetType(Boolean), "AutoPrePay", GetType(Boolean), "AutoServNumber", GetType(Boolean), "CCIsSurchargePct", GetType(Decimal), "CCSurcharge", GetType(Decimal), "CCSurchargeFlat", GetType(Decimal), "CCSurchargePct", GetType(Decimal), "CancelLogging", GetType(Boolean), "CashMgt", GetType(Boolean), "CloserPW", GetType(String), "CloudApptTimer", GetType(Integer), "CompanyName", GetType(String), "DBVersionNumber", GetType(Integer), "DOW", GetType(String), "DailyCashDefault", GetType(Decimal), "DefCC", GetType(String), "DefaultCity", GetType(String), "DefaultState", GetType(String), "DisableTip", GetType(Boolean), "DisableTipValidation", GetType(Boolean), "DisplayNewAppointmentStatus", GetType(Boolean), "EanbleCloudAppt", GetType(Boolean), "Email", GetType(String), "EmailEnabled", GetType(Boolean), "EmployeeTimeClockPassword", GetType(Boolean), "EnaEmpCashAdvs", GetType(String), "EnaEmpHourChg", GetType(String), "EnablNonDspchCmmsions", GetType(Boolean), "EnableAutoPoints", GetType(Boolean), "EnableCloudAppt", GetType(Boolean), "EnableDspcZero", GetType(String), "EnableFixMerch", GetType(String), "EnableNonDspchCmmsions", GetType(String), "EnableNwStart", GetType(Integer), "EnableTextMsg", GetType(Boolean), "EndDate", GetType(String), "EndTime", GetType(String), "HoldTicketMode", GetType(Boolean), "ID_sysvals", GetType(Integer), "IncTimeRepo", GetType(Boolean), "IngenicoAuthOnly", GetType(Boolean), "IngenicoIP", GetType(String), "Keyword", GetType(String), "LogRepairedByEmployee", GetType(Boolean), "Mgr", GetType(String), "ModRcptAmtDay", GetType(Decimal), "ModRectAmt", GetType(Decimal), "POSRetailDefaultTab", GetType(Integer), "PW", GetType(String), "PayCommDiscount", GetType(Boolean), "PayRetCommDiscount", GetType(Boolean), "Phone", GetType(String), "PointCalc", GetType(Integer), "PointMax", GetType(String), "PointsPercent", GetType(Decimal), "PopUpDOB", GetType(Boolean), "PreventVolumeDiscount", GetType(Boolean), "PriceChangePassword", GetType(String), "PrintGiftTxn", GetType(Boolean), "PromptForTextMsg", GetType(Boolean), "QickStart", GetType(String), "Reg", GetType(String), "RetailTax", GetType(Decimal), "STrRecDistrDate", GetType(Date), "Scanner", GetType(Boolean), "SendImmediateThanks", GetType(Boolean), "ServicePriceIncludesTax", GetType(Decimal), "ServiceTax", GetType(Decimal), "ShowDailyConflict", GetType(Boolean), "ShowWaitList", GetType(Boolean), "StartDate", GetType(Date), "StartTime", GetType(String), "Sup", GetType(String), "SysField", GetType(Integer), "SysFlags", GetType(String), "SysFlags2", GetType(String), "SysOption1", GetType(String), "SysOption2", GetType(String), "SysOption3", GetType(String), "Time1", GetType(Date), "Time2", GetType(Date), "Time3", GetType(Date), "Time4", GetType(Date), "Time5", GetType(Date), "Time6", GetType(Date), "Time7", GetType(Date), "Time8", GetType(Date), "Time9", GetType(Date), "TipMgt", GetType(Boolean), "TrackReferral", GetType(Boolean), "TrkTipsWthCCs", GetType(Boolean), "UID", GetType(Integer), "UName", GetType(String), "UseApptType", GetType(Boolean), "UseDefaultWalkin", GetType(Boolean), "UseEmailThanks", GetType(Boolean), "UseEmployeePass", GetType(Boolean), "UseIngenico", GetType(Boolean), "UseMW", GetType(Boolean), "UseMerchantWare", GetType(Boolean), "UsePOSEmployeePass", GetType(Boolean), "UsePayPro", GetType(Boolean), "UsePoints", GetType(Boolean), "UseServiceReminder", GetType(Boolean), "UseTicketNumber", GetType(Boolean), "Value", GetType(Integer), "XChargeFile", GetType(String), "Zip", GetType(String), "body", GetType(Decimal), "date_format", GetType(String), "field_choices", GetType(String), "freq_choices", GetType(String), "gen_next_id1", GetType(String), "gen_next_id2", GetType(Decimal), "gen_next_id3", GetType(Decimal), "impersonate_page", GetType(Integer), "impersonate_password", GetType(Integer), "popup_warnings", GetType(Boolean), "src_choices", GetType(String), "state_choices", GetType(String), "sysvals_pages", GetType(String), "sysvals_questions", GetType(String), "sysvals_sections", GetType(Integer), "type_choices", GetType(String))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -2971,11 +2982,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property IngenicoAuthOnly() As String
+        Public Property IngenicoAuthOnly() As Boolean
             Get
-                Return CType(Me("IngenicoAuthOnly"), String)
+                Return CType(Me("IngenicoAuthOnly"), Boolean)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Boolean)
                 Me("IngenicoAuthOnly") = value
             End Set
         End Property
@@ -3174,7 +3185,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub AddPlainColumns()
-            AddColumns(Me, "AddInfo", GetType(String), "AdjID", GetType(Integer), "Amount", GetType(Decimal), "ApplyDiscount", GetType(Decimal), "ApptNum", GetType(Integer), "AverageCost", GetType(Decimal), "CertID", GetType(String), "ClientCode", GetType(String), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Description", GetType(String), "Disc1", GetType(Decimal), "DiscountRate", GetType(Decimal), "EmpCode", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "EmployeeId", GetType(Integer), "IsNoTrack", GetType(Boolean), "IsRowDeleted", GetType(Boolean), "Item", GetType(String), "ItemID", GetType(Decimal), "ItemNumber", GetType(String), "ItemType", GetType(Integer), "Item_ID", GetType(Integer), "NoTrack", GetType(Integer), "PackageID", GetType(String), "ProductNum", GetType(Integer), "Qty", GetType(Integer), "Rate", GetType(Decimal), "SalePrice", GetType(Decimal), "Sequence", GetType(Decimal), "ServiceNum", GetType(String), "Tax", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "TipValue", GetType(String), "Total", GetType(Decimal), "TotalAmount", GetType(Decimal), "TotalSold", GetType(Decimal), "TotalTax", GetType(Decimal), "TranID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "TxnLineNum", GetType(Integer), "TxnNum", GetType(Integer), "Type", GetType(Integer), "isNullProduct", GetType(Boolean))
+            AddColumns(Me, "AddInfo", GetType(String), "AdjID", GetType(Integer), "Amount", GetType(Decimal), "ApplyDiscount", GetType(Decimal), "ApptNum", GetType(Integer), "AverageCost", GetType(Decimal), "CertID", GetType(String), "ClientCode", GetType(String), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Description", GetType(String), "Disc1", GetType(Decimal), "Discount", GetType(Decimal), "Discount2", GetType(Decimal), "Discount4", GetType(Decimal), "DiscountRate", GetType(Decimal), "EmpCode", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "EmployeeId", GetType(Integer), "IsNoTrack", GetType(Boolean), "IsRowDeleted", GetType(Boolean), "Item", GetType(String), "ItemID", GetType(Decimal), "ItemNumber", GetType(String), "ItemType", GetType(Integer), "Item_ID", GetType(Integer), "NoTrack", GetType(Integer), "OrigPrice", GetType(Decimal), "PackageID", GetType(String), "ProductNum", GetType(Integer), "Qty", GetType(Integer), "Rate", GetType(Decimal), "SalePrice", GetType(Decimal), "Sequence", GetType(Decimal), "ServiceLevel", GetType(Integer), "ServiceNum", GetType(String), "Tax", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "TipValue", GetType(String), "Total", GetType(Decimal), "TotalAmount", GetType(Decimal), "TotalSold", GetType(Decimal), "TotalTax", GetType(Decimal), "TranID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "TxnLineNum", GetType(Integer), "TxnNum", GetType(Integer), "Type", GetType(Integer), "isNullProduct", GetType(Boolean))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -3550,7 +3561,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Appt_ID", GetType(Integer), "Client_ID", GetType(Integer), "RefDate", GetType(Date), "RefServiceID", GetType(Integer), "SMS", GetType(String), "appt_date", GetType(Date), "appt_time", GetType(String), "email", GetType(String), "emailtype", GetType(String), "first", GetType(String), "last", GetType(String), "senddate", GetType(Date), "uid", GetType(Integer))
+            AddColumns(Me, "ApNo", GetType(Date), "Appt_ID", GetType(Integer), "CliPhoneNumber", GetType(String), "Client_ID", GetType(Integer), "Email_id", GetType(Integer), "Entered_Date", GetType(Date), "Entity_Id", GetType(Integer), "FirstName", GetType(String), "LastName", GetType(String), "Name", GetType(String), "RefDate", GetType(Date), "RefServiceID", GetType(Integer), "SMS", GetType(String), "TimeCreated", GetType(Date), "appt_date", GetType(Date), "appt_time", GetType(String), "client_email", GetType(String), "email", GetType(String), "emailtype", GetType(String), "enteredTime", GetType(Date), "first", GetType(String), "id", GetType(Integer), "issent", GetType(Boolean), "last", GetType(String), "recipient", GetType(String), "sdate", GetType(String), "senddate", GetType(Date), "uid", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddEmailRow(ByVal row As CertRecordRow2)
@@ -3713,7 +3724,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub AddPlainColumns()
-            AddColumns(Me, "AutoDownload", GetType(Boolean), "AutoEmpSend1", GetType(Boolean), "AutoEmpSend2", GetType(Boolean), "AutoEmpSend3", GetType(Boolean), "CheckForProd", GetType(Boolean), "DaysToSend", GetType(String), "DaysToSend2", GetType(String), "DownloadFolder", GetType(String), "EmailConfigured", GetType(Boolean), "EmpSendTime", GetType(Date), "EmpSendTime1", GetType(Date), "EmpSendTime2", GetType(Date), "EmpSendTime3", GetType(Date), "LastEmailCheck", GetType(Date), "LastUpdateCheck", GetType(Date), "SenReminder", GetType(String), "SendAfterBDay", GetType(Boolean), "SendBeforeBDay", GetType(Boolean), "SendConfirmation", GetType(Boolean), "SendLongTime", GetType(Boolean), "SendThankYou", GetType(Boolean), "SendWelcome", GetType(Boolean), "SkipUpdateCheck", GetType(Boolean), "TimerInterval", GetType(Integer), "auid", GetType(Integer), "buid", GetType(Integer), "cuid", GetType(Integer), "ltDays", GetType(Integer), "luid", GetType(Integer), "ruid", GetType(Integer), "sbDays", GetType(Integer), "scDays", GetType(Integer), "scNow", GetType(String), "skDays", GetType(Integer), "srDays", GetType(Integer), "swDays", GetType(Integer), "tuid", GetType(Integer), "wuid", GetType(Integer))
+            AddColumns(Me, "AutoDownload", GetType(Boolean), "AutoEmpSend1", GetType(Boolean), "AutoEmpSend2", GetType(Boolean), "AutoEmpSend3", GetType(Boolean), "CheckForProd", GetType(Boolean), "DaysToSend", GetType(String), "DaysToSend2", GetType(String), "DownloadFolder", GetType(String), "EmailConfigured", GetType(Boolean), "EmpSendTime", GetType(Date), "EmpSendTime1", GetType(Date), "EmpSendTime2", GetType(Date), "EmpSendTime3", GetType(Date), "ID", GetType(Integer), "LastEmailCheck", GetType(Date), "LastUpdateCheck", GetType(Date), "SenReminder", GetType(Boolean), "SendAfterBDay", GetType(Boolean), "SendBeforeBDay", GetType(Boolean), "SendConfirmation", GetType(Boolean), "SendLongTime", GetType(Boolean), "SendThankYou", GetType(Boolean), "SendWelcome", GetType(Boolean), "SkipUpdateCheck", GetType(Boolean), "TimerInterval", GetType(Integer), "auid", GetType(Integer), "bdayafterdays", GetType(Integer), "buid", GetType(Integer), "cuid", GetType(Integer), "d4appt", GetType(Boolean), "ltDays", GetType(Integer), "luid", GetType(Integer), "ruid", GetType(Integer), "sbDays", GetType(Integer), "scDays", GetType(Integer), "scNow", GetType(Boolean), "skDays", GetType(Integer), "srDays", GetType(Integer), "swDays", GetType(Integer), "tuid", GetType(Integer), "wuid", GetType(Integer))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -3823,11 +3834,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property SenReminder() As String
+        Public Property SenReminder() As Boolean
             Get
-                Return CType(Me("SenReminder"), String)
+                Return CType(Me("SenReminder"), Boolean)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Boolean)
                 Me("SenReminder") = value
             End Set
         End Property
@@ -3958,11 +3969,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property scNow() As String
+        Public Property scNow() As Boolean
             Get
-                Return CType(Me("scNow"), String)
+                Return CType(Me("scNow"), Boolean)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Boolean)
                 Me("scNow") = value
             End Set
         End Property
@@ -4045,7 +4056,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Allowps", GetType(Boolean), "AuthHost", GetType(String), "AuthLogin", GetType(Boolean), "DefaultFax", GetType(Boolean), "Email", GetType(String), "EmailPass", GetType(String), "EmailServerAddress", GetType(String), "EmailUserName", GetType(String), "Fax", GetType(String), "FaxMsg", GetType(String), "FaxPass", GetType(Boolean), "FaxSub", GetType(String), "FaxSvr", GetType(String), "ID", GetType(Integer), "LastDateReceived", GetType(Date), "LastMail", GetType(Boolean), "MailSignature", GetType(Boolean), "NetPhone", GetType(String), "Netzip", GetType(String), "OwnerID", GetType(String), "Partner", GetType(String), "Password", GetType(String), "Phone", GetType(String), "PortNumber", GetType(String), "ProcessingSMS", GetType(String), "SMTPAddress", GetType(String), "SMTPPort", GetType(String), "SmtpPass", GetType(String), "SmtpUser", GetType(String), "UseEmail", GetType(Boolean), "UsePlain", GetType(Boolean), "UseSecureEmail", GetType(Boolean), "UserName", GetType(Boolean), "UsesSSL", GetType(Boolean), "port", GetType(String), "pwd", GetType(String), "smtp", GetType(String), "user", GetType(String))
+            AddColumns(Me, "Allowps", GetType(Boolean), "AuthHost", GetType(String), "AuthLogin", GetType(Boolean), "DefaultFax", GetType(Boolean), "Email", GetType(String), "EmailPass", GetType(String), "EmailPort", GetType(Integer), "EmailServerAddress", GetType(String), "EmailUserName", GetType(String), "Fax", GetType(String), "FaxMsg", GetType(String), "FaxPass", GetType(Boolean), "FaxSub", GetType(String), "FaxSvr", GetType(String), "ID", GetType(Integer), "LastDateReceived", GetType(Date), "LastMail", GetType(Boolean), "MailSignature", GetType(Boolean), "NetPhone", GetType(String), "Netzip", GetType(String), "OwnerID", GetType(String), "Partner", GetType(String), "Password", GetType(String), "Phone", GetType(String), "PortNumber", GetType(String), "ProcessingSMS", GetType(String), "SMTPAddress", GetType(String), "SMTPPort", GetType(String), "SmtpPass", GetType(String), "SmtpUser", GetType(String), "UseEmail", GetType(Boolean), "UsePlain", GetType(Boolean), "UseSecureEmail", GetType(Boolean), "UserName", GetType(Boolean), "UsesSSL", GetType(Boolean), "automatic_login", GetType(Boolean), "port", GetType(String), "pwd", GetType(String), "smtp", GetType(String), "smtp_email_subject", GetType(String), "user", GetType(String))
         End Sub
 
         Private Sub CreateColumns()
@@ -4212,7 +4223,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "ApptDate", GetType(Date), "ApptID", GetType(Integer), "ApptType", GetType(String), "Client_ID", GetType(Integer), "CreateDate", GetType(Date), "Day_Date", GetType(Date), "EditDate", GetType(Date), "EdittedBy", GetType(String), "Emp_ID", GetType(Integer), "Facility_ID", GetType(Integer), "Facility_Name", GetType(String), "Firstin", GetType(Date), "IsPackagePart", GetType(Boolean), "IsStandingApp", GetType(Boolean), "Notes", GetType(String), "OrigEntryBy", GetType(String), "PackagePart_ID", GetType(Integer), "ParentAppt", GetType(Integer), "Service_ID", GetType(Integer), "Status", GetType(Integer), "duration", GetType(Integer), "uid", GetType(Integer))
+            AddColumns(Me, "AppDateTime", GetType(Date), "ApptDate", GetType(Date), "ApptID", GetType(Integer), "ApptType", GetType(String), "Client_ID", GetType(Integer), "CreateDate", GetType(Date), "Day_Date", GetType(Date), "EditDate", GetType(Date), "EdittedBy", GetType(String), "Emp_ID", GetType(Integer), "Facility_ID", GetType(Integer), "Facility_Name", GetType(String), "Firstin", GetType(Date), "IsPackagePart", GetType(Boolean), "IsStandingApp", GetType(Boolean), "Notes", GetType(String), "OrigEntryBy", GetType(String), "PackagePart_ID", GetType(Integer), "ParentAppt", GetType(Integer), "Service_ID", GetType(Integer), "Status", GetType(Integer), "duration", GetType(Integer), "uid", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddApptRow(ByVal row As SchemaRow)
@@ -4933,7 +4944,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "Account", GetType(Decimal), "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "AppliedToTip", GetType(Decimal), "Branch_ID", GetType(Integer), "CC", GetType(Decimal), "CCApplied", GetType(Decimal), "CCSurcharge", GetType(Decimal), "Cash", GetType(Decimal), "CashApplied", GetType(Decimal), "CashDrawer", GetType(String), "Cashier", GetType(String), "Category", GetType(Decimal), "CertID", GetType(String), "Change", GetType(Integer), "ChangeAmount", GetType(Decimal), "ChargeApplied", GetType(Decimal), "Check", GetType(Decimal), "CheckApplied", GetType(Decimal), "Client_ID", GetType(Integer), "CloseTime", GetType(String), "Coupon", GetType(Decimal), "CustID", GetType(Integer), "Customer", GetType(String), "Department", GetType(String), "Description", GetType(String), "Disc4", GetType(Decimal), "Discount", GetType(Decimal), "EntryEmployee", GetType(String), "EntryEmployeeName", GetType(String), "Gift", GetType(String), "GiftCert", GetType(Decimal), "OnAccount", GetType(Decimal), "OpenEmployee", GetType(Date), "OpenTime", GetType(Integer), "OtherApplied", GetType(Decimal), "PCopy", GetType(String), "Points", GetType(Decimal), "PointsUsed", GetType(Decimal), "PrePaidAmt", GetType(Integer), "PrePayment", GetType(Decimal), "PrepayUsed", GetType(Decimal), "ReferenceID", GetType(String), "SortDate", GetType(Date), "Surcharge", GetType(Decimal), "TenderType", GetType(String), "Tendered", GetType(Decimal), "TicketNumber", GetType(String), "TipTotal", GetType(Integer), "Tips", GetType(Decimal), "Total", GetType(Decimal), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnNum", GetType(Integer), "TxnType", GetType(Integer), "UpdateTime", GetType(String), "VoucherApplied", GetType(Decimal), "WebStat", GetType(String))
+            AddColumns(Me, "Account", GetType(Decimal), "Acct", GetType(String), "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "AppliedToTip", GetType(Decimal), "AuthCode", GetType(String), "Branch_ID", GetType(Integer), "CC", GetType(Decimal), "CCApplied", GetType(Decimal), "CCSurcharge", GetType(Decimal), "Cardnumber", GetType(String), "Cash", GetType(Decimal), "CashApplied", GetType(Decimal), "CashDrawer", GetType(String), "Cashier", GetType(String), "Category", GetType(Decimal), "CertID", GetType(String), "Change", GetType(Integer), "ChangeAmount", GetType(Decimal), "ChargeApplied", GetType(Decimal), "Check", GetType(Decimal), "CheckApplied", GetType(Decimal), "Client_ID", GetType(Integer), "CloseTime", GetType(String), "Comments", GetType(String), "Coupon", GetType(Decimal), "CustID", GetType(Integer), "Customer", GetType(String), "Department", GetType(String), "Description", GetType(String), "Disc4", GetType(Decimal), "Discount", GetType(Decimal), "EntryEmployee", GetType(String), "EntryEmployeeName", GetType(String), "Gift", GetType(String), "GiftCert", GetType(Decimal), "OnAccount", GetType(Decimal), "OpenEmployee", GetType(Date), "OpenTime", GetType(Integer), "OtherApplied", GetType(Decimal), "PCopy", GetType(String), "PTerminal", GetType(String), "Password", GetType(String), "Points", GetType(Decimal), "PointsUsed", GetType(Decimal), "PrePaid", GetType(Integer), "PrePaidAmt", GetType(Integer), "PrePayment", GetType(Decimal), "PrepayUsed", GetType(Decimal), "ReferenceID", GetType(String), "SortDate", GetType(Date), "Surcharge", GetType(Decimal), "TenderType", GetType(String), "Tendered", GetType(Decimal), "TicketNumber", GetType(String), "Tip", GetType(Boolean), "TipTotal", GetType(Integer), "Tips", GetType(Decimal), "Total", GetType(Decimal), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnNum", GetType(Integer), "TxnTime", GetType(Date), "TxnType", GetType(Integer), "Txn_PayClientID", GetType(Integer), "UpdateTime", GetType(String), "VoucherApplied", GetType(Decimal), "WebStat", GetType(String))
         End Sub
 
         Public ReadOnly Property TxnIDColumn() As Global.System.Data.DataColumn
@@ -5222,7 +5233,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "ApptFoot", GetType(String), "ApptHead", GetType(String), "AutoPrint", GetType(Boolean), "ComPort", GetType(String), "ComputerName", GetType(String), "ConnectionID", GetType(Integer), "Copies", GetType(Integer), "CopyCount", GetType(Integer), "CreditReceiptFooter", GetType(Byte()), "Footer", GetType(String), "ForcePage", GetType(Boolean), "HasCashDrawer", GetType(Boolean), "HasDrawer", GetType(Boolean), "HasPrinter", GetType(Boolean), "HasSerialCash", GetType(Boolean), "Header", GetType(String), "IsPos58", GetType(Boolean), "LogoAlign", GetType(Integer), "LogoFile", GetType(String), "LogoHeight", GetType(Decimal), "LogoWidth", GetType(String), "NextAppt", GetType(Boolean), "NextApptFooter", GetType(String), "NextApptHeader", GetType(String), "POS58", GetType(Boolean), "POS582", GetType(Boolean), "PrintLogo", GetType(Boolean), "PrinterName", GetType(Boolean), "ReceiptFooter", GetType(String), "ReceiptFooterMessage", GetType(String), "ReceiptHeader", GetType(String), "ReceiptWidth", GetType(Boolean), "Sequence", GetType(String), "ShowCompanyName", GetType(Boolean), "ShowNextAppt", GetType(Boolean), "Upsell", GetType(String))
+            AddColumns(Me, "ApptFoot", GetType(String), "ApptHead", GetType(String), "AutoPrint", GetType(Boolean), "ComPort", GetType(String), "ComputerName", GetType(String), "ConnectionID", GetType(Integer), "Copies", GetType(Integer), "CopyCount", GetType(Integer), "CreditReceiptFooter", GetType(Byte()), "Footer", GetType(String), "ForcePage", GetType(Boolean), "HasCashDrawer", GetType(Boolean), "HasDrawer", GetType(Boolean), "HasPrinter", GetType(Boolean), "HasSerialCash", GetType(Boolean), "Header", GetType(String), "IsPos58", GetType(Boolean), "LogoAlign", GetType(Integer), "LogoFile", GetType(String), "LogoHeight", GetType(Decimal), "LogoWidth", GetType(String), "NextAppt", GetType(Boolean), "NextApptFooter", GetType(String), "NextApptHeader", GetType(String), "POS58", GetType(Boolean), "POS582", GetType(Boolean), "PrintLogo", GetType(Boolean), "PrinterName", GetType(String), "ReceiptFooter", GetType(String), "ReceiptFooterMessage", GetType(String), "ReceiptHeader", GetType(String), "ReceiptWidth", GetType(Boolean), "Sequence", GetType(String), "ShowCompanyName", GetType(Boolean), "ShowNextAppt", GetType(Boolean), "Upsell", GetType(String))
         End Sub
 
     End Class
@@ -5396,11 +5407,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property PrinterName() As Boolean
+        Public Property PrinterName() As String
             Get
-                Return CType(Me("PrinterName"), Boolean)
+                Return CType(Me("PrinterName"), String)
             End Get
-            Set(ByVal value As Boolean)
+            Set(ByVal value As String)
                 Me("PrinterName") = value
             End Set
         End Property
@@ -5483,7 +5494,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Addition_ID", GetType(Integer), "ApptDate", GetType(Date), "Emp_ID", GetType(Integer), "Notes", GetType(String), "SchType", GetType(String), "StartDate", GetType(Date), "duration", GetType(Integer), "uid", GetType(Integer))
+            AddColumns(Me, "Addition_ID", GetType(Integer), "ApptDate", GetType(Date), "Appt_Type", GetType(String), "Emp_ID", GetType(Integer), "Notes", GetType(String), "SchType", GetType(Integer), "StartDate", GetType(Date), "Status", GetType(String), "duration", GetType(Integer), "uid", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddEmpScheduleRow(ByVal row As CertRecordRow3)
@@ -5530,11 +5541,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property SchType() As String
+        Public Property SchType() As Integer
             Get
-                Return CType(Me("SchType"), String)
+                Return CType(Me("SchType"), Integer)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Integer)
                 Me("SchType") = value
             End Set
         End Property
@@ -5590,7 +5601,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Amount", GetType(Decimal), "AmountIn", GetType(Decimal), "AmountOut", GetType(Decimal), "AuthCode", GetType(String), "CC", GetType(Decimal), "Cash", GetType(Decimal), "Check", GetType(Decimal), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Code", GetType(Integer), "CodeName", GetType(String), "Date", GetType(Date), "Emp_ID", GetType(Integer), "ID", GetType(Integer), "Operation", GetType(String), "Reason", GetType(String), "ReferenceID", GetType(String), "cid", GetType(Integer))
+            AddColumns(Me, "Amount", GetType(Decimal), "AmountIn", GetType(Decimal), "AmountOut", GetType(Decimal), "AmountPOA", GetType(Decimal), "AuthCode", GetType(String), "CC", GetType(Decimal), "Cash", GetType(Decimal), "Check", GetType(Decimal), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Code", GetType(Integer), "CodeName", GetType(String), "Date", GetType(Date), "Emp_ID", GetType(Integer), "ID", GetType(Integer), "InternalUseOnly", GetType(String), "Operation", GetType(String), "Reason", GetType(String), "ReceiptNo", GetType(String), "ReferenceID", GetType(String), "UID", GetType(Integer), "cashref", GetType(String), "chkn", GetType(String), "cid", GetType(Integer), "closedate", GetType(Date))
         End Sub
 
     End Class
@@ -5743,7 +5754,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitCertificateColumns()
-            AddColumns(Me, "DOW", GetType(Integer), "DayOff", GetType(String), "EmpId", GetType(Integer), "Emp_ID", GetType(Integer), "EndMin", GetType(String), "StartMin", GetType(String))
+            AddColumns(Me, "DOW", GetType(Integer), "DayOff", GetType(Boolean), "EmpId", GetType(Integer), "Emp_ID", GetType(Integer), "EndMin", GetType(String), "StartMin", GetType(String))
         End Sub
 
     End Class
@@ -5764,11 +5775,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property DayOff() As String
+        Public Property DayOff() As Boolean
             Get
-                Return CType(Me("DayOff"), String)
+                Return CType(Me("DayOff"), Boolean)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Boolean)
                 Me("DayOff") = value
             End Set
         End Property
@@ -5824,7 +5835,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "ClockTime", GetType(Date), "ClockTimeIsNull", GetType(Date), "EmpName", GetType(String), "Emp_ID", GetType(Integer), "INorOut", GetType(String), "InTime", GetType(Date), "OUTuid", GetType(Integer), "OUTuidIsNull", GetType(String), "OutTime", GetType(Date), "OutTimeIsNull", GetType(Date), "TotalTime", GetType(Integer), "TotalTimeDisplay", GetType(Date), "uid", GetType(Integer), "uidIsNull", GetType(String))
+            AddColumns(Me, "ClockTime", GetType(Date), "EmpName", GetType(String), "Emp_ID", GetType(Integer), "INorOut", GetType(String), "InTime", GetType(Date), "OUTuid", GetType(Integer), "OutTime", GetType(Date), "TotalTime", GetType(Integer), "TotalTimeDisplay", GetType(String), "uid", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddEmpTimeClockRow(ByVal row As ValroLixRow3)
@@ -5850,15 +5861,6 @@ Partial Public Class SolvaRexDataSet
             End Get
             Set(ByVal value As Date)
                 Me("ClockTime") = value
-            End Set
-        End Property
-
-        Public Property ClockTimeIsNull() As Date
-            Get
-                Return CType(Me("ClockTimeIsNull"), Date)
-            End Get
-            Set(ByVal value As Date)
-                Me("ClockTimeIsNull") = value
             End Set
         End Property
 
@@ -5907,30 +5909,12 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property OUTuidIsNull() As String
-            Get
-                Return CType(Me("OUTuidIsNull"), String)
-            End Get
-            Set(ByVal value As String)
-                Me("OUTuidIsNull") = value
-            End Set
-        End Property
-
         Public Property OutTime() As Date
             Get
                 Return CType(Me("OutTime"), Date)
             End Get
             Set(ByVal value As Date)
                 Me("OutTime") = value
-            End Set
-        End Property
-
-        Public Property OutTimeIsNull() As Date
-            Get
-                Return CType(Me("OutTimeIsNull"), Date)
-            End Get
-            Set(ByVal value As Date)
-                Me("OutTimeIsNull") = value
             End Set
         End Property
 
@@ -5943,11 +5927,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property TotalTimeDisplay() As Date
+        Public Property TotalTimeDisplay() As String
             Get
-                Return CType(Me("TotalTimeDisplay"), Date)
+                Return CType(Me("TotalTimeDisplay"), String)
             End Get
-            Set(ByVal value As Date)
+            Set(ByVal value As String)
                 Me("TotalTimeDisplay") = value
             End Set
         End Property
@@ -5961,21 +5945,24 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property uidIsNull() As String
-            Get
-                Return CType(Me("uidIsNull"), String)
-            End Get
-            Set(ByVal value As String)
-                Me("uidIsNull") = value
-            End Set
-        End Property
-
         Public Function IsClockTimeNull() As Boolean
             Return Me.IsNull("ClockTime")
         End Function
 
+        Public Function IsOUTuidNull() As Boolean
+            Return Me.IsNull("OUTuid")
+        End Function
+
+        Public Function IsOutTimeNull() As Boolean
+            Return Me.IsNull("OutTime")
+        End Function
+
         Public Function IsTotalTimeNull() As Boolean
             Return Me.IsNull("TotalTime")
+        End Function
+
+        Public Function IsuidNull() As Boolean
+            Return Me.IsNull("uid")
         End Function
 
     End Class
@@ -6444,7 +6431,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub AddPlainColumns()
-            AddColumns(Me, "ActualCheckin", GetType(Decimal), "Addinfo", GetType(String), "BoothIn", GetType(Decimal), "C1000000_IN", GetType(Decimal), "C1000000_OUT", GetType(Decimal), "C100000_IN", GetType(Decimal), "C10000_IN", GetType(Decimal), "C1000_IN", GetType(Decimal), "C1000_OUT", GetType(Decimal), "C100_IN", GetType(Decimal), "C100_OUT", GetType(Decimal), "C10_OUT", GetType(Decimal), "CCIn", GetType(Decimal), "CCSurcharge", GetType(Decimal), "CashDrawerClose", GetType(Decimal), "CashIn", GetType(Decimal), "CashOut", GetType(Decimal), "CashSheetClosing", GetType(String), "CashSheetOpening", GetType(String), "CashTotal", GetType(Decimal), "CcChk", GetType(Decimal), "CcFee", GetType(Decimal), "CcTotal", GetType(Decimal), "CertSales", GetType(Decimal), "CheckIn", GetType(Decimal), "CheckOut", GetType(Decimal), "ChecksTotal", GetType(Decimal), "CloseDate", GetType(Date), "Closed", GetType(Boolean), "CreditCardIn", GetType(Decimal), "ECash_IN", GetType(Decimal), "EndAmount", GetType(Decimal), "EodDate", GetType(String), "ExpectedTips", GetType(Decimal), "GiftCardsSold", GetType(Decimal), "ID", GetType(Integer), "IsComplete", GetType(Boolean), "LoyCardsSold", GetType(Decimal), "NewCashIn", GetType(Decimal), "OnAccountIn", GetType(Decimal), "OpenAmount", GetType(Decimal), "OpenDate", GetType(Date), "OpeningBalance", GetType(Decimal), "OtherAdvance", GetType(Decimal), "PettyCashIn", GetType(Decimal), "PettyCashOut", GetType(Decimal), "PointsIn", GetType(Decimal), "Reconciled", GetType(Boolean), "RetailTax", GetType(Decimal), "RetailsTotal", GetType(Decimal), "SalaryPayout", GetType(Decimal), "ServiceTax", GetType(Decimal), "ServicesTotal", GetType(Decimal), "Tips", GetType(Decimal), "TipsIn", GetType(Decimal), "TotalIn", GetType(Decimal), "VendorSales", GetType(Decimal))
+            AddColumns(Me, "ActualCheckin", GetType(Decimal), "Addinfo", GetType(String), "BoothIn", GetType(Decimal), "C1000000_IN", GetType(Decimal), "C1000000_OUT", GetType(Decimal), "C100000_IN", GetType(Decimal), "C10000_IN", GetType(Decimal), "C1000_IN", GetType(Decimal), "C1000_OUT", GetType(Decimal), "C100_IN", GetType(Decimal), "C100_OUT", GetType(Decimal), "C10_OUT", GetType(Decimal), "CCIn", GetType(Decimal), "CCSurcharge", GetType(Decimal), "CashDrawerClose", GetType(Decimal), "CashDrawerMgtID", GetType(Integer), "CashIn", GetType(Decimal), "CashOut", GetType(Decimal), "CashSheetClosing", GetType(String), "CashSheetOpening", GetType(String), "CashTotal", GetType(Decimal), "CcChk", GetType(Decimal), "CcFee", GetType(Decimal), "CcTotal", GetType(Decimal), "CertSales", GetType(Decimal), "CheckIn", GetType(Decimal), "CheckOut", GetType(Decimal), "ChecksTotal", GetType(Decimal), "Client_ID", GetType(Integer), "CloseDate", GetType(Date), "Closed", GetType(Boolean), "Code", GetType(Integer), "CreditCardIn", GetType(Decimal), "DirtyCount", GetType(Decimal), "DrawerCount", GetType(Decimal), "ECash_IN", GetType(Decimal), "EndAmount", GetType(Decimal), "EnvelopeAmt", GetType(Decimal), "EodDate", GetType(String), "ExpectedTips", GetType(Decimal), "ExpectedTx", GetType(String), "GiftCardsSold", GetType(Decimal), "ID", GetType(Integer), "IsComplete", GetType(Boolean), "LoyCardsSold", GetType(Decimal), "NewCashIn", GetType(Decimal), "OnAccountIn", GetType(Decimal), "OpBy", GetType(String), "OpenAmount", GetType(Decimal), "OpenDate", GetType(Date), "OpeningBalance", GetType(Decimal), "OtherAdvance", GetType(Decimal), "Payment", GetType(Boolean), "PettyCashIn", GetType(Decimal), "PettyCashOut", GetType(Decimal), "PointsIn", GetType(Decimal), "Reconciled", GetType(Boolean), "RetailTax", GetType(Decimal), "RetailsTotal", GetType(Decimal), "SalaryPayout", GetType(Decimal), "SalesImported", GetType(String), "ServiceTax", GetType(Decimal), "ServicesTotal", GetType(Decimal), "Tips", GetType(Decimal), "TipsIn", GetType(Decimal), "TotalIn", GetType(Decimal), "Value", GetType(Integer), "VendorSales", GetType(Decimal))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -7113,7 +7100,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub BindColumns()
-            AddColumns(Me, "DispOrder", GetType(Integer), "Facility_ID", GetType(Integer), "Name", GetType(String), "Salon_ID", GetType(Integer))
+            AddColumns(Me, "DispOrder", GetType(Integer), "Fac_ID", GetType(Integer), "Facility_ID", GetType(Integer), "Name", GetType(String), "Salon_ID", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddFacilityRow(ByVal row As ItemRecord)
@@ -7204,7 +7191,7 @@ Partial Public Class SolvaRexDataSet
         Inherits TypedTable(Of CertificateRow14)
 
         Public Sub New()
-            Me.TableName = "PO"
+            Me.TableName = "POMaster"
             Me.InitColumns()
         End Sub
 
@@ -7214,7 +7201,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "PO_ID", GetType(Integer), "org_id", GetType(Integer))
+            AddColumns(Me, "Address", GetType(String), "Amount", GetType(Integer), "DateClosed", GetType(Date), "DueDate", GetType(Date), "Id", GetType(Integer), "PODate", GetType(Date), "PONumber", GetType(String), "PO_ID", GetType(Integer), "QuantityReceived", GetType(Integer), "Shipping", GetType(Decimal), "Vendor", GetType(String), "org_id", GetType(Integer))
         End Sub
 
     End Class
@@ -7260,7 +7247,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub BindColumns()
-            AddColumns(Me, "Description", GetType(String), "ExtendedPrice", GetType(Decimal), "IsRowDeleted", GetType(Boolean), "PO_ID", GetType(Integer), "Part_Number", GetType(String), "Price", GetType(Decimal), "QtyOrdered", GetType(Decimal), "QtyReceived", GetType(Decimal), "Retail_ID", GetType(Integer))
+            AddColumns(Me, "Description", GetType(String), "ExtendedPrice", GetType(Decimal), "IsActive", GetType(Boolean), "IsRowDeleted", GetType(Boolean), "POItem_ID", GetType(Integer), "PO_ID", GetType(Integer), "Part_Number", GetType(String), "Price", GetType(Decimal), "QtyOrdered", GetType(Decimal), "QtyReceived", GetType(Decimal), "Retail_ID", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddPOItemRow(ByVal row As CertificateInfoRow)
@@ -7497,7 +7484,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Address", GetType(String), "CellPhone", GetType(String), "Email", GetType(String), "Id", GetType(Integer), "Name", GetType(String), "Notes", GetType(String), "OnRolodex", GetType(Boolean), "Phone", GetType(String), "Vendor", GetType(String), "VendorListOnly", GetType(Boolean), "Vendor_ID", GetType(Integer), "Vendor_UID", GetType(Integer), "Website", GetType(String))
+            AddColumns(Me, "Address", GetType(String), "CellPhone", GetType(String), "Email", GetType(String), "Id", GetType(Integer), "Inactive", GetType(Boolean), "Master", GetType(Boolean), "Name", GetType(String), "Notes", GetType(String), "OnRolodex", GetType(Boolean), "Phone", GetType(String), "Vendor", GetType(String), "VendorListOnly", GetType(Boolean), "Vendor_ID", GetType(Integer), "Vendor_UID", GetType(Integer), "Website", GetType(String))
         End Sub
 
         Public Overloads Sub AddVendorRow(ByVal row As CertificateRow15)
@@ -7620,7 +7607,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "Amount", GetType(Decimal), "Commision", GetType(Boolean), "Count", GetType(Integer), "Description", GetType(String), "ExpirationMonths", GetType(Integer), "IsTimedService", GetType(Boolean), "ServiceID", GetType(Integer), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "WaitPeriod", GetType(Integer), "id", GetType(Integer))
+            AddColumns(Me, "Amount", GetType(Decimal), "Commision", GetType(Boolean), "Count", GetType(Integer), "Description", GetType(String), "ExpirationMonths", GetType(Integer), "IsTimedService", GetType(Boolean), "PrePaysID", GetType(Integer), "ServiceID", GetType(Integer), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "WaitPeriod", GetType(Integer), "id", GetType(Integer))
         End Sub
 
     End Class
@@ -7765,7 +7752,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitializeColumnAccessors()
-            AddColumns(Me, "Balance", GetType(Decimal), "Client_ID", GetType(Integer), "Comments", GetType(String), "CustomerID", GetType(Integer), "Description", GetType(String), "ExpDate", GetType(Date), "Expire", GetType(String), "LastDate", GetType(Date), "PrePaySalesID", GetType(Integer), "PrePaySales_ID", GetType(Integer), "PrePay_Number", GetType(String), "PrePaysID", GetType(Integer), "Price", GetType(Decimal), "Renewal", GetType(String), "ServiceQty", GetType(Integer), "Service_ID", GetType(Integer), "Tax", GetType(Decimal), "Taxable", GetType(Boolean), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "UnitPrice", GetType(Decimal), "WaitHours", GetType(Decimal))
+            AddColumns(Me, "Balance", GetType(Decimal), "Client_ID", GetType(Integer), "Comments", GetType(String), "CustomerID", GetType(Integer), "Description", GetType(String), "Exchange_Rate", GetType(Decimal), "ExpDate", GetType(Date), "Expire", GetType(String), "LastDate", GetType(Date), "PrePayNumber", GetType(String), "PrePaySalesID", GetType(Integer), "PrePaySales_ID", GetType(Integer), "PrePay_Number", GetType(String), "PrePaysID", GetType(Integer), "Price", GetType(Decimal), "Renewal", GetType(String), "ServiceCount", GetType(Integer), "ServiceQty", GetType(Integer), "Service_ID", GetType(Integer), "Service_Number", GetType(String), "Sextype", GetType(String), "Tax", GetType(Decimal), "Taxable", GetType(Boolean), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "UnitPrice", GetType(Decimal), "WaitHours", GetType(Decimal), "sbPrePaysID", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddPrePaySalesRow(ByVal row As CertificateRow17)
@@ -8039,7 +8026,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Amount", GetType(Decimal), "BackBarID", GetType(Integer), "Cost", GetType(Integer), "CreateDate", GetType(Date), "CreateEmpID", GetType(String), "Customer", GetType(String), "Emp_ID", GetType(Integer), "Qty", GetType(Integer), "RetailID", GetType(Integer), "Retail_ID", GetType(Integer), "SoldByEmp", GetType(String), "TranDate", GetType(Date), "TranType", GetType(String), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "WholesaleCost", GetType(Boolean))
+            AddColumns(Me, "Amount", GetType(Decimal), "BackBarID", GetType(Integer), "Cost", GetType(Decimal), "CreateDate", GetType(Date), "CreateEmpID", GetType(String), "Customer", GetType(String), "Emp_ID", GetType(Integer), "Qty", GetType(Integer), "RetailID", GetType(Integer), "Retail_ID", GetType(Integer), "SoldByEmp", GetType(String), "TranDate", GetType(Date), "TranType", GetType(String), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "WholesaleCost", GetType(Decimal))
         End Sub
 
         Public Overloads Sub AddBackBarTxnLineRow(ByVal row As CertificateRow18)
@@ -8059,11 +8046,11 @@ Partial Public Class SolvaRexDataSet
             MyBase.New(rb)
         End Sub
 
-        Public Property Cost() As Integer
+        Public Property Cost() As Decimal
             Get
-                Return CType(Me("Cost"), Integer)
+                Return CType(Me("Cost"), Decimal)
             End Get
-            Set(ByVal value As Integer)
+            Set(ByVal value As Decimal)
                 Me("Cost") = value
             End Set
         End Property
@@ -8131,11 +8118,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property WholesaleCost() As Boolean
+        Public Property WholesaleCost() As Decimal
             Get
-                Return CType(Me("WholesaleCost"), Boolean)
+                Return CType(Me("WholesaleCost"), Decimal)
             End Get
-            Set(ByVal value As Boolean)
+            Set(ByVal value As Decimal)
                 Me("WholesaleCost") = value
             End Set
         End Property
@@ -8449,7 +8436,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Amount", GetType(Decimal), "Name", GetType(String), "PricingLevel", GetType(String), "Service_ID", GetType(Integer), "UID", GetType(Integer))
+            AddColumns(Me, "Amount", GetType(Decimal), "Name", GetType(String), "PricingLevel", GetType(Integer), "Service_ID", GetType(Integer), "UID", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddServicePriceLevelRow(ByVal row As CertRow4)
@@ -8487,11 +8474,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property PricingLevel() As String
+        Public Property PricingLevel() As Integer
             Get
-                Return CType(Me("PricingLevel"), String)
+                Return CType(Me("PricingLevel"), Integer)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Integer)
                 Me("PricingLevel") = value
             End Set
         End Property
@@ -8556,7 +8543,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "ADDRESS", GetType(String), "APPT_DATE", GetType(Date), "APPT_EMP", GetType(String), "APPT_FNAME", GetType(String), "APPT_ID", GetType(Integer), "APPT_LNAME", GetType(String), "APPT_NAME", GetType(String), "APPT_TIME", GetType(String), "AREA_CODE1", GetType(String), "AREA_CODE2", GetType(String), "ApptReqDate", GetType(Date), "City", GetType(String), "Client_ID", GetType(Integer), "EMAIL_ADDR", GetType(String), "EMP_ID", GetType(Integer), "FullAddress", GetType(String), "HM_PHONE1", GetType(String), "ID", GetType(Integer), "OTH_PHONE", GetType(String), "STATE", GetType(String), "Service_Desc", GetType(String), "Service_ID", GetType(Integer), "StatImage", GetType(Byte()), "StatMsg", GetType(String), "StatValue", GetType(Integer), "rtm", GetType(String), "zip", GetType(String))
+            AddColumns(Me, "ADDRESS", GetType(String), "APPT_DATE", GetType(Date), "APPT_EMP", GetType(String), "APPT_FNAME", GetType(String), "APPT_ID", GetType(Integer), "APPT_LNAME", GetType(String), "APPT_NAME", GetType(String), "APPT_NOTE1", GetType(String), "APPT_TIME", GetType(String), "AREA_CODE1", GetType(String), "AREA_CODE2", GetType(String), "ApptReqDate", GetType(Date), "City", GetType(String), "Client_ID", GetType(Integer), "EMAIL_ADDR", GetType(String), "EMP_ID", GetType(Integer), "FullAddress", GetType(String), "HM_PHONE1", GetType(String), "ID", GetType(Integer), "OTH_PHONE", GetType(String), "RTS", GetType(Boolean), "STATE", GetType(String), "Service_Desc", GetType(String), "Service_ID", GetType(Integer), "StatImage", GetType(Byte()), "StatMsg", GetType(String), "StatValue", GetType(Integer), "connected", GetType(Boolean), "deleted", GetType(Boolean), "load", GetType(Boolean), "rtm", GetType(String), "zip", GetType(String))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -8832,7 +8819,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub AddPlainColumns()
-            AddColumns(Me, "Active", GetType(Boolean), "BirthDate_Offset", GetType(String), "Client_Type", GetType(Integer), "DateFrom", GetType(String), "DateTo", GetType(String), "Description", GetType(String), "Emp_ID", GetType(String), "FirstVisit_Offset", GetType(Decimal), "LastVisit_Offset", GetType(Decimal), "Multi_Visit", GetType(String), "RecId", GetType(Integer), "StartDate", GetType(Date), "Type_Name", GetType(String))
+            AddColumns(Me, "Active", GetType(Boolean), "BeBack_Date", GetType(Date), "BirthDate_Offset", GetType(String), "Client_Type", GetType(Integer), "DateFrom", GetType(String), "DateTo", GetType(String), "Description", GetType(String), "Emp_ID", GetType(String), "FirstVisit_Offset", GetType(Decimal), "LastVisit_Offset", GetType(Decimal), "Multi_Visit", GetType(String), "ReEval_Period", GetType(String), "RecId", GetType(Integer), "Set_BirthDate", GetType(Date), "StartDate", GetType(Date), "Type_ID", GetType(Integer), "Type_Name", GetType(String))
         End Sub
 
         Public Overrides Sub EndInit()
@@ -8877,7 +8864,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub BindColumns()
-            AddColumns(Me, "Amount", GetType(Decimal), "Client_ID", GetType(Integer), "Department", GetType(String), "PaymentType", GetType(Boolean), "Points", GetType(Decimal), "TicketNumber", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnID2", GetType(Integer), "WebStat", GetType(String))
+            AddColumns(Me, "Amount", GetType(Decimal), "Client_ID", GetType(Integer), "Department", GetType(String), "PaymentType", GetType(Boolean), "Points", GetType(Decimal), "TicketNumber", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnID2", GetType(Integer), "WebStat", GetType(String), "cadd1", GetType(String), "caddr", GetType(String), "client", GetType(String), "dept", GetType(String), "deptt", GetType(String))
         End Sub
 
         Public Overloads Sub AddTokensRow(ByVal row As CertChangeRow)
@@ -9476,7 +9463,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub BindColumns()
-            AddColumns(Me, "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "Balance", GetType(Decimal), "Branch_ID", GetType(Integer), "CertID", GetType(String), "CertTranID", GetType(Integer), "Cert_ID", GetType(Integer), "ClientCode", GetType(String), "ClientID", GetType(Integer), "Client_ID", GetType(Integer), "Description", GetType(String), "EmpCode", GetType(String), "Fname", GetType(String), "IDAddress", GetType(Integer), "IDMember", GetType(Integer), "IDX", GetType(Integer), "Lname", GetType(String), "Notes", GetType(String), "PaymentType", GetType(Boolean), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Remarks", GetType(Integer), "TranID", GetType(Integer), "TransDate", GetType(Date), "TransDetail_ID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer))
+            AddColumns(Me, "Account", GetType(Decimal), "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "Balance", GetType(Decimal), "Branch_ID", GetType(Integer), "CertID", GetType(String), "CertTranID", GetType(Integer), "Cert_ID", GetType(Integer), "ClientCode", GetType(String), "ClientID", GetType(Integer), "Client_ID", GetType(Integer), "Description", GetType(String), "EmpCode", GetType(String), "Fname", GetType(String), "IDAddress", GetType(Integer), "IDMember", GetType(Integer), "IDX", GetType(Integer), "Lname", GetType(String), "Notes", GetType(String), "PaymentType", GetType(Boolean), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Remarks", GetType(Integer), "SaleDate", GetType(Date), "TranID", GetType(Integer), "TransDate", GetType(Date), "TransDetail_ID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "id", GetType(Integer), "line2", GetType(String))
         End Sub
 
         Public Overloads Sub AddTransactionsRow(ByVal row As CertificateRow23)
@@ -9638,7 +9625,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Group_ID", GetType(Integer), "Service_ID", GetType(Integer), "sequence", GetType(String))
+            AddColumns(Me, "Group_ID", GetType(Integer), "ID", GetType(Integer), "Service_ID", GetType(Integer), "sequence", GetType(Integer))
         End Sub
 
     End Class
@@ -9668,11 +9655,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property sequence() As String
+        Public Property sequence() As Integer
             Get
-                Return CType(Me("sequence"), String)
+                Return CType(Me("sequence"), Integer)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Integer)
                 Me("sequence") = value
             End Set
         End Property
@@ -9749,7 +9736,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "ID", GetType(Integer))
+            AddColumns(Me, "ID", GetType(Integer), "SmsDescription", GetType(String), "SmsMsg", GetType(String))
         End Sub
 
     End Class

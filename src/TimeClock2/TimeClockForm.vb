@@ -133,10 +133,10 @@ Public Class TimeClockForm
         For Each DetailRow In SolvaRex.EmpTimeClock.Rows
             If DetailRow.RowState <> DataRowState.Deleted Then 'CHECK FOR DELETED ROWS WHICH WOULD CAUSE A CRASH HERE
                 ' A null key is treated as 0, meaning a new punch.
-                If DetailRow.uidIsNull Then DetailRow.uid = 0
+                If DetailRow.IsuidNull() Then DetailRow.uid = 0
 
-                If DetailRow.OUTuidIsNull Then DetailRow.OUTuid = 0
-                If Not DetailRow.ClockTimeIsNull Then
+                If DetailRow.IsOUTuidNull() Then DetailRow.OUTuid = 0
+                If Not DetailRow.IsClockTimeNull() Then
 
                     If DetailRow.uid = 0 Then
                         EditRow = myDB.EmpTimeClock.NewEmpTimeClockRow
@@ -155,7 +155,7 @@ Public Class TimeClockForm
                     EditRow.INorOut = "In"
 
                 End If
-                If Not DetailRow.OutTimeIsNull Then
+                If Not DetailRow.IsOutTimeNull() Then
 
                     If DetailRow.OUTuid = 0 Then
                         EditRow = myDB.EmpTimeClock.NewEmpTimeClockRow

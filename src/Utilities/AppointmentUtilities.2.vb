@@ -377,14 +377,14 @@ Partial Module AppointmentUtilities
 
 
     Public Function LoadCustomerData(ByVal clientId As Integer) As SolvaRex.SolvaRexDataSet
-        Dim customerData As SolvaRex.SolvaRexDataSet = DataAccess.DatabaseHelper.FillPbDataSet(bk.CertSqlBuilder.BuildCustomerSql(clientId), "GiftCert")
+        Dim customerData As SolvaRex.SolvaRexDataSet = DataAccess.DatabaseHelper.FillPbDataSet(bk.CertSqlBuilder.BuildCustomerSql(clientId), "CertQuery")
         Return customerData
     End Function
 
 
     Public Function GetCustomerValue(ByVal clientId As Integer) As Object
         Dim result As Object
-        Dim customerData As SolvaRex.SolvaRexDataSet = DataAccess.DatabaseHelper.FillPbDataSet(bk.CertSqlBuilder.BuildCustomerSql(clientId), "GiftCert")
+        Dim customerData As SolvaRex.SolvaRexDataSet = DataAccess.DatabaseHelper.FillPbDataSet(bk.CertSqlBuilder.BuildCustomerSql(clientId), "CertQuery")
         Return result
     End Function
 
@@ -466,7 +466,7 @@ Partial Module AppointmentUtilities
         Dim customerData As SolvaRex.SolvaRexDataSet
         Dim sql As String
         sql = bk.CertSqlBuilder.BuildCustomerCodeSql(clientId)
-        customerData = DataAccess.DatabaseHelper.FillPbDataSet(sql, "GiftCert")
+        customerData = DataAccess.DatabaseHelper.FillPbDataSet(sql, "CertQuery")
         Return customerData
     End Function
 

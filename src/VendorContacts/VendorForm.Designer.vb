@@ -346,14 +346,14 @@ Partial Class VendorForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=Data\SolvaRex.accdb"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'VendorDataAdapter
         '
         Me.VendorDataAdapter.DeleteCommand = Me.OleDbDeleteCommand1
         Me.VendorDataAdapter.InsertCommand = Me.OleDbInsertCommand1
         Me.VendorDataAdapter.SelectCommand = Me.OleDbSelectCommand1
-        Me.VendorDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Vendor", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Id", "Id"), New System.Data.Common.DataColumnMapping("Name", "Name"), New System.Data.Common.DataColumnMapping("Address", "Address"), New System.Data.Common.DataColumnMapping("Phone", "Phone"), New System.Data.Common.DataColumnMapping("CellPhone", "CellPhone"), New System.Data.Common.DataColumnMapping("Email", "Email"), New System.Data.Common.DataColumnMapping("Notes", "Notes"), New System.Data.Common.DataColumnMapping("Website", "Website"), New System.Data.Common.DataColumnMapping("OnRolodex", "OnRolodex"), New System.Data.Common.DataColumnMapping("VendorListOnly", "VendorListOnly")})})
+        Me.VendorDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Vendor", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Vendor_ID", "Id"), New System.Data.Common.DataColumnMapping("Name", "Name"), New System.Data.Common.DataColumnMapping("Address", "Address"), New System.Data.Common.DataColumnMapping("Phone", "Phone"), New System.Data.Common.DataColumnMapping("CellPhone", "CellPhone"), New System.Data.Common.DataColumnMapping("Email", "Email"), New System.Data.Common.DataColumnMapping("Notes", "Notes"), New System.Data.Common.DataColumnMapping("Website", "Website"), New System.Data.Common.DataColumnMapping("OnRolodex", "OnRolodex"), New System.Data.Common.DataColumnMapping("VendorListOnly", "VendorListOnly")})})
         Me.VendorDataAdapter.UpdateCommand = Me.OleDbUpdateCommand1
         '
         'OleDbDeleteCommand1
@@ -371,7 +371,7 @@ Partial Class VendorForm
         '
         'OleDbSelectCommand1
         '
-        Me.OleDbSelectCommand1.CommandText = "SELECT Id, Name, Address, Phone, CellPhone, Email, Notes, Website, OnRolodex, Ve" & _
+        Me.OleDbSelectCommand1.CommandText = "SELECT Vendor_ID, Name, Address, Phone, CellPhone, Email, Notes, Website, OnRolodex, Ve" & _
     "ndorListOnly FROM Vendor"
         Me.OleDbSelectCommand1.Connection = Me.OleDbConnection1
         '

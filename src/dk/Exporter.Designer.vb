@@ -281,8 +281,7 @@ Partial Class Exporter
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;data source=c:\uss\Data\UniqueData.mdb;Persist " & _
-            "Security Info=False"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbInsertCommand1
         '
@@ -301,11 +300,11 @@ Partial Class Exporter
             New System.Data.OleDb.OleDbParameter("MFG", System.Data.OleDb.OleDbType.VarWChar, 0, "MFG"),
             New System.Data.OleDb.OleDbParameter("Vendor", System.Data.OleDb.OleDbType.VarWChar, 0, "Vendor"),
             New System.Data.OleDb.OleDbParameter("Taxable", System.Data.OleDb.OleDbType.[Boolean], 0, "Taxable"),
-            New System.Data.OleDb.OleDbParameter("Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, "Vendor_UID"),
+            New System.Data.OleDb.OleDbParameter("Vendor_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Vendor_ID"),
             New System.Data.OleDb.OleDbParameter("Inactive", System.Data.OleDb.OleDbType.[Boolean], 0, "Inactive"),
             New System.Data.OleDb.OleDbParameter("Backbar", System.Data.OleDb.OleDbType.[Boolean], 0, "Backbar"),
             New System.Data.OleDb.OleDbParameter("Markup", System.Data.OleDb.OleDbType.[Double], 0, "Markup"),
-            New System.Data.OleDb.OleDbParameter("Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, "Category_UID")})
+            New System.Data.OleDb.OleDbParameter("RetailCategory_UID", System.Data.OleDb.OleDbType.[Integer], 0, "RetailCategory_UID")})
         '
         'OleDbUpdateCommand1
         '
@@ -324,11 +323,11 @@ Partial Class Exporter
             New System.Data.OleDb.OleDbParameter("MFG", System.Data.OleDb.OleDbType.VarWChar, 0, "MFG"),
             New System.Data.OleDb.OleDbParameter("Vendor", System.Data.OleDb.OleDbType.VarWChar, 0, "Vendor"),
             New System.Data.OleDb.OleDbParameter("Taxable", System.Data.OleDb.OleDbType.[Boolean], 0, "Taxable"),
-            New System.Data.OleDb.OleDbParameter("Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, "Vendor_UID"),
+            New System.Data.OleDb.OleDbParameter("Vendor_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Vendor_ID"),
             New System.Data.OleDb.OleDbParameter("Inactive", System.Data.OleDb.OleDbType.[Boolean], 0, "Inactive"),
             New System.Data.OleDb.OleDbParameter("Backbar", System.Data.OleDb.OleDbType.[Boolean], 0, "Backbar"),
             New System.Data.OleDb.OleDbParameter("Markup", System.Data.OleDb.OleDbType.[Double], 0, "Markup"),
-            New System.Data.OleDb.OleDbParameter("Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, "Category_UID"),
+            New System.Data.OleDb.OleDbParameter("RetailCategory_UID", System.Data.OleDb.OleDbType.[Integer], 0, "RetailCategory_UID"),
             New System.Data.OleDb.OleDbParameter("Original_Retail_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Retail_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("Retail_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Part_Number", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Part_Number", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Part_Number", System.Data.DataRowVersion.Original, Nothing),
@@ -352,16 +351,16 @@ Partial Class Exporter
             New System.Data.OleDb.OleDbParameter("Original_Vendor", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Vendor", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Taxable", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Taxable", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Taxable", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Taxable", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Vendor_UID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Vendor_UID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Vendor_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Vendor_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Inactive", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Inactive", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Inactive", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inactive", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Backbar", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Backbar", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Backbar", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Backbar", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Markup", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Markup", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Markup", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Markup", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Category_UID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Category_UID", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("Original_Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "RetailCategory_UID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RetailCategory_UID", System.Data.DataRowVersion.Original, Nothing)})
         '
         'OleDbDeleteCommand1
         '
@@ -391,23 +390,23 @@ Partial Class Exporter
             New System.Data.OleDb.OleDbParameter("Original_Vendor", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Vendor", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Taxable", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Taxable", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Taxable", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Taxable", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Vendor_UID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Vendor_UID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Vendor_ID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Vendor_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Vendor_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Inactive", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Inactive", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Inactive", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Inactive", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Backbar", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Backbar", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Backbar", System.Data.OleDb.OleDbType.[Boolean], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Backbar", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Markup", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Markup", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_Markup", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Markup", System.Data.DataRowVersion.Original, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Category_UID", System.Data.DataRowVersion.Original, True, Nothing),
-            New System.Data.OleDb.OleDbParameter("Original_Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Category_UID", System.Data.DataRowVersion.Original, Nothing)})
+            New System.Data.OleDb.OleDbParameter("Original_Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "RetailCategory_UID", System.Data.DataRowVersion.Original, True, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Category_UID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RetailCategory_UID", System.Data.DataRowVersion.Original, Nothing)})
         '
         'EmpAdapter
         '
         Me.EmpAdapter.DeleteCommand = Me.OleDbDeleteCommand1
         Me.EmpAdapter.InsertCommand = Me.OleDbInsertCommand1
         Me.EmpAdapter.SelectCommand = Me.OleDbSelectCommand1
-        Me.EmpAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Retail", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Retail_ID", "Retail_ID"), New System.Data.Common.DataColumnMapping("Part_Number", "Part_Number"), New System.Data.Common.DataColumnMapping("Description", "Description"), New System.Data.Common.DataColumnMapping("Cost", "Cost"), New System.Data.Common.DataColumnMapping("QtyonHand", "QtyonHand"), New System.Data.Common.DataColumnMapping("WholesaleCost", "WholesaleCost"), New System.Data.Common.DataColumnMapping("Max", "Max"), New System.Data.Common.DataColumnMapping("Min", "Min"), New System.Data.Common.DataColumnMapping("ReOrder", "ReOrder"), New System.Data.Common.DataColumnMapping("Notes", "Notes"), New System.Data.Common.DataColumnMapping("MFG", "MFG"), New System.Data.Common.DataColumnMapping("Vendor", "Vendor"), New System.Data.Common.DataColumnMapping("Taxable", "Taxable"), New System.Data.Common.DataColumnMapping("Vendor_UID", "Vendor_UID"), New System.Data.Common.DataColumnMapping("Inactive", "Inactive"), New System.Data.Common.DataColumnMapping("Backbar", "Backbar"), New System.Data.Common.DataColumnMapping("Markup", "Markup"), New System.Data.Common.DataColumnMapping("Category_UID", "Category_UID")})})
+        Me.EmpAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Retail", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Retail_ID", "Retail_ID"), New System.Data.Common.DataColumnMapping("Part_Number", "Part_Number"), New System.Data.Common.DataColumnMapping("Description", "Description"), New System.Data.Common.DataColumnMapping("Cost", "Cost"), New System.Data.Common.DataColumnMapping("QtyonHand", "QtyonHand"), New System.Data.Common.DataColumnMapping("WholesaleCost", "WholesaleCost"), New System.Data.Common.DataColumnMapping("Max", "Max"), New System.Data.Common.DataColumnMapping("Min", "Min"), New System.Data.Common.DataColumnMapping("ReOrder", "ReOrder"), New System.Data.Common.DataColumnMapping("Notes", "Notes"), New System.Data.Common.DataColumnMapping("MFG", "MFG"), New System.Data.Common.DataColumnMapping("Vendor", "Vendor"), New System.Data.Common.DataColumnMapping("Taxable", "Taxable"), New System.Data.Common.DataColumnMapping("Vendor_ID", "Vendor_ID"), New System.Data.Common.DataColumnMapping("Inactive", "Inactive"), New System.Data.Common.DataColumnMapping("Backbar", "Backbar"), New System.Data.Common.DataColumnMapping("Markup", "Markup"), New System.Data.Common.DataColumnMapping("RetailCategory_UID", "RetailCategory_UID")})})
         Me.EmpAdapter.UpdateCommand = Me.OleDbUpdateCommand1
         '
         'btnOK
@@ -644,16 +643,16 @@ Partial Class Exporter
         '
         'ComboBox2
         '
-        Me.ComboBox2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.RetailBindingSource, "Category_UID", True))
+        Me.ComboBox2.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.RetailBindingSource, "RetailCategory_UID", True))
         Me.ComboBox2.DataSource = Me.SolvaRex2
-        Me.ComboBox2.DisplayMember = "RetailCategory"
+        Me.ComboBox2.DisplayMember = "RetailCategory.RetailCategory"
         Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox2.FormattingEnabled = True
         Me.ComboBox2.Location = New System.Drawing.Point(110, 59)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(164, 21)
         Me.ComboBox2.TabIndex = 152
-        Me.ComboBox2.ValueMember = "Category_UID"
+        Me.ComboBox2.ValueMember = "RetailCategory.RetailCategory_UID"
         '
         'SolvaRex2
         '
@@ -717,31 +716,31 @@ Partial Class Exporter
         Me.VendorComboBox.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.VendorComboBox.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
         Me.VendorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RetailBindingSource, "Vendor", True))
-        Me.VendorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.RetailBindingSource, "Vendor_UID", True))
+        Me.VendorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.RetailBindingSource, "Vendor_ID", True))
         Me.VendorComboBox.DataSource = Me.SolvaRex2
-        Me.VendorComboBox.DisplayMember = "Vendor"
+        Me.VendorComboBox.DisplayMember = "Vendor.Vendor"
         Me.VendorComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.VendorComboBox.FormattingEnabled = True
         Me.VendorComboBox.Location = New System.Drawing.Point(110, 195)
         Me.VendorComboBox.Name = "VendorComboBox"
         Me.VendorComboBox.Size = New System.Drawing.Size(153, 21)
         Me.VendorComboBox.TabIndex = 15
-        Me.VendorComboBox.ValueMember = "Vendor_UID"
+        Me.VendorComboBox.ValueMember = "Vendor.Vendor_ID"
         '
         'ComboBox1
         '
         Me.ComboBox1.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.ComboBox1.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
         Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RetailBindingSource, "Vendor", True))
-        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.RetailBindingSource, "Vendor_UID", True))
+        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.RetailBindingSource, "Vendor_ID", True))
         Me.ComboBox1.DataSource = Me.SolvaRex2
-        Me.ComboBox1.DisplayMember = "Vendor"
+        Me.ComboBox1.DisplayMember = "Vendor.Vendor"
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(110, 195)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(153, 21)
         Me.ComboBox1.TabIndex = 79
-        Me.ComboBox1.ValueMember = "Vendor_UID"
+        Me.ComboBox1.ValueMember = "Vendor.Vendor_ID"
         '
         'TaxableCheckBox
         '
@@ -1020,11 +1019,11 @@ Partial Class Exporter
         'VendorAdapter
         '
         Me.VendorAdapter.SelectCommand = Me.OleDbCommand1
-        Me.VendorAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Vendor", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Vendor_UID", "Vendor_UID"), New System.Data.Common.DataColumnMapping("Vendor", "Vendor")})})
+        Me.VendorAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Vendor", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Vendor_ID", "Vendor_ID"), New System.Data.Common.DataColumnMapping("Name", "Vendor")})})
         '
         'OleDbCommand1
         '
-        Me.OleDbCommand1.CommandText = "SELECT Vendor_UID, Vendor FROM Vendor"
+        Me.OleDbCommand1.CommandText = "SELECT Vendor_ID, Name FROM Vendor"
         Me.OleDbCommand1.Connection = Me.OleDbConnection1
         '
         'MenuStrip1

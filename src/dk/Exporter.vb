@@ -29,12 +29,10 @@ Public Class Exporter
                 MFGComboBox.Items.Add(item.MFG)
             Next
             SolvaRex2.Retail.Clear()
-            Me.VendorAdapter.SelectCommand.CommandText = "SELECT * FROM Vendor WHERE Inactive = False ORDER BY Vendor;"
+            Me.VendorAdapter.SelectCommand.CommandText = "SELECT * FROM Vendor WHERE Inactive = False ORDER BY Name;"
             Me.VendorAdapter.Fill(Me.SolvaRex2)
 
-            ' VendorAdapter also loads categories. After load its CommandText is left as this
-            ' category query, so any later Fill on it runs this SELECT unless the text is set
-            ' again.
+            ' VendorAdapter also loads categories; the vendor list sets its query again before refilling.
             Me.VendorAdapter.SelectCommand.CommandText = "SELECT RetailCategory_UID, RetailCategory FROM RetailCategory"
             Me.VendorAdapter.Fill(SolvaRex2.RetailCategory)
 
@@ -111,7 +109,7 @@ Public Class Exporter
 
     Private Sub PurgeRecord()
         If Not OleDbConnection1.State = ConnectionState.Open Then OleDbConnection1.Open()
-        Dim selectSQLStr As String = "DELETE Retail_ID FROM Transactions WHERE Retail_ID = ?"
+        Dim selectSQLStr As String = "DELETE FROM Retail WHERE Retail_ID = ?"
         Dim SelectCmd As New OleDbCommand(selectSQLStr, OleDbConnection1)
         SelectCmd.Parameters.AddWithValue("Retail_ID", RetailBindingSource.Current("Retail_ID"))
         SelectCmd.ExecuteNonQuery()
@@ -243,6 +241,7 @@ Public Class Exporter
         Dim position As Integer = RetailBindingSource.Position
         x.ShowDialog()
         SolvaRex2.Vendor.Clear()
+        Me.VendorAdapter.SelectCommand.CommandText = "SELECT * FROM Vendor WHERE Inactive = False ORDER BY Name;"
         Me.VendorAdapter.Fill(Me.SolvaRex2)
         RetailBindingSource.MoveNext()
         RetailBindingSource.Position = position

@@ -18,7 +18,7 @@ Namespace System.Data.OleDb
         End Function
 
         ' TOP n, #date#, & and + on text, ? and @name parameters, @@IDENTITY, dbo., LIKE wildcards, True/False,
-        ' DISTINCTROW, Mod, Left( and Right( and the column name Check (keywords in SQLite), "text", DELETE <fields> FROM, a m/d/yyyy text compared
+        ' DISTINCTROW, Mod, Left( and Right( and the column name Check (keywords in SQLite), "text", DELETE <fields> FROM, a m/d/yyyy or yyyy/m/d text compared
         ' (as Jet turns it into a date) and Date()/Now() plus or minus days.
         Friend Shared Function Translate(sql As String, likeParameters As List(Of Integer), ByRef count As Integer) As String
             Dim o As New StringBuilder
@@ -43,7 +43,7 @@ Namespace System.Data.OleDb
                     Dim text As String = s.ToString()
                     If inLike Then text = text.Replace("*"c, "%"c).Replace("?"c, "_"c)
                     Dim d As Date
-                    If (prev = "=" OrElse prev = "<" OrElse prev = ">") AndAlso Regex.IsMatch(text, "^\d{1,2}/\d{1,2}/\d{4}\b") AndAlso
+                    If (prev = "=" OrElse prev = "<" OrElse prev = ">") AndAlso Regex.IsMatch(text, "^(\d{1,2}/\d{1,2}/\d{4}|\d{4}/\d{1,2}/\d{1,2})\b") AndAlso
                        Date.TryParse(text, Inv, DateTimeStyles.None, d) Then text = DateText(d)
                     If prev = "+" AndAlso plusAt >= 0 Then o.Remove(plusAt, 1).Insert(plusAt, "||")
                     o.Append("'"c).Append(text.Replace("'", "''")).Append("'"c)

@@ -106,7 +106,8 @@ Namespace System.Data.OleDb
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
             Try
-                Return Build().ExecuteReader(behavior)
+                Dim cmd As SqliteCommand = Build()
+                Return New JetDataReader(cmd.ExecuteReader(behavior), cmd.CommandText, Connection.Inner)
             Catch ex As SqliteException
                 Throw New OleDbException(ex.Message, ex)
             End Try

@@ -32,7 +32,8 @@ Public Class SalonMW
             Result = "DECLINED" : AuthCode = "" : RefID = "" : Token = ""
         End If
         _nextApproval = ""
-        Return DialogResult.Yes
+        ' The processor's own dialog lets the sale go on (Yes) only for an approved card.
+        Return If(Result = "APPROVED", DialogResult.Yes, DialogResult.No)
     End Function
 
     Public Function PostAuthorize(amount As String, invoice As String, token As Object) As Boolean

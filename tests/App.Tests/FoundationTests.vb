@@ -1,5 +1,23 @@
 Public Class FoundationTests
     <Fact>
+    Public Sub IniFileWritesAndReadsBackValues()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ini")
+        Dim ini As New Ini.IniFile(path)
+        ini.WriteString("Backup", "Drive", "E:\")
+        ini.WriteInt("Backup", "Copies", 3)
+        ini.WriteBool("Backup", "Auto", True)
+        ini.WriteString("Config", "HID", "A1B2")
+        ini.WriteString("Backup", "Drive", "F:\")
+        Assert.Equal("F:\", ini.ReadString("Backup", "Drive", ""))
+        Assert.Equal(3, ini.ReadInt("Backup", "Copies", 0))
+        Assert.True(ini.ReadBool("Backup", "Auto", False))
+        Assert.Equal("A1B2", New Ini.IniFile(path).ReadString("Config", "HID", ""))
+        Assert.Equal(7, ini.ReadInt("Config", "Missing", 7))
+        Assert.Equal({"[Backup]", "Drive=F:\", "Copies=3", "Auto=1", "[Config]", "HID=A1B2"}, File.ReadAllLines(path))
+        File.Delete(path)
+    End Sub
+
+    <Fact>
     Public Sub TextLogWriterWritesItsFile()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".log")
         Dim log As New Logging.TextLogWriter(path)
@@ -11,5 +29,33 @@ Public Class FoundationTests
         again.Close()
         Assert.Equal({"first line", "second"}, File.ReadAllLines(path))
         File.Delete(path)
+    End Sub
+
+    ' Service pays flat, retail tiered, over the same tiers: 10% from 0 and 20% from 1000.
+    <Fact>
+    Public Sub CommissionCalculatorPaysFlatAndTieredCommissionAndMiscDeduction()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Employee (Name, RecId, srvCommType, retCommType, srvCommScale1, srvCommPct1, srvCommScale2, srvCommPct2, " &
+                      "rtlCommScale1, rtlCommPct1, rtlCommScale2, rtlCommPct2, MiscDeduct) VALUES ('Ann', 7, 0, 1, 0, 10, 1000, 20, 0, 10, 1000, 20, 12.5)")
+            Assert.Equal(300.0, Commissions.CommissionCalculator.CalculateCommission(0, 1500, 7), 6)
+            Assert.Equal(50.0, Commissions.CommissionCalculator.CalculateCommission(0, 500, 7), 6)
+            Assert.Equal(200.0, Commissions.CommissionCalculator.CalculateCommission(1, 1500, 7), 6)
+            Assert.Equal(12.5, Commissions.CommissionCalculator.GetMiscDeduction(7), 6)
+            Assert.Equal(0.0, Commissions.CommissionCalculator.CalculateCommission(0, 1500, 8))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SettingsAreSavedAndReadBackByTheNextInstance()
+        Dim settings As My.MySettings = My.MySettings.Default
+        Dim before As String = settings.PrinterName
+        Dim connection As String = settings.uniquegiftConnectionString
+        settings.PrinterName = "Receipt " & Guid.NewGuid().ToString("N")
+        settings.Save()
+        Dim nextRun As New My.MySettings()
+        Assert.Equal(settings.PrinterName, nextRun.PrinterName)
+        Assert.Equal(connection, nextRun.uniquegiftConnectionString)
+        settings.PrinterName = before
+        settings.Save()
     End Sub
 End Class

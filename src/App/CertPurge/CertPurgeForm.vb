@@ -11,11 +11,10 @@ Public Class CertPurgeForm
     Private Sub Fetchem_Click(sender As Object, e As EventArgs) Handles Fetchem.Click
         Dim Selector As String = ""
         Selector = "Select DISTINCT Client_ID, Client_Name, Client_Status, (Select Max(VisitID) From Visit Where ClientVisit_ClientID = Client_ID) AS ClientVisit_LastID From Client "
-        Selector &= "LEFT JOIN Order "
+        Selector &= "LEFT JOIN [Order] "
         Selector &= "On (Order_ClientID = Client_ID AND Order_Date > '" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "')"
         Selector &= "Where ((SELECT MAX([VisitID]) FROM [Visit] WHERE [ClientVisit_ClientID]=[Client_ID])) IS Not NULL "
-        Selector = ""
-        Selector &= "AND (Select MAX ([ClientVisit_Date] From [Visit] WHERE [ClientVisit_ClientID]=[Client_ID]) < '" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "')"
+        Selector &= "AND (Select MAX([ClientVisit_Date]) From [Visit] WHERE [ClientVisit_ClientID]=[Client_ID]) < '" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "'"
         Selector &= " AND Order_ClientID IS Null "
         ' Merge adds to whatever the dataset already holds, so it is cleared first. Without this,
         ' clients from an earlier search would stay listed and stay in the purge.
@@ -40,28 +39,28 @@ Public Class CertPurgeForm
         PurgeProgress.Value = 0
 
         For Each CD In SolvaRex.Client.Rows
-            DatabaseHelper.TryExecuteCommand("Delete From COID Where COIDL_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("Delete From PayPro Where PayProResponse_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("Delete From MerchantWare Where MerchantResponse_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("Delete From Ingenico Where IngenicoResponse_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("Delete From Drug_Test Where DrugTest_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("Delete From VisitStatus Where VisitStatus_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID)
+            DatabaseHelper.TryExecuteCommand("Delete From COID Where COIDL_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID & ")")
+            DatabaseHelper.TryExecuteCommand("Delete From PayPro Where PayProResponse_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID & ")")
+            DatabaseHelper.TryExecuteCommand("Delete From MerchantWare Where MerchantResponse_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID & ")")
+            DatabaseHelper.TryExecuteCommand("Delete From Ingenico Where IngenicoResponse_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID & ")")
+            DatabaseHelper.TryExecuteCommand("Delete From Drug_Test Where DrugTest_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID & ")")
+            DatabaseHelper.TryExecuteCommand("Delete From VisitStatus Where VisitStatus_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID & ")")
             ' GiftCert rows are found through ClientLedger IDs, so they must be deleted before the
             ' ledger rows. Once the ledger rows are gone, this subquery matches nothing.
-            DatabaseHelper.TryExecuteCommand("Delete From GiftCert Where GiftCert_CrPayment In (SELECT CL_ID FROM ClientLedger Where CL_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("Delete From ClientLedger Where CL_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("" & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("" & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("" & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("" & CD.Client_ID)
-            DatabaseHelper.TryExecuteCommand("" & CD.Client_ID)
+            DatabaseHelper.TryExecuteCommand("Delete From GiftCert Where GiftCert_CrPayment In (SELECT CL_ID FROM ClientLedger Where CL_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID & "))")
+            DatabaseHelper.TryExecuteCommand("Delete From ClientLedger Where CL_VisitID In (Select VisitID From Visit Where ClientVisit_ClientID = " & CD.Client_ID & ")")
+            DatabaseHelper.TryExecuteCommand("Delete From Visit Where ClientVisit_ClientID = " & CD.Client_ID)
+            DatabaseHelper.TryExecuteCommand("Delete From Appt Where Client_ID = " & CD.Client_ID)
+            DatabaseHelper.TryExecuteCommand("Delete From ApptEmail Where Client_ID = " & CD.Client_ID)
+            DatabaseHelper.TryExecuteCommand("Delete From ClientPix Where Client_ID = " & CD.Client_ID)
+            DatabaseHelper.TryExecuteCommand("Delete From Client Where Client_ID = " & CD.Client_ID)
 
             Dim PM As New SolvaRexDataSet
             ' The TxnIDs are read before the Txn rows are deleted below. The ledger cleanup is
             ' keyed by TxnID, and those IDs cannot be found afterwards.
             PM.Merge(DatabaseHelper.FillPbDataSet("Select TxnID From Txn Where Txn_PayClientID = " & CD.Client_ID, "Txn"))
             For Each TD In PM.Txn.Rows
-                DatabaseHelper.TryExecuteCommand("Delete From GiftCert Where GiftCert_CrPayment In (SELECT CL_ID FROM ClientLedger Where CL_TxnID = " & TD.TxnID)
+                DatabaseHelper.TryExecuteCommand("Delete From GiftCert Where GiftCert_CrPayment In (SELECT CL_ID FROM ClientLedger Where CL_TxnID = " & TD.TxnID & ")")
                 DatabaseHelper.TryExecuteCommand("Delete From ClientLedger Where CL_TxnID = " & TD.TxnID)
             Next
             DatabaseHelper.TryExecuteCommand("Delete From Txn Where Txn_PayClientID = " & CD.Client_ID)
@@ -83,7 +82,7 @@ Public Class CertPurgeForm
     ''' </summary>
     Private Sub CertPurgeForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         AppointmentUtilities.CloseFormByName(AppointmentUtilities.FindOpenForm("Client"))
-        AppointmentUtilities.CloseFormByName(AppointmentUtilities.FindOpenForm(""))
+        AppointmentUtilities.CloseFormByName(AppointmentUtilities.FindOpenForm("SchedulerForm"))
         Dim Selector As String = "Select Distinct Client_ID From TXN LEFT JOIN Client On Acct = Client_Name  where txnDate < '06/30/2018'  AND Client_ID Is Not Null Order By Client_ID"
         Dim PM As New SolvaRexDataSet
         PM.Merge(DatabaseHelper.FillPbDataSet(Selector, "Client"))
@@ -99,13 +98,13 @@ Public Class CertPurgeForm
         ' Anything other than OK leaves before any form is closed or any row is deleted.
         If MsgBox("Do you really want to clear all TXNS prior to " & Format(DateTimePicker1.Value, "MM/dd/yyyy"), MsgBoxStyle.OkCancel) <> MsgBoxResult.Ok Then Exit Sub
         AppointmentUtilities.CloseFormByName(AppointmentUtilities.FindOpenForm("Client"))
-        AppointmentUtilities.CloseFormByName(AppointmentUtilities.FindOpenForm(""))
+        AppointmentUtilities.CloseFormByName(AppointmentUtilities.FindOpenForm("SchedulerForm"))
         DatabaseHelper.TryExecuteCommand("Delete From Visit WHERE Visit_Selector < '" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "'")
         DatabaseHelper.TryExecuteCommand("Delete From Appt WHERE AppDateTime < '" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "'")
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim cnt As Integer = DatabaseHelper.CountRecords("Txn", "Select Count(TxnID) From TXN WHERE txnDate < '" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "'")
+        Dim cnt As Integer = DatabaseHelper.CountRecords("Txn", "txnDate < '" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "'")
         If MsgBox("Do you really want to clear " & cnt & " TXNs prior to " & Format(DateTimePicker1.Value, "MM/dd/yyyy"), MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
             Dim TD As SolvaRexDataSet.CertRow3
             ' The whole form is disabled while the loop runs, so no other button can start work in
@@ -117,7 +116,7 @@ Public Class CertPurgeForm
             PurgeProgress.Maximum = PM.Txn.Rows.Count
             PurgeProgress.Value = 0
             For Each TD In PM.Txn.Rows
-                DatabaseHelper.TryExecuteCommand("Delete From GiftCert Where GiftCert_CrPayment In (SELECT CL_ID FROM ClientLedger Where CL_TxnID = " & TD.TxnID)
+                DatabaseHelper.TryExecuteCommand("Delete From GiftCert Where GiftCert_CrPayment In (SELECT CL_ID FROM ClientLedger Where CL_TxnID = " & TD.TxnID & ")")
                 DatabaseHelper.TryExecuteCommand("Delete From ClientLedger Where CL_TxnID = " & TD.TxnID)
                 PurgeProgress.Value = PurgeProgress.Value + 1
                 PurgeProgress.Refresh()

@@ -166,8 +166,7 @@ Partial Class ClientEmailForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\Documents and Settings\Alex\My D" & _
-            "ocuments\GroovePalt\g.mdb;Persist Security Info=False"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'EmailApptAdapter
         '
@@ -356,14 +355,14 @@ Partial Class ClientEmailForm
         '
         'FullNameComboBox
         '
-        Me.FullNameComboBox.DataSource = Me.SolvaRex
-        Me.FullNameComboBox.DisplayMember = "Client.Name"
+        Me.FullNameComboBox.DataSource = Me.SolvaRex.Client
+        Me.FullNameComboBox.DisplayMember = "Name"
         Me.FullNameComboBox.FormattingEnabled = True
         Me.FullNameComboBox.Location = New System.Drawing.Point(63, 5)
         Me.FullNameComboBox.Name = "FullNameComboBox"
         Me.FullNameComboBox.Size = New System.Drawing.Size(197, 21)
         Me.FullNameComboBox.TabIndex = 1
-        Me.FullNameComboBox.ValueMember = "Client.Id"
+        Me.FullNameComboBox.ValueMember = "Id"
         '
         'ClientAdapter
         '
@@ -386,7 +385,7 @@ Partial Class ClientEmailForm
         '
         'OleDbCommand13
         '
-        Me.OleDbCommand13.CommandText = "SELECT Name, Id FROM Client"
+        Me.OleDbCommand13.CommandText = "SELECT FullName AS Name, Client_ID AS Id FROM Client ORDER BY FullName"
         Me.OleDbCommand13.Connection = Me.OleDbConnection1
         '
         'OleDbCommand14

@@ -16,11 +16,11 @@ Partial Public Class ClientMergeForm
         Dim str As String = ""
         For Each tmpemail In emails
             If tmpemail.Length > 0 Then
-                str = "UPDATE Sales.tblClientAAASMS Set SMS = '" & tmpemail.Replace("'", "''") & "' WHERE Client_ID = " & _smsSenderId & "AND SMS = '" & e.Client_ID
+                str = "UPDATE " & tmpemail & " Set Client_ID = " & _smsSenderId & " WHERE Client_ID = " & e.Client_ID
                 DatabaseHelper.TryExecuteCommand(str)
             End If
         Next
-        str = "UPDATE Sales.tblClientAAASMS Set DoNotSend = 1 WHERE Client_ID = " & e.Client_ID
+        str = "UPDATE Client Set InvClient = False WHERE Client_ID = " & e.Client_ID
         DatabaseHelper.TryExecuteCommand(str)
     End Sub
     Private Sub QueueSmsForClientWithId(ByVal e As SolvaRexDataSet.CertificateRow, ByVal Keep_ID As Integer)
@@ -31,14 +31,14 @@ Partial Public Class ClientMergeForm
         Dim str As String = ""
         For Each tmpemail In emails
             If tmpemail.Length > 0 Then
-                str = "UPDATE Sales.tblClientAAASMS Set SMS = '" & tmpemail.Replace("'", "''") & "' WHERE Client_ID = " & Keep_ID & "AND SMS = '" & e.Client_ID
+                str = "UPDATE " & tmpemail & " Set Client_ID = " & Keep_ID & " WHERE Client_ID = " & e.Client_ID
                 DatabaseHelper.TryExecuteCommand(str)
             End If
         Next
-        str = "UPDATE Sales.tblClientAAASMS Set DoNotSend = 1 WHERE Client_ID = " & e.Client_ID
+        str = "UPDATE Client Set InvClient = False WHERE Client_ID = " & e.Client_ID
         DatabaseHelper.TryExecuteCommand(str)
     End Sub
-    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not AppointmentUtilities.CheckScreenAccess("2200", Me) Then
             Me.Close()
         Else
@@ -74,16 +74,13 @@ Partial Public Class ClientMergeForm
         If _pageIndex = 0 Then
             SolvaRex.Client.Clear()
 
-            SolvaRex.Merge(DatabaseHelper.FillPbDataSet("null as Dob,Min(UNIQUECOML) as Address,null as Channel,null as newletter,null as KeyCode,Min(UNIQUECOMS) as State,Min(UNIQUECOMz) as Zip from Setup.tblEmployee,sales.tblclient where 1=1 and isnull(UNIQUECOML,'')<>'' group by uniquecoml order by LastName", "dsTable"))
-            SolvaRex.Merge(DatabaseHelper.FillPbDataSet("null as Dob,Min(Companyname) as Address,null as Channel,null as newletter,null as KeyCode,Min(Companystate) as State,Min(CompanyZip) as Zip  from Setup.tblEmployee,sales.tblclient where 1=1 and isnull(Companyname,'')<>'' group by Companyname order by LastName", "dsTable"))
-            SolvaRex.Merge(DatabaseHelper.FillPbDataSet("null as Dob,Min(EmpAddress) as Address,Min(channel) as Channel,Min(NewsLetter) as NewsLetter,Min(KeyCode) as KeyCode,Min(EmpState) as State,Min(EmpZip) as Zip  from Setup.tblEmployee,sales.tblclient where 1=1 and  (isnull(EmpAddress,'')<>'') group by EmpAddress order by LastName", "dsTable"))
-            SolvaRex.Merge(DatabaseHelper.FillPbDataSet("null as Dob,Min(Address) as Address,null as Channel,Min(NewsLetter) as NewsLetter,Min(KeyCode) as KeyCode,Min(State) as State,Min(zip) as Zip  from Setup.tblEmployee,sales.tblclient where 1=1 and (isnull(Address,'')<>'') group by Address order by LastName", "dsTable"))
+            SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM Client WHERE Nz(Fname,'') = '' AND Nz(Lname,'') = '' AND Nz(InvClient,True) <> False ORDER BY Client_ID", "Client"))
             Label1.Text = SolvaRex.Client.Rows.Count & " - AAA'S were found"
             SetProgressMaximum(SolvaRex.Client.Rows.Count + 1)
             Dim tmprow As SolvaRexDataSet.CertificateRow
             For Each tmprow In SolvaRex.Client.Rows
                 FormatFullName(tmprow)
-                tmprow.IsAccount = DatabaseHelper.CountRecords("sales.tblClientAccount", "Client_ID = " & tmprow.Client_ID) > 0
+                tmprow.IsAccount = DatabaseHelper.CountRecords("OnAccount", "Client_ID = " & tmprow.Client_ID) > 0
                 IncrementProgress()
             Next
             SetProgressMaximum(0)
@@ -175,17 +172,17 @@ Partial Public Class ClientMergeForm
 
                 SolvaRex.Client.Clear()
                 Str = AUnique.ReturnClientSqlStart
-                Str = Str & ",Area3,Phone3,HPhone,Address,DOB " & " from Sales.tblClient where HPhone = phone3 and isnull(isinactive,0) <> 1 "
-                Str = Str & " group by Area3,Phone3,HPhone,Address,DOB"
-                Str = Str & " having Count(phone3) > 1"
+                Str = Str & ",Nz(Area3,'') AS Area3,Phone3 " & " from Client where Nz(Phone3,'') <> '' and Nz(InvClient,True) <> False "
+                Str = Str & " group by Area3,Phone3"
+                Str = Str & " having Count(Phone3) > 1"
                 Str = Str & " order by Area3,Phone3"
-                SolvaRex.Merge(DatabaseHelper.FillPbDataSet(Str, "dsTable"))
+                SolvaRex.Merge(DatabaseHelper.FillPbDataSet(Str, "Client"))
                 Label4.Text = SolvaRex.Client.Rows.Count & " - Home Line duplicates were found"
                 SetProgressMaximum(SolvaRex.Client.Rows.Count + 1)
                 For Each tmprow In SolvaRex.Client.Rows
                     FormatFullName(tmprow)
                     tmprow.EmpName = "(" & tmprow.Area3 & ")" & tmprow.Phone3
-                    tmprow.IsAccount = DatabaseHelper.CountRecords("sales.tblClientAccount", "Client_ID = " & tmprow.Client_ID) > 0
+                    tmprow.IsAccount = DatabaseHelper.CountRecords("OnAccount", "Client_ID = " & tmprow.Client_ID) > 0
                     AppointCount = AppointCount + 1
                     tmprow.Appt_ID = AppointCount
                     IncrementProgress()
@@ -198,18 +195,18 @@ Partial Public Class ClientMergeForm
 
                 SolvaRex.Client.Clear()
                 Str = AUnique.ReturnClientSqlStart
-                Str = Str & ",Area1,Phone1,HPhone,Address " & " from Sales.tblClient where HPhone = phone1 and isnull(isinactive,0) <> 1 "
-                Str = Str & " group by Area1,Phone1,HPhone,Address"
+                Str = Str & ",Nz(Area1,'') AS Area1,Phone1 " & " from Client where Nz(Phone1,'') <> '' and Nz(InvClient,True) <> False "
+                Str = Str & " group by Area1,Phone1"
                 Str = Str & " having Count(*) > 1"
                 Str = Str & " order by Area1,Phone1"
 
-                SolvaRex.Merge(DatabaseHelper.FillPbDataSet(Str, "dsTable"))
+                SolvaRex.Merge(DatabaseHelper.FillPbDataSet(Str, "Client"))
                 Label4.Text = SolvaRex.Client.Rows.Count & " - Work Line duplicates were found"
                 SetProgressMaximum(SolvaRex.Client.Rows.Count + 1)
                 For Each tmprow In SolvaRex.Client.Rows
                     FormatFullName(tmprow)
                     tmprow.EmpName = "(" & tmprow.Area1 & ")" & tmprow.Phone1
-                    tmprow.IsAccount = DatabaseHelper.CountRecords("sales.tblClientAccount", "Client_ID = " & tmprow.Client_ID) > 0
+                    tmprow.IsAccount = DatabaseHelper.CountRecords("OnAccount", "Client_ID = " & tmprow.Client_ID) > 0
                     AppointCount = AppointCount + 1
                     tmprow.Appt_ID = AppointCount
                     IncrementProgress()
@@ -220,19 +217,17 @@ Partial Public Class ClientMergeForm
             If RadioButton3.Checked Then
 
                 SolvaRex.Client.Clear()
-                Str = "Select Client.Client_ID,client.firstname+' '+client.LastName as ClientName, CID.EmailDefault as email,DOB as EmpName  "
-                Str = Str & ",Area3,Phone3"
-                Str = Str & " from Sales.tblClient Client left join tblClientEmail CID on Client.Client_ID = cid.Client_ID left Join tblClientEmailAddress EmA On EmA.EmailAddress_ID = CID.EmailDefault "
-                Str = Str & " where DOB IN (select DOB from Sales.tblClient where isnull(isinactive,0) <> 1 and (Firstname = '' or Lastname = '') group by DOB)"
-                Str = Str & "and Firstname <> '' and lastname <> '' and isnull(isinactive,0) <> 1 "
+                Str = "Select Client_ID, Fname, Lname, Email, Nz(Area3,'') AS Area3, Nz(Phone3,'') AS Phone3 from Client"
+                Str = Str & " where (Fname & ' ' & Lname) IN (select Fname & ' ' & Lname from Client where Nz(InvClient,True) <> False and Nz(Fname,'') <> '' and Nz(Lname,'') <> '' group by Fname, Lname having Count(*) > 1)"
+                Str = Str & " and Nz(InvClient,True) <> False order by Lname, Fname, Client_ID"
 
-                SolvaRex.Merge(DatabaseHelper.FillPbDataSet(Str, "dsTable"))
+                SolvaRex.Merge(DatabaseHelper.FillPbDataSet(Str, "Client"))
                 Label4.Text = SolvaRex.Client.Rows.Count & " - Possible Duplicates were found"
                 SetProgressMaximum(SolvaRex.Client.Rows.Count + 1)
                 For Each tmprow In SolvaRex.Client.Rows
                     FormatFullName(tmprow)
                     tmprow.Checked = False
-                    tmprow.IsAccount = DatabaseHelper.CountRecords("sales.tblClientAccount", "Client_ID = " & tmprow.Client_ID & "and InvoiceDate > '" & Format(Now.AddDays(-365), "shortDate") & "'") > 0
+                    tmprow.IsAccount = DatabaseHelper.CountRecords("OnAccount", "Client_ID = " & tmprow.Client_ID) > 0
                     AppointCount = AppointCount + 1
                     tmprow.Appt_ID = AppointCount
                     tmprow.EmpName = "(" & tmprow.Area3 & ")" & tmprow.Phone3
@@ -288,7 +283,7 @@ Partial Public Class ClientMergeForm
             End If
             If MsgBox("Are you about to delete the primary client marked unchecked.", vbYesNo) = MsgBoxResult.Yes Then
                 Dim tmprow As SolvaRexDataSet.CertificateRow
-                Dim TmpPAssIDTosend As Integer = CInt(SolvaRex.Client.Select("Checked = True")(0)("appointid"))
+                Dim TmpPAssIDTosend As Integer = CInt(SolvaRex.Client.Select("Checked = True")(0)("Client_ID"))
                 For Each tmprow In SolvaRex.Client.Rows
                     If tmprow.IsCheckedNull() Then
                         tmprow.Checked = False
@@ -320,21 +315,12 @@ Partial Public Class ClientMergeForm
 
     End Sub
     Private Sub LoadTransactionTotals(ByVal e As Integer)
-        Dim str As String = "Select ImportID.* "
-        str = str & ",CASE WHEN txnstartsale = 9 THEN tblProductBrand.Description ELSE pro.Name END AS Name" & vbCrLf &
-            ",Case when txnstartsale = 9 then ImportID .Qty*cast(Cast(preferenceDetails.prefValue as nvarchar)+'1' as float)" & vbCrLf &
-            "else ImportID .Qty*cl.Multiple_NewsLetter end" & vbCrLf &
-            "as WQty,Pro.ImagePath,vbcc.FullName as UserName" & vbCrLf &
-            "FROM sales.tblClientSaleTXNID ImportID" & vbCrLf &
-            "left join tblclient cl on ImportID.Client_ID = cl.Client_ID" & vbCrLf &
-            "left join tblProducts pro on txnstartsale <> 9 and ImportID.Item_ID = pro.Product_ID and pro.Display=1" & vbCrLf &
-            "left join tblProductBrand on txnstartsale = 9 and ImportID.Item_ID = tblProductBrand.ProductBrand_ID" & vbCrLf &
-            "LEFT JOIN Sales.vwBuyerClientUsersMerged vbcc ON ImportID.EmpCode = vbcc.UserCode" & vbCrLf
-        str = str & "where ImportIDTxnID_fk = " & e & ")"
+        Dim str As String = "SELECT TxnID, Client_ID, Txndate AS TxnDate, Department, Amount, AmountTendered, Points, PointsUsed, Nz((SELECT Max(EmployeeId) FROM TxnLine WHERE TxnLine.TxnID = Txn.TxnID), '') AS EmpCode FROM Txn "
+        str = str & "where Client_ID = " & e
         str = str & " Order by TxnDate"
 
         Dim tmpTxnData As New SolvaRexDataSet
-        tmpTxnData = DatabaseHelper.FillPbDataSet(str, "dsTable")
+        tmpTxnData = DatabaseHelper.FillPbDataSet(str, "Transactions")
         SolvaRex.Transactions.Clear()
         SolvaRex.Merge(tmpTxnData.Transactions)
         Dim tmprow As SolvaRexDataSet.CertificateRow23
@@ -346,7 +332,7 @@ Partial Public Class ClientMergeForm
                 Total = Total + CDec(tmprow.AmountTendered)
             End If
 
-            tmprow.EmpCode = AppointmentUtilities.GetEmployeeName2(CInt("null" & tmprow.EmpCode))
+            tmprow.EmpCode = AppointmentUtilities.GetEmployeeName2(CInt("0" & tmprow.EmpCode))
             If TxnLc <> tmprow.TxnID Then
                 TxnLc = tmprow.TxnID
                 count = count + 1
@@ -362,7 +348,7 @@ Partial Public Class ClientMergeForm
         If ClientBindingSource.Current Is Nothing Then
             Exit Sub
         End If
-        LoadTransactionTotals(CInt(ClientBindingSource.Current.Client_ID(0)))
+        LoadTransactionTotals(CInt(ClientBindingSource.Current("Client_ID")))
 
     End Sub
 
@@ -377,28 +363,15 @@ Partial Public Class ClientMergeForm
         Dim tmpGetEmpty As SolvaRexDataSet.CertificateRow
         Dim tmpSqlStr As String = ""
 
-        tmpSqlStr = "Select *" &
-            ",Case WHEN isnull(EmpEmail,'') <> '' then 0 else case WHEN isnull(EmailDefault.EmailAddress,'') <> '' then 1 else 0 end end as HasEmail" &
-            ",EmpEmail as email"
-        tmpSqlStr &= ",5 as IsAccount,EmpName" &
-            ",Case when isnull(client.phone3,'') like '%0000000%' then '' else client.Area3+'-'+client.phone3 end as Phone3" &
-            " FROM Setup.tblEmployee EmployeeID" &
-            " join sales.tblclient client  on client.Client_ID = EmployeeID.Client_id" &
-            " left join sales.tblClientEmail CID on Client.Client_ID = cid.Client_ID" &
-            " Left join sales.tblClientEmailAddress EmailDefault on CID.EmailDefault = EmailDefault.EmailAddress_ID"
-
-        tmpSqlStr &= " WHERE client.Company_ID = " & AppointmentUtilities.GetEmployeeId() & ")"
+        tmpSqlStr = "SELECT * FROM Client WHERE Nz(InvClient,True) <> False AND Nz(Email,'') <> ''"
         If CheckBox1.Checked Then
-            tmpSqlStr &= " and isnull(IsInactive,0) <> 1 and isnull(employeeid.UsesLogin,0) = 0 and invoicedate > '" & Format(SalesDate.Value, "shortDate") & "' "
+            tmpSqlStr &= " and (Lastin Is Null Or Lastin < #" & Format(SalesDate.Value, "MM/dd/yyyy") & "#) "
 
         End If
-        tmpSqlStr &= " and isnull(client.firstname,'') = '' and isnull(client.lastname,'') = '' and isnull(client.companyName,'') = '' "
-
-        tmpSqlStr &= " GROUP BY client.client_id,employeeid.Emp_ID,EmpEmail,EmailDefault.EmailAddress,CellPhone,CellPhone2,Company_ID,DirectPhone,Cell,VoiceMail,EmpName,CellCarriers_ID)" &
-            " order by CompleteName"
+        tmpSqlStr &= " ORDER BY Lname, Fname"
 
         SolvaRex.Client.Clear()
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet(tmpSqlStr, "dsTable"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet(tmpSqlStr, "Client"))
 
         For Each tmpGetEmpty In SolvaRex.Client.Rows
             If tmpGetEmpty.IsAddressNull() Then
@@ -451,7 +424,7 @@ Partial Public Class ClientMergeForm
                         End If
                     End If
                     If tmprow.Checked Then 'Check again if they were not intending to include an address in which case it should be true still!
-                        DatabaseHelper.TryExecuteCommand("Insert into sales.tblclientEmail (client_ID,CompanyID,EmpID,EmailAddress,CateID) Values(" & tmprow.Emp_ID & "AND SMS = '" & tmprow.Client_ID)
+                        QueueClientEmail(tmprow)
 
                     End If
 
@@ -491,12 +464,12 @@ Partial Public Class ClientMergeForm
         TmpClientTable.Client.Clear()
         Dim str As String
         str = AUnique.ReturnClientSqlStart
-        str = str & ",Area3,Phone3,HPhone,Address,DOB" & " from Sales.tblClient where (HPhone = phone3 Or HPhone = phone2) and isnull(isinactive,0) <> 1 "
-        str = str & " group by Area3,Phone3,HPhone,Address,DOB"
+        str = str & ",Nz(Area3,'') AS Area3,Phone3" & " from Client where Nz(Phone3,'') <> '' and Nz(InvClient,True) <> False "
+        str = str & " group by Area3,Phone3"
         str = str & " having Count(phone3) > 1"
         str = str & " order by Area3,Phone3"
 
-        TmpClientTable.Merge(DatabaseHelper.FillPbDataSet(str, "dsTable"))
+        TmpClientTable.Merge(DatabaseHelper.FillPbDataSet(str, "Client"))
         Dim linecount As Integer = 0
         Dim tmperCode As String = ""
         For Each tmprow In TmpClientTable.Client.Rows
@@ -505,7 +478,7 @@ Partial Public Class ClientMergeForm
                 linecount = 0
             End If
             If linecount > 0 Then
-                DatabaseHelper.TryExecuteCommand("UPDATE sales.tblClient SET  IsInActive = 1 WHERE Client_ID = " & tmprow.Client_ID)
+                DatabaseHelper.TryExecuteCommand("UPDATE Client SET InvClient = False WHERE Client_ID = " & tmprow.Client_ID)
             End If
             linecount = linecount + 1
         Next
@@ -516,14 +489,14 @@ Partial Public Class ClientMergeForm
         Dim tmprow As SolvaRexDataSet.CertificateRow
         Dim tmpSQLstr As String = ""
 
-        tmpSQLstr = "select * from SALES.[dbo].[tblClient] where Client_ID in(" &
-            "Select max(Client_ID)   from SALES.[dbo].[tblClient] " &
-            "where ltrim(rtrim(Isnull(LastName,''))) <> '' and ltrim(rtrim(Isnull(FirstName,''))) <> ''" &
-            "group by FirstName,LastName having Count(Client_id) >1)" &
-            " and client_id not in (select client_ID from sales.tblClientLoyalty)"
+        tmpSQLstr = "select * from Client where Client_ID in(" &
+            "Select max(Client_ID) from Client " &
+            "where Trim(Nz(Lname,'')) <> '' and Trim(Nz(Fname,'')) <> '' " &
+            "group by Fname,Lname having Count(Client_ID) >1)" &
+            " and Nz(Loyalty,'') = ''"
 
         SolvaRex.Client.Clear()
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet(tmpSQLstr, "dsTable"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet(tmpSQLstr, "Client"))
         lbltotalLoyals.Text = "Total Loyality Codes:" & SolvaRex.Client.Rows.Count
         btnGenerateLoyalty.Enabled = (SolvaRex.Client.Rows.Count > 0)
         Me.Cursor = Cursors.Default
@@ -566,7 +539,7 @@ Partial Public Class ClientMergeForm
         Dim CurrentuseRLoyality As String = ""
         Dim CountTo9999 As Integer = 1
         Dim CurrentAlphaLoyality As String = "a"
-        tmpClientTable = DatabaseHelper.FillPbDataSet("select * from sales.tblClientLoyalty", "dsTable")
+        tmpClientTable = DatabaseHelper.FillPbDataSet("select * from Client where Nz(Loyalty,'') <> ''", "Client")
         currentClientList = SolvaRex.Client.Select("", "Checked Asc")
         For Each tmpclient In currentClientList
             tmpclient.Loyalty = ""
@@ -602,7 +575,7 @@ Partial Public Class ClientMergeForm
         Me.Cursor = Cursors.WaitCursor
         For Each Tmpclient As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
             If Tmpclient.Checked = True Then
-                DatabaseHelper.TryExecuteCommand("UPDATE Sales.tblClient SET Loyalty = '" & Tmpclient.Loyalty.Replace("'", "''") & "' Where Client_ID = " & Tmpclient.Client_ID)
+                DatabaseHelper.TryExecuteCommand("UPDATE Client SET Loyalty = '" & Tmpclient.Loyalty.Replace("'", "''") & "' Where Client_ID = " & Tmpclient.Client_ID)
             End If
         Next
         SolvaRex.Client.Clear()

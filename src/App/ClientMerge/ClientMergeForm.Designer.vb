@@ -624,7 +624,7 @@ Partial Class ClientMergeForm
         'TxnBindingSource
         '
         Me.TxnBindingSource.AllowNew = False
-        Me.TxnBindingSource.DataMember = "Txn"
+        Me.TxnBindingSource.DataMember = "Transactions"
         Me.TxnBindingSource.DataSource = Me.SolvaRex
         '
         'NotesTextBox
@@ -685,9 +685,9 @@ Partial Class ClientMergeForm
         '
         'Cellphone
         '
-        Me.Cellphone.DataPropertyName = "Cellphone"
+        Me.Cellphone.DataPropertyName = "EmpName"
         Me.Cellphone.HeaderText = "fax"
-        Me.Cellphone.Name = "Cellphone"
+        Me.Cellphone.Name = "EmpName"
         Me.Cellphone.ReadOnly = True
         '
         'DataGridViewTextBoxColumn3
@@ -931,6 +931,7 @@ Partial Class ClientMergeForm
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.FullNameDataGridViewTextBoxColumn, Me.Address, Me.EmpNameDataGridViewTextBoxColumn, Me.PointBalanceDataGridViewTextBoxColumn, Me.CheckedDataGridViewCheckBoxColumn})
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.DataSource = Me.ClientBindingSource
         Me.DataGridView1.Location = New System.Drawing.Point(17, 76)
         Me.DataGridView1.Name = "DataGridView1"
@@ -1053,6 +1054,7 @@ Partial Class ClientMergeForm
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.Loyalty, Me.DataGridViewCheckBoxColumn4})
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.DataSource = Me.ClientBindingSource
         Me.DataGridView2.Location = New System.Drawing.Point(17, 73)
         Me.DataGridView2.Name = "DataGridView2"

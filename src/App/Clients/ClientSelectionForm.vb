@@ -20,7 +20,7 @@ Public Class ClientSelectionForm
             Me.LVService.Items.Add(listitem)
         Next
         For Each service As SolvaRexDataSet.CertRow In Me.SolvaRex.Retail.Rows
-            ' Rows where vef() is true, and rows with a blank or all-space description, get no
+            ' Rows with no description, and rows with a blank or all-space description, get no
             ' list entry.
             If service.IsDescriptionNull() Then Continue For
             If service.Description.Trim.Length > 0 Then

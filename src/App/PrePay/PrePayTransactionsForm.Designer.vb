@@ -155,8 +155,7 @@ Partial Class PrePayTransactionsForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\Databases\FatherNeed.accdb;Pers" &
-    "ist Security Info=False"
+        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
         '
         'OleDbInsertCommand1
         '

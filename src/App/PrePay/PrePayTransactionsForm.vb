@@ -54,7 +54,7 @@ Public Class PrePayTransactionsForm
         ' prompt.
         If Not Utilities.AppointmentUtilities.CheckScreenAccess("DeleteRedeem", Nothing) Then Exit Sub
         If MsgBox("Are you sure to Delete this Redeem!", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            DataAccess.DatabaseHelper.TryExecuteCommand("Delete from PrePayredeem where PrePayRedeem_WID=" & CStr(PrePayTransactionsBindingSource.Current("PrePayRedeem_WID")))
+            Global.DataAccess.DatabaseHelper.TryExecuteCommand("Delete from PrePayredeem where PrePayRedeem_WID=" & CStr(PrePayTransactionsBindingSource.Current("PrePayRedeem_WID")))
             PrePayTransactionsBindingSource.RemoveCurrent()
             PrePayTransactionsBindingSource.MoveLast()
             PrePayTransactionsBindingSource.MoveFirst()

@@ -199,7 +199,7 @@ Partial Class PrePaySalesForm
         '
         'PrePaid_NumberTextBox
         '
-        Me.PrePaid_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "Invoice_No", True))
+        Me.PrePaid_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "PrePay_Number", True))
         Me.PrePaid_NumberTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrePaid_NumberTextBox.Location = New System.Drawing.Point(141, 52)
         Me.PrePaid_NumberTextBox.Name = "PrePaid_NumberTextBox"
@@ -227,7 +227,7 @@ Partial Class PrePaySalesForm
         '
         'ExpDateDateTimePicker
         '
-        Me.ExpDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PrePaySalesBindingSource, "Expiry_Date", True))
+        Me.ExpDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PrePaySalesBindingSource, "ExpDate", True))
         Me.ExpDateDateTimePicker.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExpDateDateTimePicker.Location = New System.Drawing.Point(198, 246)
         Me.ExpDateDateTimePicker.Name = "ExpDateDateTimePicker"
@@ -263,7 +263,7 @@ Partial Class PrePaySalesForm
         '
         'NameComboBox
         '
-        Me.NameComboBox.DataSource = Me.SolvaRex1
+        Me.NameComboBox.DataSource = Me.ServiceBindingSource
         Me.NameComboBox.DisplayMember = "Example"
         Me.NameComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.NameComboBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

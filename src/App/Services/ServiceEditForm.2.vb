@@ -1522,7 +1522,7 @@ Partial Public Class ServiceEditForm
             New System.Data.OleDb.OleDbParameter("Sequence", System.Data.OleDb.OleDbType.[Integer], 0, "Sequence"),
             New System.Data.OleDb.OleDbParameter("Duration", System.Data.OleDb.OleDbType.[Integer], 0, "Duration"),
             New System.Data.OleDb.OleDbParameter("isbreak", System.Data.OleDb.OleDbType.[Boolean], 0, "isbreak"),
-            New System.Data.OleDb.OleDbParameter("Original_Tag", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PP_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Tag", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PackagePart_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing),
@@ -1539,7 +1539,7 @@ Partial Public Class ServiceEditForm
         Me.OleDbDeleteCommand2.CommandText = resources.GetString("OleDbDeleteCommand2.CommandText")
         Me.OleDbDeleteCommand2.Connection = Me.OleDbConnection1
         Me.OleDbDeleteCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
-            New System.Data.OleDb.OleDbParameter("Original_Tag", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PP_ID", System.Data.DataRowVersion.Original, Nothing),
+            New System.Data.OleDb.OleDbParameter("Original_Tag", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PackagePart_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, True, Nothing),
             New System.Data.OleDb.OleDbParameter("Original_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Service_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_L_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing),

@@ -1,0 +1,81 @@
+Imports System.Windows.Forms
+
+' Cash drawer and its device path (issue 9), through the program's own forms on a fresh database. Modal screens are
+' driven from a timer inside their ShowDialog loop.
+<Collection("Forms")>
+Public Class CashDrawerTests
+
+    Private Shared Function RunModal(f As Form, act As Action) As DialogResult
+        Dim t As New Timer With {.Interval = 50}
+        Dim failure As Exception = Nothing
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               Try
+                                   act()
+                               Catch ex As Exception
+                                   failure = ex
+                               End Try
+                               If f.Visible Then f.Close()
+                           End Sub
+        t.Start()
+        Dim r As DialogResult = f.ShowDialog()
+        t.Dispose()
+        If failure IsNot Nothing Then Throw failure
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub StartingCashOpensTheDayAndASecondEntryReplacesTheAmount()
+        Using db As New TestDatabase()
+            For Each amount As Double In {150.0, 175.5}
+                Using f As New CashDrawer.CashDrawerForm()
+                    f.PreviousAmount = amount
+                    f.OpenDate = Today
+                    Assert.Equal(DialogResult.OK, RunModal(f, Sub() f.OK_Button.PerformClick()))
+                End Using
+            Next
+            Assert.Equal(1L, CLng(db.Scalar("SELECT COUNT(*) FROM CashDrawerMgt")))
+            Assert.Equal(175.5, CDbl(db.Scalar("SELECT OpenAmount FROM CashDrawerMgt")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OnAccountCardPaymentDeclinedByTheProcessorIsNotTaken()
+        Using db As New TestDatabase()
+            Session.AppState.IsSaved = True
+            Try
+                Using f As New Checkout.PaymentForm()
+                    f.AmountTextBox.Text = "30.00"
+                    Dim result As DialogResult = RunModal(f, Sub()
+                                                                 f.CCTextBox.Text = "30.00"
+                                                                 f.btnsave.PerformClick()
+                                                                 Assert.True(f.Visible)
+                                                             End Sub)
+                    Assert.NotEqual(DialogResult.OK, result)
+                    Assert.Equal(0D, f.CreditTendered)
+                    Assert.Equal("", f.AuthCode)
+                End Using
+            Finally
+                Session.AppState.IsSaved = False
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DrawerKickGoesRawToThePrinterPort()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "spool-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Environment.SetEnvironmentVariable("WINSPOOL_DIR", dir)
+        Try
+            Session.AppState.UseFixedWidth = True
+            Session.AppState.Region = "27,112,0,25,120"
+            Session.AppState.Notes = "Receipt1"
+            Utilities.AppointmentUtilities.SendCharCodes()
+            Assert.Equal(New Byte() {27, 112, 0, 25, 120}, File.ReadAllBytes(Path.Combine(dir, "Receipt1.prn")))
+        Finally
+            Session.AppState.UseFixedWidth = False
+            Environment.SetEnvironmentVariable("WINSPOOL_DIR", Nothing)
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+End Class

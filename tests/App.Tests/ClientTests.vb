@@ -1,0 +1,185 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' Clients (issue 6): the client file, quick add, picker and loyalty search, client types, points, merge, purge,
+' appointment e-mails and the date picker, through the program's own forms on a fresh database.
+<Collection("Forms")>
+Public Class ClientTests
+
+    Private Shared Sub Invoke(target As Object, name As String)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {target, EventArgs.Empty})
+    End Sub
+
+    ' Answers every message box the screen raises with the given button, as a person would.
+    Private Shared Function Answer(result As DialogResult) As Timer
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If Not w.Modal Then Continue For
+                                   Dim b = w.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = result OrElse x.Text.Replace("&", "") = result.ToString())
+                                   If b IsNot Nothing Then b.PerformClick() Else w.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub ClientFileShowsTheClientAndSavesAnEdit()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Bob', 'Ray')")
+            Using f As New ClientManagement.ClientForm()
+                f.ClientID = 6
+                f.Show()
+                Assert.Equal(2, f.mCerts.Tables("Client").Rows.Count)
+                Assert.Equal("6", f.Client_IDTextBox.Text)
+                f.tbFname.Text = "Robert"
+                f.tbFname.DataBindings("Text").WriteValue()
+                Invoke(f, "SaveClientChanges")
+                Assert.Equal("Robert Ray", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 6")))
+                Assert.Equal(6, Session.AppState.Warnings)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientHistoryCountsVisitsAndAddsServiceAndRetail()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Txn (TxnID, Client_ID, Txndate, AmountTendered, CC) VALUES (1, 5, '2024-03-01 10:00:00', 30, 30)")
+            db.Scalar("INSERT INTO TxnLine (Client_ID, TxnID, ItemType, Amount) VALUES (5, 1, 0, 20)")
+            db.Scalar("INSERT INTO TxnLine (Client_ID, TxnID, ItemType, Amount) VALUES (5, 1, 0, 5)")
+            db.Scalar("INSERT INTO TxnLine (Client_ID, TxnID, ItemType, Amount) VALUES (5, 1, 1, 10)")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                Assert.Equal("1", f.tbVisits.Text)
+                Assert.Equal("25.00", f.tsPurchases.Text)
+                Assert.Equal("10.00", f.trPurchases.Text)
+                Assert.Equal("35.00", f.tbPurchases.Text)
+                Assert.Equal("Card", CStr(f.mCerts.Tables("Transactions").Rows(0)("PaymentType")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QuickNewClientIsSavedAndHandedBack()
+        Using db As New TestDatabase()
+            Using f As New ClientManagement2.ClientEditForm()
+                f.Show()
+                f.tbFname.Text = "Cara"
+                f.tblname.Text = "Moss"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.tblname.DataBindings("Text").WriteValue()
+                f.OK_Button.PerformClick()
+                Assert.Equal(DialogResult.OK, f.DialogResult)
+                Assert.True(f._savedClientId > 0)
+                Assert.Equal("Cara Moss", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = " & f._savedClientId)))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoyaltySearchFindsTheClientOfACard()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Loyalty) VALUES (5, 'Ann', 'Lee', 'a0001')")
+            Using f As New cu.LoyaltySearchForm()
+                f.Show()
+                f.CodeTextBox.Text = "a0001"
+                f.OK_Button.PerformClick()
+                Assert.Equal(5, f.ixz)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PointAdjustmentStoresAndHandsBackTheNewBalance()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, PointBalance) VALUES (5, 'Ann', 'Lee', 10)")
+            Using f As New LoyaltyPoints.LoyaltyPointAdjustForm()
+                f.ClientId = 5
+                f.Show()
+                f.TextBox1.Text = "5"
+                f.OK_Button.PerformClick()
+                Assert.Equal(15, f.NewBalance)
+                Assert.Equal(15.0, CDbl(db.Scalar("SELECT PointBalance FROM Client WHERE Client_ID = 5")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MergeMovesTheDuplicateRecordsToTheClientKept()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (7, 'Bob', 'Ray')")
+            db.Scalar("INSERT INTO Appt (Client_ID, Day_Date) VALUES (6, '2024-03-01 00:00:00')")
+            Using f As New App.ClientMerge.ClientMergeForm()
+                f.Show()
+                f.RadioButton3.Checked = True
+                Invoke(f, "LoadMergeByRadioSelection")
+                Assert.Equal(2, f.SolvaRex.Tables("Client").Rows.Count)
+                For Each r As DataRow In f.SolvaRex.Tables("Client").Rows : r("Checked") = True : Next
+                Invoke(f, "MergeSelectedClients")
+                For Each r As DataRow In f.SolvaRex.Tables("Client").Rows : r("Checked") = (CInt(r("Client_ID")) = 5) : Next
+                Using Answer(DialogResult.Yes)
+                    Invoke(f, "MergeSelectedClients")
+                End Using
+                Assert.Equal(5L, CLng(db.Scalar("SELECT Client_ID FROM Appt")))
+                Assert.Equal(0L, CLng(db.Scalar("SELECT InvClient FROM Client WHERE Client_ID = 6")))
+                Assert.True(Session.AppState.IsDemo)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PurgeRemovesClientsNotSeenSinceTheDate()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Bob', 'Ray')")
+            db.Scalar("INSERT INTO Visit (ClientVisit_ClientID, ClientVisit_Date) VALUES (5, '2019-01-01 00:00:00')")
+            db.Scalar("INSERT INTO Visit (ClientVisit_ClientID, ClientVisit_Date) VALUES (6, '2024-01-01 00:00:00')")
+            Using f As New App.CertPurge.CertPurgeForm()
+                f.Show()
+                f.DateTimePicker1.Value = New Date(2020, 1, 1)
+                Invoke(f, "Fetchem_Click")
+                Assert.Equal(1, f.SolvaRex.Tables("Client").Rows.Count)
+                Invoke(f, "PurgeEm_Click")
+                Assert.Equal(0L, CLng(db.Scalar("SELECT Count(*) FROM Client WHERE Client_ID = 5")))
+                Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM Client WHERE Client_ID = 6")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AppointmentEmailsListAndDeleteOne()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName) VALUES (5, 'Ann', 'Lee', 'Ann Lee')")
+            db.Scalar("INSERT INTO ApptEmail (ApptID, Client_ID, ClientName) VALUES (11, 5, 'Ann Lee')")
+            db.Scalar("INSERT INTO ApptEmail (ApptID, Client_ID, ClientName) VALUES (12, 5, 'Ann Lee')")
+            db.Scalar("INSERT INTO ApptEmail (ApptID, Client_ID, ClientName) VALUES (13, 6, 'Bob Ray')")
+            Using f As New App.ClientAppointments.ClientEmailForm()
+                f.SelectedCustomerId = 5
+                f.Show()
+                f.FullNameComboBox.SelectedValue = 5
+                Assert.Equal(2, f.SolvaRex.Tables("ApptEmail").Rows.Count)
+                Using Answer(DialogResult.Yes)
+                    Dim m = f.GetType().GetMethod("ApptEmailDataGridView_UserDeletingRow", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    m.Invoke(f, New Object() {f.ApptEmailDataGridView, New DataGridViewRowCancelEventArgs(f.ApptEmailDataGridView.Rows(0))})
+                End Using
+                Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM ApptEmail WHERE Client_ID = 5")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DateSelectionReturnsTheChosenDate()
+        Using f As New DateSelection.DateSelectionDialog()
+            f.Show()
+            f.MonthCalendar1.SelectionStart = New Date(2024, 5, 17)
+            f.OK_Button.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal(New Date(2024, 5, 17), f.SelectedDate)
+        End Using
+    End Sub
+End Class

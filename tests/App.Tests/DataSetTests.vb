@@ -1,0 +1,31 @@
+' The typed data set (issue 3): a typed table filled through a designer adapter from the database, changed, and
+' saved back through the same adapter's commands.
+<Collection("Forms")>
+Public Class DataSetTests
+
+    <Fact>
+    Public Sub ScreenTableFillsChangesAndSavesThroughTheDesignerAdapter()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Screen (Screen, Level) VALUES ('Clients', 1)")
+            db.Scalar("INSERT INTO Screen (Screen, Level) VALUES ('Reports', 1)")
+            Using f As New App.Screens.ScreenForm()
+                f.ScnAdapter.Fill(f.SolvaRex.Screen)
+                Dim screens = f.SolvaRex.Screen
+                Assert.Equal(2, screens.Count)
+                Assert.Equal("Clients", screens(0)("Screen"))
+
+                screens(0)("Level") = 3
+                screens(1).Delete()
+                Dim added = screens.NewRow()
+                added("Screen") = "Payroll"
+                added("Level") = 2
+                screens.Rows.Add(added)
+                Assert.Equal(3, f.ScnAdapter.Update(screens))
+            End Using
+            Assert.Equal(3L, db.Scalar("SELECT Level FROM Screen WHERE Screen = 'Clients'"))
+            Assert.Equal(0L, db.Scalar("SELECT Count(*) FROM Screen WHERE Screen = 'Reports'"))
+            Assert.Equal(2L, db.Scalar("SELECT Level FROM Screen WHERE Screen = 'Payroll'"))
+        End Using
+    End Sub
+
+End Class

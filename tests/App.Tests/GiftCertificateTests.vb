@@ -1,0 +1,190 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' Gift certificates, gift cards and prepaid services (issue 10), on a fresh database.
+<Collection("Forms")>
+Public Class GiftCertificateTests
+
+    Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim p As PropertyInfo = o.GetType().GetProperty(name, flags)
+        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
+    End Function
+
+    Private Shared Sub Handler(ByVal o As Object, ByVal name As String)
+        o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, New Object() {o, EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Run(ByVal o As Object, ByVal name As String, ParamArray args As Object())
+        o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, args)
+    End Sub
+
+    ' Answers the message boxes with Yes or OK, as a person going on would.
+    Private Shared Function AnswerDialogs() As Timer
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If Not w.Modal Then Continue For
+                                   Dim b = w.Controls.OfType(Of Button)().FirstOrDefault(Function(x) {"OK", "Yes"}.Contains(x.Text.Replace("&", "")))
+                                   If b IsNot Nothing Then b.PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    Private Shared Sub Insert(ByVal sql As String, ParamArray values As Object())
+        Dim cn = Session.AppState.SecondaryConnection
+        If cn.State <> ConnectionState.Open Then cn.Open()
+        Dim cmd = cn.CreateCommand()
+        cmd.CommandText = sql
+        For Each v As Object In values
+            Dim p = cmd.CreateParameter()
+            p.Value = v
+            cmd.Parameters.Add(p)
+        Next
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    ' A certificate of 50 for Ann Lee with 20 redeemed.
+    Private Shared Sub AddCertificate()
+        Insert("INSERT INTO Client (Fname, Lname) VALUES (?, ?)", "Ann", "Lee")
+        Insert("INSERT INTO GiftCerts (Client_ID, CardNumber, OrigAmount, ExpirationDate, Service_ID, Qty, Rate) VALUES (?, ?, ?, ?, ?, ?, ?)", 1, "C100", 50D, Today.AddYears(1), 0, 0, 0D)
+        Insert("INSERT INTO Transactions (IDAddress, IDMember, TxnDate, Purchase, Redeemed, Description) VALUES (?, ?, ?, ?, ?, ?)", 1, 1, Today.AddDays(-5), 50D, 0D, "Sold")
+        Insert("INSERT INTO Transactions (IDAddress, IDMember, TxnDate, Purchase, Redeemed, Description) VALUES (?, ?, ?, ?, ?, ?)", 1, 1, Today.AddDays(-1), 0D, 20D, "Redeem")
+    End Sub
+
+    <Fact>
+    Public Sub RedemptionLookupShowsTheBalanceAndHandsTheCertificateToTheSale()
+        Using db As New TestDatabase()
+            AddCertificate()
+            ' The screen reads its balances back with a "$" in front, as a US workstation formats them.
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            Using f As New GiftCertificates4.CertificateLookupForm
+                f._certId = 1
+                f._showOkButton = True
+                f.Show()
+                f.LoadCertsById()
+                Dim current As DataRowView = CType(CType(Member(f, "CertQueryBindingSource"), BindingSource).Current, DataRowView)
+                Assert.Equal(30D, CDec(current("Balance")))
+                Assert.Equal("Lee, Ann", CStr(current("ClientName")))
+                Using answer As Timer = AnswerDialogs()
+                    Handler(f, "btnOK_Click")
+                End Using
+                Assert.Equal(1, Session.AppState.Quantity)
+                Assert.Equal(30D, Session.AppState.Price)
+                f.Close()
+            End Using
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GiftCardScreenShowsTheRunningBalanceAndRecordsAPurchase()
+        Using db As New TestDatabase()
+            AddCertificate()
+            Using f As New GiftCards.TransactionForm
+                f.CurrentCardId = 1
+                f.Show()
+                Dim rows As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("TransactionQuery")
+                Assert.Equal({50D, 30D}, rows.Rows.Cast(Of DataRow).OrderBy(Function(r) CInt(r("IDX"))).Select(Function(r) CDec(r("Balance"))).ToArray())
+                f.AmountTextBox.Text = "25"
+                Using answer As Timer = AnswerDialogs()
+                    Handler(f, "btnOK_Click")
+                End Using
+                Assert.Equal(3, f.LastCertId)
+                f.Close()
+            End Using
+            Assert.Equal("Purchase|25", CStr(db.Scalar("SELECT Description || '|' || Purchase FROM Transactions WHERE IDX = 3")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrepaidRedemptionAcceptsACardWithUnitsLeftAndRefusesAnExpiredOne()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Client (Fname, Lname) VALUES (?, ?)", "Ann", "Lee")
+            Insert("INSERT INTO PrePaySales (Client_ID, PrePay_Number, Balance, ExpDate, Description) VALUES (?, ?, ?, ?, ?)", 1, "P100", 5D, Today.AddMonths(2), "5 massages")
+            Insert("INSERT INTO PrePaySales (Client_ID, PrePay_Number, Balance, ExpDate, Description) VALUES (?, ?, ?, ?, ?)", 1, "P200", 5D, Today.AddDays(-2), "5 facials")
+            Using f As New PrePayment.PrePayEntryForm
+                f.Show()
+                Run(f, "GetPrePayData", "P100")
+                Assert.True(CBool(Member(f, "PrePayGood")))
+                Run(f, "GetPrePayData", "P200")
+                Assert.False(CBool(Member(f, "PrePayGood")))
+                Assert.Equal("Prepaid Card expired", CStr(Member(f, "LookupStatus")))
+                f.Close()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrepaidListFiltersThoseEndingWithinThirtyDays()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO PrePaySales (PrePay_Number, LastDate) VALUES (?, ?)", "P1", Today.AddDays(10))
+            Insert("INSERT INTO PrePaySales (PrePay_Number, LastDate) VALUES (?, ?)", "P2", Today.AddDays(60))
+            Using f As New PrePayManagement.PrePayForm
+                f.Show()
+                Run(f, "filter", 1)
+                Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)
+                Assert.Equal(1, bs.Count)
+                Assert.Equal("P1", CStr(CType(bs.Current, DataRowView)("PrePay_Number")))
+                f.Close()
+            End Using
+        End Using
+    End Sub
+    <Fact>
+    Public Sub PrepaidHistoryShowsTheRunningUnitsOfOnePackage()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 5, 5, "Sale", Today.AddDays(-9))
+            Insert("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 5, -2, "Redeem", Today.AddDays(-3))
+            Insert("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 6, 4, "Sale", Today)
+            Using f As New App.PrePay.PrePayTransactionsForm
+                f.CustomerId = 5
+                f.Show()
+                Dim rows As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("PrePayTransactions")
+                Assert.Equal({5, 3}, rows.Rows.Cast(Of DataRow).OrderBy(Function(r) CInt(r("PrePayRedeem_WID"))).Select(Function(r) CInt(r("Balance"))).ToArray())
+                f.Close()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmployeeAndPeriodPickerReturnsTheChosenActiveEmployeeAndDays()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Employee (Name, Active) VALUES (?, ?)", "Dana", True)
+            Insert("INSERT INTO Employee (Name, Active) VALUES (?, ?)", "Gone", False)
+            Using f As New CertificateForms.ValidityPeriodDialog
+                f.Show()
+                Dim names As ComboBox = CType(Member(f, "NameComboBox"), ComboBox)
+                Assert.Equal(4, names.Items.Count)
+                names.SelectedIndex = 3
+                CType(Member(f, "ComboBox1"), ComboBox).SelectedIndex = 6
+                Handler(f, "OK_Button_Click")
+                Assert.Equal(1, f.SelectedEmployeeId)
+                Assert.Equal("Dana", f.SelectedEmployeeName)
+                Assert.Equal(730, f.SelectedDays)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PersonPickerStartsOnTheLinesClientAndReturnsTheOneChosen()
+        Dim clients As New DataTable()
+        clients.Columns.Add("Client_ID", GetType(Integer))
+        clients.Columns.Add("FullName", GetType(String))
+        clients.Rows.Add(1, "Lee, Ann")
+        clients.Rows.Add(2, "Ray, Bob")
+        Using f As New CertificateDialogs.CertificateSelectDialog
+            Dim p As PropertyInfo = f.GetType().GetProperty("ClientView", BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+            If p IsNot Nothing Then p.SetValue(f, New DataView(clients)) Else f.GetType().GetField("ClientView", BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).SetValue(f, New DataView(clients))
+            f.SelectedClientId = 2
+            f.Show()
+            Dim combo As ComboBox = CType(Member(f, "FullNameComboBox"), ComboBox)
+            Assert.Equal("Ray, Bob", combo.Text)
+            combo.SelectedIndex = 0
+            Assert.Equal(1, f.SelectedClientId)
+            f.Close()
+        End Using
+    End Sub
+End Class

@@ -1,0 +1,162 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' Point of sale (issue 8): the sale screen with its item picker, the tender form, the card terminal and the tip dialog,
+' through the program's own forms on a fresh database.
+<Collection("Forms")>
+Public Class PointOfSaleTests
+
+    Private Shared Sub CallPrivate(target As Object, name As String, ParamArray args() As Object)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
+    ' Shows the form modally; on the first tick runs act, then closes the form if it is still open.
+    Private Shared Function RunModal(f As Form, act As Action) As DialogResult
+        Dim t As New Timer With {.Interval = 50}
+        Dim failure As Exception = Nothing
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               Try
+                                   act()
+                               Catch ex As Exception
+                                   failure = ex
+                               End Try
+                               If f.Visible Then f.Close()
+                           End Sub
+        t.Start()
+        Dim r As DialogResult = f.ShowDialog()
+        t.Dispose()
+        If failure IsNot Nothing Then Throw failure
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub PickerAddsAServiceLineWithItsPriceTaxAndClient()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, -1, 8)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New PointOfSale2.CheckoutForm()
+                f.ClientId = 5
+                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
+                f.ItemAdapter.Fill(f.SolvaRex)
+                f.PosTab._selectedKind = 0
+                f.PosTab._selectedItemId = 7
+                f.PosTab.tbPrice.Text = "40"
+                f.PosTab.tbQTY.Text = "2"
+                f.PosTab.ItemDesc.Text = "Cut"
+                CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+                Assert.Equal(1, f.SolvaRex.Tables("TxnLine").Rows.Count)
+                Dim line As DataRow = f.SolvaRex.Tables("TxnLine").Rows(0)
+                Assert.Equal("Cut", CStr(line("Description")))
+                Assert.Equal(80D, CDec(line("Amount")))
+                Assert.Equal(6.4D, CDec(line("Tax")))
+                Assert.Equal("Ann Lee", CStr(line("ClientName")))
+                Assert.Equal("", f.PosTab.tbPrice.Text)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TenderSavesTheSaleAndItsLinesWhenCashCoversTheTotal()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale2.CheckoutForm()
+                Dim emp As DataRow = f.SolvaRex.Tables("Employee").NewRow()
+                emp("Emp_ID") = 3 : emp("Name") = "Bo" : emp("EmpCode") = "B3"
+                f.SolvaRex.Tables("Employee").Rows.Add(emp)
+                Dim txn As DataRow = f.SolvaRex.Tables("Txn").NewRow()
+                txn("Client_ID") = 0 : txn("Amount") = 40D : txn("PrePaidAmt") = 0
+                f.SolvaRex.Tables("Txn").Rows.Add(txn)
+                Dim line As DataRow = f.SolvaRex.Tables("TxnLine").NewRow()
+                line("ItemType") = 0 : line("Description") = "Cut" : line("Qty") = 1 : line("Rate") = 40D : line("Amount") = 40D : line("EmployeeId") = 3
+                f.SolvaRex.Tables("TxnLine").Rows.Add(line)
+                Using t As New Checkout2.TenderForm(f)
+                    For Each b As TextBox In {t.CCTextBox, t.CheckTextBox, t.GiftTextBox, t.CouponTextBox, t.ptText, t.AccountTextBox}
+                        b.Text = "0"
+                    Next
+                    t.AmountTextBox.Text = "40.00"
+                    t.CashTextBox.Text = "40.00"
+                    CallPrivate(t, "UpdateChange")
+                    CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                    Assert.Equal(DialogResult.OK, t.DialogResult)
+                End Using
+                Assert.Equal(1L, CLng(db.Scalar("SELECT COUNT(*) FROM Txn")))
+                Assert.Equal(40D, CDec(db.Scalar("SELECT Cash FROM Txn")))
+                Assert.Equal(CLng(db.Scalar("SELECT TxnID FROM Txn")), CLng(f.LastInsertedId))
+                Assert.Equal(CLng(f.LastInsertedId), CLng(db.Scalar("SELECT TxnID FROM TxnLine WHERE Description = 'Cut'")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChangeDialogShowsOkOnlyWhenTheChangeGivenLeavesNothingOverpaid()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale.PaymentForm()
+                f._amountTendered = 50D
+                f._amountDue = 40D
+                f._changeAmount = 10D
+                Dim okAtStart As Boolean = False
+                RunModal(f, Sub()
+                                okAtStart = f.Button3.Visible
+                                f.Button1.PerformClick()
+                                f.tbChange.Text = "6"
+                                f.Button2.PerformClick()
+                            End Sub)
+                Assert.True(okAtStart)
+                Assert.Equal(6D, f._changeAmount)
+                Assert.Equal(4D, f._overPaidAmount)
+                Assert.False(f.Button3.Visible)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptPreviewLoadsTheSaleAndItsLines()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Txn (TxnID, Amount) VALUES (12, 20)")
+            db.Scalar("INSERT INTO TxnLine (TxnID, Amount, Qty) VALUES (12, 20, 1)")
+            db.Scalar("INSERT INTO TxnLine (TxnID, Amount, Qty) VALUES (13, 5, 1)")
+            Using f As New Receipts.ReceiptForm()
+                f.ReceiptNumber = 12
+                RunModal(f, Sub() Assert.True(f.Visible))
+                Assert.Equal(1, f.SolvaRex.Tables("Txn").Rows.Count)
+                Assert.Equal(1, f.SolvaRex.Tables("TxnLine").Rows.Count)
+                Assert.Equal(20D, CDec(f.SolvaRex.Tables("TxnLine").Rows(0)("Amount")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TerminalChargeIsDeclinedUnlessATestApprovesIt()
+        Using db As New TestDatabase()
+            Using declined As New PaymentTerminal.PaymentForm()
+                Assert.False(declined.AuthorizeCharge(20.0, "INV1"))
+                Assert.False(declined._isApproved)
+            End Using
+            UniqueIngenico.IngenicoInterface.ApproveNext("A12")
+            Using approved As New PaymentTerminal.PaymentForm()
+                Assert.True(approved.AuthorizeCharge(20.0, "INV2"))
+                ' The tender form saves _cardNumber as the approval code (TenderForm, terminal branch).
+                Assert.Equal("A12", approved._cardNumber)
+                Assert.Equal(20D, approved._amountPaid)
+                Assert.Contains("<ResponseCode>0</ResponseCode>", approved._transactionXml)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TipDialogAddsTwentyPercentToTheBill()
+        Using db As New TestDatabase()
+            Using d As New TipCalculator.TipCalculatorDialog()
+                d._billAmount = 50D
+                Dim r As DialogResult = RunModal(d, Sub()
+                                                        CallPrivate(d, "Panel5_Click", d.Panel5, EventArgs.Empty)
+                                                        d.buttonOK.PerformClick()
+                                                    End Sub)
+                Assert.Equal(DialogResult.OK, r)
+                Assert.Equal(60D, d._finalTotal)
+                Assert.Equal(10D, d._finalTip)
+            End Using
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,128 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' Report screens (issue 13) on a fresh database, each from the call its menu item makes.
+<Collection("Forms")>
+Public Class ReportTests
+
+    ' The screens keep their controls and reports as Friend members, as their designers made them.
+    Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim p As PropertyInfo = o.GetType().GetProperty(name, flags)
+        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
+    End Function
+
+    Private Shared Sub Handler(ByVal o As Object, ByVal name As String)
+        o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(o, New Object() {o, EventArgs.Empty})
+    End Sub
+
+    ' Answers the message boxes a screen raises while it runs (OK), as a person would.
+    Private Shared Function AnswerDialogs() As Timer
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If Not w.Modal Then Continue For
+                                   Dim ok = w.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK)
+                                   If ok IsNot Nothing Then ok.PerformClick() Else w.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    ' The lines a report lays out, as its text export writes them.
+    Private Shared Function Rendered(ByVal report As C1.C1Report.C1Report) As String
+        Dim file As String = Path.GetTempFileName()
+        report.RenderToFile(file, C1.C1Report.FileFormatEnum.TextPaged)
+        Dim text As String = IO.File.ReadAllText(file)
+        IO.File.Delete(file)
+        Return text
+    End Function
+
+    Private Shared Sub Insert(ByVal sql As String, ParamArray values As Object())
+        Dim cn = Session.AppState.SecondaryConnection
+        If cn.State <> ConnectionState.Open Then cn.Open()
+        Dim cmd = cn.CreateCommand()
+        cmd.CommandText = sql
+        For Each v As Object In values
+            Dim p = cmd.CreateParameter()
+            p.Value = v
+            cmd.Parameters.Add(p)
+        Next
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    <Fact>
+    Public Sub ServiceReportPreviewsTheServicesOfTheDatabase()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Haircut", 25D)
+            Insert("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Manicure", 15D)
+            Using f As New Reports.ReportForm
+                f.LoadServiceReport()
+                Dim text As String = Rendered(CType(CType(Member(f, "C1PrintPreview1"), C1.Win.C1Preview.C1PrintPreviewControl).Document, C1.C1Report.C1Report))
+                Assert.Contains("Haircut", text)
+                Assert.Contains("Manicure", text)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TimeOffReportListsScheduledTimeOffInTheRange()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Employee (Name) VALUES (?)", "Dana")
+            Insert("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-2).AddHours(9), 60, "Vacation")
+            Insert("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-3).AddHours(9), 60, "Booked")
+            Insert("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-90), 60, "Sick Day")
+            Using f As New TimeOffReports.TimeOffReportForm
+                CType(Member(f, "StartDate"), DateTimePicker).Value = Today.AddDays(-30)
+                CType(Member(f, "EndDate"), DateTimePicker).Value = Today
+                f.RefreshReport()
+                Dim shown As DataTable = CType(Member(f, "MySolvaRex"), DataSet).Tables("EmpSchedule")
+                Assert.Equal({"Vacation"}, shown.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Status"))).ToArray())
+                Assert.Contains("Vacation", Rendered(CType(CType(Member(f, "C1PrintPreview1"), C1.Win.C1Preview.C1PrintPreviewControl).Document, C1.C1Report.C1Report)))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReminderReportShowsUnsentMessagesOfTheChosenTypeWithTheirClient()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Client (Fname, Lname, Email, Address1, City, State, Zip) VALUES (?, ?, ?, ?, ?, ?, ?)", "Ann", "Lee", "ann@example.com", "1 Main St", "Springfield", "IL", "62701")
+            Dim add As String = "INSERT INTO email (id, issent, EmailType, recipient, client_email, FirstName, LastName, sdate, ApNo, TimeCreated) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            Insert(add, 1, 0, 1, "ann@example.com", "ann@example.com", "Ann", "Lee", Today, Today.AddDays(1), Today)
+            Insert(add, 2, 1, 1, "ann@example.com", "ann@example.com", "Sent", "Already", Today, Today.AddDays(1), Today)
+            Insert(add, 3, 0, 0, "ann@example.com", "ann@example.com", "Other", "Type", Today, Today.AddDays(1), Today)
+            Using f As New App.Reminders.ReminderForm
+                Using answer As Timer = AnswerDialogs()
+                    Handler(f, "ReminderForm_Load")
+                End Using
+                CType(Member(f, "rbRemind"), RadioButton).Checked = True
+                CType(Member(f, "StartDate"), DateTimePicker).Value = Today.AddDays(-1)
+                CType(Member(f, "EndDate"), DateTimePicker).Value = Today
+                Handler(f, "Button1_Click")
+                Dim rows = CType(f._reportData, DataSet).Tables("Email").Rows.Cast(Of DataRow)()
+                Assert.Equal({"Ann Lee"}, rows.Select(Function(r) CStr(r("Name"))).ToArray())
+                Assert.Contains("1 Main St", Rendered(CType(Member(f, "C1Report1"), C1.C1Report.C1Report)))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientListPreviewShowsTheClientsItIsGiven()
+        Dim data As New SolvaRex.SolvaRexDataSet
+        Dim clients As DataTable = data.Tables("Client")
+        Dim row As DataRow = clients.NewRow()
+        row("Lname") = "Lee"
+        clients.Rows.Add(row)
+        Using f As New ClientReports2.ReportPreviewForm
+            f.ClientData = data
+            f.Remarks = "Selected Period 2024-Jan-01 To 2024-Jan-31"
+            f.Show()
+            Dim text As String = Rendered(CType(CType(Member(f, "C1PrintPreviewControl1"), C1.Win.C1Preview.C1PrintPreviewControl).Document, C1.C1Report.C1Report))
+            Assert.Contains("Lee", text)
+            Assert.Contains("Selected Period 2024-Jan-01 To 2024-Jan-31", text)
+            f.Close()
+        End Using
+    End Sub
+
+End Class

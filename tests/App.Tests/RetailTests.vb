@@ -1,0 +1,88 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' Retail stock, vendors, categories, back-bar use and barcode labels (issue 11), on a fresh database.
+<Collection("Forms")>
+Public Class RetailTests
+
+    Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim p As PropertyInfo = o.GetType().GetProperty(name, flags)
+        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
+    End Function
+
+    Private Shared Sub Handler(ByVal o As Object, ByVal name As String)
+        o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, New Object() {o, EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Insert(ByVal sql As String, ParamArray values As Object())
+        Dim cn = Session.AppState.SecondaryConnection
+        If cn.State <> ConnectionState.Open Then cn.Open()
+        Dim cmd = cn.CreateCommand()
+        cmd.CommandText = sql
+        For Each v As Object In values
+            Dim p = cmd.CreateParameter()
+            p.Value = v
+            cmd.Parameters.Add(p)
+        Next
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    <Fact>
+    Public Sub VendorScreenAddsAVendorAndDeletesAnother()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Vendor (Name, Phone) VALUES (?, ?)", "Old Supply", "555-0100")
+            Using f As New VendorContacts.VendorForm
+                f.Show()
+                Dim vendors As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("Vendor")
+                Assert.Equal(1, vendors.Rows.Count)
+                vendors.Rows(0).Delete()
+                Dim row As DataRow = vendors.NewRow()
+                row("Name") = "Beauty Wholesale"
+                row("Email") = "orders@example.com"
+                vendors.Rows.Add(row)
+                f.Close()
+            End Using
+            Assert.Equal("Beauty Wholesale", CStr(db.Scalar("SELECT group_concat(Name) FROM Vendor")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RetailCategoriesAreAddedAndRenamed()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO RetailCategory (RetailCategory) VALUES (?)", "Skin")
+            Using f As New RetailCategories.RetailCategoryForm
+                f.Show()
+                Dim cats As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("RetailCategory")
+                cats.Rows(0)("RetailCategory") = "Skin care"
+                Dim row As DataRow = cats.NewRow()
+                row("RetailCategory") = "Tools"
+                cats.Rows.Add(row)
+                Handler(f, "OK_Button_Click")
+            End Using
+            Assert.Equal("Skin care,Tools", CStr(db.Scalar("SELECT group_concat(RetailCategory) FROM (SELECT RetailCategory FROM RetailCategory ORDER BY RetailCategory_UID)")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BackBarPickListOffersTheStockedBackBarProductsAndReturnsTheChosenQuantities()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Retail (Part_Number, Description, Backbar, ManageStock, QtyonHand, Cost, WholesaleCost) VALUES (?, ?, ?, ?, ?, ?, ?)", "BB1", "Color tube", True, True, 12, 8D, 4D)
+            Insert("INSERT INTO Retail (Part_Number, Description, Backbar, ManageStock, QtyonHand) VALUES (?, ?, ?, ?, ?)", "R1", "Retail only", False, True, 5)
+            Using f As New Global.Backbar.BackbarSelectionForm
+                f.Show()
+                Dim items As DataTable = CType(Member(f, "SolvaRex1"), DataSet).Tables("Retail")
+                Assert.Equal({"BB1"}, items.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Part_Number"))).ToArray())
+                items.Rows(0)("Backbar") = True
+                items.Rows(0)("QtyonHand") = 2
+                Handler(f, "OK_Button_Click")
+                Dim chosen = CType(Member(f, "_selectedItems"), Array)
+                Assert.Equal(1, chosen.Length)
+                Dim tally As Object = chosen.GetValue(0)
+                Assert.Equal(1, CInt(tally.GetType().GetField("Quantity").GetValue(tally)))
+                Assert.Equal(2, CInt(tally.GetType().GetField("Visits").GetValue(tally)))
+            End Using
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,187 @@
+Imports System.Windows.Forms
+
+' Employees, the employee picker, PINs, the time clock, services and service groups (issue 12). Forms are shown as the
+' program shows them; values are typed into bound controls and left, so their bindings write them into the rows.
+<Collection("Forms")>
+Public Class StaffTests
+
+    ' Types a value into a bound control and leaves it.
+    Private Shared Sub Enter(c As Control, value As Object)
+        Dim b As Binding = c.DataBindings(0)
+        CallByName(c, b.PropertyName, CallType.Let, value)
+        b.WriteValue()
+    End Sub
+
+    ' Runs act while closing every modal window (message boxes) it opens; returns how many were closed.
+    Private Shared Function ClosingDialogs(act As Action) As Integer
+        Dim closed As Integer = 0
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If w.Modal Then closed += 1 : w.Close()
+                               Next
+                           End Sub
+        t.Start()
+        act()
+        t.Dispose()
+        Return closed
+    End Function
+
+    <Fact>
+    Public Sub EmployeePickerReturnsTheChosenEmployee()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Employee (Name, EmpCode) VALUES ('Bob Ray', '7')")
+            db.Scalar("INSERT INTO Employee (Name, EmpCode) VALUES ('Ann Lee', '8')")
+            Using f As New App.Employees3.EmployeeSelectionForm()
+                f.Show() : Application.DoEvents()
+                f.NameComboBox.SelectedIndex = 0
+                f.OK_Button.PerformClick()
+                Assert.Equal("Ann Lee", f.NameComboBox.GetItemText(f.NameComboBox.Items(0)))
+                Assert.Equal(2, f.SelectedEmployeeId)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APinIsSavedAndAPinInUseIsRefused()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO tbl_Salon_Employee_Specifics (iEmployeeCode, sEmpName, sLoginCode, iSalonCode) VALUES (1, 'Ann Lee', NULL, 1)")
+            db.Scalar("INSERT INTO tbl_Salon_Employee_Specifics (iEmployeeCode, sEmpName, sLoginCode, iSalonCode) VALUES (2, 'Bob Ray', '12345', 1)")
+            Using f As New EmployeeLookup.EmployeeLookupForm()
+                f.Show() : Application.DoEvents()
+                Dim key = Sub(pin As String)
+                              f.NameListBox.SelectedIndex = 0
+                              GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.NameListBox, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+                              f.Pass1.Text = pin(0) : f.Pass2.Text = pin(1) : f.Pass3.Text = pin(2) : f.Pass4.Text = pin(3) : f.Pass5.Text = pin(4)
+                          End Sub
+                Assert.Equal("Ann Lee", f.NameListBox.GetItemText(f.NameListBox.Items(0)))
+                Assert.Equal(1, ClosingDialogs(Sub() key("12345")))
+                Assert.Equal(1L, CLng(db.Scalar("SELECT COUNT(*) FROM tbl_Salon_Employee_Specifics WHERE sLoginCode = '12345'")))
+                Assert.Equal(0, ClosingDialogs(Sub() key("54321")))
+                Assert.Equal("54321", CStr(db.Scalar("SELECT sLoginCode FROM tbl_Salon_Employee_Specifics WHERE iEmployeeCode = 1")))
+            End Using
+        End Using
+    End Sub
+
+    ' Picking a name also runs the last-status lookup, whose SQL is hidden (GetDescriptionWithDate, GetString(404068...))
+    ' and throws; the punch row gets the employee as the name list's binding writes it.
+    <Fact>
+    Public Sub APunchWritesTheInRowThatTheEditorReads()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Employee (Name, EmpCode) VALUES ('Ann Lee', '8')")
+            Using f As New TimeClock.ClockInForm()
+                f.Show() : Application.DoEvents()
+                Assert.Equal("Ann Lee", f.NameComboBox.GetItemText(f.NameComboBox.Items(0)))
+                f.EmpTimeClockBindingSource.Current("Emp_ID") = 1
+                f.InRadioButton2.Checked = True
+                Assert.Equal(0, ClosingDialogs(Sub() f.OK_Button.PerformClick()))
+            End Using
+            Assert.Equal("IN", CStr(db.Scalar("SELECT INorOut FROM EmpTimeClock WHERE Emp_ID = 1")))
+            Assert.Equal(1L, CLng(db.Scalar("SELECT COUNT(*) FROM EmpTimeClock WHERE INorOut = 'In'")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheTimeClockPairsPunchesIntoDaysAndAddsAPeriod()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Employee (Name, EmpCode) VALUES ('Ann Lee', '8')")
+            db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-02 08:15:00', 'IN')")
+            db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-02 16:45:00', 'OUT')")
+            Using f As New TimeClock2.TimeClockForm()
+                f.Show() : Application.DoEvents()
+                f.StartDate.Value = #3/1/2026# : f.EndDate.Value = #3/3/2026#
+                f.Button2.PerformClick()
+                Assert.Equal(1, f.SolvaRex.EmpTimeClock.Rows.Count)
+                Assert.Equal("8:30", CStr(f.SolvaRex.EmpTimeClock.Rows(0)("TotalTimeDisplay")))
+                f.Button3.PerformClick()
+                f.ClockTimeDateTimePicker.Value = #3/3/2026#
+                f.InTimeDateTimePicker.Value = #3/3/2026 9:00:00 AM# : f.OutTimeDateTimePicker.Value = #3/3/2026 1:00:00 PM#
+                f.Button5.PerformClick()
+                Assert.Equal(2, f.SolvaRex.EmpTimeClock.Rows.Count)
+            End Using
+            Assert.Equal("In,Out", CStr(db.Scalar("SELECT group_concat(INorOut) FROM (SELECT INorOut FROM EmpTimeClock WHERE ClockTime >= '2026-03-03' ORDER BY ClockTime)")))
+            Assert.Equal(4L, CLng(db.Scalar("SELECT COUNT(*) FROM EmpTimeClock")))
+        End Using
+    End Sub
+
+    ' The services window's load stops at its hidden adapter SQL (ResourceStrings.aced(524136)); the designer's own
+    ' adapters read and write the same tables: a new package gets its parts in order, price levels 1-4 and the
+    ' per-employee price and duration are saved.
+    <Fact>
+    Public Sub APackageServiceSavesItsPartsInOrderAndItsPrices()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_Number, Description, Cost, duration) VALUES ('10', 'Cut', 30, 30)")
+            db.Scalar("INSERT INTO Employee (Name, EmpCode) VALUES ('Ann Lee', '8')")
+            Using f As New App.Services.ServiceEditForm()
+                ClosingDialogs(Sub() f.Show())
+                Application.DoEvents()
+                f.EmpAdapter.Fill(f.SolvaRex1, "Service")
+                f.TabControl1.SelectedIndex = 1 : Application.DoEvents()
+                f.IsPackageCheckBox.Checked = True
+                f.SolvaRex1.Service.Rows(0)("IsPackage") = True
+                Assert.Equal({"New Duration", "*", "New Duration", "*", "New Duration"}, f.PackageList.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                Assert.Equal(4, f.PriceDS.ServicePriceLevel.Rows.Count)
+                f.PriceDS.ServicePriceLevel.Select("PricingLevel=2")(0)("Amount") = 12.5D
+                f.EmpPriceDs.EmpServicePriceLevel.Rows(0)("Amount") = 20D : f.EmpPriceDs.EmpServicePriceLevel.Rows(0)("Duration") = 45
+                Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+            End Using
+            Assert.Equal("1:0,2:12.5,3:0,4:0", CStr(db.Scalar("SELECT group_concat(PricingLevel || ':' || Amount) FROM (SELECT * FROM ServicePriceLevel ORDER BY PricingLevel)")))
+            Assert.Equal("1:20:45", CStr(db.Scalar("SELECT group_concat(Emp_ID || ':' || Amount || ':' || Duration) FROM EmpServicePriceLevel")))
+            Assert.Equal("1,2,3,4,5", CStr(db.Scalar("SELECT group_concat(Sequence) FROM (SELECT Sequence FROM PackagePart WHERE Service_ID = 1 ORDER BY PackagePart_ID)")))
+            Assert.NotEqual(0L, CLng(db.Scalar("SELECT IsPackage FROM Service")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ServiceGroupsAreSavedWithTheirServicesInOrderAndCancelKeepsNothing()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_Number, Description, duration) VALUES ('10', 'Cut', 30)")
+            db.Scalar("INSERT INTO Service (Service_Number, Description, duration) VALUES ('11', 'Color', 45)")
+            Using f As New ServiceGroups.ServiceGroupForm()
+                f.ServiceGroupDataGridView.AllowUserToAddRows = False : f.ServiceGroupItemDataGridView.AllowUserToAddRows = False
+                f.Show() : Application.DoEvents()
+                Dim g = CType(f.ServiceGroupBindingSource.AddNew(), DataRowView)
+                g("alias") = "Spa day" : g.EndEdit()
+                f.btnOK.PerformClick()
+                For Each id In {2, 1}
+                    Dim item As DataRow = f.SolvaRex.ServiceGroupItem.NewRow()
+                    item("Group_ID") = f.SolvaRex.ServiceGroup.Rows(0)("Group_ID") : item("Service_ID") = id
+                    f.SolvaRex.ServiceGroupItem.Rows.Add(item)
+                Next
+                f.btnOK.PerformClick()
+                Dim g2 = CType(f.ServiceGroupBindingSource.AddNew(), DataRowView)
+                g2("alias") = "Not kept" : g2.EndEdit()
+                f.btnCancel.PerformClick()
+            End Using
+            Assert.Equal("Spa day", CStr(db.Scalar("SELECT group_concat(alias) FROM ServiceGroup")))
+            Assert.Equal("2:1,1:2", CStr(db.Scalar("SELECT group_concat(Service_ID || ':' || sequence) FROM (SELECT * FROM ServiceGroupItem ORDER BY sequence)")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAServiceGroupWaitsForTheAnswer()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO ServiceGroup (alias, org_id) VALUES ('A', 1)")
+            db.Scalar("INSERT INTO ServiceGroup (alias, org_id) VALUES ('B', 2)")
+            Using f As New ServiceGroups.ServiceGroupForm()
+                f.ServiceGroupDataGridView.AllowUserToAddRows = False : f.ServiceGroupItemDataGridView.AllowUserToAddRows = False
+                f.Show() : Application.DoEvents()
+                Dim answer As String = "Cancel"
+                Dim t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If w.Modal Then w.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer).PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                f.BindingNavigatorDeleteItem.PerformClick()
+                Assert.Equal(2, f.SolvaRex.ServiceGroup.Rows.Count)
+                answer = "OK"
+                f.BindingNavigatorDeleteItem.PerformClick()
+                t.Dispose()
+            End Using
+            Assert.Equal("B", CStr(db.Scalar("SELECT group_concat(alias) FROM ServiceGroup")))
+        End Using
+    End Sub
+End Class
