@@ -215,8 +215,8 @@ Public Class AppointmentForm
             Next
         End With
 
-        ' Emp_ID is aliased as RefIndex, and lEmp_ID reads that column.
-        EmpAdapter.SelectCommand.CommandText = "select Emp_ID as RefIndex,Name,show,Account from Employee order by Name"
+        ' Emp_ID is also aliased as RefIndex, which lEmp_ID reads; lEmpID and the employee list read Emp_ID.
+        EmpAdapter.SelectCommand.CommandText = "select Emp_ID, Emp_ID as RefIndex,Name,show,Account from Employee order by Name"
         EmpAdapter.Fill(SolvaRex)
         Dim r2 As SolvaRexDataSet.CommissionRow
         For Each r2 In SolvaRex.Employee.Rows

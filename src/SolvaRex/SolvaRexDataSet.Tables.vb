@@ -9579,7 +9579,10 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Group_ID", GetType(Integer), "org_id", GetType(Integer))
+            AddColumns(Me, "Group_ID", GetType(Integer), "org_id", GetType(Integer), "alias", GetType(String))
+            Me.Columns("Group_ID").AutoIncrement = True
+            Me.Columns("Group_ID").AutoIncrementSeed = -1
+            Me.Columns("Group_ID").AutoIncrementStep = -1
         End Sub
 
     End Class
@@ -9625,7 +9628,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Group_ID", GetType(Integer), "ID", GetType(Integer), "Service_ID", GetType(Integer), "sequence", GetType(Integer))
+            AddColumns(Me, "Group_ID", GetType(Integer), "ID", GetType(Integer), "Service_ID", GetType(Integer), "sequence", GetType(Integer), "duration", GetType(Integer))
         End Sub
 
     End Class
