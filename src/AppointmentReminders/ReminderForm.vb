@@ -44,7 +44,7 @@ Public Class ReminderForm
                 ' Takes the first tblEmailRules row. An empty table throws here, the outer Catch
                 ' takes it and the form closes without sending. GetEmailType reads acurSys, so
                 ' this must come before SendReminderEmails.
-                acurSys = CType(DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailRules ", "tblEmailRules").EmailRules.Rows(0), SolvaRexDataSet.CertificateRow5)
+                acurSys = CType(DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailRules ", "EmailRules").EmailRules.Rows(0), SolvaRexDataSet.CertificateRow5)
                 If AppState.IsQueued = True Then
                     ' In queued mode SenReminder follows whether Auto.cng sits beside the
                     ' executable. Only the in-memory row changes; nothing here saves it.
@@ -131,7 +131,7 @@ Public Class ReminderForm
     ''' </summary>
     Private Function GetTemplate(ByVal uid As Integer, ByVal useHtml As Boolean) As String
         Dim strMessage As String = ""
-        Dim EmailTextX As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailText where uid=" & uid, "tblEmailText")
+        Dim EmailTextX As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailText where uid=" & uid, "EmailText")
         If EmailTextX.EmailText.Rows.Count > 0 Then
             Dim EmailText As SolvaRexDataSet.EntryRow = CType(EmailTextX.EmailText.Rows(0), SolvaRexDataSet.EntryRow)
             If useHtml = False Then
@@ -147,7 +147,7 @@ Public Class ReminderForm
     End Function
     Private Function GetSubLine(ByVal uid As Integer) As String
         Dim strMessage As String = ""
-        Dim EmailTextX As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailText where uid=" & uid, "tblEmailText")
+        Dim EmailTextX As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailText where uid=" & uid, "EmailText")
         If EmailTextX.EmailText.Rows.Count > 0 Then
             Dim EmailText As SolvaRexDataSet.EntryRow = CType(EmailTextX.EmailText.Rows(0), SolvaRexDataSet.EntryRow)
             strMessage = EmailText.SubLine
@@ -197,7 +197,7 @@ Public Class ReminderForm
         ' Once SMSMsg holds text no query runs. The fallback text is not cached, so a missing row
         ' is queried again on each call.
         If SMSMsg.Length = 0 Then
-            Dim EmailText As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblSMS where uid=14", "tblSMS")
+            Dim EmailText As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblSMS where uid=14", "SMSText")
             If EmailText.SMSText.Rows.Count > 0 Then
                 strMessage = EmailText.SMSText.Rows(0).Item("sms")
                 SMSMsg = strMessage
@@ -212,7 +212,7 @@ Public Class ReminderForm
     Private Function GetSingle() As String
         Dim strMessage As String = SMSMsg
         If SMSMsg.Length = 0 Then
-            Dim EmailText As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblSMS where uid=15", "tblSMS")
+            Dim EmailText As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblSMS where uid=15", "SMSText")
             If EmailText.SMSText.Rows.Count > 0 Then
                 strMessage = EmailText.SMSText.Rows(0).Item("sms")
                 SMSMsg = strMessage
@@ -229,7 +229,7 @@ Public Class ReminderForm
         Dim strMessage As String = SMSMsg
 
         If SMSMsg.Length = 0 Then
-            Dim EmailText As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblSMS where uid=16", "tblSMS")
+            Dim EmailText As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblSMS where uid=16", "SMSText")
             If EmailText.SMSText.Rows.Count > 0 Then
                 strMessage = EmailText.SMSText.Rows(0).Item("sms")
                 SMSMsg = strMessage
@@ -465,7 +465,7 @@ Public Class ReminderForm
         ' 00:00. Each match has confirm reset to 0 one row at a time.
         strSQL = "SELECT * from tblEmail where appt_date > cdate('" & Format(Now.AddDays(-1), "yyyy-MM-dd") & "')"
         Dim MessageX As SolvaRexDataSet = New SolvaRexDataSet
-        MessageX = DatabaseHelper.FillPbDataSet(strSQL, "tblEmail")
+        MessageX = DatabaseHelper.FillPbDataSet(strSQL, "Email")
         Dim xApptEmail As SolvaRexDataSet.CertRecordRow2
         For Each xApptEmail In MessageX.Email.Rows
             strSQL = "Update tblEmail set confirm=0 where uid=" & xApptEmail.uid

@@ -371,7 +371,7 @@ Partial Class EmployeeScheduleForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
+        Me.OleDbConnection1.ConnectionString = ResourceStrings.aced(3234)
         '
         'StatusStrip1
         '
@@ -462,7 +462,7 @@ Partial Class EmployeeScheduleForm
         '
         'OleDbConnection2
         '
-        Me.OleDbConnection2.ConnectionString = My.Settings.uniquegiftConnectionString
+        Me.OleDbConnection2.ConnectionString = ResourceStrings.aced(3234)
         '
         'OleDbInsertCommand1
         '

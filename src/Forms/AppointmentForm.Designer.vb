@@ -269,7 +269,7 @@ Partial Class AppointmentForm
         '
         'OleDbConnection1
         '
-        Me.OleDbConnection1.ConnectionString = My.Settings.uniquegiftConnectionString
+        Me.OleDbConnection1.ConnectionString = ResourceStrings.GetString(3234)
         '
         'OleDbCommand5
         '

@@ -619,6 +619,13 @@ Partial Public Class SolvaRexDataSet
         Next
     End Sub
 
+    ''' <summary>A column that the database numbers itself: new rows get -1, -2, ... until the database's number is read back.</summary>
+    Friend Shared Sub SetIdentity(ByVal column As Global.System.Data.DataColumn)
+        column.AutoIncrement = True
+        column.AutoIncrementSeed = -1
+        column.AutoIncrementStep = -1
+    End Sub
+
     ''' <summary>What every typed table written here shares: Count, Item, and rows of type TRow (so Select returns TRow arrays).</summary>
     Public MustInherit Class TypedTable(Of TRow As Global.System.Data.DataRow)
         Inherits Global.System.Data.TypedTableBase(Of TRow)
@@ -820,6 +827,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Balance", GetType(Decimal), "Description", GetType(String), "IDAddress", GetType(Integer), "IDMember", GetType(Integer), "IDX", GetType(Integer), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "SaleDate", GetType(Date), "TxnDate", GetType(Date), "certid", GetType(String), "datetime", GetType(Date), "id", GetType(Integer))
+            SetIdentity(Me.Columns("id"))
         End Sub
 
     End Class
@@ -882,6 +890,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub AddPlainColumns()
             AddColumns(Me, "AREACODE1", GetType(String), "AREACODE2", GetType(String), "AREACODE3", GetType(String), "Active", GetType(Boolean), "Address", GetType(String), "Address1", GetType(String), "Address2", GetType(String), "AllowText", GetType(Boolean), "ApptDate", GetType(Date), "ApptTime", GetType(Date), "Appt_ID", GetType(Integer), "Area1", GetType(String), "Area2", GetType(String), "Area3", GetType(String), "BirthDate", GetType(Date), "Bphone", GetType(String), "CellPhone", GetType(String), "Checked", GetType(Boolean), "City", GetType(String), "ClientType", GetType(String), "Client_Active", GetType(Boolean), "Client_ID", GetType(Integer), "Client_Name", GetType(String), "Client_Status", GetType(String), "Client_Type", GetType(Integer), "Comments", GetType(String), "DOB", GetType(Date), "DateCreated", GetType(Date), "EditDate", GetType(Date), "Email", GetType(String), "Email1", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "Emp_ID", GetType(Integer), "FacebookID", GetType(Integer), "Fax", GetType(String), "FirstInDate", GetType(Date), "FirstName", GetType(String), "Firstin", GetType(Date), "Fname", GetType(String), "FullName", GetType(String), "FuturePhone", GetType(String), "FuturePhoneAc", GetType(String), "HPhone", GetType(String), "HPhoneCountryCode", GetType(String), "HasPortal", GetType(Boolean), "HomePhone", GetType(String), "Id", GetType(Integer), "Inactive", GetType(Boolean), "Initials", GetType(String), "InvClient", GetType(Boolean), "IsAccount", GetType(Integer), "IsExcluded", GetType(Boolean), "IsOptedOut", GetType(Boolean), "LastInDate", GetType(Date), "LastName", GetType(String), "Lastin", GetType(Date), "Lname", GetType(String), "Loyalty", GetType(String), "Loyalty_Master", GetType(String), "Min_Disc", GetType(Integer), "Mobile", GetType(String), "Name", GetType(String), "PReference", GetType(String), "ParentID", GetType(Integer), "PastPhone", GetType(String), "PastPhoneAc", GetType(String), "Phone", GetType(String), "Phone1", GetType(String), "Phone2", GetType(String), "Phone3", GetType(String), "Phone5", GetType(String), "PointBalance", GetType(Decimal), "Promo_Disc", GetType(String), "Refer_ID", GetType(String), "ReferredName", GetType(String), "Reg_Discount", GetType(Integer), "SMS", GetType(String), "Salon_Client_ID", GetType(Integer), "SendMail", GetType(Integer), "SpecialRemarks", GetType(String), "State", GetType(String), "Suffix", GetType(String), "TotalRetail", GetType(Decimal), "TotalService", GetType(Decimal), "TotalVisits", GetType(Decimal), "UseSMS", GetType(Boolean), "WorkPhone", GetType(String), "WorkPhoneAc", GetType(Date), "WorkphonePre", GetType(String), "WorkphonePreAc", GetType(String), "Zip", GetType(String), "client_email", GetType(String), "clientid", GetType(Integer), "code", GetType(String), "dpDOB", GetType(Date), "hide", GetType(Boolean), "notes", GetType(String))
+            SetIdentity(Me.Columns("Client_ID"))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -1374,6 +1383,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Abr", GetType(String), "Backbar", GetType(Boolean), "Backbar_Amount", GetType(Decimal), "Category_UID", GetType(Integer), "Checked", GetType(String), "Cost", GetType(Decimal), "CreateDate", GetType(Date), "CreateEmpID", GetType(String), "CurrentStock", GetType(String), "Departments", GetType(String), "Description", GetType(String), "Employees_ID", GetType(String), "Expr1", GetType(String), "Expr2", GetType(String), "Expr3", GetType(String), "FIxedPriceFlag", GetType(String), "Id", GetType(Integer), "Inactive", GetType(Boolean), "Item", GetType(String), "Item_Num", GetType(String), "MFG", GetType(String), "ManageStock", GetType(Boolean), "Markup", GetType(Decimal), "Max", GetType(Decimal), "Min", GetType(Decimal), "Notes", GetType(String), "Part_Number", GetType(String), "Price", GetType(Decimal), "Price2", GetType(Decimal), "QtySold", GetType(Integer), "QtyonHand", GetType(Integer), "ReOrder", GetType(Integer), "Retail", GetType(String), "RetailCategory", GetType(String), "RetailCategory_UID", GetType(Integer), "RetailID", GetType(Integer), "Retail_Amt_Per_Unit", GetType(Decimal), "Retail_ID", GetType(Integer), "Retail_Manf_Code", GetType(String), "Retail_Notes", GetType(String), "Retail_Units_Per_Backbar", GetType(Integer), "Retail_Vendor_Num", GetType(String), "Size", GetType(Decimal), "Stock", GetType(String), "Taxable", GetType(Boolean), "ToPrint", GetType(Integer), "Vendor", GetType(String), "Vendor_ID", GetType(Integer), "Vendor_UID", GetType(Integer), "Visible", GetType(Boolean), "WholesaleCost", GetType(Decimal), "donotsell", GetType(Boolean), "mCost", GetType(Decimal))
+            SetIdentity(Me.Columns("Retail_ID"))
         End Sub
 
         Private Sub InitClass()
@@ -1630,6 +1640,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub AddPlainColumns()
             AddColumns(Me, "Account", GetType(Decimal), "Active", GetType(Boolean), "Addr_1", GetType(String), "AllowSch", GetType(Boolean), "ApptColor", GetType(Integer), "Attendance", GetType(String), "BoothRental", GetType(Decimal), "BoothRenter", GetType(Boolean), "Cell", GetType(Decimal), "CellPhone", GetType(String), "Class", GetType(String), "Deleted", GetType(Boolean), "DeviceLibrary", GetType(String), "DeviceName", GetType(String), "DispOrder", GetType(String), "Email", GetType(String), "EmpCode", GetType(String), "EmpFullName", GetType(String), "EmpID", GetType(Integer), "EmpName", GetType(String), "EmpNumber", GetType(Decimal), "Emp_ID", GetType(Integer), "Employee", GetType(String), "Enddate", GetType(String), "FirstNAme", GetType(String), "Frequent", GetType(Integer), "FullName", GetType(String), "GroupMem", GetType(String), "Hidden", GetType(Boolean), "HideFromApptScreen", GetType(String), "HomePhone", GetType(String), "Hrly_Wage", GetType(Integer), "ID", GetType(Integer), "Inactive", GetType(Boolean), "InactiveDate", GetType(Date), "LastName", GetType(String), "Lic_Num", GetType(String), "MiscDeduct", GetType(Decimal), "Name", GetType(String), "NickName", GetType(String), "Notes", GetType(String), "Password", GetType(String), "Phone", GetType(String), "PricingLevel", GetType(Integer), "REAPET", GetType(String), "RecId", GetType(Integer), "RefIndex", GetType(Integer), "RetCommType", GetType(Integer), "RtlCommPct1", GetType(Decimal), "RtlCommPct2", GetType(Decimal), "RtlCommPct3", GetType(Decimal), "RtlCommPct4", GetType(Decimal), "RtlCommPct5", GetType(Decimal), "RtlCommScale1", GetType(Decimal), "RtlCommScale2", GetType(Decimal), "RtlCommScale3", GetType(Decimal), "RtlCommScale4", GetType(Decimal), "RtlCommScale5", GetType(Decimal), "SchEmail", GetType(String), "SendSch", GetType(Boolean), "Software", GetType(Boolean), "SrvCommPct1", GetType(Decimal), "SrvCommPct2", GetType(Decimal), "SrvCommPct3", GetType(Decimal), "SrvCommPct4", GetType(Decimal), "SrvCommPct5", GetType(Decimal), "SrvCommScale1", GetType(Decimal), "SrvCommScale2", GetType(Decimal), "SrvCommScale3", GetType(Decimal), "SrvCommScale4", GetType(Decimal), "SrvCommScale5", GetType(Decimal), "SrvCommType", GetType(Integer), "StartDate", GetType(Date), "TimeEntry", GetType(Date), "Tip", GetType(Boolean), "Type", GetType(Integer), "Voidtxn", GetType(Boolean), "date_hired", GetType(Boolean), "emp_active", GetType(String), "sLoginCode", GetType(String), "show", GetType(Boolean), "text", GetType(String))
+            SetIdentity(Me.Columns("Emp_ID"))
         End Sub
 
         Public Overloads Sub AddEmployeeRow(ByVal row As CommissionRow)
@@ -2089,6 +2100,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Backbar", GetType(Boolean), "BookSoon", GetType(Boolean), "Color", GetType(Integer), "Commission", GetType(Boolean), "Description", GetType(String), "Example", GetType(String), "FIxedPriceFlag", GetType(Decimal), "Inactive", GetType(Boolean), "IsPackage", GetType(Boolean), "IsTimed", GetType(Boolean), "Name", GetType(String), "PCoption", GetType(String), "PrepaidQty", GetType(Integer), "PrepaidRate", GetType(Decimal), "Price", GetType(Decimal), "ReminderWeeks", GetType(Integer), "RequirePrepay", GetType(Boolean), "SDescription", GetType(String), "Selected", GetType(String), "Service", GetType(String), "ServiceID", GetType(Integer), "ServiceName", GetType(String), "Service_ID", GetType(Integer), "Service_Name", GetType(String), "Service_Nickname", GetType(String), "Service_Number", GetType(String), "Surcharge", GetType(Decimal), "SurchargePct", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "Voidtxn", GetType(Boolean), "WaitHours", GetType(Integer), "cost", GetType(Decimal), "duration", GetType(Integer), "price0", GetType(Decimal))
+            SetIdentity(Me.Columns("Service_ID"))
         End Sub
 
         Public Overloads Sub AddServiceRow(ByVal row As CertificateRow2)
@@ -2358,6 +2370,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "CanOtherStoresRedeem", GetType(String), "CardNumber", GetType(String), "CertID", GetType(String), "Cert_ID", GetType(Integer), "Client_ID", GetType(Integer), "Code", GetType(Integer), "CreateCustomerID", GetType(Integer), "CreateDate", GetType(Date), "CreateDate1", GetType(Date), "Emp_ID", GetType(Integer), "ExpirationDate", GetType(Date), "ExpireDate", GetType(Date), "GiftCert_ID", GetType(Integer), "ID", GetType(Integer), "Modifier", GetType(String), "Notes", GetType(String), "OldSysID", GetType(Integer), "OrigAmount", GetType(Decimal), "PrePaid", GetType(Integer), "Qty", GetType(Integer), "Rate", GetType(Decimal), "Service_ID", GetType(Integer), "SoldTxnID", GetType(Integer))
+            SetIdentity(Me.Columns("Cert_ID"))
         End Sub
 
         Public Overloads Sub AddGiftCertsRow(ByVal row As CertRecordRow)
@@ -2508,6 +2521,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitClass()
             AddColumns(Me, "Address", GetType(String), "AllDataToBU", GetType(Integer), "AllowZero", GetType(Boolean), "AreaCode", GetType(String), "AskForPreBook", GetType(Boolean), "AutoLoyalty", GetType(Boolean), "AutoPrePay", GetType(Boolean), "AutoServNumber", GetType(Boolean), "CCIsSurchargePct", GetType(Decimal), "CCSurcharge", GetType(Decimal), "CCSurchargeFlat", GetType(Decimal), "CCSurchargePct", GetType(Decimal), "CancelLogging", GetType(Boolean), "CashMgt", GetType(Boolean), "CloserPW", GetType(String), "CloudApptTimer", GetType(Integer), "CompanyName", GetType(String), "DBVersionNumber", GetType(Integer), "DOW", GetType(String), "DailyCashDefault", GetType(Decimal), "DefCC", GetType(String), "DefaultCity", GetType(String), "DefaultState", GetType(String), "DisableTip", GetType(Boolean), "DisableTipValidation", GetType(Boolean), "DisplayNewAppointmentStatus", GetType(Boolean), "EanbleCloudAppt", GetType(Boolean), "Email", GetType(String), "EmailEnabled", GetType(Boolean), "EmployeeTimeClockPassword", GetType(Boolean), "EnaEmpCashAdvs", GetType(String), "EnaEmpHourChg", GetType(String), "EnablNonDspchCmmsions", GetType(Boolean), "EnableAutoPoints", GetType(Boolean), "EnableCloudAppt", GetType(Boolean), "EnableDspcZero", GetType(String), "EnableFixMerch", GetType(String), "EnableNonDspchCmmsions", GetType(String), "EnableNwStart", GetType(Integer), "EnableTextMsg", GetType(Boolean), "EndDate", GetType(String), "EndTime", GetType(String), "HoldTicketMode", GetType(Boolean), "ID_sysvals", GetType(Integer), "IncTimeRepo", GetType(Boolean), "IngenicoAuthOnly", GetType(Boolean), "IngenicoIP", GetType(String), "Keyword", GetType(String), "LogRepairedByEmployee", GetType(Boolean), "Mgr", GetType(String), "ModRcptAmtDay", GetType(Decimal), "ModRectAmt", GetType(Decimal), "POSRetailDefaultTab", GetType(Integer), "PW", GetType(String), "PayCommDiscount", GetType(Boolean), "PayRetCommDiscount", GetType(Boolean), "Phone", GetType(String), "PointCalc", GetType(Integer), "PointMax", GetType(String), "PointsPercent", GetType(Decimal), "PopUpDOB", GetType(Boolean), "PreventVolumeDiscount", GetType(Boolean), "PriceChangePassword", GetType(String), "PrintGiftTxn", GetType(Boolean), "PromptForTextMsg", GetType(Boolean), "QickStart", GetType(String), "Reg", GetType(String), "RetailTax", GetType(Decimal), "STrRecDistrDate", GetType(Date), "Scanner", GetType(Boolean), "SendImmediateThanks", GetType(Boolean), "ServicePriceIncludesTax", GetType(Decimal), "ServiceTax", GetType(Decimal), "ShowDailyConflict", GetType(Boolean), "ShowWaitList", GetType(Boolean), "StartDate", GetType(Date), "StartTime", GetType(String), "Sup", GetType(String), "SysField", GetType(Integer), "SysFlags", GetType(String), "SysFlags2", GetType(String), "SysOption1", GetType(String), "SysOption2", GetType(String), "SysOption3", GetType(String), "Time1", GetType(Date), "Time2", GetType(Date), "Time3", GetType(Date), "Time4", GetType(Date), "Time5", GetType(Date), "Time6", GetType(Date), "Time7", GetType(Date), "Time8", GetType(Date), "Time9", GetType(Date), "TipMgt", GetType(Boolean), "TrackReferral", GetType(Boolean), "TrkTipsWthCCs", GetType(Boolean), "UID", GetType(Integer), "UName", GetType(String), "UseApptType", GetType(Boolean), "UseDefaultWalkin", GetType(Boolean), "UseEmailThanks", GetType(Boolean), "UseEmployeePass", GetType(Boolean), "UseIngenico", GetType(Boolean), "UseMW", GetType(Boolean), "UseMerchantWare", GetType(Boolean), "UsePOSEmployeePass", GetType(Boolean), "UsePayPro", GetType(Boolean), "UsePoints", GetType(Boolean), "UseServiceReminder", GetType(Boolean), "UseTicketNumber", GetType(Boolean), "Value", GetType(Integer), "XChargeFile", GetType(String), "Zip", GetType(String), "body", GetType(Decimal), "date_format", GetType(String), "field_choices", GetType(String), "freq_choices", GetType(String), "gen_next_id1", GetType(String), "gen_next_id2", GetType(Decimal), "gen_next_id3", GetType(Decimal), "impersonate_page", GetType(Integer), "impersonate_password", GetType(Integer), "popup_warnings", GetType(Boolean), "src_choices", GetType(String), "state_choices", GetType(String), "sysvals_pages", GetType(String), "sysvals_questions", GetType(String), "sysvals_sections", GetType(Integer), "type_choices", GetType(String))
+            SetIdentity(Me.Columns("SysField"))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -3136,6 +3150,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Client_ID", GetType(Integer))
+            SetIdentity(Me.Columns("Client_ID"))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -3185,7 +3200,8 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub AddPlainColumns()
-            AddColumns(Me, "AddInfo", GetType(String), "AdjID", GetType(Integer), "Amount", GetType(Decimal), "ApplyDiscount", GetType(Decimal), "ApptNum", GetType(Integer), "AverageCost", GetType(Decimal), "CertID", GetType(String), "ClientCode", GetType(String), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Description", GetType(String), "Disc1", GetType(Decimal), "Discount", GetType(Decimal), "Discount2", GetType(Decimal), "Discount4", GetType(Decimal), "DiscountRate", GetType(Decimal), "EmpCode", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "EmployeeId", GetType(Integer), "IsNoTrack", GetType(Boolean), "IsRowDeleted", GetType(Boolean), "Item", GetType(String), "ItemID", GetType(Decimal), "ItemNumber", GetType(String), "ItemType", GetType(Integer), "Item_ID", GetType(Integer), "NoTrack", GetType(Integer), "OrigPrice", GetType(Decimal), "PackageID", GetType(String), "ProductNum", GetType(Integer), "Qty", GetType(Integer), "Rate", GetType(Decimal), "SalePrice", GetType(Decimal), "Sequence", GetType(Decimal), "ServiceLevel", GetType(Integer), "ServiceNum", GetType(String), "Tax", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "TipValue", GetType(String), "Total", GetType(Decimal), "TotalAmount", GetType(Decimal), "TotalSold", GetType(Decimal), "TotalTax", GetType(Decimal), "TranID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "TxnLineNum", GetType(Integer), "TxnNum", GetType(Integer), "Type", GetType(Integer), "isNullProduct", GetType(Boolean))
+            AddColumns(Me, "AddInfo", GetType(String), "AdjID", GetType(Integer), "Amount", GetType(Decimal), "ApplyDiscount", GetType(Decimal), "ApptNum", GetType(Integer), "AverageCost", GetType(Decimal), "CertID", GetType(String), "ClientCode", GetType(String), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Description", GetType(String), "Disc1", GetType(Decimal), "Discount", GetType(Decimal), "Discount2", GetType(Decimal), "Discount4", GetType(Decimal), "DiscountRate", GetType(Decimal), "EmpCode", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "EmployeeId", GetType(Integer), "IsNoTrack", GetType(Boolean), "Item", GetType(String), "ItemID", GetType(Decimal), "ItemNumber", GetType(String), "ItemType", GetType(Integer), "Item_ID", GetType(Integer), "NoTrack", GetType(Integer), "OrigPrice", GetType(Decimal), "PackageID", GetType(String), "ProductNum", GetType(Integer), "Qty", GetType(Integer), "Rate", GetType(Decimal), "SalePrice", GetType(Decimal), "Sequence", GetType(Decimal), "ServiceLevel", GetType(Integer), "ServiceNum", GetType(String), "Tax", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "TipValue", GetType(String), "Total", GetType(Decimal), "TotalAmount", GetType(Decimal), "TotalSold", GetType(Decimal), "TotalTax", GetType(Decimal), "TranID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "TxnLineNum", GetType(Integer), "TxnNum", GetType(Integer), "Type", GetType(Integer), "isNullProduct", GetType(Boolean))
+            SetIdentity(Me.Columns("TxnLineID"))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -3331,15 +3347,6 @@ Partial Public Class SolvaRexDataSet
             End Get
             Set(ByVal value As Boolean)
                 Me("IsNoTrack") = value
-            End Set
-        End Property
-
-        Public Property IsRowDeleted() As Boolean
-            Get
-                Return CType(Me("IsRowDeleted"), Boolean)
-            End Get
-            Set(ByVal value As Boolean)
-                Me("IsRowDeleted") = value
             End Set
         End Property
 
@@ -3508,6 +3515,10 @@ Partial Public Class SolvaRexDataSet
             Return Me.IsNull("Item_ID")
         End Function
 
+        Public Function IsRowDeleted() As Boolean
+            Return Me.RowState = Global.System.Data.DataRowState.Deleted
+        End Function
+
     End Class
 
     Partial Public Class CertificateTable3
@@ -3518,6 +3529,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "ID", GetType(Integer))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
         Private Sub InitClass()
@@ -3561,7 +3573,8 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "ApNo", GetType(Date), "Appt_ID", GetType(Integer), "CliPhoneNumber", GetType(String), "Client_ID", GetType(Integer), "Email_id", GetType(Integer), "Entered_Date", GetType(Date), "Entity_Id", GetType(Integer), "FirstName", GetType(String), "LastName", GetType(String), "Name", GetType(String), "RefDate", GetType(Date), "RefServiceID", GetType(Integer), "SMS", GetType(String), "TimeCreated", GetType(Date), "appt_date", GetType(Date), "appt_time", GetType(String), "client_email", GetType(String), "email", GetType(String), "emailtype", GetType(String), "enteredTime", GetType(Date), "first", GetType(String), "id", GetType(Integer), "issent", GetType(Boolean), "last", GetType(String), "recipient", GetType(String), "sdate", GetType(String), "senddate", GetType(Date), "uid", GetType(Integer))
+            AddColumns(Me, "ApNo", GetType(Date), "Appt_ID", GetType(Integer), "CliPhoneNumber", GetType(String), "Client_ID", GetType(Integer), "Email_id", GetType(Integer), "Entered_Date", GetType(Date), "Entity_Id", GetType(Integer), "FirstName", GetType(String), "LastName", GetType(String), "RefDate", GetType(Date), "RefServiceID", GetType(Integer), "SMS", GetType(String), "TimeCreated", GetType(Date), "appt_date", GetType(Date), "appt_time", GetType(String), "client_email", GetType(String), "email", GetType(String), "emailtype", GetType(String), "enteredTime", GetType(Date), "first", GetType(String), "id", GetType(Integer), "issent", GetType(Boolean), "last", GetType(String), "recipient", GetType(String), "sdate", GetType(String), "senddate", GetType(Date), "uid", GetType(Integer))
+            SetIdentity(Me.Columns("Email_id"))
         End Sub
 
         Public Overloads Sub AddEmailRow(ByVal row As CertRecordRow2)
@@ -3725,6 +3738,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub AddPlainColumns()
             AddColumns(Me, "AutoDownload", GetType(Boolean), "AutoEmpSend1", GetType(Boolean), "AutoEmpSend2", GetType(Boolean), "AutoEmpSend3", GetType(Boolean), "CheckForProd", GetType(Boolean), "DaysToSend", GetType(String), "DaysToSend2", GetType(String), "DownloadFolder", GetType(String), "EmailConfigured", GetType(Boolean), "EmpSendTime", GetType(Date), "EmpSendTime1", GetType(Date), "EmpSendTime2", GetType(Date), "EmpSendTime3", GetType(Date), "ID", GetType(Integer), "LastEmailCheck", GetType(Date), "LastUpdateCheck", GetType(Date), "SenReminder", GetType(Boolean), "SendAfterBDay", GetType(Boolean), "SendBeforeBDay", GetType(Boolean), "SendConfirmation", GetType(Boolean), "SendLongTime", GetType(Boolean), "SendThankYou", GetType(Boolean), "SendWelcome", GetType(Boolean), "SkipUpdateCheck", GetType(Boolean), "TimerInterval", GetType(Integer), "auid", GetType(Integer), "bdayafterdays", GetType(Integer), "buid", GetType(Integer), "cuid", GetType(Integer), "d4appt", GetType(Boolean), "ltDays", GetType(Integer), "luid", GetType(Integer), "ruid", GetType(Integer), "sbDays", GetType(Integer), "scDays", GetType(Integer), "scNow", GetType(Boolean), "skDays", GetType(Integer), "srDays", GetType(Integer), "swDays", GetType(Integer), "tuid", GetType(Integer), "wuid", GetType(Integer))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -4057,6 +4071,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Allowps", GetType(Boolean), "AuthHost", GetType(String), "AuthLogin", GetType(Boolean), "DefaultFax", GetType(Boolean), "Email", GetType(String), "EmailPass", GetType(String), "EmailPort", GetType(Integer), "EmailServerAddress", GetType(String), "EmailUserName", GetType(String), "Fax", GetType(String), "FaxMsg", GetType(String), "FaxPass", GetType(Boolean), "FaxSub", GetType(String), "FaxSvr", GetType(String), "ID", GetType(Integer), "LastDateReceived", GetType(Date), "LastMail", GetType(Boolean), "MailSignature", GetType(Boolean), "NetPhone", GetType(String), "Netzip", GetType(String), "OwnerID", GetType(String), "Partner", GetType(String), "Password", GetType(String), "Phone", GetType(String), "PortNumber", GetType(String), "ProcessingSMS", GetType(String), "SMTPAddress", GetType(String), "SMTPPort", GetType(String), "SmtpPass", GetType(String), "SmtpUser", GetType(String), "UseEmail", GetType(Boolean), "UsePlain", GetType(Boolean), "UseSecureEmail", GetType(Boolean), "UserName", GetType(Boolean), "UsesSSL", GetType(Boolean), "automatic_login", GetType(Boolean), "port", GetType(String), "pwd", GetType(String), "smtp", GetType(String), "smtp_email_subject", GetType(String), "user", GetType(String))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
         Private Sub CreateColumns()
@@ -4224,6 +4239,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "AppDateTime", GetType(Date), "ApptDate", GetType(Date), "ApptID", GetType(Integer), "ApptType", GetType(String), "Client_ID", GetType(Integer), "CreateDate", GetType(Date), "Day_Date", GetType(Date), "EditDate", GetType(Date), "EdittedBy", GetType(String), "Emp_ID", GetType(Integer), "Facility_ID", GetType(Integer), "Facility_Name", GetType(String), "Firstin", GetType(Date), "IsPackagePart", GetType(Boolean), "IsStandingApp", GetType(Boolean), "Notes", GetType(String), "OrigEntryBy", GetType(String), "PackagePart_ID", GetType(Integer), "ParentAppt", GetType(Integer), "Service_ID", GetType(Integer), "Status", GetType(Integer), "duration", GetType(Integer), "uid", GetType(Integer))
+            SetIdentity(Me.Columns("uid"))
         End Sub
 
         Public Overloads Sub AddApptRow(ByVal row As SchemaRow)
@@ -4466,6 +4482,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "ApptDate", GetType(Date), "ApptID", GetType(Integer), "Area3", GetType(String), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Comments", GetType(String), "CreateDate", GetType(Date), "Day_Date", GetType(Date), "DelDate", GetType(Date), "Description", GetType(String), "ESymbol", GetType(String), "Email", GetType(String), "Employee", GetType(String), "Fname", GetType(String), "Id", GetType(Integer), "LastIn", GetType(Date), "Lname", GetType(String), "Name", GetType(String), "OrigEntryBy", GetType(String), "OrigEntryByEmp", GetType(String), "Phone3", GetType(String), "Status", GetType(String), "UseSMS", GetType(Boolean), "duration", GetType(Integer), "pdesc", GetType(String), "sequence", GetType(String), "uid", GetType(Integer))
+            SetIdentity(Me.Columns("ApptID"))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -4945,6 +4962,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitColumns()
             AddColumns(Me, "Account", GetType(Decimal), "Acct", GetType(String), "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "AppliedToTip", GetType(Decimal), "AuthCode", GetType(String), "Branch_ID", GetType(Integer), "CC", GetType(Decimal), "CCApplied", GetType(Decimal), "CCSurcharge", GetType(Decimal), "Cardnumber", GetType(String), "Cash", GetType(Decimal), "CashApplied", GetType(Decimal), "CashDrawer", GetType(String), "Cashier", GetType(String), "Category", GetType(Decimal), "CertID", GetType(String), "Change", GetType(Integer), "ChangeAmount", GetType(Decimal), "ChargeApplied", GetType(Decimal), "Check", GetType(Decimal), "CheckApplied", GetType(Decimal), "Client_ID", GetType(Integer), "CloseTime", GetType(String), "Comments", GetType(String), "Coupon", GetType(Decimal), "CustID", GetType(Integer), "Customer", GetType(String), "Department", GetType(String), "Description", GetType(String), "Disc4", GetType(Decimal), "Discount", GetType(Decimal), "EntryEmployee", GetType(String), "EntryEmployeeName", GetType(String), "Gift", GetType(String), "GiftCert", GetType(Decimal), "OnAccount", GetType(Decimal), "OpenEmployee", GetType(Date), "OpenTime", GetType(Integer), "OtherApplied", GetType(Decimal), "PCopy", GetType(String), "PTerminal", GetType(String), "Password", GetType(String), "Points", GetType(Decimal), "PointsUsed", GetType(Decimal), "PrePaid", GetType(Integer), "PrePaidAmt", GetType(Integer), "PrePayment", GetType(Decimal), "PrepayUsed", GetType(Decimal), "ReferenceID", GetType(String), "SortDate", GetType(Date), "Surcharge", GetType(Decimal), "TenderType", GetType(String), "Tendered", GetType(Decimal), "TicketNumber", GetType(String), "Tip", GetType(Boolean), "TipTotal", GetType(Integer), "Tips", GetType(Decimal), "Total", GetType(Decimal), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnNum", GetType(Integer), "TxnTime", GetType(Date), "TxnType", GetType(Integer), "Txn_PayClientID", GetType(Integer), "UpdateTime", GetType(String), "VoucherApplied", GetType(Decimal), "WebStat", GetType(String))
+            SetIdentity(Me.Columns("TxnID"))
         End Sub
 
         Public ReadOnly Property TxnIDColumn() As Global.System.Data.DataColumn
@@ -5495,6 +5513,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Addition_ID", GetType(Integer), "ApptDate", GetType(Date), "Appt_Type", GetType(String), "Emp_ID", GetType(Integer), "Notes", GetType(String), "SchType", GetType(Integer), "StartDate", GetType(Date), "Status", GetType(String), "duration", GetType(Integer), "uid", GetType(Integer))
+            SetIdentity(Me.Columns("uid"))
         End Sub
 
         Public Overloads Sub AddEmpScheduleRow(ByVal row As CertRecordRow3)
@@ -5602,6 +5621,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Amount", GetType(Decimal), "AmountIn", GetType(Decimal), "AmountOut", GetType(Decimal), "AmountPOA", GetType(Decimal), "AuthCode", GetType(String), "CC", GetType(Decimal), "Cash", GetType(Decimal), "Check", GetType(Decimal), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Code", GetType(Integer), "CodeName", GetType(String), "Date", GetType(Date), "Emp_ID", GetType(Integer), "ID", GetType(Integer), "InternalUseOnly", GetType(String), "Operation", GetType(String), "Reason", GetType(String), "ReceiptNo", GetType(String), "ReferenceID", GetType(String), "UID", GetType(Integer), "cashref", GetType(String), "chkn", GetType(String), "cid", GetType(Integer), "closedate", GetType(Date))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
     End Class
@@ -6817,6 +6837,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub BindColumns()
             AddColumns(Me, "ClientName", GetType(String), "Client_ID", GetType(Integer), "LastVisit", GetType(String), "ReferredBy", GetType(String), "fname", GetType(String), "lname", GetType(String), "rfname", GetType(String), "rlname", GetType(String))
+            SetIdentity(Me.Columns("Client_ID"))
         End Sub
 
     End Class
@@ -6933,6 +6954,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Description", GetType(String), "Duration", GetType(Integer), "PP_ID", GetType(Integer), "PackagePart_ID", GetType(Integer), "Sequence", GetType(Integer), "ServiceId", GetType(Integer), "Service_ID", GetType(Integer), "Tag", GetType(Integer), "isbreak", GetType(Boolean))
+            SetIdentity(Me.Columns("PackagePart_ID"))
         End Sub
 
         Public Overloads Sub AddPackagePartRow(ByVal row As EntryRow3)
@@ -7073,6 +7095,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub BindColumns()
             AddColumns(Me, "ID", GetType(Integer))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
     End Class
@@ -7101,6 +7124,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub BindColumns()
             AddColumns(Me, "DispOrder", GetType(Integer), "Fac_ID", GetType(Integer), "Facility_ID", GetType(Integer), "Name", GetType(String), "Salon_ID", GetType(Integer))
+            SetIdentity(Me.Columns("Facility_ID"))
         End Sub
 
         Public Overloads Sub AddFacilityRow(ByVal row As ItemRecord)
@@ -7202,6 +7226,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitColumns()
             AddColumns(Me, "Address", GetType(String), "Amount", GetType(Integer), "DateClosed", GetType(Date), "DueDate", GetType(Date), "Id", GetType(Integer), "PODate", GetType(Date), "PONumber", GetType(String), "PO_ID", GetType(Integer), "QuantityReceived", GetType(Integer), "Shipping", GetType(Decimal), "Vendor", GetType(String), "org_id", GetType(Integer))
+            SetIdentity(Me.Columns("Id"))
         End Sub
 
     End Class
@@ -7247,7 +7272,8 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub BindColumns()
-            AddColumns(Me, "Description", GetType(String), "ExtendedPrice", GetType(Decimal), "IsActive", GetType(Boolean), "IsRowDeleted", GetType(Boolean), "POItem_ID", GetType(Integer), "PO_ID", GetType(Integer), "Part_Number", GetType(String), "Price", GetType(Decimal), "QtyOrdered", GetType(Decimal), "QtyReceived", GetType(Decimal), "Retail_ID", GetType(Integer))
+            AddColumns(Me, "Description", GetType(String), "ExtendedPrice", GetType(Decimal), "IsActive", GetType(Boolean), "POItem_ID", GetType(Integer), "PO_ID", GetType(Integer), "Part_Number", GetType(String), "Price", GetType(Decimal), "QtyOrdered", GetType(Decimal), "QtyReceived", GetType(Decimal), "Retail_ID", GetType(Integer))
+            SetIdentity(Me.Columns("POItem_ID"))
         End Sub
 
         Public Overloads Sub AddPOItemRow(ByVal row As CertificateInfoRow)
@@ -7282,15 +7308,6 @@ Partial Public Class SolvaRexDataSet
             End Get
             Set(ByVal value As Decimal)
                 Me("ExtendedPrice") = value
-            End Set
-        End Property
-
-        Public Property IsRowDeleted() As Boolean
-            Get
-                Return CType(Me("IsRowDeleted"), Boolean)
-            End Get
-            Set(ByVal value As Boolean)
-                Me("IsRowDeleted") = value
             End Set
         End Property
 
@@ -7358,6 +7375,10 @@ Partial Public Class SolvaRexDataSet
 
         Public Function IsQtyReceivedNull() As Boolean
             Return Me.IsNull("QtyReceived")
+        End Function
+
+        Public Function IsRowDeleted() As Boolean
+            Return Me.RowState = Global.System.Data.DataRowState.Deleted
         End Function
 
     End Class
@@ -7485,6 +7506,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Address", GetType(String), "CellPhone", GetType(String), "Email", GetType(String), "Id", GetType(Integer), "Inactive", GetType(Boolean), "Master", GetType(Boolean), "Name", GetType(String), "Notes", GetType(String), "OnRolodex", GetType(Boolean), "Phone", GetType(String), "Vendor", GetType(String), "VendorListOnly", GetType(Boolean), "Vendor_ID", GetType(Integer), "Vendor_UID", GetType(Integer), "Website", GetType(String))
+            SetIdentity(Me.Columns("Vendor_ID"))
         End Sub
 
         Public Overloads Sub AddVendorRow(ByVal row As CertificateRow15)
@@ -7608,6 +7630,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitColumns()
             AddColumns(Me, "Amount", GetType(Decimal), "Commision", GetType(Boolean), "Count", GetType(Integer), "Description", GetType(String), "ExpirationMonths", GetType(Integer), "IsTimedService", GetType(Boolean), "PrePaysID", GetType(Integer), "ServiceID", GetType(Integer), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "WaitPeriod", GetType(Integer), "id", GetType(Integer))
+            SetIdentity(Me.Columns("PrePaysID"))
         End Sub
 
     End Class
@@ -7753,6 +7776,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitializeColumnAccessors()
             AddColumns(Me, "Balance", GetType(Decimal), "Client_ID", GetType(Integer), "Comments", GetType(String), "CustomerID", GetType(Integer), "Description", GetType(String), "Exchange_Rate", GetType(Decimal), "ExpDate", GetType(Date), "Expire", GetType(String), "LastDate", GetType(Date), "PrePayNumber", GetType(String), "PrePaySalesID", GetType(Integer), "PrePaySales_ID", GetType(Integer), "PrePay_Number", GetType(String), "PrePaysID", GetType(Integer), "Price", GetType(Decimal), "Renewal", GetType(String), "ServiceCount", GetType(Integer), "ServiceQty", GetType(Integer), "Service_ID", GetType(Integer), "Service_Number", GetType(String), "Sextype", GetType(String), "Tax", GetType(Decimal), "Taxable", GetType(Boolean), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "UnitPrice", GetType(Decimal), "WaitHours", GetType(Decimal), "sbPrePaysID", GetType(Integer))
+            SetIdentity(Me.Columns("PrePaySales_ID"))
         End Sub
 
         Public Overloads Sub AddPrePaySalesRow(ByVal row As CertificateRow17)
@@ -7971,6 +7995,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "ID", GetType(Integer), "Level", GetType(Integer), "Screen", GetType(String))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
     End Class
@@ -8027,6 +8052,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Amount", GetType(Decimal), "BackBarID", GetType(Integer), "Cost", GetType(Decimal), "CreateDate", GetType(Date), "CreateEmpID", GetType(String), "Customer", GetType(String), "Emp_ID", GetType(Integer), "Qty", GetType(Integer), "RetailID", GetType(Integer), "Retail_ID", GetType(Integer), "SoldByEmp", GetType(String), "TranDate", GetType(Date), "TranType", GetType(String), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "WholesaleCost", GetType(Decimal))
+            SetIdentity(Me.Columns("TxnLineID"))
         End Sub
 
         Public Overloads Sub AddBackBarTxnLineRow(ByVal row As CertificateRow18)
@@ -8227,6 +8253,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitColumns()
             AddColumns(Me, "Amount", GetType(Decimal), "Duration", GetType(Integer), "Emp_ID", GetType(Integer), "Name", GetType(String), "PriceLevel", GetType(Integer), "Service_ID", GetType(Integer), "UID", GetType(Integer))
+            SetIdentity(Me.Columns("UID"))
         End Sub
 
         Public Overloads Sub AddEmpServicePriceLevelRow(ByVal row As AnyContentRow2)
@@ -8437,6 +8464,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "Amount", GetType(Decimal), "Name", GetType(String), "PricingLevel", GetType(Integer), "Service_ID", GetType(Integer), "UID", GetType(Integer))
+            SetIdentity(Me.Columns("UID"))
         End Sub
 
         Public Overloads Sub AddServicePriceLevelRow(ByVal row As CertRow4)
@@ -8544,6 +8572,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitColumns()
             AddColumns(Me, "ADDRESS", GetType(String), "APPT_DATE", GetType(Date), "APPT_EMP", GetType(String), "APPT_FNAME", GetType(String), "APPT_ID", GetType(Integer), "APPT_LNAME", GetType(String), "APPT_NAME", GetType(String), "APPT_NOTE1", GetType(String), "APPT_TIME", GetType(String), "AREA_CODE1", GetType(String), "AREA_CODE2", GetType(String), "ApptReqDate", GetType(Date), "City", GetType(String), "Client_ID", GetType(Integer), "EMAIL_ADDR", GetType(String), "EMP_ID", GetType(Integer), "FullAddress", GetType(String), "HM_PHONE1", GetType(String), "ID", GetType(Integer), "OTH_PHONE", GetType(String), "RTS", GetType(Boolean), "STATE", GetType(String), "Service_Desc", GetType(String), "Service_ID", GetType(Integer), "StatImage", GetType(Byte()), "StatMsg", GetType(String), "StatValue", GetType(Integer), "connected", GetType(Boolean), "deleted", GetType(Boolean), "load", GetType(Boolean), "rtm", GetType(String), "zip", GetType(String))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -8820,6 +8849,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub AddPlainColumns()
             AddColumns(Me, "Active", GetType(Boolean), "BeBack_Date", GetType(Date), "BirthDate_Offset", GetType(String), "Client_Type", GetType(Integer), "DateFrom", GetType(String), "DateTo", GetType(String), "Description", GetType(String), "Emp_ID", GetType(String), "FirstVisit_Offset", GetType(Decimal), "LastVisit_Offset", GetType(Decimal), "Multi_Visit", GetType(String), "ReEval_Period", GetType(String), "RecId", GetType(Integer), "Set_BirthDate", GetType(Date), "StartDate", GetType(Date), "Type_ID", GetType(Integer), "Type_Name", GetType(String))
+            SetIdentity(Me.Columns("RecId"))
         End Sub
 
         Public Overrides Sub EndInit()
@@ -9464,6 +9494,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub BindColumns()
             AddColumns(Me, "Account", GetType(Decimal), "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "Balance", GetType(Decimal), "Branch_ID", GetType(Integer), "CertID", GetType(String), "CertTranID", GetType(Integer), "Cert_ID", GetType(Integer), "ClientCode", GetType(String), "ClientID", GetType(Integer), "Client_ID", GetType(Integer), "Description", GetType(String), "EmpCode", GetType(String), "Fname", GetType(String), "IDAddress", GetType(Integer), "IDMember", GetType(Integer), "IDX", GetType(Integer), "Lname", GetType(String), "Notes", GetType(String), "PaymentType", GetType(Boolean), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Remarks", GetType(Integer), "SaleDate", GetType(Date), "TranID", GetType(Integer), "TransDate", GetType(Date), "TransDetail_ID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "id", GetType(Integer), "line2", GetType(String))
+            SetIdentity(Me.Columns("IDX"))
         End Sub
 
         Public Overloads Sub AddTransactionsRow(ByVal row As CertificateRow23)
@@ -9552,6 +9583,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "ID", GetType(Integer))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
     End Class
@@ -9579,10 +9611,8 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Group_ID", GetType(Integer), "org_id", GetType(Integer), "alias", GetType(String))
-            Me.Columns("Group_ID").AutoIncrement = True
-            Me.Columns("Group_ID").AutoIncrementSeed = -1
-            Me.Columns("Group_ID").AutoIncrementStep = -1
+            AddColumns(Me, "Group_ID", GetType(Integer), "alias", GetType(String), "org_id", GetType(Integer))
+            SetIdentity(Me.Columns("Group_ID"))
         End Sub
 
     End Class
@@ -9628,7 +9658,8 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Group_ID", GetType(Integer), "ID", GetType(Integer), "Service_ID", GetType(Integer), "sequence", GetType(Integer), "duration", GetType(Integer))
+            AddColumns(Me, "Group_ID", GetType(Integer), "ID", GetType(Integer), "Service_ID", GetType(Integer), "duration", GetType(Integer), "sequence", GetType(Integer))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
     End Class
@@ -9712,6 +9743,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitNameColumns()
             AddColumns(Me, "RetailCategory", GetType(String), "RetailCategory_UID", GetType(Integer))
+            SetIdentity(Me.Columns("RetailCategory_UID"))
         End Sub
 
     End Class
@@ -9740,6 +9772,7 @@ Partial Public Class SolvaRexDataSet
 
         Friend Sub InitVars()
             AddColumns(Me, "ID", GetType(Integer), "SmsDescription", GetType(String), "SmsMsg", GetType(String))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
     End Class

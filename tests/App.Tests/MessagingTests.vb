@@ -98,7 +98,7 @@ Public Class MessagingTests
     Public Sub TheSenderDialogMailsOnePersonOrTextsThem()
         Using db As New TestDatabase(), smtp As New SmtpSink()
             MailSettings(db, smtp.Port)
-            Session.AppState.CompanyName = "5550000000"
+            Session.AppState.CompanyName = "5550000000" : Session.AppState.EnableAlerts = False
             Using f As New Dialogs6.EmailSenderForm With {.DefaultEmail = "ann@example.test", .DefaultPhone = "5557654321"}
                 f.Show() : Application.DoEvents()
                 f.tbSendTo.Text = f.DefaultEmail : f.tbSubject.Text = "Your visit" : f.tbMessage.Text = "See you soon"
@@ -124,6 +124,7 @@ Public Class MessagingTests
     Public Sub ARefusedTextIsReportedAsFailed()
         Using db As New TestDatabase()
             MailSettings(db, 25)
+            Session.AppState.EnableAlerts = False
             Dim shown As String = ""
             Using f As New Dialogs6.EmailSenderForm With {.DefaultPhone = "12"}
                 f.Show() : Application.DoEvents()
@@ -160,9 +161,9 @@ Public Class MessagingTests
                 f.cbAutoPort.Checked = False
                 Enter(f.Email, "shop@example.test") : Enter(f.Server, "127.0.0.1") : Enter(f.Port, CStr(smtp.Port))
                 Enter(f.User, "u") : Enter(f.pwd, "p")
+                Answering("OK", Sub() f.Button1.PerformClick())
                 f.TabControl1.SelectedTab = f.TabPage2 : Application.DoEvents()
                 Enter(f.cbAppointment, True) : Enter(f.rbAppt, True) : Enter(f.daysbeforeappt, "2")
-                Answering("OK", Sub() f.Button1.PerformClick())
                 f.btn_close.PerformClick()
             End Using
             Dim mail As String = smtp.Received()
@@ -233,7 +234,7 @@ Public Class MessagingTests
     <Fact>
     Public Sub AppointmentTextsFillTheTagsKeep160AndGoOnePerRecipient()
         Using db As New TestDatabase()
-            Session.AppState.CompanyName = "5550000000" : Session.AppState.State = "Glow Salon"
+            Session.AppState.CompanyName = "5550000000" : Session.AppState.State = "Glow Salon" : Session.AppState.EnableAlerts = False
             Dim clients As DataTable = CType(New SolvaRex.SolvaRexDataSet(), DataSet).Tables("Client")
             Dim ann As DataRow = clients.NewRow() : ann("Fname") = "Ann" : ann("Lname") = "Lee" : ann("ApptDate") = #12/20/2026 10:30:00 AM#
             Dim bob As DataRow = clients.NewRow() : bob("Fname") = "Bob" : bob("Lname") = "Ray"
@@ -246,6 +247,40 @@ Public Class MessagingTests
             Assert.Equal(160, sent(0)(4).Length)
             Assert.StartsWith("Hi Ann Lee, see you " & Format(ann("ApptDate"), "t") & ". Glow Salonxx", sent(0)(4))
             Assert.Equal("Hi Bob, book at Glow Salon", sent(1)(4))
+        End Using
+    End Sub
+
+    ' Job 7, the part that runs today: one pass of the background sender purges rows sent long ago, drops the queued rows
+    ' of reminder types that are turned off, closes, and lets the main window's timer show it again. (Loading what is
+    ' due stops at AppointmentUtilities' SQL builders, which hold another program's SQL.)
+    <Fact>
+    Public Sub ABackgroundPassPurgesOldRowsAndReArmsTheMainWindowsTimer()
+        Using db As New TestDatabase()
+            MailSettings(db, 25)
+            db.Scalar("INSERT INTO tblEmailRules (ID) VALUES (1)")
+            For Each r In {"1, 5, -400, '0'", "2, 5, -20, '1'", "3, 5, 0, '0'", "4, 1, 0, '0'"}
+                Dim v() As String = r.Split(","c)
+                db.Scalar("INSERT INTO tblEmail (uid, emailtype, senddate, confirm) VALUES (" & v(0) & "," & v(1) & ", '" & Format(Today.AddDays(CInt(v(2))), "yyyy-MM-dd") & "'," & v(3) & ")")
+            Next
+            Dim cache = DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM EmailSettings", "EmailSettings")
+            cache.Merge(DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM EmailRules", "EmailRules"))
+            cache.Merge(DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM template", "EmailTemplate"))
+            Session.AppState.SettingsCache = cache
+            Session.AppState.EnableAlerts = True
+            Try
+                Using main As New App.MainMenu.MainForm()
+                    Dim busy = main.GetType().GetField("IsBusy", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    busy.SetValue(main, True)
+                    Session.AppState.ReportSettings = main
+                    Using f As New AppointmentReminders.ReminderForm()
+                        f.Show() : Application.DoEvents()
+                    End Using
+                    Assert.False(CBool(busy.GetValue(main)))
+                End Using
+            Finally
+                Session.AppState.EnableAlerts = False : Session.AppState.ReportSettings = Nothing
+            End Try
+            Assert.Equal("3", CStr(db.Scalar("SELECT group_concat(uid) FROM tblEmail")))
         End Using
     End Sub
 
