@@ -15,7 +15,7 @@ Public Class CashDrawerTests
                                Catch ex As Exception
                                    failure = ex
                                End Try
-                               If f.Visible Then f.DialogResult = DialogResult.Cancel
+                               If f.Visible Then f.Close()
                            End Sub
         t.Start()
         Dim r As DialogResult = f.ShowDialog()
