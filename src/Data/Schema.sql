@@ -494,7 +494,6 @@ CREATE TABLE email (
   Entity_Id INT,
   Entered_Date DATETIME,
   enteredTime DATETIME,
-  Name TEXT COLLATE NOCASE,
   client_email TEXT COLLATE NOCASE,
   CliPhoneNumber TEXT COLLATE NOCASE,
   id INT,

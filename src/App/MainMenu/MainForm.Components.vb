@@ -186,7 +186,8 @@ Partial Public Class MainForm
         setup(sysvalsAdapter, "SysVals", OleDbSelectCommand1, OleDbInsertCommand1, OleDbUpdateCommand1, OleDbDeleteCommand1)
         setup(EmailAdapter, "EmailSettings", OleDbCommand1, OleDbCommand2, OleDbCommand3, OleDbCommand4)
         setup(EmailRulesAdapter, "EmailRules", OleDbCommand5, OleDbCommand6, OleDbCommand7, OleDbCommand8)
-        setup(EmailTemplatesAdapter, "EmailTemplates", OleDbCommand9, OleDbCommand10, OleDbCommand11, OleDbCommand12)
+        setup(EmailTemplatesAdapter, "template", OleDbCommand9, OleDbCommand10, OleDbCommand11, OleDbCommand12)
+        EmailTemplatesAdapter.TableMappings(0).DataSetTable = "EmailTemplate"
         setup(PPDataAdapter, "PrinterPrefs", OleDbCommand13, OleDbCommand14, OleDbCommand15, OleDbCommand16)
         ' Start-up writes back only the subscription columns of EmailSettings.
         OleDbCommand3.CommandText = "UPDATE EmailSettings SET UseEmail = ?, LastDateReceived = ? WHERE ID = ?"
