@@ -3573,7 +3573,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "ApNo", GetType(Date), "Appt_ID", GetType(Integer), "CliPhoneNumber", GetType(String), "Client_ID", GetType(Integer), "Email_id", GetType(Integer), "Entered_Date", GetType(Date), "Entity_Id", GetType(Integer), "FirstName", GetType(String), "LastName", GetType(String), "RefDate", GetType(Date), "RefServiceID", GetType(Integer), "SMS", GetType(String), "TimeCreated", GetType(Date), "appt_date", GetType(Date), "appt_time", GetType(String), "client_email", GetType(String), "email", GetType(String), "emailtype", GetType(String), "enteredTime", GetType(Date), "first", GetType(String), "id", GetType(Integer), "issent", GetType(Boolean), "last", GetType(String), "recipient", GetType(String), "sdate", GetType(String), "senddate", GetType(Date), "uid", GetType(Integer))
+            AddColumns(Me, "ApNo", GetType(Date), "Appt_ID", GetType(Integer), "CliPhoneNumber", GetType(String), "Client_ID", GetType(Integer), "Email_id", GetType(Integer), "Entered_Date", GetType(Date), "Entity_Id", GetType(Integer), "FirstName", GetType(String), "LastName", GetType(String), "RefDate", GetType(Date), "RefServiceID", GetType(Integer), "SMS", GetType(String), "TimeCreated", GetType(Date), "appt_date", GetType(Date), "appt_time", GetType(String), "client_email", GetType(String), "email", GetType(String), "EmailTypeText", GetType(String), "emailtype", GetType(String), "enteredTime", GetType(Date), "first", GetType(String), "id", GetType(Integer), "issent", GetType(Boolean), "last", GetType(String), "recipient", GetType(String), "sdate", GetType(String), "senddate", GetType(Date), "uid", GetType(Integer))
             SetIdentity(Me.Columns("Email_id"))
         End Sub
 
@@ -9493,7 +9493,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub BindColumns()
-            AddColumns(Me, "Account", GetType(Decimal), "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "Balance", GetType(Decimal), "Branch_ID", GetType(Integer), "CertID", GetType(String), "CertTranID", GetType(Integer), "Cert_ID", GetType(Integer), "ClientCode", GetType(String), "ClientID", GetType(Integer), "Client_ID", GetType(Integer), "Description", GetType(String), "EmpCode", GetType(String), "Fname", GetType(String), "IDAddress", GetType(Integer), "IDMember", GetType(Integer), "IDX", GetType(Integer), "Lname", GetType(String), "Notes", GetType(String), "PaymentType", GetType(Boolean), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Remarks", GetType(Integer), "SaleDate", GetType(Date), "TranID", GetType(Integer), "TransDate", GetType(Date), "TransDetail_ID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "id", GetType(Integer), "line2", GetType(String))
+            AddColumns(Me, "Account", GetType(Decimal), "Amount", GetType(Decimal), "AmountTendered", GetType(Decimal), "Balance", GetType(Decimal), "Branch_ID", GetType(Integer), "CertID", GetType(String), "CertTranID", GetType(Integer), "Cert_ID", GetType(Integer), "ClientCode", GetType(String), "ClientID", GetType(Integer), "Client_ID", GetType(Integer), "Description", GetType(String), "EmpCode", GetType(String), "Fname", GetType(String), "IDAddress", GetType(Integer), "IDMember", GetType(Integer), "IDX", GetType(Integer), "Lname", GetType(String), "Notes", GetType(String), "PaymentType", GetType(String), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Remarks", GetType(Integer), "SaleDate", GetType(Date), "TranID", GetType(Integer), "TransDate", GetType(Date), "TransDetail_ID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "id", GetType(Integer), "line2", GetType(String))
             SetIdentity(Me.Columns("IDX"))
         End Sub
 
@@ -9544,11 +9544,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property PaymentType() As Boolean
+        Public Property PaymentType() As String
             Get
-                Return CType(Me("PaymentType"), Boolean)
+                Return CType(Me("PaymentType"), String)
             End Get
-            Set(ByVal value As Boolean)
+            Set(ByVal value As String)
                 Me("PaymentType") = value
             End Set
         End Property

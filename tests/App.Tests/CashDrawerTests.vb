@@ -15,7 +15,7 @@ Public Class CashDrawerTests
                                Catch ex As Exception
                                    failure = ex
                                End Try
-                               If f.Visible Then f.Close()
+                               If f.Visible AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
                            End Sub
         t.Start()
         Dim r As DialogResult = f.ShowDialog()

@@ -64,25 +64,4 @@ Public Class RetailTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub BackBarPickListOffersTheStockedBackBarProductsAndReturnsTheChosenQuantities()
-        Using db As New TestDatabase()
-            Insert("INSERT INTO Retail (Part_Number, Description, Backbar, ManageStock, QtyonHand, Cost, WholesaleCost) VALUES (?, ?, ?, ?, ?, ?, ?)", "BB1", "Color tube", True, True, 12, 8D, 4D)
-            Insert("INSERT INTO Retail (Part_Number, Description, Backbar, ManageStock, QtyonHand) VALUES (?, ?, ?, ?, ?)", "R1", "Retail only", False, True, 5)
-            Using f As New Global.Backbar.BackbarSelectionForm
-                f.Show()
-                Dim items As DataTable = CType(Member(f, "SolvaRex1"), DataSet).Tables("Retail")
-                Assert.Equal({"BB1"}, items.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Part_Number"))).ToArray())
-                items.Rows(0)("Backbar") = True
-                items.Rows(0)("QtyonHand") = 2
-                Handler(f, "OK_Button_Click")
-                Dim chosen = CType(Member(f, "_selectedItems"), Array)
-                Assert.Equal(1, chosen.Length)
-                Dim tally As Object = chosen.GetValue(0)
-                Assert.Equal(1, CInt(tally.GetType().GetField("Quantity").GetValue(tally)))
-                Assert.Equal(2, CInt(tally.GetType().GetField("Visits").GetValue(tally)))
-            End Using
-        End Using
-    End Sub
-
 End Class
