@@ -5,26 +5,6 @@ Imports System.Windows.Forms
 <Collection("Forms")>
 Public Class MainWindowTests
 
-    ' Shows the form modally; on the first tick runs act (which may click a button), then closes it if still open.
-    Private Shared Function RunModal(f As Form, act As Action(Of Form)) As DialogResult
-        Dim t As New Timer With {.Interval = 50}
-        Dim failure As Exception = Nothing
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               Try
-                                   act(f)
-                               Catch ex As Exception
-                                   failure = ex
-                               End Try
-                               If f.Visible Then f.Close()
-                           End Sub
-        t.Start()
-        Dim r As DialogResult = f.ShowDialog()
-        t.Dispose()
-        If failure IsNot Nothing Then Throw failure
-        Return r
-    End Function
-
     ' Clicks an item and returns the type names of the modal windows it opened (each is closed at once).
     Private Shared Function DialogsOpenedBy(click As Action) As List(Of String)
         Dim seen As New List(Of String)

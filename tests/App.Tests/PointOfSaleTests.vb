@@ -10,26 +10,6 @@ Public Class PointOfSaleTests
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Sub
 
-    ' Shows the form modally; on the first tick runs act, then closes the form if it is still open.
-    Private Shared Function RunModal(f As Form, act As Action) As DialogResult
-        Dim t As New Timer With {.Interval = 50}
-        Dim failure As Exception = Nothing
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               Try
-                                   act()
-                               Catch ex As Exception
-                                   failure = ex
-                               End Try
-                               If f.Visible AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
-                           End Sub
-        t.Start()
-        Dim r As DialogResult = f.ShowDialog()
-        t.Dispose()
-        If failure IsNot Nothing Then Throw failure
-        Return r
-    End Function
-
     <Fact>
     Public Sub PickerAddsAServiceLineWithItsPriceTaxAndClient()
         Using db As New TestDatabase()
