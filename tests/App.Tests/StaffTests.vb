@@ -42,6 +42,23 @@ Public Class StaffTests
         End Using
     End Sub
 
+    ' The scheduler's column-order screen (App.Employees2) lists the active employees (Active is a Yes/No column, True
+    ' is -1) in their stored order and saves the order shown.
+    <Fact>
+    Public Sub TheColumnOrderScreenListsActiveEmployeesAndSavesTheirOrder()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Employee (Name, Active, DispOrder) VALUES ('Ann Lee', True, '2')")
+            db.Scalar("INSERT INTO Employee (Name, Active, DispOrder) VALUES ('Gone', False, '0')")
+            db.Scalar("INSERT INTO Employee (Name, Active, DispOrder) VALUES ('Bob Ray', True, '1')")
+            Using f As New App.Employees2.EmployeeForm()
+                f.Show() : Application.DoEvents()
+                Assert.Equal({"Bob Ray", "Ann Lee"}, f.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+                f.Button1.PerformClick()
+            End Using
+            Assert.Equal("Ann Lee:1,Gone:0,Bob Ray:0", CStr(db.Scalar("SELECT group_concat(Name || ':' || DispOrder) FROM (SELECT * FROM Employee ORDER BY Emp_ID)")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub APinIsSavedAndAPinInUseIsRefused()
         Using db As New TestDatabase()

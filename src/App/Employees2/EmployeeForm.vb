@@ -35,7 +35,7 @@ Public Class EmployeeForm
     Private Sub EmployeeForm_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Ordering by DispOrder makes the columns open in the last saved order.
-        EmpAdapter.SelectCommand.CommandText = "SELECT Emp_ID, Name, DispOrder, Active,Frequent FROM Employee WHERE Active = 1 ORDER BY DispOrder;"
+        EmpAdapter.SelectCommand.CommandText = "SELECT Emp_ID, Name, DispOrder, Active,Frequent FROM Employee WHERE Active = True ORDER BY DispOrder;"
         EmpAdapter.Fill(SolvaRex)
         Dim er As Global.SolvaRex.SolvaRexDataSet.CommissionRow
         Dim i As Integer = 0
