@@ -572,7 +572,7 @@ Partial Class EmployeeForm
         '
         Me.BindingSource1.DataMember = "Employee"
         Me.BindingSource1.DataSource = Me.SolvaRex1
-        Me.BindingSource1.Filter = "InactiveBit = False"
+        Me.BindingSource1.Filter = "Inactive = False"
         Me.BindingSource1.Sort = ""
         '
         'SolvaRex1
