@@ -80,20 +80,22 @@ Public Class StaffTests
         End Using
     End Sub
 
-    ' Picking a name also runs the last-status lookup, whose SQL is hidden (GetDescriptionWithDate, GetString(404068...))
-    ' and throws; the punch row gets the employee as the name list's binding writes it.
+    ' Keying the id picks the name, which also runs the last-status lookup, whose SQL is hidden (GetDescriptionWithDate,
+    ' GetString(404068...)) and throws; the name list's binding has already written the employee into the punch row.
     <Fact>
     Public Sub APunchWritesTheInRowThatTheEditorReads()
         Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Employee (Name, EmpCode) VALUES ('Bob Ray', '7')")
             db.Scalar("INSERT INTO Employee (Name, EmpCode) VALUES ('Ann Lee', '8')")
             Using f As New TimeClock.ClockInForm()
                 f.Show() : Application.DoEvents()
-                Assert.Equal("Ann Lee", f.NameComboBox.GetItemText(f.NameComboBox.Items(0)))
-                f.EmpTimeClockBindingSource.Current("Emp_ID") = 1
+                f.EmpCodeTextBox.Text = "2"
+                Assert.ThrowsAny(Of Exception)(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.EmpCodeTextBox, {New KeyEventArgs(Keys.Enter)}))
+                Assert.Equal("Ann Lee", f.NameComboBox.Text)
                 f.InRadioButton2.Checked = True
                 Assert.Equal(0, ClosingDialogs(Sub() f.OK_Button.PerformClick()))
             End Using
-            Assert.Equal("IN", CStr(db.Scalar("SELECT INorOut FROM EmpTimeClock WHERE Emp_ID = 1")))
+            Assert.Equal("IN", CStr(db.Scalar("SELECT INorOut FROM EmpTimeClock WHERE Emp_ID = 2")))
             Assert.Equal(1L, CLng(db.Scalar("SELECT COUNT(*) FROM EmpTimeClock WHERE INorOut = 'In'")))
         End Using
     End Sub
