@@ -67,6 +67,39 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub RunRecomputesTheReportAndExportHandsThePdfToTheEmailSender()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Haircut", 25D)
+            Using f As New Reports.ReportForm
+                f.LoadServiceReport()
+                Insert("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Pedicure", 30D)
+                Handler(f, "RunSelectedReport")
+                Dim attached As String = Nothing
+                Dim t As New Timer With {.Interval = 50}
+                AddHandler t.Tick, Sub()
+                                       For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If TypeOf w Is ReportExport.ExportOptionsForm Then
+                                               CType(Member(w, "rbPDFEmail"), RadioButton).Checked = True
+                                               CType(Member(w, "OK_Button"), Button).PerformClick()
+                                           ElseIf TypeOf w Is Dialogs6.EmailSenderForm Then
+                                               attached = CType(w, Dialogs6.EmailSenderForm).PendingId
+                                               w.Close()
+                                           End If
+                                       Next
+                                   End Sub
+                t.Start()
+                Handler(f, "ExportReportClick")
+                t.Dispose()
+                Dim pdf As String = IO.File.ReadAllText(attached.Replace("\", "/"))
+                IO.File.Delete(attached.Replace("\", "/"))
+                Assert.StartsWith("%PDF", pdf)
+                Assert.Contains("Haircut", pdf)
+                Assert.Contains("Pedicure", pdf)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TimeOffReportListsScheduledTimeOffInTheRange()
         Using db As New TestDatabase()
             Insert("INSERT INTO Employee (Name) VALUES (?)", "Dana")
