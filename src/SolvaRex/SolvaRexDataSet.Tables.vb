@@ -4677,6 +4677,7 @@ Partial Public Class SolvaRexDataSet
 
         Public Property pdesc() As String
             Get
+                If Me.IsNull("pdesc") Then Return String.Empty
                 Return CType(Me("pdesc"), String)
             End Get
             Set(ByVal value As String)

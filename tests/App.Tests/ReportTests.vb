@@ -100,6 +100,42 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub AppointmentListingShowsTheDaysAppointmentsWithClientEmployeeAndService()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 5, "Ann", "Lee")
+            Insert("INSERT INTO Employee (Emp_ID, Name, FirstName, LastName) VALUES (?, ?, ?, ?)", 1, "Dana", "Dana", "Cole")
+            Insert("INSERT INTO Service (Service_ID, Service_Name, Service) VALUES (?, ?, ?)", 3, "Haircut", "Haircut")
+            Insert("INSERT INTO Service (Service_ID, Service_Name, Service) VALUES (?, ?, ?)", 4, "Manicure", "Manicure")
+            Dim add As String = "INSERT INTO Appointment (Client_ID, Emp_ID, Service_ID, ApptDate, ApptTime, ApptDuration, CreateDate) VALUES (?, ?, ?, ?, ?, ?, ?)"
+            Insert(add, 5, 1, 3, Today.AddHours(10), Today.AddHours(10), 30, Today)
+            Insert(add, 5, 1, 4, Today.AddDays(1).AddHours(10), Today.AddDays(1).AddHours(10), 30, Today)
+            Using f As New Reports.ReportForm
+                f.LoadAppointmentReport(True)
+                Dim text As String = Rendered(CType(CType(Member(f, "C1PrintPreview1"), C1.Win.C1Preview.C1PrintPreviewControl).Document, C1.C1Report.C1Report))
+                Assert.Contains("Haircut", text)
+                Assert.Contains("Cole", text)
+                Assert.DoesNotContain("Manicure", text)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientReferralReportNamesTheClientsReferredInTheMonth()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 5, "Ann", "Lee")
+            Insert("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 6, "Bob", "Ray")
+            Insert("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 7, "Cy", "Old")
+            Insert("INSERT INTO ClientReferrals (Client_ID, ReferredClients_ID, EntryDate) VALUES (?, ?, ?)", 5, 6, Today)
+            Insert("INSERT INTO ClientReferrals (Client_ID, ReferredClients_ID, EntryDate) VALUES (?, ?, ?)", 5, 7, Today.AddYears(-1))
+            Using f As New Reports.ReportForm
+                f.ShowClientReferrals()
+                Dim shown As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("ClientReferral")
+                Assert.Equal({"Ann Lee / Bob Ray"}, shown.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("ClientName")) & " / " & CStr(r("ReferredBy"))).ToArray())
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TimeOffReportListsScheduledTimeOffInTheRange()
         Using db As New TestDatabase()
             Insert("INSERT INTO Employee (Name) VALUES (?)", "Dana")
