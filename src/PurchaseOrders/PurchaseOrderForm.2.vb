@@ -182,7 +182,7 @@ Partial Public Class PurchaseOrderForm
         If POItemBindingSource.Count = 0 Then
             ' A vendor must be chosen first, because option 1 filters retail items by the selected
             ' vendor.
-            If VendorComboBox.SelectedValue = "" Then
+            If CStr(VendorComboBox.SelectedValue) = "" Then
                 MsgBox("Select Vendor First")
                 Return
             End If

@@ -146,7 +146,7 @@ Partial Public Class PurchaseOrderForm
     End Sub
 
     Private Sub OnVendorChanged(sender As System.Object, e As System.EventArgs) Handles VendorComboBox.SelectedIndexChanged
-        If VendorComboBox.SelectedValue <> "" Then
+        If CStr(VendorComboBox.SelectedValue) <> "" Then
             ' Only the vendor row flagged Master supplies the address; with no match the current
             ' address stays.
             Dim V() As SolvaRexDataSet.CertificateRow15 = SolvaRex.Vendor.Select("Vendor_ID" & " = " & VendorComboBox.SelectedValue & " AND Master" & " = True")

@@ -243,7 +243,7 @@ Partial Class PurchaseOrderForm
         '
         'POClosed
         '
-        Me.POClosed.DataPropertyName = "PO Closed"
+        Me.POClosed.DataPropertyName = "PO_Close"
         Me.POClosed.HeaderText = "Closed"
         Me.POClosed.Name = "PO Closed"
         Me.POClosed.ReadOnly = True
@@ -251,7 +251,7 @@ Partial Class PurchaseOrderForm
         '
         'DataGridViewTextBoxColumn6
         '
-        Me.DataGridViewTextBoxColumn6.DataPropertyName = "DateClosed"
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "CloseDate"
         Me.DataGridViewTextBoxColumn6.HeaderText = "Date Closed"
         Me.DataGridViewTextBoxColumn6.Name = "DateClosed"
         Me.DataGridViewTextBoxColumn6.ReadOnly = True
@@ -292,7 +292,7 @@ Partial Class PurchaseOrderForm
         '
         'CloseDateDateTimePicker
         '
-        Me.CloseDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.POBindingSource, "DateClosed", True))
+        Me.CloseDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.POBindingSource, "CloseDate", True))
         Me.CloseDateDateTimePicker.Enabled = False
         Me.CloseDateDateTimePicker.Location = New System.Drawing.Point(432, 124)
         Me.CloseDateDateTimePicker.Name = "CloseDateDateTimePicker"
@@ -457,35 +457,33 @@ Partial Class PurchaseOrderForm
         '
         'OleDbSelectCommand1
         '
-        Me.OleDbSelectCommand1.CommandText = "SELECT * FROM POMaster"
+        Me.OleDbSelectCommand1.CommandText = "SELECT * FROM PO WHERE IsActive = True"
         Me.OleDbSelectCommand1.Connection = Me.OleDbConnection1
         '
         'OleDbInsertCommand1
         '
-        Me.OleDbInsertCommand1.CommandText = "INSERT INTO POMaster(Vendor, PONumber, PODate, DueDate, DateClosed, [PO Closed], " & _
-            "Address, Amount, QuantityReceived, Shipping) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?" & _
-            ")"
+        Me.OleDbInsertCommand1.CommandText = "INSERT INTO PO (Vendor_ID, Vendor, PONumber, PODate, DueDate, Address, Amount, Shipping, PO_Close, CloseDate, org_id) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand1.Connection = Me.OleDbConnection1
-        Me.OleDbInsertCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Vendor", System.Data.OleDb.OleDbType.VarWChar, 0, "Vendor"), New System.Data.OleDb.OleDbParameter("PONumber", System.Data.OleDb.OleDbType.VarWChar, 0, "PONumber"), New System.Data.OleDb.OleDbParameter("PODate", System.Data.OleDb.OleDbType.[Date], 0, "PODate"), New System.Data.OleDb.OleDbParameter("DueDate", System.Data.OleDb.OleDbType.[Date], 0, "DueDate"), New System.Data.OleDb.OleDbParameter("DateClosed", System.Data.OleDb.OleDbType.[Date], 0, "DateClosed"), New System.Data.OleDb.OleDbParameter("PO Closed", System.Data.OleDb.OleDbType.Boolean, 0, "PO Closed"), New System.Data.OleDb.OleDbParameter("Address", System.Data.OleDb.OleDbType.LongVarWChar, 0, "Address"), New System.Data.OleDb.OleDbParameter("QuantityReceived", System.Data.OleDb.OleDbType.[Integer], 0, "QuantityReceived"), New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.[Integer], 0, "Amount"), New System.Data.OleDb.OleDbParameter("Shipping", System.Data.OleDb.OleDbType.[Double], 0, "Shipping")})
+        Me.OleDbInsertCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Vendor_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Vendor_ID"), New System.Data.OleDb.OleDbParameter("Vendor", System.Data.OleDb.OleDbType.VarWChar, 0, "Vendor"), New System.Data.OleDb.OleDbParameter("PONumber", System.Data.OleDb.OleDbType.VarWChar, 0, "PONumber"), New System.Data.OleDb.OleDbParameter("PODate", System.Data.OleDb.OleDbType.[Date], 0, "PODate"), New System.Data.OleDb.OleDbParameter("DueDate", System.Data.OleDb.OleDbType.[Date], 0, "DueDate"), New System.Data.OleDb.OleDbParameter("Address", System.Data.OleDb.OleDbType.LongVarWChar, 0, "Address"), New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.Currency, 0, "Amount"), New System.Data.OleDb.OleDbParameter("Shipping", System.Data.OleDb.OleDbType.Currency, 0, "Shipping"), New System.Data.OleDb.OleDbParameter("PO_Close", System.Data.OleDb.OleDbType.[Boolean], 0, "PO_Close"), New System.Data.OleDb.OleDbParameter("CloseDate", System.Data.OleDb.OleDbType.[Date], 0, "CloseDate"), New System.Data.OleDb.OleDbParameter("org_id", System.Data.OleDb.OleDbType.[Integer], 0, "org_id")})
         '
         'OleDbUpdateCommand1
         '
         Me.OleDbUpdateCommand1.CommandText = resources.GetString("OleDbUpdateCommand1.CommandText")
         Me.OleDbUpdateCommand1.Connection = Me.OleDbConnection1
-        Me.OleDbUpdateCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Vendor", System.Data.OleDb.OleDbType.VarWChar, 0, "Vendor"), New System.Data.OleDb.OleDbParameter("PONumber", System.Data.OleDb.OleDbType.VarWChar, 0, "PONumber"), New System.Data.OleDb.OleDbParameter("PODate", System.Data.OleDb.OleDbType.[Date], 0, "PODate"), New System.Data.OleDb.OleDbParameter("DueDate", System.Data.OleDb.OleDbType.[Date], 0, "DueDate"), New System.Data.OleDb.OleDbParameter("DateClosed", System.Data.OleDb.OleDbType.[Date], 0, "DateClosed"), New System.Data.OleDb.OleDbParameter("PO Closed", System.Data.OleDb.OleDbType.Boolean, 0, "PO Closed"), New System.Data.OleDb.OleDbParameter("Address", System.Data.OleDb.OleDbType.LongVarWChar, 0, "Address"), New System.Data.OleDb.OleDbParameter("QuantityReceived", System.Data.OleDb.OleDbType.[Integer], 0, "QuantityReceived"), New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.[Integer], 0, "Amount"), New System.Data.OleDb.OleDbParameter("Shipping", System.Data.OleDb.OleDbType.[Double], 0, "Shipping"), New System.Data.OleDb.OleDbParameter("Original_Id", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Id", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Vendor", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Vendor", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Vendor1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Vendor", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_PONumber", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PONumber", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_PONumber1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PONumber", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_PODate", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PODate", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_PODate1", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PODate", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_DueDate", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "DueDate", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_DueDate1", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DueDate", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_DateClosed", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "DateClosed", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_DateClosed1", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DateClosed", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_PO_x0020_Closed", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PO Closed", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_PO_x0020_Closed1", System.Data.OleDb.OleDbType.Boolean, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PO Closed", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_QuantityReceived", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "QuantityReceived", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_QuantityReceived1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "QuantityReceived", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Amount", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Amount1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Shipping", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Shipping", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Shipping1", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Shipping", System.Data.DataRowVersion.Original, Nothing)})
+        Me.OleDbUpdateCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Vendor_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Vendor_ID"), New System.Data.OleDb.OleDbParameter("Vendor", System.Data.OleDb.OleDbType.VarWChar, 0, "Vendor"), New System.Data.OleDb.OleDbParameter("PONumber", System.Data.OleDb.OleDbType.VarWChar, 0, "PONumber"), New System.Data.OleDb.OleDbParameter("PODate", System.Data.OleDb.OleDbType.[Date], 0, "PODate"), New System.Data.OleDb.OleDbParameter("DueDate", System.Data.OleDb.OleDbType.[Date], 0, "DueDate"), New System.Data.OleDb.OleDbParameter("Address", System.Data.OleDb.OleDbType.LongVarWChar, 0, "Address"), New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.Currency, 0, "Amount"), New System.Data.OleDb.OleDbParameter("Shipping", System.Data.OleDb.OleDbType.Currency, 0, "Shipping"), New System.Data.OleDb.OleDbParameter("PO_Close", System.Data.OleDb.OleDbType.[Boolean], 0, "PO_Close"), New System.Data.OleDb.OleDbParameter("CloseDate", System.Data.OleDb.OleDbType.[Date], 0, "CloseDate"), New System.Data.OleDb.OleDbParameter("org_id", System.Data.OleDb.OleDbType.[Integer], 0, "org_id"), New System.Data.OleDb.OleDbParameter("Original_PO_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PO_ID", System.Data.DataRowVersion.Original, Nothing)})
         '
         'OleDbDeleteCommand1
         '
         Me.OleDbDeleteCommand1.CommandText = resources.GetString("OleDbDeleteCommand1.CommandText")
         Me.OleDbDeleteCommand1.Connection = Me.OleDbConnection1
-        Me.OleDbDeleteCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_Id", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Id", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Vendor", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Vendor", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Vendor1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Vendor", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_PONumber", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PONumber", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_PONumber1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PONumber", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_PODate", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PODate", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_PODate1", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PODate", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_DueDate", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "DueDate", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_DueDate1", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DueDate", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_DateClosed", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "DateClosed", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_DateClosed1", System.Data.OleDb.OleDbType.[Date], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DateClosed", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_PO_x0020_Closed", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PO Closed", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_PO_x0020_Closed1", System.Data.OleDb.OleDbType.Boolean, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PO Closed", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_QuantityReceived", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "QuantityReceived", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_QuantityReceived1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "QuantityReceived", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Amount", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Amount1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Shipping", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Shipping", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Shipping1", System.Data.OleDb.OleDbType.[Double], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Shipping", System.Data.DataRowVersion.Original, Nothing)})
+        Me.OleDbDeleteCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_PO_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PO_ID", System.Data.DataRowVersion.Original, Nothing)})
         '
         'PODataAdapter
         '
         Me.PODataAdapter.DeleteCommand = Me.OleDbDeleteCommand1
         Me.PODataAdapter.InsertCommand = Me.OleDbInsertCommand1
         Me.PODataAdapter.SelectCommand = Me.OleDbSelectCommand1
-        Me.PODataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "POMaster", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Id", "Id"), New System.Data.Common.DataColumnMapping("Vendor", "Vendor"), New System.Data.Common.DataColumnMapping("PONumber", "PONumber"), New System.Data.Common.DataColumnMapping("PODate", "PODate"), New System.Data.Common.DataColumnMapping("DueDate", "DueDate"), New System.Data.Common.DataColumnMapping("DateClosed", "DateClosed"), New System.Data.Common.DataColumnMapping("PO Closed", "PO Closed"), New System.Data.Common.DataColumnMapping("Address", "Address"), New System.Data.Common.DataColumnMapping("QuantityReceived", "QuantityReceived"), New System.Data.Common.DataColumnMapping("Amount", "Amount"), New System.Data.Common.DataColumnMapping("Shipping", "Shipping")})})
+        Me.PODataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "POMaster")})
         Me.PODataAdapter.UpdateCommand = Me.OleDbUpdateCommand1
         '
         'RetailAdapter
@@ -565,14 +563,14 @@ Partial Class PurchaseOrderForm
         'DataGridViewTextBoxColumn18
         '
         Me.DataGridViewTextBoxColumn18.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
-        Me.DataGridViewTextBoxColumn18.DataPropertyName = "Id"
+        Me.DataGridViewTextBoxColumn18.DataPropertyName = "Retail_ID"
         Me.DataGridViewTextBoxColumn18.DataSource = Me.RetailBindingSource
-        Me.DataGridViewTextBoxColumn18.DisplayMember = "Retail"
+        Me.DataGridViewTextBoxColumn18.DisplayMember = "Part_Number"
         Me.DataGridViewTextBoxColumn18.HeaderText = "Retail Id"
         Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
         Me.DataGridViewTextBoxColumn18.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridViewTextBoxColumn18.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.DataGridViewTextBoxColumn18.ValueMember = "Id"
+        Me.DataGridViewTextBoxColumn18.ValueMember = "Retail_ID"
         Me.DataGridViewTextBoxColumn18.Width = 91
         '
         'RetailBindingSource
@@ -583,14 +581,14 @@ Partial Class PurchaseOrderForm
         'DataGridViewTextBoxColumn17
         '
         Me.DataGridViewTextBoxColumn17.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
-        Me.DataGridViewTextBoxColumn17.DataPropertyName = "Id"
+        Me.DataGridViewTextBoxColumn17.DataPropertyName = "Retail_ID"
         Me.DataGridViewTextBoxColumn17.DataSource = Me.RetailBindingSource1
-        Me.DataGridViewTextBoxColumn17.DisplayMember = "Abr"
+        Me.DataGridViewTextBoxColumn17.DisplayMember = "Description"
         Me.DataGridViewTextBoxColumn17.HeaderText = "Abr"
         Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
         Me.DataGridViewTextBoxColumn17.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridViewTextBoxColumn17.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.DataGridViewTextBoxColumn17.ValueMember = "Id"
+        Me.DataGridViewTextBoxColumn17.ValueMember = "Retail_ID"
         Me.DataGridViewTextBoxColumn17.Width = 85
         '
         'RetailBindingSource1
@@ -605,7 +603,7 @@ Partial Class PurchaseOrderForm
         '
         'DataGridViewTextBoxColumn11
         '
-        Me.DataGridViewTextBoxColumn11.DataPropertyName = "Quantity"
+        Me.DataGridViewTextBoxColumn11.DataPropertyName = "QtyOrdered"
         DataGridViewCellStyle18.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle18.NullValue = Nothing
         Me.DataGridViewTextBoxColumn11.DefaultCellStyle = DataGridViewCellStyle18
@@ -614,7 +612,7 @@ Partial Class PurchaseOrderForm
         '
         'DataGridViewTextBoxColumn12
         '
-        Me.DataGridViewTextBoxColumn12.DataPropertyName = "QuantityReceived"
+        Me.DataGridViewTextBoxColumn12.DataPropertyName = "QtyReceived"
         DataGridViewCellStyle19.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle19.NullValue = Nothing
         Me.DataGridViewTextBoxColumn12.DefaultCellStyle = DataGridViewCellStyle19
@@ -623,7 +621,7 @@ Partial Class PurchaseOrderForm
         '
         'DataGridViewTextBoxColumn13
         '
-        Me.DataGridViewTextBoxColumn13.DataPropertyName = "Amount"
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "Price"
         DataGridViewCellStyle20.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle20.Format = "C2"
         DataGridViewCellStyle20.NullValue = Nothing
@@ -633,7 +631,7 @@ Partial Class PurchaseOrderForm
         '
         'DataGridViewTextBoxColumn19
         '
-        Me.DataGridViewTextBoxColumn19.DataPropertyName = "ExtendedCost"
+        Me.DataGridViewTextBoxColumn19.DataPropertyName = "ExtendedPrice"
         DataGridViewCellStyle21.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle21.Format = "C2"
         DataGridViewCellStyle21.NullValue = Nothing
@@ -657,34 +655,33 @@ Partial Class PurchaseOrderForm
         '
         'OleDbSelectCommand2
         '
-        Me.OleDbSelectCommand2.CommandText = "SELECT * FROM POItemSelect"
+        Me.OleDbSelectCommand2.CommandText = "SELECT * FROM POItem WHERE IsActive = True"
         Me.OleDbSelectCommand2.Connection = Me.OleDbConnection1
         '
         'OleDbInsertCommand2
         '
-        Me.OleDbInsertCommand2.CommandText = "INSERT INTO POItem(PONumber, Retail, Quantity, QuantityReceived, Amount) VALUES " & _
-            "(?, ?, ?, ?, ?)"
+        Me.OleDbInsertCommand2.CommandText = "INSERT INTO POItem (PO_ID, Retail_ID, Part_Number, Description, QtyOrdered, QtyReceived, Price, ExtendedPrice) VALUES (?, ?, ?, ?, ?, ?, ?, ?)"
         Me.OleDbInsertCommand2.Connection = Me.OleDbConnection1
-        Me.OleDbInsertCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("PONumber", System.Data.OleDb.OleDbType.[Integer], 0, "PONumber"), New System.Data.OleDb.OleDbParameter("Retail", System.Data.OleDb.OleDbType.[Integer], 0, "Retail"), New System.Data.OleDb.OleDbParameter("Quantity", System.Data.OleDb.OleDbType.[Integer], 0, "Quantity"), New System.Data.OleDb.OleDbParameter("QuantityReceived", System.Data.OleDb.OleDbType.[Integer], 0, "QuantityReceived"), New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.Currency, 0, "Amount")})
+        Me.OleDbInsertCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("PO_ID", System.Data.OleDb.OleDbType.[Integer], 0, "PO_ID"), New System.Data.OleDb.OleDbParameter("Retail_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Retail_ID"), New System.Data.OleDb.OleDbParameter("Part_Number", System.Data.OleDb.OleDbType.VarWChar, 0, "Part_Number"), New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"), New System.Data.OleDb.OleDbParameter("QtyOrdered", System.Data.OleDb.OleDbType.[Double], 0, "QtyOrdered"), New System.Data.OleDb.OleDbParameter("QtyReceived", System.Data.OleDb.OleDbType.[Double], 0, "QtyReceived"), New System.Data.OleDb.OleDbParameter("Price", System.Data.OleDb.OleDbType.Currency, 0, "Price"), New System.Data.OleDb.OleDbParameter("ExtendedPrice", System.Data.OleDb.OleDbType.Currency, 0, "ExtendedPrice")})
         '
         'OleDbUpdateCommand2
         '
         Me.OleDbUpdateCommand2.CommandText = resources.GetString("OleDbUpdateCommand2.CommandText")
         Me.OleDbUpdateCommand2.Connection = Me.OleDbConnection1
-        Me.OleDbUpdateCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("PONumber", System.Data.OleDb.OleDbType.[Integer], 0, "PONumber"), New System.Data.OleDb.OleDbParameter("Retail", System.Data.OleDb.OleDbType.[Integer], 0, "Retail"), New System.Data.OleDb.OleDbParameter("Quantity", System.Data.OleDb.OleDbType.[Integer], 0, "Quantity"), New System.Data.OleDb.OleDbParameter("QuantityReceived", System.Data.OleDb.OleDbType.[Integer], 0, "QuantityReceived"), New System.Data.OleDb.OleDbParameter("Amount", System.Data.OleDb.OleDbType.Currency, 0, "Amount"), New System.Data.OleDb.OleDbParameter("Original_Id", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Id", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_PONumber", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PONumber", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_PONumber1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PONumber", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Retail", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Retail", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Retail1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Retail", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Quantity", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Quantity", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Quantity1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Quantity", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_QuantityReceived", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "QuantityReceived", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_QuantityReceived1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "QuantityReceived", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Amount", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Amount1", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing)})
+        Me.OleDbUpdateCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("PO_ID", System.Data.OleDb.OleDbType.[Integer], 0, "PO_ID"), New System.Data.OleDb.OleDbParameter("Retail_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Retail_ID"), New System.Data.OleDb.OleDbParameter("Part_Number", System.Data.OleDb.OleDbType.VarWChar, 0, "Part_Number"), New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"), New System.Data.OleDb.OleDbParameter("QtyOrdered", System.Data.OleDb.OleDbType.[Double], 0, "QtyOrdered"), New System.Data.OleDb.OleDbParameter("QtyReceived", System.Data.OleDb.OleDbType.[Double], 0, "QtyReceived"), New System.Data.OleDb.OleDbParameter("Price", System.Data.OleDb.OleDbType.Currency, 0, "Price"), New System.Data.OleDb.OleDbParameter("ExtendedPrice", System.Data.OleDb.OleDbType.Currency, 0, "ExtendedPrice"), New System.Data.OleDb.OleDbParameter("Original_POItem_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "POItem_ID", System.Data.DataRowVersion.Original, Nothing)})
         '
         'OleDbDeleteCommand2
         '
         Me.OleDbDeleteCommand2.CommandText = resources.GetString("OleDbDeleteCommand2.CommandText")
         Me.OleDbDeleteCommand2.Connection = Me.OleDbConnection1
-        Me.OleDbDeleteCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_Id", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Id", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_PONumber", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "PONumber", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_PONumber1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PONumber", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Retail", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Retail", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Retail1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Retail", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Quantity", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Quantity", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Quantity1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Quantity", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_QuantityReceived", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "QuantityReceived", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_QuantityReceived1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "QuantityReceived", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Amount", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Amount1", System.Data.OleDb.OleDbType.Currency, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Amount", System.Data.DataRowVersion.Original, Nothing)})
+        Me.OleDbDeleteCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_POItem_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "POItem_ID", System.Data.DataRowVersion.Original, Nothing)})
         '
         'POItemDataAdapter
         '
         Me.POItemDataAdapter.DeleteCommand = Me.OleDbDeleteCommand2
         Me.POItemDataAdapter.InsertCommand = Me.OleDbInsertCommand2
         Me.POItemDataAdapter.SelectCommand = Me.OleDbSelectCommand2
-        Me.POItemDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "POItemSelect", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Id", "Id"), New System.Data.Common.DataColumnMapping("PONumber", "PONumber"), New System.Data.Common.DataColumnMapping("Retail", "Retail"), New System.Data.Common.DataColumnMapping("Quantity", "Quantity"), New System.Data.Common.DataColumnMapping("QuantityReceived", "QuantityReceived"), New System.Data.Common.DataColumnMapping("Amount", "Amount"), New System.Data.Common.DataColumnMapping("ExtendedCost", "ExtendedCost")})})
+        Me.POItemDataAdapter.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "POItem")})
         Me.POItemDataAdapter.UpdateCommand = Me.OleDbUpdateCommand2
         '
         'POItemView
@@ -705,7 +702,7 @@ Partial Class PurchaseOrderForm
         'DataGridViewComboBoxColumn2
         '
         Me.DataGridViewComboBoxColumn2.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
-        Me.DataGridViewComboBoxColumn2.DataPropertyName = "Retail"
+        Me.DataGridViewComboBoxColumn2.DataPropertyName = "Part_Number"
         Me.DataGridViewComboBoxColumn2.HeaderText = "Retail Id"
         Me.DataGridViewComboBoxColumn2.Name = "DataGridViewComboBoxColumn2"
         Me.DataGridViewComboBoxColumn2.ReadOnly = True
@@ -715,7 +712,7 @@ Partial Class PurchaseOrderForm
         'DataGridViewComboBoxColumn3
         '
         Me.DataGridViewComboBoxColumn3.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
-        Me.DataGridViewComboBoxColumn3.DataPropertyName = "Abr"
+        Me.DataGridViewComboBoxColumn3.DataPropertyName = "Description"
         Me.DataGridViewComboBoxColumn3.HeaderText = "Abr"
         Me.DataGridViewComboBoxColumn3.Name = "DataGridViewComboBoxColumn3"
         Me.DataGridViewComboBoxColumn3.ReadOnly = True
@@ -724,7 +721,7 @@ Partial Class PurchaseOrderForm
         '
         'DataGridViewTextBoxColumn1
         '
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Quantity"
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "QtyOrdered"
         DataGridViewCellStyle22.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         Me.DataGridViewTextBoxColumn1.DefaultCellStyle = DataGridViewCellStyle22
         Me.DataGridViewTextBoxColumn1.HeaderText = "Quantity"
@@ -733,7 +730,7 @@ Partial Class PurchaseOrderForm
         '
         'DataGridViewTextBoxColumn9
         '
-        Me.DataGridViewTextBoxColumn9.DataPropertyName = "QuantityReceived"
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "QtyReceived"
         DataGridViewCellStyle23.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         Me.DataGridViewTextBoxColumn9.DefaultCellStyle = DataGridViewCellStyle23
         Me.DataGridViewTextBoxColumn9.HeaderText = "Quantity Received"
@@ -742,7 +739,7 @@ Partial Class PurchaseOrderForm
         '
         'DataGridViewTextBoxColumn10
         '
-        Me.DataGridViewTextBoxColumn10.DataPropertyName = "Amount"
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "Price"
         DataGridViewCellStyle24.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle24.Format = "C2"
         DataGridViewCellStyle24.NullValue = Nothing
@@ -753,7 +750,7 @@ Partial Class PurchaseOrderForm
         '
         'DataGridViewTextBoxColumn20
         '
-        Me.DataGridViewTextBoxColumn20.DataPropertyName = "ExtendedCost"
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "ExtendedPrice"
         DataGridViewCellStyle25.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle25.Format = "C2"
         DataGridViewCellStyle25.NullValue = Nothing
@@ -839,16 +836,16 @@ Partial Class PurchaseOrderForm
         'VendorComboBox
         '
         Me.VendorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.POBindingSource, "Vendor", True))
-        Me.VendorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.POBindingSource, "Vendor", True))
+        Me.VendorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.POBindingSource, "Vendor_ID", True))
         Me.VendorComboBox.DataSource = Me.SolvaRex
-        Me.VendorComboBox.DisplayMember = "Vendor"
+        Me.VendorComboBox.DisplayMember = "Vendor.Name"
         Me.VendorComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.VendorComboBox.FormattingEnabled = True
         Me.VendorComboBox.Location = New System.Drawing.Point(79, 44)
         Me.VendorComboBox.Name = "VendorComboBox"
         Me.VendorComboBox.Size = New System.Drawing.Size(252, 21)
         Me.VendorComboBox.TabIndex = 21
-        Me.VendorComboBox.ValueMember = "Vendor"
+        Me.VendorComboBox.ValueMember = "Vendor.Vendor_ID"
         '
         'CloseDateLabel
         '

@@ -7225,8 +7225,10 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "Address", GetType(String), "Amount", GetType(Integer), "DateClosed", GetType(Date), "DueDate", GetType(Date), "Id", GetType(Integer), "PODate", GetType(Date), "PONumber", GetType(String), "PO_ID", GetType(Integer), "QuantityReceived", GetType(Integer), "Shipping", GetType(Decimal), "Vendor", GetType(String), "org_id", GetType(Integer))
-            SetIdentity(Me.Columns("Id"))
+            AddColumns(Me, "Address", GetType(String), "Amount", GetType(Decimal), "CloseDate", GetType(Date), "DueDate", GetType(Date), "IsActive", GetType(Boolean), "PODate", GetType(Date), "PONumber", GetType(String), "PO_Close", GetType(Boolean), "PO_ID", GetType(Integer), "Shipping", GetType(Decimal), "Vendor", GetType(String), "Vendor_ID", GetType(Integer), "org_id", GetType(Integer))
+            ' A new order is numbered 0 and open until it is saved (the form re-points its lines by org_id = 0).
+            Me.Columns("PO_ID").DefaultValue = 0
+            Me.Columns("PO_Close").DefaultValue = False
         End Sub
 
     End Class
