@@ -135,7 +135,6 @@ components = New System.ComponentModel.Container
         '
         'ComboBox2
         '
-        Me.ComboBox2.DataSource = Me.SolvaRex3
         Me.ComboBox2.DisplayMember = "MFG_Name"
         Me.ComboBox2.Enabled = False
         Me.ComboBox2.FormattingEnabled = True
@@ -165,7 +164,6 @@ components = New System.ComponentModel.Container
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataSource = Me.SolvaRex2
         Me.ComboBox1.DisplayMember = "Department_Name"
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(187, 33)

@@ -64,4 +64,32 @@ Public Class RetailTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ProductListOpensWithoutErrorsAndFetchesTheChosenDepartment()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Department_Table (Department_Name) VALUES (?)", "Hair")
+            Insert("INSERT INTO Department_Table (Department_Name) VALUES (?)", "Nails")
+            Insert("INSERT INTO Inventory (Retail_ID, Description, Department, Qty_On_Hand) VALUES (?, ?, ?, ?)", 5, "Gel", "1", 3)
+            Insert("INSERT INTO Inventory (Retail_ID, Description, Department, Qty_On_Hand) VALUES (?, ?, ?, ?)", 6, "Polish", "2", 4)
+            ' An error while the screen opens goes to Application.ThreadException (under Mono, with no handler, it ends
+            ' the message loop of the next message box).
+            Dim errors As New List(Of Exception)
+            Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
+            AddHandler Application.ThreadException, onError
+            Try
+                Using f As New RetailStock.RetailItemsForm
+                    f.Show()
+                    Application.DoEvents()
+                    CType(Member(f, "ComboBox1"), ComboBox).SelectedIndex = 1
+                    Dim listed As DataTable = CType(Member(f, "SolvaRex1"), DataSet).Tables("Retail")
+                    Assert.Contains("Polish", listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Description"))))
+                    f.Close()
+                End Using
+            Finally
+                RemoveHandler Application.ThreadException, onError
+            End Try
+            Assert.Empty(errors)
+        End Using
+    End Sub
+
 End Class
