@@ -29,32 +29,36 @@ Public Class RetailTests
     End Sub
 
     <Fact>
-    Public Sub VendorScreenAddsAVendorAndDeletesAnother()
+    Public Sub VendorScreenAddsEditsAndDeletesVendors()
         Using db As New TestDatabase()
             Insert("INSERT INTO Vendor (Name, Phone) VALUES (?, ?)", "Old Supply", "555-0100")
+            Insert("INSERT INTO Vendor (Name, Phone) VALUES (?, ?)", "Nail Depot", "555-0101")
             Using f As New VendorContacts.VendorForm
                 f.Show()
                 Dim vendors As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("Vendor")
-                Assert.Equal(1, vendors.Rows.Count)
-                vendors.Rows(0).Delete()
+                Assert.Equal(2, vendors.Rows.Count)
+                vendors.Select("Name = 'Old Supply'")(0).Delete()
+                vendors.Select("Name = 'Nail Depot'")(0)("Phone") = "555-0199"
                 Dim row As DataRow = vendors.NewRow()
                 row("Name") = "Beauty Wholesale"
                 row("Email") = "orders@example.com"
                 vendors.Rows.Add(row)
                 f.Close()
             End Using
-            Assert.Equal("Beauty Wholesale", CStr(db.Scalar("SELECT group_concat(Name) FROM Vendor")))
+            Assert.Equal("Nail Depot 555-0199,Beauty Wholesale ", CStr(db.Scalar("SELECT group_concat(Name || ' ' || ifnull(Phone, '')) FROM (SELECT * FROM Vendor ORDER BY Vendor_ID)")))
         End Using
     End Sub
 
     <Fact>
-    Public Sub RetailCategoriesAreAddedAndRenamed()
+    Public Sub RetailCategoriesAreAddedRenamedAndRemoved()
         Using db As New TestDatabase()
             Insert("INSERT INTO RetailCategory (RetailCategory) VALUES (?)", "Skin")
+            Insert("INSERT INTO RetailCategory (RetailCategory) VALUES (?)", "Old")
             Using f As New RetailCategories.RetailCategoryForm
                 f.Show()
                 Dim cats As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("RetailCategory")
                 cats.Rows(0)("RetailCategory") = "Skin care"
+                cats.Rows(1).Delete()
                 Dim row As DataRow = cats.NewRow()
                 row("RetailCategory") = "Tools"
                 cats.Rows.Add(row)
