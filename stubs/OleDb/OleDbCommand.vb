@@ -74,14 +74,39 @@ Namespace System.Data.OleDb
             Dim likeParameters As New List(Of Integer)
             Dim count As Integer
             Dim text As String = If(CommandType = CommandType.TableDirect, "SELECT * FROM [" & CommandText & "]", CommandText)
+            Dim values As Object() = SavedQuery(text)
             Dim cmd As SqliteCommand = Connection.Inner.CreateCommand()
             cmd.CommandText = JetSql.Translate(text, likeParameters, count)
             cmd.CommandTimeout = CommandTimeout
-            If count > _parameters.Count Then Throw New OleDbException("No value given for one or more required parameters.")
+            If count > If(values Is Nothing, _parameters.Count, values.Length) Then Throw New OleDbException("No value given for one or more required parameters.")
             For i As Integer = 0 To count - 1
+                If values IsNot Nothing Then cmd.Parameters.Add(New SqliteParameter("@p" & i, JetSql.ToSqlite(values(i), False, False))) : Continue For
                 cmd.Parameters.Add(New SqliteParameter("@p" & i, JetSql.ToSqlite(_parameters(i).Value, likeParameters.Contains(i), _parameters(i).OleDbType = OleDbType.Date)))
             Next
             Return cmd
+        End Function
+
+        ' A saved query run by name, "Name v1,v2,...", as Access keeps them in its file: the SQL comes from table
+        ' SavedQuery and the values, split on commas, stand for its "?" parameters in order ("" is Null, a date
+        ' text a date). Returns Nothing and leaves the text alone for anything else.
+        Private Function SavedQuery(ByRef text As String) As Object()
+            Dim m = System.Text.RegularExpressions.Regex.Match(text, "^\s*(\w+)(?:\s+(.*))?$", System.Text.RegularExpressions.RegexOptions.Singleline)
+            If Not m.Success OrElse {"SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "DROP", "ALTER", "TRANSFORM", "PARAMETERS", "PRAGMA"}.Contains(m.Groups(1).Value.ToUpperInvariant()) Then Return Nothing
+            Dim sql As Object
+            Using look As SqliteCommand = Connection.Inner.CreateCommand()
+                look.CommandText = "SELECT SQL FROM SavedQuery WHERE Name = @n"
+                look.Parameters.Add(New SqliteParameter("@n", m.Groups(1).Value))
+                Try
+                    sql = look.ExecuteScalar()
+                Catch ex As SqliteException
+                    Return Nothing
+                End Try
+            End Using
+            If sql Is Nothing OrElse sql Is DBNull.Value Then Return Nothing
+            text = CStr(sql)
+            Dim d As Date
+            Return If(m.Groups(2).Success, m.Groups(2).Value.Split(","c), New String() {}).Select(Function(v) If(v.Trim() = "", DBNull.Value,
+                If(Not IsNumeric(v) AndAlso Date.TryParse(v.Trim(), d), CObj(d), v.Trim()))).ToArray()
         End Function
 
         Public Overrides Function ExecuteNonQuery() As Integer

@@ -121,6 +121,22 @@ Public Class SchedulingTests
         End Using
     End Sub
 
+    ' Job 8: a time-off block on the book is deleted from its menu; the book's saved query DeleteAppt removes its row.
+    <Fact>
+    Public Sub BookDeletesATimeOffBlockThroughItsSavedQuery()
+        Using db As New TestDatabase()
+            SeedBooking(db)
+            Exec("INSERT INTO EmpSchedule (Emp_ID, ApptDate, duration, Notes, SchType) VALUES (2, ?, 60, 'Doctor', 0)", #3/2/2027 1:00 PM#)
+            Dim uid = CInt(db.Scalar("SELECT uid FROM EmpSchedule"))
+            Using book As New Scheduling3.SchedulerForm()
+                book.Calendar.Appointments.Add(New ComponentGo.Calendars.Appointment With {.Tag = -uid, .Start = #3/2/2027 1:00 PM#, .Selected = True})
+                book.DeleteEmployeeTimeOffToolStripMenuItem.PerformClick()
+                Assert.Equal(0, book.Calendar.Appointments.Count)
+                Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM EmpSchedule")))
+            End Using
+        End Using
+    End Sub
+
     ' Job 10: rescheduling a ticket's appointment returns the chosen day and slot, the notes and the employee.
     <Fact>
     Public Sub TicketRescheduleDialogReturnsSlotNotesAndEmployee()
