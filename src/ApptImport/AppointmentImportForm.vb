@@ -261,7 +261,7 @@ Public Class AppointmentImportForm
     Public Sub ImportWorkbook(ByVal ASheet As String)
         Dim rUniquePrg As SchedulingDataSet.ApptRow
         SolvaRex.Employee.Clear()
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Emp_ID, FirstName + ' ' + LastName as FullName, LastName,FirstNAme from Employee  where emp_active <> 0 and EMP_ID <> 0 order by 3,4", "Employee"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Emp_ID, FirstName + ' ' + LastName as FullName, LastName,FirstNAme,BoothRenter from Employee  where emp_active <> 0 and EMP_ID <> 0 order by 3,4", "Employee"))
         Try
             myexcel.Load(ASheet)
         Catch ex As Exception
@@ -406,7 +406,7 @@ Public Class AppointmentImportForm
         digits = New String(4) {}
         digits(0) = "insert into service (Service_Name,Service_Nickname,Price0,Service_Number,Voidtxn) values('"
         digits(1) = NewServ.Replace("'", "''").ToUpper
-        digits(2) = "','"
+        digits(2) = "','',0,'"
         digits(3) = NextServiceNumber()
         digits(4) = "',0)"
         DatabaseHelper.TryExecuteCommand(String.Concat(digits))
@@ -451,10 +451,10 @@ Public Class AppointmentImportForm
         digits(0) = "insert into Employee (FirstName,LastName,EmpCode,Voidtxn) values('"
         digits(1) = aEmpName.Replace("'", "''")
 
-        digits(2) = "','"
+        digits(2) = "','','"
 
         digits(3) = NextEmpCode()
-        digits(4) = ")"
+        digits(4) = "',0)"
         DatabaseHelper.TryExecuteCommand(String.Concat(digits))
         SolvaRex.Employee.Clear()
         SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Emp_ID, FirstName + ' ' + LastName as FullName, LastName,FirstNAme from Employee  where emp_active <> 0 and EMP_ID <> 0 order by 3,4", "Employee"))

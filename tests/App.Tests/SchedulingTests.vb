@@ -137,6 +137,43 @@ Public Class SchedulingTests
         End Using
     End Sub
 
+    ' A one-sheet workbook (.xlsx) whose rows are the given cells, as text.
+    Private Shared Sub WriteWorkbook(file As String, rows As String()())
+        Dim zipType = Type.GetType("System.IO.Compression.ZipArchive, System.IO.Compression, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089")
+        Dim parts As New Dictionary(Of String, String) From {
+            {"xl/workbook.xml", "<workbook xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main"" xmlns:r=""http://schemas.openxmlformats.org/officeDocument/2006/relationships""><sheets><sheet name=""Sheet1"" sheetId=""1"" r:id=""r1""/></sheets></workbook>"},
+            {"xl/_rels/workbook.xml.rels", "<Relationships xmlns=""http://schemas.openxmlformats.org/package/2006/relationships""><Relationship Id=""r1"" Type=""http://schemas.openxmlformats.org/officeDocument/2006/relationships/worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>"},
+            {"xl/worksheets/sheet1.xml", "<worksheet xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main""><sheetData>" &
+                String.Concat(rows.Select(Function(r) "<row>" & String.Concat(r.Select(Function(c) "<c t=""inlineStr""><is><t>" & Security.SecurityElement.Escape(c) & "</t></is></c>")) & "</row>")) & "</sheetData></worksheet>"}}
+        Using fs As New FileStream(file, FileMode.Create)
+            Using zip = CType(Activator.CreateInstance(zipType, fs, [Enum].ToObject(zipType.Assembly.GetType("System.IO.Compression.ZipArchiveMode"), 1)), IDisposable)
+                For Each part In parts
+                    Using w As New StreamWriter(CType(CObj(zip).CreateEntry(part.Key).Open(), Stream))
+                        w.Write(part.Value)
+                    End Using
+                Next
+            End Using
+        End Using
+    End Sub
+
+    ' Job 12: a workbook row (Import Tickets) matches its employee and creates the new client and the new service,
+    ' priced from the sheet. (Posting the appointments stops at LogAppointment's hidden SQL.)
+    <Fact>
+    Public Sub WorkbookImportCreatesClientAndPricedService()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Employee (Emp_ID, FirstName, LastName, emp_active, BoothRenter) VALUES (2, 'Jo', 'Smith', '1', 0)")
+            Dim file = Path.Combine(db.Folder, "book.xlsx")
+            Dim head = Enumerable.Range(0, 15).Select(Function(i) If(i = 14, "PRICE", "h")).ToArray()
+            WriteWorkbook(file, {head, head, head, New String() {"2027-03-01", "10:00:00 - 10:30:00", "Cut and Color", "Jo Smith", "ABCD",
+                "Ann Lee", "ann@example.com", "555-123-4567", "x", "APPT", "note", "2027-03-01", "x", "WEB", "25"}})
+            Dim f As New ec.AppointmentImportForm()
+            RunModal(f, Sub() f.ImportWorkbook(file))
+            Assert.Equal("Ann Lee 123-4567", CStr(db.Scalar("SELECT Fname || ' ' || LName || ' ' || HPhone FROM Client")))
+            Assert.Equal("CUT AND COLOR 25", CStr(db.Scalar("SELECT Service_Name || ' ' || price0 FROM Service")))
+            Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Employee")))
+        End Using
+    End Sub
+
     ' Job 10: rescheduling a ticket's appointment returns the chosen day and slot, the notes and the employee.
     <Fact>
     Public Sub TicketRescheduleDialogReturnsSlotNotesAndEmployee()
