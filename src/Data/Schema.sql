@@ -786,6 +786,11 @@ CREATE TABLE EmpSchedule (
   Appt_Type TEXT COLLATE NOCASE,
   Status TEXT COLLATE NOCASE
 );
+-- Saved queries that the code runs by name ("Name v1,v2,..."): the values stand for the ? parameters in order.
+CREATE TABLE SavedQuery (Name TEXT PRIMARY KEY COLLATE NOCASE, SQL TEXT);
+INSERT INTO SavedQuery VALUES ('CreateEmpTimeOff', 'INSERT INTO EmpSchedule (Emp_ID, ApptDate, duration, Notes, SchType) VALUES (?, ?, ?, ?, ?)');
+INSERT INTO SavedQuery VALUES ('OverrideEmpTimeOff', 'INSERT INTO EmpSchedule (Emp_ID, ApptDate, SchType) VALUES (?, ?, 1)');
+INSERT INTO SavedQuery VALUES ('DeleteAppt', 'DELETE FROM EmpSchedule WHERE uid = ?');
 CREATE TABLE EmpServicePriceLevel (
   UID INTEGER PRIMARY KEY AUTOINCREMENT, Emp_ID INT, Service_ID INT, PriceLevel INT, Amount CURRENCY, Duration INT
 );
@@ -1865,11 +1870,6 @@ CREATE TABLE ClientReferrals (
   ReferredClients_ID INT,
   EntryDate DATETIME
 );
--- Saved queries that the code runs by name ("Name v1,v2,..."): the values stand for the ? parameters in order.
-CREATE TABLE SavedQuery (Name TEXT PRIMARY KEY COLLATE NOCASE, SQL TEXT);
-INSERT INTO SavedQuery VALUES ('CreateEmpTimeOff', 'INSERT INTO EmpSchedule (Emp_ID, ApptDate, duration, Notes, SchType) VALUES (?, ?, ?, ?, ?)');
-INSERT INTO SavedQuery VALUES ('OverrideEmpTimeOff', 'INSERT INTO EmpSchedule (Emp_ID, ApptDate, SchType) VALUES (?, ?, 1)');
-INSERT INTO SavedQuery VALUES ('DeleteAppt', 'DELETE FROM EmpSchedule WHERE uid = ?');
 INSERT INTO SysVals (DBVersionNumber) VALUES (197);
 INSERT INTO Updates (ID) VALUES (1);
 INSERT INTO EmailRules (AutoDownload, CheckForProd, DownloadFolder, EmailConfigured, LastEmailCheck, LastUpdateCheck, SkipUpdateCheck, TimerInterval)
