@@ -329,6 +329,7 @@ CREATE TABLE Client (
   Client_Type INT,
   Comments TEXT COLLATE NOCASE,
   SendMail INT,
+  Created_By INT,
   EmpID TEXT COLLATE NOCASE,
   LastName TEXT COLLATE NOCASE,
   FirstNAme TEXT COLLATE NOCASE,

@@ -194,4 +194,27 @@ Public Class ReportTests
         End Using
     End Sub
 
+    ' The menu item calls PrintLabels before the window loads; the filters set here are the ones that need no list.
+    ' (Once loaded, the client-type list is bound to a typed table whose name is a hidden string.)
+    <Fact>
+    Public Sub ClientLabelsChooseTheClientsByLastVisitAndMailing()
+        Using db As New TestDatabase()
+            Dim add As String = "INSERT INTO Client (Fname, Lname, Address, LastInDate, SendMail) VALUES (?, ?, ?, ?, ?)"
+            Insert(add, "Ann", "Lee", "1 Elm St", Today.AddDays(-3), -1)
+            Insert(add, "Bob", "Old", "2 Elm St", Today.AddYears(-1), -1)
+            Insert(add, "Cy", "Nomail", "3 Elm St", Today.AddDays(-3), 0)
+            Dim names = Function(f As ClientLabels.ClientReportForm) f.SolvaRex.Client.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Lname"))).OrderBy(Function(n) n).ToArray()
+            Using f As New ClientLabels.ClientReportForm
+                f.PrintLabels()
+                Assert.Equal({"Lee", "Nomail", "Old"}, names(f))
+                f.rbLastIn.Checked = True
+                f.StartDate.Value = Today.AddDays(-7)
+                f.EndDate.Value = Today
+                f.cbEmail.Checked = True
+                f.PrintLabels()
+                Assert.Equal({"Lee"}, names(f))
+            End Using
+        End Using
+    End Sub
+
 End Class
