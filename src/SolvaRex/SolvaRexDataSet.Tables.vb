@@ -6161,7 +6161,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "Expense", GetType(Decimal), "ItemType", GetType(Integer))
+            AddColumns(Me, "Client_ID", GetType(Integer), "Expense", GetType(Decimal), "ItemType", GetType(Integer))
         End Sub
 
     End Class
@@ -6207,7 +6207,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub BindColumns()
-            AddColumns(Me, "Visits", GetType(String))
+            AddColumns(Me, "Client_ID", GetType(Integer), "Visits", GetType(String))
         End Sub
 
     End Class

@@ -194,6 +194,25 @@ Public Class ReportTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ClientQuickListRunsForTheClientsFirstInTheRange()
+        Using db As New TestDatabase()
+            Dim add As String = "INSERT INTO Client (Fname, Lname, FirstInDate) VALUES (?, ?, ?)"
+            Insert(add, "Ann", "Lee", Today.AddDays(-3))
+            Insert(add, "Bob", "Old", Today.AddYears(-2))
+            Using f As New Reports.ReportForm
+                f.LoadClientQuickList2()
+                f.rbFirstIn.Checked = True
+                f.StartDate.Value = Today.AddDays(-7)
+                f.EndDate.Value = Today
+                Handler(f, "RunSelectedReport")
+                Dim text As String = Rendered(CType(CType(Member(f, "C1PrintPreview1"), C1.Win.C1Preview.C1PrintPreviewControl).Document, C1.C1Report.C1Report))
+                Assert.Contains("Lee", text)
+                Assert.DoesNotContain("Old", text)
+            End Using
+        End Using
+    End Sub
+
     ' The menu item calls PrintLabels before the window loads; the filters set here are the ones that need no list.
     ' (Once loaded, the client-type list is bound to a typed table whose name is a hidden string.)
     <Fact>
