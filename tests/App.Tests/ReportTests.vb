@@ -213,16 +213,36 @@ Public Class ReportTests
         End Using
     End Sub
 
+    ' Answers the save dialog a screen opens with this file name, as a person would.
+    Private Shared Function SaveAs(ByVal file As String) As Timer
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim w As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)
+                               If w Is Nothing Then Return
+                               t.Stop()
+                               Dim all As New List(Of Control) From {w}
+                               Dim i As Integer = 0
+                               While i < all.Count
+                                   all.AddRange(all(i).Controls.Cast(Of Control)()) : i += 1
+                               End While
+                               all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                               all.OfType(Of Button)().First(Function(c) c.Text.Replace("&", "") = "Save").PerformClick()
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
     ' The menu item calls PrintLabels before the window loads; the filters set here are the ones that need no list.
     ' (Once loaded, the client-type list is bound to a typed table whose name is a hidden string.)
     <Fact>
-    Public Sub ClientLabelsChooseTheClientsByLastVisitAndMailing()
+    Public Sub ClientLabelsChooseTheClientsByLastVisitAndMailingAndExportTheirAddresses()
         Using db As New TestDatabase()
-            Dim add As String = "INSERT INTO Client (Fname, Lname, Address, LastInDate, SendMail) VALUES (?, ?, ?, ?, ?)"
-            Insert(add, "Ann", "Lee", "1 Elm St", Today.AddDays(-3), -1)
-            Insert(add, "Bob", "Old", "2 Elm St", Today.AddYears(-1), -1)
-            Insert(add, "Cy", "Nomail", "3 Elm St", Today.AddDays(-3), 0)
+            Dim add As String = "INSERT INTO Client (Fname, Lname, Address, City, State, Zip, LastInDate, SendMail) VALUES (?, ?, ?, ?, ?, ?, ?, ?)"
+            Insert(add, "Ann", "Lee", "1 Elm St, Apt 2", "Springfield", "IL", "62701", Today.AddDays(-3), -1)
+            Insert(add, "Bob", "Old", "2 Elm St", "Springfield", "IL", "62701", Today.AddYears(-1), -1)
+            Insert(add, "Cy", "Nomail", "3 Elm St", "Springfield", "IL", "62701", Today.AddDays(-3), 0)
             Dim names = Function(f As ClientLabels.ClientReportForm) f.SolvaRex.Client.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Lname"))).OrderBy(Function(n) n).ToArray()
+            Dim file As String = Path.Combine(db.Folder, "labels.csv")
             Using f As New ClientLabels.ClientReportForm
                 f.PrintLabels()
                 Assert.Equal({"Lee", "Nomail", "Old"}, names(f))
@@ -232,7 +252,11 @@ Public Class ReportTests
                 f.cbEmail.Checked = True
                 f.PrintLabels()
                 Assert.Equal({"Lee"}, names(f))
+                Using SaveAs(file)
+                    f.ExportLabels()
+                End Using
             End Using
+            Assert.Equal({"""Ann Lee"",""1 Elm St Apt 2"",""Springfield IL 62701"""}, IO.File.ReadAllLines(file))
         End Using
     End Sub
 
