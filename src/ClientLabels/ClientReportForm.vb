@@ -79,7 +79,7 @@ Public Class ClientReportForm
             ' Index 0 is the "All Employees" entry added in Load, so only a named employee adds a
             ' filter. EmpRows(0) requires the selected name to match an Employee row.
             If ComboBox1.SelectedIndex > 0 Then
-                EmpRows = Me.SolvaRex.Employee.Select("Name='" & ComboBox1.Text & "' ")
+                EmpRows = Me.SolvaRex.Employee.Select("Name='" & ComboBox1.Text.Replace("'", "''") & "' ")
                 If rbAllClients.Checked = True Then
                     SQL = SQL & My.Resources.And_Emp_ID & CStr(EmpRows(0).Emp_ID) & My.Resources.GrpEndEmp
                 Else
@@ -153,7 +153,7 @@ Public Class ClientReportForm
                 End If
 
                 If ComboBox1.SelectedIndex > 0 Then
-                    EmpRows = Me.SolvaRex.Employee.Select("Name='" & ComboBox1.Text & "' ")
+                    EmpRows = Me.SolvaRex.Employee.Select("Name='" & ComboBox1.Text.Replace("'", "''") & "' ")
                     If rbAllClients.Checked = True Then
                         SQL = SQL & My.Resources.And_Emp_ID & CStr(EmpRows(0).Emp_ID) & My.Resources.GrpEndEmp
                     Else
