@@ -98,7 +98,6 @@ Partial Public Class ReportForm
 
         'by client's visit since
         If Me.rbSince.Checked Then
-            SelectStr1 = SelectStr1 & My.Resources.And_
             ' Only StartDate plus one day is used here. EndDate appears in the header but not in
             ' the query.
             SelectStr1 = SelectStr1 & My.Resources.Last_Visit_To & Format(Me.StartDate.Value.AddDays(1), "MM/dd/yyyy") & "' "
@@ -244,7 +243,6 @@ Partial Public Class ReportForm
 
         'by client's visit since
         If Me.rbSince.Checked Then
-            SelectStr = SelectStr & My.Resources.And_
             SelectStr = SelectStr & My.Resources.Last_Visit_To & Format(Me.StartDate.Value.AddDays(1), "MM/dd/yyyy") & "' "
         End If
 
