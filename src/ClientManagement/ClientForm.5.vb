@@ -110,7 +110,7 @@ Partial Public Class ClientForm
     Private Sub OnGridCellEmpty(sender As Object, e As DataGridViewCellEventArgs) Handles ServiceHistoryDataGridView.CellContentClick
     End Sub
 
-    Private Sub OnEmpNameSelected(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub OnEmpNameSelected(sender As Object, e As EventArgs) Handles ComboBox1.SelectionChangeCommitted
         EmpNameTextBox.Text = ComboBox1.Text
         If Not ComboBox1.SelectedValue Is Nothing Then
             BindingParent.Current("Emp_ID") = ComboBox1.SelectedValue
@@ -252,6 +252,14 @@ Partial Public Class ClientForm
 
     Private Sub OnRowUpdatedEmpty(sender As Object, e As OleDb.OleDbRowUpdatedEventArgs) Handles ParentAdapter.RowUpdated
 
+    End Sub
+
+    Private Sub OnClientRowUpdated(sender As Object, e As OleDb.OleDbRowUpdatedEventArgs) Handles ClientAdapter.RowUpdated
+        ' A new client's key is read on the adapter's connection right after its insert (as ClientEditForm does), so
+        ' Client_IDTextBox holds it when the save hands it on.
+        If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then
+            e.Row("Client_ID") = CInt(New OleDb.OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
+        End If
     End Sub
 
     Private Sub OnMouseEmpty(sender As Object, e As MouseEventArgs) Handles cboReferral.MouseDown
