@@ -120,6 +120,8 @@ Partial Class ClientForm
         Me.BindingNavigator1.MoveNextItem = Me.BindingNavigatorMoveNextItem
         Me.BindingNavigator1.MoveLastItem = Me.BindingNavigatorMoveLastItem
         Me.BindingNavigator1.AddNewItem = Me.BindingNavigatorAddNewItem
+        ' The new row becomes the current one (Mono's BindingSource.AddNew over a DataView leaves the position where it was).
+        AddHandler Me.BindingNavigatorAddNewItem.Click, Sub() Me.BindingParent.MoveLast()
         Me.BindingNavigator1.BindingSource = Me.BindingParent
 
         Me.TabControl1 = New TabControl() With {.Name = "TabControl1", .Dock = DockStyle.Fill}

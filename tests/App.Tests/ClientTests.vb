@@ -27,7 +27,8 @@ Public Class ClientTests
     <Fact>
     Public Sub ClientFileShowsTheClientAndSavesAnEdit()
         Using db As New TestDatabase()
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Employee (Emp_ID, Name) VALUES (3, 'Sue')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Emp_ID, EmpName) VALUES (5, 'Ann', 'Lee', 3, 'Sue')")
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Bob', 'Ray')")
             Using f As New ClientManagement.ClientForm()
                 f.ClientID = 6
@@ -39,6 +40,28 @@ Public Class ClientTests
                 Invoke(f, "SaveClientChanges")
                 Assert.Equal("Robert Ray", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 6")))
                 Assert.Equal(6, Session.AppState.Warnings)
+                Assert.Equal("3 Sue", CStr(db.Scalar("SELECT Emp_ID || ' ' || EmpName FROM Client WHERE Client_ID = 5")))
+            End Using
+        End Using
+    End Sub
+
+    ' A client added in the client file (the navigator's Add) takes the database's key, so a later edit of it is saved.
+    <Fact>
+    Public Sub ClientFileAddsAClientAndSavesALaterEdit()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                f.BindingNavigatorAddNewItem.PerformClick()
+                f.tbFname.Text = "Cara"
+                f.tblname.Text = "Moss"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.tblname.DataBindings("Text").WriteValue()
+                Invoke(f, "SaveClientChanges")
+                f.tbFname.Text = "Carla"
+                f.tbFname.DataBindings("Text").WriteValue()
+                Invoke(f, "SaveClientChanges")
+                Assert.Equal("5 Ann Lee,6 Carla Moss", CStr(db.Scalar("SELECT group_concat(Client_ID || ' ' || FullName) FROM Client")))
             End Using
         End Using
     End Sub
