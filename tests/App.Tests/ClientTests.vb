@@ -45,11 +45,13 @@ Public Class ClientTests
         End Using
     End Sub
 
-    ' A client added in the client file (the navigator's Add) takes the database's key, so a later edit of it is saved.
+    ' A client added in the client file (the navigator's Add) takes the database's key, so a later edit of it is saved
+    ' (the soft-deleted client 7 is not in the list, so the next number there is not the database's).
     <Fact>
     Public Sub ClientFileAddsAClientAndSavesALaterEdit()
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, InvClient) VALUES (7, 'Old', 'One', 0)")
             Using f As New ClientManagement.ClientForm()
                 f.Show()
                 f.BindingNavigatorAddNewItem.PerformClick()
@@ -61,7 +63,7 @@ Public Class ClientTests
                 f.tbFname.Text = "Carla"
                 f.tbFname.DataBindings("Text").WriteValue()
                 Invoke(f, "SaveClientChanges")
-                Assert.Equal("5 Ann Lee,6 Carla Moss", CStr(db.Scalar("SELECT group_concat(Client_ID || ' ' || FullName) FROM Client")))
+                Assert.Equal("Carla Moss", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 8")))
             End Using
         End Using
     End Sub
