@@ -87,6 +87,32 @@ Public Class ClientTests
         End Using
     End Sub
 
+    ' The client file's History button lists the client's tickets in the service history dialog.
+    <Fact>
+    Public Sub ServiceHistoryDialogListsTheClientsTickets()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Txn (TxnID, Client_ID, Txndate, AmountTendered) VALUES (1, 5, '2024-03-01 10:00:00', 30)")
+            db.Scalar("INSERT INTO Txn (TxnID, Client_ID, Txndate, AmountTendered) VALUES (2, 5, '2024-04-01 10:00:00', 20)")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                Dim rows As Integer = -1
+                Dim t As New Timer With {.Interval = 50}
+                AddHandler t.Tick, Sub()
+                                       Dim d = Application.OpenForms.OfType(Of ServiceHistoryDialogs.ServiceHistoryDialog)().FirstOrDefault()
+                                       If d Is Nothing Then Exit Sub
+                                       t.Stop()
+                                       rows = d.ServiceHistoryDataGridView.Rows.Count
+                                       d.Close()
+                                   End Sub
+                t.Start()
+                f.btnZoom.PerformClick()
+                t.Dispose()
+                Assert.Equal(2, rows)
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub QuickNewClientIsSavedAndHandedBack()
         Using db As New TestDatabase()
@@ -153,6 +179,25 @@ Public Class ClientTests
                 Assert.Equal(5L, CLng(db.Scalar("SELECT Client_ID FROM Appt")))
                 Assert.Equal(0L, CLng(db.Scalar("SELECT InvClient FROM Client WHERE Client_ID = 6")))
                 Assert.True(Session.AppState.IsDemo)
+            End Using
+        End Using
+    End Sub
+
+    ' The merge screen's loyalty tab: a duplicated client with no card gets the first code no client holds.
+    <Fact>
+    Public Sub MergeScreenGivesAFreeLoyaltyCode()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Loyalty) VALUES (7, 'Bob', 'Ray', 'a0001')")
+            Using f As New App.ClientMerge.ClientMergeForm()
+                f.Show()
+                f.TabControl1.SelectedTab = f.TabPage2
+                f.Button9.PerformClick()
+                f.btnGenerateLoyalty.PerformClick()
+                f.Button8.PerformClick()
+                Assert.Equal("a0002", CStr(db.Scalar("SELECT Loyalty FROM Client WHERE Client_ID = 6")))
+                Assert.True(IsDBNull(db.Scalar("SELECT Loyalty FROM Client WHERE Client_ID = 5")))
             End Using
         End Using
     End Sub
