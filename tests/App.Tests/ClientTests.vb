@@ -37,8 +37,11 @@ Public Class ClientTests
                 Assert.Equal("6", f.Client_IDTextBox.Text)
                 f.tbFname.Text = "Robert"
                 f.tbFname.DataBindings("Text").WriteValue()
+                f.bMonth.SelectedIndex = 3
+                f.BDay.SelectedIndex = 7
                 Invoke(f, "SaveClientChanges")
                 Assert.Equal("Robert Ray", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 6")))
+                Assert.Equal(New Date(2000, 3, 7), CDate(db.Scalar("SELECT BirthDate FROM Client WHERE Client_ID = 6")))
                 Assert.Equal(6, Session.AppState.Warnings)
                 Assert.Equal("3 Sue", CStr(db.Scalar("SELECT Emp_ID || ' ' || EmpName FROM Client WHERE Client_ID = 5")))
             End Using
