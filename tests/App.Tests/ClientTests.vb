@@ -48,6 +48,25 @@ Public Class ClientTests
         End Using
     End Sub
 
+    ' A loyalty card already held by another client is refused: the box goes back to the client's own card.
+    <Fact>
+    Public Sub ClientFileRefusesAnotherClientsLoyaltyCard()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName, Loyalty) VALUES (5, 'Ann', 'Lee', 'Ann Lee', 'a0001')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Loyalty) VALUES (6, 'Bob', 'Ray', 'b0002')")
+            Using f As New ClientManagement.ClientForm()
+                f.ClientID = 6
+                f.Show()
+                Invoke(f, "OnLoyaltyEnter")
+                f.LoyaltyTextBox.Text = "a0001"
+                Using Answer(DialogResult.OK)
+                    Invoke(f, "ValidateLoyaltyNumber")
+                End Using
+                Assert.Equal("b0002", f.LoyaltyTextBox.Text)
+            End Using
+        End Using
+    End Sub
+
     ' A client added in the client file (the navigator's Add) takes the database's key, so a later edit of it is saved
     ' (the soft-deleted client 7 is not in the list, so the next number there is not the database's).
     <Fact>
@@ -136,7 +155,7 @@ Public Class ClientTests
     <Fact>
     Public Sub LoyaltySearchFindsTheClientOfACard()
         Using db As New TestDatabase()
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Loyalty) VALUES (5, 'Ann', 'Lee', 'a0001')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName, Loyalty) VALUES (5, 'Ann', 'Lee', 'Ann Lee', 'a0001')")
             Using f As New cu.LoyaltySearchForm()
                 f.Show()
                 f.CodeTextBox.Text = "a0001"
