@@ -27,7 +27,8 @@ Public Class ClientTests
     <Fact>
     Public Sub ClientFileShowsTheClientAndSavesAnEdit()
         Using db As New TestDatabase()
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Employee (Emp_ID, Name) VALUES (3, 'Sue')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Emp_ID, EmpName) VALUES (5, 'Ann', 'Lee', 3, 'Sue')")
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Bob', 'Ray')")
             Using f As New ClientManagement.ClientForm()
                 f.ClientID = 6
@@ -36,9 +37,55 @@ Public Class ClientTests
                 Assert.Equal("6", f.Client_IDTextBox.Text)
                 f.tbFname.Text = "Robert"
                 f.tbFname.DataBindings("Text").WriteValue()
+                f.bMonth.SelectedIndex = 3
+                f.BDay.SelectedIndex = 7
                 Invoke(f, "SaveClientChanges")
                 Assert.Equal("Robert Ray", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 6")))
+                Assert.Equal(New Date(2000, 3, 7), CDate(db.Scalar("SELECT BirthDate FROM Client WHERE Client_ID = 6")))
                 Assert.Equal(6, Session.AppState.Warnings)
+                Assert.Equal("3 Sue", CStr(db.Scalar("SELECT Emp_ID || ' ' || EmpName FROM Client WHERE Client_ID = 5")))
+            End Using
+        End Using
+    End Sub
+
+    ' A loyalty card already held by another client is refused: the box goes back to the client's own card.
+    <Fact>
+    Public Sub ClientFileRefusesAnotherClientsLoyaltyCard()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName, Loyalty) VALUES (5, 'Ann', 'Lee', 'Ann Lee', 'a0001')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Loyalty) VALUES (6, 'Bob', 'Ray', 'b0002')")
+            Using f As New ClientManagement.ClientForm()
+                f.ClientID = 6
+                f.Show()
+                Invoke(f, "OnLoyaltyEnter")
+                f.LoyaltyTextBox.Text = "a0001"
+                Using Answer(DialogResult.OK)
+                    Invoke(f, "ValidateLoyaltyNumber")
+                End Using
+                Assert.Equal("b0002", f.LoyaltyTextBox.Text)
+            End Using
+        End Using
+    End Sub
+
+    ' A client added in the client file (the navigator's Add) takes the database's key, so a later edit of it is saved
+    ' (the soft-deleted client 7 is not in the list, so the next number there is not the database's).
+    <Fact>
+    Public Sub ClientFileAddsAClientAndSavesALaterEdit()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, InvClient) VALUES (7, 'Old', 'One', 0)")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                f.BindingNavigatorAddNewItem.PerformClick()
+                f.tbFname.Text = "Cara"
+                f.tblname.Text = "Moss"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.tblname.DataBindings("Text").WriteValue()
+                Invoke(f, "SaveClientChanges")
+                f.tbFname.Text = "Carla"
+                f.tbFname.DataBindings("Text").WriteValue()
+                Invoke(f, "SaveClientChanges")
+                Assert.Equal("Carla Moss", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 8")))
             End Using
         End Using
     End Sub
@@ -58,6 +105,32 @@ Public Class ClientTests
                 Assert.Equal("10.00", f.trPurchases.Text)
                 Assert.Equal("35.00", f.tbPurchases.Text)
                 Assert.Equal("Card", CStr(f.mCerts.Tables("Transactions").Rows(0)("PaymentType")))
+            End Using
+        End Using
+    End Sub
+
+    ' The client file's History button lists the client's tickets in the service history dialog.
+    <Fact>
+    Public Sub ServiceHistoryDialogListsTheClientsTickets()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Txn (TxnID, Client_ID, Txndate, AmountTendered) VALUES (1, 5, '2024-03-01 10:00:00', 30)")
+            db.Scalar("INSERT INTO Txn (TxnID, Client_ID, Txndate, AmountTendered) VALUES (2, 5, '2024-04-01 10:00:00', 20)")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                Dim rows As Integer = -1
+                Dim t As New Timer With {.Interval = 50}
+                AddHandler t.Tick, Sub()
+                                       Dim d = Application.OpenForms.OfType(Of ServiceHistoryDialogs.ServiceHistoryDialog)().FirstOrDefault()
+                                       If d Is Nothing Then Exit Sub
+                                       t.Stop()
+                                       rows = d.ServiceHistoryDataGridView.Rows.Count
+                                       d.Close()
+                                   End Sub
+                t.Start()
+                f.btnZoom.PerformClick()
+                t.Dispose()
+                Assert.Equal(2, rows)
             End Using
         End Using
     End Sub
@@ -82,7 +155,7 @@ Public Class ClientTests
     <Fact>
     Public Sub LoyaltySearchFindsTheClientOfACard()
         Using db As New TestDatabase()
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Loyalty) VALUES (5, 'Ann', 'Lee', 'a0001')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName, Loyalty) VALUES (5, 'Ann', 'Lee', 'Ann Lee', 'a0001')")
             Using f As New cu.LoyaltySearchForm()
                 f.Show()
                 f.CodeTextBox.Text = "a0001"
@@ -128,6 +201,25 @@ Public Class ClientTests
                 Assert.Equal(5L, CLng(db.Scalar("SELECT Client_ID FROM Appt")))
                 Assert.Equal(0L, CLng(db.Scalar("SELECT InvClient FROM Client WHERE Client_ID = 6")))
                 Assert.True(Session.AppState.IsDemo)
+            End Using
+        End Using
+    End Sub
+
+    ' The merge screen's loyalty tab: a duplicated client with no card gets the first code no client holds.
+    <Fact>
+    Public Sub MergeScreenGivesAFreeLoyaltyCode()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Loyalty) VALUES (7, 'Bob', 'Ray', 'a0001')")
+            Using f As New App.ClientMerge.ClientMergeForm()
+                f.Show()
+                f.TabControl1.SelectedTab = f.TabPage2
+                f.Button9.PerformClick()
+                f.btnGenerateLoyalty.PerformClick()
+                f.Button8.PerformClick()
+                Assert.Equal("a0002", CStr(db.Scalar("SELECT Loyalty FROM Client WHERE Client_ID = 6")))
+                Assert.True(IsDBNull(db.Scalar("SELECT Loyalty FROM Client WHERE Client_ID = 5")))
             End Using
         End Using
     End Sub
