@@ -1532,25 +1532,37 @@ CREATE TABLE tblClientLoyalty (
 );
 CREATE TABLE tblEmail (
   confirm TEXT COLLATE NOCASE,
-  senddate BOOLEAN,
+  senddate DATETIME,
   appt_date DATETIME,
-  uid INT,
+  uid INTEGER PRIMARY KEY AUTOINCREMENT,
   Client_ID INT,
   last TEXT COLLATE NOCASE,
   first TEXT COLLATE NOCASE,
   emailtype TEXT COLLATE NOCASE,
-  appt_time DATETIME,
+  appt_time TEXT COLLATE NOCASE,
   email TEXT COLLATE NOCASE,
   Appt_ID INT
 );
 CREATE TABLE tblEmailRules (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  SenReminder BOOLEAN DEFAULT 0,
+  cuid INT,
+  ruid INT,
+  buid INT,
+  auid INT,
+  wuid INT,
+  tuid INT,
+  luid INT
 );
 CREATE TABLE tblEmailText (
-  uid INT
+  uid INT,
+  message TEXT COLLATE NOCASE,
+  HtmlFile TEXT COLLATE NOCASE,
+  SubLine TEXT COLLATE NOCASE
 );
 CREATE TABLE tblSMS (
-  uid INT
+  uid INT,
+  sms TEXT COLLATE NOCASE
 );
 CREATE TABLE Tel (
   Entity_Id INT,

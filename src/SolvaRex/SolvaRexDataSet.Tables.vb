@@ -4210,7 +4210,8 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me)
+            AddColumns(Me, "ID", GetType(Integer), "confirm", GetType(String), "reminder", GetType(String), "bday", GetType(String), "bdayafter", GetType(String), "welcome_msg", GetType(String), "thankyou", GetType(String), "longtime", GetType(String))
+            SetIdentity(Me.Columns("ID"))
         End Sub
 
     End Class
@@ -9582,7 +9583,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "ID", GetType(Integer))
+            AddColumns(Me, "ID", GetType(Integer), "uid", GetType(Integer), "sms", GetType(String))
             SetIdentity(Me.Columns("ID"))
         End Sub
 
