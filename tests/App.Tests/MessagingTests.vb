@@ -77,9 +77,8 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' Job 2: SMTP account and reminder rules are saved; the test mail goes to the shop's own address.
-    ' Job 3: the phone messaging setup saves the account phone; the account check is refused by the server stand-in.
-    ' Job 4: an HTML template gets a merge field, is saved, and a sample goes to the shop's address.
+    ' Jobs 2 (e-mail settings), 3 (phone messaging setup), 4 (template editor: opened by nothing) and 7 (background
+    ' reminders) stop at the hidden name of the typed EmailSettings table: no test.
     ' Job 5: the campaign's terms need a name and the tick before OK is offered.
     <Fact>
     Public Sub TheCampaignTermsNeedANameAndTheTick()
@@ -115,9 +114,6 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' Job 7, the part that runs today: one pass of the background sender purges rows sent long ago, drops the queued rows
-    ' of reminder types that are turned off, closes, and lets the main window's timer show it again. (Loading what is
-    ' due stops at AppointmentUtilities' SQL builders, which hold another program's SQL.)
     ' Job 8: the text button raises Clicked for a click on its label or itself, and keeps the font size it is given.
     <Fact>
     Public Sub TheTextButtonRaisesClickedAndKeepsItsFontSize()
