@@ -114,6 +114,26 @@ Public Class MessagingTests
         End Using
     End Sub
 
+    ' Job 7's queue (the pass itself stops at the hidden typed EmailSettings name): rows the sender queues get their key
+    ' from the database, so a pass drops appointments after tomorrow and re-arms (confirm 0) the ones still to come.
+    <Fact>
+    Public Sub TheReminderQueueDropsLaterAppointmentsAndReArmsTheOthers()
+        Using db As New TestDatabase(), f As New AppointmentReminders.ReminderForm()
+            Session.AppState.SecondaryConnection.Open()
+            Dim ds As New SolvaRex.SolvaRexDataSet()
+            For Each d As Date In {Today, Today.AddDays(3)}
+                Dim r = ds.Email.NewEmailRow()
+                r.Client_ID = 7 : r.last = "O'Hara" : r.first = "Ann" : r.email = "ann@example.test" : r.emailtype = 0
+                r.appt_date = d : r.appt_time = "10:30" : r.senddate = Today : r.Appt_ID = 0
+                Assert.True(f.InsertEmailRow(r))
+            Next
+            db.Scalar("UPDATE tblEmail SET confirm = 1")
+            f.RequeueUnsentEmails()
+            Assert.Equal(1L, CLng(db.Scalar("SELECT COUNT(*) FROM tblEmail")))
+            Assert.Equal("0", CStr(db.Scalar("SELECT confirm FROM tblEmail WHERE last = 'O''Hara'")))
+        End Using
+    End Sub
+
     ' Job 8: the text button raises Clicked for a click on its label or itself, and keeps the font size it is given.
     <Fact>
     Public Sub TheTextButtonRaisesClickedAndKeepsItsFontSize()
