@@ -77,7 +77,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' Jobs 2 (e-mail settings), 3 (phone messaging setup), 4 (template editor: opened by nothing) and 7 (background
+    ' Jobs 2 (e-mail settings), 3 (phone messaging setup), 4 (template editor: opened by nothing) and 7's pass (background
     ' reminders) stop at the hidden name of the typed EmailSettings table: no test.
     ' Job 5: the campaign's terms need a name and the tick before OK is offered.
     <Fact>
