@@ -264,9 +264,15 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ShowIcwWindow(ByVal sender As Object, ByVal e As EventArgs) Handles EmailPreferencesToolStripMenuItem.Click
-        ' The e-mail preferences: SMTP account, reminder rules and templates.
-        Dim f As New EmailReminders.EmailSettingsForm
-        f.ShowDialog()
+        ' Keeps a single e-mail window. A new one is built only when none is open under this name,
+        ' after the old reference is closed.
+        If AppointmentUtilities.FindOpenForm(ResourceStrings.GetString(297720)) Is Nothing Then
+            AppointmentUtilities.CloseFormByName(AppState.PrintService)
+            AppState.PrintService = New ft.EmailBlastForm
+        End If
+        AppState.PrintService.OpenedFromMenu = True
+        AppState.PrintService.Show()
+        AppState.PrintService.Focus()
     End Sub
 
     Private Sub OnPlaceholderClick4(ByVal sender As Object, ByVal e As EventArgs)
