@@ -35,7 +35,7 @@ Public Class CardChargeForm
         ' as it was before the increment.
         INVNO = mycerts.Invoice.Rows(0).Item("CurrentInvNo")
         mycerts.Invoice.Rows(0).Item("CurrentInvNo") += 1
-        DatabaseHelper.TryExecuteCommand("Update Invoice SET CurrentInvNo = " & mycerts.Invoice.Rows(0).Item("CurrentInvNo") + 1 & "")
+        DatabaseHelper.TryExecuteCommand("Update Invoice SET CurrentInvNo = " & mycerts.Invoice.Rows(0).Item("CurrentInvNo") & "")
 
         Return INVNO
     End Function

@@ -7397,7 +7397,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub BindColumns()
-            AddColumns(Me, "Account", GetType(Integer), "Amount", GetType(Decimal), "AuthCode", GetType(String), "CopyName", GetType(String), "ExpDate", GetType(Date), "Invoice", GetType(String), "Name", GetType(String), "TxnID", GetType(Integer))
+            AddColumns(Me, "Account", GetType(String), "Amount", GetType(Decimal), "AuthCode", GetType(String), "CopyName", GetType(String), "ExpDate", GetType(String), "Invoice", GetType(String), "Name", GetType(String), "TxnID", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddCCDataRow(ByVal row As CertDetailRow3)
@@ -7417,11 +7417,11 @@ Partial Public Class SolvaRexDataSet
             MyBase.New(rb)
         End Sub
 
-        Public Property Account() As Integer
+        Public Property Account() As String
             Get
-                Return CType(Me("Account"), Integer)
+                Return CType(Me("Account"), String)
             End Get
-            Set(ByVal value As Integer)
+            Set(ByVal value As String)
                 Me("Account") = value
             End Set
         End Property
@@ -7453,11 +7453,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property ExpDate() As Date
+        Public Property ExpDate() As String
             Get
-                Return CType(Me("ExpDate"), Date)
+                Return CType(Me("ExpDate"), String)
             End Get
-            Set(ByVal value As Date)
+            Set(ByVal value As String)
                 Me("ExpDate") = value
             End Set
         End Property
