@@ -264,7 +264,7 @@ Partial Class PrePaySalesForm
         'NameComboBox
         '
         Me.NameComboBox.DataSource = Me.ServiceBindingSource
-        Me.NameComboBox.DisplayMember = "Example"
+        Me.NameComboBox.DisplayMember = "Description"
         Me.NameComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.NameComboBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NameComboBox.FormattingEnabled = True

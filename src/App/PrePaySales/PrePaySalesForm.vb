@@ -141,14 +141,15 @@ Partial Public Class PrePaySalesForm
         ClientAdapter.SelectCommand.CommandText = "SELECT Client_ID, FullName FROM Client ORDER BY FullName"
         ClientAdapter.Fill(SolvaRex1)
 
-        ServiceAdapter.SelectCommand.CommandText = "SELECT * FROM Service ORDER BY Description"
-        ServiceAdapter.Fill(SolvaRex1)
-
         ' Set before the row is created, so the new row picks it up; a Discount of 0.15 gives 15.
         SolvaRex1.PrePaySales.Columns("Exchange_Rate").DefaultValue = AppState.Discount * 100D
 
+        ' Made before the services fill, whose first row already raises the service change handler.
         PrePaySales = SolvaRex1.PrePaySales.NewPrePaySalesRow
         SolvaRex1.PrePaySales.Rows.Add(PrePaySales)
+
+        ServiceAdapter.SelectCommand.CommandText = "SELECT * FROM Service ORDER BY Description"
+        ServiceAdapter.Fill(SolvaRex1)
 
         ' New packages expire six months from today unless staff change the date.
         Me.ExpDateDateTimePicker.Value = Today.AddMonths(6)
@@ -176,7 +177,7 @@ Partial Public Class PrePaySalesForm
         PrePaySales.Service_ID = NameComboBox.SelectedValue
         ' A null service price sets UnitPrice and leaves Price as it was.
         If ServiceBindingSource.Item(RowIndex)("Price").Equals(DBNull.Value) Then PrePaySales.UnitPrice = 0 Else PrePaySales.Price = ServiceBindingSource.Item(RowIndex)("Price")
-        PrePaySales.ServiceQty = ServiceBindingSource.Item(RowIndex)("ServiceQty")
+        PrePaySales.ServiceQty = ServiceBindingSource.Item(RowIndex)("PrepaidQty")
 
 
         If PrePaySales.IsServiceQtyNull Then PrePaySales.ServiceQty = 1 ' avoid first time error that has occured before
