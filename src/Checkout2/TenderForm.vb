@@ -289,8 +289,8 @@ Public Class TenderForm
 
                         If pc2.ShowDialog = DialogResult.OK Then
                             sAuthCode = pc2._cardNumber
-                            ' The card number returned by the payment form is kept as the auth
-                            ' code and saved in Cardnumber.
+                            ' The payment form's _cardNumber holds the terminal's ApprovalCode,
+                            ' saved in Cardnumber.
                             PreAmount = CDbl(pc2._amountPaid)
                             sTip = pc2._transactionXml
                             CCTextBox.Text = Format(PreAmount, "0.00")
