@@ -187,4 +187,36 @@ Public Class GiftCertificateTests
             f.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CertificateHistoryShowsEachTransactionWithItsRunningBalance()
+        Using db As New TestDatabase()
+            AddCertificate()
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            Try
+                Using f As New GiftCertificates4.CertificateLookupForm
+                    f._certId = 1
+                    f.Show()
+                    f.LoadCertsById()
+                    Dim balances As Decimal() = Nothing
+                    Dim t As New Timer With {.Interval = 50}
+                    AddHandler t.Tick, Sub()
+                                           Dim h = Application.OpenForms.OfType(Of CardTransactions.TransactionHistoryForm)().FirstOrDefault()
+                                           If h Is Nothing Then Return
+                                           t.Stop()
+                                           balances = h.SolvaRex.TransactionQuery.Rows.Cast(Of DataRow).OrderBy(Function(r) CDate(r("TxnDate"))).Select(Function(r) CDec(r("Balance"))).ToArray()
+                                           h.Close()
+                                       End Sub
+                    t.Start()
+                    Handler(f, "btnHistory_Click")
+                    t.Dispose()
+                    Assert.Equal({50D, 30D}, balances)
+                    f.Close()
+                End Using
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+        End Using
+    End Sub
 End Class

@@ -108,4 +108,67 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RefundTenderEnablesOkOnlyWhenTheTenderMatchesTheRefund()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale2.CheckoutForm()
+                Using d As New Tender.TenderDialog(f)
+                    d.AmountTextBox.Text = "-30"
+                    d.CashTextBox.Text = "20"
+                    CallPrivate(d, "CalculateChange")
+                    Assert.False(d.OK_Button.Enabled)
+                    Assert.Equal("-10.00", d.tbChange.Text)
+                    d.CashTextBox.Text = "30"
+                    CallPrivate(d, "CalculateChange")
+                    Assert.True(d.OK_Button.Enabled)
+                    Assert.Equal("-30.00", d.tbTendered.Text)
+                End Using
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StandAloneCardChargeIsDeclinedAndTakesOneInvoiceNumber()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Invoice (CurrentInvNo) VALUES ('100')")
+            Session.AppState.NeedsRefresh = True
+            Try
+                Using f As New CardPayment.CardChargeForm()
+                    f.CCTextBox.Text = "25"
+                    f.ProcessCardPayment()
+                End Using
+            Finally
+                Session.AppState.NeedsRefresh = False
+            End Try
+            Assert.Equal("101", CStr(db.Scalar("SELECT CurrentInvNo FROM Invoice")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TipsAddedLaterRaiseTheSalesTipCashAndTendered()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale2.CheckoutForm()
+                Dim txn As DataRow = f.SolvaRex.Tables("Txn").NewRow()
+                txn("Change") = 0D : txn("Cash") = 50D : txn("Check") = 0D : txn("AmountTendered") = 50D
+                f.SolvaRex.Tables("Txn").Rows.Add(txn)
+                f.TxnDateDateTimePicker.Value = Today
+                f.CheckTextBox.Text = "0" : f.CCTextBox.Text = "0"
+                Dim t As New Timer With {.Interval = 50}
+                AddHandler t.Tick, Sub()
+                                       Dim tips = Application.OpenForms.OfType(Of App.Tips.TenderForm)().FirstOrDefault()
+                                       If tips Is Nothing Then Return
+                                       t.Stop()
+                                       tips.CashTextBox.Text = "5"
+                                       tips.OK_Button.PerformClick()
+                                   End Sub
+                t.Start()
+                CallPrivate(f, "ShowPaymentDialog", f.btnTips, EventArgs.Empty)
+                t.Dispose()
+                Assert.Equal(5D, CDec(txn("AppliedToTip")))
+                Assert.Equal(55D, CDec(txn("Cash")))
+                Assert.Equal(55D, CDec(txn("AmountTendered")))
+            End Using
+        End Using
+    End Sub
+
 End Class
