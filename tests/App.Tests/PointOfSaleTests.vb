@@ -171,4 +171,28 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SplitTenderSavesNothingUntilItsPartsCoverTheAmountDue()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale2.CheckoutForm()
+                Using t As New Checkout2.TenderForm(f)
+                    t.AmountTextBox.Text = "40"
+                    t.Show()
+                    t.CashTextBox.Text = "20" : t.CheckTextBox.Text = "10"
+                    CallPrivate(t, "UpdateChange")
+                    CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                    Assert.True(t.AmtDuelbl.Visible)
+                    Assert.Equal("10.00", t.tbChange.Text)
+                    t.CCTextBox.Text = "15"
+                    CallPrivate(t, "UpdateChange")
+                    Assert.False(t.AmtDuelbl.Visible)
+                    Assert.Equal("45.00", t.tbTendered.Text)
+                    Assert.Equal("-5.00", t.tbChange.Text)
+                    t.Close()
+                End Using
+            End Using
+            Assert.Equal(0L, CLng(db.Scalar("SELECT COUNT(*) FROM Txn")))
+        End Using
+    End Sub
+
 End Class
