@@ -473,8 +473,10 @@ Partial Public Class CheckoutForm
         Me.btnEditHistory.Text = "btnEditHistory"
         Me.btnEditHistory.SetBounds(100, 59, 90, 22)
         Me.tbRetailDiscountCash.Name = "tbRetailDiscountCash"
+        Me.tbRetailDiscountCash.Text = "0"
         Me.tbRetailDiscountCash.SetBounds(100, 86, 90, 22)
         Me.tbServiceDiscountCash.Name = "tbServiceDiscountCash"
+        Me.tbServiceDiscountCash.Text = "0"
         Me.tbServiceDiscountCash.SetBounds(5, 113, 90, 22)
         Me.lblBalance.Name = "lblBalance"
         Me.lblBalance.Text = "lblBalance"
