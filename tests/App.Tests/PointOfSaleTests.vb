@@ -48,7 +48,7 @@ Public Class PointOfSaleTests
                                 okAtStart = f.Button3.Visible
                                 f.Button1.PerformClick()
                                 f.tbChange.Text = "6"
-                                f.Button2.PerformClick()
+                                CallPrivate(f, "ApplyDiscounts", f.Button2, EventArgs.Empty)
                             End Sub)
                 Assert.True(okAtStart)
                 Assert.Equal(6D, f._changeAmount)
@@ -192,6 +192,59 @@ Public Class PointOfSaleTests
                 End Using
             End Using
             Assert.Equal(0L, CLng(db.Scalar("SELECT COUNT(*) FROM Txn")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChangingALinesQuantityRecomputesItsAmount()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, -1, 8)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New PointOfSale2.CheckoutForm()
+                f.ClientId = 5
+                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
+                f.ItemAdapter.Fill(f.SolvaRex)
+                f.PosTab._selectedKind = 0
+                f.PosTab._selectedItemId = 7
+                f.PosTab.tbPrice.Text = "40"
+                f.PosTab.tbQTY.Text = "1"
+                f.PosTab.ItemDesc.Text = "Cut"
+                CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+                Dim line As DataRow = f.SolvaRex.Tables("TxnLine").Rows(0)
+                line("Qty") = 3
+                CallPrivate(f, "OnTxnLineCellClick", f.TxnLineDataGridView, New DataGridViewCellEventArgs(f.TxnLineDataGridView.Columns("Qty").Index, 0))
+                Assert.Equal(120D, CDec(line("Amount")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PercentDiscountReducesTheChosenServiceLinesOnly()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, -1, 8)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Dim discount As Decimal = Session.AppState.Discount
+            Using f As New PointOfSale2.CheckoutForm()
+                f.ClientId = 5
+                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
+                f.ItemAdapter.Fill(f.SolvaRex)
+                For Each qty As String In {"2", "1"}
+                    f.PosTab._selectedKind = 0
+                    f.PosTab._selectedItemId = 7
+                    f.PosTab.tbPrice.Text = "40"
+                    f.PosTab.tbQTY.Text = qty
+                    f.PosTab.ItemDesc.Text = "Cut"
+                    CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+                    If qty = "2" Then CallPrivate(f, "MarkServiceItemsForDiscount", f.btSelAllServ, EventArgs.Empty)
+                Next
+                f.tbServiceDiscount.Text = "10"
+                CallPrivate(f, "ApplyDiscounts", f.Button2, EventArgs.Empty)
+                Dim lines = f.SolvaRex.Tables("TxnLine").Rows
+                Assert.Equal(72D, CDec(lines(0)("Amount")))
+                Assert.Equal(5.76D, CDec(lines(0)("Tax")))
+                Assert.Equal(40D, CDec(lines(1)("Amount")))
+            End Using
+            Session.AppState.Discount = discount
         End Using
     End Sub
 
