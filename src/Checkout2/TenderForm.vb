@@ -45,6 +45,7 @@ Public Class TenderForm
         Next
         parentForm.SetTableCommands(TxnAdapter, SolvaRex.Txn.Columns, "Txn", "TxnID", OleDbCommand6, OleDbCommand9, OleDbCommand5)
         parentForm.SetTableCommands(txnlineAdapter, SolvaRex.TxnLine.Columns, "TxnLine", "TxnLineID", OleDbCommand12, OleDbCommand14, OleDbCommand10)
+        AddHandler KeyPress, AddressOf onkeypress
     End Sub
 
     Private Sub TenderForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
