@@ -48,7 +48,7 @@ Public Class PointOfSaleTests
                                 okAtStart = f.Button3.Visible
                                 f.Button1.PerformClick()
                                 f.tbChange.Text = "6"
-                                CallPrivate(f, "ApplyDiscounts", f.Button2, EventArgs.Empty)
+                                f.Button2.PerformClick()
                             End Sub)
                 Assert.True(okAtStart)
                 Assert.Equal(6D, f._changeAmount)
