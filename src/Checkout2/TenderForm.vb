@@ -45,6 +45,7 @@ Public Class TenderForm
         Next
         parentForm.SetTableCommands(TxnAdapter, SolvaRex.Txn.Columns, "Txn", "TxnID", OleDbCommand6, OleDbCommand9, OleDbCommand5)
         parentForm.SetTableCommands(txnlineAdapter, SolvaRex.TxnLine.Columns, "TxnLine", "TxnLineID", OleDbCommand12, OleDbCommand14, OleDbCommand10)
+        AddHandler KeyPress, AddressOf onkeypress
     End Sub
 
     Private Sub TenderForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
@@ -289,8 +290,8 @@ Public Class TenderForm
 
                         If pc2.ShowDialog = DialogResult.OK Then
                             sAuthCode = pc2._cardNumber
-                            ' The card number returned by the payment form is kept as the auth
-                            ' code and saved in Cardnumber.
+                            ' The payment form's _cardNumber holds the terminal's ApprovalCode,
+                            ' saved in Cardnumber.
                             PreAmount = CDbl(pc2._amountPaid)
                             sTip = pc2._transactionXml
                             CCTextBox.Text = Format(PreAmount, "0.00")

@@ -3203,6 +3203,8 @@ Partial Public Class SolvaRexDataSet
         Friend Sub AddPlainColumns()
             AddColumns(Me, "AddInfo", GetType(String), "AdjID", GetType(Integer), "Amount", GetType(Decimal), "ApplyDiscount", GetType(Decimal), "ApptNum", GetType(Integer), "AverageCost", GetType(Decimal), "CertID", GetType(String), "ClientCode", GetType(String), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Description", GetType(String), "Disc1", GetType(Decimal), "Discount", GetType(Decimal), "Discount2", GetType(Decimal), "Discount4", GetType(Decimal), "DiscountRate", GetType(Decimal), "EmpCode", GetType(String), "EmpID", GetType(String), "EmpName", GetType(String), "EmployeeId", GetType(Integer), "IsNoTrack", GetType(Boolean), "Item", GetType(String), "ItemID", GetType(Decimal), "ItemNumber", GetType(String), "ItemType", GetType(Integer), "Item_ID", GetType(Integer), "NoTrack", GetType(Integer), "OrigPrice", GetType(Decimal), "PackageID", GetType(String), "ProductNum", GetType(Integer), "Qty", GetType(Integer), "Rate", GetType(Decimal), "SalePrice", GetType(Decimal), "Sequence", GetType(Decimal), "ServiceLevel", GetType(Integer), "ServiceNum", GetType(String), "Tax", GetType(Decimal), "TaxRate", GetType(Decimal), "Taxable", GetType(Boolean), "TipValue", GetType(String), "Total", GetType(Decimal), "TotalAmount", GetType(Decimal), "TotalSold", GetType(Decimal), "TotalTax", GetType(Decimal), "TranID", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnLineID", GetType(Integer), "TxnLineNum", GetType(Integer), "TxnNum", GetType(Integer), "Type", GetType(Integer), "isNullProduct", GetType(Boolean))
             SetIdentity(Me.Columns("TxnLineID"))
+            ' Read on every new line (quantity and rate edits, discounts), set by none when it is added.
+            Me.Columns("ApplyDiscount").DefaultValue = 0D : Me.Columns("DiscountRate").DefaultValue = 0D : Me.Columns("ServiceLevel").DefaultValue = 0
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -7402,7 +7404,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub BindColumns()
-            AddColumns(Me, "Account", GetType(Integer), "Amount", GetType(Decimal), "AuthCode", GetType(String), "CopyName", GetType(String), "ExpDate", GetType(Date), "Invoice", GetType(String), "Name", GetType(String), "TxnID", GetType(Integer))
+            AddColumns(Me, "Account", GetType(String), "Amount", GetType(Decimal), "AuthCode", GetType(String), "CopyName", GetType(String), "ExpDate", GetType(String), "Invoice", GetType(String), "Name", GetType(String), "TxnID", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddCCDataRow(ByVal row As CertDetailRow3)
@@ -7422,11 +7424,11 @@ Partial Public Class SolvaRexDataSet
             MyBase.New(rb)
         End Sub
 
-        Public Property Account() As Integer
+        Public Property Account() As String
             Get
-                Return CType(Me("Account"), Integer)
+                Return CType(Me("Account"), String)
             End Get
-            Set(ByVal value As Integer)
+            Set(ByVal value As String)
                 Me("Account") = value
             End Set
         End Property
@@ -7458,11 +7460,11 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
-        Public Property ExpDate() As Date
+        Public Property ExpDate() As String
             Get
-                Return CType(Me("ExpDate"), Date)
+                Return CType(Me("ExpDate"), String)
             End Get
-            Set(ByVal value As Date)
+            Set(ByVal value As String)
                 Me("ExpDate") = value
             End Set
         End Property

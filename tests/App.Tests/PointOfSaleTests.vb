@@ -108,4 +108,144 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RefundTenderEnablesOkOnlyWhenTheTenderMatchesTheRefund()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale2.CheckoutForm()
+                Using d As New Tender.TenderDialog(f)
+                    d.AmountTextBox.Text = "-30"
+                    d.CashTextBox.Text = "20"
+                    CallPrivate(d, "CalculateChange")
+                    Assert.False(d.OK_Button.Enabled)
+                    Assert.Equal("-10.00", d.tbChange.Text)
+                    d.CashTextBox.Text = "30"
+                    CallPrivate(d, "CalculateChange")
+                    Assert.True(d.OK_Button.Enabled)
+                    Assert.Equal("-30.00", d.tbTendered.Text)
+                End Using
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StandAloneCardChargeIsDeclinedAndTakesOneInvoiceNumber()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Invoice (CurrentInvNo) VALUES ('100')")
+            Session.AppState.NeedsRefresh = True
+            Try
+                Using f As New CardPayment.CardChargeForm()
+                    f.CCTextBox.Text = "25"
+                    f.ProcessCardPayment()
+                End Using
+            Finally
+                Session.AppState.NeedsRefresh = False
+            End Try
+            Assert.Equal("101", CStr(db.Scalar("SELECT CurrentInvNo FROM Invoice")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TipsAddedLaterRaiseTheSalesTipCashAndTendered()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale2.CheckoutForm()
+                Dim txn As DataRow = f.SolvaRex.Tables("Txn").NewRow()
+                txn("Change") = 0D : txn("Cash") = 50D : txn("Check") = 0D : txn("AmountTendered") = 50D
+                f.SolvaRex.Tables("Txn").Rows.Add(txn)
+                f.TxnDateDateTimePicker.Value = Today
+                f.CheckTextBox.Text = "0" : f.CCTextBox.Text = "0"
+                Dim t As New Timer With {.Interval = 50}
+                AddHandler t.Tick, Sub()
+                                       Dim tips = Application.OpenForms.OfType(Of App.Tips.TenderForm)().FirstOrDefault()
+                                       If tips Is Nothing Then Return
+                                       t.Stop()
+                                       tips.CashTextBox.Text = "5"
+                                       tips.OK_Button.PerformClick()
+                                   End Sub
+                t.Start()
+                CallPrivate(f, "ShowPaymentDialog", f.btnTips, EventArgs.Empty)
+                t.Dispose()
+                Assert.Equal(5D, CDec(txn("AppliedToTip")))
+                Assert.Equal(55D, CDec(txn("Cash")))
+                Assert.Equal(55D, CDec(txn("AmountTendered")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SplitTenderSavesNothingUntilItsPartsCoverTheAmountDue()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale2.CheckoutForm()
+                Using t As New Checkout2.TenderForm(f)
+                    t.AmountTextBox.Text = "40"
+                    t.Show()
+                    t.CashTextBox.Text = "20" : t.CheckTextBox.Text = "10"
+                    CallPrivate(t, "UpdateChange")
+                    CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                    Assert.True(t.AmtDuelbl.Visible)
+                    Assert.Equal("10.00", t.tbChange.Text)
+                    t.CCTextBox.Text = "15"
+                    CallPrivate(t, "UpdateChange")
+                    Assert.False(t.AmtDuelbl.Visible)
+                    Assert.Equal("45.00", t.tbTendered.Text)
+                    Assert.Equal("-5.00", t.tbChange.Text)
+                    t.Close()
+                End Using
+            End Using
+            Assert.Equal(0L, CLng(db.Scalar("SELECT COUNT(*) FROM Txn")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChangingALinesQuantityRecomputesItsAmount()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, -1, 8)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New PointOfSale2.CheckoutForm()
+                f.ClientId = 5
+                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
+                f.ItemAdapter.Fill(f.SolvaRex)
+                f.PosTab._selectedKind = 0
+                f.PosTab._selectedItemId = 7
+                f.PosTab.tbPrice.Text = "40"
+                f.PosTab.tbQTY.Text = "1"
+                f.PosTab.ItemDesc.Text = "Cut"
+                CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+                Dim line As DataRow = f.SolvaRex.Tables("TxnLine").Rows(0)
+                line("Qty") = 3
+                CallPrivate(f, "OnTxnLineCellClick", f.TxnLineDataGridView, New DataGridViewCellEventArgs(f.TxnLineDataGridView.Columns("Qty").Index, 0))
+                Assert.Equal(120D, CDec(line("Amount")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PercentDiscountReducesTheChosenServiceLinesOnly()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, -1, 8)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Dim discount As Decimal = Session.AppState.Discount
+            Using f As New PointOfSale2.CheckoutForm()
+                f.ClientId = 5
+                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
+                f.ItemAdapter.Fill(f.SolvaRex)
+                For Each qty As String In {"2", "1"}
+                    f.PosTab._selectedKind = 0
+                    f.PosTab._selectedItemId = 7
+                    f.PosTab.tbPrice.Text = "40"
+                    f.PosTab.tbQTY.Text = qty
+                    f.PosTab.ItemDesc.Text = "Cut"
+                    CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+                    If qty = "2" Then CallPrivate(f, "MarkServiceItemsForDiscount", f.btSelAllServ, EventArgs.Empty)
+                Next
+                f.tbServiceDiscount.Text = "10"
+                CallPrivate(f, "ApplyDiscounts", f.Button2, EventArgs.Empty)
+                Dim lines = f.SolvaRex.Tables("TxnLine").Rows
+                Assert.Equal(72D, CDec(lines(0)("Amount")))
+                Assert.Equal(5.76D, CDec(lines(0)("Tax")))
+                Assert.Equal(40D, CDec(lines(1)("Amount")))
+            End Using
+            Session.AppState.Discount = discount
+        End Using
+    End Sub
+
 End Class
