@@ -216,7 +216,7 @@ Public Class AppointmentImportForm
 
     End Function
     Private Sub LoadLookups()
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Client_ID, Client.FirstName + ' ' + Client.LastName as FullName, LastName,FirstNAme from Client where client.hide = 0 order by 3,4", "Client"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Client_ID, Client.Fname + ' ' + Client.Lname as FullName, Lname,Fname,HPhoneCountryCode,HPhone,Phone,Phone5,Email from Client where client.hide = 0 order by 3,4", "Client"))
         SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select * from Service order by Service_Name", "Service"))
 
         Dim aRow As SolvaRexDataSet.CertificateRow
@@ -234,7 +234,7 @@ Public Class AppointmentImportForm
             aRow.FullName = aRow.Fname & " " & aRow.Lname
         Next
         SolvaRex.Employee.Clear()
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Emp_ID, FirstName + ' ' + LastName as FullName, LastName,FirstNAme from Employee  where emp_active <> 0 and EMP_ID <> 0 order by 3,4", "Employee"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Emp_ID, Name as FullName, LastName,FirstNAme from Employee  where emp_active <> 0 and EMP_ID <> 0 order by 3,4", "Employee"))
     End Sub
     Private Function GetApptStat(ByVal b As Date) As Integer
         Dim ImpDate As SchedulingDataSet.SavedImportsRow()
@@ -261,7 +261,7 @@ Public Class AppointmentImportForm
     Public Sub ImportWorkbook(ByVal ASheet As String)
         Dim rUniquePrg As SchedulingDataSet.ApptRow
         SolvaRex.Employee.Clear()
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Emp_ID, FirstName + ' ' + LastName as FullName, LastName,FirstNAme,BoothRenter from Employee  where emp_active <> 0 and EMP_ID <> 0 order by 3,4", "Employee"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Emp_ID, Name as FullName, LastName,FirstNAme,BoothRenter from Employee  where emp_active <> 0 and EMP_ID <> 0 order by 3,4", "Employee"))
         Try
             myexcel.Load(ASheet)
         Catch ex As Exception
@@ -358,10 +358,10 @@ Public Class AppointmentImportForm
         oValue = "0"
 
 
-        Dim aemps As SolvaRexDataSet.CommissionRow() = SolvaRex.Employee.Select("EmpCode is NULL or EMpCode = '0' order by 1 desc")
+        Dim aemps As SolvaRexDataSet.CommissionRow() = SolvaRex.Employee.Select("EmpCode is NULL or EMpCode = '0'", "Emp_ID desc")
 
         If aemps.Length > 0 Then
-            If IsNumeric(aemps(0).EmpCode) Then
+            If IsNumeric(aemps(0)("EmpCode")) Then
 
                 oValue = Format(CInt(aemps(0).EmpCode) + 1, "0")
             Else
@@ -448,7 +448,7 @@ Public Class AppointmentImportForm
             Return oValue
         End If
         digits = New String(4) {}
-        digits(0) = "insert into Employee (FirstName,LastName,EmpCode,Voidtxn) values('"
+        digits(0) = "insert into Employee (Name,LastName,EmpCode,Voidtxn) values('"
         digits(1) = aEmpName.Replace("'", "''")
 
         digits(2) = "','','"
@@ -457,7 +457,7 @@ Public Class AppointmentImportForm
         digits(4) = "',0)"
         DatabaseHelper.TryExecuteCommand(String.Concat(digits))
         SolvaRex.Employee.Clear()
-        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Emp_ID, FirstName + ' ' + LastName as FullName, LastName,FirstNAme from Employee  where emp_active <> 0 and EMP_ID <> 0 order by 3,4", "Employee"))
+        SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Emp_ID, Name as FullName, LastName,FirstNAme from Employee  where emp_active <> 0 and EMP_ID <> 0 order by 3,4", "Employee"))
         oValue = GetEmployeeId(aEmpName)
 
         Return oValue
@@ -592,7 +592,7 @@ myexit:
             newClientAdded = True
 
 
-            olSession.Merge(DatabaseHelper.FillPbDataSet("Select Client_ID, FirstName + ' ' + LastName as FullName, LastName,FirstNAme from Client where client.hide = 0 and FirstName='" & Fname & "' and LastName='" & LName & "'", "Client"))
+            olSession.Merge(DatabaseHelper.FillPbDataSet("Select Client_ID, Fname + ' ' + Lname as FullName, Lname,Fname from Client where client.hide = 0 and Fname='" & Fname & "' and Lname='" & LName & "'", "Client"))
 
             Dim aItmRow As SolvaRexDataSet.CertificateRow
             For Each aItmRow In olSession.Client.Rows

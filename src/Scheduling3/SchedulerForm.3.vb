@@ -449,7 +449,7 @@ Partial Public Class SchedulerForm
             End If
         End If
         If SolvaRex.Client.Rows.Count = 1 Then
-            If SolvaRex.Client.Rows(0)("Firstname") & SolvaRex.Client.Rows(0)("Lastname") & "" = "" Then
+            If SolvaRex.Client.Rows(0)("Fname") & SolvaRex.Client.Rows(0)("Lname") & "" = "" Then
                 missingSetup = True
             End If
         End If

@@ -161,7 +161,7 @@ Public Class SchedulingTests
     <Fact>
     Public Sub WorkbookImportCreatesClientAndPricedService()
         Using db As New TestDatabase()
-            Exec("INSERT INTO Employee (Emp_ID, FirstName, LastName, emp_active, BoothRenter) VALUES (2, 'Jo', 'Smith', '1', 0)")
+            Exec("INSERT INTO Employee (Emp_ID, Name, BoothRenter) VALUES (2, 'Jo Smith', 0)")
             Dim file = Path.Combine(db.Folder, "book.xlsx")
             Dim head = Enumerable.Range(0, 15).Select(Function(i) If(i = 14, "PRICE", "h")).ToArray()
             WriteWorkbook(file, {head, head, head, New String() {"2027-03-01", "10:00:00 - 10:30:00", "Cut and Color", "Jo Smith", "ABCD",
@@ -171,6 +171,26 @@ Public Class SchedulingTests
             Assert.Equal("Ann Lee 123-4567", CStr(db.Scalar("SELECT Fname || ' ' || LName || ' ' || HPhone FROM Client")))
             Assert.Equal("CUT AND COLOR 25", CStr(db.Scalar("SELECT Service_Name || ' ' || price0 FROM Service")))
             Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Employee")))
+            Assert.Equal(CInt(db.Scalar("SELECT Client_ID FROM Client")), f.myImp.ImportAppt(0).Client_ID)
+        End Using
+    End Sub
+
+    ' Job 12: a known client (names as the client file stores them) is matched by name, and an unknown employee is
+    ' added under the name the book shows and handed on.
+    <Fact>
+    Public Sub WorkbookImportMatchesKnownClientAndAddsNewEmployee()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Exec("INSERT INTO Employee (Emp_ID, Name) VALUES (2, 'Jo Smith')")
+            Dim file = Path.Combine(db.Folder, "book.xlsx")
+            Dim head = Enumerable.Range(0, 15).Select(Function(i) If(i = 14, "PRICE", "h")).ToArray()
+            WriteWorkbook(file, {head, head, head, New String() {"2027-03-01", "10:00:00 - 10:30:00", "Cut", "Max Pay", "ABCD",
+                "Ann Lee", "ann@example.com", "555-987-6543", "x", "APPT", "note", "2027-03-01", "x", "WEB", "25"}})
+            Dim f As New ec.AppointmentImportForm()
+            RunModal(f, Sub() f.ImportWorkbook(file))
+            Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Client")))
+            Assert.Equal(5, f.myImp.ImportAppt(0).Client_ID)
+            Assert.Equal(CInt(db.Scalar("SELECT Emp_ID FROM Employee WHERE Name = 'Max Pay'")), f.myImp.ImportAppt(0).Emp_ID)
         End Using
     End Sub
 
