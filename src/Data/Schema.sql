@@ -712,7 +712,7 @@ CREATE TABLE Employee (
   rtlCommPct5 DOUBLE,
   MiscDeduct CURRENCY,
   BoothRental CURRENCY,
-  BoothRenter BOOLEAN,
+  BoothRenter BOOLEAN DEFAULT 0,
   Email TEXT COLLATE NOCASE,
   HomePhone TEXT COLLATE NOCASE,
   PricingLevel INT,

@@ -161,7 +161,7 @@ Public Class SchedulingTests
     <Fact>
     Public Sub WorkbookImportCreatesClientAndPricedService()
         Using db As New TestDatabase()
-            Exec("INSERT INTO Employee (Emp_ID, Name, BoothRenter) VALUES (2, 'Jo Smith', 0)")
+            Exec("INSERT INTO Employee (Emp_ID, Name) VALUES (2, 'Jo Smith')")
             Dim file = Path.Combine(db.Folder, "book.xlsx")
             Dim head = Enumerable.Range(0, 15).Select(Function(i) If(i = 14, "PRICE", "h")).ToArray()
             WriteWorkbook(file, {head, head, head, New String() {"2027-03-01", "10:00:00 - 10:30:00", "Cut and Color", "Jo Smith", "ABCD",
