@@ -84,6 +84,20 @@ Public Class SchedulingTests
         End Using
     End Sub
 
+    ' Job 1: the book's missing-setup rule reads the client's names as the client file stores them: one named client
+    ' (with two employees and two services) opens the book.
+    <Fact>
+    Public Sub BookOpensWithASingleNamedClient()
+        Using db As New TestDatabase()
+            SeedBooking(db)
+            Exec("DELETE FROM Client WHERE Client_ID = 4")
+            Dim book As New Scheduling3.SchedulerForm()
+            Dim shown = False
+            RunModal(book, Sub() shown = Not book.IsDisposed)
+            Assert.True(shown)
+        End Using
+    End Sub
+
     ' Job 2: the booking dialog's duplicate and employee-conflict checks.
     <Fact>
     Public Sub BookingChecksFindTheDuplicateAndTheEmployeeConflict()
