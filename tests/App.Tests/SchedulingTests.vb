@@ -189,21 +189,23 @@ Public Class SchedulingTests
         End Using
     End Sub
 
-    ' Job 12: a known client (names as the client file stores them) is matched by name, and an unknown employee is
-    ' added under the name the book shows and handed on.
+    ' Job 12: a known client (names as the client file stores them) is matched by name, or by phone under another
+    ' name; an unknown employee is added under the name the book shows and handed on.
     <Fact>
     Public Sub WorkbookImportMatchesKnownClientAndAddsNewEmployee()
         Using db As New TestDatabase()
-            Exec("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname, HPhoneCountryCode, HPhone) VALUES (5, 'Ann', 'Lee', '555', '987-6543')")
             Exec("INSERT INTO Employee (Emp_ID, Name) VALUES (2, 'Jo Smith')")
             Dim file = Path.Combine(db.Folder, "book.xlsx")
             Dim head = Enumerable.Range(0, 15).Select(Function(i) If(i = 14, "PRICE", "h")).ToArray()
             WriteWorkbook(file, {head, head, head, New String() {"2027-03-01", "10:00:00 - 10:30:00", "Cut", "Max Pay", "ABCD",
-                "Ann Lee", "ann@example.com", "555-987-6543", "x", "APPT", "note", "2027-03-01", "x", "WEB", "25"}})
+                "Ann Lee", "ann@example.com", "555-111-2222", "x", "APPT", "note", "2027-03-01", "x", "WEB", "25"},
+                New String() {"2027-03-01", "11:00:00 - 11:30:00", "Cut", "Jo Smith", "ABCD", "Annie L", "x@example.com", "555-987-6543", "x", "APPT", "", "2027-03-01", "x", "WEB", "25"}})
             Dim f As New ec.AppointmentImportForm()
             RunModal(f, Sub() f.ImportWorkbook(file))
             Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Client")))
             Assert.Equal(5, f.myImp.ImportAppt(0).Client_ID)
+            Assert.Equal(5, f.myImp.ImportAppt(1).Client_ID)
             Assert.Equal(CInt(db.Scalar("SELECT Emp_ID FROM Employee WHERE Name = 'Max Pay'")), f.myImp.ImportAppt(0).Emp_ID)
         End Using
     End Sub
