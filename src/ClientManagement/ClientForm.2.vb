@@ -143,7 +143,7 @@ Partial Public Class ClientForm
 
             ' Clearing before Fill drops rows that no longer exist in the database.
             parentDS.Clear()
-            ParentAdapter.SelectCommand.CommandText = "SELECT * from Client ORDER BY LastName"
+            ParentAdapter.SelectCommand.CommandText = "SELECT * from Client ORDER BY Lname"
             ParentAdapter.Fill(parentDS)
 
             ReferredDS.Clear()

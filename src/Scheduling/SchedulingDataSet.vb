@@ -40,6 +40,7 @@ Public Class SchedulingDataSet
         Public Sub New()
             Me.TableName = "ImportAppt"
             Global.SolvaRex.SolvaRexDataSet.AddColumns(Me, "ApptDate", GetType(Date), "ApptStat", GetType(Integer), "ClientName", GetType(String), "Client_ID", GetType(Integer), "Email", GetType(String), "EmpName", GetType(String), "Emp_ID", GetType(Integer), "EventText", GetType(String), "Phone", GetType(String), "Price", GetType(Decimal), "RDate", GetType(Date), "Service_ID", GetType(Integer), "WebStat", GetType(String), "duration", GetType(Integer), "notes", GetType(String))
+            Me.Columns("Phone").DefaultValue = "" : Me.Columns("Email").DefaultValue = ""
         End Sub
 
         Public Overloads Sub AddImportApptRow(ByVal row As ApptRow)
