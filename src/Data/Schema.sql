@@ -1126,7 +1126,7 @@ CREATE TABLE PrePayxn (
   client_id INT
 );
 CREATE TABLE PrinterPrefs (
-  ConnectionID INT,
+  ConnectionID INTEGER PRIMARY KEY AUTOINCREMENT,
   ComputerName TEXT COLLATE NOCASE,
   HasDrawer BOOLEAN,
   HasPrinter BOOLEAN,
@@ -1151,17 +1151,7 @@ CREATE TABLE PrinterPrefs (
   CreditReceiptFooter BLOB,
   ShowCompanyName BOOLEAN,
   LogoFile TEXT COLLATE NOCASE,
-  PrinterName TEXT COLLATE NOCASE,
-  Copies INT,
-  HasCashDrawer BOOLEAN,
-  POS58 BOOLEAN,
-  POS582 BOOLEAN,
-  Header TEXT COLLATE NOCASE,
-  Footer TEXT COLLATE NOCASE,
-  Upsell TEXT COLLATE NOCASE,
-  ApptHead TEXT COLLATE NOCASE,
-  ApptFoot TEXT COLLATE NOCASE,
-  NextAppt BOOLEAN
+  PrinterName TEXT COLLATE NOCASE
 );
 CREATE TABLE Retail (
   Retail_ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1870,6 +1860,6 @@ INSERT INTO Updates (ID) VALUES (1);
 INSERT INTO EmailRules (AutoDownload, CheckForProd, DownloadFolder, EmailConfigured, LastEmailCheck, LastUpdateCheck, SkipUpdateCheck, TimerInterval)
   VALUES (0, 0, '', 0, '2000-01-01 00:00:00', '2000-01-01 00:00:00', 0, 5);
 INSERT INTO template (ID) VALUES (1);
-INSERT INTO PrinterPrefs (HasPrinter, AutoPrint, ComPort, Copies, ForcePage, HasCashDrawer, HasSerialCash, Sequence, POS58, POS582, PrintLogo, LogoFile,
-  LogoAlign, Header, Footer, Upsell, ApptHead, ApptFoot, NextAppt, ReceiptHeader, ReceiptFooter, ReceiptFooterMessage, NextApptHeader, NextApptFooter, ShowNextAppt)
-  VALUES (0, 0, '', 1, 0, 0, 0, '', 0, 0, 0, '', 0, '', '', '', '', '', 0, '', '', '', '', '', 0);
+INSERT INTO PrinterPrefs (HasPrinter, AutoPrint, ComPort, CopyCount, ForcePage, HasDrawer, HasSerialCash, Sequence, IsPos58, ReceiptWidth, PrintLogo, LogoFile,
+  LogoAlign, LogoHeight, ReceiptHeader, ReceiptFooter, ReceiptFooterMessage, NextApptHeader, NextApptFooter, ShowNextAppt, ShowCompanyName, PrinterName)
+  VALUES (0, 0, '', 1, 0, 0, 0, '', 0, 0, 0, '', 0, 1, '', '', '', '', '', 0, 0, '');

@@ -5251,7 +5251,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "ApptFoot", GetType(String), "ApptHead", GetType(String), "AutoPrint", GetType(Boolean), "ComPort", GetType(String), "ComputerName", GetType(String), "ConnectionID", GetType(Integer), "Copies", GetType(Integer), "CopyCount", GetType(Integer), "CreditReceiptFooter", GetType(Byte()), "Footer", GetType(String), "ForcePage", GetType(Boolean), "HasCashDrawer", GetType(Boolean), "HasDrawer", GetType(Boolean), "HasPrinter", GetType(Boolean), "HasSerialCash", GetType(Boolean), "Header", GetType(String), "IsPos58", GetType(Boolean), "LogoAlign", GetType(Integer), "LogoFile", GetType(String), "LogoHeight", GetType(Decimal), "LogoWidth", GetType(String), "NextAppt", GetType(Boolean), "NextApptFooter", GetType(String), "NextApptHeader", GetType(String), "POS58", GetType(Boolean), "POS582", GetType(Boolean), "PrintLogo", GetType(Boolean), "PrinterName", GetType(String), "ReceiptFooter", GetType(String), "ReceiptFooterMessage", GetType(String), "ReceiptHeader", GetType(String), "ReceiptWidth", GetType(Boolean), "Sequence", GetType(String), "ShowCompanyName", GetType(Boolean), "ShowNextAppt", GetType(Boolean), "Upsell", GetType(String))
+            AddColumns(Me, "AutoPrint", GetType(Boolean), "ComPort", GetType(String), "ComputerName", GetType(String), "ConnectionID", GetType(Integer), "CopyCount", GetType(Integer), "CreditReceiptFooter", GetType(Byte()), "ForcePage", GetType(Boolean), "HasDrawer", GetType(Boolean), "HasPrinter", GetType(Boolean), "HasSerialCash", GetType(Boolean), "IsPos58", GetType(Boolean), "LogoAlign", GetType(Integer), "LogoFile", GetType(String), "LogoHeight", GetType(Decimal), "LogoWidth", GetType(String), "NextApptFooter", GetType(String), "NextApptHeader", GetType(String), "PrintLogo", GetType(Boolean), "PrinterName", GetType(String), "ReceiptFooter", GetType(String), "ReceiptFooterMessage", GetType(String), "ReceiptHeader", GetType(String), "ReceiptWidth", GetType(Boolean), "Sequence", GetType(String), "ShowCompanyName", GetType(Boolean), "ShowNextAppt", GetType(Boolean))
         End Sub
 
     End Class
@@ -5265,19 +5265,19 @@ Partial Public Class SolvaRexDataSet
 
         Public Property ApptFoot() As String
             Get
-                Return CType(Me("ApptFoot"), String)
+                Return CType(Me("NextApptFooter"), String)
             End Get
             Set(ByVal value As String)
-                Me("ApptFoot") = value
+                Me("NextApptFooter") = value
             End Set
         End Property
 
         Public Property ApptHead() As String
             Get
-                Return CType(Me("ApptHead"), String)
+                Return CType(Me("NextApptHeader"), String)
             End Get
             Set(ByVal value As String)
-                Me("ApptHead") = value
+                Me("NextApptHeader") = value
             End Set
         End Property
 
@@ -5301,19 +5301,19 @@ Partial Public Class SolvaRexDataSet
 
         Public Property Copies() As Integer
             Get
-                Return CType(Me("Copies"), Integer)
+                Return CType(Me("CopyCount"), Integer)
             End Get
             Set(ByVal value As Integer)
-                Me("Copies") = value
+                Me("CopyCount") = value
             End Set
         End Property
 
         Public Property Footer() As String
             Get
-                Return CType(Me("Footer"), String)
+                Return CType(Me("ReceiptFooter"), String)
             End Get
             Set(ByVal value As String)
-                Me("Footer") = value
+                Me("ReceiptFooter") = value
             End Set
         End Property
 
@@ -5328,10 +5328,10 @@ Partial Public Class SolvaRexDataSet
 
         Public Property HasCashDrawer() As Boolean
             Get
-                Return CType(Me("HasCashDrawer"), Boolean)
+                Return CType(Me("HasDrawer"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("HasCashDrawer") = value
+                Me("HasDrawer") = value
             End Set
         End Property
 
@@ -5355,10 +5355,10 @@ Partial Public Class SolvaRexDataSet
 
         Public Property Header() As String
             Get
-                Return CType(Me("Header"), String)
+                Return CType(Me("ReceiptHeader"), String)
             End Get
             Set(ByVal value As String)
-                Me("Header") = value
+                Me("ReceiptHeader") = value
             End Set
         End Property
 
@@ -5391,28 +5391,28 @@ Partial Public Class SolvaRexDataSet
 
         Public Property NextAppt() As Boolean
             Get
-                Return CType(Me("NextAppt"), Boolean)
+                Return CType(Me("ShowNextAppt"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("NextAppt") = value
+                Me("ShowNextAppt") = value
             End Set
         End Property
 
         Public Property POS58() As Boolean
             Get
-                Return CType(Me("POS58"), Boolean)
+                Return CType(Me("IsPos58"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("POS58") = value
+                Me("IsPos58") = value
             End Set
         End Property
 
         Public Property POS582() As Boolean
             Get
-                Return CType(Me("POS582"), Boolean)
+                Return CType(Me("ReceiptWidth"), Boolean)
             End Get
             Set(ByVal value As Boolean)
-                Me("POS582") = value
+                Me("ReceiptWidth") = value
             End Set
         End Property
 
@@ -5445,10 +5445,10 @@ Partial Public Class SolvaRexDataSet
 
         Public Property Upsell() As String
             Get
-                Return CType(Me("Upsell"), String)
+                Return CType(Me("ReceiptFooterMessage"), String)
             End Get
             Set(ByVal value As String)
-                Me("Upsell") = value
+                Me("ReceiptFooterMessage") = value
             End Set
         End Property
 
@@ -5461,7 +5461,7 @@ Partial Public Class SolvaRexDataSet
         End Function
 
         Public Function IsCopiesNull() As Boolean
-            Return Me.IsNull("Copies")
+            Return Me.IsNull("CopyCount")
         End Function
 
         Public Function IsForcePageNull() As Boolean
@@ -5469,7 +5469,7 @@ Partial Public Class SolvaRexDataSet
         End Function
 
         Public Function IsHasCashDrawerNull() As Boolean
-            Return Me.IsNull("HasCashDrawer")
+            Return Me.IsNull("HasDrawer")
         End Function
 
         Public Function IsHasPrinterNull() As Boolean
@@ -5481,7 +5481,7 @@ Partial Public Class SolvaRexDataSet
         End Function
 
         Public Function IsPOS58Null() As Boolean
-            Return Me.IsNull("POS58")
+            Return Me.IsNull("IsPos58")
         End Function
 
         Public Function IsPrintLogoNull() As Boolean

@@ -59,4 +59,33 @@ Public Class CashDrawerTests
             Directory.Delete(dir, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PrinterPreferencesAreSavedToPrinterPrefsAndReachTheNextReceipt()
+        Dim settings As Object = GetType(Session.AppState).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing)
+        Dim setting = Sub(name As String, v As Object) settings.GetType().GetProperty(name).SetValue(settings, v)
+        Using db As New TestDatabase()
+            Try
+                Dim f As New ReceiptPrinting.ReceiptSettingsForm()
+                Dim r = RunModal(f, Sub(w)
+                                        f.HasPrinterCheckBox.Checked = True
+                                        f.PrinterNameTextBox.Text = "Receipt1"
+                                        f.HeaderTextBox.Text = "Thank you" : f.HeaderTextBox.DataBindings(0).WriteValue()
+                                        f.ApptHeadTextBox.Text = "Next visit" : f.ApptHeadTextBox.DataBindings(0).WriteValue()
+                                        f.RadioButton2.Checked = True
+                                        f.Button1.PerformClick()
+                                        Assert.False(f.Visible)
+                                    End Sub)
+                Assert.Equal("Thank you|Next visit|1", db.Scalar("SELECT ReceiptHeader & '|' & NextApptHeader & '|' & (IsPos58 <> 0) FROM PrinterPrefs"))
+                Assert.Equal("Receipt1", Session.AppState.Notes)
+                Assert.Equal("Thank you", Session.AppState.BasePath)
+                Assert.Equal("Next visit", Session.AppState.Extension)
+                Assert.True(Session.AppState.IsReviewed)
+            Finally
+                setting("HasPrinter", False) : setting("PrinterName", "") : setting("Pos58", False) : setting("Sequence", "")
+                settings.GetType().GetMethod("Save").Invoke(settings, Nothing)
+                Session.AppState.Notes = "" : Session.AppState.IsReviewed = False : Session.AppState.IsWordMatch = False
+            End Try
+        End Using
+    End Sub
 End Class
