@@ -15,7 +15,7 @@ Partial Public Class OnAccountForm
     Public _referenceId As Object
 
     Public _paymentPoster As CashDrawer2.CashDrawerForm
-    Private srv As Global.SolvaRex.SolvaRexDataSet
+    Private srv As New Global.SolvaRex.SolvaRexDataSet
     Private lastid As Integer
     Private firsttx As Boolean
     Private oldtx As String
@@ -29,7 +29,7 @@ Partial Public Class OnAccountForm
     Private Sub Label6_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub AddnewClient_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AddnewClient_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         Dim newRow As Global.SolvaRex.SolvaRexDataSet.CertificateRow = SolvaRex.Client.NewClientRow

@@ -88,4 +88,16 @@ Public Class CashDrawerTests
             End Try
         End Using
     End Sub
+    <Fact>
+    Public Sub OnAccountScreenListsActiveClientsWithTheirBalance()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Fname, Lname, Active, TotalService) VALUES ('Ann', 'Lee', -1, -25.5)")
+            db.Scalar("INSERT INTO Client (Fname, Lname, Active, TotalService) VALUES ('Bo', 'Old', 0, 10)")
+            Dim f As New OnAccountPayments.OnAccountForm()
+            RunModal(f, Sub(w)
+                            Dim names = f.SolvaRex.Client.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("FullName"))).ToList()
+                            Assert.Equal({"New Client", "Ann Lee $-25.50", "Bo Old $0.00"}, names)
+                        End Sub)
+        End Using
+    End Sub
 End Class
