@@ -67,15 +67,15 @@ Public Class CashDrawerTests
         Using db As New TestDatabase()
             Try
                 Dim f As New ReceiptPrinting.ReceiptSettingsForm()
-                Dim r = RunModal(f, Sub(w)
-                                        f.HasPrinterCheckBox.Checked = True
-                                        f.PrinterNameTextBox.Text = "Receipt1"
-                                        f.HeaderTextBox.Text = "Thank you" : f.HeaderTextBox.DataBindings(0).WriteValue()
-                                        f.ApptHeadTextBox.Text = "Next visit" : f.ApptHeadTextBox.DataBindings(0).WriteValue()
-                                        f.RadioButton2.Checked = True
-                                        f.Button1.PerformClick()
-                                        Assert.False(f.Visible)
-                                    End Sub)
+                RunModal(f, Sub(w)
+                                f.HasPrinterCheckBox.Checked = True
+                                f.PrinterNameTextBox.Text = "Receipt1"
+                                f.HeaderTextBox.Text = "Thank you" : f.HeaderTextBox.DataBindings(0).WriteValue()
+                                f.ApptHeadTextBox.Text = "Next visit" : f.ApptHeadTextBox.DataBindings(0).WriteValue()
+                                f.RadioButton2.Checked = True
+                                f.Button1.PerformClick()
+                                Assert.False(f.Visible)
+                            End Sub)
                 Assert.Equal("Thank you|Next visit|1", db.Scalar("SELECT ReceiptHeader & '|' & NextApptHeader & '|' & (IsPos58 <> 0) FROM PrinterPrefs"))
                 Assert.Equal("Receipt1", Session.AppState.Notes)
                 Assert.Equal("Thank you", Session.AppState.BasePath)
@@ -88,8 +88,9 @@ Public Class CashDrawerTests
             End Try
         End Using
     End Sub
+
     <Fact>
-    Public Sub OnAccountScreenListsActiveClientsWithTheirBalance()
+    Public Sub OnAccountScreenListsTheClientsWithTheirBalance()
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Client (Fname, Lname, Active, TotalService) VALUES ('Ann', 'Lee', -1, -25.5)")
             db.Scalar("INSERT INTO Client (Fname, Lname, Active, TotalService) VALUES ('Bo', 'Old', 0, 10)")
