@@ -161,7 +161,7 @@ Partial Class PrePayForm
         '
         'DataGridViewTextBoxColumn6
         '
-        Me.DataGridViewTextBoxColumn6.DataPropertyName = "Expire"
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "ExpDate"
         Me.DataGridViewTextBoxColumn6.HeaderText = "Expire"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         Me.DataGridViewTextBoxColumn6.ReadOnly = True

@@ -13,9 +13,9 @@ Public Class PrePayForm
     ''' the form stays open. The #...# literal is the date syntax used in DataView filter
     ''' expressions.
     ''' </summary>
-    Dim LastDate As String = vbCrLf & "LastDate >= #" & Format(Now, "MM/dd/yyyy") & "#" & vbCrLf
-    Private OldDate As String = vbCrLf & "LastDate < #" & Format(Now, "MM/dd/yyyy") & "#" & vbCrLf
-    Private twoRange As String = "LastDate >= #" & Format(Now, "MM/dd/yyyy") & "# AND LastDate <= #" & Format(Now.AddDays(30), "MM/dd/yyyy") & "#"
+    Dim LastDate As String = vbCrLf & "ExpDate >= #" & Format(Now, "MM/dd/yyyy") & "#" & vbCrLf
+    Private OldDate As String = vbCrLf & "ExpDate < #" & Format(Now, "MM/dd/yyyy") & "#" & vbCrLf
+    Private twoRange As String = "ExpDate >= #" & Format(Now, "MM/dd/yyyy") & "# AND ExpDate <= #" & Format(Now.AddDays(30), "MM/dd/yyyy") & "#"
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         DialogResult = Windows.Forms.DialogResult.OK
@@ -98,12 +98,12 @@ Public Class PrePayForm
     Private Sub PrePaySalesDataGridView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrePaySalesDataGridView.SelectionChanged
         If PrePaySalesBindingSource.Current Is Nothing Then
         Else
-            ' Rows with no PrePayNumber leave the previous selection in place.
-            If IsDBNull(PrePaySalesBindingSource.Current.Item("PrePayNumber")) Then
+            ' Rows with no PrePay_Number leave the previous selection in place.
+            If IsDBNull(PrePaySalesBindingSource.Current.Item("PrePay_Number")) Then
             Else
                 If SolvaRex1.PrePaySales.Rows.Count > 0 Then
                     _selectedId = PrePaySalesBindingSource.Current.Item("PrePaySales_ID")
-                    _selectedNumber = PrePaySalesBindingSource.Current.Item("PrePayNumber")
+                    _selectedNumber = PrePaySalesBindingSource.Current.Item("PrePay_Number")
                 End If
             End If
         End If
@@ -117,7 +117,7 @@ Public Class PrePayForm
             ' view. When no match is found, Find returns -1 and the position stays where it was.
             RadioButton4.Checked = True
 
-            position = PrePaySalesBindingSource.Find("PrePayNumber", value)
+            position = PrePaySalesBindingSource.Find("PrePay_Number", value)
 
 
             If position >= 0 Then
@@ -148,9 +148,9 @@ Public Class PrePayForm
     Private Sub PrePaySalesBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrePaySalesBindingSource.CurrentChanged
         If PrePaySalesBindingSource.Current Is Nothing Then
         Else
-            If IsDBNull(PrePaySalesBindingSource.Current("PrePayNumber")) Then
+            If IsDBNull(PrePaySalesBindingSource.Current("PrePay_Number")) Then
             Else
-                tbPrePayNumber.Text = PrePaySalesBindingSource.Current("PrePayNumber")
+                tbPrePayNumber.Text = PrePaySalesBindingSource.Current("PrePay_Number")
 
                 ' Delete is offered only when the row has no SO Num (Comments) and no PrePaysID.
                 btnDelete.Visible = IsDBNull(PrePaySalesBindingSource.Current("Comments")) And IsDBNull(PrePaySalesBindingSource.Current("PrePaysID"))
@@ -167,7 +167,7 @@ Public Class PrePayForm
                 Exit Sub
             End If
 
-            Global.DataAccess.DatabaseHelper.TryExecuteCommand("Update PrePaySales Set PrePayNumber = null , sbPrePaysID = null Where PrePaySales_id = " & PrePaySalesBindingSource.Current("PrePaySales_ID"))
+            Global.DataAccess.DatabaseHelper.TryExecuteCommand("Update PrePaySales Set PrePay_Number = null , sbPrePaysID = null Where PrePaySales_id = " & PrePaySalesBindingSource.Current("PrePaySales_ID"))
 
             Global.DataAccess.DatabaseHelper.TryExecuteCommand("Delete from Prepays Where PrePaysID = " & PrePaySalesBindingSource.Current("PrePaySales_ID"))
 
@@ -222,13 +222,13 @@ Public Class PrePayForm
 
         If Global.Utilities.AppointmentUtilities.CheckScreenAccess("EditPrepayExpiration", Nothing) Then
             Dim dtp As New Global.Dialogs7.DatePickerDialog
-            dtp.SelectedDate = Me.PrePaySalesBindingSource.Current("LastDate")
+            dtp.SelectedDate = Me.PrePaySalesBindingSource.Current("ExpDate")
 
             If dtp.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' The change is saved first, then the cached row is updated so the grid shows the
                 ' new date without a reload.
                 Global.Utilities.AppointmentUtilities.UpdateExpiry(Me.PrePaySalesBindingSource.Current("PrePaySales_ID"), dtp.SelectedDate)
-                Me.PrePaySalesBindingSource.Current("LastDate") = dtp.SelectedDate
+                Me.PrePaySalesBindingSource.Current("ExpDate") = dtp.SelectedDate
 
             End If
         End If

@@ -121,8 +121,8 @@ Public Class GiftCertificateTests
     <Fact>
     Public Sub PrepaidListFiltersThoseEndingWithinThirtyDays()
         Using db As New TestDatabase()
-            Insert("INSERT INTO PrePaySales (PrePay_Number, LastDate) VALUES (?, ?)", "P1", Today.AddDays(10))
-            Insert("INSERT INTO PrePaySales (PrePay_Number, LastDate) VALUES (?, ?)", "P2", Today.AddDays(60))
+            Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P1", Today.AddDays(10))
+            Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P2", Today.AddDays(60))
             Using f As New PrePayManagement.PrePayForm
                 f.Show()
                 Run(f, "filter", 1)
@@ -133,6 +133,38 @@ Public Class GiftCertificateTests
             End Using
         End Using
     End Sub
+    ' The sale's save (ProcessPrePaySales) runs a hidden query, so the row the sale form hands back is written
+    ' here column by column, as that save copies it.
+    <Fact>
+    Public Sub PrepaidSoldOnTheSaleFormIsListedAndPickedByItsNumber()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO Client (Fname, Lname, FullName) VALUES (?, ?, ?)", "Ann", "Lee", "Lee, Ann")
+            Dim sold As DataRow
+            Using g As New App.PrePaySales.PrePaySalesForm
+                g._selectedClientId = 1
+                g.Show()
+                CType(Member(g, "PrePaid_NumberTextBox"), TextBox).Text = "P300"
+                CType(Member(g, "PrePayPriceTextBox"), TextBox).Text = "120"
+                CType(Member(g, "ServiceQtyTextBox"), TextBox).Text = "4"
+                Handler(g, "OKButton_Click")
+                Assert.Equal(DialogResult.OK, g.DialogResult)
+                sold = g.PrePaySales
+            End Using
+            Dim cols = sold.Table.Columns.Cast(Of DataColumn).Where(Function(c) Not sold.IsNull(c)).ToArray()
+            Insert("INSERT INTO PrePaySales (" & String.Join(", ", cols.Select(Function(c) c.ColumnName)) & ") VALUES (" & String.Join(", ", cols.Select(Function(c) "?")) & ")", cols.Select(Function(c) sold(c)).ToArray())
+            Using f As New PrePayManagement.PrePayForm
+                f.Show()
+                Run(f, "filter", 0)
+                Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)
+                Assert.Equal(1, bs.Count)
+                Assert.Equal("P300", CType(Member(f, "tbPrePayNumber"), TextBox).Text)
+                Handler(f, "PrePaySalesDataGridView_SelectionChanged")
+                Assert.Equal("P300", f._selectedNumber)
+                f.Close()
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrepaidHistoryShowsTheRunningUnitsOfOnePackage()
         Using db As New TestDatabase()
