@@ -141,7 +141,7 @@ Namespace System.Data.OleDb
         End Function
         Protected Overrides Sub SetRowUpdatingHandler(adapter As DbDataAdapter)
             Dim a As OleDbDataAdapter = DirectCast(adapter, OleDbDataAdapter)
-            If adapter Is MyBase.DataAdapter Then
+            If adapter IsNot MyBase.DataAdapter Then
                 AddHandler a.RowUpdating, AddressOf OnRowUpdating
             Else
                 RemoveHandler a.RowUpdating, AddressOf OnRowUpdating
