@@ -1578,23 +1578,44 @@ CREATE TABLE TicketForm (
   TicketNbr TEXT COLLATE NOCASE
 );
 CREATE TABLE tickets (
+  TxnID INTEGER PRIMARY KEY AUTOINCREMENT,
   xfr_txnid INT,
-  txnid INT,
-  Txndate DATETIME
+  Txndate DATETIME,
+  Client_ID INT,
+  Department TEXT COLLATE NOCASE,
+  Amount CURRENCY,
+  Points DOUBLE,
+  TicketNumber INT,
+  WebStat TEXT COLLATE NOCASE
 );
 CREATE TABLE TicketsLine (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
-);
-CREATE TABLE Tkn (
-  EmpNbr TEXT COLLATE NOCASE,
-  ClientName TEXT COLLATE NOCASE,
-  Apptdate DATETIME,
-  Clocked_In CURRENCY,
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
   TxnID INT,
-  EmpName TEXT COLLATE NOCASE,
-  WebStat TEXT COLLATE NOCASE,
-  TxnType INT
+  EmpID TEXT COLLATE NOCASE,
+  EmpCode TEXT COLLATE NOCASE,
+  Item TEXT COLLATE NOCASE,
+  ItemType INT,
+  Item_ID INT,
+  ItemNumber INT,
+  Description TEXT COLLATE NOCASE,
+  Qty INT,
+  Rate CURRENCY,
+  Amount CURRENCY,
+  Tax CURRENCY,
+  TaxRate DOUBLE,
+  TotalTax CURRENCY,
+  Taxable BOOLEAN,
+  ApplyDiscount INT,
+  DiscountRate DOUBLE,
+  AverageCost CURRENCY,
+  CertID TEXT COLLATE NOCASE,
+  TranID INT,
+  Client_ID INT
 );
+CREATE VIEW Tkn AS SELECT t.TxnID, t.TxnID AS TicketNbr, t.TxnID AS TxnID2, t.Txndate AS TxnDate,
+  strftime('%Y-%m-%d 00:00:00', t.Txndate) AS Apptdate, 'Hold' AS TxnType, t.Client_ID, c.FullName AS ClientName,
+  t.Department, t.Amount, t.Points, t.TicketNumber, t.WebStat
+  FROM tickets t LEFT JOIN Client c ON t.Client_ID = c.Client_ID;
 CREATE TABLE TknLine (
   Amount CURRENCY,
   ApplyDiscount INT,

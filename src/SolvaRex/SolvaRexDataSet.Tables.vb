@@ -3205,6 +3205,9 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("TxnLineID"))
             ' Read on every new line (quantity and rate edits, discounts), set by none when it is added.
             Me.Columns("ApplyDiscount").DefaultValue = 0D : Me.Columns("DiscountRate").DefaultValue = 0D : Me.Columns("ServiceLevel").DefaultValue = 0
+            ' Read on every line by the sale save (0 = no employee yet, filled from the sale's) and the hold save; set
+            ' only on an employee's line, and CertID/TranID only on certificate lines.
+            Me.Columns("EmployeeId").DefaultValue = 0 : Me.Columns("CertID").DefaultValue = "0" : Me.Columns("TranID").DefaultValue = 0
         End Sub
 
         Public ReadOnly Property Count() As Integer
@@ -8891,7 +8894,7 @@ Partial Public Class SolvaRexDataSet
         Inherits TypedTable(Of CertChangeRow)
 
         Public Sub New()
-            Me.TableName = "Tokens"
+            Me.TableName = "Tkn"
             Me.BindColumns()
         End Sub
 

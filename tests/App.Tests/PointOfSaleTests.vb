@@ -248,4 +248,35 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    ' Hold a ticket: the save below the level-6 password check (a hidden case in CheckScreenAccess), as SaveAndClose
+    ' runs it after that check; the held ticket and its line are stored, and the ticket list's query finds it.
+    <Fact>
+    Public Sub HeldTicketIsStoredWithItsLinesAndListedToday()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, 0, 0)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName) VALUES (5, 'Ann', 'Lee', 'Ann Lee')")
+            Using f As New PointOfSale2.CheckoutForm()
+                f.ClientId = 5
+                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
+                f.ItemAdapter.Fill(f.SolvaRex)
+                Dim txn As DataRowView = CType(f.TxnBindingSource.AddNew(), DataRowView)
+                txn("Client_ID") = 5 : txn("Amount") = 40D : txn("Department") = "" : txn("Points") = 0D : txn("TicketNumber") = "0"
+                f.PosTab._selectedKind = 0
+                f.PosTab._selectedItemId = 7
+                f.PosTab.tbPrice.Text = "40"
+                f.PosTab.tbQTY.Text = "1"
+                f.PosTab.ItemDesc.Text = "Cut"
+                CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+                f.TxnBindingSource.EndEdit()
+                Utilities.AppointmentUtilities.SaveTransaction(f.SolvaRex, 0)
+            End Using
+            Dim held As Integer = Utilities.AppointmentUtilities.LastTxnId
+            Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM TicketsLine WHERE TxnID = " & held & " AND Description = 'Cut' AND Amount = 40"))
+            Using l As New TicketManagement.TicketListForm()
+                l.ReloadTickets()
+                Assert.Equal(1, l.SolvaRex.Tokens.Rows.Count)
+                Assert.Equal(held, CInt(l.SolvaRex.Tokens.Rows(0)("TicketNbr")))
+            End Using
+        End Using
+    End Sub
 End Class
