@@ -142,12 +142,12 @@ Public Class GiftCertificateTests
             Dim sold As DataRow
             Using g As New App.PrePaySales.PrePaySalesForm
                 g._selectedClientId = 1
-                g.Show()
-                CType(Member(g, "PrePaid_NumberTextBox"), TextBox).Text = "P300"
-                CType(Member(g, "PrePayPriceTextBox"), TextBox).Text = "120"
-                CType(Member(g, "ServiceQtyTextBox"), TextBox).Text = "4"
-                Handler(g, "OKButton_Click")
-                Assert.Equal(DialogResult.OK, g.DialogResult)
+                Assert.Equal(DialogResult.OK, RunModal(g, Sub(x)
+                                                             CType(Member(g, "PrePaid_NumberTextBox"), TextBox).Text = "P300"
+                                                             CType(Member(g, "PrePayPriceTextBox"), TextBox).Text = "120"
+                                                             CType(Member(g, "ServiceQtyTextBox"), TextBox).Text = "4"
+                                                             Handler(g, "OKButton_Click")
+                                                         End Sub))
                 sold = g.PrePaySales
             End Using
             Dim cols = sold.Table.Columns.Cast(Of DataColumn).Where(Function(c) Not sold.IsNull(c)).ToArray()
@@ -160,6 +160,7 @@ Public Class GiftCertificateTests
                 Assert.Equal("P300", CType(Member(f, "tbPrePayNumber"), TextBox).Text)
                 Handler(f, "PrePaySalesDataGridView_SelectionChanged")
                 Assert.Equal("P300", f._selectedNumber)
+                Application.DoEvents() ' the list's pending messages run while it is open, not in the next test's dialog
                 f.Close()
             End Using
         End Using
