@@ -8894,7 +8894,7 @@ Partial Public Class SolvaRexDataSet
         Inherits TypedTable(Of CertChangeRow)
 
         Public Sub New()
-            Me.TableName = "Tkn"
+            Me.TableName = "Tokens"
             Me.BindColumns()
         End Sub
 

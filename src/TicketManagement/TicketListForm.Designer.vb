@@ -157,7 +157,7 @@ Partial Class TicketListForm
         '
         'TknBindingSource
         '
-        Me.TknBindingSource.DataMember = "Tkn"
+        Me.TknBindingSource.DataMember = "Tokens"
         Me.TknBindingSource.DataSource = Me.SolvaRex
         '
         'SolvaRex

@@ -99,7 +99,7 @@ Public Class TicketListForm
                 MsgBox("Fill TicketForm: " & ex.Message)
             End Try
         End If
-        TxnAdapter.Fill(SolvaRex, "Tkn")
+        TxnAdapter.Fill(SolvaRex, "Tokens")
         Dim uptickets As SolvaRexDataSet
         If AppState.IsQueued Then
             Try

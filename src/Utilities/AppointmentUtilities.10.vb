@@ -90,7 +90,7 @@ Partial Friend Module AppointmentUtilities
         Dim bldeitickets As New OleDbCommandBuilder(DAETickets)
         Dim dstickets As New SolvaRexDataSet
 
-        DAETickets.Fill(dstickets, "Tkn")
+        DAETickets.Fill(dstickets, "Tokens")
         If dstickets.Tokens.Rows.Count = 0 Then
             TicketNumber = 0
         End If
@@ -127,7 +127,7 @@ Partial Friend Module AppointmentUtilities
                 Sql += " and Txndate < #" & Format(TxnDate.AddSeconds(1), "MM/dd/yyyy HH:mm:ss") & "# "
                 dstickets = New SolvaRexDataSet
                 DAETickets = New OleDbDataAdapter(Sql, AppState.SecondaryConnection)
-                DAETickets.Fill(dstickets, "Tkn")
+                DAETickets.Fill(dstickets, "Tokens")
                 If dstickets.Tokens.Rows.Count > 0 Then
                     DR = dstickets.Tokens.Rows(dstickets.Tokens.Rows.Count - 1)
                     LastTxnId = DR.TxnID
