@@ -286,6 +286,10 @@ Partial Module AppointmentUtilities
         Dim sql As String = "Select *,TotalAmount as Amount from dbo.sale_Transaction where txntype_id in (1,2,3,4,5) and AddDate >=#" & Format(saleDate, "MM/dd/yyyy") & "# and AddDate < #" & Format(saleDate.AddDays(1), "MM/dd/yyyy") & "# order by AddDate "
         txnAdapter = New OleDb.OleDbDataAdapter(sql, Session.AppState.SecondaryConnection)
         txnAdapter.Fill(txnData, "Txn")
+        ' The day's drawer row (written by the starting-cash form) comes with the day: the drawer close reads it here.
+        txnAdapter = New OleDb.OleDbDataAdapter("SELECT * FROM CashDrawerMgt WHERE EodDate = ?", Session.AppState.SecondaryConnection)
+        txnAdapter.SelectCommand.Parameters.AddWithValue("EodDate", saleDate.Date)
+        txnAdapter.Fill(txnData, "CashDrawerMgt")
         Return txnData
     End Function
 

@@ -21,6 +21,25 @@ Public Class CashDrawerTests
     End Sub
 
     <Fact>
+    Public Sub CashRegisterStatusShowsAClosedDayWithItsStartingCashAndTheReopenButton()
+        Using db As New TestDatabase()
+            Using f As New CashDrawer.CashDrawerForm()
+                f.PreviousAmount = 150.0
+                f.OpenDate = Today
+                RunModal(f, Sub() f.OK_Button.PerformClick())
+            End Using
+            db.Scalar("UPDATE CashDrawerMgt SET IsComplete = -1")
+            Using f As New CashDrawer3.CashDrawerCloseForm()
+                f.DateTimePicker1.Value = Today
+                f.IsReviewOnly = True
+                f.Show()
+                Assert.Equal(150D, CDec(f.OpenAmountTextBox.Text))
+                Assert.True(f.Button1.Visible)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OnAccountCardPaymentDeclinedByTheProcessorIsNotTaken()
         Using db As New TestDatabase()
             Session.AppState.IsSaved = True
