@@ -248,27 +248,12 @@ CREATE TABLE Certificate (
 CREATE TABLE CertPrepaidBuys (
   certprepaidbuy_id INTEGER PRIMARY KEY AUTOINCREMENT
 );
-CREATE TABLE CertQuery (
-  CertID TEXT COLLATE NOCASE PRIMARY KEY,
-  Client_ID INT,
-  ClientName TEXT COLLATE NOCASE,
-  CardNumber TEXT COLLATE NOCASE,
-  Notes TEXT COLLATE NOCASE,
-  ExpirationDate DATETIME,
-  OrigAmount DOUBLE,
-  Redeemed CURRENCY,
-  Balance CURRENCY,
-  CreateDate DATETIME,
-  TransNum TEXT COLLATE NOCASE,
-  Expr2 TEXT COLLATE NOCASE,
-  Expr1 TEXT COLLATE NOCASE,
-  Purchase DOUBLE,
-  Amount CURRENCY,
-  Description TEXT COLLATE NOCASE,
-  OrigQty INT,
-  PrePaidQty INT,
-  Service_ID INT
-);
+CREATE VIEW CertQuery AS SELECT g.Cert_ID AS CertID, g.Cert_ID AS TransNum, g.Client_ID, c.Fname, c.Lname,
+  c.Lname || ', ' || c.Fname AS ClientName, g.CardNumber, g.Notes, g.CreateDate, g.ExpirationDate, g.OrigAmount,
+  g.OrigAmount AS Amount, g.Service_ID, g.Qty AS OrigQty, g.Qty AS PrePaidQty, IFNULL(SUM(t.Purchase), 0) AS Purchase,
+  IFNULL(SUM(t.Redeemed), 0) AS Redeemed, IFNULL(SUM(t.Purchase - t.Redeemed), 0) AS Balance
+  FROM (GiftCerts g LEFT JOIN Client c ON g.Client_ID = c.Client_ID) LEFT JOIN Transactions t ON g.Cert_ID = t.IDAddress
+  GROUP BY g.Cert_ID;
 CREATE TABLE CertTran (
   CertTranID INTEGER PRIMARY KEY AUTOINCREMENT,
   TypeID INT,
@@ -1208,10 +1193,14 @@ CREATE TABLE RetailCategory (
   RetailCategory_UID INTEGER PRIMARY KEY AUTOINCREMENT,
   RetailCategory TEXT COLLATE NOCASE
 );
-CREATE TABLE sale_GiftCertificate (
-  Status TEXT COLLATE NOCASE,
-  Certificate_Number TEXT COLLATE NOCASE
-);
+CREATE VIEW sale_GiftCertificate AS SELECT g.Cert_ID AS GiftCert_ID, CAST(g.Cert_ID AS TEXT) AS CertID,
+  CAST(g.Cert_ID AS TEXT) AS TransNum, 0 AS Status, g.CardNumber AS Certificate_Number, g.CardNumber, g.Client_ID, c.Fname,
+  c.Lname, g.Notes, g.CreateDate, g.ExpirationDate AS ExpireDate, g.ExpirationDate, g.OrigAmount, g.OrigAmount AS Amount,
+  (SELECT IFNULL(SUM(t.Purchase - t.Redeemed), 0) FROM Transactions t WHERE t.IDAddress = g.Cert_ID) AS TotalAmount,
+  g.Service_ID AS SaleItemComp_ID, g.Service_ID FROM GiftCerts g LEFT JOIN Client c ON g.Client_ID = c.Client_ID;
+CREATE VIEW UnifiedTransV201 AS SELECT t.IDX AS TransID, t.IDAddress AS TransNum, t.TxnDate, t.Purchase, t.Redeemed,
+  t.Purchase - t.Redeemed AS Amount, IFNULL(c.Fname, '') AS Fname, IFNULL(c.Lname, '') AS Lname
+  FROM (Transactions t LEFT JOIN GiftCerts g ON t.IDAddress = g.Cert_ID) LEFT JOIN Client c ON g.Client_ID = c.Client_ID;
 CREATE TABLE sale_Transaction (
   Amount CURRENCY,
   SIType_ID INT,
@@ -1816,9 +1805,6 @@ CREATE TABLE tx_Transaction (
   mTxnID INT,
   Descrip TEXT COLLATE NOCASE,
   Amount CURRENCY
-);
-CREATE TABLE UnifiedTransV201 (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE Updates (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,

@@ -61,7 +61,7 @@ Public Class CertQueryForm
         Dim da As New OleDbDataAdapter(sql, dbconn)
         ' Emptied first so rows merged from LoadRecordsForClient do not stay in the table.
         vouch.Transactions.Clear()
-        da.Fill(vouch, "UnifiedTransV201")
+        da.Fill(vouch, "Transactions")
         sql = "SELECT * FROM CertQuery WHERE TransNum=" & id
         da = New OleDbDataAdapter(sql, dbconn)
         vouch.CertQuery.Clear()

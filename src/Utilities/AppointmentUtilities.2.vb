@@ -514,7 +514,7 @@ Partial Module AppointmentUtilities
         certAdapter = New OleDb.OleDbDataAdapter(sql, Session.AppState.SecondaryConnection)
         certData = New DataSet
         certAdapter.Fill(certData)
-        If certData.Tables.Count > 0 Then certData.Tables(0).TableName = "GiftCert"
+        If certData.Tables.Count > 0 Then certData.Tables(0).TableName = "CertQuery"
 
         ' Merging into the typed set keeps its schema. Columns it does not define are dropped by
         ' MissingSchemaAction.Ignore.
@@ -529,14 +529,14 @@ Partial Module AppointmentUtilities
         Dim result As SolvaRex.SolvaRexDataSet
         If Session.AppState.SecondaryConnection.State <> 1 Then Session.AppState.SecondaryConnection.Open()
         result = New SolvaRex.SolvaRexDataSet
-        Dim sql As String = "Select * from dbo.sale_GiftCertificate where "
+        Dim sql As String = "Select * from dbo.sale_GiftCertificate"
         If clientId <> 0 Then
-            sql = sql & "Client_ID = " & clientId
+            sql = sql & " where Client_ID = " & clientId
         End If
         certAdapter = New OleDb.OleDbDataAdapter(sql, Session.AppState.SecondaryConnection)
         certData = New DataSet
         certAdapter.Fill(certData)
-        If certData.Tables.Count > 0 Then certData.Tables(0).TableName = "GiftCert"
+        If certData.Tables.Count > 0 Then certData.Tables(0).TableName = "CertQuery"
 
         ' Merged the same way as LoadTodaysRecords, but without the expiry filter.
         result.Merge(certData.Tables(0), True, MissingSchemaAction.Ignore)

@@ -101,6 +101,26 @@ Public Class GiftCertificateTests
     End Sub
 
     <Fact>
+    Public Sub GiftCardReceiptListsTheCertificatesAndPrintsTheChosenOneWithItsTransactions()
+        Using db As New TestDatabase()
+            AddCertificate()
+            Using f As New GiftCardReceipts.CertQueryForm
+                f.Show()
+                Dim list As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("CertQuery")
+                Assert.Equal("Ann Lee 50 1", String.Join(" ", list.Rows(0)("Fname"), list.Rows(0)("Lname"), CDec(list.Rows(0)("Amount")), list.Rows(0)("TransNum")))
+                Dim receipt = CType(Member(f, "GiftCardReceipt"), C1.C1Report.C1Report)
+                receipt.Document.PrintController = New Drawing.Printing.PreviewPrintController()
+                Handler(f, "Button1_Click")
+                Assert.Equal(30D, CDec(CType(receipt.DataSource.Recordset, DataTable).Rows(0)("Balance")))
+                Dim lines = CType(receipt.Fields("Transactions").Subreport.DataSource.Recordset, DataTable).Rows.Cast(Of DataRow)()
+                Assert.Equal({"Ann Lee", "Ann Lee"}, lines.Select(Function(r) CStr(r("Description"))).ToArray())
+                Assert.Equal(30D, CDec(lines.First()("Balance")))
+                f.Close()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PrepaidRedemptionAcceptsACardWithUnitsLeftAndRefusesAnExpiredOne()
         Using db As New TestDatabase()
             Insert("INSERT INTO Client (Fname, Lname) VALUES (?, ?)", "Ann", "Lee")
