@@ -428,6 +428,13 @@ CREATE TABLE ClientType (
 CREATE TABLE Cloud_Certificates (
   Trans TEXT COLLATE NOCASE
 );
+CREATE TABLE ConvDelGiftCert (
+  TIMESTAMP DATETIME,
+  Emp_ID INT,
+  Client_ID INT,
+  SerialNum TEXT COLLATE NOCASE,
+  Amount CURRENCY
+);
 CREATE TABLE COID (
   COIDL_VisitID INT
 );
@@ -1671,7 +1678,8 @@ CREATE TABLE Transactions (
   Fname TEXT COLLATE NOCASE,
   Lname TEXT COLLATE NOCASE,
   PaymentType BOOLEAN,
-  TxnID INT
+  TxnID INT,
+  Status INT DEFAULT 0
 );
 CREATE TABLE TreatmentForm (
   TicketNbr TEXT COLLATE NOCASE

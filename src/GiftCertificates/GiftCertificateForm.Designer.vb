@@ -84,7 +84,7 @@ Partial Class GiftCertificateForm
         FnameLabel.Name = "FnameLabel"
         FnameLabel.Size = New System.Drawing.Size(67, 13)
         FnameLabel.TabIndex = 5
-        FnameLabel.Text = ""
+        FnameLabel.Text = "First Name:"
         '
         'LnameLabel
         '
@@ -94,7 +94,7 @@ Partial Class GiftCertificateForm
         LnameLabel.Name = "LnameLabel"
         LnameLabel.Size = New System.Drawing.Size(67, 13)
         LnameLabel.TabIndex = 6
-        LnameLabel.Text = ""
+        LnameLabel.Text = "Last Name:"
         '
         'EmpNameLabel
         '
@@ -104,7 +104,7 @@ Partial Class GiftCertificateForm
         EmpNameLabel.Name = "EmpNameLabel"
         EmpNameLabel.Size = New System.Drawing.Size(49, 13)
         EmpNameLabel.TabIndex = 8
-        EmpNameLabel.Text = ""
+        EmpNameLabel.Text = "Employee:"
         '
         'NotesLabel
         '
@@ -114,7 +114,7 @@ Partial Class GiftCertificateForm
         NotesLabel.Name = "NotesLabel"
         NotesLabel.Size = New System.Drawing.Size(44, 13)
         NotesLabel.TabIndex = 10
-        NotesLabel.Text = ""
+        NotesLabel.Text = "Notes:"
         '
         'CardNumberLabel
         '
@@ -124,7 +124,7 @@ Partial Class GiftCertificateForm
         CardNumberLabel.Name = "CardNumberLabel"
         CardNumberLabel.Size = New System.Drawing.Size(80, 13)
         CardNumberLabel.TabIndex = 12
-        CardNumberLabel.Text = ""
+        CardNumberLabel.Text = "Card Number:"
         '
         'CreateDateLabel
         '
@@ -134,7 +134,7 @@ Partial Class GiftCertificateForm
         CreateDateLabel.Name = "CreateDateLabel"
         CreateDateLabel.Size = New System.Drawing.Size(79, 13)
         CreateDateLabel.TabIndex = 14
-        CreateDateLabel.Text = ""
+        CreateDateLabel.Text = "Create Date:"
         '
         'ExpireDateLabel
         '
@@ -144,7 +144,7 @@ Partial Class GiftCertificateForm
         ExpireDateLabel.Name = "ExpireDateLabel"
         ExpireDateLabel.Size = New System.Drawing.Size(98, 13)
         ExpireDateLabel.TabIndex = 16
-        ExpireDateLabel.Text = ""
+        ExpireDateLabel.Text = "Expiration Date:"
         '
         'OleDbSelectCommand1
         '
@@ -206,7 +206,7 @@ Partial Class GiftCertificateForm
         DataGridViewCellStyle1.Format = ""
         DataGridViewCellStyle1.NullValue = Nothing
         Me.TxnDateDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle1
-        Me.TxnDateDataGridViewTextBoxColumn.HeaderText = ""
+        Me.TxnDateDataGridViewTextBoxColumn.HeaderText = "TxnDate"
         Me.TxnDateDataGridViewTextBoxColumn.Name = "TxnDateDataGridViewTextBoxColumn"
         Me.TxnDateDataGridViewTextBoxColumn.ReadOnly = True
         '
@@ -247,7 +247,7 @@ Partial Class GiftCertificateForm
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle4.NullValue = ""
         Me.PrePaidQty.DefaultCellStyle = DataGridViewCellStyle4
-        Me.PrePaidQty.HeaderText = ""
+        Me.PrePaidQty.HeaderText = "PrePaidQty"
         Me.PrePaidQty.Name = "PrePaidQty"
         Me.PrePaidQty.ReadOnly = True
         '
@@ -380,7 +380,7 @@ Partial Class GiftCertificateForm
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(149, 50)
         Me.Button1.TabIndex = 20
-        Me.Button1.Text = ""
+        Me.Button1.Text = "Change Expiration Date"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'GiftCertificateForm

@@ -669,7 +669,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitVars()
-            AddColumns(Me, "Amount", GetType(Decimal), "Balance", GetType(Decimal), "CardNumber", GetType(String), "CertID", GetType(String), "Client_ID", GetType(Integer), "Clientname", GetType(String), "CreateDate", GetType(Date), "Description", GetType(String), "ExpirationDate", GetType(Date), "Expr1", GetType(String), "Expr2", GetType(String), "Fname", GetType(String), "Lname", GetType(String), "Notes", GetType(String), "OrigAmount", GetType(Decimal), "OrigQty", GetType(Integer), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Service_ID", GetType(Integer), "TransNum", GetType(String))
+            AddColumns(Me, "Amount", GetType(Decimal), "Balance", GetType(Decimal), "CardNumber", GetType(String), "CertID", GetType(String), "Client_ID", GetType(Integer), "Clientname", GetType(String), "CreateDate", GetType(Date), "Description", GetType(String), "ExpirationDate", GetType(Date), "Expr1", GetType(String), "Expr2", GetType(String), "FirstName", GetType(String), "Fname", GetType(String), "LastName", GetType(String), "Lname", GetType(String), "Notes", GetType(String), "OrigAmount", GetType(Decimal), "OrigQty", GetType(Integer), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Service_ID", GetType(Integer), "TransNum", GetType(String))
         End Sub
 
         Public Overloads Sub AddCertQueryRow(ByVal row As CertificateDataRow)

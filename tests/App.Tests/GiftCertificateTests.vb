@@ -120,6 +120,34 @@ Public Class GiftCertificateTests
         End Using
     End Sub
 
+    ' As the search screen opens it: certificate id, client id, balance and card number.
+    <Fact>
+    Public Sub CertificateScreenShowsItsTransactionsChangesItsExpiryAndErasesIt()
+        Using db As New TestDatabase()
+            AddCertificate()
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            Try
+                Using f As New GiftCertificates.GiftCertificateForm
+                    f.GiftCertId = 1 : f.Quantity = 1 : f.Balance = 30 : f.ActionUser = "C100"
+                    f.Show()
+                    Assert.Equal(2, CType(Member(f, "SolvaRex"), DataSet).Tables("Transactions").Rows.Count)
+                    Assert.Equal("Current Balance: $30.00 Lee", f.Label1.Text & " " & f.LnameTextBox.Text)
+                    f.expiredate.Value = New Date(2030, 1, 31)
+                    Handler(f, "Button1_Click")
+                    Assert.Equal(New Date(2030, 1, 31), CDate(db.Scalar("SELECT ExpirationDate FROM GiftCerts WHERE Cert_ID = 1")))
+                    Using answer As Timer = AnswerDialogs()
+                        Handler(f, "DeleteGift_Click")
+                    End Using
+                End Using
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+            Assert.Equal(0L, CLng(db.Scalar("SELECT COUNT(*) FROM GiftCerts")) + CLng(db.Scalar("SELECT COUNT(*) FROM Transactions")))
+            Assert.Equal("C100|1|30", CStr(db.Scalar("SELECT SerialNum || '|' || Client_ID || '|' || Amount FROM ConvDelGiftCert")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrepaidRedemptionAcceptsACardWithUnitsLeftAndRefusesAnExpiredOne()
         Using db As New TestDatabase()
