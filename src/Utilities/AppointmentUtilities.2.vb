@@ -454,7 +454,7 @@ Partial Module AppointmentUtilities
         Dim result As Integer
 
         result = 0
-        certData = DataAccess.DatabaseHelper.FillPbDataSet("Select * from dbo.sale_GiftCertificate where Status = 0 AND Certificate_Number = '" & Replace(certificateNumber, "'", "''") & "'", "lu_Alert")
+        certData = DataAccess.DatabaseHelper.FillPbDataSet("Select * from dbo.sale_GiftCertificate where Status = 0 AND Certificate_Number = '" & Replace(certificateNumber, "'", "''") & "'", "GiftCerts")
         If certData.GiftCerts.Rows.Count > 0 Then
             result = certData.GiftCerts.Rows(0)("GiftCert_ID")
         End If

@@ -148,6 +148,17 @@ Public Class GiftCertificateTests
         End Using
     End Sub
 
+    ' What the tender screen reads for a scanned card number: the certificate and its balance.
+    <Fact>
+    Public Sub ScannedCardNumberFindsTheCertificateAndItsBalance()
+        Using db As New TestDatabase()
+            AddCertificate()
+            Assert.Equal(1, Utilities.AppointmentUtilities.GetGiftCertValue("C100"))
+            Assert.Equal(30D, Utilities.AppointmentUtilities.GetAccountBalance("C100"))
+            Assert.Equal(0, Utilities.AppointmentUtilities.GetGiftCertValue("C999"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrepaidRedemptionAcceptsACardWithUnitsLeftAndRefusesAnExpiredOne()
         Using db As New TestDatabase()
