@@ -1202,9 +1202,9 @@ CREATE TABLE RetailCategory (
 );
 CREATE VIEW sale_GiftCertificate AS SELECT g.Cert_ID AS GiftCert_ID, CAST(g.Cert_ID AS TEXT) AS CertID,
   CAST(g.Cert_ID AS TEXT) AS TransNum, 0 AS Status, g.CardNumber AS Certificate_Number, g.CardNumber, g.Client_ID, c.Fname,
-  c.Lname, g.Notes, g.CreateDate, g.ExpirationDate AS ExpireDate, g.ExpirationDate, g.OrigAmount, g.OrigAmount AS Amount,
+  c.Lname, IFNULL(g.Notes, '') AS Notes, g.CreateDate, g.ExpirationDate AS ExpireDate, g.ExpirationDate, g.OrigAmount, g.OrigAmount AS Amount,
   (SELECT IFNULL(SUM(t.Purchase - t.Redeemed), 0) FROM Transactions t WHERE t.IDAddress = g.Cert_ID) AS TotalAmount,
-  g.Service_ID AS SaleItemComp_ID, g.Service_ID FROM GiftCerts g LEFT JOIN Client c ON g.Client_ID = c.Client_ID;
+  IFNULL(g.Service_ID, 0) AS SaleItemComp_ID, g.Service_ID FROM GiftCerts g LEFT JOIN Client c ON g.Client_ID = c.Client_ID;
 CREATE VIEW UnifiedTransV201 AS SELECT t.IDX AS TransID, t.IDAddress AS TransNum, t.TxnDate, t.Purchase, t.Redeemed,
   t.Purchase - t.Redeemed AS Amount, IFNULL(c.Fname, '') AS Fname, IFNULL(c.Lname, '') AS Lname
   FROM (Transactions t LEFT JOIN GiftCerts g ON t.IDAddress = g.Cert_ID) LEFT JOIN Client c ON g.Client_ID = c.Client_ID;
