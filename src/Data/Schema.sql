@@ -248,27 +248,12 @@ CREATE TABLE Certificate (
 CREATE TABLE CertPrepaidBuys (
   certprepaidbuy_id INTEGER PRIMARY KEY AUTOINCREMENT
 );
-CREATE TABLE CertQuery (
-  CertID TEXT COLLATE NOCASE PRIMARY KEY,
-  Client_ID INT,
-  ClientName TEXT COLLATE NOCASE,
-  CardNumber TEXT COLLATE NOCASE,
-  Notes TEXT COLLATE NOCASE,
-  ExpirationDate DATETIME,
-  OrigAmount DOUBLE,
-  Redeemed CURRENCY,
-  Balance CURRENCY,
-  CreateDate DATETIME,
-  TransNum TEXT COLLATE NOCASE,
-  Expr2 TEXT COLLATE NOCASE,
-  Expr1 TEXT COLLATE NOCASE,
-  Purchase DOUBLE,
-  Amount CURRENCY,
-  Description TEXT COLLATE NOCASE,
-  OrigQty INT,
-  PrePaidQty INT,
-  Service_ID INT
-);
+CREATE VIEW CertQuery AS SELECT g.Cert_ID AS CertID, g.Cert_ID AS TransNum, g.Client_ID, c.Fname, c.Lname,
+  c.Lname || ', ' || c.Fname AS ClientName, g.CardNumber, g.Notes, g.CreateDate, g.ExpirationDate, g.OrigAmount,
+  g.OrigAmount AS Amount, g.Service_ID, g.Qty AS OrigQty, g.Qty AS PrePaidQty, IFNULL(SUM(t.Purchase), 0) AS Purchase,
+  IFNULL(SUM(t.Redeemed), 0) AS Redeemed, IFNULL(SUM(t.Purchase - t.Redeemed), 0) AS Balance
+  FROM (GiftCerts g LEFT JOIN Client c ON g.Client_ID = c.Client_ID) LEFT JOIN Transactions t ON g.Cert_ID = t.IDAddress
+  GROUP BY g.Cert_ID;
 CREATE TABLE CertTran (
   CertTranID INTEGER PRIMARY KEY AUTOINCREMENT,
   TypeID INT,
@@ -442,6 +427,13 @@ CREATE TABLE ClientType (
 );
 CREATE TABLE Cloud_Certificates (
   Trans TEXT COLLATE NOCASE
+);
+CREATE TABLE ConvDelGiftCert (
+  TIMESTAMP DATETIME,
+  Emp_ID INT,
+  Client_ID INT,
+  SerialNum TEXT COLLATE NOCASE,
+  Amount CURRENCY
 );
 CREATE TABLE COID (
   COIDL_VisitID INT
@@ -1198,10 +1190,14 @@ CREATE TABLE RetailCategory (
   RetailCategory_UID INTEGER PRIMARY KEY AUTOINCREMENT,
   RetailCategory TEXT COLLATE NOCASE
 );
-CREATE TABLE sale_GiftCertificate (
-  Status TEXT COLLATE NOCASE,
-  Certificate_Number TEXT COLLATE NOCASE
-);
+CREATE VIEW sale_GiftCertificate AS SELECT g.Cert_ID AS GiftCert_ID, CAST(g.Cert_ID AS TEXT) AS CertID,
+  CAST(g.Cert_ID AS TEXT) AS TransNum, 0 AS Status, g.CardNumber AS Certificate_Number, g.CardNumber, g.Client_ID, c.Fname,
+  c.Lname, IFNULL(g.Notes, '') AS Notes, g.CreateDate, g.ExpirationDate AS ExpireDate, g.ExpirationDate, g.OrigAmount, g.OrigAmount AS Amount,
+  (SELECT IFNULL(SUM(t.Purchase - t.Redeemed), 0) FROM Transactions t WHERE t.IDAddress = g.Cert_ID) AS TotalAmount,
+  IFNULL(g.Service_ID, 0) AS SaleItemComp_ID, g.Service_ID FROM GiftCerts g LEFT JOIN Client c ON g.Client_ID = c.Client_ID;
+CREATE VIEW UnifiedTransV201 AS SELECT t.IDX AS TransID, t.IDAddress AS TransNum, t.TxnDate, t.Purchase, t.Redeemed,
+  t.Purchase - t.Redeemed AS Amount, IFNULL(c.Fname, '') AS Fname, IFNULL(c.Lname, '') AS Lname
+  FROM (Transactions t LEFT JOIN GiftCerts g ON t.IDAddress = g.Cert_ID) LEFT JOIN Client c ON g.Client_ID = c.Client_ID;
 CREATE TABLE sale_Transaction (
   Amount CURRENCY,
   SIType_ID INT,
@@ -1693,7 +1689,8 @@ CREATE TABLE Transactions (
   Fname TEXT COLLATE NOCASE,
   Lname TEXT COLLATE NOCASE,
   PaymentType BOOLEAN,
-  TxnID INT
+  TxnID INT,
+  Status INT DEFAULT 0
 );
 CREATE TABLE TreatmentForm (
   TicketNbr TEXT COLLATE NOCASE
@@ -1827,9 +1824,6 @@ CREATE TABLE tx_Transaction (
   mTxnID INT,
   Descrip TEXT COLLATE NOCASE,
   Amount CURRENCY
-);
-CREATE TABLE UnifiedTransV201 (
-  ID INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE Updates (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,

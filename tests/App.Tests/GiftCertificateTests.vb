@@ -101,6 +101,65 @@ Public Class GiftCertificateTests
     End Sub
 
     <Fact>
+    Public Sub GiftCardReceiptListsTheCertificatesAndPrintsTheChosenOneWithItsTransactions()
+        Using db As New TestDatabase()
+            AddCertificate()
+            Using f As New GiftCardReceipts.CertQueryForm
+                f.Show()
+                Dim list As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("CertQuery")
+                Assert.Equal("Ann Lee 50 1", String.Join(" ", list.Rows(0)("Fname"), list.Rows(0)("Lname"), CDec(list.Rows(0)("Amount")), list.Rows(0)("TransNum")))
+                Dim receipt = CType(Member(f, "GiftCardReceipt"), C1.C1Report.C1Report)
+                receipt.Document.PrintController = New Drawing.Printing.PreviewPrintController()
+                Handler(f, "Button1_Click")
+                Assert.Equal(30D, CDec(CType(receipt.DataSource.Recordset, DataTable).Rows(0)("Balance")))
+                Dim lines = CType(receipt.Fields("Transactions").Subreport.DataSource.Recordset, DataTable).Rows.Cast(Of DataRow)()
+                Assert.Equal({"Ann Lee", "Ann Lee"}, lines.Select(Function(r) CStr(r("Description"))).ToArray())
+                Assert.Equal(30D, CDec(lines.First()("Balance")))
+                f.Close()
+            End Using
+        End Using
+    End Sub
+
+    ' As the search screen opens it: certificate id, client id, balance and card number.
+    <Fact>
+    Public Sub CertificateScreenShowsItsTransactionsChangesItsExpiryAndErasesIt()
+        Using db As New TestDatabase()
+            AddCertificate()
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            Try
+                Using f As New GiftCertificates.GiftCertificateForm
+                    f.GiftCertId = 1 : f.Quantity = 1 : f.Balance = 30 : f.ActionUser = "C100"
+                    f.Show()
+                    Assert.Equal(2, CType(Member(f, "SolvaRex"), DataSet).Tables("Transactions").Rows.Count)
+                    Assert.Equal("Current Balance: $30.00 Lee", f.Label1.Text & " " & f.LnameTextBox.Text)
+                    f.expiredate.Value = New Date(2030, 1, 31)
+                    Handler(f, "Button1_Click")
+                    Assert.Equal(New Date(2030, 1, 31), CDate(db.Scalar("SELECT ExpirationDate FROM GiftCerts WHERE Cert_ID = 1")))
+                    Using answer As Timer = AnswerDialogs()
+                        Handler(f, "DeleteGift_Click")
+                    End Using
+                End Using
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+            Assert.Equal(0L, CLng(db.Scalar("SELECT COUNT(*) FROM GiftCerts")) + CLng(db.Scalar("SELECT COUNT(*) FROM Transactions")))
+            Assert.Equal("C100|1|30", CStr(db.Scalar("SELECT SerialNum || '|' || Client_ID || '|' || Amount FROM ConvDelGiftCert")))
+        End Using
+    End Sub
+
+    ' What the tender screen reads for a scanned card number: the certificate and its balance.
+    <Fact>
+    Public Sub ScannedCardNumberFindsTheCertificateAndItsBalance()
+        Using db As New TestDatabase()
+            AddCertificate()
+            Assert.Equal(1, Utilities.AppointmentUtilities.GetGiftCertValue("C100"))
+            Assert.Equal(30D, Utilities.AppointmentUtilities.GetAccountBalance("C100"))
+            Assert.Equal(0, Utilities.AppointmentUtilities.GetGiftCertValue("C999"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PrepaidRedemptionAcceptsACardWithUnitsLeftAndRefusesAnExpiredOne()
         Using db As New TestDatabase()
             Insert("INSERT INTO Client (Fname, Lname) VALUES (?, ?)", "Ann", "Lee")
