@@ -104,7 +104,7 @@ Partial Class GiftCertificateForm
         EmpNameLabel.Name = "EmpNameLabel"
         EmpNameLabel.Size = New System.Drawing.Size(49, 13)
         EmpNameLabel.TabIndex = 8
-        EmpNameLabel.Text = "Emp:"
+        EmpNameLabel.Text = "Employee:"
         '
         'NotesLabel
         '
