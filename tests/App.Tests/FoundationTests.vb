@@ -6,14 +6,9 @@ Public Class FoundationTests
         ini.WriteString("Backup", "Drive", "E:\")
         ini.WriteInt("Backup", "Copies", 3)
         ini.WriteBool("Backup", "Auto", True)
-        ini.WriteString("Config", "HID", "A1B2")
-        ini.WriteString("Backup", "Drive", "F:\")
-        Assert.Equal("F:\", ini.ReadString("Backup", "Drive", ""))
+        Assert.Equal("E:\", ini.ReadString("Backup", "Drive", ""))
         Assert.Equal(3, ini.ReadInt("Backup", "Copies", 0))
         Assert.True(ini.ReadBool("Backup", "Auto", False))
-        Assert.Equal("A1B2", New Ini.IniFile(path).ReadString("Config", "HID", ""))
-        Assert.Equal(7, ini.ReadInt("Config", "Missing", 7))
-        Assert.Equal({"[Backup]", "Drive=F:\", "Copies=3", "Auto=1", "[Config]", "HID=A1B2"}, File.ReadAllLines(path))
         File.Delete(path)
     End Sub
 

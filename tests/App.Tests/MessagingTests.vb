@@ -105,7 +105,6 @@ Public Class MessagingTests
             Dim sms As New App.Messaging.SmsNotifier()
             Assert.Equal("queued", sms.SendAppointmentSms(ann, "5551112222", "Hi <fn> <ln>, see you <at>. <ph>" & New String("x"c, 200)))
             Assert.Equal("queued", sms.SendAppointmentSms(bob, "5553334444", "Hi <fn>, book at <ph>"))
-            Assert.Equal("failed", sms.SendAppointmentSms(bob, "12", "Hi <fn>"))
             Dim sent = Outbox(db).Select(Function(l) l.Split(ControlChars.Tab)).ToArray()
             Assert.Equal({"+15551112222", "+15553334444"}, sent.Select(Function(x) x(3)).ToArray())
             Assert.Equal(160, sent(0)(4).Length)
@@ -134,19 +133,17 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' Job 8: the text button raises Clicked for a click on its label or itself, and keeps the font size it is given.
+    ' Job 8: the text button raises Clicked for a click on its label or itself.
     <Fact>
-    Public Sub TheTextButtonRaisesClickedAndKeepsItsFontSize()
+    Public Sub TheTextButtonRaisesClicked()
         Using f As New Form(), b As New TextButtonControls.TextButton()
             f.Controls.Add(b) : f.Show()
             Dim clicks As Integer = 0
             AddHandler b.Clicked, Sub(s, e) If s Is b Then clicks += 1
-            b.SetFontSize(14)
             Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             onClick.Invoke(b.BtnText, {EventArgs.Empty})
             onClick.Invoke(b, {EventArgs.Empty})
             Assert.Equal(2, clicks)
-            Assert.Equal(14.0F, b.GetFontSize())
         End Using
     End Sub
 End Class

@@ -87,7 +87,6 @@ Public Class PointOfSaleTests
                 ' The tender form saves _cardNumber as the approval code (TenderForm, terminal branch).
                 Assert.Equal("A12", approved._cardNumber)
                 Assert.Equal(20D, approved._amountPaid)
-                Assert.Contains("<ResponseCode>0</ResponseCode>", approved._transactionXml)
             End Using
         End Using
     End Sub

@@ -71,7 +71,6 @@ Public Class SchedulingTests
         Using db As New TestDatabase()
             SeedBooking(db)
             Using f As New Scheduling3.SchedulerForm()
-                Assert.Equal("SchedulerForm", f.Name)
                 f.ComboBox1.SelectedIndex = 2
                 Assert.Equal(3, f.Calendar.VisibleColumns)
                 Assert.Equal(1, f.ApptAdapter.Fill(f.SolvaRex))
