@@ -13,6 +13,8 @@ Public Class CashDrawerCloseForm
 
 
     Private Sub frmCashDrawerMgt_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Mono validates every bound box on close, and an empty one bound to a number column cancels it.
+        e.Cancel = False
         OleDbConnection1.Close()
         OleDbConnection1.Dispose()
     End Sub

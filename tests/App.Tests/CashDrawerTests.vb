@@ -32,9 +32,11 @@ Public Class CashDrawerTests
             Using f As New CashDrawer3.CashDrawerCloseForm()
                 f.DateTimePicker1.Value = Today
                 f.IsReviewOnly = True
-                f.Show()
-                Assert.Equal(150D, CDec(f.OpenAmountTextBox.Text))
-                Assert.True(f.Button1.Visible)
+                RunModal(f, Sub()
+                                Assert.Equal(150D, CDec(f.OpenAmountTextBox.Text))
+                                Assert.True(f.Button1.Visible)
+                            End Sub)
+                Assert.False(f.Visible)
             End Using
         End Using
     End Sub
