@@ -146,6 +146,10 @@ Public Class CashDrawerForm
     Private Sub ReasonTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReasonTextBox.TextChanged
         Enable_Update()
     End Sub
+    Private Sub CashDrawerForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Mono validates every bound box on close, and an empty one bound to a number column cancels it.
+        e.Cancel = False
+    End Sub
     Private Sub CashDrawer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If AppointmentUtilities.CheckScreenAccess("SplashScreen1", Nothing) = False Then Me.Close() : Exit Sub
         ' The select returns only the newest CashDrawer row (TOP 1 by cid), and the fill runs
