@@ -153,6 +153,19 @@ Public Class ClientTests
     End Sub
 
     <Fact>
+    Public Sub LoyaltySearchFindsTheClientOfACard()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName, Loyalty) VALUES (5, 'Ann', 'Lee', 'Ann Lee', 'a0001')")
+            Using f As New cu.LoyaltySearchForm()
+                f.Show()
+                f.CodeTextBox.Text = "a0001"
+                f.OK_Button.PerformClick()
+                Assert.Equal(5, f.ixz)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PointAdjustmentStoresAndHandsBackTheNewBalance()
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, PointBalance) VALUES (5, 'Ann', 'Lee', 10)")

@@ -177,6 +177,24 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ClientListPreviewShowsTheClientsItIsGiven()
+        Dim data As New SolvaRex.SolvaRexDataSet
+        Dim clients As DataTable = data.Tables("Client")
+        Dim row As DataRow = clients.NewRow()
+        row("Lname") = "Lee"
+        clients.Rows.Add(row)
+        Using f As New ClientReports2.ReportPreviewForm
+            f.ClientData = data
+            f.Remarks = "Selected Period 2024-Jan-01 To 2024-Jan-31"
+            f.Show()
+            Dim text As String = Rendered(CType(CType(Member(f, "C1PrintPreviewControl1"), C1.Win.C1Preview.C1PrintPreviewControl).Document, C1.C1Report.C1Report))
+            Assert.Contains("Lee", text)
+            Assert.Contains("Selected Period 2024-Jan-01 To 2024-Jan-31", text)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ClientQuickListRunsForTheClientsFirstInTheRange()
         Using db As New TestDatabase()
             Dim add As String = "INSERT INTO Client (Fname, Lname, FirstInDate) VALUES (?, ?, ?)"
