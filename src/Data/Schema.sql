@@ -646,7 +646,7 @@ CREATE TABLE Employee (
   Voidtxn BOOLEAN,
   show BOOLEAN,
   Account DOUBLE,
-  Active BOOLEAN,
+  Active BOOLEAN DEFAULT -1,
   EmpFullName TEXT COLLATE NOCASE,
   Software BOOLEAN,
   Attendance TEXT COLLATE NOCASE,
