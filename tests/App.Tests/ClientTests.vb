@@ -117,7 +117,7 @@ Public Class ClientTests
             db.Scalar("INSERT INTO Txn (TxnID, Client_ID, Txndate, AmountTendered) VALUES (1, 5, '2024-03-01 10:00:00', 30)")
             db.Scalar("INSERT INTO Txn (TxnID, Client_ID, Txndate, AmountTendered) VALUES (2, 5, '2024-04-01 10:00:00', 20)")
             Using f As New ClientManagement.ClientForm()
-                f.Show()
+                f.Show() : Application.DoEvents()
                 Dim rows As Integer = -1
                 Dim t As New Timer With {.Interval = 50}
                 AddHandler t.Tick, Sub()
