@@ -114,7 +114,7 @@ Public Class GiftCertificateTests
                 Assert.Equal(30D, CDec(CType(receipt.DataSource.Recordset, DataTable).Rows(0)("Balance")))
                 Dim lines = CType(receipt.Fields("Transactions").Subreport.DataSource.Recordset, DataTable).Rows.Cast(Of DataRow)()
                 Assert.Equal({"Ann Lee", "Ann Lee"}, lines.Select(Function(r) CStr(r("Description"))).ToArray())
-                Assert.Equal(30D, CDec(lines.First()("Balance")))
+                Assert.Equal({30D, 50D}, lines.Select(Function(r) CDec(r("Balance"))).ToArray())
                 f.Close()
             End Using
         End Using
@@ -309,6 +309,28 @@ Public Class GiftCertificateTests
             Finally
                 Threading.Thread.CurrentThread.CurrentCulture = culture
             End Try
+        End Using
+    End Sub
+
+    ' Job 7: an unused prepaid (no sale order, no package) is deleted from the list.
+    <Fact>
+    Public Sub UnusedPrepaidIsDeletedFromTheList()
+        Using db As New TestDatabase()
+            Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate, LastDate) VALUES (?, ?, ?)", "P1", Today.AddDays(10), Today)
+            Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate, LastDate) VALUES (?, ?, ?)", "P2", Today.AddDays(60), Today)
+            Using f As New PrePayManagement.PrePayForm
+                f.Show()
+                Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)
+                bs.Position = 1
+                Assert.True(CType(Member(f, "btnDelete"), Button).Visible)
+                Application.DoEvents() ' the list's pending messages run before the question, as they have when a person clicks
+                Using answer As Timer = AnswerDialogs()
+                    Handler(f, "btnDelete_Click")
+                End Using
+                Assert.Equal("P1", String.Join(",", bs.List.Cast(Of DataRowView).Select(Function(r) CStr(r("PrePay_Number")))))
+                f.Close()
+            End Using
+            Assert.Equal("P1", CStr(db.Scalar("SELECT group_concat(PrePay_Number) FROM PrePaySales")))
         End Using
     End Sub
 End Class
