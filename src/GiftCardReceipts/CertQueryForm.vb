@@ -57,7 +57,7 @@ Public Class CertQueryForm
         vouch.Merge(AppointmentUtilities.LoadRecordsForClient(id))
         Dim sql As String = "SELECT * FROM UnifiedTransV201"
         sql = sql & " WHERE TransNum=" & id
-        sql &= " ORDER BY TransID"
+        sql &= " ORDER BY TransID DESC"
         Dim da As New OleDbDataAdapter(sql, dbconn)
         ' Emptied first so rows merged from LoadRecordsForClient do not stay in the table.
         vouch.Transactions.Clear()
@@ -76,8 +76,8 @@ Public Class CertQueryForm
         Next
         For Each appts As SolvaRexDataSet.ValroLixRow In vouch.Transactions.Rows
             appts.Description = appts.Fname & " " & appts.Lname
-            ' The balance is set before subtracting, so each row shows what was left before it.
-            ' For example, amounts 50 and 20 give balances 70 and 20.
+            ' Newest first: the balance is set before subtracting, so each row shows what was left after it.
+            ' For example, a redemption of -20 after a purchase of 50 gives balances 30 and 50.
             appts.Balance = amt
             amt = amt - appts.Amount
         Next
