@@ -63,35 +63,35 @@ Public Class PrePayRenewalDialog
   Private Sub Get_PrePaySales(ByVal targ As Integer)
     Dim SqlStatement As String
     '
-    SqlStatement = "SELECT PP_Num, PP_Desc, Org_Units_Purchased, Balance_UsedUp, Unit_Price, Qty_Min_Balance, Last_Date, Expire_Date, Renewal "
-    SqlStatement = SqlStatement & "FROM PrePaySales WHERE PP_Num = NNN"
+    SqlStatement = "SELECT PrePaySales.*, Client.Fname, Client.Lname "
+    SqlStatement = SqlStatement & "FROM PrePaySales LEFT JOIN Client ON PrePaySales.Client_ID = Client.Client_ID "
     SqlStatement = SqlStatement & ""
-    SqlStatement = SqlStatement & "" & targ
+    SqlStatement = SqlStatement & "WHERE PrePaySales.PrePaySales_ID = " & targ
     '
     GetPrePayStatusAdapter.SelectCommand.CommandText = SqlStatement
     ' Cleared first so that row 0 can only be this prepayment.
     SolvaRex1.PrePaySales.Clear()
     Dim PrePayData As New SolvaRex.SolvaRexDataSet
-    GetPrePayStatusAdapter.Fill(PrePayData, "")
+    GetPrePayStatusAdapter.Fill(PrePayData, "PrePaySales")
     SolvaRex1.PrePaySales.Merge(PrePayData.PrePaySales)
     '
-    SqlStatement = ""
+    SqlStatement = "SELECT PrePaySales_ID, LastDate"
+    SqlStatement = SqlStatement & " FROM PrePaySales"
     SqlStatement = SqlStatement & ""
     SqlStatement = SqlStatement & ""
-    SqlStatement = SqlStatement & ""
-    SqlStatement = SqlStatement & "" & targ
+    SqlStatement = SqlStatement & " WHERE PrePaySales_ID = " & targ
     ' Cleared so that row 0 holds the second query's result.
     PrePayData.Clear()
     GetPrePayStatusAdapter.SelectCommand.CommandText = SqlStatement
-    GetPrePayStatusAdapter.Fill(PrePayData, "")
+    GetPrePayStatusAdapter.Fill(PrePayData, "PrePaySales")
     If PrePayData.PrePaySales.Rows.Count > 0 Then
-      SolvaRex1.PrePaySales.Rows(0)("") = PrePayData.PrePaySales.Rows(0)("")
+      SolvaRex1.PrePaySales.Rows(0)("LastDate") = PrePayData.PrePaySales.Rows(0)("LastDate")
     ElseIf SolvaRex1.PrePaySales.Rows.Count > 0 Then
-      SolvaRex1.PrePaySales.Rows(0)("") = DBNull.Value
+      SolvaRex1.PrePaySales.Rows(0)("LastDate") = DBNull.Value
     End If
     NewPrice.Text = UnitPriceTextBox.Text
     NewQty.Text = ""
-    If NewPrice.Text.Length = 0 Then NewPrice.Text = ""
+    If NewPrice.Text.Length = 0 Then NewPrice.Text = "0"
     NewTotal.Text = Format(CDec(NewPrice.Text), "#,##0.00")
     NewQty.Focus()
   End Sub
