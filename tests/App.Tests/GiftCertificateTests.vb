@@ -226,7 +226,7 @@ Public Class GiftCertificateTests
     End Sub
 
     <Fact>
-    Public Sub PrepaidHistoryShowsTheRunningUnitsOfOnePackage()
+    Public Sub PrepaidHistoryShowsTheRunningUnitsOfOnePackageAndDeletesARedemption()
         Using db As New TestDatabase()
             Insert("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 5, 5, "Sale", Today.AddDays(-9))
             Insert("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 5, -2, "Redeem", Today.AddDays(-3))
@@ -236,8 +236,17 @@ Public Class GiftCertificateTests
                 f.Show()
                 Dim rows As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("PrePayTransactions")
                 Assert.Equal({5, 3}, rows.Rows.Cast(Of DataRow).OrderBy(Function(r) CInt(r("PrePayRedeem_WID"))).Select(Function(r) CInt(r("Balance"))).ToArray())
+                ' A person picks the redemption line, which may be deleted.
+                Dim bs As BindingSource = CType(Member(f, "PrePayTransactionsBindingSource"), BindingSource)
+                bs.Position = bs.Find("Emp_Code", "Redeem")
+                Assert.True(CType(Member(f, "btnDeleteRedeem"), Button).Visible)
+                Application.DoEvents()
+                Using answer As Timer = AnswerDialogs()
+                    Handler(f, "btnDeleteRedeem_Click")
+                End Using
                 f.Close()
             End Using
+            Assert.Equal("1,3", CStr(db.Scalar("SELECT group_concat(PrePayRedeem_WID) FROM PrePayredeem")))
         End Using
     End Sub
 
