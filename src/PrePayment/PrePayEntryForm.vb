@@ -86,6 +86,8 @@ Public Class PrePayEntryForm
         AutoCloseActive = PrePayGood
     End Sub
     Private Sub PrePayTransactionsForm_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono validates every bound box on close, and the new redemption's empty number boxes cancel it.
+        e.Cancel = False
     End Sub
 
     Private Sub PrePayTransactionsForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

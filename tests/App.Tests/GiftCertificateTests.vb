@@ -172,7 +172,8 @@ Public Class GiftCertificateTests
                 Run(f, "GetPrePayData", "P200")
                 Assert.False(CBool(Member(f, "PrePayGood")))
                 Assert.Equal("Prepaid Card expired", CStr(Member(f, "LookupStatus")))
-                f.Close()
+                Handler(f, "Cancel_Button_Click")
+                Assert.True(f.IsDisposed) ' its empty quantity and minutes boxes do not hold it open
             End Using
         End Using
     End Sub
