@@ -169,8 +169,6 @@ Public Class PrePayForm
 
             Global.DataAccess.DatabaseHelper.TryExecuteCommand("Update PrePaySales Set PrePay_Number = null , sbPrePaysID = null Where PrePaySales_id = " & PrePaySalesBindingSource.Current("PrePaySales_ID"))
 
-            Global.DataAccess.DatabaseHelper.TryExecuteCommand("Delete from PrePaySales Where PrePaySales_ID = " & PrePaySalesBindingSource.Current("PrePaySales_ID"))
-
             Threading.Thread.Sleep(500)
 
 

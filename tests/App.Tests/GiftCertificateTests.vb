@@ -322,10 +322,12 @@ Public Class GiftCertificateTests
         End Using
     End Sub
 
-    ' Job 7: an unused prepaid (no sale order, no package) is deleted from the list.
+    ' Job 7: an unused prepaid (no sale order, no package) is deleted: its number goes and the sale stays as a credit.
     <Fact>
-    Public Sub UnusedPrepaidIsDeletedFromTheList()
+    Public Sub UnusedPrepaidIsDeletedAndItsSaleStaysAsACredit()
         Using db As New TestDatabase()
+            Insert("INSERT INTO PrePays (Description, Count) VALUES (?, ?)", "Five cuts", 5)
+            Insert("INSERT INTO PrePays (Description, Count) VALUES (?, ?)", "Ten cuts", 10)
             Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate, LastDate) VALUES (?, ?, ?)", "P1", Today.AddDays(10), Today)
             Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate, LastDate) VALUES (?, ?, ?)", "P2", Today.AddDays(60), Today)
             Using f As New PrePayManagement.PrePayForm
@@ -337,10 +339,11 @@ Public Class GiftCertificateTests
                 Using answer As Timer = AnswerDialogs()
                     Handler(f, "btnDelete_Click")
                 End Using
-                Assert.Equal("P1", String.Join(",", bs.List.Cast(Of DataRowView).Select(Function(r) CStr(r("PrePay_Number")))))
                 f.Close()
             End Using
             Assert.Equal("P1", CStr(db.Scalar("SELECT group_concat(PrePay_Number) FROM PrePaySales")))
+            Assert.Equal(2L, CLng(db.Scalar("SELECT count(*) FROM PrePaySales")))
+            Assert.Equal(2L, CLng(db.Scalar("SELECT count(*) FROM PrePays")))
         End Using
     End Sub
 End Class
