@@ -288,6 +288,8 @@ Partial Public Class ClientForm
         End If
         If HasClientName() Then
             BindingParent.AddNew()
+            ' As the navigator's Add: the new row becomes the current one (Mono's AddNew leaves the position where it was).
+            BindingParent.MoveLast()
             ShowReferralPrompt(BindingNavigatorAddNewItem, e)
         Else
             MsgBox("Please Fill in the first Name, Last Name and Click on AddRecord to add a new client.")

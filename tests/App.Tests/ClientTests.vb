@@ -90,6 +90,48 @@ Public Class ClientTests
         End Using
     End Sub
 
+    ' The booking screen's new client (the client file opened to add one): the save hands the database's key back.
+    <Fact>
+    Public Sub ClientFileOpenedToAddHandsTheNewKeyBack()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, InvClient) VALUES (7, 'Old', 'One', 0)")
+            Session.AppState.IsDemo = False
+            Using f As New ClientManagement.ClientForm()
+                f.IsAddingClient = True
+                f.Show()
+                Assert.Equal("", f.tbFname.Text)
+                f.tbFname.Text = "Cara"
+                f.tblname.Text = "Moss"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.tblname.DataBindings("Text").WriteValue()
+                f.btnOK.PerformClick()
+                Assert.True(Session.AppState.IsDemo)
+                Assert.Equal(8, Session.AppState.Warnings)
+                Assert.Equal("Cara Moss", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 8")))
+            End Using
+        End Using
+    End Sub
+
+    ' Add Record, with a name typed over the client shown, starts a new client; the client shown keeps its name.
+    <Fact>
+    Public Sub ClientFileAddRecordStartsANewClient()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                f.ToolStripButton1.PerformClick()
+                Assert.Equal("", f.tbFname.Text)
+                f.tbFname.Text = "Cara"
+                f.tblname.Text = "Moss"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.tblname.DataBindings("Text").WriteValue()
+                f.btnOK.PerformClick()
+                Assert.Equal("Ann Lee|Cara Moss", CStr(db.Scalar("SELECT group_concat(Fname || ' ' || Lname, '|') FROM Client")))
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ClientHistoryCountsVisitsAndAddsServiceAndRetail()
         Using db As New TestDatabase()
