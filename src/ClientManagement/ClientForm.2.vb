@@ -54,7 +54,10 @@ Partial Public Class ClientForm
 
 #End Region
 
-    Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Mono validates every bound box on close, and an empty one bound to a number column (a client with no point
+        ' balance) cancels it.
+        e.Cancel = False
     End Sub
 
     Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)

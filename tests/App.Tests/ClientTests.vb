@@ -90,7 +90,7 @@ Public Class ClientTests
         End Using
     End Sub
 
-    ' The booking screen's new client (the client file opened to add one): the save hands the database's key back.
+    ' The booking screen's new client (the client file opened to add one): the save closes it and hands the key back.
     <Fact>
     Public Sub ClientFileOpenedToAddHandsTheNewKeyBack()
         Using db As New TestDatabase()
@@ -106,6 +106,7 @@ Public Class ClientTests
                 f.tbFname.DataBindings("Text").WriteValue()
                 f.tblname.DataBindings("Text").WriteValue()
                 f.btnOK.PerformClick()
+                Assert.False(f.Visible)
                 Assert.True(Session.AppState.IsDemo)
                 Assert.Equal(8, Session.AppState.Warnings)
                 Assert.Equal("Cara Moss", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 8")))
