@@ -42,13 +42,14 @@ Public Class LoyaltyPointAdjustForm
 
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         If IsNumeric(TextBox1.Text) Then
-            Label3.Text = CStr(CInt(PointBalanceLabel1.Text) + CInt(TextBox1.Text))
+            ' A client with no balance yet (an empty label) has 0.
+            Label3.Text = CStr(CInt(Val(PointBalanceLabel1.Text)) + CInt(TextBox1.Text))
         End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If MsgBox("Set Amount To Use The Remaining GiftCard Balance Amount As The Credit Amount", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            TextBox1.Text = CStr(-CInt(PointBalanceLabel1.Text))
+            TextBox1.Text = CStr(-CInt(Val(PointBalanceLabel1.Text)))
             TextBox2.Text = "Use Balance"
         End If
     End Sub

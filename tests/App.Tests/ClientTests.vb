@@ -208,17 +208,18 @@ Public Class ClientTests
         End Using
     End Sub
 
+    ' A client with no balance yet (as every new client) starts from 0.
     <Fact>
     Public Sub PointAdjustmentStoresAndHandsBackTheNewBalance()
         Using db As New TestDatabase()
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, PointBalance) VALUES (5, 'Ann', 'Lee', 10)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
             Using f As New LoyaltyPoints.LoyaltyPointAdjustForm()
                 f.ClientId = 5
                 f.Show()
                 f.TextBox1.Text = "5"
                 f.OK_Button.PerformClick()
-                Assert.Equal(15, f.NewBalance)
-                Assert.Equal(15.0, CDbl(db.Scalar("SELECT PointBalance FROM Client WHERE Client_ID = 5")))
+                Assert.Equal(5, f.NewBalance)
+                Assert.Equal(5.0, CDbl(db.Scalar("SELECT PointBalance FROM Client WHERE Client_ID = 5")))
             End Using
         End Using
     End Sub
