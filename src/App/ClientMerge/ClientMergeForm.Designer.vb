@@ -359,6 +359,7 @@ Partial Class ClientMergeForm
         Me.OK_Button.Size = New System.Drawing.Size(67, 23)
         Me.OK_Button.TabIndex = 0
         Me.OK_Button.Text = "Close"
+        Me.OK_Button.DialogResult = System.Windows.Forms.DialogResult.OK
         '
         'Label1
         '
