@@ -260,6 +260,8 @@ Partial Public Class ClientForm
         If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then
             e.Row("Client_ID") = CInt(New OleDb.OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
         End If
+        ' The list and the name label show the name the command stored.
+        If e.Status = UpdateStatus.Continue AndAlso e.StatementType <> StatementType.Delete Then e.Row("FullName") = Trim(e.Row("Fname").ToString & " " & e.Row("Lname").ToString)
     End Sub
 
     Private Sub OnMouseEmpty(sender As Object, e As MouseEventArgs) Handles cboReferral.MouseDown

@@ -114,7 +114,8 @@ Public Class ClientTests
         End Using
     End Sub
 
-    ' Add Record, with a name typed over the client shown, starts a new client; the client shown keeps its name.
+    ' Add Record, with a name typed over the client shown, starts a new client (shown under its name once saved); the
+    ' client shown before keeps its name.
     <Fact>
     Public Sub ClientFileAddRecordStartsANewClient()
         Using db As New TestDatabase()
@@ -128,6 +129,7 @@ Public Class ClientTests
                 f.tbFname.DataBindings("Text").WriteValue()
                 f.tblname.DataBindings("Text").WriteValue()
                 f.btnOK.PerformClick()
+                Assert.Equal("Cara Moss", f.FullNameLabel1.Text)
                 Assert.Equal("Ann Lee|Cara Moss", CStr(db.Scalar("SELECT group_concat(Fname || ' ' || Lname, '|') FROM Client")))
             End Using
         End Using
