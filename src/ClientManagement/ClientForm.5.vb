@@ -260,6 +260,8 @@ Partial Public Class ClientForm
         If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then
             e.Row("Client_ID") = CInt(New OleDb.OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
         End If
+        ' The list and the name label show the name the command stored.
+        If e.Status = UpdateStatus.Continue AndAlso e.StatementType <> StatementType.Delete Then e.Row("FullName") = Trim(e.Row("Fname").ToString & " " & e.Row("Lname").ToString)
     End Sub
 
     Private Sub OnMouseEmpty(sender As Object, e As MouseEventArgs) Handles cboReferral.MouseDown
@@ -288,6 +290,8 @@ Partial Public Class ClientForm
         End If
         If HasClientName() Then
             BindingParent.AddNew()
+            ' As the navigator's Add: the new row becomes the current one (Mono's AddNew leaves the position where it was).
+            BindingParent.MoveLast()
             ShowReferralPrompt(BindingNavigatorAddNewItem, e)
         Else
             MsgBox("Please Fill in the first Name, Last Name and Click on AddRecord to add a new client.")

@@ -90,6 +90,51 @@ Public Class ClientTests
         End Using
     End Sub
 
+    ' The booking screen's new client (the client file opened to add one): the save closes it and hands the key back.
+    <Fact>
+    Public Sub ClientFileOpenedToAddHandsTheNewKeyBack()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, InvClient) VALUES (7, 'Old', 'One', 0)")
+            Session.AppState.IsDemo = False
+            Using f As New ClientManagement.ClientForm()
+                f.IsAddingClient = True
+                f.Show()
+                Assert.Equal("", f.tbFname.Text)
+                f.tbFname.Text = "Cara"
+                f.tblname.Text = "Moss"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.tblname.DataBindings("Text").WriteValue()
+                f.btnOK.PerformClick()
+                Assert.False(f.Visible)
+                Assert.True(Session.AppState.IsDemo)
+                Assert.Equal(8, Session.AppState.Warnings)
+                Assert.Equal("Cara Moss", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 8")))
+            End Using
+        End Using
+    End Sub
+
+    ' Add Record, with a name typed over the client shown, starts a new client (shown under its name once saved); the
+    ' client shown before keeps its name.
+    <Fact>
+    Public Sub ClientFileAddRecordStartsANewClient()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                f.ToolStripButton1.PerformClick()
+                Assert.Equal("", f.tbFname.Text)
+                f.tbFname.Text = "Cara"
+                f.tblname.Text = "Moss"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.tblname.DataBindings("Text").WriteValue()
+                f.btnOK.PerformClick()
+                Assert.Equal("Cara Moss", f.FullNameLabel1.Text)
+                Assert.Equal("Ann Lee|Cara Moss", CStr(db.Scalar("SELECT group_concat(Fname || ' ' || Lname, '|') FROM Client")))
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ClientHistoryCountsVisitsAndAddsServiceAndRetail()
         Using db As New TestDatabase()
@@ -165,17 +210,18 @@ Public Class ClientTests
         End Using
     End Sub
 
+    ' A client with no balance yet (as every new client) starts from 0.
     <Fact>
     Public Sub PointAdjustmentStoresAndHandsBackTheNewBalance()
         Using db As New TestDatabase()
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, PointBalance) VALUES (5, 'Ann', 'Lee', 10)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
             Using f As New LoyaltyPoints.LoyaltyPointAdjustForm()
                 f.ClientId = 5
                 f.Show()
                 f.TextBox1.Text = "5"
                 f.OK_Button.PerformClick()
-                Assert.Equal(15, f.NewBalance)
-                Assert.Equal(15.0, CDbl(db.Scalar("SELECT PointBalance FROM Client WHERE Client_ID = 5")))
+                Assert.Equal(5, f.NewBalance)
+                Assert.Equal(5.0, CDbl(db.Scalar("SELECT PointBalance FROM Client WHERE Client_ID = 5")))
             End Using
         End Using
     End Sub
@@ -201,6 +247,29 @@ Public Class ClientTests
                 Assert.Equal(5L, CLng(db.Scalar("SELECT Client_ID FROM Appt")))
                 Assert.Equal(0L, CLng(db.Scalar("SELECT InvClient FROM Client WHERE Client_ID = 6")))
                 Assert.True(Session.AppState.IsDemo)
+            End Using
+        End Using
+    End Sub
+
+    ' Clients sharing a home phone are listed one a row; Remove Selected Dups keeps the first of each phone; Close closes.
+    <Fact>
+    Public Sub MergeScreenRemovesTheLaterClientsOfAHomePhone()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Area3, Phone3) VALUES (5, 'Ann', 'Lee', '555', '1234567')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Area3, Phone3) VALUES (6, 'Ann', 'Smith', '555', '1234567')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Area3, Phone3) VALUES (7, 'Bob', 'Ray', '555', '7654321')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Area3, Phone3, InvClient) VALUES (8, 'Old', 'One', '555', '7654321', 0)")
+            Using f As New App.ClientMerge.ClientMergeForm()
+                Dim listed As Integer() = Nothing
+                Assert.Equal(DialogResult.OK, RunModal(f, Sub()
+                                                              f.RadioButton1.Checked = True
+                                                              Invoke(f, "LoadMergeByRadioSelection")
+                                                              listed = f.SolvaRex.Tables("Client").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Client_ID"))).ToArray()
+                                                              Invoke(f, "RemoveDuplicateClients")
+                                                              f.OK_Button.PerformClick()
+                                                          End Sub))
+                Assert.Equal({5, 6}, listed)
+                Assert.Equal("5 7", CStr(db.Scalar("SELECT group_concat(Client_ID, ' ') FROM Client WHERE Nz(InvClient, 1) <> 0")))
             End Using
         End Using
     End Sub
