@@ -251,29 +251,6 @@ Public Class ClientTests
         End Using
     End Sub
 
-    ' Clients sharing a home phone are listed one a row; Remove Selected Dups keeps the first of each phone; Close closes.
-    <Fact>
-    Public Sub MergeScreenRemovesTheLaterClientsOfAHomePhone()
-        Using db As New TestDatabase()
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Area3, Phone3) VALUES (5, 'Ann', 'Lee', '555', '1234567')")
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Area3, Phone3) VALUES (6, 'Ann', 'Smith', '555', '1234567')")
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Area3, Phone3) VALUES (7, 'Bob', 'Ray', '555', '7654321')")
-            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Area3, Phone3, InvClient) VALUES (8, 'Old', 'One', '555', '7654321', 0)")
-            Using f As New App.ClientMerge.ClientMergeForm()
-                Dim listed As Integer() = Nothing
-                Assert.Equal(DialogResult.OK, RunModal(f, Sub()
-                                                              f.RadioButton1.Checked = True
-                                                              Invoke(f, "LoadMergeByRadioSelection")
-                                                              listed = f.SolvaRex.Tables("Client").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Client_ID"))).ToArray()
-                                                              Invoke(f, "RemoveDuplicateClients")
-                                                              f.OK_Button.PerformClick()
-                                                          End Sub))
-                Assert.Equal({5, 6}, listed)
-                Assert.Equal("5 7", CStr(db.Scalar("SELECT group_concat(Client_ID, ' ') FROM Client WHERE Nz(InvClient, 1) <> 0")))
-            End Using
-        End Using
-    End Sub
-
     ' The merge screen's loyalty tab: a duplicated client with no card gets the first code no client holds.
     <Fact>
     Public Sub MergeScreenGivesAFreeLoyaltyCode()

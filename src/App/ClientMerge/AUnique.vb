@@ -1,11 +1,11 @@
 Namespace App.ClientMerge
 ''' <summary>
-''' Start of the duplicate-client queries of the merge screen: the client columns of Client, which the caller joins to
-''' its copy d and groups by client, so each client sharing the matched columns with another comes as one row.
+''' Start of the duplicate-client queries of the merge screen: one row per group of clients that share the columns the
+''' caller adds and groups by, keyed by the group's first client.
 ''' </summary>
 Module AUnique
     Public Function ReturnClientSqlStart() As String
-        Return "SELECT Client.Client_ID AS Client_ID, Client.Fname AS Fname, Client.Lname AS Lname, Client.Email AS Email, Client.PointBalance AS PointBalance, Client.Loyalty AS Loyalty"
+        Return "SELECT Min(Client_ID) AS Client_ID, Min(Fname) AS Fname, Min(Lname) AS Lname, Min(Email) AS Email, Min(PointBalance) AS PointBalance, Min(Loyalty) AS Loyalty"
     End Function
 End Module
 End Namespace

@@ -172,10 +172,10 @@ Partial Public Class ClientMergeForm
 
                 SolvaRex.Client.Clear()
                 Str = AUnique.ReturnClientSqlStart
-                Str = Str & ",Nz(Client.Area3,'') AS Area3,Client.Phone3 AS Phone3 from Client, Client AS d where Nz(d.Area3,'') = Nz(Client.Area3,'') and d.Phone3 = Client.Phone3 and Nz(Client.InvClient,True) <> False and Nz(d.InvClient,True) <> False and Nz(Client.Phone3,'') <> '' "
-                Str = Str & " group by Client.Client_ID"
-                Str = Str & " having Count(d.Client_ID) > 1"
-                Str = Str & " order by Area3,Client.Phone3,Client.Client_ID"
+                Str = Str & ",Nz(Area3,'') AS Area3,Phone3 " & " from Client where Nz(Phone3,'') <> '' and Nz(InvClient,True) <> False "
+                Str = Str & " group by Area3,Phone3"
+                Str = Str & " having Count(Phone3) > 1"
+                Str = Str & " order by Area3,Phone3"
                 SolvaRex.Merge(DatabaseHelper.FillPbDataSet(Str, "Client"))
                 Label4.Text = SolvaRex.Client.Rows.Count & " - Home Line duplicates were found"
                 SetProgressMaximum(SolvaRex.Client.Rows.Count + 1)
@@ -195,10 +195,10 @@ Partial Public Class ClientMergeForm
 
                 SolvaRex.Client.Clear()
                 Str = AUnique.ReturnClientSqlStart
-                Str = Str & ",Nz(Client.Area1,'') AS Area1,Client.Phone1 AS Phone1 from Client, Client AS d where Nz(d.Area1,'') = Nz(Client.Area1,'') and d.Phone1 = Client.Phone1 and Nz(Client.InvClient,True) <> False and Nz(d.InvClient,True) <> False and Nz(Client.Phone1,'') <> '' "
-                Str = Str & " group by Client.Client_ID"
-                Str = Str & " having Count(d.Client_ID) > 1"
-                Str = Str & " order by Area1,Client.Phone1,Client.Client_ID"
+                Str = Str & ",Nz(Area1,'') AS Area1,Phone1 " & " from Client where Nz(Phone1,'') <> '' and Nz(InvClient,True) <> False "
+                Str = Str & " group by Area1,Phone1"
+                Str = Str & " having Count(*) > 1"
+                Str = Str & " order by Area1,Phone1"
 
                 SolvaRex.Merge(DatabaseHelper.FillPbDataSet(Str, "Client"))
                 Label4.Text = SolvaRex.Client.Rows.Count & " - Work Line duplicates were found"
@@ -464,10 +464,10 @@ Partial Public Class ClientMergeForm
         TmpClientTable.Client.Clear()
         Dim str As String
         str = AUnique.ReturnClientSqlStart
-        str = str & ",Nz(Client.Area3,'') AS Area3,Client.Phone3 AS Phone3 from Client, Client AS d where Nz(d.Area3,'') = Nz(Client.Area3,'') and d.Phone3 = Client.Phone3 and Nz(Client.InvClient,True) <> False and Nz(d.InvClient,True) <> False and Nz(Client.Phone3,'') <> '' "
-        str = str & " group by Client.Client_ID"
-        str = str & " having Count(d.Client_ID) > 1"
-        str = str & " order by Area3,Client.Phone3,Client.Client_ID"
+        str = str & ",Nz(Area3,'') AS Area3,Phone3" & " from Client where Nz(Phone3,'') <> '' and Nz(InvClient,True) <> False "
+        str = str & " group by Area3,Phone3"
+        str = str & " having Count(phone3) > 1"
+        str = str & " order by Area3,Phone3"
 
         TmpClientTable.Merge(DatabaseHelper.FillPbDataSet(str, "Client"))
         Dim linecount As Integer = 0
