@@ -40,6 +40,36 @@ Public Class MessagingTests
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
+    ' A local SMTP server for one session: gives its port; the task returns the lines it received.
+    Private Shared Function MailServer(ByRef port As Integer) As Task(Of String)
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        Return Task.Run(Function()
+                            Dim got As New Text.StringBuilder()
+                            Using c = l.AcceptTcpClient(), s = c.GetStream(), r As New StreamReader(s), w As New StreamWriter(s) With {.AutoFlush = True, .NewLine = vbCrLf}
+                                w.WriteLine("220 test")
+                                Dim inData As Boolean = False
+                                Do
+                                    Dim line As String = r.ReadLine()
+                                    If line Is Nothing Then Exit Do
+                                    got.AppendLine(line)
+                                    If inData Then
+                                        If line = "." Then inData = False : w.WriteLine("250 ok")
+                                    ElseIf line.StartsWith("DATA") Then
+                                        inData = True : w.WriteLine("354 go")
+                                    ElseIf line.StartsWith("QUIT") Then
+                                        w.WriteLine("221 bye") : Exit Do
+                                    Else
+                                        w.WriteLine("250 ok")
+                                    End If
+                                Loop
+                            End Using
+                            l.Stop()
+                            Return got.ToString()
+                        End Function)
+    End Function
+
     Private Shared Function Outbox(db As TestDatabase) As String()
         Dim f As String = Path.Combine(db.Folder, "sms-outbox.txt")
         Return If(File.Exists(f), File.ReadAllLines(f), New String() {})
@@ -77,8 +107,34 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' Jobs 2 (e-mail settings), 3 (phone messaging setup), 4 (template editor: opened by nothing) and 7's pass (background
-    ' reminders) stop at the hidden name of the typed EmailSettings table: no test.
+    ' Job 1 by e-mail: the sender dialog, as the client file opens it, mails the client through the server of the shop's
+    ' settings row, handed over in AppState.RowSet as the program does after its settings load.
+    <Fact>
+    Public Sub TheSenderDialogMailsTheClientThroughTheShopsServer()
+        Using db As New TestDatabase()
+            Dim port As Integer
+            Dim server = MailServer(port)
+            Dim settings = New SolvaRex.SolvaRexDataSet().EmailSettings
+            Dim row = CType(settings.NewRow(), SolvaRex.SolvaRexDataSet.CertificateRow6)
+            row.Email = "shop@example.test" : row.smtp = "127.0.0.1" : row.port = CStr(port)
+            settings.Rows.Add(row)
+            Session.AppState.RowSet = row
+            Using f As New Dialogs6.EmailSenderForm With {.DefaultEmail = "ann@example.test"}
+                f.tbSendTo.Text = f.DefaultEmail
+                Open(f)
+                f.tbSubject.Text = "Your visit" : f.tbMessage.Text = "See you at ten"
+                Answering("OK", Sub() f.Button1.PerformClick())
+            End Using
+            Session.AppState.RowSet = Nothing
+            Assert.True(server.Wait(10000))
+            Assert.Contains("RCPT TO:<ann@example.test>", server.Result)
+            Assert.Contains("Subject: Your visit", server.Result)
+            Assert.Equal("", Session.AppState.SecondaryPath)
+        End Using
+    End Sub
+
+    ' Jobs 2 (e-mail settings) and 3 (phone messaging setup) stop at the hidden name of the typed EmailSettings table, and
+    ' 4 (template editor) is opened by nothing: no test.
     ' Job 5: the campaign's terms need a name and the tick before OK is offered.
     <Fact>
     Public Sub TheCampaignTermsNeedANameAndTheTick()
@@ -130,6 +186,24 @@ Public Class MessagingTests
             f.RequeueUnsentEmails()
             Assert.Equal(1L, CLng(db.Scalar("SELECT COUNT(*) FROM tblEmail")))
             Assert.Equal("0", CStr(db.Scalar("SELECT confirm FROM tblEmail WHERE last = 'O''Hara'")))
+        End Using
+    End Sub
+
+    ' Job 7: each tick of the main window's timer runs a pass of the background sender, which purges rows sent over a
+    ' year ago, and re-arms the timer for the next pass (settings as the settings load leaves them in SettingsCache).
+    <Fact>
+    Public Sub EachTimerTickRunsAReminderPassThatPurgesOldRows()
+        Using db As New TestDatabase(), f As New App.MainMenu.MainForm()
+            Session.AppState.IsExpired = True : Session.AppState.EnableSync = False : Session.AppState.IsEnabledByDefault = True
+            Session.AppState.EnableAlerts = True : Session.AppState.IsActive = False
+            Session.AppState.SettingsCache = New SolvaRex.SolvaRexDataSet()
+            Session.AppState.SettingsCache.EmailSettings.Rows.Add(Session.AppState.SettingsCache.EmailSettings.NewRow())
+            db.Scalar("INSERT INTO tblEmailRules (SenReminder) VALUES (0)")
+            For pass As Integer = 1 To 2
+                db.Scalar("INSERT INTO tblEmail (last, senddate, confirm) VALUES ('Old', '2020-01-02', '1')")
+                Answering("OK", Sub() f.OnPeriodicCheck(Nothing, EventArgs.Empty))
+                Assert.Equal(0L, CLng(db.Scalar("SELECT COUNT(*) FROM tblEmail")))
+            Next
         End Using
     End Sub
 
