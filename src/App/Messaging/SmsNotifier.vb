@@ -75,7 +75,7 @@ Public Class SmsNotifier
             End If
             Session.AppState.LogWindow.AppendLog(String.Concat({"SMS Sent--->Message=", message, " to-->", phonenumber, " Status=", v.Status}))
         End If
-        vs = v.Status
+        vs = If(v.Status, "")
         Return vs
 
     End Function
