@@ -36,7 +36,7 @@ Partial Public Class CheckoutForm
             Dim dv As DataRowView = TxnLineBindingSource.Current
             Dim DRatePercents As Decimal
             With TxnLineBindingSource
-                DRatePercents = AppointmentUtilities.GetDecimalForId(.Current("Client_ID"))
+                DRatePercents = .Current("TaxRate")
             End With
 
             With TxnLineBindingSource
