@@ -195,7 +195,7 @@ Public Class PointOfSaleTests
     End Sub
 
     <Fact>
-    Public Sub ChangingALinesQuantityRecomputesItsAmount()
+    Public Sub ChangingALinesQuantityRecomputesItsAmountAndTax()
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, -1, 8)")
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
@@ -213,6 +213,7 @@ Public Class PointOfSaleTests
                 line("Qty") = 3
                 CallPrivate(f, "OnTxnLineCellClick", f.TxnLineDataGridView, New DataGridViewCellEventArgs(f.TxnLineDataGridView.Columns("Qty").Index, 0))
                 Assert.Equal(120D, CDec(line("Amount")))
+                Assert.Equal(9.6D, CDec(line("Tax")))
             End Using
         End Using
     End Sub
@@ -275,6 +276,116 @@ Public Class PointOfSaleTests
                 l.ReloadTickets()
                 Assert.Equal(1, l.SolvaRex.Tokens.Rows.Count)
                 Assert.Equal(held, CInt(l.SolvaRex.Tokens.Rows(0)("TicketNbr")))
+            End Using
+        End Using
+    End Sub
+
+    ' A sale of 40 on the tender form, paid by card, with one line of employee 3.
+    Private Shared Function CardTender(f As PointOfSale2.CheckoutForm) As Checkout2.TenderForm
+        f.SolvaRex.Employee.Rows.Add(f.SolvaRex.Employee.NewRow())
+        f.SolvaRex.Employee.Rows(0)("Emp_ID") = 3 : f.SolvaRex.Employee.Rows(0)("EmpCode") = "E3" : f.SolvaRex.Employee.Rows(0)("Name") = "Eve"
+        Dim txn As DataRow = f.SolvaRex.Txn.NewRow()
+        txn("Client_ID") = 5 : txn("Amount") = 40D
+        For Each c As String In {"Cash", "Check", "CC", "GiftCert", "Coupon", "PrePaid", "PrePaidAmt", "Account"}
+            txn(c) = 0
+        Next
+        f.SolvaRex.Txn.Rows.Add(txn)
+        Dim line As DataRow = f.SolvaRex.TxnLine.NewRow()
+        line("ItemType") = 0 : line("Description") = "Cut" : line("Qty") = 1 : line("Rate") = 40D : line("Amount") = 40D : line("EmployeeId") = 3 : line("Item_ID") = 7
+        f.SolvaRex.TxnLine.Rows.Add(line)
+        Dim t As New Checkout2.TenderForm(f)
+        t.AmountTextBox.Text = "40"
+        t.Show()
+        t.CCTextBox.Text = "40"
+        CallPrivate(t, "UpdateChange")
+        Return t
+    End Function
+
+    ' PayPro: a declined card leaves the tender open with nothing saved; an approval set by the test is saved with the
+    ' sale after its slips (this machine has no printer "Receipt1": the form reports that and goes on) and the tip.
+    <Fact>
+    Public Sub PayProCardIsSavedOnlyWhenApproved()
+        Using db As New TestDatabase()
+            Session.AppState.IsSaved = True
+            Session.AppState.Notes = "Receipt1"
+            Try
+                Using f As New PointOfSale2.CheckoutForm()
+                    Using t As Checkout2.TenderForm = CardTender(f)
+                        CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                        Assert.True(t.Enabled)
+                        Assert.False(t.AmtDuelbl.Visible)
+                        Assert.Equal(0L, CLng(db.Scalar("SELECT COUNT(*) FROM Txn")))
+                        UniquePayPro.SalonPP.ApproveNext("P1")
+                        Dim tm As New Timer With {.Interval = 50}
+                        AddHandler tm.Tick, Sub()
+                                                For Each d In Application.OpenForms.OfType(Of InputPrompts.TextInputDialog)().ToList()
+                                                    d.OK_Button.PerformClick()
+                                                Next
+                                                For Each d In Application.OpenForms.OfType(Of TipCalculator.TipCalculatorDialog)().ToList()
+                                                    d.ButtonNo.PerformClick()
+                                                Next
+                                                For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Modal AndAlso w IsNot t).ToList()
+                                                    d.Close()
+                                                Next
+                                            End Sub
+                        tm.Start()
+                        CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                        tm.Dispose()
+                        t.Close()
+                    End Using
+                End Using
+            Finally
+                Session.AppState.IsSaved = False
+                Session.AppState.Notes = ""
+            End Try
+            Assert.Equal("P1 40", CStr(db.Scalar("SELECT Cardnumber & ' ' & CC FROM Txn")))
+        End Using
+    End Sub
+
+    ' A prepaid card's approval typed from a stand-alone terminal is saved with the sale.
+    <Fact>
+    Public Sub TypedCardApprovalIsSavedWithTheSale()
+        Using db As New TestDatabase()
+            Session.AppState.IsLocked = True
+            Try
+                Using f As New PointOfSale2.CheckoutForm()
+                    Using t As Checkout2.TenderForm = CardTender(f)
+                        t.cbCCPrepaid.Checked = True
+                        Dim tm As New Timer With {.Interval = 50}
+                        AddHandler tm.Tick, Sub()
+                                                Dim a = Application.OpenForms.OfType(Of App.Payments.CardApprovalForm)().FirstOrDefault()
+                                                If a Is Nothing Then Return
+                                                tm.Stop()
+                                                a.tbCCNumber.Text = "4111" : a.tbApproval.Text = "OK77"
+                                                a.OK_Button.PerformClick()
+                                            End Sub
+                        tm.Start()
+                        CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                        tm.Dispose()
+                        t.Close()
+                    End Using
+                End Using
+            Finally
+                Session.AppState.IsLocked = False
+            End Try
+            Assert.Equal("OK77", CStr(db.Scalar("SELECT Cardnumber FROM Txn")))
+            Assert.Equal("ccterminal-4111-OK77-terminalend", CStr(db.Scalar("SELECT PTerminal FROM Txn")))
+        End Using
+    End Sub
+
+    ' A retail item's sales history: the lines of the given id, alike lines shown once.
+    <Fact>
+    Public Sub SalesHistoryListsTheLinesOnce()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO tx_Transaction (TxnID, mTxnID, Descrip, Amount) VALUES (3, 0, 'Sale', 24)")
+            db.Scalar("INSERT INTO tx_Transaction (TxnID, mTxnID, Descrip, Amount) VALUES (10, 3, 'Shampoo', 12)")
+            db.Scalar("INSERT INTO tx_Transaction (TxnID, mTxnID, Descrip, Amount) VALUES (11, 3, 'Shampoo', 12)")
+            db.Scalar("INSERT INTO tx_Transaction (TxnID, mTxnID, Descrip, Amount) VALUES (12, 4, 'Comb', 5)")
+            Using f As New App.TransactionLines.TransactionLinesForm()
+                f.TxnId = 3
+                RunModal(f, Sub() f.OK_Button.PerformClick())
+                Assert.Equal(1, f.SolvaRex.Tables("TxnLine").Rows.Count)
+                Assert.Equal("Shampoo", CStr(f.SolvaRex.Tables("TxnLine").Rows(0)("Description")))
             End Using
         End Using
     End Sub
