@@ -42,7 +42,7 @@ Partial Public Class CheckoutForm
             With TxnLineBindingSource
                 If .Current("ServiceLevel") = 1 Then
                     ' AppState.Tax is a fraction, so *100 turns it into the same percent scale as
-                    ' the client rate.
+                    ' the line's tax rate.
                     DRatePercents = AppState.Tax * 100
                 End If
             End With
