@@ -331,6 +331,8 @@ Public Class PointOfSaleTests
                         tm.Start()
                         CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
                         tm.Dispose()
+                        Dim slip As DataRow = CType(t.ReceiptReport.DataSource.Recordset, DataTable).Rows(0)
+                        Assert.Equal("P1 USER COPY 40", String.Join(" ", slip("AuthCode"), slip("CopyName"), CDec(slip("Amount"))))
                         t.Close()
                     End Using
                 End Using
