@@ -36,13 +36,13 @@ Partial Public Class CheckoutForm
             Dim dv As DataRowView = TxnLineBindingSource.Current
             Dim DRatePercents As Decimal
             With TxnLineBindingSource
-                DRatePercents = AppointmentUtilities.GetDecimalForId(.Current("Client_ID"))
+                DRatePercents = .Current("TaxRate")
             End With
 
             With TxnLineBindingSource
                 If .Current("ServiceLevel") = 1 Then
                     ' AppState.Tax is a fraction, so *100 turns it into the same percent scale as
-                    ' the client rate.
+                    ' the line's tax rate.
                     DRatePercents = AppState.Tax * 100
                 End If
             End With
