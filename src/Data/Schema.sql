@@ -156,7 +156,7 @@ CREATE TABLE CashDrawer (
   Operation TEXT COLLATE NOCASE
 );
 CREATE TABLE CashDrawerMgt (
-  EodDate TEXT COLLATE NOCASE PRIMARY KEY,
+  EodDate TEXT COLLATE NOCASE,
   CashDrawerMgtID INT,
   Code INT,
   Value INT,
@@ -170,7 +170,7 @@ CREATE TABLE CashDrawerMgt (
   EnvelopeAmt CURRENCY,
   DirtyCount DOUBLE,
   SalesImported TEXT COLLATE NOCASE,
-  ID INT,
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IsComplete BOOLEAN,
   OpenAmount DOUBLE,
   CashIn DOUBLE,
@@ -220,7 +220,7 @@ CREATE TABLE CashDrawerMgt (
   OnAccountIn CURRENCY,
   OpeningBalance CURRENCY,
   OtherAdvance CURRENCY,
-  Reconciled BOOLEAN,
+  Reconciled BOOLEAN DEFAULT 0,
   SalaryPayout CURRENCY,
   Closed BOOLEAN,
   OpenDate DATETIME
