@@ -21,7 +21,7 @@ Public Class CashDrawerTests
     End Sub
 
     <Fact>
-    Public Sub CashRegisterStatusShowsAClosedDayWithItsStartingCashAndTheReopenButton()
+    Public Sub CashRegisterStatusShowsAClosedDayWithItsStartingCashAndReopensIt()
         Using db As New TestDatabase()
             Using f As New CashDrawer.CashDrawerForm()
                 f.PreviousAmount = 150.0
@@ -32,13 +32,69 @@ Public Class CashDrawerTests
             Using f As New CashDrawer3.CashDrawerCloseForm()
                 f.DateTimePicker1.Value = Today
                 f.IsReviewOnly = True
-                RunModal(f, Sub()
-                                Assert.Equal(150D, CDec(f.OpenAmountTextBox.Text))
-                                Assert.True(f.Button1.Visible)
-                            End Sub)
-                Assert.False(f.Visible)
+                Dim result As DialogResult = RunModal(f, Sub()
+                                                             Assert.Equal(150D, CDec(f.OpenAmountTextBox.Text))
+                                                             Assert.True(f.Button1.Visible)
+                                                             Answer("Yes")
+                                                             f.Button1.PerformClick()
+                                                         End Sub)
+                Assert.Equal(DialogResult.OK, result)
+                Assert.Equal(0L, CLng(db.Scalar("SELECT IsComplete FROM CashDrawerMgt")))
             End Using
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub OnAccountCashPaymentFromTheMainMenuOpensTheSerialDrawer()
+        Dim port As String = Path.Combine(Path.GetTempPath(), "COM-" & Guid.NewGuid().ToString("N"))
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Fname, Lname, Active, TotalService) VALUES ('Ann', 'Lee', -1, 0)")
+            Session.AppState.IsRegex = True : Session.AppState.ComPort = port : Session.AppState.Region = "EndPage"
+            Try
+                Dim f As New OnAccountPayments.OnAccountForm()
+                f._paymentPoster = New CashDrawer2.CashDrawerForm()
+                RunModal(f, Sub()
+                                f.ClientBindingSource.Position = 1
+                                f.Amount.Text = "20.00"
+                                WhenShown(Function(w) TypeOf w Is Checkout.PaymentForm, Sub(w)
+                                                                                          Dim p = CType(w, Checkout.PaymentForm)
+                                                                                          p.CashTextBox.Text = "20.00"
+                                                                                          Answer("Yes", "No")
+                                                                                          p.btnsave.PerformClick()
+                                                                                      End Sub)
+                                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Label5, {EventArgs.Empty})
+                                Assert.Equal(20D, f._cashAmount)
+                            End Sub)
+                Assert.Equal("EndPage", File.ReadAllText(port))
+            Finally
+                Session.AppState.IsRegex = False
+                File.Delete(port)
+            End Try
+        End Using
+    End Sub
+
+    ' Acts on the next form shown (a nested dialog or message box) that test picks, from a timer in its modal loop.
+    Private Shared Sub WhenShown(test As Func(Of Form, Boolean), act As Action(Of Form), Optional skip As Form = Nothing)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each w As Form In Application.OpenForms
+                                   If w IsNot skip AndAlso w.Visible AndAlso test(w) Then t.Stop() : t.Dispose() : act(w) : Return
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ' Answers the next message boxes in turn with the buttons named.
+    Private Shared Sub Answer(ParamArray buttons As String())
+        AnswerAfter(Nothing, buttons)
+    End Sub
+
+    Private Shared Sub AnswerAfter(answered As Form, buttons As String())
+        Dim find = Function(w As Form) w.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = buttons(0))
+        WhenShown(Function(w) find(w) IsNot Nothing, Sub(w)
+                                                         If buttons.Length > 1 Then AnswerAfter(w, buttons.Skip(1).ToArray())
+                                                         find(w).PerformClick()
+                                                     End Sub, answered)
     End Sub
 
     <Fact>
