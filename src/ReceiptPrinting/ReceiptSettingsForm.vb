@@ -98,6 +98,11 @@ Public Class ReceiptSettingsForm
     End Sub
 
 
+    Private Sub ReceiptSettingsForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Mono validates every bound box on close, and an emptied logo height (a number column) cancels it.
+        e.Cancel = False
+    End Sub
+
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         Me.Close()
