@@ -190,7 +190,7 @@ Partial Class CashDrawerDialog
         'OpenAmountTextBox
         '
         Me.OpenAmountTextBox.BackColor = System.Drawing.Color.LightBlue
-        Me.OpenAmountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CashDrawerMgtBindingSource, "Open_Amount", True))
+        Me.OpenAmountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CashDrawerMgtBindingSource, "OpenAmount", True))
         Me.OpenAmountTextBox.Location = New System.Drawing.Point(179, 60)
         Me.OpenAmountTextBox.Name = "OpenAmountTextBox"
         Me.OpenAmountTextBox.ReadOnly = True
