@@ -640,7 +640,7 @@ Partial Public Class SmsBlastForm
         LVEmp.Enabled = rbselemp.Checked
     End Sub
 
-    Private Sub SaveSmsBlastMessages(sender As Object, e As EventArgs)
+    Private Sub SaveSmsBlastMessages(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         ' Commits any pending grid edit before the adapter writes the table.
         SmsBlastMsgtBindingSource.EndEdit()
         _clientAdapter.Update(SolvaRex.SmsBlastMsgt)
