@@ -6,10 +6,6 @@ Imports System.Windows.Forms
 <Collection("Forms")>
 Public Class ClientTests
 
-    Private Shared Sub Invoke(target As Object, name As String)
-        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {target, EventArgs.Empty})
-    End Sub
-
     ' Answers every message box the screen raises with the given button, as a person would.
     Private Shared Function Answer(result As DialogResult) As Timer
         Dim t As New Timer With {.Interval = 50}
@@ -39,7 +35,7 @@ Public Class ClientTests
                 f.tbFname.DataBindings("Text").WriteValue()
                 f.bMonth.SelectedIndex = 3
                 f.BDay.SelectedIndex = 7
-                Invoke(f, "SaveClientChanges")
+                Handler(f, "SaveClientChanges")
                 Assert.Equal("Robert Ray", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 6")))
                 Assert.Equal(New Date(2000, 3, 7), CDate(db.Scalar("SELECT BirthDate FROM Client WHERE Client_ID = 6")))
                 Assert.Equal(6, Session.AppState.Warnings)
@@ -57,10 +53,10 @@ Public Class ClientTests
             Using f As New ClientManagement.ClientForm()
                 f.ClientID = 6
                 f.Show()
-                Invoke(f, "OnLoyaltyEnter")
+                Handler(f, "OnLoyaltyEnter")
                 f.LoyaltyTextBox.Text = "a0001"
                 Using Answer(DialogResult.OK)
-                    Invoke(f, "ValidateLoyaltyNumber")
+                    Handler(f, "ValidateLoyaltyNumber")
                 End Using
                 Assert.Equal("b0002", f.LoyaltyTextBox.Text)
             End Using
@@ -81,10 +77,10 @@ Public Class ClientTests
                 f.tblname.Text = "Moss"
                 f.tbFname.DataBindings("Text").WriteValue()
                 f.tblname.DataBindings("Text").WriteValue()
-                Invoke(f, "SaveClientChanges")
+                Handler(f, "SaveClientChanges")
                 f.tbFname.Text = "Carla"
                 f.tbFname.DataBindings("Text").WriteValue()
-                Invoke(f, "SaveClientChanges")
+                Handler(f, "SaveClientChanges")
                 Assert.Equal("Carla Moss", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 8")))
             End Using
         End Using
@@ -236,13 +232,13 @@ Public Class ClientTests
             Using f As New App.ClientMerge.ClientMergeForm()
                 f.Show()
                 f.RadioButton3.Checked = True
-                Invoke(f, "LoadMergeByRadioSelection")
+                Handler(f, "LoadMergeByRadioSelection")
                 Assert.Equal(2, f.SolvaRex.Tables("Client").Rows.Count)
                 For Each r As DataRow In f.SolvaRex.Tables("Client").Rows : r("Checked") = True : Next
-                Invoke(f, "MergeSelectedClients")
+                Handler(f, "MergeSelectedClients")
                 For Each r As DataRow In f.SolvaRex.Tables("Client").Rows : r("Checked") = (CInt(r("Client_ID")) = 5) : Next
                 Using Answer(DialogResult.Yes)
-                    Invoke(f, "MergeSelectedClients")
+                    Handler(f, "MergeSelectedClients")
                 End Using
                 Assert.Equal(5L, CLng(db.Scalar("SELECT Client_ID FROM Appt")))
                 Assert.Equal(0L, CLng(db.Scalar("SELECT InvClient FROM Client WHERE Client_ID = 6")))
@@ -280,9 +276,9 @@ Public Class ClientTests
             Using f As New App.CertPurge.CertPurgeForm()
                 f.Show()
                 f.DateTimePicker1.Value = New Date(2020, 1, 1)
-                Invoke(f, "Fetchem_Click")
+                Handler(f, "Fetchem_Click")
                 Assert.Equal(1, f.SolvaRex.Tables("Client").Rows.Count)
-                Invoke(f, "PurgeEm_Click")
+                Handler(f, "PurgeEm_Click")
                 Assert.Equal(0L, CLng(db.Scalar("SELECT Count(*) FROM Client WHERE Client_ID = 5")))
                 Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM Client WHERE Client_ID = 6")))
             End Using

@@ -5,20 +5,6 @@ Imports System.Windows.Forms
 <Collection("Forms")>
 Public Class GiftCertificateTests
 
-    Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
-        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        Dim p As PropertyInfo = o.GetType().GetProperty(name, flags)
-        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
-    End Function
-
-    Private Shared Sub Handler(ByVal o As Object, ByVal name As String)
-        o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, New Object() {o, EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Run(ByVal o As Object, ByVal name As String, ParamArray args As Object())
-        o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, args)
-    End Sub
-
     ' Answers the message boxes with Yes or OK, as a person going on would.
     Private Shared Function AnswerDialogs() As Timer
         Dim t As New Timer With {.Interval = 50}
@@ -33,25 +19,12 @@ Public Class GiftCertificateTests
         Return t
     End Function
 
-    Private Shared Sub Insert(ByVal sql As String, ParamArray values As Object())
-        Dim cn = Session.AppState.SecondaryConnection
-        If cn.State <> ConnectionState.Open Then cn.Open()
-        Dim cmd = cn.CreateCommand()
-        cmd.CommandText = sql
-        For Each v As Object In values
-            Dim p = cmd.CreateParameter()
-            p.Value = v
-            cmd.Parameters.Add(p)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     ' A certificate of 50 for Ann Lee with 20 redeemed.
     Private Shared Sub AddCertificate()
-        Insert("INSERT INTO Client (Fname, Lname) VALUES (?, ?)", "Ann", "Lee")
-        Insert("INSERT INTO GiftCerts (Client_ID, CardNumber, OrigAmount, ExpirationDate, Service_ID, Qty, Rate) VALUES (?, ?, ?, ?, ?, ?, ?)", 1, "C100", 50D, Today.AddYears(1), 0, 0, 0D)
-        Insert("INSERT INTO Transactions (IDAddress, IDMember, TxnDate, Purchase, Redeemed, Description) VALUES (?, ?, ?, ?, ?, ?)", 1, 1, Today.AddDays(-5), 50D, 0D, "Sold")
-        Insert("INSERT INTO Transactions (IDAddress, IDMember, TxnDate, Purchase, Redeemed, Description) VALUES (?, ?, ?, ?, ?, ?)", 1, 1, Today.AddDays(-1), 0D, 20D, "Redeem")
+        Exec("INSERT INTO Client (Fname, Lname) VALUES (?, ?)", "Ann", "Lee")
+        Exec("INSERT INTO GiftCerts (Client_ID, CardNumber, OrigAmount, ExpirationDate, Service_ID, Qty, Rate) VALUES (?, ?, ?, ?, ?, ?, ?)", 1, "C100", 50D, Today.AddYears(1), 0, 0, 0D)
+        Exec("INSERT INTO Transactions (IDAddress, IDMember, TxnDate, Purchase, Redeemed, Description) VALUES (?, ?, ?, ?, ?, ?)", 1, 1, Today.AddDays(-5), 50D, 0D, "Sold")
+        Exec("INSERT INTO Transactions (IDAddress, IDMember, TxnDate, Purchase, Redeemed, Description) VALUES (?, ?, ?, ?, ?, ?)", 1, 1, Today.AddDays(-1), 0D, 20D, "Redeem")
     End Sub
 
     <Fact>
@@ -162,9 +135,9 @@ Public Class GiftCertificateTests
     <Fact>
     Public Sub PrepaidRedemptionAcceptsACardWithUnitsLeftAndRefusesAnExpiredOne()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Client (Fname, Lname) VALUES (?, ?)", "Ann", "Lee")
-            Insert("INSERT INTO PrePaySales (Client_ID, PrePay_Number, Balance, ExpDate, Description) VALUES (?, ?, ?, ?, ?)", 1, "P100", 5D, Today.AddMonths(2), "5 massages")
-            Insert("INSERT INTO PrePaySales (Client_ID, PrePay_Number, Balance, ExpDate, Description) VALUES (?, ?, ?, ?, ?)", 1, "P200", 5D, Today.AddDays(-2), "5 facials")
+            Exec("INSERT INTO Client (Fname, Lname) VALUES (?, ?)", "Ann", "Lee")
+            Exec("INSERT INTO PrePaySales (Client_ID, PrePay_Number, Balance, ExpDate, Description) VALUES (?, ?, ?, ?, ?)", 1, "P100", 5D, Today.AddMonths(2), "5 massages")
+            Exec("INSERT INTO PrePaySales (Client_ID, PrePay_Number, Balance, ExpDate, Description) VALUES (?, ?, ?, ?, ?)", 1, "P200", 5D, Today.AddDays(-2), "5 facials")
             Using f As New PrePayment.PrePayEntryForm
                 f.Show()
                 Run(f, "GetPrePayData", "P100")
@@ -181,8 +154,8 @@ Public Class GiftCertificateTests
     <Fact>
     Public Sub PrepaidListFiltersThoseEndingWithinThirtyDays()
         Using db As New TestDatabase()
-            Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P1", Today.AddDays(10))
-            Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P2", Today.AddDays(60))
+            Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P1", Today.AddDays(10))
+            Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P2", Today.AddDays(60))
             Using f As New PrePayManagement.PrePayForm
                 f.Show()
                 Run(f, "filter", 1)
@@ -198,7 +171,7 @@ Public Class GiftCertificateTests
     <Fact>
     Public Sub PrepaidSoldOnTheSaleFormIsListedAndPickedByItsNumber()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Client (Fname, Lname, FullName) VALUES (?, ?, ?)", "Ann", "Lee", "Lee, Ann")
+            Exec("INSERT INTO Client (Fname, Lname, FullName) VALUES (?, ?, ?)", "Ann", "Lee", "Lee, Ann")
             Dim sold As DataRow
             Using g As New App.PrePaySales.PrePaySalesForm
                 g._selectedClientId = 1
@@ -211,7 +184,7 @@ Public Class GiftCertificateTests
                 sold = g.PrePaySales
             End Using
             Dim cols = sold.Table.Columns.Cast(Of DataColumn).Where(Function(c) Not sold.IsNull(c)).ToArray()
-            Insert("INSERT INTO PrePaySales (" & String.Join(", ", cols.Select(Function(c) c.ColumnName)) & ") VALUES (" & String.Join(", ", cols.Select(Function(c) "?")) & ")", cols.Select(Function(c) sold(c)).ToArray())
+            Exec("INSERT INTO PrePaySales (" & String.Join(", ", cols.Select(Function(c) c.ColumnName)) & ") VALUES (" & String.Join(", ", cols.Select(Function(c) "?")) & ")", cols.Select(Function(c) sold(c)).ToArray())
             Using f As New PrePayManagement.PrePayForm
                 f.Show()
                 Run(f, "filter", 0)
@@ -229,9 +202,9 @@ Public Class GiftCertificateTests
     <Fact>
     Public Sub PrepaidHistoryShowsTheRunningUnitsOfOnePackageAndDeletesARedemption()
         Using db As New TestDatabase()
-            Insert("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 5, 5, "Sale", Today.AddDays(-9))
-            Insert("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 5, -2, "Redeem", Today.AddDays(-3))
-            Insert("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 6, 4, "Sale", Today)
+            Exec("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 5, 5, "Sale", Today.AddDays(-9))
+            Exec("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 5, -2, "Redeem", Today.AddDays(-3))
+            Exec("INSERT INTO PrePayredeem (Emp_ID, ServiceQty, Emp_Code, Daily_TranDate) VALUES (?, ?, ?, ?)", 6, 4, "Sale", Today)
             Using f As New App.PrePay.PrePayTransactionsForm
                 f.CustomerId = 5
                 f.Show()
@@ -254,8 +227,8 @@ Public Class GiftCertificateTests
     <Fact>
     Public Sub EmployeeAndPeriodPickerReturnsTheChosenActiveEmployeeAndDays()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Employee (Name, Active) VALUES (?, ?)", "Dana", True)
-            Insert("INSERT INTO Employee (Name, Active) VALUES (?, ?)", "Gone", False)
+            Exec("INSERT INTO Employee (Name, Active) VALUES (?, ?)", "Dana", True)
+            Exec("INSERT INTO Employee (Name, Active) VALUES (?, ?)", "Gone", False)
             Using f As New CertificateForms.ValidityPeriodDialog
                 f.Show()
                 Dim names As ComboBox = CType(Member(f, "NameComboBox"), ComboBox)
@@ -326,10 +299,10 @@ Public Class GiftCertificateTests
     <Fact>
     Public Sub UnusedPrepaidIsDeletedAndItsSaleStaysAsACredit()
         Using db As New TestDatabase()
-            Insert("INSERT INTO PrePays (Description, Count) VALUES (?, ?)", "Five cuts", 5)
-            Insert("INSERT INTO PrePays (Description, Count) VALUES (?, ?)", "Ten cuts", 10)
-            Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate, LastDate) VALUES (?, ?, ?)", "P1", Today.AddDays(10), Today)
-            Insert("INSERT INTO PrePaySales (PrePay_Number, ExpDate, LastDate) VALUES (?, ?, ?)", "P2", Today.AddDays(60), Today)
+            Exec("INSERT INTO PrePays (Description, Count) VALUES (?, ?)", "Five cuts", 5)
+            Exec("INSERT INTO PrePays (Description, Count) VALUES (?, ?)", "Ten cuts", 10)
+            Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate, LastDate) VALUES (?, ?, ?)", "P1", Today.AddDays(10), Today)
+            Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate, LastDate) VALUES (?, ?, ?)", "P2", Today.AddDays(60), Today)
             Using f As New PrePayManagement.PrePayForm
                 f.Show()
                 Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 
 ' Point of sale (issue 8): the sale screen with its item picker, the tender form, the card terminal and the tip dialog,
@@ -6,8 +5,23 @@ Imports System.Windows.Forms
 <Collection("Forms")>
 Public Class PointOfSaleTests
 
-    Private Shared Sub CallPrivate(target As Object, name As String, ParamArray args() As Object)
-        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    ' The sale screen for client 5, its item list filled from the database.
+    Private Shared Function SaleScreen() As PointOfSale2.CheckoutForm
+        Dim f As New PointOfSale2.CheckoutForm()
+        f.ClientId = 5
+        f.CurrentClient = New SolvaRex.SolvaRexDataSet()
+        f.ItemAdapter.Fill(f.SolvaRex)
+        Return f
+    End Function
+
+    ' Picks service 7 "Cut" at 40 in the item picker and adds it with the given quantity.
+    Private Shared Sub AddCut(f As PointOfSale2.CheckoutForm, qty As String)
+        f.PosTab._selectedKind = 0
+        f.PosTab._selectedItemId = 7
+        f.PosTab.tbPrice.Text = "40"
+        f.PosTab.tbQTY.Text = qty
+        f.PosTab.ItemDesc.Text = "Cut"
+        Run(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
     End Sub
 
     <Fact>
@@ -15,16 +29,8 @@ Public Class PointOfSaleTests
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, -1, 8)")
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
-            Using f As New PointOfSale2.CheckoutForm()
-                f.ClientId = 5
-                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
-                f.ItemAdapter.Fill(f.SolvaRex)
-                f.PosTab._selectedKind = 0
-                f.PosTab._selectedItemId = 7
-                f.PosTab.tbPrice.Text = "40"
-                f.PosTab.tbQTY.Text = "2"
-                f.PosTab.ItemDesc.Text = "Cut"
-                CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+            Using f As PointOfSale2.CheckoutForm = SaleScreen()
+                AddCut(f, "2")
                 Assert.Equal(1, f.SolvaRex.Tables("TxnLine").Rows.Count)
                 Dim line As DataRow = f.SolvaRex.Tables("TxnLine").Rows(0)
                 Assert.Equal("Cut", CStr(line("Description")))
@@ -66,7 +72,7 @@ Public Class PointOfSaleTests
             db.Scalar("INSERT INTO TxnLine (TxnID, Amount, Qty) VALUES (13, 5, 1)")
             Using f As New Receipts.ReceiptForm()
                 f.ReceiptNumber = 12
-                CallPrivate(f, "Report_Activate", f, EventArgs.Empty)
+                Run(f, "Report_Activate", f, EventArgs.Empty)
                 Assert.Equal(1, f.SolvaRex.Tables("Txn").Rows.Count)
                 Assert.Equal(1, f.SolvaRex.Tables("TxnLine").Rows.Count)
                 Assert.Equal(20D, CDec(f.SolvaRex.Tables("TxnLine").Rows(0)("Amount")))
@@ -97,7 +103,7 @@ Public Class PointOfSaleTests
             Using d As New TipCalculator.TipCalculatorDialog()
                 d._billAmount = 50D
                 Dim r As DialogResult = RunModal(d, Sub()
-                                                        CallPrivate(d, "Panel5_Click", d.Panel5, EventArgs.Empty)
+                                                        Run(d, "Panel5_Click", d.Panel5, EventArgs.Empty)
                                                         d.buttonOK.PerformClick()
                                                     End Sub)
                 Assert.Equal(DialogResult.OK, r)
@@ -114,11 +120,11 @@ Public Class PointOfSaleTests
                 Using d As New Tender.TenderDialog(f)
                     d.AmountTextBox.Text = "-30"
                     d.CashTextBox.Text = "20"
-                    CallPrivate(d, "CalculateChange")
+                    Run(d, "CalculateChange")
                     Assert.False(d.OK_Button.Enabled)
                     Assert.Equal("-10.00", d.tbChange.Text)
                     d.CashTextBox.Text = "30"
-                    CallPrivate(d, "CalculateChange")
+                    Run(d, "CalculateChange")
                     Assert.True(d.OK_Button.Enabled)
                     Assert.Equal("-30.00", d.tbTendered.Text)
                 End Using
@@ -161,7 +167,7 @@ Public Class PointOfSaleTests
                                        tips.OK_Button.PerformClick()
                                    End Sub
                 t.Start()
-                CallPrivate(f, "ShowPaymentDialog", f.btnTips, EventArgs.Empty)
+                Run(f, "ShowPaymentDialog", f.btnTips, EventArgs.Empty)
                 t.Dispose()
                 Assert.Equal(5D, CDec(txn("AppliedToTip")))
                 Assert.Equal(55D, CDec(txn("Cash")))
@@ -178,12 +184,12 @@ Public Class PointOfSaleTests
                     t.AmountTextBox.Text = "40"
                     t.Show()
                     t.CashTextBox.Text = "20" : t.CheckTextBox.Text = "10"
-                    CallPrivate(t, "UpdateChange")
-                    CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                    Run(t, "UpdateChange")
+                    Run(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
                     Assert.True(t.AmtDuelbl.Visible)
                     Assert.Equal("10.00", t.tbChange.Text)
                     t.CCTextBox.Text = "15"
-                    CallPrivate(t, "UpdateChange")
+                    Run(t, "UpdateChange")
                     Assert.False(t.AmtDuelbl.Visible)
                     Assert.Equal("45.00", t.tbTendered.Text)
                     Assert.Equal("-5.00", t.tbChange.Text)
@@ -199,19 +205,11 @@ Public Class PointOfSaleTests
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, -1, 8)")
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
-            Using f As New PointOfSale2.CheckoutForm()
-                f.ClientId = 5
-                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
-                f.ItemAdapter.Fill(f.SolvaRex)
-                f.PosTab._selectedKind = 0
-                f.PosTab._selectedItemId = 7
-                f.PosTab.tbPrice.Text = "40"
-                f.PosTab.tbQTY.Text = "1"
-                f.PosTab.ItemDesc.Text = "Cut"
-                CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+            Using f As PointOfSale2.CheckoutForm = SaleScreen()
+                AddCut(f, "1")
                 Dim line As DataRow = f.SolvaRex.Tables("TxnLine").Rows(0)
                 line("Qty") = 3
-                CallPrivate(f, "OnTxnLineCellClick", f.TxnLineDataGridView, New DataGridViewCellEventArgs(f.TxnLineDataGridView.Columns("Qty").Index, 0))
+                Run(f, "OnTxnLineCellClick", f.TxnLineDataGridView, New DataGridViewCellEventArgs(f.TxnLineDataGridView.Columns("Qty").Index, 0))
                 Assert.Equal(120D, CDec(line("Amount")))
                 Assert.Equal(9.6D, CDec(line("Tax")))
             End Using
@@ -224,21 +222,13 @@ Public Class PointOfSaleTests
             db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, -1, 8)")
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
             Dim discount As Decimal = Session.AppState.Discount
-            Using f As New PointOfSale2.CheckoutForm()
-                f.ClientId = 5
-                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
-                f.ItemAdapter.Fill(f.SolvaRex)
+            Using f As PointOfSale2.CheckoutForm = SaleScreen()
                 For Each qty As String In {"2", "1"}
-                    f.PosTab._selectedKind = 0
-                    f.PosTab._selectedItemId = 7
-                    f.PosTab.tbPrice.Text = "40"
-                    f.PosTab.tbQTY.Text = qty
-                    f.PosTab.ItemDesc.Text = "Cut"
-                    CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
-                    If qty = "2" Then CallPrivate(f, "MarkServiceItemsForDiscount", f.btSelAllServ, EventArgs.Empty)
+                    AddCut(f, qty)
+                    If qty = "2" Then Run(f, "MarkServiceItemsForDiscount", f.btSelAllServ, EventArgs.Empty)
                 Next
                 f.tbServiceDiscount.Text = "10"
-                CallPrivate(f, "ApplyDiscounts", f.Button2, EventArgs.Empty)
+                Run(f, "ApplyDiscounts", f.Button2, EventArgs.Empty)
                 Dim lines = f.SolvaRex.Tables("TxnLine").Rows
                 Assert.Equal(72D, CDec(lines(0)("Amount")))
                 Assert.Equal(5.76D, CDec(lines(0)("Tax")))
@@ -255,18 +245,10 @@ Public Class PointOfSaleTests
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, 0, 0)")
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName) VALUES (5, 'Ann', 'Lee', 'Ann Lee')")
-            Using f As New PointOfSale2.CheckoutForm()
-                f.ClientId = 5
-                f.CurrentClient = New SolvaRex.SolvaRexDataSet()
-                f.ItemAdapter.Fill(f.SolvaRex)
+            Using f As PointOfSale2.CheckoutForm = SaleScreen()
                 Dim txn As DataRowView = CType(f.TxnBindingSource.AddNew(), DataRowView)
                 txn("Client_ID") = 5 : txn("Amount") = 40D : txn("Department") = "" : txn("Points") = 0D : txn("TicketNumber") = "0"
-                f.PosTab._selectedKind = 0
-                f.PosTab._selectedItemId = 7
-                f.PosTab.tbPrice.Text = "40"
-                f.PosTab.tbQTY.Text = "1"
-                f.PosTab.ItemDesc.Text = "Cut"
-                CallPrivate(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+                AddCut(f, "1")
                 f.TxnBindingSource.EndEdit()
                 Utilities.AppointmentUtilities.SaveTransaction(f.SolvaRex, 0)
             End Using
@@ -297,7 +279,7 @@ Public Class PointOfSaleTests
         t.AmountTextBox.Text = "40"
         t.Show()
         t.CCTextBox.Text = "40"
-        CallPrivate(t, "UpdateChange")
+        Run(t, "UpdateChange")
         Return t
     End Function
 
@@ -311,7 +293,7 @@ Public Class PointOfSaleTests
             Try
                 Using f As New PointOfSale2.CheckoutForm()
                     Using t As Checkout2.TenderForm = CardTender(f)
-                        CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                        Run(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
                         Assert.True(t.Enabled)
                         Assert.False(t.AmtDuelbl.Visible)
                         Assert.Equal(0L, CLng(db.Scalar("SELECT COUNT(*) FROM Txn")))
@@ -329,7 +311,7 @@ Public Class PointOfSaleTests
                                                 Next
                                             End Sub
                         tm.Start()
-                        CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                        Run(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
                         tm.Dispose()
                         Dim slip As DataRow = CType(t.ReceiptReport.DataSource.Recordset, DataTable).Rows(0)
                         Assert.Equal("P1 USER COPY 40", String.Join(" ", slip("AuthCode"), slip("CopyName"), CDec(slip("Amount"))))
@@ -362,7 +344,7 @@ Public Class PointOfSaleTests
                                                 a.OK_Button.PerformClick()
                                             End Sub
                         tm.Start()
-                        CallPrivate(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
+                        Run(t, "btnsave_Click", t.btnsave, EventArgs.Empty)
                         tm.Dispose()
                         t.Close()
                     End Using

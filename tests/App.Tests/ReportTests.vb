@@ -1,20 +1,8 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 
 ' Report screens (issue 13) on a fresh database, each from the call its menu item makes.
 <Collection("Forms")>
 Public Class ReportTests
-
-    ' The screens keep their controls and reports as Friend members, as their designers made them.
-    Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
-        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        Dim p As PropertyInfo = o.GetType().GetProperty(name, flags)
-        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
-    End Function
-
-    Private Shared Sub Handler(ByVal o As Object, ByVal name As String)
-        o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(o, New Object() {o, EventArgs.Empty})
-    End Sub
 
     ' Answers the message boxes a screen raises while it runs (OK), as a person would.
     Private Shared Function AnswerDialogs() As Timer
@@ -39,24 +27,11 @@ Public Class ReportTests
         Return text
     End Function
 
-    Private Shared Sub Insert(ByVal sql As String, ParamArray values As Object())
-        Dim cn = Session.AppState.SecondaryConnection
-        If cn.State <> ConnectionState.Open Then cn.Open()
-        Dim cmd = cn.CreateCommand()
-        cmd.CommandText = sql
-        For Each v As Object In values
-            Dim p = cmd.CreateParameter()
-            p.Value = v
-            cmd.Parameters.Add(p)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     <Fact>
     Public Sub ServiceReportPreviewsTheServicesOfTheDatabase()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Haircut", 25D)
-            Insert("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Manicure", 15D)
+            Exec("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Haircut", 25D)
+            Exec("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Manicure", 15D)
             Using f As New Reports.ReportForm
                 f.LoadServiceReport()
                 Dim text As String = Rendered(CType(CType(Member(f, "C1PrintPreview1"), C1.Win.C1Preview.C1PrintPreviewControl).Document, C1.C1Report.C1Report))
@@ -69,10 +44,10 @@ Public Class ReportTests
     <Fact>
     Public Sub RunRecomputesTheReportAndExportHandsThePdfToTheEmailSender()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Haircut", 25D)
+            Exec("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Haircut", 25D)
             Using f As New Reports.ReportForm
                 f.LoadServiceReport()
-                Insert("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Pedicure", 30D)
+                Exec("INSERT INTO Service (Service_Name, Price) VALUES (?, ?)", "Pedicure", 30D)
                 Handler(f, "RunSelectedReport")
                 Dim attached As String = Nothing
                 Dim t As New Timer With {.Interval = 50}
@@ -102,13 +77,13 @@ Public Class ReportTests
     <Fact>
     Public Sub AppointmentListingShowsTheDaysAppointmentsWithClientEmployeeAndService()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 5, "Ann", "Lee")
-            Insert("INSERT INTO Employee (Emp_ID, Name, FirstName, LastName) VALUES (?, ?, ?, ?)", 1, "Dana", "Dana", "Cole")
-            Insert("INSERT INTO Service (Service_ID, Service_Name, Service) VALUES (?, ?, ?)", 3, "Haircut", "Haircut")
-            Insert("INSERT INTO Service (Service_ID, Service_Name, Service) VALUES (?, ?, ?)", 4, "Manicure", "Manicure")
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 5, "Ann", "Lee")
+            Exec("INSERT INTO Employee (Emp_ID, Name, FirstName, LastName) VALUES (?, ?, ?, ?)", 1, "Dana", "Dana", "Cole")
+            Exec("INSERT INTO Service (Service_ID, Service_Name, Service) VALUES (?, ?, ?)", 3, "Haircut", "Haircut")
+            Exec("INSERT INTO Service (Service_ID, Service_Name, Service) VALUES (?, ?, ?)", 4, "Manicure", "Manicure")
             Dim add As String = "INSERT INTO Appointment (Client_ID, Emp_ID, Service_ID, ApptDate, ApptTime, ApptDuration, CreateDate) VALUES (?, ?, ?, ?, ?, ?, ?)"
-            Insert(add, 5, 1, 3, Today.AddHours(10), Today.AddHours(10), 30, Today)
-            Insert(add, 5, 1, 4, Today.AddDays(1).AddHours(10), Today.AddDays(1).AddHours(10), 30, Today)
+            Exec(add, 5, 1, 3, Today.AddHours(10), Today.AddHours(10), 30, Today)
+            Exec(add, 5, 1, 4, Today.AddDays(1).AddHours(10), Today.AddDays(1).AddHours(10), 30, Today)
             Using f As New Reports.ReportForm
                 f.LoadAppointmentReport(True)
                 Dim text As String = Rendered(CType(CType(Member(f, "C1PrintPreview1"), C1.Win.C1Preview.C1PrintPreviewControl).Document, C1.C1Report.C1Report))
@@ -122,11 +97,11 @@ Public Class ReportTests
     <Fact>
     Public Sub ClientReferralReportNamesTheClientsReferredInTheMonth()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 5, "Ann", "Lee")
-            Insert("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 6, "Bob", "Ray")
-            Insert("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 7, "Cy", "Old")
-            Insert("INSERT INTO ClientReferrals (Client_ID, ReferredClients_ID, EntryDate) VALUES (?, ?, ?)", 5, 6, Today)
-            Insert("INSERT INTO ClientReferrals (Client_ID, ReferredClients_ID, EntryDate) VALUES (?, ?, ?)", 5, 7, Today.AddYears(-1))
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 5, "Ann", "Lee")
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 6, "Bob", "Ray")
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 7, "Cy", "Old")
+            Exec("INSERT INTO ClientReferrals (Client_ID, ReferredClients_ID, EntryDate) VALUES (?, ?, ?)", 5, 6, Today)
+            Exec("INSERT INTO ClientReferrals (Client_ID, ReferredClients_ID, EntryDate) VALUES (?, ?, ?)", 5, 7, Today.AddYears(-1))
             Using f As New Reports.ReportForm
                 f.ShowClientReferrals()
                 Dim shown As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("ClientReferral")
@@ -138,10 +113,10 @@ Public Class ReportTests
     <Fact>
     Public Sub TimeOffReportListsScheduledTimeOffInTheRange()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Employee (Name) VALUES (?)", "Dana")
-            Insert("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-2).AddHours(9), 60, "Vacation")
-            Insert("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-3).AddHours(9), 60, "Booked")
-            Insert("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-90), 60, "Sick Day")
+            Exec("INSERT INTO Employee (Name) VALUES (?)", "Dana")
+            Exec("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-2).AddHours(9), 60, "Vacation")
+            Exec("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-3).AddHours(9), 60, "Booked")
+            Exec("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-90), 60, "Sick Day")
             Using f As New TimeOffReports.TimeOffReportForm
                 CType(Member(f, "StartDate"), DateTimePicker).Value = Today.AddDays(-30)
                 CType(Member(f, "EndDate"), DateTimePicker).Value = Today
@@ -156,11 +131,11 @@ Public Class ReportTests
     <Fact>
     Public Sub ReminderReportShowsUnsentMessagesOfTheChosenTypeWithTheirClient()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Client (Fname, Lname, Email, Address1, City, State, Zip) VALUES (?, ?, ?, ?, ?, ?, ?)", "Ann", "Lee", "ann@example.com", "1 Main St", "Springfield", "IL", "62701")
+            Exec("INSERT INTO Client (Fname, Lname, Email, Address1, City, State, Zip) VALUES (?, ?, ?, ?, ?, ?, ?)", "Ann", "Lee", "ann@example.com", "1 Main St", "Springfield", "IL", "62701")
             Dim add As String = "INSERT INTO email (id, issent, EmailType, recipient, client_email, FirstName, LastName, sdate, ApNo, TimeCreated) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
-            Insert(add, 1, 0, 1, "ann@example.com", "ann@example.com", "Ann", "Lee", Today, Today.AddDays(1), Today)
-            Insert(add, 2, 1, 1, "ann@example.com", "ann@example.com", "Sent", "Already", Today, Today.AddDays(1), Today)
-            Insert(add, 3, 0, 0, "ann@example.com", "ann@example.com", "Other", "Type", Today, Today.AddDays(1), Today)
+            Exec(add, 1, 0, 1, "ann@example.com", "ann@example.com", "Ann", "Lee", Today, Today.AddDays(1), Today)
+            Exec(add, 2, 1, 1, "ann@example.com", "ann@example.com", "Sent", "Already", Today, Today.AddDays(1), Today)
+            Exec(add, 3, 0, 0, "ann@example.com", "ann@example.com", "Other", "Type", Today, Today.AddDays(1), Today)
             Using f As New App.Reminders.ReminderForm
                 Using answer As Timer = AnswerDialogs()
                     Handler(f, "ReminderForm_Load")
@@ -198,8 +173,8 @@ Public Class ReportTests
     Public Sub ClientQuickListRunsForTheClientsFirstInTheRange()
         Using db As New TestDatabase()
             Dim add As String = "INSERT INTO Client (Fname, Lname, FirstInDate) VALUES (?, ?, ?)"
-            Insert(add, "Ann", "Lee", Today.AddDays(-3))
-            Insert(add, "Bob", "Old", Today.AddYears(-2))
+            Exec(add, "Ann", "Lee", Today.AddDays(-3))
+            Exec(add, "Bob", "Old", Today.AddYears(-2))
             Using f As New Reports.ReportForm
                 f.LoadClientQuickList2()
                 f.rbFirstIn.Checked = True
@@ -238,9 +213,9 @@ Public Class ReportTests
     Public Sub ClientLabelsChooseTheClientsByLastVisitAndMailingAndExportTheirAddresses()
         Using db As New TestDatabase()
             Dim add As String = "INSERT INTO Client (Fname, Lname, Address, City, State, Zip, LastInDate, SendMail) VALUES (?, ?, ?, ?, ?, ?, ?, ?)"
-            Insert(add, "Ann", "Lee", "1 Elm St, Apt 2", "Springfield", "IL", "62701", Today.AddDays(-3), -1)
-            Insert(add, "Bob", "Old", "2 Elm St", "Springfield", "IL", "62701", Today.AddYears(-1), -1)
-            Insert(add, "Cy", "Nomail", "3 Elm St", "Springfield", "IL", "62701", Today.AddDays(-3), 0)
+            Exec(add, "Ann", "Lee", "1 Elm St, Apt 2", "Springfield", "IL", "62701", Today.AddDays(-3), -1)
+            Exec(add, "Bob", "Old", "2 Elm St", "Springfield", "IL", "62701", Today.AddYears(-1), -1)
+            Exec(add, "Cy", "Nomail", "3 Elm St", "Springfield", "IL", "62701", Today.AddDays(-3), 0)
             Dim names = Function(f As ClientLabels.ClientReportForm) f.SolvaRex.Client.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Lname"))).OrderBy(Function(n) n).ToArray()
             Dim file As String = Path.Combine(db.Folder, "labels.csv")
             Using f As New ClientLabels.ClientReportForm

@@ -1,38 +1,14 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 
 ' Retail stock, vendors, categories, back-bar use and barcode labels (issue 11), on a fresh database.
 <Collection("Forms")>
 Public Class RetailTests
 
-    Private Shared Function Member(ByVal o As Object, ByVal name As String) As Object
-        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        Dim p As PropertyInfo = o.GetType().GetProperty(name, flags)
-        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
-    End Function
-
-    Private Shared Sub Handler(ByVal o As Object, ByVal name As String)
-        o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, New Object() {o, EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Insert(ByVal sql As String, ParamArray values As Object())
-        Dim cn = Session.AppState.SecondaryConnection
-        If cn.State <> ConnectionState.Open Then cn.Open()
-        Dim cmd = cn.CreateCommand()
-        cmd.CommandText = sql
-        For Each v As Object In values
-            Dim p = cmd.CreateParameter()
-            p.Value = v
-            cmd.Parameters.Add(p)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     <Fact>
     Public Sub VendorScreenAddsEditsAndDeletesVendors()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Vendor (Name, Phone) VALUES (?, ?)", "Old Supply", "555-0100")
-            Insert("INSERT INTO Vendor (Name, Phone) VALUES (?, ?)", "Nail Depot", "555-0101")
+            Exec("INSERT INTO Vendor (Name, Phone) VALUES (?, ?)", "Old Supply", "555-0100")
+            Exec("INSERT INTO Vendor (Name, Phone) VALUES (?, ?)", "Nail Depot", "555-0101")
             Using f As New VendorContacts.VendorForm
                 f.Show()
                 Dim vendors As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("Vendor")
@@ -52,8 +28,8 @@ Public Class RetailTests
     <Fact>
     Public Sub RetailCategoriesAreAddedRenamedAndRemoved()
         Using db As New TestDatabase()
-            Insert("INSERT INTO RetailCategory (RetailCategory) VALUES (?)", "Skin")
-            Insert("INSERT INTO RetailCategory (RetailCategory) VALUES (?)", "Old")
+            Exec("INSERT INTO RetailCategory (RetailCategory) VALUES (?)", "Skin")
+            Exec("INSERT INTO RetailCategory (RetailCategory) VALUES (?)", "Old")
             Using f As New RetailCategories.RetailCategoryForm
                 f.Show()
                 Dim cats As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("RetailCategory")
@@ -71,10 +47,10 @@ Public Class RetailTests
     <Fact>
     Public Sub ProductListOpensWithoutErrorsAndFetchesTheChosenDepartment()
         Using db As New TestDatabase()
-            Insert("INSERT INTO Department_Table (Department_Name) VALUES (?)", "Hair")
-            Insert("INSERT INTO Department_Table (Department_Name) VALUES (?)", "Nails")
-            Insert("INSERT INTO Inventory (Retail_ID, Description, Department, Qty_On_Hand) VALUES (?, ?, ?, ?)", 5, "Gel", "1", 3)
-            Insert("INSERT INTO Inventory (Retail_ID, Description, Department, Qty_On_Hand) VALUES (?, ?, ?, ?)", 6, "Polish", "2", 4)
+            Exec("INSERT INTO Department_Table (Department_Name) VALUES (?)", "Hair")
+            Exec("INSERT INTO Department_Table (Department_Name) VALUES (?)", "Nails")
+            Exec("INSERT INTO Inventory (Retail_ID, Description, Department, Qty_On_Hand) VALUES (?, ?, ?, ?)", 5, "Gel", "1", 3)
+            Exec("INSERT INTO Inventory (Retail_ID, Description, Department, Qty_On_Hand) VALUES (?, ?, ?, ?)", 6, "Polish", "2", 4)
             ' An error while the screen opens goes to Application.ThreadException (under Mono, with no handler, it ends
             ' the message loop of the next message box).
             Dim errors As New List(Of Exception)

@@ -4,19 +4,6 @@ Imports System.Windows.Forms
 <Collection("Forms")>
 Public Class SchedulingTests
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Dim cn = Session.AppState.SecondaryConnection
-        If cn.State <> ConnectionState.Open Then cn.Open()
-        Dim cmd = cn.CreateCommand()
-        cmd.CommandText = sql
-        For Each v In values
-            Dim p = cmd.CreateParameter()
-            p.Value = v
-            cmd.Parameters.Add(p)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     ' Shows the form modally; on the first tick runs act, then closes the form if it is still open. Any other modal
     ' window (a message box) is closed and fails the test, so nothing waits for a click.
     Private Shared Sub RunModal(f As Form, act As Action)
