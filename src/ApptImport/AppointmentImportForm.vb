@@ -581,9 +581,9 @@ myexit:
             mstr(6) = "','"
             mstr(7) = lastPhone.Replace("'", "''")
             mstr(8) = "','"
-            mstr(9) = aclientemail.Replace("'", "''")
+            mstr(9) = areacode
             mstr(10) = "','"
-            mstr(11) = areacode
+            mstr(11) = aclientemail.Replace("'", "''")
             mstr(12) = "','PICKUP LANE-dev.example')"
 
             DatabaseHelper.TryExecuteCommand(String.Concat(mstr))
@@ -664,7 +664,7 @@ myexit:
         For Each ana In AnotherRow
 
             ana.ApptStat = GetApptStat(ana.RDate)
-            If ana.ApptDate < CDate("'" & Format(Today.AddDays(1), "d") & "'") And ana.ApptStat = 0 Then
+            If ana.ApptDate < Today.AddDays(1) And ana.ApptStat = 0 Then
                 ana.ApptStat = 1
                 If Not old_client_id = ana.Client_ID Or old_client_id = AppointmentUtilities.GetFirstClientId() Then
                     If old_client_id = 0 Then

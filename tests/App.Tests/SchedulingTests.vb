@@ -156,19 +156,21 @@ Public Class SchedulingTests
         End Using
     End Sub
 
-    ' Job 12: a workbook row (Import Tickets) matches its employee and creates the new client and the new service,
-    ' priced from the sheet. (Posting the appointments stops at LogAppointment's hidden SQL.)
+    ' Job 12: a workbook row (Import Tickets) matches its employee and creates the new client (e-mail in Email) and
+    ' the new service, priced from the sheet; today's ticket is posted (ApptStat 1). (Posting then stops at the new
+    ' service's null Taxable; LogAppointment's SQL is hidden.)
     <Fact>
     Public Sub WorkbookImportCreatesClientAndPricedService()
         Using db As New TestDatabase()
             Exec("INSERT INTO Employee (Emp_ID, Name) VALUES (2, 'Jo Smith')")
             Dim file = Path.Combine(db.Folder, "book.xlsx")
             Dim head = Enumerable.Range(0, 15).Select(Function(i) If(i = 14, "PRICE", "h")).ToArray()
-            WriteWorkbook(file, {head, head, head, New String() {"2027-03-01", "10:00:00 - 10:30:00", "Cut and Color", "Jo Smith", "ABCD",
+            WriteWorkbook(file, {head, head, head, New String() {Format(Today, "yyyy-MM-dd"), "10:00:00 - 10:30:00", "Cut and Color", "Jo Smith", "ABCD",
                 "Ann Lee", "ann@example.com", "555-123-4567", "x", "APPT", "note", "2027-03-01", "x", "WEB", "25"}})
             Dim f As New ec.AppointmentImportForm()
             RunModal(f, Sub() f.ImportWorkbook(file))
-            Assert.Equal("Ann Lee 123-4567", CStr(db.Scalar("SELECT Fname || ' ' || LName || ' ' || HPhone FROM Client")))
+            Assert.Equal("Ann Lee 123-4567 ann@example.com", CStr(db.Scalar("SELECT Fname || ' ' || LName || ' ' || HPhone || ' ' || Email FROM Client")))
+            Assert.Equal(1, f.myImp.ImportAppt(0).ApptStat)
             Assert.Equal("CUT AND COLOR 25", CStr(db.Scalar("SELECT Service_Name || ' ' || price0 FROM Service")))
             Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Employee")))
             Assert.Equal(CInt(db.Scalar("SELECT Client_ID FROM Client")), f.myImp.ImportAppt(0).Client_ID)
