@@ -179,6 +179,8 @@ Partial Class VendorForm
         'VendorBindingNavigator
         '
         Me.VendorBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        ' The new row becomes the current one (Mono's BindingSource.AddNew over a DataView leaves the position where it was).
+        AddHandler Me.BindingNavigatorAddNewItem.Click, Sub() Me.VendorBindingSource.MoveLast()
         Me.VendorBindingNavigator.BindingSource = Me.VendorBindingSource
         Me.VendorBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.VendorBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem

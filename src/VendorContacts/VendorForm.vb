@@ -33,6 +33,10 @@ Public Class VendorForm
         End If
 
         Me.VendorDataAdapter.Fill(Me.SolvaRex)
+        ' A new vendor starts with both boxes clear, as Jet's Yes/No columns are never Null (Mono's check box binding throws
+        ' on the Null of a new row when the navigator's Add makes it current).
+        Me.SolvaRex.Vendor.Columns("OnRolodex").DefaultValue = False
+        Me.SolvaRex.Vendor.Columns("VendorListOnly").DefaultValue = False
 
     End Sub
 
@@ -134,7 +138,7 @@ Public Class VendorForm
         ' Clearing and refilling from the database throws away every unsaved edit, including the
         ' one EndEdit just committed to the table.
         Me.SolvaRex.Vendor.Clear()
-        Me.VendorDataAdapter.Fill(Me.SolvaRex, "Vendor")
+        Me.VendorDataAdapter.Fill(Me.SolvaRex)
         Me.VendorBindingSource.ResumeBinding()
         ' Puts the user back on the row they were viewing before the reload.
         Me.VendorBindingSource.Position = position
@@ -146,6 +150,11 @@ Public Class VendorForm
 
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
 
+    End Sub
+
+    Private Sub VendorDataAdapter_RowUpdated(sender As Object, e As OleDb.OleDbRowUpdatedEventArgs) Handles VendorDataAdapter.RowUpdated
+        ' A new vendor's key is read back right after its insert (as ClientForm does), so a later save of it finds its row.
+        If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then e.Row("Id") = CInt(New OleDb.OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
     End Sub
 End Class
 End Namespace

@@ -25,6 +25,40 @@ Public Class RetailTests
         End Using
     End Sub
 
+    ' Contacts as the main window opens it, with one vendor listed (seeded with its Yes/No columns set): "Add New
+    ' Vendor", a name, Save, OK adds a vendor and leaves the first one as it was (issue 19 case 1).
+    <Fact>
+    Public Sub ContactsAddNewVendorSavesASecondVendor()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Vendor (Name, OnRolodex, VendorListOnly) VALUES (?, 0, 0)", "Glow Supply")
+            RunModal(New VendorContacts.VendorForm, Sub(w)
+                                                        Dim f = CType(w, VendorContacts.VendorForm)
+                                                        f.BindingNavigatorAddNewItem.PerformClick()
+                                                        f.NameTextBox.Text = "Hair Depot"
+                                                        f.NameTextBox.DataBindings("Text").WriteValue()
+                                                        f.ButtonSave.PerformClick()
+                                                        f.btnCancel.PerformClick()
+                                                    End Sub)
+            Assert.Equal("Glow Supply,Hair Depot", CStr(db.Scalar("SELECT group_concat(Name) FROM (SELECT Name FROM Vendor ORDER BY Vendor_ID)")))
+        End Using
+    End Sub
+
+    ' Contacts: after Cancel (which reloads the vendors) an edit is still saved (issue 21 case 4).
+    <Fact>
+    Public Sub ContactsSavesAnEditAfterCancel()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Vendor (Name, OnRolodex, VendorListOnly) VALUES (?, 0, 0)", "Glow Supply")
+            RunModal(New VendorContacts.VendorForm, Sub(w)
+                                                        Dim f = CType(w, VendorContacts.VendorForm)
+                                                        f.ButtonCancel.PerformClick()
+                                                        f.NameTextBox.Text = "Glow Supplies"
+                                                        f.NameTextBox.DataBindings("Text").WriteValue()
+                                                        f.ButtonSave.PerformClick()
+                                                    End Sub)
+            Assert.Equal("Glow Supplies", CStr(db.Scalar("SELECT group_concat(Name) FROM Vendor")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RetailCategoriesAreAddedRenamedAndRemoved()
         Using db As New TestDatabase()
