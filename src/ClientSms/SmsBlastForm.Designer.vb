@@ -318,6 +318,8 @@ Partial Class SmsBlastForm
         'BindingNavigator1
         '
         Me.BindingNavigator1.AddNewItem = Me.BindingNavigatorAddNewItem
+        ' The new row becomes the current one (Mono's BindingSource.AddNew over a DataView leaves the position where it was).
+        AddHandler Me.BindingNavigatorAddNewItem.Click, Sub() Me.SmsBlastMsgtBindingSource.MoveLast()
         Me.BindingNavigator1.BindingSource = Me.SmsBlastMsgtBindingSource
         Me.BindingNavigator1.CountItem = Nothing
         Me.BindingNavigator1.DeleteItem = Me.BindingNavigatorDeleteItem

@@ -92,6 +92,8 @@ Partial Class ServiceGroupForm
         'ServiceGroupBindingNavigator
         '
         Me.ServiceGroupBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        ' The new row becomes the current one (Mono's BindingSource.AddNew over a DataView leaves the position where it was).
+        AddHandler Me.BindingNavigatorAddNewItem.Click, Sub() Me.ServiceGroupBindingSource.MoveLast()
         Me.ServiceGroupBindingNavigator.BindingSource = Me.ServiceGroupBindingSource
         Me.ServiceGroupBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.ServiceGroupBindingNavigator.DeleteItem = Nothing
