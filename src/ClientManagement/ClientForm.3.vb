@@ -474,11 +474,12 @@ skipstep:
     ''' first, then the combos, history and pictures are reloaded for the new current row.
     ''' </summary>
     Private Sub SaveAllAndRefresh(sender As Object, e As EventArgs) Handles BindingParent.CurrentChanged
-        ' Mono raises this also when EndEdit commits a new client that stays current: it is not being left, so its
-        ' save stays with the caller (SaveClientChanges, which hands the new key on).
+        ' Mono raises this also when EndEdit commits a new client that stays current, and when a just-added row (not yet
+        ' committed) becomes current: neither is being left, so its save stays with the caller (SaveClientChanges, which
+        ' hands the new key on).
         Dim cur As DataRowView = TryCast(BindingParent.Current, DataRowView)
         If Not (mCerts.Client.GetChanges Is Nothing) Then
-            If mCerts.Client.GetChanges.Rows.Count > 0 AndAlso (cur Is Nothing OrElse cur.Row.RowState <> DataRowState.Added) Then
+            If mCerts.Client.GetChanges.Rows.Count > 0 AndAlso (cur Is Nothing OrElse Not cur.IsNew AndAlso cur.Row.RowState <> DataRowState.Added) Then
                 Me.BindingParent.EndEdit()
 
                 For Each row As SolvaRex.SolvaRexDataSet.CertificateRow In mCerts.Client.Rows
@@ -491,6 +492,8 @@ skipstep:
             End If
         End If
 
+        ' Mono raises this before the bound boxes hold the new row; the history and pictures load by the id box.
+        Client_IDTextBox.DataBindings("Text").ReadValue()
         BindBirthDateCombos()
         LoadTransactions()
         LoadClientPix()

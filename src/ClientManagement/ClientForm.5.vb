@@ -325,6 +325,8 @@ Partial Public Class ClientForm
             ' will not write this balance or any other unsaved edit still pending in the table.
             AppState.Index = PopV.NewBalance
             PointBalanceTextBox.Text = AppState.Index
+            ' Under Mono a value written to a bound box reaches the row only when written back.
+            PointBalanceTextBox.DataBindings("Text").WriteValue()
             BindingParent.EndEdit()
             mCerts.Client.AcceptChanges()
         End If
@@ -502,6 +504,8 @@ Partial Public Class ClientForm
         Try
             If b.ShowDialog() = DialogResult.OK Then
                 tbNotes.Text = b.NoteText
+                ' Under Mono a value written to a bound box reaches the row only when written back.
+                tbNotes.DataBindings("Text").WriteValue()
             End If
         Catch ex As Exception
 
@@ -517,6 +521,7 @@ Partial Public Class ClientForm
         Try
             If b.ShowDialog() = DialogResult.OK Then
                 PopUpMessageTextBox.Text = b.NoteText
+                PopUpMessageTextBox.DataBindings("Text").WriteValue()
             End If
         Catch ex As Exception
         End Try
@@ -530,6 +535,7 @@ Partial Public Class ClientForm
         Try
             If b.ShowDialog() = DialogResult.OK Then
                 HiddenNotes.Text = b.NoteText
+                HiddenNotes.DataBindings("Text").WriteValue()
             End If
         Catch ex As Exception
         End Try

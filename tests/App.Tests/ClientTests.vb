@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 
 ' Clients (issue 6): the client file, quick add, picker and loyalty search, client types, points, merge, purge,
@@ -127,6 +126,89 @@ Public Class ClientTests
                 f.btnOK.PerformClick()
                 Assert.Equal("Cara Moss", f.FullNameLabel1.Text)
                 Assert.Equal("Ann Lee|Cara Moss", CStr(db.Scalar("SELECT group_concat(Fname || ' ' || Lname, '|') FROM Client")))
+            End Using
+        End Using
+    End Sub
+
+    ' Acts once on the first open dialog of type T (a modal dialog the screen opens), as a person would.
+    Private Shared Function OnDialog(Of T As Form)(act As Action(Of T)) As Timer
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                If d Is Nothing Then Exit Sub
+                                tm.Stop()
+                                act(d)
+                            End Sub
+        tm.Start()
+        Return tm
+    End Function
+
+    ' The navigator's Next shows the next client's history, visits, purchases and pictures (Mono raises CurrentChanged
+    ' before the id box holds the new row).
+    <Fact>
+    Public Sub ClientFileNavigatorShowsTheNextClientsHistory()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Bob', 'Ray')")
+            db.Scalar("INSERT INTO Txn (TxnID, Client_ID, Txndate, AmountTendered) VALUES (1, 5, '2024-03-01 10:00:00', 30)")
+            db.Scalar("INSERT INTO TxnLine (Client_ID, TxnID, ItemType, Amount) VALUES (5, 1, 0, 30)")
+            db.Scalar("INSERT INTO ClientPix (Client_ID) VALUES (5)")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                Assert.Equal(1, f.mCerts.Transactions.Rows.Count)
+                f.BindingNavigatorMoveNextItem.PerformClick()
+                Assert.Equal("6", f.Client_IDTextBox.Text)
+                Assert.Equal(0, f.mCerts.Transactions.Rows.Count)
+                Assert.Equal("0", f.tbVisits.Text)
+                Assert.Equal("0.00", f.tbPurchases.Text)
+                Assert.Equal(0, f.mCerts.ClientPix.Rows.Count)
+            End Using
+        End Using
+    End Sub
+
+    ' Points adjusted from the client file, and the three "..." note editors, reach the client's row: the next Save
+    ' keeps them.
+    <Fact>
+    Public Sub ClientFileKeepsAdjustedPointsAndEditedNotes()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                Using OnDialog(Of LoyaltyPoints.LoyaltyPointAdjustForm)(Sub(d)
+                                                                             d.TextBox1.Text = "25"
+                                                                             d.OK_Button.PerformClick()
+                                                                         End Sub)
+                    f.Edit_Button.PerformClick()
+                    f.Button7.PerformClick()
+                End Using
+                Assert.Equal("25", f.PointBalanceTextBox.Text)
+                For Each b As Button In {f.ZoomNotes, f.Button8, f.ZoomPopUp}
+                    Using OnDialog(Of ClientManagement.l.NotesEditorDialog)(Sub(d)
+                                                                                 d.NoteText = b.Name
+                                                                                 d.OK_Button.PerformClick()
+                                                                             End Sub)
+                        f.TabControl2.SelectedTab = CType(b.Parent, TabPage)
+                        b.PerformClick()
+                    End Using
+                Next
+                f.btnOK.PerformClick()
+                Assert.Equal("25 ZoomNotes Button8 ZoomPopUp", CStr(db.Scalar("SELECT CAST(PointBalance AS INTEGER) || ' ' || Notes || ' ' || SpecialRemarks || ' ' || Comments FROM Client")))
+            End Using
+        End Using
+    End Sub
+
+    ' Add Record with a first name typed starts a new client without saving it empty.
+    <Fact>
+    Public Sub ClientFileAddRecordSavesNoEmptyClient()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                f.tbFname.Text = "Cara"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.ToolStripButton1.PerformClick()
+                Assert.Equal("", f.tbFname.Text)
+                Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM Client")))
             End Using
         End Using
     End Sub
@@ -273,35 +355,49 @@ Public Class ClientTests
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Bob', 'Ray')")
             db.Scalar("INSERT INTO Visit (ClientVisit_ClientID, ClientVisit_Date) VALUES (5, '2019-01-01 00:00:00')")
             db.Scalar("INSERT INTO Visit (ClientVisit_ClientID, ClientVisit_Date) VALUES (6, '2024-01-01 00:00:00')")
+            ' Opened as the main menu's Purge Clients opens it; the eligible client is listed in the grid.
             Using f As New App.CertPurge.CertPurgeForm()
-                f.Show()
-                f.DateTimePicker1.Value = New Date(2020, 1, 1)
-                Handler(f, "Fetchem_Click")
-                Assert.Equal(1, f.SolvaRex.Tables("Client").Rows.Count)
-                Handler(f, "PurgeEm_Click")
+                Dim listed As Object = Nothing
+                RunModal(f, Sub()
+                                f.DateTimePicker1.Value = New Date(2020, 1, 1)
+                                f.Fetchem.PerformClick()
+                                listed = f.ClientDataGridView.Rows(0).Cells(0).Value
+                                f.PurgeEm.PerformClick()
+                            End Sub)
+                Assert.Equal(5, CInt(listed))
                 Assert.Equal(0L, CLng(db.Scalar("SELECT Count(*) FROM Client WHERE Client_ID = 5")))
                 Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM Client WHERE Client_ID = 6")))
             End Using
         End Using
     End Sub
 
+    ' The client file's Appointments button, on the second of two clients, lists that client's appointment e-mails;
+    ' one is deleted from the grid.
     <Fact>
     Public Sub AppointmentEmailsListAndDeleteOne()
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName) VALUES (5, 'Ann', 'Lee', 'Ann Lee')")
-            db.Scalar("INSERT INTO ApptEmail (ApptID, Client_ID, ClientName) VALUES (11, 5, 'Ann Lee')")
-            db.Scalar("INSERT INTO ApptEmail (ApptID, Client_ID, ClientName) VALUES (12, 5, 'Ann Lee')")
-            db.Scalar("INSERT INTO ApptEmail (ApptID, Client_ID, ClientName) VALUES (13, 6, 'Bob Ray')")
-            Using f As New App.ClientAppointments.ClientEmailForm()
-                f.SelectedCustomerId = 5
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, FullName) VALUES (6, 'Bob', 'Ray', 'Bob Ray')")
+            db.Scalar("INSERT INTO ApptEmail (ApptID, Client_ID, ClientName) VALUES (11, 6, 'Bob Ray')")
+            db.Scalar("INSERT INTO ApptEmail (ApptID, Client_ID, ClientName) VALUES (12, 6, 'Bob Ray')")
+            db.Scalar("INSERT INTO ApptEmail (ApptID, Client_ID, ClientName) VALUES (13, 5, 'Ann Lee')")
+            Using f As New ClientManagement.ClientForm()
+                f.ClientID = 6
                 f.Show()
-                f.FullNameComboBox.SelectedValue = 5
-                Assert.Equal(2, f.SolvaRex.Tables("ApptEmail").Rows.Count)
-                Using Answer(DialogResult.Yes)
-                    Dim m = f.GetType().GetMethod("ApptEmailDataGridView_UserDeletingRow", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    m.Invoke(f, New Object() {f.ApptEmailDataGridView, New DataGridViewRowCancelEventArgs(f.ApptEmailDataGridView.Rows(0))})
+                Dim rows As Integer = -1, title As String = ""
+                Using OnDialog(Of App.ClientAppointments.ClientEmailForm)(Sub(d)
+                                                                               rows = d.SolvaRex.Tables("ApptEmail").Rows.Count
+                                                                               title = d.Text
+                                                                               Using Answer(DialogResult.Yes)
+                                                                                   Run(d, "ApptEmailDataGridView_UserDeletingRow", d.ApptEmailDataGridView, New DataGridViewRowCancelEventArgs(d.ApptEmailDataGridView.Rows(0)))
+                                                                               End Using
+                                                                               d.Close()
+                                                                           End Sub)
+                    f.btnAppointment.PerformClick()
                 End Using
-                Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM ApptEmail WHERE Client_ID = 5")))
+                Assert.Equal(2, rows)
+                Assert.Contains("Bob Ray", title)
+                Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM ApptEmail WHERE Client_ID = 6")))
             End Using
         End Using
     End Sub

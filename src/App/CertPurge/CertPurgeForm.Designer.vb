@@ -64,6 +64,8 @@ Partial Class CertPurgeForm
         '
         'ClientDataGridView
         '
+        ' A read-only list: no add row (Mono's grid with one does not show rows that arrive after it).
+        Me.ClientDataGridView.AllowUserToAddRows = False
         Me.ClientDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

@@ -15,7 +15,10 @@ Public Class ClientEmailForm
         If Not AppointmentUtilities.CheckScreenAccess("frmEmail", Nothing) Then
             Me.Close()
         Else
+            ' Filling the name box selects its first client; a client the caller chose is selected again.
+            Dim chosen As Integer = SelectedCustomerId
             ClientAdapter.Fill(SolvaRex)
+            If chosen <> 0 Then FullNameComboBox.SelectedValue = chosen
             RefreshAppointments()
         End If
     End Sub
