@@ -1,3 +1,5 @@
+Imports System.Windows.Forms
+
 ' The typed data set (issue 3): a typed table filled through a designer adapter from the database, changed, and
 ' saved back through the same adapter's commands.
 <Collection("Forms")>
@@ -25,6 +27,22 @@ Public Class DataSetTests
             Assert.Equal(3L, db.Scalar("SELECT Level FROM Screen WHERE Screen = 'Clients'"))
             Assert.Equal(0L, db.Scalar("SELECT Count(*) FROM Screen WHERE Screen = 'Reports'"))
             Assert.Equal(2L, db.Scalar("SELECT Level FROM Screen WHERE Screen = 'Payroll'"))
+        End Using
+    End Sub
+
+    ' Issue 20, case 1: a vendor put in with its Yes/No columns left out holds No in them (as in Jet, not Null), so
+    ' Contacts shows it, and closing Contacts leaves it whole.
+    <Fact>
+    Public Sub ContactsShowsAndKeepsAVendorWhoseYesNoColumnsWereLeftOut()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Vendor (Name, Phone) VALUES (?, ?)", "Nail Depot", "555-0101")
+            Using f As New VendorContacts.VendorForm
+                f.Show()
+                Assert.Equal("Nail Depot", f.NameTextBox.Text)
+                Assert.Equal(1, f.VendorDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+                f.Close()
+            End Using
+            Assert.Equal("Nail Depot 555-0101 0", CStr(db.Scalar("SELECT Name || ' ' || Phone || ' ' || VendorListOnly FROM Vendor")))
         End Using
     End Sub
 
