@@ -46,4 +46,25 @@ Public Class DataSetTests
         End Using
     End Sub
 
+    ' Issue 20, case 2: Gifts menu > Billing Payment opens and lists the client with a balance of $0.00 (nothing writes
+    ' Client.TotalService, which starts at 0 as an Access number does).
+    <Fact>
+    Public Sub BillingPaymentOpensWithTheClientsBalance()
+        Using db As New TestDatabase(), main As New App.MainMenu.MainForm()
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname, Active) VALUES (5, 'Ann', 'Lee', -1)")
+            Dim shown As String = Nothing
+            Dim t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   Dim f = Application.OpenForms.OfType(Of OnAccountPayments.OnAccountForm)().Single()
+                                   f.ClientBindingSource.Position = 1
+                                   shown = f.ClientBindingSource.Current("FullName")
+                                   f.Button2.PerformClick()
+                               End Sub
+            t.Start()
+            Run(main, "OpenGiftCardEntry", main, EventArgs.Empty)
+            Assert.Equal("Ann Lee $0.00", shown)
+        End Using
+    End Sub
+
 End Class
