@@ -67,4 +67,27 @@ Public Class DataSetTests
         End Using
     End Sub
 
+    ' Issue 20, cases 1 and 3: Reports > Account Invoices lists a client put in without Inactive (No, not Null) and
+    ' runs over the Txns, PayPlan and ClientCredit tables it reads.
+    <Fact>
+    Public Sub AccountInvoicesListsTheClientAndReadsItsTables()
+        Using db As New TestDatabase(), main As New App.MainMenu.MainForm()
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Exec("INSERT INTO Txns (TxnID, Client_ID, TxnDate, OpeningOnAccount) VALUES (1, 5, ?, 40)", New Date(2024, 1, 2))
+            Exec("INSERT INTO PayPlan (TxnID, PayPlanAmount, PayPlanPaidPrinc, PaidPrinc, OffAccount) VALUES (1, 40, 10, 10, 1)")
+            Exec("INSERT INTO ClientCredit (Client_ID, CreditDate, CreditAmount) VALUES (5, ?, 5)", Today)
+            Dim names As String = Nothing
+            Dim t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   Dim f = Application.OpenForms.OfType(Of AccountReports.AccountReportForm)().Single()
+                                   names = String.Join(",", f.FullNameComboBox.Items.Cast(Of DataRowView)().Select(Function(r) r("FullName")))
+                                   f.Close()
+                               End Sub
+            t.Start()
+            Run(main, "RunYearEndClose", main, EventArgs.Empty)
+            Assert.Equal("SELECT ALL,Ann Lee", names)
+        End Using
+    End Sub
+
 End Class
