@@ -8209,7 +8209,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "Name", GetType(String), "fname", GetType(String), "lname", GetType(String))
+            AddColumns(Me, "Amount", GetType(Decimal), "EnterDate", GetType(Date), "Name", GetType(String), "Reason", GetType(String), "fname", GetType(String), "lname", GetType(String))
         End Sub
 
     End Class

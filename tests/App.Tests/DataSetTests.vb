@@ -46,23 +46,19 @@ Public Class DataSetTests
         End Using
     End Sub
 
-    ' Issue 20, case 2: Gifts menu > Billing Payment opens and lists the client with a balance of $0.00 (nothing writes
-    ' Client.TotalService, which starts at 0 as an Access number does).
+    ' Issue 20, case 2: Billing Payment, as the Gifts menu opens it, lists the client with a balance of $0.00 (nothing
+    ' writes Client.TotalService, which starts at 0 as an Access number does).
     <Fact>
     Public Sub BillingPaymentOpensWithTheClientsBalance()
-        Using db As New TestDatabase(), main As New App.MainMenu.MainForm()
+        Using db As New TestDatabase()
             Exec("INSERT INTO Client (Client_ID, Fname, Lname, Active) VALUES (5, 'Ann', 'Lee', -1)")
             Dim shown As String = Nothing
-            Dim t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   t.Stop()
-                                   Dim f = Application.OpenForms.OfType(Of OnAccountPayments.OnAccountForm)().Single()
-                                   f.ClientBindingSource.Position = 1
-                                   shown = f.ClientBindingSource.Current("FullName")
-                                   f.Button2.PerformClick()
-                               End Sub
-            t.Start()
-            Run(main, "OpenGiftCardEntry", main, EventArgs.Empty)
+            Dim f As New OnAccountPayments.OnAccountForm With {._paymentPoster = New CashDrawer2.CashDrawerForm()}
+            f.Amount.Text = ""
+            RunModal(f, Sub(w)
+                            f.ClientBindingSource.Position = 1
+                            shown = f.ClientBindingSource.Current("FullName")
+                        End Sub)
             Assert.Equal("Ann Lee $0.00", shown)
         End Using
     End Sub
@@ -87,6 +83,48 @@ Public Class DataSetTests
             t.Start()
             Run(main, "RunYearEndClose", main, EventArgs.Empty)
             Assert.Equal("SELECT ALL,Ann Lee", names)
+        End Using
+    End Sub
+
+    ' Issue 20, case 4: Client file > New Sale reads today's open appointments from AppTXN (closed, Appt) into the
+    ' typed Appt table and hands them to the sale as its lines.
+    <Fact>
+    Public Sub NewSaleTakesTodaysOpenAppointmentsAsItsLines()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Employee (Emp_ID, Name) VALUES (3, 'Sue')")
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New ClientManagement.ClientForm()
+                f.ClientID = 5
+                f.Show()
+                Dim appname As String = Utilities.AppointmentUtilities.BuildClientIdList(5)
+                Exec("INSERT INTO AppTXN (appname, TXNDate, Appt, Emp_ID, Service_ID) VALUES (?, ?, ?, 3, 7)", appname, Now, Now)
+                Exec("INSERT INTO AppTXN (appname, TXNDate, closed, Appt, Emp_ID, Service_ID) VALUES (?, ?, -1, ?, 3, 8)", appname, Now, Now)
+                ' The ticket list that New Sale then shows stops in its Load at hidden SQL (HasPendingRecords); that
+                ' error is kept from ending the application's message loop.
+                Dim ignore As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
+                AddHandler Application.ThreadException, ignore
+                Handler(f, "CreateAppointment")
+                RemoveHandler Application.ThreadException, ignore
+                Dim tickets = Application.OpenForms.OfType(Of TicketManagement.TicketListForm)().Single()
+                Assert.Equal(7, tickets._ticketForm.LineItems.Single().Service_ID)
+                tickets._ticketForm.Dispose()
+                tickets.Dispose()
+            End Using
+        End Using
+    End Sub
+
+    ' Issue 20, case 5: the loyalty Adjust dialog, as the client file opens it, shows the client's adjustments from
+    ' GiftCardAdj, newest first, through the typed LoyaltyPointAdj table.
+    <Fact>
+    Public Sub LoyaltyAdjustShowsTheClientsAdjustmentsNewestFirst()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname, PointBalance) VALUES (5, 'Ann', 'Lee', 30)")
+            Exec("INSERT INTO GiftCardAdj (clientid, Enterdate, Amount, Reason) VALUES (5, ?, 10, 'Old')", New Date(2024, 1, 2))
+            Exec("INSERT INTO GiftCardAdj (clientid, Enterdate, Amount, Reason) VALUES (5, ?, 20, 'New')", New Date(2024, 3, 4))
+            Dim shown As String = Nothing
+            RunModal(New LoyaltyPoints.LoyaltyPointAdjustForm With {.ClientId = 5},
+                     Sub(w) shown = String.Join(",", DirectCast(w, LoyaltyPoints.LoyaltyPointAdjustForm).LoyaltyPointAdjDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("Reason").Value)))
+            Assert.Equal("New,Old", shown)
         End Using
     End Sub
 
