@@ -1124,6 +1124,7 @@ CREATE TABLE PrePayTransactions (
   LastUpdate INT,
   Redeem_ID INT,
   Facility TEXT COLLATE NOCASE,
+  Facility_ID INT,
   UsageMinutes INT
 );
 CREATE TABLE PrePayxn (

@@ -7670,7 +7670,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Friend Sub InitColumns()
-            AddColumns(Me, "Balance", GetType(Decimal), "Client_ID", GetType(Integer), "Daily_Code", GetType(Integer), "Daily_TranDate", GetType(Date), "Description", GetType(String), "Emp_Code", GetType(String), "Emp_ID", GetType(Integer), "Facility", GetType(String), "LastUpdate", GetType(Integer), "PrePayRedeem_WID", GetType(Integer), "PrePaySales_ID", GetType(Integer), "Redeem_ID", GetType(Integer), "ServiceQty", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "UsageMinutes", GetType(Integer), "UserID", GetType(Integer), "Wk_ID", GetType(Integer))
+            AddColumns(Me, "Balance", GetType(Decimal), "Client_ID", GetType(Integer), "Daily_Code", GetType(Integer), "Daily_TranDate", GetType(Date), "Description", GetType(String), "Emp_Code", GetType(String), "Emp_ID", GetType(Integer), "Facility", GetType(String), "Facility_ID", GetType(Integer), "LastUpdate", GetType(Integer), "PrePayRedeem_WID", GetType(Integer), "PrePaySales_ID", GetType(Integer), "Redeem_ID", GetType(Integer), "ServiceQty", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "UsageMinutes", GetType(Integer), "UserID", GetType(Integer), "Wk_ID", GetType(Integer))
         End Sub
 
         Public Overloads Sub AddPrePayTransactionsRow(ByVal row As EntryRow4)

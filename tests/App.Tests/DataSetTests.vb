@@ -128,4 +128,22 @@ Public Class DataSetTests
         End Using
     End Sub
 
+    ' Issue 20, case 6: on the Prepaid entry window a chosen Facility goes into the redemption row's Facility_ID, and OK
+    ' closes the window.
+    <Fact>
+    Public Sub PrepaidEntryTakesTheChosenFacility()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Facility (Facility_ID, Name) VALUES (2, 'Room A')")
+            Using f As New PrePayment.PrePayEntryForm
+                f.Show()
+                f.NameComboBox.Focus()
+                f.NameComboBox.SelectedValue = 2
+                f.ServiceQtyTextBox1.Focus()
+                Handler(f, "OK_Button_Click")
+                Assert.True(f.IsDisposed)
+                Assert.Equal(2, f._receipt("Facility_ID"))
+            End Using
+        End Using
+    End Sub
+
 End Class
