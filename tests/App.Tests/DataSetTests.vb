@@ -55,6 +55,7 @@ Public Class DataSetTests
             Dim shown As String = Nothing
             Dim f As New OnAccountPayments.OnAccountForm With {._paymentPoster = New CashDrawer2.CashDrawerForm()}
             f.Amount.Text = ""
+            Application.DoEvents() ' messages left by earlier tests are run first, so the dialog's own loop starts clean
             RunModal(f, Sub(w)
                             f.ClientBindingSource.Position = 1
                             shown = f.ClientBindingSource.Current("FullName")
