@@ -157,8 +157,8 @@ Public Class SchedulingTests
     End Sub
 
     ' Job 12: a workbook row (Import Tickets) matches its employee and creates the new client (e-mail in Email) and
-    ' the new service, priced from the sheet; today's ticket is posted (ApptStat 1). (Posting then stops at the new
-    ' service's null Taxable; LogAppointment's SQL is hidden.)
+    ' the new service, priced from the sheet; today's ticket is posted (ApptStat 1). (LogAppointment's SQL is hidden, so
+    ' posting writes no log row.)
     <Fact>
     Public Sub WorkbookImportCreatesClientAndPricedService()
         Using db As New TestDatabase()
