@@ -156,6 +156,33 @@ Public Class StaffTests
         End Using
     End Sub
 
+    ' Services as the main window opens it (its load stops at its hidden adapter SQL, so the list starts empty): a
+    ' service is added and saved, then a second one; "Connect to POS.." makes the new row current, so each is saved under
+    ' its own number, without an error (issue 19 case 1). A change of tab or row stops at the hidden property name of
+    ' IncrementLateBoundValue (ResourceStrings.aced(179784)), as the first Add does; a person answers it and goes on.
+    <Fact>
+    Public Sub ServicesAddNewSavesASecondServiceOfItsOwn()
+        Using db As New TestDatabase()
+            Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Console.WriteLine(e.Exception.Message)
+            AddHandler Application.ThreadException, onError
+            Try
+                Using f As New App.Services.ServiceEditForm()
+                    f.Show() : Application.DoEvents()
+                    For Each number In {"", "10", "11"}
+                        Try
+                            f.BindingNavigatorAddNewItem.PerformClick()
+                        Catch ex As MissingMemberException
+                        End Try
+                        If number <> "" Then Enter(f.Service_NumberTextBox, number) : Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                    Next
+                End Using
+            Finally
+                RemoveHandler Application.ThreadException, onError
+            End Try
+            Assert.Equal("10,11", CStr(db.Scalar("SELECT group_concat(Service_Number) FROM (SELECT * FROM Service ORDER BY Service_ID)")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ServiceGroupsAreSavedWithTheirServicesInOrderAndCancelKeepsNothing()
         Using db As New TestDatabase()

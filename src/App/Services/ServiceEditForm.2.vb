@@ -1380,6 +1380,8 @@ Partial Public Class ServiceEditForm
         'ServiceBindingNavigator
         '
         Me.ServiceBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        ' The new row becomes the current one (Mono's BindingSource.AddNew over a DataView leaves the position where it was).
+        AddHandler Me.BindingNavigatorAddNewItem.Click, Sub() Me.ServiceBindingSource.MoveLast()
         Me.ServiceBindingNavigator.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.ServiceBindingNavigator.BindingSource = Me.ServiceBindingSource
         Me.ServiceBindingNavigator.CountItem = Me.BindingNavigatorCountItem

@@ -91,6 +91,11 @@ Partial Public Class ServiceEditForm
             Exit Sub
         End If
         ServiceGroupsToolStripMenuItem.Visible = AppState.IsHidden Or AppState.IsExpanded
+        ' A new service starts with its Yes/No boxes clear, as Jet's Yes/No columns are never Null (Mono leaves the Null of
+        ' a new row, and the save then reads IsPackage as a Boolean).
+        For Each c As DataColumn In Me.SolvaRex1.Service.Columns
+            If c.DataType Is GetType(Boolean) Then c.DefaultValue = False
+        Next
         _isLoading = True 'this flag prevents change events from firing when the form is being initialized
         EmpAdapter = DatabaseHelper.CreateAdapterWithAllCommands(ResourceStrings.aced(524136))
         EmpAdapter.Fill(SolvaRex1, "Service")

@@ -698,5 +698,9 @@ Partial Public Class ServiceEditForm
     Private Sub OnEmptyHandlerEight(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxRateTextBox.TextChanged
     End Sub
 
+    Private Sub EmpAdapter_RowUpdated(sender As Object, e As OleDbRowUpdatedEventArgs) Handles EmpAdapter.RowUpdated
+        ' A new service's key is read back right after its insert (as ClientForm does), so a later save of it finds its row.
+        If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then e.Row("Service_ID") = CInt(New OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
+    End Sub
 End Class
 End Namespace
