@@ -60,6 +60,7 @@ Partial Class TicketListForm
         '
         'TknDataGridView
         '
+        Me.TknDataGridView.AllowUserToAddRows = False
         Me.TknDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

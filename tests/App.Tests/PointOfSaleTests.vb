@@ -262,6 +262,33 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    ' Checkout button: the list opens (as the main window's Checkout opens it) on today's first held ticket, and
+    ' Ticket Checkout takes that ticket (its read-only grid showed a blank new-row line, current, under Mono). The
+    ' list's Load and the sale screen's Load stop at hidden queries; those errors go to Application.ThreadException.
+    <Fact>
+    Public Sub TicketListOpensOnTheFirstTicketAndChecksItOut()
+        Using db As New TestDatabase()
+            For Each id As Integer In {21, 22}
+                Exec("INSERT INTO tickets (TxnID, Txndate, Client_ID, Amount, Points, TicketNumber) VALUES (?, ?, ?, 40, 0, '0')", id, Now, id)
+            Next
+            Dim onError As Threading.ThreadExceptionEventHandler = Sub(o, te) Console.WriteLine(te.Exception.Message)
+            AddHandler Application.ThreadException, onError
+            Try
+                Using l As New TicketManagement.TicketListForm()
+                    l._selectedTxnId = Utilities.AppointmentUtilities.GetFirstClientId
+                    l.ReloadTickets()
+                    l.Show()
+                    Application.DoEvents()
+                    l.Button2.PerformClick()
+                    Assert.Equal(21, l._selectedTxnId)
+                    l._ticketForm.Dispose()
+                End Using
+            Finally
+                RemoveHandler Application.ThreadException, onError
+            End Try
+        End Using
+    End Sub
+
     ' A sale of 40 on the tender form, paid by card, with one line of employee 3.
     Private Shared Function CardTender(f As PointOfSale2.CheckoutForm) As Checkout2.TenderForm
         f.SolvaRex.Employee.Rows.Add(f.SolvaRex.Employee.NewRow())
