@@ -431,7 +431,7 @@ Partial Class PrePayEntryForm
         '
         'LastDateDateTimePicker
         '
-        Me.LastDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "LastDate", True))
+        Me.LastDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PrePaySalesBindingSource, "LastDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.LastDateDateTimePicker.Enabled = False
         Me.LastDateDateTimePicker.Location = New System.Drawing.Point(128, 220)
         Me.LastDateDateTimePicker.Name = "LastDateDateTimePicker"
@@ -458,7 +458,7 @@ Partial Class PrePayEntryForm
         '
         'ExpDateDateTimePicker
         '
-        Me.ExpDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PrePaySalesBindingSource, "ExpDate", True))
+        Me.ExpDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PrePaySalesBindingSource, "ExpDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.ExpDateDateTimePicker.Enabled = False
         Me.ExpDateDateTimePicker.Location = New System.Drawing.Point(128, 194)
         Me.ExpDateDateTimePicker.Name = "ExpDateDateTimePicker"

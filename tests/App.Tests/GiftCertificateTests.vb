@@ -151,6 +151,25 @@ Public Class GiftCertificateTests
         End Using
     End Sub
 
+    ' Prepaid button: a prepaid not used yet (no last date), typed in and found by its number, shows its client,
+    ' description, price, balance and expiry.
+    <Fact>
+    Public Sub PrepaidFoundByItsNumberShowsItsClientDescriptionPriceAndBalance()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Client (Fname, Lname) VALUES (?, ?)", "Ann", "Lee")
+            Exec("INSERT INTO PrePaySales (Client_ID, PrePay_Number, Balance, ServiceCount, UnitPrice, LastDate, ExpDate, Description) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", 1, "P100", 5D, 4, 30D, DBNull.Value, Today.AddMonths(2), "5 massages")
+            Dim f As New PrePayment.PrePayEntryForm
+            Dim shown As String = ""
+            RunModal(f, Sub()
+                            f.tbPrePayNumber.Text = "P100"
+                            Run(f, "tbPrePayNumber_KeyDown", f.tbPrePayNumber, New KeyEventArgs(Keys.Enter))
+                            shown = String.Join("|", f.FNameTextBox.Text, f.LNameTextBox.Text, f.DescriptionTextBox.Text, f.UnitPriceTextBox.Text, f.BalanceTextBox.Text, f.ExpDateDateTimePicker.Value.Date = Today.AddMonths(2))
+                            f.Cancel_Button.PerformClick()
+                        End Sub)
+            Assert.Equal("Ann|Lee|5 massages|30|4|True", shown)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrepaidListFiltersThoseEndingWithinThirtyDays()
         Using db As New TestDatabase()
