@@ -453,6 +453,7 @@ Partial Class ReceiptSettingsForm
         '
         'Button2
         '
+        Me.Button2.CausesValidation = False
         Me.Button2.Location = New System.Drawing.Point(376, 615)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(88, 30)

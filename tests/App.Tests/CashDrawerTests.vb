@@ -166,6 +166,30 @@ Public Class CashDrawerTests
         End Using
     End Sub
 
+    ' Printer preferences with "Preferred Print Size" emptied: Commit refuses it (the box keeps the focus) and Cancel
+    ' closes. Clicks go through the buttons' window procedure, as a mouse click does (with its focus change).
+    <Fact>
+    Public Sub PrinterPreferencesCancelClosesWithThePrintSizeEmptied()
+        Using db As New TestDatabase()
+            Dim f As New ReceiptPrinting.ReceiptSettingsForm()
+            Dim click = Sub(b As Button)
+                            For Each m As Integer In {&H201, &H202}
+                                Run(b, "WndProc", Message.Create(b.Handle, m, New IntPtr(If(m = &H201, 1, 0)), New IntPtr(5 << 16 Or 5)))
+                            Next
+                        End Sub
+            Dim refused As Boolean
+            RunModal(f, Sub()
+                            f.LogoHeightTextBox.Focus()
+                            f.LogoHeightTextBox.Text = ""
+                            click(f.Button1)
+                            refused = f.Visible AndAlso f.LogoHeightTextBox.Focused
+                            click(f.Button2)
+                            Assert.False(f.Visible)
+                        End Sub)
+            Assert.True(refused)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub OnAccountScreenListsTheClientsWithTheirBalance()
         Using db As New TestDatabase()
