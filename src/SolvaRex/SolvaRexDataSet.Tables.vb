@@ -6965,6 +6965,8 @@ Partial Public Class SolvaRexDataSet
         Friend Sub InitVars()
             AddColumns(Me, "Description", GetType(String), "Duration", GetType(Integer), "PP_ID", GetType(Integer), "PackagePart_ID", GetType(Integer), "Sequence", GetType(Integer), "ServiceId", GetType(Integer), "Service_ID", GetType(Integer), "Tag", GetType(Integer), "isbreak", GetType(Boolean))
             SetIdentity(Me.Columns("PackagePart_ID"))
+            ' A new part's Tag is 0 until the services screen numbers it in its list.
+            Me.Columns("Tag").DefaultValue = 0
         End Sub
 
         Public Overloads Sub AddPackagePartRow(ByVal row As EntryRow3)

@@ -183,6 +183,38 @@ Public Class StaffTests
         End Using
     End Sub
 
+    ' Package ticked on a new service (as above): the parts' Add makes the new part current and lists it (issue 19 case 1);
+    ' typed into, it is saved as the sixth part once another part is chosen (the save reads committed parts, as on .NET).
+    <Fact>
+    Public Sub PackagePartAddMakesTheNewPartCurrentAndListsIt()
+        Using db As New TestDatabase()
+            Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Console.WriteLine(e.Exception.Message)
+            AddHandler Application.ThreadException, onError
+            Try
+                Using f As New App.Services.ServiceEditForm()
+                    f.Show() : Application.DoEvents()
+                    For i = 1 To 2
+                        Try
+                            f.BindingNavigatorAddNewItem.PerformClick()
+                        Catch ex As MissingMemberException
+                        End Try
+                    Next
+                    f.IsPackageCheckBox.Checked = True
+                    f.BindingNavigatorAddNewItem1.PerformClick()
+                    Assert.Equal(5, f.PackagePartBindingSource.Position)
+                    Assert.Equal("New Service", f.PackageList.SelectedItems(0).Text)
+                    f.DescriptionTextBox1.Text = "Rinse" : f.DurationTextBox1.Text = "10"
+                    f.PackageList.Items(0).Selected = True
+                    Enter(f.Service_NumberTextBox, "20")
+                    Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                End Using
+            Finally
+                RemoveHandler Application.ThreadException, onError
+            End Try
+            Assert.Equal("Rinse:10", CStr(db.Scalar("SELECT Description || ':' || Duration FROM PackagePart WHERE Sequence = 6")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ServiceGroupsAreSavedWithTheirServicesInOrderAndCancelKeepsNothing()
         Using db As New TestDatabase()

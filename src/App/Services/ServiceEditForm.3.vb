@@ -96,6 +96,9 @@ Partial Public Class ServiceEditForm
         For Each c As DataColumn In Me.SolvaRex1.Service.Columns
             If c.DataType Is GetType(Boolean) Then c.DefaultValue = False
         Next
+        ' Mono's Binding drops the formattingEnabled its constructor is given, so a part's box that could not take a value (or
+        ' whose change handler failed) threw out of the parts' Add instead of being left to BindingComplete, as on .NET.
+        For Each c As Control In PackagePanel.Controls : For Each b As Binding In c.DataBindings : b.FormattingEnabled = True : Next : Next
         _isLoading = True 'this flag prevents change events from firing when the form is being initialized
         EmpAdapter = DatabaseHelper.CreateAdapterWithAllCommands(ResourceStrings.aced(524136))
         EmpAdapter.Fill(SolvaRex1, "Service")

@@ -586,6 +586,8 @@ Partial Public Class ServiceEditForm
             LI.SubItems.Add("New Duration")
             LI.SubItems.Add("")
             TagTextBox.Text = _nextPackageTag
+            ' Under Mono a value written to a bound box reaches the row only when written back.
+            TagTextBox.DataBindings("Text").WriteValue()
             _nextPackageTag = _nextPackageTag + 1
             DescriptionTextBox1.Text = "New Service"
             DurationTextBox1.Text = "New Duration"
