@@ -183,8 +183,9 @@ Public Class StaffTests
         End Using
     End Sub
 
-    ' Package ticked on a new service (as above): the parts' Add makes the new part current and lists it (issue 19 case 1);
-    ' typed into, it is saved as the sixth part once another part is chosen (the save reads committed parts, as on .NET).
+    ' Package ticked on a new service (as above): a part chosen in the list stays chosen (no stray part), and the parts' Add
+    ' makes the new part current and lists it (issue 19 case 1); typed into, it is saved as the sixth part once another
+    ' part is chosen (the save reads committed parts, as on .NET).
     <Fact>
     Public Sub PackagePartAddMakesTheNewPartCurrentAndListsIt()
         Using db As New TestDatabase()
@@ -200,6 +201,8 @@ Public Class StaffTests
                         End Try
                     Next
                     f.IsPackageCheckBox.Checked = True
+                    f.PackageList.Items(2).Selected = True
+                    Assert.Equal({"3"}, f.PackageList.Items.Cast(Of ListViewItem).Where(Function(i) i.Selected).Select(Function(i) CStr(i.Tag)))
                     f.BindingNavigatorAddNewItem1.PerformClick()
                     Assert.Equal(5, f.PackagePartBindingSource.Position)
                     Assert.Equal("New Service", f.PackageList.SelectedItems(0).Text)

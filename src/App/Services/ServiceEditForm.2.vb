@@ -1224,12 +1224,8 @@ Partial Public Class ServiceEditForm
         'BindingNavigator1
         '
         Me.BindingNavigator1.AddNewItem = Me.BindingNavigatorAddNewItem1
-        ' The new part becomes the current one and then, with the boxes holding it, gets its list item (Mono's BindingSource.AddNew
-        ' leaves the position where it was, and Mono raises PositionChanged before the bound boxes hold the new row).
-        AddHandler Me.BindingNavigatorAddNewItem1.Click, Sub()
-                                                             Me.PackagePartBindingSource.MoveLast()
-                                                             Me.AddPackageRow(Me.PackagePartBindingSource, EventArgs.Empty)
-                                                         End Sub
+        ' The new part becomes the current one (Mono's BindingSource.AddNew over a DataView leaves the position where it was).
+        AddHandler Me.BindingNavigatorAddNewItem1.Click, Sub() Me.PackagePartBindingSource.MoveLast()
         Me.BindingNavigator1.BindingSource = Me.PackagePartBindingSource
         Me.BindingNavigator1.CountItem = Nothing
         Me.BindingNavigator1.DeleteItem = Me.BindingNavigatorDeleteItem

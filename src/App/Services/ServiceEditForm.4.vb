@@ -578,6 +578,8 @@ Partial Public Class ServiceEditForm
         If _isLoading Then
             Exit Sub
         End If
+        ' Mono raises this before the bound boxes hold the new row; the tag box is read from it first.
+        TagTextBox.DataBindings("Text").ReadValue()
         ' Tag "0" is treated as a part that has no list item yet. It gets an item and the next
         ' free tag.
         If TagTextBox.Text = "0" Then
