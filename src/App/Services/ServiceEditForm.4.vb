@@ -578,6 +578,8 @@ Partial Public Class ServiceEditForm
         If _isLoading Then
             Exit Sub
         End If
+        ' Mono raises this before the bound boxes hold the new row; the tag box is read from it first.
+        TagTextBox.DataBindings("Text").ReadValue()
         ' Tag "0" is treated as a part that has no list item yet. It gets an item and the next
         ' free tag.
         If TagTextBox.Text = "0" Then
@@ -586,6 +588,8 @@ Partial Public Class ServiceEditForm
             LI.SubItems.Add("New Duration")
             LI.SubItems.Add("")
             TagTextBox.Text = _nextPackageTag
+            ' Under Mono a value written to a bound box reaches the row only when written back.
+            TagTextBox.DataBindings("Text").WriteValue()
             _nextPackageTag = _nextPackageTag + 1
             DescriptionTextBox1.Text = "New Service"
             DurationTextBox1.Text = "New Duration"
