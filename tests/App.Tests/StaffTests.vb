@@ -156,6 +156,29 @@ Public Class StaffTests
         End Using
     End Sub
 
+    ' Services as the main window opens it, with the errors its message loop raises written out (a person answers each
+    ' and goes on); act runs on the open screen.
+    Private Shared Sub OnServicesScreen(act As Action(Of App.Services.ServiceEditForm))
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Console.WriteLine(e.Exception.Message)
+        AddHandler Application.ThreadException, onError
+        Try
+            Using f As New App.Services.ServiceEditForm()
+                f.Show() : Application.DoEvents()
+                act(f)
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, onError
+        End Try
+    End Sub
+
+    ' The navigator's "Connect to POS.." (Add); the first on an empty list stops at the hidden property name (below).
+    Private Shared Sub AddService(f As App.Services.ServiceEditForm)
+        Try
+            f.BindingNavigatorAddNewItem.PerformClick()
+        Catch ex As MissingMemberException
+        End Try
+    End Sub
+
     ' Services as the main window opens it (its load stops at its hidden adapter SQL, so the list starts empty): a
     ' service is added and saved, then a second one; "Connect to POS.." makes the new row current, so each is saved under
     ' its own number, without an error (issue 19 case 1). A change of tab or row stops at the hidden property name of
@@ -163,22 +186,12 @@ Public Class StaffTests
     <Fact>
     Public Sub ServicesAddNewSavesASecondServiceOfItsOwn()
         Using db As New TestDatabase()
-            Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Console.WriteLine(e.Exception.Message)
-            AddHandler Application.ThreadException, onError
-            Try
-                Using f As New App.Services.ServiceEditForm()
-                    f.Show() : Application.DoEvents()
-                    For Each number In {"", "10", "11"}
-                        Try
-                            f.BindingNavigatorAddNewItem.PerformClick()
-                        Catch ex As MissingMemberException
-                        End Try
-                        If number <> "" Then Enter(f.Service_NumberTextBox, number) : Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
-                    Next
-                End Using
-            Finally
-                RemoveHandler Application.ThreadException, onError
-            End Try
+            OnServicesScreen(Sub(f)
+                                 For Each number In {"", "10", "11"}
+                                     AddService(f)
+                                     If number <> "" Then Enter(f.Service_NumberTextBox, number) : Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                                 Next
+                             End Sub)
             Assert.Equal("10,11", CStr(db.Scalar("SELECT group_concat(Service_Number) FROM (SELECT * FROM Service ORDER BY Service_ID)")))
         End Using
     End Sub
@@ -189,31 +202,19 @@ Public Class StaffTests
     <Fact>
     Public Sub PackagePartAddMakesTheNewPartCurrentAndListsIt()
         Using db As New TestDatabase()
-            Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Console.WriteLine(e.Exception.Message)
-            AddHandler Application.ThreadException, onError
-            Try
-                Using f As New App.Services.ServiceEditForm()
-                    f.Show() : Application.DoEvents()
-                    For i = 1 To 2
-                        Try
-                            f.BindingNavigatorAddNewItem.PerformClick()
-                        Catch ex As MissingMemberException
-                        End Try
-                    Next
-                    f.IsPackageCheckBox.Checked = True
-                    f.PackageList.Items(2).Selected = True
-                    Assert.Equal({"3"}, f.PackageList.Items.Cast(Of ListViewItem).Where(Function(i) i.Selected).Select(Function(i) CStr(i.Tag)))
-                    f.BindingNavigatorAddNewItem1.PerformClick()
-                    Assert.Equal(5, f.PackagePartBindingSource.Position)
-                    Assert.Equal("New Service", f.PackageList.SelectedItems(0).Text)
-                    f.DescriptionTextBox1.Text = "Rinse" : f.DurationTextBox1.Text = "10"
-                    f.PackageList.Items(0).Selected = True
-                    Enter(f.Service_NumberTextBox, "20")
-                    Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
-                End Using
-            Finally
-                RemoveHandler Application.ThreadException, onError
-            End Try
+            OnServicesScreen(Sub(f)
+                                 AddService(f) : AddService(f)
+                                 f.IsPackageCheckBox.Checked = True
+                                 f.PackageList.Items(2).Selected = True
+                                 Assert.Equal({"3"}, f.PackageList.Items.Cast(Of ListViewItem).Where(Function(i) i.Selected).Select(Function(i) CStr(i.Tag)))
+                                 f.BindingNavigatorAddNewItem1.PerformClick()
+                                 Assert.Equal(5, f.PackagePartBindingSource.Position)
+                                 Assert.Equal("New Service", f.PackageList.SelectedItems(0).Text)
+                                 f.DescriptionTextBox1.Text = "Rinse" : f.DurationTextBox1.Text = "10"
+                                 f.PackageList.Items(0).Selected = True
+                                 Enter(f.Service_NumberTextBox, "20")
+                                 Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                             End Sub)
             Assert.Equal("Rinse:10", CStr(db.Scalar("SELECT Description || ':' || Duration FROM PackagePart WHERE Sequence = 6")))
         End Using
     End Sub
