@@ -74,6 +74,8 @@ Public Class VendorForm
 
     Private Sub VendorListingToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles VendorListingToolStripMenuItem1.Click
 
+        ' Mono's EndEdit does not take the focused box's typed value, as .NET's does: it goes to the row first.
+        If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
         ' Pending edits are saved before the report is opened.
         Me.VendorBindingSource.EndEdit()
         If Not Me.SolvaRex.Vendor.GetChanges Is Nothing Then
@@ -90,6 +92,8 @@ Public Class VendorForm
     End Sub
 
     Private Sub RolodexListingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RolodexListingToolStripMenuItem.Click
+        ' Mono's EndEdit does not take the focused box's typed value, as .NET's does: it goes to the row first.
+        If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
         Me.VendorBindingSource.EndEdit()
         If Not Me.SolvaRex.Vendor.GetChanges Is Nothing Then
             Me.VendorDataAdapter.Update(Me.SolvaRex.Vendor)
@@ -148,8 +152,9 @@ Public Class VendorForm
 
     End Sub
 
-    Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
-
+    Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click, BindingNavigatorDeleteItem.Click, BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveLastItem.Click
+        ' Mono's navigator does not validate the focused box before it acts, as .NET's does: its typed value goes to the row first.
+        If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
     End Sub
 
     Private Sub VendorDataAdapter_RowUpdated(sender As Object, e As OleDb.OleDbRowUpdatedEventArgs) Handles VendorDataAdapter.RowUpdated

@@ -59,6 +59,23 @@ Public Class RetailTests
         End Using
     End Sub
 
+    ' Contacts: a name typed into the box that keeps the focus reaches its vendor when the navigator moves on (issue 24 case 1).
+    <Fact>
+    Public Sub ContactsKeepsTheTypedNameWhenTheNavigatorMoves()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Vendor (Name, OnRolodex, VendorListOnly) VALUES (?, 0, 0)", "Glow Supply")
+            Exec("INSERT INTO Vendor (Name, OnRolodex, VendorListOnly) VALUES (?, 0, 0)", "Hair Depot")
+            RunModal(New VendorContacts.VendorForm, Sub(w)
+                                                        Dim f = CType(w, VendorContacts.VendorForm)
+                                                        f.NameTextBox.Focus()
+                                                        Application.DoEvents()
+                                                        f.NameTextBox.Text = "Glow Supplies"
+                                                        f.BindingNavigatorMoveNextItem.PerformClick()
+                                                    End Sub)
+            Assert.Equal("Glow Supplies,Hair Depot", CStr(db.Scalar("SELECT group_concat(Name) FROM (SELECT Name FROM Vendor ORDER BY Vendor_ID)")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RetailCategoriesAreAddedRenamedAndRemoved()
         Using db As New TestDatabase()
