@@ -220,4 +220,20 @@ Public Class MessagingTests
             Assert.Equal(2, clicks)
         End Using
     End Sub
+
+    ' Issue 24: the client SMS list's Save Changes keeps a template name still being typed (the box keeps the focus). The
+    ' marketing page, which opens this list, does not show under Mono: its start stops at its templates' hidden query.
+    <Fact>
+    Public Sub TheClientSmsListSavesATemplateNameStillBeingTyped()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO SmsBlastMsgt (SmsDescription, SmsMsg) VALUES ('Spring', 'Hi')")
+            Using f As New ClientSms.SmsBlastForm()
+                Open(f)
+                f.SMSTextBox.Focus()
+                f.SMSTextBox.Text = "Autumn"
+                f.ToolStripButton1.PerformClick()
+                Assert.Equal("Autumn", CStr(db.Scalar("SELECT SmsDescription FROM SmsBlastMsgt")))
+            End Using
+        End Using
+    End Sub
 End Class
