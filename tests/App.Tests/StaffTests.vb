@@ -219,6 +219,20 @@ Public Class StaffTests
         End Using
     End Sub
 
+    ' Services as above: a description typed into its box, the focus left there, reaches its row when the navigator's Add
+    ' acts (issue 24 case 1).
+    <Fact>
+    Public Sub ServicesATypedDescriptionReachesItsRowWhenTheNavigatorActs()
+        Using db As New TestDatabase()
+            OnServicesScreen(Sub(f)
+                                 AddService(f) : AddService(f)
+                                 f.DescriptionTextBox.Focus() : f.DescriptionTextBox.Text = "Cut"
+                                 AddService(f)
+                                 Assert.Equal("Cut", f.SolvaRex1.Service.Rows(0)("Description"))
+                             End Sub)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ServiceGroupsAreSavedWithTheirServicesInOrderAndCancelKeepsNothing()
         Using db As New TestDatabase()

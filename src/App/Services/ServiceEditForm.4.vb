@@ -120,6 +120,8 @@ Partial Public Class ServiceEditForm
         Me.ServiceBindingNavigator.BindingSource = Me.ServiceBindingSource
     End Sub
     Private Sub ConfirmDeleteService(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        ' Mono's navigator does not validate the focused box before it acts, as .NET's does: its typed value goes to the row first.
+        If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
         If Not AppointmentUtilities.CheckScreenAccess("DeleteSrv", Nothing) Then
             Exit Sub
         Else
@@ -160,8 +162,9 @@ Partial Public Class ServiceEditForm
         End If
     End Sub
 
-    Private Sub OnEmptyHandlerOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveNextItem.Click
-
+    Private Sub OnEmptyHandlerOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveLastItem.Click, BindingNavigatorAddNewItem.Click, BindingNavigatorAddNewItem1.Click, BindingNavigatorDeleteItem.Click
+        ' Mono's navigator does not validate the focused box before it acts, as .NET's does: its typed value goes to the row first.
+        If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
     End Sub
 
     Private Sub SetNewServiceNumber(ByVal sender As System.Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles ServiceBindingSource.AddingNew
