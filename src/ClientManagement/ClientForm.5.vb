@@ -274,6 +274,8 @@ Partial Public Class ClientForm
 
     Private Sub OnAddNewClick(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
 
+        ' Mono's navigator does not validate the focused box before it acts, as .NET's does: its typed value goes to the row first.
+        If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
         TabControl1.SelectedIndex = 1
         ' In tier 0, more than 200 clients, so 201 or more, shows the notice and closes the form
         ' instead of adding.
@@ -469,8 +471,9 @@ Partial Public Class ClientForm
         ToggleEditMode()
     End Sub
 
-    Private Sub OnEmptyEventF(sender As Object, e As EventArgs) Handles BindingNavigatorMoveNextItem.Click
-
+    Private Sub OnEmptyEventF(sender As Object, e As EventArgs) Handles BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveLastItem.Click, BindingNavigatorAddNewItem.Click
+        ' Mono's navigator does not validate the focused box before it acts, as .NET's does: its typed value goes to the row first.
+        If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
     End Sub
 
     Private Sub OnPhoneToggleClick(sender As Object, e As EventArgs) Handles cboPhone.SelectedIndexChanged

@@ -197,18 +197,44 @@ Public Class ClientTests
         End Using
     End Sub
 
-    ' Add Record with a first name typed starts a new client without saving it empty.
+    ' Add Record with a first name typed over the client shown puts it in that client's row and starts a new client
+    ' without saving it empty.
     <Fact>
     Public Sub ClientFileAddRecordSavesNoEmptyClient()
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
             Using f As New ClientManagement.ClientForm()
                 f.Show()
+                f.Edit_Button.PerformClick()
+                f.tbFname.Focus()
                 f.tbFname.Text = "Cara"
-                f.tbFname.DataBindings("Text").WriteValue()
                 f.ToolStripButton1.PerformClick()
                 Assert.Equal("", f.tbFname.Text)
                 Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM Client")))
+                Assert.Equal("Cara", CStr(f.mCerts.Client.Rows(0)("Fname")))
+            End Using
+        End Using
+    End Sub
+
+    ' Dan Fox typed as a new client, the focus left in Last Name, and Add Record again (as its message asks): the client
+    ' is saved with the last name typed. A first name typed in the next one is saved by the navigator's move.
+    <Fact>
+    Public Sub ClientFileSavesTheNameTypedInTheBoxInFocus()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                f.ToolStripButton1.PerformClick()
+                f.tbFname.Focus()
+                f.tbFname.Text = "Dan"
+                f.tblname.Focus()
+                f.tblname.Text = "Fox"
+                f.ToolStripButton1.PerformClick()
+                Assert.Equal("Fox", CStr(db.Scalar("SELECT Ifnull(Lname, '') FROM Client WHERE Fname = 'Dan'")))
+                f.tbFname.Focus()
+                f.tbFname.Text = "Eve"
+                f.BindingNavigatorMoveFirstItem.PerformClick()
+                Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM Client WHERE Fname = 'Eve'")))
             End Using
         End Using
     End Sub
