@@ -74,8 +74,6 @@ Partial Public Class ClientForm
     End Sub
     Private Sub HandleNewAppointmentClick(sender As System.Object, e As System.EventArgs) Handles DeleteButton.Click
 
-        ' Mono's navigator does not validate the focused box before it acts, as .NET's does: its typed value goes to the row first.
-        If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
         ' Tier 0 cannot delete clients. This is checked before the screen-access prompt, so such
         ' users never see that prompt.
         If Session.AppState.Tier = 0 Then
