@@ -11,6 +11,8 @@ Namespace System.Data.OleDb
     Friend NotInheritable Class JetSql
         Private Shared ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
         Private Shared ReadOnly EndOfLike As String() = {"AND", "OR", "ORDER", "GROUP", "HAVING", "WHERE", "UNION", "ESCAPE", "FROM", "SET", "VALUES", "THEN", "ELSE", "WHEN", "END"}
+        ' Words that end an operand of & (which binds looser than arithmetic and tighter than comparisons).
+        Private Shared ReadOnly EndOfJoin As String() = EndOfLike.Concat({"SELECT", "DISTINCT", "AS", "NOT", "LIKE", "IS", "IN", "BETWEEN", "ON", "BY", "JOIN", "INTO", "CASE", "ASC", "DESC"}).ToArray()
         Private Shared _registered As Boolean
 
         Friend Shared Function DateText(d As Date) As String
@@ -19,7 +21,8 @@ Namespace System.Data.OleDb
 
         ' TOP n, #date#, & and + on text, ? and @name parameters, @@IDENTITY, dbo., LIKE wildcards, True/False,
         ' DISTINCTROW, Mod, Left( and Right( and the column name Check (keywords in SQLite), "text", DELETE <fields> FROM, a m/d/yyyy or yyyy/m/d text compared
-        ' (as Jet turns it into a date) and Date()/Now() plus or minus days.
+        ' (as Jet turns it into a date) and Date()/Now() plus or minus days. a & b & c becomes JetJoin(a, b, c), which
+        ' takes a Null as empty text as Jet's & does (SQLite's || makes the whole text Null).
         Friend Shared Function Translate(sql As String, likeParameters As List(Of Integer), ByRef count As Integer) As String
             Dim o As New StringBuilder
             Dim limits As New Dictionary(Of Integer, String)
@@ -27,6 +30,12 @@ Namespace System.Data.OleDb
             Dim n As Integer = sql.Length
             Dim prev As String = ""
             Dim inLike As Boolean
+            Dim joins As New Dictionary(Of Integer, List(Of Integer)), operandAt As New Dictionary(Of Integer, Integer)
+            Dim endJoin = Sub(d As Integer)
+                              If Not joins.ContainsKey(d) Then Return
+                              For Each p As Integer In joins(d) : o(p) = ","c : o(p + 1) = " "c : Next
+                              o.Append(")"c).Insert(If(operandAt.ContainsKey(d), operandAt(d), 0), " JetJoin(") : joins.Remove(d)
+                          End Sub
             count = 0 : plusAt = -1
             While i < n
                 Dim c As Char = sql(i)
@@ -73,6 +82,8 @@ Namespace System.Data.OleDb
                     End While
                     Dim word As String = sql.Substring(i, j - i)
                     Dim up As String = word.ToUpperInvariant()
+                    Dim endsOperand As Boolean = Array.IndexOf(EndOfJoin, up) >= 0
+                    If endsOperand Then endJoin(depth)
                     i = j
                     If up = "DBO" AndAlso i < n AndAlso sql(i) = "."c Then i += 1 : Continue While
                     If up = "TOP" AndAlso (prev = "SELECT" OrElse prev = "DISTINCT" OrElse prev = "DISTINCTROW" OrElse prev = "ALL") Then
@@ -103,6 +114,7 @@ Namespace System.Data.OleDb
                     End If
                     If up = "LIKE" Then inLike = True
                     If Array.IndexOf(EndOfLike, up) >= 0 Then inLike = False
+                    If endsOperand Then operandAt(depth) = o.Length
                     prev = up
                     Continue While
                 End If
@@ -111,25 +123,31 @@ Namespace System.Data.OleDb
                         If inLike Then likeParameters.Add(count)
                         o.Append("@p").Append(count) : count += 1 : prev = "?"
                     Case "&"c
-                        o.Append("||") : prev = "&"
+                        If Not joins.ContainsKey(depth) Then joins(depth) = New List(Of Integer)
+                        joins(depth).Add(o.Length) : o.Append("||") : prev = "&"
                     Case "+"c
                         plusAt = o.Length
                         o.Append(If(prev = "'", "||", "+")) : prev = "+"
                     Case "("c
-                        depth += 1 : o.Append(c) : prev = "("
+                        depth += 1 : o.Append(c) : prev = "(" : operandAt(depth) = o.Length
                     Case ")"c, ";"c
                         Dim d As Integer = If(c = ")"c, depth, 0)
+                        endJoin(depth)
                         If limits.ContainsKey(d) Then o.Append(" LIMIT ").Append(limits(d)) : limits.Remove(d)
                         If c = ")"c Then depth -= 1
                         o.Append(c) : inLike = False : prev = c
-                    Case ","c
-                        o.Append(c) : inLike = False : prev = ","
+                    Case ","c, "="c, "<"c, ">"c
+                        endJoin(depth)
+                        o.Append(c) : operandAt(depth) = o.Length
+                        If c = ","c Then inLike = False
+                        prev = c
                     Case Else
                         o.Append(c)
                         If Not Char.IsWhiteSpace(c) Then prev = c
                 End Select
                 i += 1
             End While
+            endJoin(0)
             If limits.ContainsKey(0) Then o.Append(" LIMIT ").Append(limits(0))
             Return Regex.Replace(o.ToString(), "\b(Date|Now)\(\)\s*([-+])\s*(\d+(\.\d+)?)", "DATEADD('h', $2$3 * 24, $1())", RegexOptions.IgnoreCase)
         End Function
@@ -194,7 +212,7 @@ Namespace System.Data.OleDb
         End Function
 
         Friend Shared Function Evaluate(name As String, a As Object()) As Object
-            If name <> "NZ" AndAlso name <> "ISNULL" AndAlso Array.Exists(a, AddressOf IsNull) Then Return DBNull.Value
+            If name <> "NZ" AndAlso name <> "ISNULL" AndAlso name <> "JETJOIN" AndAlso Array.Exists(a, AddressOf IsNull) Then Return DBNull.Value
             Try
                 Select Case name
                     Case "NOW" : Return DateText(Date.Now)
@@ -205,6 +223,7 @@ Namespace System.Data.OleDb
                     Case "LEN" : Return CLng(CStr(a(0)).Length)
                     Case "UCASE" : Return CStr(a(0)).ToUpper()
                     Case "LCASE" : Return CStr(a(0)).ToLower()
+                    Case "JETJOIN" : Return If(Array.TrueForAll(a, AddressOf IsNull), DBNull.Value, String.Concat(Array.ConvertAll(a, Function(v) If(IsNull(v), "", CStr(v)))))
                     Case "NZ" : Return If(IsNull(a(0)), If(a.Length > 1, a(1), ""), a(0))
                     Case "ISNULL" : Return If(a.Length = 1, If(IsNull(a(0)), -1L, 0L), If(IsNull(a(0)), a(1), a(0)))
                     Case "FORMAT" : Return JetFormat(a(0), CStr(a(1)))
@@ -247,6 +266,7 @@ Namespace System.Data.OleDb
         <SqliteFunction(Name:="LEN", Arguments:=1)> Public Class FnLen : Inherits JetFunction : End Class
         <SqliteFunction(Name:="UCASE", Arguments:=1)> Public Class FnUCase : Inherits JetFunction : End Class
         <SqliteFunction(Name:="LCASE", Arguments:=1)> Public Class FnLCase : Inherits JetFunction : End Class
+        <SqliteFunction(Name:="JETJOIN", Arguments:=-1)> Public Class FnJetJoin : Inherits JetFunction : End Class
         <SqliteFunction(Name:="NZ", Arguments:=-1)> Public Class FnNz : Inherits JetFunction : End Class
         <SqliteFunction(Name:="ISNULL", Arguments:=-1)> Public Class FnIsNull : Inherits JetFunction : End Class
         <SqliteFunction(Name:="FORMAT", Arguments:=2)> Public Class FnFormat : Inherits JetFunction : End Class

@@ -130,6 +130,22 @@ Public Class ClientTests
         End Using
     End Sub
 
+    ' A client saved with no last name keeps its full name: Jet's & in the save takes the Null as empty text.
+    <Fact>
+    Public Sub ClientFileSavesTheFullNameOfAClientWithNoLastName()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                f.ToolStripButton1.PerformClick()
+                f.tbFname.Text = "Cara"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.btnOK.PerformClick()
+                Assert.Equal("Cara", CStr(db.Scalar("SELECT FullName FROM Client WHERE Fname = 'Cara'")))
+            End Using
+        End Using
+    End Sub
+
     ' Acts once on the first open dialog of type T (a modal dialog the screen opens), as a person would.
     Private Shared Function OnDialog(Of T As Form)(act As Action(Of T)) As Timer
         Dim tm As New Timer With {.Interval = 50}
