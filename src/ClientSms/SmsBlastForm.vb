@@ -313,7 +313,7 @@ Public Class SmsBlastForm
     ''' writes it.
     ''' </summary>
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        ' Mono's navigator does not validate the focused box before it acts, as .NET's does: its typed value goes to the row first.
+        ' A toolstrip click leaves the focus in the box, and Mono does not take its typed value into the row, as .NET does: it goes to the row first.
         If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
         Me.SmsBlastMsgtBindingSource.EndEdit()
         Me.SmsBlastMsgtTableAdapter.Update(Me.SolvaRex.SmsBlastMsgt)

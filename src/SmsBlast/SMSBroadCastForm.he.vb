@@ -641,7 +641,7 @@ Partial Public Class SmsBlastForm
     End Sub
 
     Private Sub SaveSmsBlastMessages(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
-        ' Mono's navigator does not validate the focused box before it acts, as .NET's does: its typed value goes to the row first.
+        ' A toolstrip click leaves the focus in the box, and Mono does not take its typed value into the row, as .NET does: it goes to the row first.
         If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
         ' Commits any pending grid edit before the adapter writes the table.
         SmsBlastMsgtBindingSource.EndEdit()

@@ -120,8 +120,6 @@ Partial Public Class ServiceEditForm
         Me.ServiceBindingNavigator.BindingSource = Me.ServiceBindingSource
     End Sub
     Private Sub ConfirmDeleteService(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        ' Mono's navigator does not validate the focused box before it acts, as .NET's does: its typed value goes to the row first.
-        If Me.ActiveControl IsNot Nothing Then For Each b As Binding In Me.ActiveControl.DataBindings : b.WriteValue() : Next
         If Not AppointmentUtilities.CheckScreenAccess("DeleteSrv", Nothing) Then
             Exit Sub
         Else
