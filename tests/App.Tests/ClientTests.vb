@@ -255,6 +255,30 @@ Public Class ClientTests
         End Using
     End Sub
 
+    ' Mono raises the position events before the boxes show the client moved to; the typed city stays with the client left.
+    <Fact>
+    Public Sub ClientFileKeepsATypedCityWithTheClientLeftOnANavigatorMove()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Dan', 'Fox')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname) VALUES (7, 'Cara')")
+            Using f As New ClientManagement.ClientForm()
+                f.Show()
+                f.BindingNavigatorMoveFirstItem.PerformClick()
+                Dim left As Object = f.BindingParent.Current("Client_ID")
+                f.Edit_Button.PerformClick()
+                f.tbcity.Focus()
+                f.tbcity.Text = "Reno"
+                f.BindingNavigatorMoveNextItem.PerformClick()
+                Dim movedTo As Object = f.BindingParent.Current("Client_ID")
+                Assert.NotEqual("Reno", f.tbcity.Text)
+                f.BindingNavigatorMoveNextItem.PerformClick()
+                Assert.Equal("Reno", CStr(db.Scalar("SELECT City FROM Client WHERE Client_ID = " & CInt(left))))
+                Assert.Equal("", CStr(db.Scalar("SELECT Ifnull(City, '') FROM Client WHERE Client_ID = " & CInt(movedTo))))
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ClientHistoryCountsVisitsAndAddsServiceAndRetail()
         Using db As New TestDatabase()
