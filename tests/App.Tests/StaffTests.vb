@@ -233,6 +233,30 @@ Public Class StaffTests
         End Using
     End Sub
 
+    ' Services as above: a saved package is edited and the navigator moves to a plain service (the move stops at the
+    ' hidden property name, as Add does); the save that the move runs keeps the plain service's duration (issue 27).
+    <Fact>
+    Public Sub ServicesAMoveFromAnEditedPackageKeepsTheNextServicesDuration()
+        Using db As New TestDatabase()
+            OnServicesScreen(Sub(f)
+                                 AddService(f) : AddService(f)
+                                 f.Service_NumberTextBox.Focus() : f.Service_NumberTextBox.Text = "11"
+                                 f.DurationTextBox.Focus() : f.DurationTextBox.Text = "30"
+                                 f.btnOK.Focus() : ClosingDialogs(Sub() f.btnOK.PerformClick())
+                                 AddService(f)
+                                 f.IsPackageCheckBox.Focus() : f.IsPackageCheckBox.Checked = True
+                                 f.Service_NumberTextBox.Focus() : f.Service_NumberTextBox.Text = "10"
+                                 f.btnOK.Focus() : ClosingDialogs(Sub() f.btnOK.PerformClick())
+                                 f.DescriptionTextBox.Focus() : f.DescriptionTextBox.Text = "Color"
+                                 Try
+                                     f.BindingNavigatorMovePreviousItem.PerformClick()
+                                 Catch ex As MissingMemberException
+                                 End Try
+                             End Sub)
+            Assert.Equal("11:0:30,10:-1:75", CStr(db.Scalar("SELECT group_concat(Service_Number || ':' || IsPackage || ':' || duration) FROM (SELECT * FROM Service ORDER BY Service_ID)")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ServiceGroupsAreSavedWithTheirServicesInOrderAndCancelKeepsNothing()
         Using db As New TestDatabase()

@@ -174,6 +174,8 @@ Partial Public Class ServiceEditForm
     End Sub
 
     Private Sub RefreshRowColorsAndUnitPrice(ByVal sender As Object, ByVal e As System.EventArgs) Handles ServiceBindingSource.CurrentChanged
+        ' Mono raises this before the bound boxes show the service moved to; the package box is given its value before the save reads it.
+        IsPackageCheckBox.DataBindings("Checked").ReadValue()
         If Not SolvaRex1.Service.GetChanges Is Nothing Then
             If SolvaRex1.Service.GetChanges.Rows.Count > 0 Then
                 For i As Integer = 0 To ServiceDataGridView.RowCount - 1
