@@ -492,8 +492,9 @@ skipstep:
             End If
         End If
 
-        ' Mono raises this before the bound boxes hold the new row; the history and pictures load by the id box.
-        Client_IDTextBox.DataBindings("Text").ReadValue()
+        ' Mono raises this (and then PositionChanged) before the bound boxes hold the new row; they are given its values before
+        ' the history and pictures load by the id box, and before OnPositionChanged reads it and moves the focus.
+        For Each b As Binding In BindingParent.CurrencyManager.Bindings : b.ReadValue() : Next
         BindBirthDateCombos()
         LoadTransactions()
         LoadClientPix()

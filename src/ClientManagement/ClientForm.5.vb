@@ -90,8 +90,6 @@ Partial Public Class ClientForm
 
     Private Sub OnPositionChanged(sender As Object, e As EventArgs) Handles BindingParent.PositionChanged
         _lastPosition = BindingParent.Position
-        ' Mono raises this before the bound boxes show the client moved to; they are given its values before any focus move.
-        For Each b As Binding In BindingParent.CurrencyManager.Bindings : b.ReadValue() : Next
         ' An empty id is skipped because CInt would throw on it.
         If Client_IDTextBox.Text.Trim.Length > 0 Then
             cboParent.Enabled = IsRootClient(CInt(Client_IDTextBox.Text))
