@@ -45,6 +45,7 @@ Public Class AccountReportForm
             y.CopyFrom(Invoice)
 
             C1PrintPreview1.Document = Nothing
+            If z IsNot Nothing AndAlso z IsNot Invoice Then z.Dispose()
 
             ' Each field is set only when the report definition contains it, so definitions
             ' without it still render.
@@ -65,6 +66,7 @@ Public Class AccountReportForm
             Try
                   y.Render()
             Catch ex As Exception
+                  MessageBox.Show(ex.Message)
             End Try
 
             Try
@@ -97,7 +99,7 @@ Public Class AccountReportForm
             Me.BalanceBeforeDS.Clear()
 
             Dim SelectString As String
-            SelectString = "SELECT Client_ID, TxnID, 'Date' TxnDate, PayPlanAmount Amount, '' Description, '' Tx, SUM(PayPlanAmount) Balance"
+            SelectString = "SELECT Client_ID, Txns.TxnID, 'Date' TxnDate, SUM(PayPlanAmount) Amount, '' Description, '' Tx, SUM(PayPlanAmount) Balance"
             SelectString += " FROM Txns INNER JOIN PayPlan ON PayPlan.TxnID = Txns.TxnID"
             SelectString += " WHERE PayPlan.OffAccount = 1"
             ' Movements stop the day before the end date, so an end date of 03/15 takes rows up to
@@ -106,17 +108,17 @@ Public Class AccountReportForm
             If FullNameComboBox.SelectedValue <> 0 Then
                   SelectString = SelectString + " AND txns.client_id = " & CInt(FullNameComboBox.SelectedValue) & ""
             End If
-            SelectString += " GROUP BY Client_ID, TxnID"
+            SelectString += " GROUP BY Client_ID, Txns.TxnID"
 
             OnAccountDS.Merge(DatabaseHelper.FillPbDataSet(SelectString, "OnAccount"))
 
-            SelectString = "SELECT Client_ID, TxnID, 'Date' TxnDate, sum([OpeningOnAccount] + [PayPlanPaidPrinc]) Amount, '' Description"
+            SelectString = "SELECT Client_ID, Txns.TxnID, 'Date' TxnDate, sum([OpeningOnAccount] + [PayPlanPaidPrinc]) Amount, '' Description"
             SelectString += ", '' Tx, SUM([OpeningOnAccount] + [PayPlanPaidPrinc]) Balance"
             SelectString = SelectString + " FROM Txns INNER JOIN PayPlan ON PayPlan.TxnID = Txns.TxnID WHERE PayPlan.PaidPrinc <> 0 AND PayPlan.OffAccount = 1 AND TxnDate <= #" + Format(StartDate.Value, "MM/dd/yyyy") + "#"
             If FullNameComboBox.SelectedValue <> 0 Then
                   SelectString = SelectString + " AND txns.client_id = " & CInt(FullNameComboBox.SelectedValue) & ""
             End If
-            SelectString += " GROUP BY Client_ID, TxnID"
+            SelectString += " GROUP BY Client_ID, Txns.TxnID"
 
             BalanceBeforeDS.Merge(DatabaseHelper.FillPbDataSet(SelectString, "OnAccount"))
 
@@ -138,10 +140,12 @@ Public Class AccountReportForm
                         x = BalanceBeforeDS.OnAccount.Select("Client_ID = " & dr.Client_ID)
 
                         If x.Length > 0 Then
-                              ' Only the first matching row counts as the opening amount. For
+                              ' All matching rows add up to the opening amount. For
                               ' example, an opening of 50 then rows of 20 and -10 give balances of
                               ' 70 and 60.
-                              RunningBalance = CDbl(x(0).Amount)
+                              For Each b As SolvaRexDataSet.CertificateRow22 In x
+                                    RunningBalance += CDbl(b.Amount)
+                              Next
                         End If
 
                         y = Me.BalanceBeforeDS.OnAccount.NewOnAccountRow
@@ -169,7 +173,7 @@ Public Class AccountReportForm
 
                   If x.Length = 0 Then
                         If dr.Amount <> 0 Then
-                              dr.ClientName = (dr.fname + " " + dr.lname).Trim
+                              dr.ClientName = AppointmentUtilities.GetClientAddressLabel(dr.Client_ID)
 
                               y = Me.BalanceBeforeDS.OnAccount.NewOnAccountRow
                               y.ClientName = dr.ClientName
@@ -190,14 +194,14 @@ Public Class AccountReportForm
             ' and the report source start empty.
             Me.BalanceBeforeDS = New SolvaRexDataSet
 
-            SelectString = "SELECT Client_ID, 0 TxnID, 'Date' TxnDate, Format(ClientCredit.CreditDate, 'mm/dd/yyyy') Description, '' Tx, Sum(ClientCredit.CreditAmount) APPaid"
+            SelectString = "SELECT ClientCredit.Client_ID, 0 TxnID, 'Date' TxnDate, Format(ClientCredit.CreditDate, 'mm/dd/yyyy') Description, '' Tx, Sum(ClientCredit.CreditAmount) APPaid"
             SelectString += " FROM Client INNER JOIN ClientCredit ON ClientCredit.Client_ID = Client.Client_ID"
             SelectString += " WHERE (((ClientCredit.CreditAmount) <> 0))"
             ' Credits are taken from the day before the end date onward, summed per client per
             ' day.
             SelectString = SelectString + " AND ClientCredit.CreditDate >= #" + Format(StartDate.Value.AddDays(-1), "MM/dd/yyyy") + "# GROUP BY ClientCredit.Client_ID, Format(ClientCredit.CreditDate, 'mm/dd/yyyy') ORDER BY ClientLName, ClientFName, ClientCredit.Client_ID, CreditDate"
 
-            Me.BalanceBeforeDS.Merge(DatabaseHelper.FillPbDataSet(SelectString, "Client"))
+            Me.BalanceBeforeDS.Merge(DatabaseHelper.FillPbDataSet(SelectString, "OnAccount"))
 
             Dim TxnHold As SolvaRexDataSet.TransactionLineRow
             TxnHold = Me.BalanceBeforeDS.TxnLine.NewRow
