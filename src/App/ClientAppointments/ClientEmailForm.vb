@@ -43,6 +43,11 @@ Public Class ClientEmailForm
 
         If Not AppointmentUtilities.CheckScreenAccess("frmEmail", Nothing) Then Exit Sub
         If MsgBox("Delete All?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            If AppState.CurrentSession Is Nothing Then AppState.CurrentSession = New SchedulerForm()
+            If AppState.CurrentSession.AutoRefresh = False Then
+                AppState.CurrentSession.Show()
+                AppState.CurrentSession.Hide()
+            End If
             AppState.CurrentSession.IsEditMode = True
             ' Rows stay in the grid during the loop; the table is only cleared and reloaded
             ' afterwards.
@@ -83,6 +88,11 @@ Public Class ClientEmailForm
         End If
         If e.ColumnIndex() = 1 Then
             If Not AppointmentUtilities.CheckScreenAccess("frmEmail", Nothing) Then Exit Sub
+            If AppState.CurrentSession Is Nothing Then AppState.CurrentSession = New SchedulerForm()
+            If AppState.CurrentSession.AutoRefresh = False Then
+                AppState.CurrentSession.Show()
+                AppState.CurrentSession.Hide()
+            End If
             du = AppState.CurrentSession.DeleteAppointmentByTag(ApptEmailDataGridView.Rows(e.RowIndex).DataBoundItem("ApptID"))
             ' Removes only the clicked row instead of reloading the list.
             If du Then ApptEmailDataGridView.Rows.RemoveAt(e.RowIndex)
@@ -124,12 +134,13 @@ Public Class ClientEmailForm
     End Sub
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
-        Dim frmFind = New ClientSelectForm()
+        Using frmFind As New ClientSelectForm()
         If frmFind.ShowDialog() = DialogResult.OK Then
             ' Setting SelectedValue fires SelectedIndexChanged, which reloads the history for the
             ' found client.
             FullNameComboBox.SelectedValue = frmFind._selectedClientId
         End If
+        End Using
     End Sub
 
 End Class
