@@ -10,8 +10,8 @@ Module DatabaseHelper
 
     Public Function TryExecuteCommand(ByVal qry As String) As Boolean
 
-        Dim success As Boolean = True
-        If OpenConnection() Then
+        Dim success As Boolean = OpenConnection()
+        If success Then
             Try
                 Dim command As New OleDbCommand(qry, Connection)
                 command.CommandType = CommandType.Text
