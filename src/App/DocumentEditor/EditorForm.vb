@@ -21,12 +21,13 @@ Public Class EditorForm
 
    Private Sub saveFile()
 
-      Dim outfile As New StreamWriter(FilePath)
+      Using outfile As New StreamWriter(FilePath)
 
-      WinFormHtmlEditor1.EditorMode = 0
+         WinFormHtmlEditor1.EditorMode = 0
 
-      outfile.Write(WinFormHtmlEditor1.DocumentHtml)
-      outfile.Close()
+         outfile.Write(WinFormHtmlEditor1.DocumentHtml)
+         outfile.Close()
+      End Using
 
       ' Taken after the write so later checks treat this content as saved.
       SavedHtml = WinFormHtmlEditor1.DocumentHtml
