@@ -51,7 +51,7 @@ Partial Public Class EmployeeForm
 
     Private Sub SaveOnFormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' An exception anywhere in this block ends the save without cancelling the close.
+        ' An exception anywhere in this block ends the save, reports the error and cancels the close.
         Try
             ' Validate the changes in the DataGridView to the Employee DataSet.
             Me.BindingSource1.EndEdit()
@@ -99,7 +99,8 @@ Partial Public Class EmployeeForm
             End If
 
         Catch ex As System.Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, )
+            e.Cancel = True
         End Try
 
     End Sub
@@ -184,11 +185,11 @@ Partial Public Class EmployeeForm
             Exit Sub
         End If
 
-        ' Unlike the code check above, this one has no Exit Sub, so the save still goes ahead
-        ' after the message.
+        ' Like the code check above, this one stops the save after the message.
         If TextBox1.Text.Length = 0 Then
             MsgBox("Comment Cannot be Empty", MsgBoxStyle.Information, )
             TextBox1.Focus()
+            Exit Sub
         End If
 
         ' EndEdit commits the pending edit to the DataRow. Without it, Update would not send the
@@ -258,12 +259,13 @@ Partial Public Class EmployeeForm
         ijcodecommand1 = New OleDbCommand(uniquecolorstring, OleDbConnection1)
         ijcodecommand1.Parameters.AddWithValue("@Emp_ID", Me.BindingSource1.Current("Emp_ID"))
 
-        ' A failed delete is ignored, and the grid is refilled either way.
+        ' A failed delete is reported, and the grid is then left as it is.
         Try
             ijcodecommand1.ExecuteNonQuery()
 
-        Catch
-
+        Catch ex As System.Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, )
+            Exit Sub
         End Try
 
         ' Binding is suspended so the controls do not read rows while the dataset is cleared and
@@ -297,6 +299,7 @@ Partial Public Class EmployeeForm
         ' CInt throws if the ID box is empty or not numeric.
         A._selectedEmployeeId = CInt(Me.Emp_IDTextBox.Text)
         A.ShowDialog()
+        A.Dispose()
 
         Me.BindingSource1.ResumeBinding()
     End Sub
