@@ -44,16 +44,19 @@ Partial Public Class EmployeeForm
     End Sub
     Private Sub LoadCommissionModes()
         If Localization.ResourceStrings.acec(1616) Then Return
+        Dim wasInitialized As Boolean = _initialized
+        _initialized = True
         Try
             ' A stored 0 checks sliding and a 1 checks stepped. Any other value leaves both
-            ' buttons unchecked. Each Checked change raises CheckedChanged, which runs
-            ' SaveCommissionModes on the same current row.
+            ' buttons unchecked. Each Checked change raises CheckedChanged, but
+            ' SaveCommissionModes writes nothing while the buttons are being loaded.
             rbSrvCommSlide.Checked = If(BindingSource1.Current(Localization.ResourceStrings.aced(320678)) = 0, True, False)
             rbSrvCommStep.Checked = If(BindingSource1.Current(Localization.ResourceStrings.aced(320678)) = 1, True, False)
             rbRetCommSlide.Checked = If(BindingSource1.Current(Localization.ResourceStrings.aced(321264)) = 0, True, False)
             rbRetCommStep.Checked = If(BindingSource1.Current(Localization.ResourceStrings.aced(321264)) = 1, True, False)
         Catch ex As Exception
         End Try
+        _initialized = wasInitialized
     End Sub
     ''' <summary>
     ''' Runs on every record move. The row's pricing level and modes are loaded before the tier
