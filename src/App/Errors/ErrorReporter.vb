@@ -47,6 +47,7 @@ Public Class ErrorReporter
         ' The dialog gets merged copies of these rows rather than this dataset itself.
         form.ErrorDS1.Merge(errorData)
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
 End Class
