@@ -351,6 +351,7 @@ Public Class SettingsForm
             Else
                 Me.TabControl1.SelectedIndex = 1
             End If
+            popup.Dispose()
         End If
         Me.ignoreEvent = False
     End Sub
