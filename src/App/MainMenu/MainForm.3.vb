@@ -10,6 +10,7 @@ Partial Public Class MainForm
 
         Dim mExportForm As New GiftCertificates2.GiftCertificateForm
         mExportForm.ShowDialog()
+        mExportForm.Dispose()
     End Sub
 
     Private Sub ExitMenuItemClick(ByVal e As System.Object, ByVal s As System.EventArgs) Handles Button5.Click
@@ -42,10 +43,12 @@ Partial Public Class MainForm
                             If Session.AppState.CurrentSession IsNot Nothing Then Session.AppState.CurrentSession.Close()
                             Me.WindowState = FormWindowState.Minimized
                         End If
+                        redeemFrm.Dispose()
                     End If
                 Else
                     s.Cancel = True
                 End If
+                curClientScreen.Dispose()
             End If
 
             ' This runs whether or not the close was cancelled above, so the files are deleted
@@ -81,6 +84,7 @@ Partial Public Class MainForm
             While myprocess.HasExited = False
                 System.Threading.Thread.Sleep(1000)
             End While
+            myprocess.Dispose()
 
         Catch ex As Exception
 
