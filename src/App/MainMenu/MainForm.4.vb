@@ -670,6 +670,7 @@ Partial Public Class MainForm
         checker = New ClientForm
 
         checker.ShowDialog()
+        checker.Dispose()
 
     End Sub
 
@@ -686,6 +687,7 @@ Partial Public Class MainForm
         End If
 
         checker.ShowDialog()
+        checker.Dispose()
 
     End Sub
 
@@ -707,6 +709,7 @@ Partial Public Class MainForm
         Dim checker As PasswordForm
         checker = New PasswordForm
         checker.ShowDialog()
+        checker.Dispose()
     End Sub
 
     Private Sub OnEmptyActionTwo(ByVal e As Object, ByVal s As System.EventArgs)
