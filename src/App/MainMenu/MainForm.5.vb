@@ -409,18 +409,19 @@ Partial Public Class MainForm
                     AppState.SecondaryConnection.Close()
                     OleDbConnection1.Close()
                     AppState.BackupConnection.Close()
-                    Dim pro As Process = System.Diagnostics.Process.Start(ResourceStrings.GetString(123540), ResourceStrings.GetString(17482))
-                    ' Polls once a second on the UI thread, so the window does not respond until
-                    ' the process ends.
-                    Do Until pro.HasExited
-                        Threading.Thread.Sleep(1000)
-                    Loop
-
-
-                    OleDbConnection1.Open()
-                    ' From here on SecondaryConnection and OleDbConnection1 are the same object.
-                    AppState.SecondaryConnection = OleDbConnection1
-                    AppState.BackupConnection.Open()
+                    Try
+                        Dim pro As Process = System.Diagnostics.Process.Start(ResourceStrings.GetString(123540), ResourceStrings.GetString(17482))
+                        ' Polls once a second on the UI thread, so the window does not respond until
+                        ' the process ends.
+                        Do Until pro.HasExited
+                            Threading.Thread.Sleep(1000)
+                        Loop
+                    Finally
+                        OleDbConnection1.Open()
+                        ' From here on SecondaryConnection and OleDbConnection1 are the same object.
+                        AppState.SecondaryConnection = OleDbConnection1
+                        AppState.BackupConnection.Open()
+                    End Try
                 End If
             End If
         Catch ex As Exception
@@ -628,8 +629,11 @@ Partial Public Class MainForm
                     Try
                         ' The connection is closed around compaction and reopened afterwards.
                         OleDbConnection1.Close()
-                        AppointmentUtilities.CompactAndCopyDatabase(0, False) ''closing entire site when running EOD
-                        OleDbConnection1.Open()
+                        Try
+                            AppointmentUtilities.CompactAndCopyDatabase(0, False) ''closing entire site when running EOD
+                        Finally
+                            OleDbConnection1.Open()
+                        End Try
                     Catch ex As Exception
 
                     End Try
