@@ -19,6 +19,7 @@ Public Class CardApprovalForm
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim cardnum As String = tbCCNumber.Text
+        Me.CardNumber = cardnum
         Me.ApprovalCode = tbApproval.Text
         ' The inputs are not checked, so empty fields give "ccterminal---terminalend".
         Summary = "ccterminal-" + cardnum + "-" + ApprovalCode + "-terminalend"
