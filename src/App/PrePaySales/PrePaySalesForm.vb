@@ -67,7 +67,7 @@ Partial Public Class PrePaySalesForm
             ' For example, quantity "5" and service "Facial" give "5 of various Facial".
             _description = ServiceQtyTextBox.Text & " of various " & NameComboBox.Text
             PrePaySales.Description = _description
-            _amountPaid = CDec(PrePayPriceTextBox.Text)
+            _amountPaid = If(PrePayPriceTextBox.Text.Trim.Length = 0, 0D, CDec(PrePayPriceTextBox.Text))
 
         End If
 
@@ -175,8 +175,8 @@ Partial Public Class PrePaySalesForm
         Dim RowIndex As Integer = Me.ServiceBindingSource.Find("Service_ID", Me.NameComboBox.SelectedValue)
         If RowIndex = -1 Then Exit Sub
         PrePaySales.Service_ID = NameComboBox.SelectedValue
-        ' A null service price sets UnitPrice and leaves Price as it was.
-        If ServiceBindingSource.Item(RowIndex)("Price").Equals(DBNull.Value) Then PrePaySales.UnitPrice = 0 Else PrePaySales.Price = ServiceBindingSource.Item(RowIndex)("Price")
+        ' A null service price sets Price to 0.
+        If ServiceBindingSource.Item(RowIndex)("Price").Equals(DBNull.Value) Then PrePaySales.Price = 0 Else PrePaySales.Price = ServiceBindingSource.Item(RowIndex)("Price")
         PrePaySales.ServiceQty = ServiceBindingSource.Item(RowIndex)("PrepaidQty")
 
 
