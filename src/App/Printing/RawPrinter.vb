@@ -91,7 +91,7 @@ Public Class RawPrinter
 
         ' CInt on the length throws OverflowException for files above Integer.MaxValue bytes,
         ' before anything is sent.
-        Dim fs As New FileStream(szFileName, FileMode.Open)
+        Using fs As New FileStream(szFileName, FileMode.Open, FileAccess.Read)
         'imprimir
         br = New BinaryReader(fs)
         Dim bytes As Byte() = New Byte(CInt(fs.Length)) {}
@@ -106,6 +106,7 @@ Public Class RawPrinter
         bSuccess = SendRawData(szPrinterName, pUnmanagedBytes, CInt(fs.Length))
         ' Organiza seus negócios
         Marshal.FreeCoTaskMem(pUnmanagedBytes)
+        End Using
 
         Return bSuccess
 
