@@ -95,7 +95,7 @@ Partial Class PasswordDialog
         '
         'OleDbSelectCommand1
         '
-        Me.OleDbSelectCommand1.CommandText = "SELECT Keyword, Reg, PW, Mgr, Sup, QickStart, EnableNwStart, EnableDspcZero, Enab" & _
+        Me.OleDbSelectCommand1.CommandText = "SELECT UID, Keyword, Reg, PW, Mgr, Sup, QickStart, EnableNwStart, EnableDspcZero, Enab" & _
             "lNonDspchCmmsions, EnableFixMerch, EnaEmpCashAdvs, EnaEmpHourChg, ModRcptAmtDay," & _
             " ModRectAmt, StartDate, AllDataToBU, Time1, Time2, Time3, Time4, Time5, Time6, T" & _
             "ime7, Time8, Time9, TrkTipsWthCCs, STrRecDistrDate, EndDate, AllowZero, Email, Cl" & _
