@@ -119,8 +119,9 @@ Partial Class ServiceEditForm
     End Sub
 
     Private Sub ShowDetailsDialog(sender As System.Object, e As System.EventArgs) Handles ServiceGroupsToolStripMenuItem.Click
-        Dim fg As New ServiceGroups.ServiceGroupForm
-        fg.ShowDialog()
+        Using fg As New ServiceGroups.ServiceGroupForm
+            fg.ShowDialog()
+        End Using
 
     End Sub
 
