@@ -15,9 +15,9 @@ Public Class CashInputForm
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' CDec parses with the current culture and throws on text it cannot convert.
         Cash = CDec(CashTextBox.Text)
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 
@@ -40,7 +40,13 @@ Public Class CashInputForm
 
     Private Sub CashTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CashTextBox.TextChanged
 
-        OK_Button.Enabled = Not (CDec(Global.Localization.ResourceStrings.aced(444) & CashTextBox.Text) = 0)
+        Try
+            OK_Button.Enabled = Not (CDec(Global.Localization.ResourceStrings.aced(444) & CashTextBox.Text) = 0)
+        Catch ex As InvalidCastException
+            OK_Button.Enabled = IsNumeric(CashTextBox.Text)
+        Catch ex As OverflowException
+            OK_Button.Enabled = False
+        End Try
     End Sub
 End Class
 End Namespace
