@@ -646,7 +646,7 @@ Partial Public Class ChartReportForm
             ad = clbl.AttachMethodData
             ad.GroupIndex = 0
             ad.PointIndex = 0
-            ad.SeriesIndex = pk
+            ad.SeriesIndex = oChartData.SeriesList.Count - 1
             clbl.Text = row.Description
             clbl.Compass = C1.Win.C1Chart.LabelCompassEnum.Radial
             clbl.Connected = True
@@ -874,8 +874,8 @@ Partial Public Class ChartReportForm
         If rbTop10sr.Checked Then GetPaymentTypes(False)
         If rbAllServ.Checked Then GetAmountFrom(True)
         If rbAllServRev.Checked Then GetAmountFrom(False)
-        If rbAllRetQuant.Checked Then GetPaymentTake(False)
-        If rbAllRetaAmt.Checked Then GetPaymentTake(True)
+        If rbAllRetQuant.Checked Then GetPaymentTake(True)
+        If rbAllRetaAmt.Checked Then GetPaymentTake(False)
         If rbTop10rr.Checked Then GetTopRetail(False)
         If rbTop10rs.Checked Then GetTopRetail(True)
         If rbApptTypes.Checked Then GetClientsGrafix()
@@ -919,6 +919,7 @@ Partial Public Class ChartReportForm
         Dim origW As Integer = Me.c1Chart1.Width
         Dim origH As Integer = Me.c1Chart1.Height
         Dim origBack As Color = Me.c1Chart1.Style.BackColor
+        Dim origPlotBack As Color = Me.c1Chart1.ChartArea.PlotArea.BackColor
         Me.c1Chart1.Header.Style.Border.BorderStyle = C1.Win.C1Chart.BorderStyleEnum.None
         Me.c1Chart1.Legend.Style.Border.BorderStyle = C1.Win.C1Chart.BorderStyleEnum.None
         Me.c1Chart1.ChartArea.Style.Border.BorderStyle = C1.Win.C1Chart.BorderStyleEnum.None
@@ -938,7 +939,7 @@ Partial Public Class ChartReportForm
         Me.c1Chart1.Width = origW
         Me.c1Chart1.Height = origH
         Me.c1Chart1.Style.BackColor = origBack
-        Me.c1Chart1.ChartArea.PlotArea.BackColor = origBack
+        Me.c1Chart1.ChartArea.PlotArea.BackColor = origPlotBack
         Me.c1Chart1.Refresh()
     End Sub
 
