@@ -311,15 +311,15 @@ Partial Class PaymentForm
         '
         'OleDbCommand12
         '
-        Me.OleDbCommand12.CommandText = "INSERT INTO TxnLine (TxnID, PackageID, EmpID, Qty, AdjID, ItemID, Description, Di" &
-"sc1) VALUES (?, ?, ?, ?, ?, ?, ?, ?); SELECT TxnLineID, TxnID, ItemID, Descripti" &
-"on, PackageID, EmpID as Expr2, Qty, AdjID as Expr1, Discount2, Discount4 as Expr" &
-"3, Discount as Expr1, OrigPrice as Expr4, Amount as Expr5, TxnLineID as Expr6, D" &
-"isc1 as Amount from TxnLine where ?"
+        Me.OleDbCommand12.CommandText = "INSERT INTO TxnLine (TxnID, Description, PackageID, Qty, EmpID, AdjID, ItemID, Am" &
+"ount, Disc1) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?); SELECT TxnLineID, TxnID, ItemID, Descripti" &
+"on, PackageID, EmpID, Qty, AdjID, Discount2, Discount4, " &
+"Discount, OrigPrice, Amount, D" &
+"isc1 from TxnLine where TxnLineID = @@IDENTITY"
         Me.OleDbCommand12.Connection = Me.dbconn
         Me.OleDbCommand12.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
             New System.Data.OleDb.OleDbParameter("TxnID", System.Data.OleDb.OleDbType.[Integer], 0, "TxnID"),
-            New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.[Integer], 0, "Description"),
+            New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"),
             New System.Data.OleDb.OleDbParameter("PackageID", System.Data.OleDb.OleDbType.VarWChar, 0, "PackageID"),
             New System.Data.OleDb.OleDbParameter("Qty", System.Data.OleDb.OleDbType.[Integer], 0, "Qty"),
             New System.Data.OleDb.OleDbParameter("EmpID", System.Data.OleDb.OleDbType.VarWChar, 0, "EmpID"),
@@ -330,9 +330,9 @@ Partial Class PaymentForm
         '
         'OleDbCommand13
         '
-        Me.OleDbCommand13.CommandText = "SELECT TxnLineID, TxnID, ItemID, Description, PackageID, EmpID as Expr2, Qty, Ad" &
-"jID as Expr1, Discount2, Discount4 as Expr3, Discount as Expr1, OrigPrice as Exp" &
-"r4, Amount as Expr5, TxnLineID as Expr6, Disc1 as Amount from TxnLine where TxnI" &
+        Me.OleDbCommand13.CommandText = "SELECT TxnLineID, TxnID, ItemID, Description, PackageID, EmpID, Qty, Ad" &
+"jID, Discount2, Discount4, Discount, OrigPrice, " &
+"Amount, Disc1 from TxnLine where TxnI" &
 "D = ?"
         Me.OleDbCommand13.Connection = Me.dbconn
         '
