@@ -819,7 +819,7 @@ Public Class TenderForm
 
             End If
 
-            ' Any error stops the remaining steps, and _amountCovered keeps its previous value.
+            ' Any error stops the remaining steps and clears _amountCovered.
             Me.AccountTextBox.Text = Format(CDec(Me.AccountTextBox.Text), "0.00")
             Me.CardBal.Text = Format(_cardBalance, "0.00")
             Me.GiftBal.Text = Format(_cardBalance - CDec(Me.GiftTextBox.Text), "0.00")
@@ -839,7 +839,7 @@ Public Class TenderForm
 
             End If
         Catch ex As Exception
-
+            Me._amountCovered = False
         End Try
 
     End Sub
@@ -1078,7 +1078,7 @@ Public Class TenderForm
                         ' With prepaidQty 2, a first line of Qty 1 gives -1, clamped to 0, and
                         ' uses 1 unit. A second line of Qty 3 then gives (1+3)-2 = 2 extra units
                         ' and uses 1 unit.
-                        extraQty = extraQty + (usedQty + rw.Qty) - prepaidQty
+                        extraQty = extraQty + (_prepaidQtyUsed + rw.Qty) - prepaidQty
                         If extraQty < 0 Then extraQty = 0
                         usedQty = rw.Qty - extraQty
                         If extraQty > 0 Then
@@ -1104,10 +1104,10 @@ Public Class TenderForm
                         If usedQty > 0 Then
                             rw.CertID = AppState.CurrentCertId
                             _prepaidRate = unitRate
-                            ' Only when the line's rate differs from the certificate unit rate is
-                            ' the line cut to the prepaid units and repriced. Tax is recomputed in
-                            ' that case too.
-                            If rw.Rate <> unitRate Then
+                            ' When the line's rate differs from the certificate unit rate or the
+                            ' line overflows, the line is cut to the prepaid units and repriced.
+                            ' Tax is recomputed in that case too.
+                            If rw.Rate <> unitRate Or extraQty > 0 Then
                                 rw.Qty = usedQty
                                 rw.Rate = unitRate
                                 rw.Amount = rw.Qty * rw.Rate
