@@ -862,9 +862,9 @@ Partial Class ClientReportForm
         '
         'OleDbCommand22
         '
-        Me.OleDbCommand22.CommandText = "INSERT INTO ClientType(Client_Type, LastVisit_Offset, FirstVisit_Offset, DateFrom" &
-    ", DateTo, Emp_ID, BirthDate_Offset, Set_BirthDate) VALUES (?, ?, ?, ?, ?, ?, ?, ?" &
-    ")"
+        Me.OleDbCommand22.CommandText = "INSERT INTO ClientType(Type_Name, LastVisit_Offset, FirstVisit_Offset, DateFrom" &
+    ", StartDate, DateTo, BirthDate_Offset, Emp_ID, Active, Multi_Visit) VALUES (?, ?, ?, ?, ?, ?, ?, ?" &
+    ", ?, ?)"
         Me.OleDbCommand22.Connection = Me.OleDbConnection1
         Me.OleDbCommand22.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
             New System.Data.OleDb.OleDbParameter("Type_Name", System.Data.OleDb.OleDbType.VarWChar, 0, "Type_Name"),
