@@ -134,6 +134,8 @@ Partial Public Class ClientForm
                 ' ResetAndReload has already rebuilt the client list. The event is cancelled so
                 ' the grid does not also remove a row from the reloaded data.
                 e.Cancel = True
+            Else
+                e.Cancel = True
             End If
         Else
             e.Cancel = True
@@ -170,6 +172,8 @@ Partial Public Class ClientForm
 
         'Save Bitmap to Memorystream
         bmp.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
+        bmp.Dispose()
+        stream.Dispose()
 
         'Create Byte Array From Stream
         ReDim arrImage(mstream.Length - 1)
@@ -182,7 +186,7 @@ Partial Public Class ClientForm
         conn = OleDbConnection1
 
         'Creating SQL
-        cmd = New OleDbCommand(Localization.ResourceStrings.GetString(178434) & str & Localization.ResourceStrings.GetString(178474) & Client_IDTextBox1.Text, conn)
+        cmd = New OleDbCommand(Localization.ResourceStrings.GetString(178434) & str & Localization.ResourceStrings.GetString(178474) & "?", conn)
         cmd.CommandType = CommandType.Text
 
         'Create Parameter From Image and Add to Command Object
@@ -195,6 +199,7 @@ Partial Public Class ClientForm
             .Value = arrImage
         End With
         cmd.Parameters.Add(myParm)
+        cmd.Parameters.Add("?", OleDbType.Integer).Value = Client_IDTextBox1.Text
 
         Try
 
@@ -226,8 +231,9 @@ Partial Public Class ClientForm
         conn = OleDbConnection1
 
         'Creating SQL
-        cmd = New OleDbCommand(Localization.ResourceStrings.GetString(178434) & colname & Localization.ResourceStrings.GetString(178656) & Client_IDTextBox1.Text, conn)
+        cmd = New OleDbCommand(Localization.ResourceStrings.GetString(178434) & colname & Localization.ResourceStrings.GetString(178656) & "?", conn)
         cmd.CommandType = CommandType.Text
+        cmd.Parameters.Add("?", OleDbType.Integer).Value = Client_IDTextBox1.Text
 
         Try
             'Open Connection, Execute SQL and Close Connection
@@ -236,6 +242,7 @@ Partial Public Class ClientForm
             End If
             li_Ret = cmd.ExecuteNonQuery()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             'Cleanup
             cmd.Dispose()
@@ -256,7 +263,7 @@ Partial Public Class ClientForm
                 SaveImage(OpenFileDialog1.FileName, Localization.ResourceStrings.GetString(39918))
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         End If
 
@@ -268,7 +275,7 @@ Partial Public Class ClientForm
                 AfterPixPictureBox.Load(OpenFileDialog1.FileName)
                 SaveImage(OpenFileDialog1.FileName, Localization.ResourceStrings.GetString(39940))
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
@@ -286,11 +293,11 @@ Partial Public Class ClientForm
     End Sub
 
     Private Sub HandleServiceHistoryClick(sender As System.Object, e As System.EventArgs) Handles btnViewTxnDetail.Click
-        If TxnBindingSource.List.Count > 0 Then
+        If TxnBindingSource.List.Count > 0 AndAlso ServiceHistoryDataGridView.SelectedRows.Count > 0 Then
             Dim ticketDetail As New PointOfSale2.CheckoutForm
             ticketDetail.ClientId = CInt(Client_IDTextBox.Text)
-            ' SelectedRows(0) needs a selected row. The Count check above only guards against an
-            ' empty list.
+            ' SelectedRows(0) needs a selected row. The check above guards against an empty list
+            ' and against no selection.
             ticketDetail.LastInsertedId = CInt(ServiceHistoryDataGridView.Item(Localization.ResourceStrings.GetString(42002), ServiceHistoryDataGridView.SelectedRows(0).Index).Value)
             ticketDetail.IsPointsMode = True
             ticketDetail.ShowDialog()
