@@ -119,15 +119,15 @@ Namespace ClientTypeUi
             '
             'OleDbUpdateCommand1
             '
-            Me.OleDbUpdateCommand1.CommandText = "UPDATE ClientType SET Description = ? WHERE (RecId = ?) AND (Description = ? OR ? " & _
-        "IS NULL AND Description IS NULL)"
+            Me.OleDbUpdateCommand1.CommandText = "UPDATE ClientType SET Description = ? WHERE (RecId = ?) AND ((? = 1 AND Descripti" & _
+        "on IS NULL) OR (Description = ?))"
             Me.OleDbUpdateCommand1.Connection = Me.OleDbConnection1
             Me.OleDbUpdateCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Description", System.Data.OleDb.OleDbType.VarWChar, 0, "Description"), New System.Data.OleDb.OleDbParameter("Original_RecId", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RecId", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Description", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Description1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, Nothing)})
             '
             'OleDbDeleteCommand1
             '
-            Me.OleDbDeleteCommand1.CommandText = "DELETE FROM ClientType WHERE (RecId = ?) AND (Description = ? OR ? IS NULL AND De" & _
-        "scription IS NULL)"
+            Me.OleDbDeleteCommand1.CommandText = "DELETE FROM ClientType WHERE (RecId = ?) AND ((? = 1 AND Description IS NULL) OR " & _
+        "(Description = ?))"
             Me.OleDbDeleteCommand1.Connection = Me.OleDbConnection1
             Me.OleDbDeleteCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_RecId", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RecId", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Description", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Description1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Description", System.Data.DataRowVersion.Original, Nothing)})
             '
