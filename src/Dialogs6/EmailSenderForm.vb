@@ -60,11 +60,11 @@ Public Class EmailSenderForm
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim m As New AppointmentMail.AppointmentMailer
 
-        ' A successful reply closes the form; a failed one has no Exit, so the plain email send
-        ' below also runs.
+        ' A successful reply closes the form; a failed one exits without sending a plain email.
         If IsReply Then
             If Not m.SendWithAttachments(PendingId, tbMessage.Text, tbSubject.Text, tbSendTo.Text) Then
                 MsgBox("Send Email to " + tbSendTo.Text + " Failed using settings: " + Session.AppState.SecondaryPath)
+                Exit Sub
             Else
                 MsgBox("Subject: " + tbSubject.Text + ControlChars.NewLine + "Was sent to " + tbSendTo.Text + " Successfully")
                 Me.Close()
@@ -122,7 +122,7 @@ Public Class EmailSenderForm
             ' Unchecking replaces any typed recipient with DefaultEmail.
             tbSendTo.Text = DefaultEmail
             CharCountLabel.Text = ""
-            tbMessage.MaxLength = 160
+            tbMessage.MaxLength = 32767
             tbSubject.Visible = True
             Label2.Visible = True
 
