@@ -116,8 +116,8 @@ Partial Class EmployeeScheduleForm
         '
         'OleDbCommand1
         '
-        Me.OleDbCommand1.CommandText = "DELETE FROM Employee WHERE (Emp_ID = ?) AND (Name = ? OR ? IS NULL AND Name IS N" &
-    "ULL)"
+        Me.OleDbCommand1.CommandText = "DELETE FROM Employee WHERE (Emp_ID = ?) AND ((? = 1 AND Name IS NULL) OR (Name = " &
+    "?))"
         Me.OleDbCommand1.Connection = Me.OleDbConnection1
         Me.OleDbCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_Emp_ID1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Emp_ID", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Name1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, Nothing)})
         '
@@ -128,8 +128,8 @@ Partial Class EmployeeScheduleForm
         '
         'OleDbCommand5
         '
-        Me.OleDbCommand5.CommandText = "UPDATE Employee SET Name = ? WHERE (Emp_ID = ?) AND (Name = ? OR ? IS NULL AND N" &
-    "ame IS NULL)"
+        Me.OleDbCommand5.CommandText = "UPDATE Employee SET Name = ? WHERE (Emp_ID = ?) AND ((? = 1 AND Name IS NULL) OR " &
+    "(Name = ?))"
         Me.OleDbCommand5.Connection = Me.OleDbConnection1
         Me.OleDbCommand5.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Name", System.Data.OleDb.OleDbType.VarWChar, 0, "Name"), New System.Data.OleDb.OleDbParameter("Original_Emp_ID1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Emp_ID", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Name1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, Nothing)})
         '
