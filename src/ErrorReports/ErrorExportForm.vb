@@ -35,11 +35,11 @@ Public Class ErrorExportForm
             Next
             ' With no rows, no file is created and an existing one is left untouched.
             If strM.Length > 0 Then
-                Dim SW As System.IO.StreamWriter
-                SW = System.IO.File.CreateText(Me.SaveFileDialog1.FileName)
-                SW.WriteLine(strM)
-                SW.Flush()
-                SW.Close()
+                Using SW As System.IO.StreamWriter = System.IO.File.CreateText(Me.SaveFileDialog1.FileName)
+                    SW.WriteLine(strM)
+                    SW.Flush()
+                    SW.Close()
+                End Using
             End If
         End If
     End Sub
