@@ -94,8 +94,8 @@ Public Class AppointmentForm
         Next
         SolvaRex.Service.AcceptChanges()
         ' data keeps the cleaned base service list; updateEmployeePricelevel rebuilds
-        ' SolvaRex.Service from it before applying one employee's prices. The copy is taken
-        ' before the package labels below are added.
+        ' SolvaRex.Service from it before applying one employee's prices. The package labels
+        ' below are added to this copy as well.
         data.Service.Merge(SolvaRex.Service)
         FacilityAdapter.Fill(SolvaRex)
         ' A row with Facility_ID 0 named "Room 1" is put first, so the room list always has an
@@ -122,6 +122,12 @@ Public Class AppointmentForm
         ServiceComboBox.SelectedIndex = ServiceComboBox.FindStringExact(_serviceName)
         NameComboBox.SelectedIndex = NameComboBox.FindStringExact(_facilityName)
         For Each packageRow In SolvaRex.Service.Rows
+            If packageRow.IsPackage Then
+                packageRow.Description = packageRow.Description & " ** PACKAGE **"
+                packageRow.duration = AppointmentUtilities.GetServiceDuration(packageRow.Service_ID)
+            End If
+        Next
+        For Each packageRow In data.Service.Rows
             If packageRow.IsPackage Then
                 packageRow.Description = packageRow.Description & " ** PACKAGE **"
                 packageRow.duration = AppointmentUtilities.GetServiceDuration(packageRow.Service_ID)
@@ -239,7 +245,7 @@ Public Class AppointmentForm
     End Sub
 
     ''' <summary>
-    ''' This returns the service's "active" value, and False when no row has that Service_ID.
+    ''' This returns the service's "IsPackagePart" value, and False when no row has that Service_ID.
     ''' </summary>
     Private Function itemincart(ByVal n As Integer) As Boolean
 
@@ -248,7 +254,7 @@ Public Class AppointmentForm
         s = CType(SolvaRex.Service.Select("Service_ID=" & CStr(n)), SolvaRexDataSet.CertificateRow2())
 
         If s.Length > 0 Then
-            b = CBool(s(0)("active"))
+            b = CBool(s(0)("IsPackagePart"))
 
         End If
         Return b
@@ -432,7 +438,7 @@ Public Class AppointmentForm
         End If
 
         If AppState.IsPrinting Then
-            b = b And Apptstring.Length > 0
+            b = b And Not String.IsNullOrEmpty(Apptstring)
         End If
 
 
@@ -485,8 +491,8 @@ Public Class AppointmentForm
 
             duration = duration + s.duration
         Next
-        Dim nx As Integer = cboDuration.FindStringExact(CStr(duration))
-        If nx < 0 Then nx = cboDuration.Items.Add(CStr(duration))
+        Dim nx As Integer = cboDuration.FindStringExact(CStr(duration).PadLeft(3))
+        If nx < 0 Then nx = cboDuration.Items.Add(CStr(duration).PadLeft(3))
         cboDuration.SelectedIndex = nx
         checkOKtoWrite()
 
@@ -582,6 +588,7 @@ Public Class AppointmentForm
         If FullNameComboBox.SelectedIndex >= 0 Then cf.SavedClientId = CInt(FullNameComboBox.SelectedValue)
 
         cf.ShowDialog()
+        cf.Dispose()
 
     End Sub
 
@@ -701,6 +708,7 @@ Public Class AppointmentForm
         If p.ShowDialog() = Windows.Forms.DialogResult.OK Then
             FullNameComboBox.SelectedValue = p._selectedClientId
         End If
+        p.Dispose()
     End Sub
 
     ''' <summary>
@@ -732,6 +740,7 @@ Public Class AppointmentForm
             ' The panel closes once more than 20 seconds have passed since dtLastView, which is
             ' set only when the panel is opened or closed.
             If (Now - dtLastView).TotalSeconds > 20 Then
+                TabButtonServices.Text = "Service"
                 ServicePanel.Visible = False
                 bViewOpen = False
             End If
