@@ -98,10 +98,10 @@ Public Class CertQueryForm
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            ' With no current row the call throws, and the Catch ends it without a message.
+            ' With no current row the call throws, and the Catch shows the error message.
             PrintReceipt(CertQueryBindingSource.Current.Item("TransNum"))
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 

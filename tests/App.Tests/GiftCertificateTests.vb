@@ -83,7 +83,10 @@ Public Class GiftCertificateTests
                 Assert.Equal("Ann Lee 50 1", String.Join(" ", list.Rows(0)("Fname"), list.Rows(0)("Lname"), CDec(list.Rows(0)("Amount")), list.Rows(0)("TransNum")))
                 Dim receipt = CType(Member(f, "GiftCardReceipt"), C1.C1Report.C1Report)
                 receipt.Document.PrintController = New Drawing.Printing.PreviewPrintController()
-                Handler(f, "Button1_Click")
+                ' A machine with no printer answers the print with a message.
+                Using answer As Timer = AnswerDialogs()
+                    Handler(f, "Button1_Click")
+                End Using
                 Assert.Equal(30D, CDec(CType(receipt.DataSource.Recordset, DataTable).Rows(0)("Balance")))
                 Dim lines = CType(receipt.Fields("Transactions").Subreport.DataSource.Recordset, DataTable).Rows.Cast(Of DataRow)()
                 Assert.Equal({"Ann Lee", "Ann Lee"}, lines.Select(Function(r) CStr(r("Description"))).ToArray())
