@@ -346,8 +346,8 @@ Partial Class GiftCertificateForm
         '
         'OleDbCommand1
         '
-        Me.OleDbCommand1.CommandText = "DELETE FROM Client WHERE (Client_ID = ?) AND (Emp_ID = ? OR ? IS NULL AND Emp_ID" & _
-    " IS NULL) AND (Lname = ?)"
+        Me.OleDbCommand1.CommandText = "DELETE FROM Employee WHERE (Emp_ID = ?) AND ((? = 1 AND Name IS NULL) OR (Name" & _
+    " = ?))"
         Me.OleDbCommand1.Connection = Me.dbconn
         Me.OleDbCommand1.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
             New System.Data.OleDb.OleDbParameter("Original_Emp_ID1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Emp_ID", System.Data.DataRowVersion.Original, Nothing),
@@ -356,7 +356,7 @@ Partial Class GiftCertificateForm
         '
         'OleDbCommand2
         '
-        Me.OleDbCommand2.CommandText = "INSERT INTO Client(Emp_ID, Lname) VALUES (?, ?)"
+        Me.OleDbCommand2.CommandText = "INSERT INTO Employee(Name) VALUES (?)"
         Me.OleDbCommand2.Connection = Me.dbconn
         Me.OleDbCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
             New System.Data.OleDb.OleDbParameter("Name", System.Data.OleDb.OleDbType.VarWChar, 0, "Name")})
@@ -368,8 +368,8 @@ Partial Class GiftCertificateForm
         '
         'OleDbCommand4
         '
-        Me.OleDbCommand4.CommandText = "UPDATE Client SET Lname = ? WHERE (Client_ID = ?) AND (Emp_ID = ? OR ? IS NULL A" & _
-    "ND Emp_ID IS NULL) AND (Lname = ?)"
+        Me.OleDbCommand4.CommandText = "UPDATE Employee SET Name = ? WHERE (Emp_ID = ?) AND ((? = 1 AND Name IS NULL) OR" & _
+    " (Name = ?))"
         Me.OleDbCommand4.Connection = Me.dbconn
         Me.OleDbCommand4.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
             New System.Data.OleDb.OleDbParameter("Name", System.Data.OleDb.OleDbType.VarWChar, 0, "Name"),
@@ -560,6 +560,7 @@ Partial Class GiftCertificateForm
         'OleDbDeleteCommand2
         '
         Me.OleDbDeleteCommand2.CommandText = resources.GetString("OleDbDeleteCommand2.CommandText")
+        Me.OleDbDeleteCommand2.Connection = Me.dbconn
         Me.OleDbDeleteCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {
             New System.Data.OleDb.OleDbParameter("Original_TransDetail_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TransDetail_ID", System.Data.DataRowVersion.Original, Nothing),
             New System.Data.OleDb.OleDbParameter("IsNull_Cert_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Cert_ID", System.Data.DataRowVersion.Original, True, Nothing),
