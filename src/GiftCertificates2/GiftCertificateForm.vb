@@ -130,20 +130,20 @@ Public Class GiftCertificateForm
         certDr.ExpirationDate = expDate.Value
         certDr.Emp_ID = empCombo.SelectedValue
         certDr.Client_ID = clientCbo.SelectedValue
-        ' The leading "0" makes empty text read as 0.
-        certDr.OrigAmount = CDbl("0" + amount.Text)
+        ' Empty text reads as 0.
+        certDr.OrigAmount = If(amount.Text.Trim.Length = 0, 0, CDbl(amount.Text.Replace("$", "")))
         certDr.PrePaid = PrePaidRB.Checked
         If certDr.PrePaid Then
             certDr.Service_ID = NameComboBox.SelectedValue
-            certDr.Qty = ServiceQtyTextBox.Text
+            certDr.Qty = CInt("0" + ServiceQtyTextBox.Text.Trim)
             ' A zero quantity is raised to 1 so the rate division below cannot divide by zero. For
             ' example, a price of 120 and a quantity of 4 give a rate of 30.
             If certDr.Qty = 0 Then
                 certDr.Qty = 1
             End If
-            certDr.Rate = CDec(PrePayPriceTextBox.Text) / certDr.Qty
+            certDr.Rate = If(PrePayPriceTextBox.Text.Trim.Length = 0, 0D, CDec(PrePayPriceTextBox.Text)) / certDr.Qty
             ' For a prepaid package, the stored amount is the package price, not the amount field.
-            certDr.OrigAmount = PrePayPriceTextBox.Text
+            certDr.OrigAmount = If(PrePayPriceTextBox.Text.Trim.Length = 0, 0D, CDec(PrePayPriceTextBox.Text))
         Else
             certDr.Qty = 0
             certDr.Rate = 0
