@@ -132,7 +132,7 @@ Public Class CertQueryForm
             ff.Text = "Client:  " & CertQueryDataGridView.Rows(CertQueryDataGridView.CurrentRow.Index).Cells("Clientnamea").Value & "    Card Number: " & CertQueryDataGridView.Rows(CertQueryDataGridView.CurrentRow.Index).Cells("CardNumbera").Value
 
             ff.DeleteGift.Visible = False
-            ff.ShowPrePaidQty = (CertQueryDataGridView.Rows(CertQueryDataGridView.CurrentRow.Index).Cells("Description").Value <> "No Description Available")
+            ff.ShowPrePaidQty = (CertQueryDataGridView.Rows(CertQueryDataGridView.CurrentRow.Index).Cells("Description").Value & "" <> "No Description Available")
             ff.TotalCount = CInt(CertQueryDataGridView.Rows(CertQueryDataGridView.CurrentRow.Index).Cells("PrePaidQty").Value)
             ff.ShowDialog()
             ' The flag triggers a single reload. Clear comes first so refilled rows do not add to
@@ -234,7 +234,7 @@ Public Class CertQueryForm
                     ff.Balance = CertQueryDataGridView.Rows(0).Cells("Balancea").Value
                     ff.ActionUser = CertQueryDataGridView.Rows(0).Cells("CardNumbera").Value
                     ff.Text = "Client:  " & CertQueryDataGridView.Rows(0).Cells("Clientnamea").Value & "    Card Number: " & CertQueryDataGridView.Rows(0).Cells("CardNumbera").Value
-                    ff.ShowPrePaidQty = (CertQueryDataGridView.Rows(0).Cells("Description").Value <> "No Description Available")
+                    ff.ShowPrePaidQty = (CertQueryDataGridView.Rows(0).Cells("Description").Value & "" <> "No Description Available")
                     ff.TotalCount = CInt(CertQueryDataGridView.Rows(0).Cells("PrePaidQty").Value)
                     ff.ShowDialog()
                     If Session.AppState.IsFirstRun Then
