@@ -4,7 +4,7 @@ Public Class LoyaltyPointAdjustForm
     Public NewBalance As Integer = 0
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        If IsNumeric(TextBox1.Text) = False Then
+        If IsNumeric(TextBox1.Text) = False OrElse Math.Round(CDbl(TextBox1.Text)) > Integer.MaxValue OrElse Math.Round(CDbl(TextBox1.Text)) < Integer.MinValue Then
             Exit Sub
         End If
         If CInt(TextBox1.Text) <> 0 Then
@@ -41,7 +41,7 @@ Public Class LoyaltyPointAdjustForm
 
 
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        If IsNumeric(TextBox1.Text) Then
+        If IsNumeric(TextBox1.Text) AndAlso Math.Round(CDbl(TextBox1.Text)) <= Integer.MaxValue AndAlso Math.Round(CDbl(TextBox1.Text)) >= Integer.MinValue Then
             ' A client with no balance yet (an empty label) has 0.
             Label3.Text = CStr(CInt(Val(PointBalanceLabel1.Text)) + CInt(TextBox1.Text))
         End If
