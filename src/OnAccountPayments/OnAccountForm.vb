@@ -157,6 +157,7 @@ Partial Public Class OnAccountForm
             refreshclients()
 
         End If
+        dinvoice.Dispose()
 
     End Sub
     Private Sub buildaccount()
@@ -262,6 +263,7 @@ Partial Public Class OnAccountForm
             refreshclients()
 
         End If
+        dinvoice.Dispose()
 
     End Sub
     Private Sub txnadapter_RowUpdated(ByVal sender As Object, ByVal e As System.Data.OleDb.OleDbRowUpdatedEventArgs) Handles txnadapter.RowUpdated
@@ -437,6 +439,7 @@ Partial Public Class OnAccountForm
             ' Single quotes become a typographic apostrophe so that the text cannot end the SQL
             ' string literal early.
             DataAccess.DatabaseHelper.TryExecuteCommand("Update txn set Description='" & edittb.Text.Replace("'", "’") & "' where txnid=" & oldobjid)
+            DataAccess.DatabaseHelper.TryExecuteCommand("Update onaccount set Description='" & edittb.Text.Replace("'", "’") & "' where TxnID=" & oldobjid)
             SolvaRex.OnAccount.Clear()
             SolvaRex.Merge(DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM OnAccount WHERE client_id=" & ClientBindingSource.Current(0) & " ORDER BY Txndate DESC", "OnAccount"))
             buildaccount()
@@ -453,6 +456,7 @@ Partial Public Class OnAccountForm
         Dim der As New AccountReports.AccountReportForm
         der.RefreshReport()
         der.ShowDialog()
+        der.Dispose()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -460,6 +464,7 @@ Partial Public Class OnAccountForm
         zw.LoadBoothRentalReport()
         ' The report form may be disposed while loading, so it is shown only if it still exists.
         If Not zw.IsDisposed Then zw.ShowDialog()
+        zw.Dispose()
     End Sub
 End Class
 End Namespace
