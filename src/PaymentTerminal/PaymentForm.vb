@@ -123,6 +123,8 @@ Public Class PaymentForm
             End If
 
         Catch ex As Exception
+            _statusMessage = ex.Message
+            auth = False
         End Try
         Return auth
     End Function
@@ -150,7 +152,11 @@ Public Class PaymentForm
             If _terminal.AuthChargeToTerminal(CDbl(Amt.Text), TrNumber.Text, AppState.ShowTotals) Then
                 trackData = _terminal.responseFromServer
             Else
-
+                lblApprove.ForeColor = Color.Red
+                Me.Cursor = Cursors.Default
+                Me.DialogResult = Windows.Forms.DialogResult.No
+                Me.Close()
+                Return
             End If
             If AppState.ShowTotals Then
 
