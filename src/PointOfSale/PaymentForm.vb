@@ -58,6 +58,7 @@ Public Class PaymentForm
         ' The tip form's totals replace tips and change before recalculating.
         _tipAmount = newTipForm._previouslyPaid
         _changeAmount = newTipForm._change
+        newTipForm.Dispose()
         CalcChange()
     End Sub
 
