@@ -69,6 +69,7 @@ Partial Public Class TenderForm
 
         ' Read back as the new tip total whatever result the dialog returned.
         _tipAmount = PayMyTips._previouslyPaid
+        PayMyTips.Dispose()
 
         ' Example: tendered 60, due 50, tip 4 gives 6.
         _pendingBalance = _amountTendered - _amountDue - _tipAmount
