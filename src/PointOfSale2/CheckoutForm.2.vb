@@ -380,6 +380,7 @@ Partial Public Class CheckoutForm
                         ReleaseCertsAndTransfers()
                         Me.DialogResult = Windows.Forms.DialogResult.Cancel
                         Me.Close()
+                        CloseParentWindow()
                     End If
                 Else
                     ' DefaultButton2 makes No the default, so pressing Enter keeps the sale.
@@ -388,6 +389,7 @@ Partial Public Class CheckoutForm
                         ReleaseCertsAndTransfers()
                         Me.DialogResult = Windows.Forms.DialogResult.Cancel
                         Me.Close()
+                        CloseParentWindow()
                     End If
 
                 End If
@@ -395,8 +397,8 @@ Partial Public Class CheckoutForm
             Else
                 ' In points mode the form closes without releasing anything.
                 Me.Close()
+                CloseParentWindow()
             End If
-            CloseParentWindow()
         End If
     End Sub
 
@@ -483,11 +485,13 @@ Partial Public Class CheckoutForm
             Dim tax1 As Decimal = 0
             Dim empRows As SolvaRexDataSet.CommissionRow() = Nothing
             For Each rw As SolvaRexDataSet.TransactionLineRow In SolvaRex.TxnLine
-                If rw.RowState <> DataRowState.Detached Then
+                If rw.RowState <> DataRowState.Deleted Then
                     Amount += rw.Amount
                     tax1 += rw.Tax
                     If rw.IsEmployeeIdNull() = False Then
                         empRows = SolvaRex.Employee.Select(ResourceStrings.GetString(64900) & rw.EmployeeId)
+                    Else
+                        empRows = Nothing
                     End If
                     If empRows IsNot Nothing AndAlso empRows.Length > 0 Then
                         rw.EmpName = empRows(0).Name
