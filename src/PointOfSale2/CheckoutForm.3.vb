@@ -819,7 +819,7 @@ Namespace PointOfSale2
 
 
                         If IO.File.Exists(AppointmentUtilities.GetDirectoryPath(Application.ExecutablePath) & "\GoExpress\CardSecure.exe") Then
-                            CredCardProgram = IO.File.ReadAllText(AppointmentUtilities.GetDirectoryPath(Application.ExecutablePath) & "\GoExpress\CardSecure.exe")
+                            CredCardProgram = AppointmentUtilities.GetDirectoryPath(Application.ExecutablePath) & "\GoExpress\CardSecure.exe"
 
                         End If
 
