@@ -105,6 +105,10 @@ Partial Public Class CheckoutForm
             If AppState.IsCaseSensitive And Cert And Not (AppState.IsQueued) Then
 
                 DSReceipt.Merge(CType(AppointmentUtilities.LoadSaleDetails(CInt(Client_IDTextBox.Text), False), DataTable))
+                If DSReceipt.ApptEmail.Rows.Count = 0 Then
+                    Dim ApptEmail As SolvaRexDataSet.CertificateRow7 = DSReceipt.ApptEmail.NewApptEmailRow
+                    DSReceipt.ApptEmail.AddApptEmailRow(ApptEmail)
+                End If
                 ReceiptReport.Fields(at.ResourceStrings.GetString(481840)).Subreport.DataSource.Recordset = DSReceipt.ApptEmail
                 ReceiptReport.Fields(at.ResourceStrings.GetString(481840)).Subreport.Fields(at.ResourceStrings.GetString(481840)).Text = AppState.Extension
                 If DSReceipt.ApptEmail.Rows(0).IsNull(at.ResourceStrings.GetString(179148)) Then
@@ -606,8 +610,8 @@ Partial Public Class CheckoutForm
             Dim ldept As String
             ldept = ""
             For Each CertLine In SolvaRex.TxnLine.Rows
-                ' Detached rows are skipped because they are no longer part of the sale.
-                If CertLine.RowState = DataRowState.Detached Then Continue For
+                ' Deleted rows are skipped because they are no longer part of the sale.
+                If CertLine.RowState = DataRowState.Deleted Then Continue For
                 ldept = ldept & Trim(CertLine.Description) & at.ResourceStrings.GetString(131050)
 
             Next
