@@ -290,6 +290,8 @@ Partial Public Class CheckoutForm
     Private Sub ApplyDiscounts(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Not IsNumeric(tbServiceDiscount.Text) Then tbServiceDiscount.Text = "0"
         If Not IsNumeric(tbRetailDiscount.Text) Then tbRetailDiscount.Text = "0"
+        If Not IsNumeric(tbServiceDiscountCash.Text) Then tbServiceDiscountCash.Text = "0"
+        If Not IsNumeric(tbRetailDiscountCash.Text) Then tbRetailDiscountCash.Text = "0"
         ' Percent inputs over 100, or not numeric, fall back to 0. A negative percent raises the
         ' price, e.g. -10 gives factor 1.1.
         If CDbl(tbServiceDiscount.Text) > 100 Then tbServiceDiscount.Text = "0"
@@ -305,17 +307,18 @@ Partial Public Class CheckoutForm
                 ' uses > 0, so a 100% retail discount skips retail lines.
                 If trnline.ItemType = 0 And ServiceDiscount >= 0 Then
                     If CDbl(tbServiceDiscountCash.Text) > 0 Then
-                        ' The cap is written back into the box, so later lines in the same pass
-                        ' see the capped value.
-                        If CDbl(tbServiceDiscountCash.Text) > trnline.Rate Then tbServiceDiscountCash.Text = trnline.Rate
+                        ' The cap is kept per line, so later lines in the same pass still see
+                        ' the entered value.
+                        Dim ServiceCash As Decimal = AppointmentUtilities.ParseDecimal(tbServiceDiscountCash.Text)
+                        If ServiceCash > trnline.Rate Then ServiceCash = trnline.Rate
 
                         If trnline.Rate > 0 Then
                             ' The cash discount is per unit: Rate 40 with 10 off gives factor
                             ' 0.75, so Qty 2 gives Amount 60 and DiscountRate round(1000*10/40)/10
                             ' = 25.0. A 10 off 30 discount is stored as 33.3.
-                            CashDisc = 1 - (AppointmentUtilities.ParseDecimal(tbServiceDiscountCash.Text) / (trnline.Rate))
+                            CashDisc = 1 - (ServiceCash / (trnline.Rate))
                             trnline.Amount = (trnline.Qty * trnline.Rate) * CashDisc
-                            trnline.DiscountRate = ((Math.Round(1000 * AppointmentUtilities.ParseDecimal(tbServiceDiscountCash.Text) / trnline.Rate)) / 10)
+                            trnline.DiscountRate = ((Math.Round(1000 * ServiceCash / trnline.Rate)) / 10)
                         End If
                     Else
                         trnline.Amount = (trnline.Qty * trnline.Rate) * ServiceDiscount
@@ -331,11 +334,12 @@ Partial Public Class CheckoutForm
                 If trnline.ItemType = 1 And RetailDiscount > 0 Then
 
                     If CDbl(tbRetailDiscountCash.Text) > 0 Then
-                        If CDbl(tbRetailDiscountCash.Text) > trnline.Rate Then tbRetailDiscountCash.Text = trnline.Rate
+                        Dim RetailCash As Decimal = AppointmentUtilities.ParseDecimal(tbRetailDiscountCash.Text)
+                        If RetailCash > trnline.Rate Then RetailCash = trnline.Rate
                         If trnline.Rate > 0 Then
-                            CashDisc = 1 - (AppointmentUtilities.ParseDecimal(tbRetailDiscountCash.Text) / (trnline.Rate))
+                            CashDisc = 1 - (RetailCash / (trnline.Rate))
                             trnline.Amount = (trnline.Qty * trnline.Rate) * CashDisc
-                            trnline.DiscountRate = ((Math.Round(1000 * AppointmentUtilities.ParseDecimal(tbRetailDiscountCash.Text) / trnline.Rate)) / 10)
+                            trnline.DiscountRate = ((Math.Round(1000 * RetailCash / trnline.Rate)) / 10)
                         End If
                     Else
                         trnline.DiscountRate = AppointmentUtilities.ParseDecimal(tbRetailDiscount.Text)
