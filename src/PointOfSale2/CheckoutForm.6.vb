@@ -169,8 +169,8 @@ Partial Public Class CheckoutForm
                 SolvaRex1.Merge(Session.AppState.LocalCache.Client)
                 BindingSource1.ResumeBinding()
                 BindingSource1.Position = BindingSource1.Find(Localization.ResourceStrings.aced(3024), f._savedClientId)
-                Cursor = Cursors.Default
             End If
+            Cursor = Cursors.Default
         End If
 
     End Sub
@@ -197,6 +197,7 @@ Partial Public Class CheckoutForm
             SkipLoyaltyPrompt = True
             If f.ixz = 0 Then
                 MsgBox(Localization.ResourceStrings.aced(483718))
+                SkipLoyaltyPrompt = False
                 Exit Sub
             Else
                 FullNameComboBox.SelectedValue = f.ixz
