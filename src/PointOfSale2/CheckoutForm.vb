@@ -129,6 +129,7 @@ Partial Public Class CheckoutForm
         Else
             'do nothing
         End If
+        dlg.Dispose()
     End Sub
 End Class
 End Namespace
