@@ -423,7 +423,9 @@ Public Class SalesScreen
                 ' Forces a leading minus whatever sign was typed. For example, "12.50" becomes
                 ' "-12.50". SelectServiceItem and SelectRetailItem with qty -1 then rewrite the
                 ' box with the negated list price.
-                tbPrice.Text = "-" & Math.Abs(CType("-" & tbPrice.Text.Trim, Decimal))
+                Dim discountPrice As Decimal
+                Decimal.TryParse(tbPrice.Text.Trim, discountPrice)
+                tbPrice.Text = "-" & Math.Abs(discountPrice)
                 If lbChoose.Tag = "RetailList" Then
                     Me.SelectRetailItem(2, -1)
                 End If
@@ -609,9 +611,10 @@ Public Class SalesScreen
 
         If Me.ServiceBindingSource.Current IsNot Nothing Then
             ' Only a service row with PCoption set asks for lot selection. If that dialog is
-            ' cancelled, _selectedLots keeps its previous value and the add still goes ahead.
+            ' cancelled, _selectedLots is left empty and the add still goes ahead.
             If (_selectedKind = 0) And Me.ServiceBindingSource.Current("PCoption") Then
 
+                _selectedLots = Nothing
                 Dim frmgx = New Backbar.BackbarSelectionForm()
                 If frmgx.ShowDialog = DialogResult.OK Then
                     If (Not frmgx._selectedItems Is Nothing) Then
