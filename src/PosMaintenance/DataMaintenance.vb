@@ -621,6 +621,7 @@ Module DataMaintenance
          ' On success the file path is replaced with the fixed resource value 209312. If saving
          ' the image throws, logo printing is turned off and the path is cleared, so the settings
          ' copied below carry logo printing off.
+         If prefs.IsLogoFileNull() Then prefs.LogoFile = ""
          If prefs.LogoFile.Trim.Length > 0 Then
             Try
                Utilities.AppointmentUtilities.SaveImageToDatabase(prefs.LogoFile)
@@ -644,6 +645,7 @@ Module DataMaintenance
          If prefs.IsHasSerialCashNull() Then prefs.HasSerialCash = False
          If prefs.IsSequenceNull() Then prefs.Sequence = ""
          If prefs.IsPOS58Null() Then prefs.POS58 = False
+         If prefs.IsPOS582Null() Then prefs.POS582 = False
          If prefs.IsPrintLogoNull() Then prefs.PrintLogo = False
 
          My.MySettings.Default.Pos58 = prefs.POS58
@@ -835,7 +837,7 @@ Module DataMaintenance
       clientData = DataAccess.DatabaseHelper.FillPbDataSet(Localization.ResourceStrings.GetString(213002), Localization.ResourceStrings.GetString(782))
 
       For Each clientRow In clientData.Client.Rows
-         If clientRow.ClientType.Trim.Length > 0 Then
+         If Not clientRow.IsClientTypeNull() AndAlso clientRow.ClientType.Trim.Length > 0 Then
             ' This runs once per client row, not once per distinct type, so a type shared by many
             ' clients is submitted many times.
             DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.GetString(213082) & clientRow.ClientType.Replace(Localization.ResourceStrings.GetString(26240), Localization.ResourceStrings.GetString(27406)) & Localization.ResourceStrings.GetString(61330))
@@ -848,7 +850,7 @@ Module DataMaintenance
       typeData = DataAccess.DatabaseHelper.FillPbDataSet(Localization.ResourceStrings.GetString(64038), Localization.ResourceStrings.GetString(37958))
 
       For Each clientRow In clientData.Client.Rows
-         If clientRow.ClientType.Trim.Length > 0 Then
+         If Not clientRow.IsClientTypeNull() AndAlso clientRow.ClientType.Trim.Length > 0 Then
 
             ' check if there is a client_type record for this client
 
@@ -865,7 +867,7 @@ Module DataMaintenance
 
    End Sub
    ''' <summary>
-   ''' Runs four statements unchecked, then records 81. It returns version + 1 only if that save
+   ''' Runs four statements unchecked, then records 82. It returns version + 1 only if that save
    ''' succeeded.
    ''' </summary>
    Private Function RunStep81Updates(ByVal version As Integer) As Integer
@@ -876,7 +878,7 @@ Module DataMaintenance
       sql = Localization.ResourceStrings.GetString(213676)
       DataAccess.DatabaseHelper.TryExecuteCommand(sql)
       DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.GetString(213918))
-      If SaveSystemValues(81) Then version += 1
+      If SaveSystemValues(82) Then version += 1
       Return version
    End Function
 
@@ -1540,8 +1542,8 @@ Module DataMaintenance
             End If
          Case 98
             sql = Localization.ResourceStrings.GetString(246248)
-            DataAccess.DatabaseHelper.TryExecuteCommand(sql)
-            If DataAccess.DatabaseHelper.TryExecuteCommand(sql) Then
+            Dim firstRunOk As Boolean = DataAccess.DatabaseHelper.TryExecuteCommand(sql)
+            If firstRunOk OrElse DataAccess.DatabaseHelper.TryExecuteCommand(sql) Then
                DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.GetString(246410))
                If SaveSystemValues(99) Then version += 1
             End If

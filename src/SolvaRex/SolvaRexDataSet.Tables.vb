@@ -1014,6 +1014,10 @@ Partial Public Class SolvaRexDataSet
             End Set
         End Property
 
+        Public Function IsClientTypeNull() As Boolean
+            Return Me.IsNull("ClientType")
+        End Function
+
         Public Property Client_ID() As Integer
             Get
                 Return CType(Me("Client_ID"), Integer)
@@ -5492,6 +5496,14 @@ Partial Public Class SolvaRexDataSet
 
         Public Function IsPOS58Null() As Boolean
             Return Me.IsNull("IsPos58")
+        End Function
+
+        Public Function IsPOS582Null() As Boolean
+            Return Me.IsNull("ReceiptWidth")
+        End Function
+
+        Public Function IsLogoFileNull() As Boolean
+            Return Me.IsNull("LogoFile")
         End Function
 
         Public Function IsPrintLogoNull() As Boolean
