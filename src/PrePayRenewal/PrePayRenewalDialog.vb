@@ -16,9 +16,10 @@ Public Class PrePayRenewalDialog
     ' CInt throws on empty text, so a blank quantity counts as 1.
     If Me.NewQty.Text = "" Then
       Me.NewQty.Text = "1"
+      Me.NewTotal.Text = Format(CInt(Me.NewQty.Text) * CDec(Me.NewPrice.Text), "#,##0.00")
     End If
     ServiceQty = CInt(NewQty.Text)
-    ' The total is not recomputed here; it is whatever the last LostFocus handler wrote.
+    ' For a non-blank quantity the total is whatever the last LostFocus handler wrote.
     TotalAmount = CDec(NewTotal.Text)
     SaleSummary = NewQty.Text + ".  \" + DescriptionTextBox.Text
     ' Row 0 is the prepayment loaded in Get_PrePaySales; if nothing was loaded, Rows(0) throws.
@@ -109,8 +110,10 @@ Public Class PrePayRenewalDialog
     Utilities.AppointmentUtilities.IncrementLateBoundValue(sender)
     ' calculate Row Total value
 
+    Dim qty As Integer = 1
+    If NewQty.Text.Trim.Length > 0 Then qty = CInt(NewQty.Text)
     NewTotal.Text = _
-      Format(CInt((NewQty.Text)) * CDec(NewPrice.Text), "#,##0.00")
+      Format(qty * CDec(NewPrice.Text), "#,##0.00")
 
   End Sub
 End Class
