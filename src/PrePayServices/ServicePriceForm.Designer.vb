@@ -349,7 +349,7 @@ Partial Class ServicePriceForm
         '
         'OleDbSelectCommand1
         '
-        Me.OleDbSelectCommand1.CommandText = "SELECT ServiceID, Count, Amount, Description, Commision, IsTimedService, WaitPeri" & _
+        Me.OleDbSelectCommand1.CommandText = "SELECT id, ServiceID, Count, Amount, Description, Commision, IsTimedService, WaitPeri" & _
     "od, ExpirationMonths, Taxable, TaxRate FROM PrePays"
         Me.OleDbSelectCommand1.Connection = Me.OleDbConnection1
         '
