@@ -64,7 +64,7 @@ Public Class ServicePriceForm
 
 
             Catch ex As Exception
-                Exit Try
+                MsgBox("The Pre-Pay Definition could not be removed from the Table: " & ex.Message, MsgBoxStyle.Exclamation)
             End Try
         End If
         Me.PrePaysBindingSource.ResumeBinding()
