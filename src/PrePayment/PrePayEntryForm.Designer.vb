@@ -331,9 +331,8 @@ Partial Class PrePayEntryForm
         '
         'OleDbDeleteCommand2
         '
-        Me.OleDbDeleteCommand2.CommandText = "DELETE FROM [Facility] WHERE (([Facility_ID] = ?) AND ([Name] = ?) OR ([Name] IS " &
-    "NULL AND ? IS NULL)) AND (([Salon_ID] = ?) OR ([Salon_ID] IS NULL AND ? IS NULL)" &
-    ")"
+        Me.OleDbDeleteCommand2.CommandText = "DELETE FROM [Facility] WHERE (([Facility_ID] = ?) AND ((? = 1 AND [Name] IS " &
+    "NULL) OR ([Name] = ?)) AND ((? = 1 AND [Salon_ID] IS NULL) OR ([Salon_ID] = ?)))"
         Me.OleDbDeleteCommand2.Connection = Me.dbconn
         Me.OleDbDeleteCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_Facility_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Facility_ID", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Name1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Salon_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Salon_ID", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Salon_ID1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Salon_ID", System.Data.DataRowVersion.Original, Nothing)})
         '
@@ -351,8 +350,8 @@ Partial Class PrePayEntryForm
         'OleDbUpdateCommand2
         '
         Me.OleDbUpdateCommand2.CommandText = "UPDATE [Facility] SET [Name] = ?, [Salon_ID] = ? WHERE (([Facility_ID] = ?) AND " &
-    "([Name] = ?) OR ([Name] IS NULL AND ? IS NULL)) AND (([Salon_ID] = ?) OR ([Salon" &
-    "_ID] IS NULL AND ? IS NULL))"
+    "((? = 1 AND [Name] IS NULL) OR ([Name] = ?)) AND ((? = 1 AND [Salon_ID] IS NULL) " &
+    "OR ([Salon_ID] = ?)))"
         Me.OleDbUpdateCommand2.Connection = Me.dbconn
         Me.OleDbUpdateCommand2.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Name", System.Data.OleDb.OleDbType.VarWChar, 0, "Name"), New System.Data.OleDb.OleDbParameter("Salon_ID", System.Data.OleDb.OleDbType.[Integer], 0, "Salon_ID"), New System.Data.OleDb.OleDbParameter("Original_Facility_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Facility_ID", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Name", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Name1", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Name", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_Salon_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Salon_ID", System.Data.DataRowVersion.Original, True, Nothing), New System.Data.OleDb.OleDbParameter("Original_Salon_ID1", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Salon_ID", System.Data.DataRowVersion.Original, Nothing)})
         '
