@@ -333,7 +333,7 @@ Public Class ReceiptSettingsForm
 
         r.Fields("CompanyName").Visible = ShowCompanyNameCheckBox.Checked
 
-        r.Fields("DateTime").Text = Microsoft.VisualBasic.Format(Now, "d") & " " & WeekdayName(Weekday(Now)) & ", " & Microsoft.VisualBasic.Format(Now, "t AMPM")
+        r.Fields("DateTime").Text = Microsoft.VisualBasic.Format(Now, "d") & " " & WeekdayName(Weekday(Now)) & ", " & Microsoft.VisualBasic.Format(Now, "t")
 
 
         r.Fields("ReceiptFooter").Text = FooterTextBox.Text
@@ -388,6 +388,7 @@ Public Class ReceiptSettingsForm
         If AppState.Notes.Length > 0 And printout Then
 
             AppointmentUtilities.SaveCurrentPrinter()
+            Try
 
             r.Render() ' refreshes the report with current data
 
@@ -401,7 +402,9 @@ Public Class ReceiptSettingsForm
                 OpenCashDrawer()
 
             End If
-            AppointmentUtilities.RestoreSavedPrinter()
+            Finally
+                AppointmentUtilities.RestoreSavedPrinter()
+            End Try
         End If
 
         C1PreviewPane1.Document = r
