@@ -10,7 +10,8 @@ Public Class ReceiptForm
             RCrpt.Fields("Footer").Text = CStr(Global.Session.AppState.State & vbCrLf & "100 Example Avenue, Springfield" & vbCrLf & "(555) 010-0100")
         End If
         If RCrpt.Fields.Contains("PageNo") = True Then
-            RCrpt.Fields("PageNo").Text = "Page # "
+            RCrpt.Fields("PageNo").Text = """Page # "" & [Page]"
+            RCrpt.Fields("PageNo").Calculated = True
         End If
         ' Render after setting the field text so the preview shows it.
         RCrpt.Render()
