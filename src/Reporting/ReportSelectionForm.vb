@@ -122,6 +122,7 @@ Public Class ReportSelectionForm
         Dim cmd As String
         displaying = True
         Cursor = Cursors.WaitCursor
+        Try
         Dim whereClause As String = "SELECT 0 AS Fac_id,U.Unique_id,E.Inv_id,ES.Unique_id,PA.Unique_id,PU.Unique_id,PP.Unique_id,MIN(ES.StartDate) AS StartDate "
         cmd = ""
 
@@ -153,9 +154,9 @@ Public Class ReportSelectionForm
                         ' The first checked item opens the AND group and later ones are joined
                         ' with OR. If nothing is checked, cmd stays empty and no filter is added.
                         If cmd.Length = 0 Then
-                            cmd = cmd & "AND ((PU.Service_ID = " & CStr(r.Tag) & " "
+                            cmd = cmd & "AND (PU.Service_ID = " & CStr(r.Tag) & " "
                         Else
-                            cmd = cmd & "OR (PU.Service_ID = " & CStr(r.Tag) & " "
+                            cmd = cmd & "OR PU.Service_ID = " & CStr(r.Tag) & " "
                         End If
                     End If
                 Next
@@ -166,9 +167,9 @@ Public Class ReportSelectionForm
                 For Each r As ListViewItem In LVRetail.Items
                     If r.Checked Then
                         If cmd.Length = 0 Then
-                            cmd = cmd & "AND ((PU.Service_ID = " & CStr(r.Tag) & " "
+                            cmd = cmd & "AND (PU.Service_ID = " & CStr(r.Tag) & " "
                         Else
-                            cmd = cmd & "OR (PU.Service_ID = " & CStr(r.Tag) & " "
+                            cmd = cmd & "OR PU.Service_ID = " & CStr(r.Tag) & " "
                         End If
                     End If
                 Next
@@ -233,8 +234,10 @@ Public Class ReportSelectionForm
         dte.ClientData = SolvaRex
         dte.Remarks = "Selected Period " & Format(StartDate.Value, "yyyy-MMM-dd") & " To " & Format(EndDate.Value, "yyyy-MMM-dd")
         dte.ShowDialog()
-        displaying = False
-        Cursor = Cursors.Default
+        Finally
+            displaying = False
+            Cursor = Cursors.Default
+        End Try
     End Sub
 #End Region
 
