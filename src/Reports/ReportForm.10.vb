@@ -291,13 +291,13 @@ Namespace Reports
             ' This must run after the fill, because it reads and deletes the filled rows.
             FillEmployeeSymbols()
             ApptCallListReport.DataSource.Recordset = SolvaRex.ApptEmail
-            CountSummary = ResourceStrings.aced(104640) & SolvaRex.ApptEmail.Rows.Count
+            CountSummary = ResourceStrings.aced(104640) & SolvaRex.ApptEmail.Select().Length
             ShowReport(ApptCallListReport)
         End Sub
 
         Private Sub AppendPrivateDescriptions()
             For Each Rcd As SolvaRexDataSet.CertificateRow7 In SolvaRex.ApptEmail.Rows
-                If Rcd.pdesc.Length > 0 Then Rcd.Description = Rcd.Description + " - " + Rcd.pdesc.Trim + ResourceStrings.aced(28346)
+                If Rcd.pdesc.Length > 0 Then Rcd.Description = If(Rcd.IsDescriptionNull, "", Rcd.Description) + " - " + Rcd.pdesc.Trim + ResourceStrings.aced(28346)
             Next
         End Sub
 
@@ -343,7 +343,7 @@ Namespace Reports
 
         Private Sub AppendEmployeeDescriptions()
             For Each Rcd As SolvaRexDataSet.CertificateRow9 In SolvaRex.EmployeeAppointment.Rows
-                If Rcd.pdesc.Length > 0 Then Rcd.Description = Rcd.Description + " - " + Rcd.pdesc.Trim + ResourceStrings.aced(28346)
+                If Rcd.pdesc.Length > 0 Then Rcd.Description = If(Rcd.IsDescriptionNull, "", Rcd.Description) + " - " + Rcd.pdesc.Trim + ResourceStrings.aced(28346)
             Next
         End Sub
 
