@@ -99,6 +99,7 @@ Namespace Reports
 
             ' The preview is detached before the new copy is rendered and attached below.
             C1PrintPreview1.Document = Nothing
+            If s IsNot Nothing Then s.Dispose()
             ' Must be set before ApplySortGroups, which adds its groups to _activeReport. Grouping
             ' therefore lands on the copy, not the template.
             _activeReport = g
@@ -132,7 +133,7 @@ Namespace Reports
             g.DoEvents = False
 
             ' A failed render is retried once: _renderRetries goes 0 to 1, the recursive call
-            ' runs, and a second failure resets it to 0 and gives up without showing anything.
+            ' runs, and a second failure resets it to 0, shows the error and gives up.
             ' Success also resets it, so the next report starts with a fresh retry.
             Try
                 g.Render()
@@ -143,6 +144,7 @@ Namespace Reports
                     ShowReport(e)
                 Else
                     Me._renderRetries = 0
+                    System.Windows.Forms.MessageBox.Show(exx.Message)
                 End If
                 Exit Sub
             End Try
