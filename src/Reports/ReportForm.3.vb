@@ -219,7 +219,7 @@ SkipRecord:
                 ClientReport.Fields(ResourceStrings.GetString(64918)).Text = ResourceStrings.GetString(64986)
             End If
             ClientReport.DataSource.Recordset = SolvaRex.Client
-            CountSummary = ResourceStrings.GetString(65050) & SolvaRex.Client.Rows.Count
+            CountSummary = ResourceStrings.GetString(65050) & SolvaRex.Client.Select().Length
             ShowReport(ClientReport)
             TopMost = False
         End If
