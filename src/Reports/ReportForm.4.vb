@@ -343,10 +343,10 @@ Partial Public Class ReportForm
         SelectStr = "SELECT CONV_MF_Txn_CONV.*, Client.Fname As Fname, Client.Lname As Lname, Employee.Name As Ename "
         SelectStr = SelectStr & "FROM ((CONV_MF_Txn_CONV INNER JOIN Client ON CONV_MF_Txn_CONV.Client_ID = Client.CLIENT_ID) INNER JOIN Employee ON CONV_MF_Txn_CONV.Emp_ID = Employee.EMP_ID) "
         SelectStr = SelectStr & "WHERE "
-        ' The range is widened by a day on each side, and the two bounds use different formats
-        ' (DBDateFormat below, MM/dd/yyyy above). For a 05/10 to 05/10 range the query sends 05/09
+        ' The upper bound is widened by a day, and the two bounds use different formats
+        ' (DBDateFormat below, MM/dd/yyyy above). For a 05/10 to 05/10 range the query sends 05/10
         ' and 05/11.
-        SelectStr = SelectStr & "CONV_MF_Txn_CONV.TIMESTAMP >= '" & Format(Me.StartDate.Value.AddDays(-1), DBDateFormat) & "' "
+        SelectStr = SelectStr & "CONV_MF_Txn_CONV.TIMESTAMP >= '" & Format(Me.StartDate.Value, DBDateFormat) & "' "
         SelectStr = SelectStr & "AND CONV_MF_Txn_CONV.TIMESTAMP <= '" & Format(Me.EndDate.Value.AddDays(1), "MM/dd/yyyy") & "' "
         SelectStr = SelectStr & "ORDER BY CONV_MF_Txn_CONV.TIMESTAMP "
         SalesAdapter.SelectCommand.CommandText = SelectStr
@@ -360,7 +360,7 @@ Partial Public Class ReportForm
         SelectStr = "SELECT CONV_MF_Txn_CONV.*, Client.Fname As Fname, Client.Lname As Lname, Employee.Name As Ename , Category.NAME AS CatName , Subcat.NAME AS SubCat , Item.CName AS ItemName , Item.IName AS ItemItemName "
         SelectStr = SelectStr & "FROM ((((Category RIGHT JOIN (Subcat RIGHT JOIN Item ON Subcat.CAT_ID = Item.CAT_ID) ON Category.CAT_ID = Item.Cat_ID) RIGHT JOIN CONV_MF_TxnLine_CONV as TxnLine ON Item.ITEM_ID = TxnLine.ItemID) RIGHT JOIN CONV_MF_Txn_CONV ON TxnLine.TxnID = Txn.TxnID) LEFT JOIN Employee ON Txn.Emp_ID = Employee.EMP_ID) LEFT JOIN Client ON Txn.Client_ID = Client.CLIENT_ID "
         SelectStr = SelectStr & "WHERE "
-        SelectStr = SelectStr & "CONV_MF_Txn_CONV.TIMESTAMP >= '" & Format(Me.StartDate.Value.AddDays(-1), DBDateFormat) & "' "
+        SelectStr = SelectStr & "CONV_MF_Txn_CONV.TIMESTAMP >= '" & Format(Me.StartDate.Value, DBDateFormat) & "' "
         SelectStr = SelectStr & "AND CONV_MF_Txn_CONV.TIMESTAMP <= '" & Format(Me.EndDate.Value.AddDays(1), "MM/dd/yyyy") & "' "
         SelectStr = SelectStr & "ORDER BY CONV_MF_Txn_CONV.TIMESTAMP "
 
@@ -414,7 +414,7 @@ Partial Public Class ReportForm
         SelectStr = "SELECT ConvDelTxn.TxnID as TxnID, ConvDelTxn.TIMESTAMP as TIMESTAMP, DelTxnLine.GRP as GRP, DelTxnLine.COST as COST, DelTxnLine.QTY As QTY, Client.FNAME as FNAME, Client.LNAME as LNAME, Item.CNAME as CNAME "
         SelectStr = SelectStr & "FROM (((ConvDelTxn INNER JOIN DelTxnLine ON ConvDelTxn.TxnID = DelTxnLine.TxnID) INNER JOIN Client ON ConvDelTxn.Client_ID = Client.Client_ID) INNER JOIN Item ON Item.ITEM_ID = DelTxnLine.ITEMID) "
         SelectStr = SelectStr & "WHERE "
-        SelectStr = SelectStr & "ConvDelTxn.TIMESTAMP >= '" & Format(Me.StartDate.Value.AddDays(-1), DBDateFormat) & "' "
+        SelectStr = SelectStr & "ConvDelTxn.TIMESTAMP >= '" & Format(Me.StartDate.Value, DBDateFormat) & "' "
         SelectStr = SelectStr & "AND ConvDelTxn.TIMESTAMP <= '" & Format(Me.EndDate.Value.AddDays(1), "MM/dd/yyyy") & "' "
         SelectStr = SelectStr & "ORDER BY ConvDelTxn.TIMESTAMP "
 
@@ -465,7 +465,7 @@ Partial Public Class ReportForm
         ' certificates whose employee or client row is missing.
         SelectStr = "SELECT ConvDelGiftCert.TIMESTAMP as TIMESTAMP, ConvDelGiftCert.Emp_ID As Emp_ID, Employee.Name As Fname,  ConvDelGiftCert.Client_ID as Client_ID, Client.Fname as LName, ConvDelGiftCert.SerialNum as SerialNum,ConvDelGiftcert.Amount As Amount  FROM ConvDelGiftCert INNER JOIN Employee ON Employee.EMP_ID = ConvDelGiftCert.EMP_ID INNER JOIN Client ON ConvDelGiftCert.Client_ID = Client.CLIENT_ID "
         SelectStr = SelectStr & "WHERE "
-        SelectStr = SelectStr & "ConvDelGiftCert.TIMESTAMP >= '" + Format(Me.StartDate.Value.AddDays(-1), DBDateFormat) + "' "
+        SelectStr = SelectStr & "ConvDelGiftCert.TIMESTAMP >= '" + Format(Me.StartDate.Value, DBDateFormat) + "' "
         SelectStr = SelectStr & "AND ConvDelGiftCert.TIMESTAMP <= '" + Format(Me.EndDate.Value.AddDays(1), "MM/dd/yyyy") + "' "
         SelectStr = SelectStr & "ORDER BY ConvDelGiftCert.TIMESTAMP "
 
@@ -515,9 +515,9 @@ Partial Public Class ReportForm
         SolvaRex.Clear()
         ' The LEFT JOIN keeps drawer entries that have no client, and Fname is then null. The SQL
         ' Amount is null when either side is null.
-        SelectStr = "SELECT ConvCashDrawer.TIMESTAMP As TIMESTAMP,ConvCashDrawer.CODE As Code,ConvCashDrawer.AMOUNTIN AS AmountIn, ConvCashDrawer.AMOUNTOUT AS AmountOut, (ConvCashDrawer.AMOUNTIN - ConvCashDrawer.AMOUNTOUT) AS Amount, Client.Fname As Fname FROM ConvCashDrawer LEFT JOIN Client ON ConvCashDrawer.Client_ID = Client.CLIENT_ID "
+        SelectStr = "SELECT ConvCashDrawer.TIMESTAMP As TIMESTAMP,ConvCashDrawer.CODE As Code,ConvCashDrawer.AMOUNTIN AS AmountIn, ConvCashDrawer.AMOUNTOUT AS AmountOut, (ConvCashDrawer.AMOUNTIN - ConvCashDrawer.AMOUNTOUT) AS Amount, Client.Fname As Fname, ConvCashDrawer.Client_ID As Client_ID FROM ConvCashDrawer LEFT JOIN Client ON ConvCashDrawer.Client_ID = Client.CLIENT_ID "
         SelectStr = SelectStr & "WHERE "
-        SelectStr = SelectStr & "ConvCashDrawer.TIMESTAMP >= '" & Format(Me.StartDate.Value.AddDays(-1), DBDateFormat) & "' "
+        SelectStr = SelectStr & "ConvCashDrawer.TIMESTAMP >= '" & Format(Me.StartDate.Value, DBDateFormat) & "' "
         SelectStr = SelectStr & "AND ConvCashDrawer.TIMESTAMP <= '" & Format(Me.EndDate.Value.AddDays(1), "MM/dd/yyyy") & "' "
         SelectStr = SelectStr & "ORDER BY ConvCashDrawer.TIMESTAMP"
         CashAdapter.SelectCommand.CommandText = SelectStr
@@ -603,7 +603,7 @@ Partial Public Class ReportForm
         SelectStr = SelectStr & ", A.TIMESTAMP AS TIMESTAMP "
         SelectStr = SelectStr & "FROM (Account INNER JOIN (CancelLog LEFT JOIN CONV_MF_Txn_CONV ON CancelLog.TXNID = CONV_MF_Txn_CONV.TxnID) AS A ON Account.SERIAL_NUM = A.Account_Serial_Num) "
         SelectStr = SelectStr & "WHERE "
-        SelectStr = SelectStr & "A.TIMESTAMP >= '" & Format(Me.StartDate.Value.AddDays(-1), DBDateFormat) & "' "
+        SelectStr = SelectStr & "A.TIMESTAMP >= '" & Format(Me.StartDate.Value, DBDateFormat) & "' "
         SelectStr = SelectStr & "AND A.TIMESTAMP <= '" & Format(Me.EndDate.Value.AddDays(1), "MM/dd/yyyy") & "' "
         SelectStr = SelectStr & "ORDER BY A.TIMESTAMP "
 
