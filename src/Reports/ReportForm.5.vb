@@ -32,7 +32,7 @@ Partial Public Class ReportForm
         If _isLoaded = False Then
             ' On first load, the range defaults to the first of the current month through today.
             ' For example, any day in month 3 gives a start of 3/1 of the same year.
-            StartDate.Value = Today.Month & "/1/" & Today.Year
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = Today
         End If
         DatePanel.Enabled = True
@@ -112,10 +112,10 @@ Partial Public Class ReportForm
         Next
 
 
-        sSQL = "Select Sum(Gratuity) As Tips, SaleDate as TxnDate from support.Employee_Sales S "
+        sSQL = "Select Sum(Gratuity) As TotalAmount, SaleDate as TxnDate from support.Employee_Sales S "
         sSQL &= " INNER JOIN support.Employee_Classes C on C.ClassID = S.ClassId "
-        sSQL = sSQL & " WHERE txn.TxnDate > '" & Format(StartDate.Value.AddDays(-1), "") & "'"
-        sSQL = sSQL & " and txn.TxnDate < '" & Format(EndDate.Value.AddDays(+1), "") & "'"
+        sSQL = sSQL & " WHERE S.SaleDate > '" & Format(StartDate.Value.AddDays(-1), "") & "'"
+        sSQL = sSQL & " and S.SaleDate < '" & Format(EndDate.Value.AddDays(+1), "") & "'"
         sSQL &= " GROUP BY saledate "
         sSQL &= " Order by SaleDate"
 
@@ -235,6 +235,7 @@ Partial Public Class ReportForm
             ' The Tips value from the query is replaced by GetDecimalTotal, which is one call per
             ' transaction row.
             row3.Tips = AppointmentUtilities.GetDecimalTotal(row3.TxnID, "", "")
+            If row3.IsCCNull() Then row3.CC = 0
             row3.CC = row3.CC
             ' Reading a null column through the typed row property throws, so the null surcharge
             ' is set to 0 before it is added to the total.
@@ -303,7 +304,7 @@ Partial Public Class ReportForm
             "cdm.OpBy, Supp.Employee.EmployeeN As Client_Name, Supp.Employee.Client_ID as Client_ID, " &
             "cdm.DrawerCount, cdm.ExpectedTX, cdm.ExpectedTips, cdm.EnvelopeAmt, cDM.DirtyCount, " &
             "cdm.SalesImported "
-        sSQL &= "FROM dbo.CashDrawerMgt cDM"
+        sSQL &= "FROM dbo.CashDrawerMgt cDM LEFT JOIN Supp.Employee ON Supp.Employee.Client_ID = cdm.Client_ID"
         sSQL = sSQL & " WHERE ((cdm.CashDrawerMgtID >= '" & Format(StartDate.Value, "") & "') And (cdm.CashDrawerMgtID < '" & Format(StartDate.Value.AddDays(1), "") & "'))"
         ' Only drawer actions with code 1 or 2 are returned by this query.
         sSQL &= " AND ((cdm.Code = 2) OR (cdm.Code = 1)) ORDER BY cdm.CashDrawerMgtID ASC"
@@ -523,7 +524,7 @@ Partial Public Class ReportForm
             "cdm.OpBy, Supp.Employee.EmployeeN As Client_Name, Supp.Employee.Client_ID as Client_ID, " &
             "cdm.DrawerCount, cdm.ExpectedTX, cdm.ExpectedTips, cdm.EnvelopeAmt, cDM.DirtyCount, " &
             "cdm.SalesImported "
-        sSQL &= "FROM dbo.CashDrawerMgt cDM"
+        sSQL &= "FROM dbo.CashDrawerMgt cDM LEFT JOIN Supp.Employee ON Supp.Employee.Client_ID = cdm.Client_ID"
         sSQL = sSQL & " WHERE ((cdm.CashDrawerMgtID >= '" & Format(StartDate.Value, "") & "') And (cdm.CashDrawerMgtID < '" & Format(EndDate.Value.AddDays(1), "") & "'))"
         sSQL &= " AND ((cdm.Code = 2) OR (cdm.Code = 1)) ORDER BY cdm.CashDrawerMgtID ASC"
         CashDrawerAdapter2.SelectCommand.CommandText = sSQL
