@@ -76,9 +76,9 @@ Partial Public Class ReportForm
                 ComboBox1.SelectedIndex = 0
             End If
             ClientHistory = ClientHistoryLastIn
-            ' Defaults to the first day of the current month, built as month/1/year and converted
-            ' with CDate.
-            StartDate.Value = CDate(CStr(Today.Month) & "/1/" & CStr(Today.Year))
+            ' Defaults to the first day of the current month, built from the current year and
+            ' month.
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = Today
         End If
         ' Adapter fills add to the rows already in the table, so the dataset is cleared first.
@@ -111,7 +111,7 @@ Partial Public Class ReportForm
             clSQL = clSQL & ResourceStrings.GetString(78778) & frows(0).Client_ID & ResourceStrings.GetString(23544)
             txnSQL = txnSQL & ResourceStrings.GetString(78778) & frows(0).Client_ID & ResourceStrings.GetString(23544)
 
-            ClientAdapter.SelectCommand.CommandText = apptSQL & " AND Client_ID = " & frows(0).Client_ID
+            ClientAdapter.SelectCommand.CommandText = apptSQL & frows(0).Client_ID
             ClientAdapter.Fill(SolvaRex)
             ' A client with no appointments in the range returns no rows. Loading the bare client
             ' row keeps that client on the report.
@@ -391,7 +391,7 @@ Partial Public Class ReportForm
         Dim sql As String = "select Certificate.*, CertPayableFacility.*, Client.* from Certificate join CertPayableFacility on Certificate.Cert_ID = CertPayableFacility.Certificate_ID join Client on Certificate.Cert_client = Client.Client_ID "
         ' Keeps active certificates whose transactions sum to more than zero, and also those whose
         ' sum subquery returns nothing.
-        sql &= "where[Cert_IsActive] = true and((select sum([Amount]) From [Transactions] where Transactions.CertID = [Certificate].[Cert_ID] Group By [CertID]) > 0 or IsNothing((select sum([Amount]) From [Transactions] where Transactions.CertID = [Certificate].[Cert_ID] Group By [CertID]))) "
+        sql &= "where[Cert_IsActive] = true and((select sum([Amount]) From [Transactions] where Transactions.CertID = [Certificate].[Cert_ID] Group By [CertID]) > 0 or IsNull((select sum([Amount]) From [Transactions] where Transactions.CertID = [Certificate].[Cert_ID] Group By [CertID]))) "
 
         Dim txnsql As String = ResourceStrings.GetString(85304)
 
@@ -401,7 +401,7 @@ Partial Public Class ReportForm
             txnsql &= "and certificate.cert_client = " & crows(0).Client_ID & ResourceStrings.GetString(23544)
         End If
         sql &= " Order by cert_client, cert_expirationdate"
-        txnsql &= "order by certid, transactiondate desc"
+        txnsql &= "order by certid, transactiondate"
 
         'Populate gift certificates
         GiftCertsAdapter.SelectCommand.CommandText = sql
@@ -474,7 +474,7 @@ Partial Public Class ReportForm
         _activeReport = InvSoldReport
         ReportCode = 5
         If _isLoaded = False Then
-            StartDate.Value = CDate(CStr(Today.Month) & "/1/" & CStr(Today.Year))
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             ' The default range is the whole current month; in a 30-day month that is the 1st to
             ' the 30th.
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
@@ -552,7 +552,7 @@ Partial Public Class ReportForm
         _activeReport = InvSoldTaxReport
         ReportCode = 42
         If _isLoaded = False Then
-            StartDate.Value = CDate(CStr(Today.Month) & "/1/" & CStr(Today.Year))
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
         End If
 
