@@ -302,10 +302,11 @@ Namespace Reports
                 'sub in timeclock data
                 If AppState.IsChecked Then
 
-                    Dim tcs As New TimeClockReportForm
-                    ' Time-clock data is requested with 0 and the dates only, not empclause, and
-                    ' its EmpTimeClock table is merged into SolvaRex.
-                    Me.SolvaRex.Merge(tcs.GenerateReport(0, StartDate.Value, EndDate.Value).EmpTimeClock)
+                    Using tcs As New TimeClockReportForm
+                        ' Time-clock data is requested with 0 and the dates only, not empclause, and
+                        ' its EmpTimeClock table is merged into SolvaRex.
+                        Me.SolvaRex.Merge(tcs.GenerateReport(0, StartDate.Value, EndDate.Value).EmpTimeClock)
+                    End Using
 
                     EmpCommisionReport.Fields("pnTimeclock").Visible = True
                     EmpCommisionReport.Fields("pnTimeclock").Subreport.DataSource.Recordset = Me.SolvaRex.EmpTimeClock
@@ -578,8 +579,9 @@ Namespace Reports
             If AppState.IsChecked Then
 
                 ' Time-clock data is not filtered by the selected employee.
-                Dim tcs As New TimeClockReportForm
-                Me.SolvaRex.Merge(tcs.GenerateReport(0, StartDate.Value, EndDate.Value).EmpTimeClock)
+                Using tcs As New TimeClockReportForm
+                    Me.SolvaRex.Merge(tcs.GenerateReport(0, StartDate.Value, EndDate.Value).EmpTimeClock)
+                End Using
 
                 EmpCommisionReport2.Fields("pnTimeclock").Visible = True
                 EmpCommisionReport2.Fields("pnTimeclock").Subreport.DataSource.Recordset = Me.SolvaRex.EmpTimeClock
