@@ -11,6 +11,8 @@ Public Class RetailCategoryForm
 
         ' Writes pending grid edits through the adapter's commands; if this throws, the dialog
         ' stays open and keeps the edits.
+        Me.Validate()
+        Me.RetailCategoryBindingSource.EndEdit()
         oledbDAdapter_RetailCategory.Update(SolvaRex.RetailCategory)
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
