@@ -24,7 +24,7 @@ Private ReloadString As String = ""
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         SolvaRex1.Retail.Clear()
-        ReloadString = "Select Inventory.Retail_ID,MFG_ID,Vendor,Inventory.Description,Inventory.Department,Qty_On_Hand, Inactive from Inventory where Inventory.MFG_ID=" & ComboBox2.SelectedValue & " Order By  MFG_ID"
+        ReloadString = "Select Inventory.Retail_ID,MFG_ID,Vendor,Inventory.Description,Inventory.Department,Qty_On_Hand, Inactive from Inventory where Inventory.MFG_ID=" & CInt("0" & ComboBox2.SelectedValue) & " Order By  MFG_ID"
         SolvaRex1.Merge(DatabaseHelper.FillPbDataSet(ReloadString, "Retail"))
 
     End Sub
