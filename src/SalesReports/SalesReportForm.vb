@@ -32,7 +32,7 @@ Public Class SalesReportForm
 
       txt = txt + "WHERE "
       txt = txt + "temp1.Date >= ? AND "
-      txt = txt + "temp1.Date <= ?"
+      txt = txt + "temp1.Date < ?"
 
       txt = txt + " ORDER BY temp1.[CashRegisterName] DESC;"
 
@@ -43,7 +43,7 @@ Public Class SalesReportForm
       EmpSalesAdapter.SelectCommand.Parameters.Clear()
       ' OleDb binds parameters by position, not name, so these two Adds must stay in the same
       ' order as the ? marks.
-      EmpSalesAdapter.SelectCommand.Parameters.Add("StartDate", System.Data.OleDb.OleDbType.Date).Value = StartDate.Value.AddDays(-1).Date
+      EmpSalesAdapter.SelectCommand.Parameters.Add("StartDate", System.Data.OleDb.OleDbType.Date).Value = StartDate.Value.Date
       EmpSalesAdapter.SelectCommand.Parameters.Add("EndDate", System.Data.OleDb.OleDbType.Date).Value = EndDate.Value.AddDays(+1).Date
       EmpSalesAdapter.Fill(SolvaRex)
     End If
