@@ -69,7 +69,7 @@ Public Class SalesReportForm
         'Check to see if form is from other module or other forms
         If (ReportState <> 7) And (ReportState <> 9) And (ReportState <> 10) And (ReportState <> 11) And (ReportState <> 13) And (ReportState <> 15) And (ReportState <> 14) And (ReportState <> 16) _
         And (ReportState <> 26) And (ReportState <> 31) And (ReportState <> 38) And (ReportState <> 39) And (ReportState <> 40) And (ReportState <> 46) And (ReportState <> 49) Then
-            StartDate.Value = CStr(Today.Month) & "/1/" & CStr(Today.Year)
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
         End If
 
@@ -265,10 +265,10 @@ Public Class SalesReportForm
         SolvaRex.Clear()
 
         Dim psql As String = "SELECT UniqueID = 0,RootMFG,Item,Manufacturer,Style,sum(TxnLine.quantity) as quantity,1 as cost,1 as Retail,1 as CreateDate,1 as CreateEmpID,VendorItemNumber " & _
-         " FROM txnline,tender,item  where item.itemid=txnline.itemid and txnline.txnid=tender.txnid "
+         " FROM txnline,tender,item  where item.itemid=txnline.itemid and txnline.txnid=tender.txnid group by RootMFG,Item,Manufacturer,Style,VendorItemNumber "
         If cbqtygt0.Checked Then
-            psql = "SELECT UniqueID = 0,Item.RootMFG as RootMFG,Item.Item,item.Manufacturer,item.Style,sum(TxnLine.quantity) as quantity,item.cost, sum(amount) of current+price, Item.ReceiptDesc as CreateDate,Item.Code as CreateEmpID,VendorItemNumber " & _
-             " FROM txnline,tender,item  where item.itemid=txnline.itemid and txnline.txnid=tender.txnid "
+            psql = "SELECT UniqueID = 0,Item.RootMFG as RootMFG,Item.Item,item.Manufacturer,item.Style,sum(TxnLine.quantity) as quantity,item.cost, sum(amount) as Retail, Item.ReceiptDesc as CreateDate,Item.Code as CreateEmpID,VendorItemNumber " & _
+             " FROM txnline,tender,item  where item.itemid=txnline.itemid and txnline.txnid=tender.txnid group by Item.RootMFG,Item.Item,item.Manufacturer,item.Style,item.cost,Item.ReceiptDesc,Item.Code,VendorItemNumber "
         End If
 
         ' A named vendor replaces the whole query: items sold under that vendor with a different
@@ -284,7 +284,7 @@ Public Class SalesReportForm
             If cbqtygt0.Checked Then
                 psql += " and retailvendor<2 "
             End If
-            psql += ")ut  "
+            psql = "SELECT * FROM (" & psql & ")ut  "
         End If
 
         retailAdapter.SelectCommand.CommandText = psql
@@ -330,15 +330,15 @@ Public Class SalesReportForm
         psql += " From Item I1 RIGHT JOIN TxnLine TxnLine1 ON I1.ItemID = TxnLine1.ItemID"
         psql += " INNER JOIN Item I2 ON I1.RootMFG = I2.RootMFG INNER JOIN TxnLine TxnLine2 ON I2.ItemID = TxnLine2.ItemID "
         psql += " WHERE I2.Code <> 'IGF'"
-        ' BETWEEN is inclusive and both bounds are widened by one day. Example: 1 April to 30
-        ' April is sent as '03/31' to '05/01' of that year, so the day before and the day after
-        ' the range also fall inside the filter.
-        psql = psql & " and txnline1.CreateDate between '" & Format(StartDate.Value.AddDays(-1), "MM/dd/yyyy") & "'"
+        ' BETWEEN is inclusive and the end bound is widened by one day. Example: 1 April to 30
+        ' April is sent as '04/01' to '05/01' of that year, so the day after the range also
+        ' falls inside the filter.
+        psql = psql & " and txnline1.CreateDate between '" & Format(StartDate.Value, "MM/dd/yyyy") & "'"
         psql = psql & " and '" & Format(EndDate.Value.AddDays(1), "MM/dd/yyyy") & "'"
         ' Only items whose stock is zero, negative or null are counted.
         psql += " and (I1.Qty <= '0' or I1.qty is null)"
         ' With top 20, the descending sum keeps the twenty groups with the most units sold.
-        psql += " group by DepDaily  order by sum(TxnLine1.Quantity) desc"
+        psql += " group by DepDaily, i2.Item, i2.retail, promo, price, retail, StatusDate, countonly, SalesPrice  order by sum(TxnLine1.Quantity) desc"
         If cbqtygt0.Checked Then
         End If
         If ComboBox1.SelectedIndex > 0 Then
@@ -413,17 +413,17 @@ Public Class SalesReportForm
             ' manufacturers through DVendorMFG; any other selection is matched as one
             ' manufacturer.
             If ComboBox1.Text.Substring(0, 1) = "(" Then
-                ' Both branches drop the first five characters of the selection, so a choice
+                ' This branch drops the first five characters of the selection, so a choice
                 ' shorter than five characters throws and one of exactly five gives an empty name.
                 lcnd = " and Manufacturer in (select MFG from DVendorMFG where DVendorMFG.DepartmentID=(select max(DepartmentID) from Department where department='" & ComboBox1.Text.Replace(Chr(34), Chr(147)).Substring(5, ComboBox1.Text.Replace(Chr(34), Chr(147)).Length - 5).Replace("'", "''") & "')) "
             Else
-                lcnd = " and Manufacturer='" & ComboBox1.Text.Replace(Chr(34), Chr(147)).Substring(5, ComboBox1.Text.Replace(Chr(34), Chr(147)).Length - 5).Replace("'", "''") & "' "
+                lcnd = " and Manufacturer='" & ComboBox1.Text.Replace(Chr(34), Chr(147)).Replace("'", "''") & "' "
             End If
 
             psql += lcnd
         End If
 
-        psql += ") d"
+        psql = "SELECT * FROM (" & psql & ") d"
 
         retailAdapter.SelectCommand.CommandText = psql
 
@@ -500,7 +500,7 @@ Public Class SalesReportForm
         ReportState = 5
 
         If isFromCustomerScreen = False Then
-            StartDate.Value = CStr(Today.Month) & "/1/" & CStr(Today.Year)
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
 
             combolabel.Text = "Select Vendor"
@@ -557,7 +557,7 @@ Public Class SalesReportForm
         sl += "TxnLine.ITMDescr as DescRec,TxnLine.ITMNum as 'ITem Num',  Item.MFG, Item.Style,(Select max(REplace(Primarycolor,'" & """" & "','" & Chr(147) & "')) from txnlinemisc where TxnLine.txnlineid=TxnLineMisc.sourcetxnid) AS PrimaryColor,"
         sl += " TxnLine.Price - (TxnLine.Discount*TxnLine.Quantity) as 'Unit Price',0 as 'Tax %', '0' as 'Tax Amount', '0' as 'Total Amt.' From TxnLine INNER JOIN Item ON "
         sl += "TxnLine.ItemID = Item.ItemID INNER JOIN Tender ON TxnLine.TxnID = Tender.TxnID INNER JOIN InvHdr ON Tender.RefNum = InvHdr.RefNum right join txnlinemisc on txnline.txnlineid=txnlinemisc.sourcetxnid"
-        sl = sl & " WHERE txnline.direction=1  and tender.trandate between '" & Format(StartDate.Value.AddDays(-1), "MM/dd/yyyy") & "'"
+        sl = sl & " WHERE txnline.direction=1  and tender.trandate between '" & Format(StartDate.Value, "MM/dd/yyyy") & "'"
         sl = sl & " and '" & Format(EndDate.Value.AddDays(1), "MM/dd/yyyy") & "' and Not (Item.ClassID = '11') AND Not (Item.ClassID = '12') "
         sl += " And TxnLine.VoidTxnLineID is NULL "
 
@@ -589,7 +589,7 @@ Public Class SalesReportForm
         ReportState = 42
 
         If isFromCustomerScreen = False Then
-            StartDate.Value = CStr(Today.Month) & "/1/" & CStr(Today.Year)
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
         End If
 
@@ -606,11 +606,11 @@ Public Class SalesReportForm
         SortBy1 = "Empsales.LastName"
         SortBy2 = ""
 
-        psql = "SELECT TxnLine.CreateDat,TxnLine.AttrDate,(select max(title) from Customer where customer.customerid=TxnLine.customerid) as Title,(select max(Firstname) from Customer where customer.customerid =TxnLine.customerid) as Firstname, (select max(Lastname) from Customer where customer.customerid =TxnLine.customerid) as Lastname, "
+        psql = "SELECT TxnLine.CreateDate,TxnLine.AttrDate,(select max(title) from Customer where customer.customerid=TxnLine.customerid) as Title,(select max(Firstname) from Customer where customer.customerid =TxnLine.customerid) as Firstname, (select max(Lastname) from Customer where customer.customerid =TxnLine.customerid) as Lastname, "
         psql += "TxnLine.ITMDescr AS DescRec, TxnLine.ITMNum AS ItmNum, TxnLine.InvNum AS Invoice, TxnLine.Price AS Retail, Item.Manufacturer, Item.Style, '0' AS Quantity, '0' AS CostRec, TxnLine.Price - (TxnLine.Discount*TxnLine.Quantity) AS SoldPrice "
         psql += "FROM Employee, TxnLine, Item WHERE TxnLine.ItemID = Item.ItemID AND Employee.EmpID = TxnLine.SoldByEmp AND Item.Style2 <> '2' AND Not Item.ClassID = '11'"
-        psql = psql & " AND TxnLine.InvHdrDate Between '" & Format(StartDate.Value.AddDays(-1), "MM/dd/yyyy") & "'"
-        psql = psql & " AND '" & Format(EndDate.Value.AddDays(1), "MM/dd/yyyy") & "'"
+        psql = psql & " AND TxnLine.InvHdrDate >= '" & Format(StartDate.Value, "MM/dd/yyyy") & "'"
+        psql = psql & " AND TxnLine.InvHdrDate < '" & Format(EndDate.Value.AddDays(1), "MM/dd/yyyy") & "'"
         psql += " ORDER BY TxnLine.attrDate"
 
         SolvaRex.Clear()
@@ -640,7 +640,7 @@ Public Class SalesReportForm
         ActiveReport = New C1.C1Report.C1Report
 
         If isFromCustomerScreen = False Then
-            StartDate.Value = CStr(Today.Month) & "/1/" & CStr(Today.Year)
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
 
             combolabel.Text = "Select Item"
@@ -680,10 +680,11 @@ Public Class SalesReportForm
             ActiveReport.CopyFrom(BackBarReport)
 
             sl = "select backbar.BackBarID,BackBarTxnLine.TxnLineID,BackBarTxnLine.TranDate, InvHdr.InvNum, InvHdr.InvAmount, BackBarTxnLine.TranType,"
-            sl += " BackBarTxnLine.CreateDate, BackBar.BackBarDate, Tender.Amount as Paid"
+            sl += " BackBarTxnLine.CreateDate, BackBar.BackBarDate, Tender.Amount as Paid, BackBarTxnLine.TxnID"
             sl += " from BackBarTxnLine"
             sl += " left join InvHdr on backbartxnline.txnid=invhdr.invhdrid  left join BackBar on backbartxnline.BackBarID=backbar.backbarID left join "
             sl += " Tender on backbartxnline.BackBarTxnLineID=Tender.BackBarTxnLineID"
+            sl += " left join TxnLine on backbartxnline.TxnLineID=TxnLine.TxnLineID"
             sl += " WHERE (TENDER.AMOUNT>0 or txnline.TxnTypeID=1) and"
             sl += " BackBarTxnLine.TranDate"
             sl = sl & " BETWEEN '" & Format(StartDate.Value.AddDays(-1), "MM/dd/yyyy") & "'"
@@ -865,7 +866,7 @@ Public Class SalesReportForm
         ' Only the Vendor table is cleared, and the report reads that same table.
         SolvaRex.Vendor.Clear()
 
-        AdapBonusPoints.Fill(SolvaRex, "BonusServiceItem")
+        AdapBonusPoints.Fill(SolvaRex, "Vendor")
 
         VendorReport.DataSource.Recordset = SolvaRex.Vendor
 
