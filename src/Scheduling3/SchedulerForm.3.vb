@@ -43,7 +43,7 @@ Partial Public Class SchedulerForm
 
         ' The window runs from after midnight of startDate through 11:59 PM of endDate. A booking
         ' at exactly midnight on startDate falls outside it.
-        filter = "and ApptDate > #" & Format(startDate, "MM/dd/yyyy") & "# and ApptDate<=#" & Format(endDate, "MM/dd/yyyy") & " 11:59 PM" & "#"
+        filter = "ApptDate > #" & Format(startDate, "MM/dd/yyyy") & "# and ApptDate<=#" & Format(endDate, "MM/dd/yyyy") & " 11:59 PM" & "#"
         apptRows = SolvaRex.Appt.Select(filter)
 
         ' Every booking is unselected first, then only bookings with Tag > 0 inside the window are
@@ -135,6 +135,8 @@ Partial Public Class SchedulerForm
 
             Me.SuspendLayout()
             Calendar.SuspendLayout()
+
+            Try
 
             Dim filterText As String
 
@@ -376,11 +378,13 @@ Partial Public Class SchedulerForm
 
 
             Cursor = Cursors.Arrow
+            Finally
             ' Pairs with the SuspendLayout calls above.
             Calendar.ResumeLayout()
             Me.ResumeLayout()
 
             IsRefreshing = False
+            End Try
 
         End If
 
@@ -504,7 +508,7 @@ Partial Public Class SchedulerForm
 
     ''' <summary>
     ''' Needs _certStoreItem loaded by AddWorkScheduleBlocks. Only the day part of each date reaches
-    ''' the filter, and both bounds are exclusive.
+    ''' the filter, and both bounds are inclusive.
     ''' </summary>
     Private Function HasScheduleEntry(empId As Integer, fromDate As Date, toDate As Date) As Boolean
 
@@ -513,7 +517,7 @@ Partial Public Class SchedulerForm
 
         Dim filter As String
 
-        filter = "emp_id=" & empId & " and [date] >#" & Format(fromDate, "MM/dd/yyyy") & "# and [date] <#" & Format(toDate, "MM/dd/yyyy") & "#"
+        filter = "emp_id=" & empId & " and [date] >=#" & Format(fromDate, "MM/dd/yyyy") & "# and [date] <=#" & Format(toDate, "MM/dd/yyyy") & "#"
 
         entries = _certStoreItem.Select(filter)
         If entries.Length > 0 Then Return True
