@@ -165,6 +165,7 @@ Partial Public Class SchedulerForm
                 UpdateCalendarAppointment(d(0), myAppointment, GetEmployeeRefIndex(d(0).Emp_ID))
             Else
                 UpdateCalendarAppointment(d(0), myAppointment, GetEmployeeRefIndex(d(0).Emp_ID))
+                If SolvaRex.Employee.Select(Localization.ResourceStrings.aced(64900) & d(0).Emp_ID).Length > 0 Then myAppointment.ResourceIndex = GetEmployeeRefIndex(d(0).Emp_ID)
             End If
 
             If bGood Then
