@@ -158,6 +158,7 @@ Partial Public Class SchedulerForm
                 If wksFrm.DefaultPhone.Length > 0 Then wksFrm.cbTexting.Visible = True
                 wksFrm.Show()
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -413,6 +414,7 @@ Partial Public Class SchedulerForm
 
 
                     SaveAppointmentRecord(apptDt)
+                    nwApp = New Appointment
                     UpdateCalendarAppointment(apptDt, nwApp, GetEmployeeRefIndex(apptDt.Emp_ID))
                     Calendar.Appointments.Add(nwApp)
                     If appb._isRecurring Then
