@@ -22,6 +22,7 @@ Partial Public Class SchedulerForm
                 If item.IsParentApptNull() Then
                 Else
                     If item.ParentAppt <> 0 Then
+                        ApptForm.Dispose()
                         Exit Sub
                     End If
                 End If
@@ -31,12 +32,12 @@ Partial Public Class SchedulerForm
             ApptForm._appointment.Client_ID = item.Client_ID
             ApptForm._appointment.Emp_ID = item.Emp_ID
             ApptForm._appointment.duration = item.duration
-            ApptForm._appointment.Facility_ID = item.Facility_ID
+            ApptForm._appointment.Facility_ID = If(item.IsFacility_IDNull(), 0, item.Facility_ID)
             ApptForm._appointment.Facility_Name = item.Facility_Name
             ApptForm._appointment.IsPackagePart = item.IsPackagePart
             ApptForm._appointment.Notes = item.Notes
             ApptForm._appointment.PackagePart_ID = item.PackagePart_ID
-            ApptForm._appointment.ParentAppt = item.ParentAppt
+            If Not item.IsParentApptNull() Then ApptForm._appointment.ParentAppt = item.ParentAppt
             ApptForm._appointment.Service_ID = item.Service_ID
             ApptForm._appointment.Status = item.Status
             ApptForm._employeeName = GetEmployeeName(item.Emp_ID)
@@ -77,6 +78,7 @@ Partial Public Class SchedulerForm
                         mstarty = mstarty.AddDays(7 * ApptForm._weeksBetween)
                     Loop
                 End If
+                ApptForm.Dispose()
                 Exit Sub
             Else
                 ' A non-package booking has no parent, and it is standing exactly when the dialog
@@ -133,7 +135,7 @@ Partial Public Class SchedulerForm
                 ' and is flagged as standing. Each copy is saved and drawn as its own calendar
                 ' item. The calendar's own recurrence is cancelled in OnRecurrenceQuery.
                 If ApptForm._isRecurring = True Then
-                    Dim mstestframe As Date = newItem.Start
+                    Dim mstestframe As Date = ApptForm._appointment.ApptDate
                     Dim mstartDate As Date = mstestframe.AddDays(7 * ApptForm._weeksBetween)
                     Do Until mstartDate > ApptForm._recurrenceEnd
                         Dim item1 As SolvaRexDataSet.SchemaRow = SolvaRex.Appt.NewApptRow()
@@ -154,6 +156,7 @@ Partial Public Class SchedulerForm
                 End If
             End If
         End If
+        ApptForm.Dispose()
     End Sub
 
     ''' <summary>
