@@ -25,9 +25,11 @@ Partial Public Class SchedulerForm
 
         Dim x As New Dialogs5.ConfirmDialog
         Dim cellphone As Boolean = False
+        Dim dlgResult As DialogResult = x.ShowDialog
+        x.Dispose()
         ' OK prints with cellphone set and Yes prints without it. Cancel stops, and any other
         ' result falls through as if Yes was chosen.
-        Select Case x.ShowDialog
+        Select Case dlgResult
             Case DialogResult.OK
                 cellphone = True
             Case DialogResult.Yes
@@ -102,6 +104,7 @@ Partial Public Class SchedulerForm
             Case Else
 
         End Select
+        x.Dispose()
         ' The panel is hidden whatever the dialog result.
         EmpPanel.Visible = False
 
@@ -229,11 +232,13 @@ Partial Public Class SchedulerForm
                 End If
             Next
 
-            ' When the appointment is no longer on the calendar, the history is left untouched.
-            If x Is Nothing Then Exit Sub
+            ' When the appointment is no longer on the calendar, its history entry is dropped without a restore.
 
             Dim docard() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(332324) & CStr(SavedAppointments(UBound(SavedAppointments)).Tag)), SolvaRexDataSet.SchemaRow())
-            If docard.Length > 0 Then
+            If x IsNot Nothing AndAlso docard.Length > 0 Then
+                Dim oldStart = x.Start
+                Dim oldDuration = x.Duration
+                Dim oldResourceIndex = x.ResourceIndex
                 x.Start = SavedAppointments(UBound(SavedAppointments)).Start
                 x.Duration = SavedAppointments(UBound(SavedAppointments)).Duration
                 x.ResourceIndex = SavedAppointments(UBound(SavedAppointments)).ResourceIndex
@@ -242,6 +247,10 @@ Partial Public Class SchedulerForm
                     UpdateAppointmentRecord(docard(0))
                 Catch ex As Exception
                     ' On a failed save the history is kept, so the same undo can be tried again.
+                    x.Start = oldStart
+                    x.Duration = oldDuration
+                    x.ResourceIndex = oldResourceIndex
+                    MsgBox(ex.Message)
                     Exit Sub
                 End Try
             End If
@@ -266,13 +275,15 @@ Partial Public Class SchedulerForm
                 End If
             Next
 
-            If x Is Nothing Then Exit Sub
 
             Dim docard() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(332324) & CStr(SavedAppointments(UBound(SavedAppointments)).Tag)), SolvaRexDataSet.SchemaRow())
-            If docard.Length > 0 Then
+            If x IsNot Nothing AndAlso docard.Length > 0 Then
                 ' Answering No leaves both the appointment and the history unchanged.
                 If MsgBox(ResourceStrings.aced(443076), MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
 
+                Dim oldStart = x.Start
+                Dim oldDuration = x.Duration
+                Dim oldResourceIndex = x.ResourceIndex
                 x.Start = SavedAppointments(UBound(SavedAppointments)).Start
                 x.Duration = SavedAppointments(UBound(SavedAppointments)).Duration
                 x.ResourceIndex = SavedAppointments(UBound(SavedAppointments)).ResourceIndex
@@ -280,6 +291,10 @@ Partial Public Class SchedulerForm
                     SaveAppointment(x, docard(0))
                     UpdateAppointmentRecord(docard(0))
                 Catch ex As Exception
+                    x.Start = oldStart
+                    x.Duration = oldDuration
+                    x.ResourceIndex = oldResourceIndex
+                    MsgBox(ex.Message)
                     Exit Sub
                 End Try
             End If
@@ -308,6 +323,7 @@ Partial Public Class SchedulerForm
         Dim x As New AppointmentScheduler.SchedulerForm
         x.TodayDate = CDate(Format(C1DateEdit1.Value, ResourceStrings.aced(380934)))
         x.ShowDialog()
+        x.Dispose()
         ' The calendar is refreshed after the dialog closes so changes made there appear.
         RefreshCalendar(False)
         AppState.ReportSettings.SkinUI1.SkinFile = My.MySettings.Default.SkinFile
@@ -387,6 +403,7 @@ Partial Public Class SchedulerForm
 
             ShowNewAppointmentDialog(0)
         End If
+        Card.Dispose()
 
     End Sub
     Private Sub OnNewAppointmentClick(sender As Object, e As EventArgs) Handles FindNextAvailableAppointmentToolStripMenuItem.Click
@@ -410,6 +427,7 @@ Partial Public Class SchedulerForm
 
             ShowNewAppointmentDialog(Card._selectedEmployeeId)
         End If
+        Card.Dispose()
     End Sub
     Private Sub OnNewAppointmentMenuClick(sender As Object, e As EventArgs) Handles btnNextAppt.Click
         NewAppointment()
@@ -438,6 +456,7 @@ Partial Public Class SchedulerForm
                         ShowNewAppointmentDialog(Card._selectedEmployeeId)
 
                     End If
+                    Card.Dispose()
 
                 End If
                 ' Only the first selected appointment is offered, whether or not a data row was
@@ -468,6 +487,7 @@ Partial Public Class SchedulerForm
             AddAppointmentAt(CInt(x.Tag), x, CDate(Format(cal0.SelectedDate, ResourceStrings.aced(24666)) & Format(x.Start, ResourceStrings.aced(442818))))
 
         End If
+        cal0.Dispose()
 
     End Sub
     Private Sub MoveSelectedAppointment(sender As Object, e As EventArgs) Handles ReScheduleThisAppointmentToolStripMenuItem.Click
@@ -496,6 +516,7 @@ Partial Public Class SchedulerForm
             C1DateEdit1.Value = cal0.SelectedDate
 
         End If
+        cal0.Dispose()
     End Sub
     Private Sub RefreshPhoneView(sender As Object, e As EventArgs) Handles cboPhone.SelectedIndexChanged
         If AutoRefresh Then
@@ -520,6 +541,7 @@ Partial Public Class SchedulerForm
                 dr(0) = x._receipt
                 AppointmentUtilities.SaveTransactions(dr, True)
             End If
+            x.Dispose()
 
         Else
             MsgBox(ResourceStrings.aced(443172))
