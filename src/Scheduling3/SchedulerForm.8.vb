@@ -152,6 +152,7 @@ Partial Public Class SchedulerForm
 
 
         End If
+        emt.Dispose()
 
     End Sub
     Private Sub OnValidateEmpty(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip3.Opening
@@ -162,7 +163,6 @@ Partial Public Class SchedulerForm
     Private Sub OpenDateDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QStats.Click
 
         If AppointmentUtilities.CheckScreenAccess("AccessCalendarQStats", Nothing) = False Then
-            Me.Close()
             Exit Sub
         End If
 
@@ -170,6 +170,7 @@ Partial Public Class SchedulerForm
 
         frm.SelectedDate = CDate(C1DateEdit1.Value)
         frm.ShowDialog()
+        frm.Dispose()
 
 
     End Sub
