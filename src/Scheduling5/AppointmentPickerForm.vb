@@ -147,11 +147,11 @@ Public Class AppointmentPickerForm
     Private Sub Calendar_DateTimeClick(ByVal sender As Object, ByVal e As ComponentGo.Calendars.DateTimeClickEventArgs) Handles Calendar.DateTimeClick
         If e.Clicks = 2 Then
             ' Seconds are dropped, so 09:30:45 becomes 9 h 30 min.
-            Dim tspan As TimeSpan = New TimeSpan(Format(e.DateTime, "H") _
-                                                 , Format(e.DateTime, "n"), 0)
-            ' Both bounds are strict. With a 09:00 start, a click at 09:00 is rejected and 09:15
-            ' is accepted.
-            If tspan > Calendar.WorkHourBegin And tspan < Calendar.WorkHourEnd Then
+            Dim tspan As TimeSpan = New TimeSpan(e.DateTime.Hour _
+                                                 , e.DateTime.Minute, 0)
+            ' The start bound is inclusive and the end bound is strict. With a 09:00 start, clicks
+            ' at 09:00 and 09:15 are accepted.
+            If tspan >= Calendar.WorkHourBegin And tspan < Calendar.WorkHourEnd Then
 
                 SelectedDateTime = e.DateTime
                 DialogOK = True
@@ -228,7 +228,7 @@ Public Class AppointmentPickerForm
             tt.InitialDelay = 1000
             tt.ReshowDelay = 500
             tt.ShowAlways = True
-            tt.SetToolTip(Calendar, Format(selDateTime, "dd/MM/yyyy HH:nn"))
+            tt.SetToolTip(Calendar, Format(selDateTime, "dd/MM/yyyy HH:mm"))
         End If
     End Sub
 
