@@ -26,6 +26,7 @@ Public Class ServiceHistoryDialog
             lrFM.LastInsertedId = CInt(Me.ServiceHistoryDataGridView.Item("TxnID", Me.ServiceHistoryDataGridView.SelectedRows(0).Index).Value)
             lrFM.IsPointsMode = True
             lrFM.ShowDialog()
+            lrFM.Dispose()
         End If
     End Sub
 End Class
