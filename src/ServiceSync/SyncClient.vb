@@ -60,8 +60,8 @@ Public Class SyncClient
     End Function
 
     ''' <summary>
-    ''' Returns 0 when the call fails or the reply is not a whole number, because CInt throws and
-    ''' the error is swallowed.
+    ''' Returns 0 when the call fails or the reply is not a whole number, because CInt throws; the
+    ''' error sets HasError and ErrorMessage.
     ''' </summary>
     Private Function fn_GetPOSID() As Integer
         Dim fn_out As Integer = 0
@@ -73,7 +73,8 @@ Public Class SyncClient
             fn_strdata = System.Text.Encoding.ASCII.GetString(fn_data)
             fn_out = CInt(fn_strdata)
         Catch ex As Exception
-
+            HasError = True
+            ErrorMessage = Localization.ResourceStrings.aced(161738) & ex.Message
         End Try
         Return fn_out
     End Function
@@ -137,7 +138,7 @@ Public Class SyncClient
     Private Function fn_callurl(ByVal fn_Url As String, ByVal fn_getResponse As String) As String
         Dim fn_out As String = Nothing
         Dim myHttpWebRequest As System.Net.HttpWebRequest
-        Dim myHttpWebResponse As System.Net.HttpWebResponse
+        Dim myHttpWebResponse As System.Net.HttpWebResponse = Nothing
         Dim mySR As StreamReader
         Dim s As Stream
 
@@ -165,6 +166,7 @@ Public Class SyncClient
             End If
             myHttpWebResponse.Close()
         Catch ex As Exception
+            If myHttpWebResponse IsNot Nothing Then myHttpWebResponse.Close()
             fn_out = ""
         End Try
         Return fn_out
@@ -225,7 +227,8 @@ Public Class SyncClient
         Return rses
     End Function
     ''' <summary>
-    ''' fn_out is never set, so this returns False on every path. An exception stops at the first
+    ''' Returns True when every step completes, and False if the remote data or station id cannot
+    ''' be loaded or an exception is raised. An exception stops at the first
     ''' failing step, and uploads already sent stay applied.
     ''' </summary>
     Public Function SyncRecords() As Boolean
@@ -241,8 +244,12 @@ Public Class SyncClient
             fn_init()
 
             'Soft data set
+            Dim hadError As Boolean = HasError
+            HasError = False
             Dim soft As SalonWeb.SalonDataSet = fn_syncdataP()
             pos_id = fn_GetPOSID()
+            If HasError Then Return fn_out
+            HasError = hadError
 
             'loop the services
             Dim wk_sql As [String] = String.Empty
@@ -310,6 +317,7 @@ Public Class SyncClient
                     fn_uploadrecord(wk_sql)
                 End If
             Next
+            fn_out = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
