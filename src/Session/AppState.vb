@@ -284,17 +284,20 @@ Namespace Session
 
         ''' <summary>
         ''' Rebuilds every SysFlag boolean from SystemFlags and SysFlag2Eleven from SystemFlags2.
-        ''' The defaults declared above are overwritten on every call.
+        ''' The defaults declared above are overwritten on every call that has flag text to read.
         ''' </summary>
         Public Sub LoadSystemFlags()
             Dim ds As New SolvaRex.SolvaRexDataSet()
             ds = DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM SysVals", "SysVals")
             Dim sysRows As SolvaRex.SolvaRexDataSet.CertificateRow3() = CType(ds.SysVals.Select(), SolvaRex.SolvaRexDataSet.CertificateRow3())
             ' With no SysVals row, both strings keep whatever they held from the previous load or
-            ' save, and the flags are derived from those values.
+            ' save, and the flags are derived from those values. If either string is too short,
+            ' the flags keep their current values.
             If sysRows.Length > 0 Then
                 SystemFlags = sysRows(0).SysFlags
                 SystemFlags2 = sysRows(0).SysFlags2
+            ElseIf SystemFlags.Length < 12 OrElse SystemFlags2.Length < 12 Then
+                Return
             End If
             ' SystemFlags must hold at least 12 characters, or Substring throws
             ' ArgumentOutOfRangeException before any flag below is set.
