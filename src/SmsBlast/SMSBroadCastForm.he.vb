@@ -567,9 +567,9 @@ Partial Public Class SmsBlastForm
 
                 Dim uds2row As SolvaRexDataSet.CertificateRow() = CType(uds2.Client.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.CertificateRow())
                 If uds2row.Length > 0 Then
-                    ' The trimmed names are joined with no separator: " Ann " and "Lee" give
-                    ' "AnnLee".
-                    row.FullName = Trim(row.Fname.Trim + row.Lname.Trim)
+                    ' The trimmed names are joined with one space: " Ann " and "Lee" give
+                    ' "Ann Lee".
+                    row.FullName = Trim(row.Fname.Trim + " " + row.Lname.Trim)
 
                     row.Phone3 = "(" & row.Area3 & ")" & row.Phone3
 
