@@ -138,7 +138,7 @@ Partial Public Class SmsBlastForm
         ' Commits the edit in progress so Update also writes the template being typed.
         SmsBlastMsgtBindingSource.EndEdit()
 
-        _clientAdapter.Update(SolvaRex.SmsBlastMsgt)
+        If _clientAdapter IsNot Nothing Then _clientAdapter.Update(SolvaRex.SmsBlastMsgt)
     End Sub
 
     ''' <summary>
