@@ -130,7 +130,7 @@ Public Class TenderDialog
             ' A non-numeric amount due throws here, and the catch below leaves every box and OK's
             ' state as they were.
             AmountTextBox.Text = Format(CDec(AmountTextBox.Text), "0.00")
-            CashTextBox.Text = Format(CDec(CashTextBox.Text), "0.00")
+            CashTextBox.Text = Format(priceToDecimal(CashTextBox.Text), "0.00")
             tbTendered.Text = calculateDue()
             ' Change is the amount due minus tendered; due -30.00 with tendered -25.00 gives
             ' -5.00.
