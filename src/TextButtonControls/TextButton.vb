@@ -37,13 +37,21 @@ Namespace TextButtonControls
         End Sub
         Private Sub BtnText_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnText.MouseEnter
             ' Keeps family and size; only the style changes.
-            BtnText.Font = New Font(BtnText.Font, FontStyle.Bold)
+            SetTextStyle(FontStyle.Bold)
         End Sub
         Private Sub BtnText_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnText.MouseLeave
-            BtnText.Font = New Font(BtnText.Font, FontStyle.Regular)
+            SetTextStyle(FontStyle.Regular)
         End Sub
         Private Sub BtnText_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BtnText.MouseUp
             Me.BorderStyle = BorderStyle.None
+        End Sub
+
+        Private ownedFont As Font
+        Private Sub SetTextStyle(ByVal style As FontStyle)
+            Dim newFont As New Font(BtnText.Font, style)
+            BtnText.Font = newFont
+            If ownedFont IsNot Nothing Then ownedFont.Dispose()
+            ownedFont = newFont
         End Sub
 
     End Class
