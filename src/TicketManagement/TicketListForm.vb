@@ -129,10 +129,10 @@ Public Class TicketListForm
         If TknBindingSource.Current Is Nothing Then
         Else
             _ticketForm = New CheckoutForm
-            _selectedApptId = TknBindingSource.Current("TicketNbr")
             If TknBindingSource.Current("TicketNbr") Is DBNull.Value Then
                 TknBindingSource.Current("TicketNbr") = AppointmentUtilities.GetFirstClientId()
             End If
+            _selectedApptId = TknBindingSource.Current("TicketNbr")
             _selectedTxnId = TknBindingSource.Current("TicketNbr")
             _ticketForm.ClientId = _selectedTxnId
             _ticketForm.ClientSearchEnabled = True
@@ -157,6 +157,7 @@ Public Class TicketListForm
                 If VoidForm._deleteOneChosen Then ' Void the ticket
                     If MsgBox("Void this Ticket?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         For Each Row As SolvaRexDataSet.CertChangeRow In SolvaRex.Tokens.Rows
+                            If Not Row Is CType(TknBindingSource.Current, System.Data.DataRowView).Row Then Continue For
                             If AppState.IsQueued Then
                                 Dim Day As String = AppointmentUtilities.GetDailyValue(Row.TxnDate)
                                 If Day.Length > 0 Then
@@ -200,10 +201,10 @@ Public Class TicketListForm
             If TknBindingSource.Current Is Nothing Then
             Else
                 _ticketForm = New CheckoutForm
-                _selectedApptId = TknBindingSource.Current("TicketNbr")
                 If TknBindingSource.Current("TicketNbr") Is DBNull.Value Then
                     TknBindingSource.Current("TicketNbr") = AppointmentUtilities.GetFirstClientId()
                 End If
+                _selectedApptId = TknBindingSource.Current("TicketNbr")
                 _selectedTxnId = TknBindingSource.Current("TicketNbr")
                 _isCheckout = True
                 _ticketForm.SkipReprintPrompt = True
@@ -234,7 +235,7 @@ Public Class TicketListForm
     Dim InSortFlg As Boolean = False
     Private Sub TknDataGridView_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TknDataGridView.CellDoubleClick
         If InSortFlg Then Exit Sub
-        If e.RowIndex > 0 Then
+        If e.RowIndex >= 0 Then
             InSortFlg = True
             btnok_Click(TknDataGridView, New System.EventArgs)
             InSortFlg = False
@@ -306,8 +307,11 @@ Public Class TicketListForm
                     Img.ShowDialog()
                     Img.Close()
                 End If
-                Process.Start(BookingUrl)
+                If BookingUrl.Trim().Length > 0 Then
+                    Process.Start(BookingUrl)
+                End If
             Catch ex As Exception
+                MsgBox("Sync: " & ex.Message)
             End Try
             Me.Close()
         Else
