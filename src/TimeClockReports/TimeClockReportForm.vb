@@ -49,6 +49,7 @@ Public Class TimeClockReportForm
             incmd = incmd & My.Resources.Resources2.eyf & Format(row.ClockTime.AddDays(1), My.Resources.Resources2.dow) & My.Resources.Resources2.eyg
             incmd = incmd & My.Resources.Resources2.eyh & row.Emp_ID
             outRows = outRecords.EmpTimeClock.Select(incmd, My.Resources.Resources2.etc)
+            outRows = Array.FindAll(outRows, Function(o) o.ClockTime >= row.ClockTime)
             If outRows.Length > 0 Then
                 ' The first match in sort order becomes the clock-out for this row.
                 row.OutTime = outRows(0).ClockTime
@@ -87,7 +88,7 @@ Public Class TimeClockReportForm
         Dim row As SolvaRexDataSet.ValroLixRow3
         Dim totalMinutes As Integer = 0
         For Each row In Me.SolvaRex.EmpTimeClock.Rows
-            totalMinutes += row.TotalTime
+            If row.IsTotalTimeNull = False Then totalMinutes += row.TotalTime
         Next
         totalTimeText = Format(totalMinutes \ 60, My.Resources.Resources2.hh) & My.Resources.Resources2.hcp & Format(totalMinutes - (60 * (totalMinutes \ 60)), My.Resources.Resources2.hdb)
     End Sub
@@ -97,9 +98,9 @@ Public Class TimeClockReportForm
         Dim totalRow As SolvaRexDataSet.ValroLixRow3 = Nothing
         Dim currentEmpId As Integer
         Dim totalMinutes As Integer
-        ' Clear empties every table of the bound dataset, so the rows are read from a copy.
+        ' Clear empties the bound EmpTimeClock table, so the rows are read from a copy.
         sourceData = Me.SolvaRex.Copy
-        Me.SolvaRex.Clear()
+        Me.SolvaRex.EmpTimeClock.Clear()
         currentEmpId = 0
         For Each row In sourceData.EmpTimeClock.Rows
             ' A new total row starts whenever Emp_ID changes. Totals are correct only while each
@@ -239,14 +240,18 @@ Public Class TimeClockReportForm
                         email.tbMessage.Text = My.Resources.Resources2.cqg & copy.ReportName & My.Resources.Resources2.cqh
                         email.IsReply = True
                         email.ShowDialog()
+                        email.Dispose()
                     End If
                     Me.Cursor = Cursors.Default
                 End If
+                options.Dispose()
                 Exit Sub
             End If
-            ' Render errors are ignored, and the copy is shown anyway.
+            ' Render errors are reported, and the copy is shown anyway.
             copy.Render()
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message)
         End Try
 
         Try
