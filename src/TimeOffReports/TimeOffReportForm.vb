@@ -50,6 +50,7 @@ Public Class TimeOffReportForm
         dd2.CopyFrom(dd)
 
         C1PrintPreview1.Document = Nothing
+        If d1 IsNot Nothing AndAlso d1 IsNot dd Then d1.Dispose()
 
         ' Each field is filled only if the report defines it; missing fields are skipped.
         If dd.Fields.Contains("Salon_name") Then dd2.Fields("Salon_name").Text = CStr(AppState.State)
@@ -58,12 +59,15 @@ Public Class TimeOffReportForm
             DateRangeText = Format(StartDate.Value, gCxb) & " - " & Format(EndDate.Value, gCxb)
             dd2.Fields("Heading1").Text = DateRangeText
         End If
-        If dd.Fields.Contains("Heading2") Then dd2.Fields("Heading2").Text = Format(StartDate.Value, "MM/dd - MM/dd")
+        If dd.Fields.Contains("Heading2") Then dd2.Fields("Heading2").Text = Format(StartDate.Value, "MM/dd") & " - " & Format(EndDate.Value, "MM/dd")
         If dd.Fields.Contains("Footer") Then dd2.Fields("Footer").Text = CStr(" " & AppState.State & " " & AppState.SearchText & " " & AppState.SelectedCode)
         dd2.DoEvents = False
         Try
             dd2.Render()
         Catch ex As Exception
+            MsgBox(ex.Message)
+            dd2.Dispose()
+            Return
         End Try
         Try
             C1PrintPreview1.Document = dd2
