@@ -65,6 +65,9 @@ Public Class TipCalculatorDialog
     ''' the no-tip button only for exactly zero, so a negative tip leaves both disabled.
     ''' </summary>
     Private Sub UpdateTips()
+        If IsNumeric(TipAmount.Text) = False Then
+            TipAmount.Text = Format(CDec(0.0), ResourceStrings.GetString(4934))
+        End If
         lblTotal.Text = Format(_billAmount + CDec(ResourceStrings.GetString(444) & TipAmount.Text), ResourceStrings.GetString(4934))
         TipAmount.Text = Format(CDec(TipAmount.Text), ResourceStrings.GetString(4934))
         buttonOK.Enabled = CDec(ResourceStrings.GetString(444) & TipAmount.Text) > 0
