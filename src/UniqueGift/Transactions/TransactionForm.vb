@@ -6,6 +6,7 @@ Namespace UniqueGift.Transactions
 Public Class TransactionForm
     Private loc_storeid, loc_certid As Integer
     Private loc_amount As Double = 0
+    Private loc_txamount As Decimal = 0
     Public Sub New(ByVal cid As Integer, ByVal sid As Integer, ByVal s As Double)
 
         ' This call is required by the designer.
@@ -25,8 +26,8 @@ Public Class TransactionForm
     Private Function CreateTransaction() As Boolean
 
         TranAdapter.Fill(SolvaRex)
-        ' CDec throws if the amount text is not a number.
-        SolvaRex.Transactions.AddTransactionsRow(loc_storeid, loc_certid, TxnDateDateTimePicker.Value, CDec(AmountTextBox.Text), DescriptionTextBox.Text, 0, "", "", 0, 0)
+        ' The amount is parsed and signed in btnOK_Click.
+        SolvaRex.Transactions.AddTransactionsRow(loc_storeid, loc_certid, TxnDateDateTimePicker.Value, loc_txamount, DescriptionTextBox.Text, 0, "", "", 0, 0)
         Dim cnt As Integer = TranAdapter.Update(SolvaRex)
         If cnt > 0 Then
             Return True
@@ -40,13 +41,17 @@ Public Class TransactionForm
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         If Localization.ResourceStrings.acec(3072) Then
+            If Not Decimal.TryParse(AmountTextBox.Text, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, loc_txamount) Then
+                MsgBox("Please Enter A Valid Amount")
+                Return
+            End If
             If rbRedeem.Checked Then
-                If AmountTextBox.Text > loc_amount Then
+                If loc_txamount > loc_amount Then
                     MsgBox("Can Not Redeem More Than Original Value")
                 Else
                     ' Redemptions are stored as negative amounts, so entering 25 saves -25;
                     ' purchases keep the typed sign.
-                    AmountTextBox.Text = -AmountTextBox.Text
+                    loc_txamount = -loc_txamount
                     If CreateTransaction() = True Then
                         ' The shared flag is set only after at least one row was written; if the
                         ' update writes nothing, the dialog stays open.
