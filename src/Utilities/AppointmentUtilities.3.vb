@@ -195,6 +195,7 @@ Namespace Utilities
                 If dr.IsPointsInNull = True Then dr.PointsIn = 0
                 If dr.IsGiftInNull = True Then dr.GiftIn = 0
                 If dr.IsOnAccountInNull = True Then dr.OnAccountIn = 0
+                If dr.IsCCSurchargeNull = True Then dr.CCSurcharge = 0
                 DS.CashDrawerMgt.Rows(0)("OpeningBalance") = DS.EOD.Rows(0)("OpeningBalance")
                 DS.CashDrawerMgt.Rows(0)("CashOut") = DS.EOD.Rows(0)("CashOut")
                 DS.CashDrawerMgt.Rows(0)("CashIn") = DS.EOD.Rows(0)("CashIn")
@@ -309,8 +310,8 @@ Namespace Utilities
 
         ''' <summary>
         ''' Returns the drawer's closedate with the time of day dropped, because it passes through a
-        ''' short-date string. When no drawer matches, the result is Nothing, which for Date is its
-        ''' default value rather than a null.
+        ''' short-date string. When no drawer matches or it is still open, the result is Nothing, which
+        ''' for Date is its default value rather than a null.
         ''' </summary>
         Function GetDrawerDateById(ByVal Cashref As Integer) As Date
             Dim DS As New SolvaRex.SolvaRexDataSet
@@ -321,7 +322,7 @@ Namespace Utilities
             Dim daCustomers = New OleDb.OleDbDataAdapter(sSQL, Session.AppState.SecondaryConnection)
             Dim dsCustomers As DataSet = New DataSet
             daCustomers.Fill(dsCustomers)
-            If dsCustomers.Tables.Count > 0 AndAlso dsCustomers.Tables(0).Rows.Count > 0 Then
+            If dsCustomers.Tables.Count > 0 AndAlso dsCustomers.Tables(0).Rows.Count > 0 AndAlso Not dsCustomers.Tables(0).Rows(0).IsNull("closedate") Then
                 GetDrawerDateById = Format(dsCustomers.Tables(0).Rows(0)("closedate"), "Short Date")
             Else
                 GetDrawerDateById = Nothing
@@ -329,8 +330,8 @@ Namespace Utilities
         End Function
 
         ''' <summary>
-        ''' Same lookup as GetDrawerDateById, but returns dt when the query yields no table or no
-        ''' row.
+        ''' Same lookup as GetDrawerDateById, but returns dt when the query yields no table, no row
+        ''' or a drawer still open (no closedate).
         ''' </summary>
         Function GetDrawerDateOrDefault(ByVal Cashref As Integer, ByVal dt As Date) As Date
             Dim DS As New SolvaRex.SolvaRexDataSet
@@ -341,7 +342,7 @@ Namespace Utilities
             Dim dsCustomers As DataSet = New DataSet
             daCustomers.Fill(dsCustomers)
             If dsCustomers.Tables.Count > 0 Then
-                If dsCustomers.Tables(0).Rows.Count > 0 Then
+                If dsCustomers.Tables(0).Rows.Count > 0 AndAlso Not dsCustomers.Tables(0).Rows(0).IsNull("closedate") Then
                     ' Formatting to a short date and converting back drops the time of day.
                     GetDrawerDateOrDefault = Format(dsCustomers.Tables(0).Rows(0)("closedate"), "Short Date")
                 Else
