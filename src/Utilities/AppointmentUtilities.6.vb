@@ -219,7 +219,7 @@ ErrorHandler:
         ' trying the fallback again.
         If strThisCodeMoved = 0 Then
             If CompactAndCopyDatabase(1) Then
-                Exit Function
+                Return True
             End If
         End If
         My.Forms.ScreenForm.Cursor = Cursors.Default
