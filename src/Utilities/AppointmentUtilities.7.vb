@@ -162,7 +162,7 @@ Partial Friend Module AppointmentUtilities
             sqlstr = "SELECT EmpName From EmpSchedule"
             ' Jet reads #...# date literals as month/day/year, so the format must keep that order.
             ' The first name by iOrder is returned, or "" if none.
-            sqlstr = sqlstr & " WHERE [DateSched] = #" & Format(tdate, "M/d/yyyy") & "# ORDER BY iOrder"
+            sqlstr = sqlstr & " WHERE [DateSched] = #" & tdate.ToString("M/d/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY iOrder"
             da = New OleDb.OleDbDataAdapter(sqlstr, AppState.SecondaryConnection)
             da.Fill(ds, "EmpSchedule")
             If ds.Tables("EmpSchedule").Rows.Count > 0 Then
@@ -578,8 +578,8 @@ Partial Friend Module AppointmentUtilities
     End Function
     ''' <summary>
     ''' Checks run in order and a later match overrides an earlier one, so "Red Fleas" ends as 5
-    ''' even if it also matched "RED". Only 1, 2, 3, 5 and 6 are recognised, and any other text,
-    ''' including the label for 4, gives 0. A Nothing label throws at Length.
+    ''' even if it also matched "Flea". Only 1 to 6 are recognised, and any other text gives 0.
+    ''' A Nothing label throws at Length.
     ''' </summary>
     Public Function GetStatusCode(ByVal sLabel As String) As Integer
         Dim iGroup As Integer = 0
@@ -587,6 +587,7 @@ Partial Friend Module AppointmentUtilities
             If InStr(sLabel, "GOLD") > 0 Then iGroup = 1
             If InStr(sLabel, "AQUA") > 0 Then iGroup = 2
             If InStr(sLabel, "RED") > 0 Then iGroup = 3
+            If InStr(sLabel, "Flea") > 0 Then iGroup = 4
             If InStr(sLabel, "Red Fleas") > 0 Then iGroup = 5
             If InStr(sLabel, "Fleas Gone") > 0 Then iGroup = 6
         End If
