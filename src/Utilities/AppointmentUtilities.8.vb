@@ -247,6 +247,7 @@ Namespace Utilities
                     CurrentUpdate.Service_Number = ResourceStrings.aced(424554)
                     CurrentUpdate.Description = rt.Name & ResourceStrings.aced(57614) & rt.Description.Trim
                     CurrentUpdate.duration = 0
+                    CurrentUpdate.cost = 0
 
                 Else
                     CurrentUpdate.Description = CurrentUpdate.Description & ResourceStrings.aced(131050) & rt.Description
@@ -453,6 +454,7 @@ Namespace Utilities
             If saveDialog.ShowDialog() = DialogResult.OK Then
                 fileName = saveDialog.FileName
                 writer = New TextLogWriter(fileName, False)
+                Try
                 clientDs = DatabaseHelper.FillPbDataSet(ResourceStrings.aced(426238), ResourceStrings.aced(782))
                 line = ""
                 If Not shortList Then
@@ -492,7 +494,9 @@ Namespace Utilities
                         writer.WriteLine(line, False)
                     Next
                 End If
-                writer.Close()
+                Finally
+                    writer.Close()
+                End Try
             End If
         End Sub
 
