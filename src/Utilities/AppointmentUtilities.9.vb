@@ -24,16 +24,17 @@ Partial Friend Module AppointmentUtilities
         filename = GetDirectoryPath(Windows.Forms.Application.ExecutablePath) & "\ClientExp.csv"
 
         Dim wExpts As New TextLogWriter(filename, False)
+        Try
         Dim tc As SolvaRexDataSet = DatabaseHelper.FillPbDataSet(ResourceStrings.GetString(426238), "Client")
         Dim clx As String = ""
         wExpts.WriteLine("Client-first,Client-Last, Address,City, State,Zip,Area1,Phone1,Area2,Phone2,Area3,Phone3,DOB,Email,Notes", False)
         '------------------------------------------------------------------------------------------------
         For Each ROW As SolvaRexDataSet.CertificateRow In tc.Client.Rows
 
-            clx = ROW.Fname & "," & _
-                ROW.Lname & "," & _
-                ROW.Address & "," & _
-                ROW.City & "," & _
+            clx = CsvQuote(ROW.Fname) & "," & _
+                CsvQuote(ROW.Lname) & "," & _
+                CsvQuote(ROW.Address) & "," & _
+                CsvQuote(ROW.City) & "," & _
                 ROW.State & "," & _
                 ROW.Zip & "," & _
                 ResourceStrings.GetString(57462) & ROW.Area1 & ResourceStrings.GetString(28346) & ROW.Phone1 & "," & _
@@ -46,12 +47,14 @@ Partial Friend Module AppointmentUtilities
                 clx = clx & Format(ROW.DOB, "MM/dd/yyyy") & ","
             End If
 
-            clx = clx & ROW.Email & "," & ROW.notes
+            clx = clx & CsvQuote(ROW.Email) & "," & CsvQuote(ROW.notes)
             wExpts.WriteLine(clx, False)
 
         Next
         '------------------------------------------------------------------------------------------------
-        wExpts.Close()
+        Finally
+            wExpts.Close()
+        End Try
 
         If doOpen = True Then
             Dim vopen As New AppointmentMailer()
@@ -69,6 +72,7 @@ Partial Friend Module AppointmentUtilities
         Dim srvname As String = ""
         Dim SrvNextCount As Integer = 0
         Dim tsFile As StreamWriter = File.CreateText(GetDirectoryPath(Windows.Forms.Application.ExecutablePath) & "\ServiceExp.csv")
+        Try
 
         For Each ws In ServiceX.Service.Rows
             srvname = ws.Description
@@ -84,7 +88,9 @@ Partial Friend Module AppointmentUtilities
             tsFile.WriteLine(ts)
             tsFile.Flush()
         Next
-        tsFile.Close()
+        Finally
+            tsFile.Close()
+        End Try
 
         If doOpen = True Then
             vopen = New AppointmentMailer()
@@ -279,6 +285,15 @@ Partial Friend Module AppointmentUtilities
     Public Sub DoNothing()
     End Sub
 
+    ''' <summary>
+    ''' A field holding a comma or a line break is put in quotes (inner quotes doubled); any other
+    ''' field is written as it is.
+    ''' </summary>
+    Private Function CsvQuote(value As String) As String
+        If value Is Nothing OrElse value.IndexOfAny({","c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return value
+        Return """" & value.Replace("""", """""") & """"
+    End Function
+
     Public Sub SaveImageToDatabase(sFileName As String)
         'this updates company pic
         Dim Bits As Byte()
@@ -291,6 +306,8 @@ Partial Friend Module AppointmentUtilities
 
         Img.Save(MyMs, System.Drawing.Imaging.ImageFormat.Jpeg) 'takes image object and creates contiguous block of bytes
         Img.Save(GetDirectoryPath(Windows.Forms.Application.ExecutablePath) & "\logo.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+        Img.Dispose()
+        MyFileStream.Close()
 
         Bits = New [Byte](CInt(MyMs.Length - 1)) {}
         MyMs.Position = 0
