@@ -238,6 +238,33 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    ' A cash discount is taken in full from every chosen service line, though an earlier line costs less than it.
+    <Fact>
+    Public Sub CashDiscountIsTakenInFullFromEveryChosenServiceLine()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, 0, 0)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Dim discount As Decimal = Session.AppState.Discount
+            Using f As PointOfSale2.CheckoutForm = SaleScreen()
+                For Each price As String In {"10", "40"}
+                    f.PosTab._selectedKind = 0
+                    f.PosTab._selectedItemId = 7
+                    f.PosTab.tbPrice.Text = price
+                    f.PosTab.tbQTY.Text = "1"
+                    f.PosTab.ItemDesc.Text = "Cut"
+                    Run(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+                Next
+                Run(f, "MarkServiceItemsForDiscount", f.btSelAllServ, EventArgs.Empty)
+                f.tbServiceDiscountCash.Text = "15"
+                Run(f, "ApplyDiscounts", f.Button2, EventArgs.Empty)
+                Dim lines = f.SolvaRex.Tables("TxnLine").Rows
+                Assert.Equal(0D, CDec(lines(0)("Amount")))
+                Assert.Equal(25D, CDec(lines(1)("Amount")))
+            End Using
+            Session.AppState.Discount = discount
+        End Using
+    End Sub
+
     ' Hold a ticket: the save below the level-6 password check (a hidden case in CheckScreenAccess), as SaveAndClose
     ' runs it after that check; the held ticket and its line are stored, and the ticket list's query finds it.
     <Fact>
