@@ -316,6 +316,31 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    ' A double-click on the list's first ticket opens that ticket in a sale screen.
+    <Fact>
+    Public Sub DoubleClickOnTheFirstTicketOpensIt()
+        Using db As New TestDatabase()
+            For Each id As Integer In {21, 22}
+                Exec("INSERT INTO tickets (TxnID, Txndate, Client_ID, Amount, Points, TicketNumber) VALUES (?, ?, ?, 40, 0, '0')", id, Now, id)
+            Next
+            Dim onError As Threading.ThreadExceptionEventHandler = Sub(o, te) Console.WriteLine(te.Exception.Message)
+            AddHandler Application.ThreadException, onError
+            Try
+                Using l As New TicketManagement.TicketListForm()
+                    l._selectedTxnId = Utilities.AppointmentUtilities.GetFirstClientId
+                    l.ReloadTickets()
+                    l.Show()
+                    Application.DoEvents()
+                    Run(l, "TknDataGridView_CellDoubleClick", l.TknDataGridView, New DataGridViewCellEventArgs(0, 0))
+                    Assert.Equal(21, l._selectedTxnId)
+                    l._ticketForm.Dispose()
+                End Using
+            Finally
+                RemoveHandler Application.ThreadException, onError
+            End Try
+        End Using
+    End Sub
+
     ' A sale of 40 on the tender form, paid by card, with one line of employee 3.
     Private Shared Function CardTender(f As PointOfSale2.CheckoutForm) As Checkout2.TenderForm
         f.SolvaRex.Employee.Rows.Add(f.SolvaRex.Employee.NewRow())
