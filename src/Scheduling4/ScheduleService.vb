@@ -123,7 +123,7 @@ Module ScheduleService
                     parts(5) = " for "
                     parts(6) = row.Name
                     parts(7) = " on "
-                    parts(8) = Format(row.ApptDate, "ddd mmm d yyyy h:mm AMPM")
+                    parts(8) = Format(row.ApptDate, "ddd mmm d yyyy h:mm tt")
                     parts(9) = ". This is a pending appointment you may select. When selected it will become reserved."
 
                     summary = String.Concat(parts)
