@@ -452,4 +452,49 @@ Public Class PointOfSaleTests
             End Using
         End Using
     End Sub
+
+    ' A refund paid back by card with the cash box cleared: the empty box counts as nothing and the totals follow.
+    <Fact>
+    Public Sub RefundTenderTakesAClearedCashBoxAsNothing()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale2.CheckoutForm()
+                Using d As New Tender.TenderDialog(f)
+                    d.AmountTextBox.Text = "-40"
+                    d.CashTextBox.Text = ""
+                    d.CCTextBox.Text = "40"
+                    Run(d, "CalculateChange")
+                    Assert.Equal("-40.00", d.tbTendered.Text)
+                    Assert.True(d.OK_Button.Enabled)
+                End Using
+            End Using
+        End Using
+    End Sub
+
+    ' A prepaid certificate of 3 Cuts at 40 against lines of 1, 1 and 2 Cuts: 3 units go on the certificate and the
+    ' fourth becomes a line of its own at its price, charged once.
+    <Fact>
+    Public Sub PrepaidCertificateTakesItsUnitsAndChargesTheRestOnce()
+        Using db As New TestDatabase()
+            Session.AppState.CurrentCertId = 9
+            Try
+                Using f As New PointOfSale2.CheckoutForm()
+                    For Each qty As Integer In {1, 1, 2}
+                        Dim line As DataRow = f.SolvaRex.TxnLine.NewRow()
+                        line("ItemType") = 0 : line("Item_ID") = 7 : line("Description") = "Cut" : line("Qty") = qty
+                        line("Rate") = 40D : line("Amount") = 40D * qty : line("Tax") = 0D : line("Taxable") = False
+                        f.SolvaRex.TxnLine.Rows.Add(line)
+                    Next
+                    Using t As New Checkout2.TenderForm(f)
+                        Run(t, "Do_Add_To_Txn", 7, 3, 40D)
+                        Dim lines = f.SolvaRex.TxnLine.Rows.Cast(Of DataRow)().ToList()
+                        Assert.Equal(4, lines.Sum(Function(r) CInt(r("Qty"))))
+                        Assert.Equal(3, lines.Where(Function(r) CStr(r("CertID")) = "9").Sum(Function(r) CInt(r("Qty"))))
+                        Assert.Equal(160D, lines.Sum(Function(r) CDec(r("Amount"))))
+                    End Using
+                End Using
+            Finally
+                Session.AppState.CurrentCertId = 0
+            End Try
+        End Using
+    End Sub
 End Class
