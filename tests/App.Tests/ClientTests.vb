@@ -478,4 +478,20 @@ Public Class ClientTests
             Assert.Equal(New Date(2024, 5, 17), f.SelectedDate)
         End Using
     End Sub
+
+    ' An adjustment past the integer range is refused as a non-number is: nothing is stored and the form stays open.
+    <Fact>
+    Public Sub PointAdjustmentRefusesANumberPastTheIntegerRange()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, PointBalance) VALUES (5, 'Ann', 'Lee', 3)")
+            Using f As New LoyaltyPoints.LoyaltyPointAdjustForm()
+                f.ClientId = 5
+                f.Show()
+                f.TextBox1.Text = "3000000000"
+                f.OK_Button.PerformClick()
+                Assert.True(f.Visible)
+                Assert.Equal(3.0, CDbl(db.Scalar("SELECT PointBalance FROM Client WHERE Client_ID = 5")))
+            End Using
+        End Using
+    End Sub
 End Class
