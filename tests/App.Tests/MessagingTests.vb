@@ -236,4 +236,26 @@ Public Class MessagingTests
             End Using
         End Using
     End Sub
+
+    ' Job 1 for a report, as the report screens open the sender with the saved file: a reply whose file cannot be sent is
+    ' reported once as failed, and no plain e-mail is tried after it.
+    <Fact>
+    Public Sub AReportReplyThatFailsIsNotSentAgainAsPlainEmail()
+        Using db As New TestDatabase()
+            Dim settings = New SolvaRex.SolvaRexDataSet().EmailSettings
+            Dim row = CType(settings.NewRow(), SolvaRex.SolvaRexDataSet.CertificateRow6)
+            row.Email = "shop@example.test" : row.smtp = "127.0.0.1" : row.port = "1"
+            settings.Rows.Add(row)
+            Session.AppState.RowSet = row
+            Dim shown As Integer
+            Using f As New Dialogs6.EmailSenderForm With {.DefaultEmail = "ann@example.test", .IsReply = True, .PendingId = Path.Combine(db.Folder, "Sales.pdf")}
+                f.tbSendTo.Text = f.DefaultEmail
+                Open(f)
+                f.tbSubject.Text = "Sales report" : f.tbMessage.Text = "Attached"
+                shown = Answering("OK", Sub() f.Button1.PerformClick())
+            End Using
+            Session.AppState.RowSet = Nothing
+            Assert.Equal(1, shown)
+        End Using
+    End Sub
 End Class
