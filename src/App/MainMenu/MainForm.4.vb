@@ -77,8 +77,11 @@ Partial Public Class MainForm
 
             Try
                 OleDbConnection1.Close()
-                AppointmentUtilities.CompactAndCopyDatabase(0, False)
-                OleDbConnection1.Open()
+                Try
+                    AppointmentUtilities.CompactAndCopyDatabase(0, False)
+                Finally
+                    OleDbConnection1.Open()
+                End Try
 
 
             Catch ex As Exception
