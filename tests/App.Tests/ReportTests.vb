@@ -235,4 +235,21 @@ Public Class ReportTests
         End Using
     End Sub
 
+    ' The report opens on the last 30 days; a deletion on the day before that range stays out.
+    <Fact>
+    Public Sub DeletedGiftCertificateReportListsTheDeletionsOfItsRangeOnly()
+        Using db As New TestDatabase()
+            Exec("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (?, ?, ?)", 5, "Ann", "Lee")
+            Exec("INSERT INTO Employee (Emp_ID, Name) VALUES (?, ?)", 1, "Dana")
+            Dim add As String = "INSERT INTO ConvDelGiftCert (TIMESTAMP, Emp_ID, Client_ID, SerialNum, Amount) VALUES (?, ?, ?, ?, ?)"
+            Exec(add, Today.AddDays(-2).AddHours(10), 1, 5, "G-1001", 25D)
+            Exec(add, Today.AddDays(-31).AddHours(10), 1, 5, "G-0999", 40D)
+            Using f As New Reports.ReportForm
+                f.LoadDeletedGiftReport()
+                Dim shown As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("DeletedGiftCerts")
+                Assert.Equal({"G-1001"}, shown.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("SerialNum"))).ToArray())
+            End Using
+        End Using
+    End Sub
+
 End Class
