@@ -148,7 +148,7 @@ Partial Public Class ReportForm
 
         ReportCode = 10
         StartDate.Value = Today
-        EndDate.Value = "12/31/2037"
+        EndDate.Value = New Date(2037, 12, 31)
         appointmentAdaptercommandText = ""
         appointmentAdaptercommandText = "SELECT CAST(NULL AS INT) AS HOME, CAST(NULL AS INT) AS WORK, CAST(NULL AS INT) AS MOBILE,"
         appointmentAdaptercommandText = "SELECT CAST(NULL AS INT) AS HOME, CAST(NULL AS INT) AS WORK, CAST(NULL AS INT) AS MOBILE, a.Appointment_ID, a.Client_ID, a.ApptDate, a.ApptTime, a.ApptDuration, a.Service_ID, a.CreateDate As AppEntryDate, a.Emp_ID, CAST(NULL AS DATETIME) AS CreateDate, CAST(NULL AS DATETIME) AS DelDate, s.Service, e.FirstName, e.LastName, c.Fname, c.Lname, c.Email1,"
@@ -203,7 +203,7 @@ Partial Public Class ReportForm
         ReportCode = 45
 
         StartDate.Value = Today
-        EndDate.Value = "12/31/2037"
+        EndDate.Value = New Date(2037, 12, 31)
         Dim appointmentAdaptercommandText As String = ""
         appointmentAdaptercommandText = "SELECT DATEPART(month, ApptDate) AS ApptMonth,"
         appointmentAdaptercommandText += " a.Appointment_ID, a.Client_ID, a.ApptDate, a.ApptTime, a.ApptDuration, a.Service_ID, a.CreateDate As AppEntryDate, a.Emp_ID, s.Service, e.FirstName, e.LastName, c.Fname, c.Lname, c.Email1,"
@@ -242,7 +242,7 @@ Partial Public Class ReportForm
         ' The default range is the current month. Example: today 03/15 gives 3/1, and 3/1 plus one
         ' month minus one day gives 3/31.
         If _isLoaded = False Then
-            StartDate.Value = CStr(Today.Month) & "/1/" & Today.Year
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
             SortGroupBox.Visible = False
         End If
@@ -284,7 +284,7 @@ Partial Public Class ReportForm
         ' The default range is the current month, set only on first load, as for the client
         ' referral report.
         If _isLoaded = False Then
-            StartDate.Value = CStr(Today.Month) & "/1/" & Today.Year
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
             SortGroupBox.Visible = False
         End If
@@ -330,7 +330,7 @@ Partial Public Class ReportForm
         _activeReport = PrePayListing
         ReportCode = 35
         If _isLoaded = False Then
-            StartDate.Value = CStr(Today.Month) & "/1/" & Today.Year
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
             SortGroupBox.Visible = False
         End If
@@ -411,7 +411,7 @@ Partial Public Class ReportForm
         ' On first load only the client list is filled and an empty report is shown. The query
         ' runs on later calls, once a client can be picked.
         If _isLoaded = False Then
-            StartDate.Value = CStr(Today.Month) & "/1/" & Today.Year
+            StartDate.Value = New Date(Today.Year, Today.Month, 1)
             EndDate.Value = StartDate.Value.AddMonths(1).AddDays(-1)
             SortGroupBox.Visible = False
             combolabel.Text = "Client(from Sales):"
