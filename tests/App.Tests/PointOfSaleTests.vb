@@ -238,6 +238,33 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    ' A cash discount is taken in full from every chosen service line, though an earlier line costs less than it.
+    <Fact>
+    Public Sub CashDiscountIsTakenInFullFromEveryChosenServiceLine()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Service (Service_ID, Service_Number, Description, Cost, Taxable, TaxRate) VALUES (7, '707', 'Cut', 40, 0, 0)")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (5, 'Ann', 'Lee')")
+            Dim discount As Decimal = Session.AppState.Discount
+            Using f As PointOfSale2.CheckoutForm = SaleScreen()
+                For Each price As String In {"10", "40"}
+                    f.PosTab._selectedKind = 0
+                    f.PosTab._selectedItemId = 7
+                    f.PosTab.tbPrice.Text = price
+                    f.PosTab.tbQTY.Text = "1"
+                    f.PosTab.ItemDesc.Text = "Cut"
+                    Run(f.PosTab, "AddButton_Click", f.PosTab.AddButton, EventArgs.Empty)
+                Next
+                Run(f, "MarkServiceItemsForDiscount", f.btSelAllServ, EventArgs.Empty)
+                f.tbServiceDiscountCash.Text = "15"
+                Run(f, "ApplyDiscounts", f.Button2, EventArgs.Empty)
+                Dim lines = f.SolvaRex.Tables("TxnLine").Rows
+                Assert.Equal(0D, CDec(lines(0)("Amount")))
+                Assert.Equal(25D, CDec(lines(1)("Amount")))
+            End Using
+            Session.AppState.Discount = discount
+        End Using
+    End Sub
+
     ' Hold a ticket: the save below the level-6 password check (a hidden case in CheckScreenAccess), as SaveAndClose
     ' runs it after that check; the held ticket and its line are stored, and the ticket list's query finds it.
     <Fact>
@@ -280,6 +307,31 @@ Public Class PointOfSaleTests
                     l.Show()
                     Application.DoEvents()
                     l.Button2.PerformClick()
+                    Assert.Equal(21, l._selectedTxnId)
+                    l._ticketForm.Dispose()
+                End Using
+            Finally
+                RemoveHandler Application.ThreadException, onError
+            End Try
+        End Using
+    End Sub
+
+    ' A double-click on the list's first ticket opens that ticket in a sale screen.
+    <Fact>
+    Public Sub DoubleClickOnTheFirstTicketOpensIt()
+        Using db As New TestDatabase()
+            For Each id As Integer In {21, 22}
+                Exec("INSERT INTO tickets (TxnID, Txndate, Client_ID, Amount, Points, TicketNumber) VALUES (?, ?, ?, 40, 0, '0')", id, Now, id)
+            Next
+            Dim onError As Threading.ThreadExceptionEventHandler = Sub(o, te) Console.WriteLine(te.Exception.Message)
+            AddHandler Application.ThreadException, onError
+            Try
+                Using l As New TicketManagement.TicketListForm()
+                    l._selectedTxnId = Utilities.AppointmentUtilities.GetFirstClientId
+                    l.ReloadTickets()
+                    l.Show()
+                    Application.DoEvents()
+                    Run(l, "TknDataGridView_CellDoubleClick", l.TknDataGridView, New DataGridViewCellEventArgs(0, 0))
                     Assert.Equal(21, l._selectedTxnId)
                     l._ticketForm.Dispose()
                 End Using
@@ -398,6 +450,51 @@ Public Class PointOfSaleTests
                 Assert.Equal(1, f.SolvaRex.Tables("TxnLine").Rows.Count)
                 Assert.Equal("Shampoo", CStr(f.SolvaRex.Tables("TxnLine").Rows(0)("Description")))
             End Using
+        End Using
+    End Sub
+
+    ' A refund paid back by card with the cash box cleared: the empty box counts as nothing and the totals follow.
+    <Fact>
+    Public Sub RefundTenderTakesAClearedCashBoxAsNothing()
+        Using db As New TestDatabase()
+            Using f As New PointOfSale2.CheckoutForm()
+                Using d As New Tender.TenderDialog(f)
+                    d.AmountTextBox.Text = "-40"
+                    d.CashTextBox.Text = ""
+                    d.CCTextBox.Text = "40"
+                    Run(d, "CalculateChange")
+                    Assert.Equal("-40.00", d.tbTendered.Text)
+                    Assert.True(d.OK_Button.Enabled)
+                End Using
+            End Using
+        End Using
+    End Sub
+
+    ' A prepaid certificate of 3 Cuts at 40 against lines of 1, 1 and 2 Cuts: 3 units go on the certificate and the
+    ' fourth becomes a line of its own at its price, charged once.
+    <Fact>
+    Public Sub PrepaidCertificateTakesItsUnitsAndChargesTheRestOnce()
+        Using db As New TestDatabase()
+            Session.AppState.CurrentCertId = 9
+            Try
+                Using f As New PointOfSale2.CheckoutForm()
+                    For Each qty As Integer In {1, 1, 2}
+                        Dim line As DataRow = f.SolvaRex.TxnLine.NewRow()
+                        line("ItemType") = 0 : line("Item_ID") = 7 : line("Description") = "Cut" : line("Qty") = qty
+                        line("Rate") = 40D : line("Amount") = 40D * qty : line("Tax") = 0D : line("Taxable") = False
+                        f.SolvaRex.TxnLine.Rows.Add(line)
+                    Next
+                    Using t As New Checkout2.TenderForm(f)
+                        Run(t, "Do_Add_To_Txn", 7, 3, 40D)
+                        Dim lines = f.SolvaRex.TxnLine.Rows.Cast(Of DataRow)().ToList()
+                        Assert.Equal(4, lines.Sum(Function(r) CInt(r("Qty"))))
+                        Assert.Equal(3, lines.Where(Function(r) CStr(r("CertID")) = "9").Sum(Function(r) CInt(r("Qty"))))
+                        Assert.Equal(160D, lines.Sum(Function(r) CDec(r("Amount"))))
+                    End Using
+                End Using
+            Finally
+                Session.AppState.CurrentCertId = 0
+            End Try
         End Using
     End Sub
 End Class

@@ -77,8 +77,11 @@ Partial Public Class MainForm
 
             Try
                 OleDbConnection1.Close()
-                AppointmentUtilities.CompactAndCopyDatabase(0, False)
-                OleDbConnection1.Open()
+                Try
+                    AppointmentUtilities.CompactAndCopyDatabase(0, False)
+                Finally
+                    OleDbConnection1.Open()
+                End Try
 
 
             Catch ex As Exception
@@ -670,6 +673,7 @@ Partial Public Class MainForm
         checker = New ClientForm
 
         checker.ShowDialog()
+        checker.Dispose()
 
     End Sub
 
@@ -686,6 +690,7 @@ Partial Public Class MainForm
         End If
 
         checker.ShowDialog()
+        checker.Dispose()
 
     End Sub
 
@@ -707,6 +712,7 @@ Partial Public Class MainForm
         Dim checker As PasswordForm
         checker = New PasswordForm
         checker.ShowDialog()
+        checker.Dispose()
     End Sub
 
     Private Sub OnEmptyActionTwo(ByVal e As Object, ByVal s As System.EventArgs)
