@@ -12,7 +12,7 @@ Public Class AccountReportForm
       Dim Counter As Integer = 0
 
       Private Sub OnAccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-            Dim NewRow As SolvaRexDataSet.CertificateRow
+            Dim NewRow As SolvaRexDataSet.ClientRow
             NewRow = MySolvaRex.Client.NewClientRow
             ' A Client_ID of 0 means all clients. The filters in RefreshReport skip the client
             ' condition on 0, so real client IDs must never be 0.
@@ -25,7 +25,7 @@ Public Class AccountReportForm
             SelectDS.Merge(DatabaseHelper.FillPbDataSet("SELECT Client_ID, lName, fName FROM Client WHERE Inactive = 0 ORDER BY lName, fName", "Client"))
 
             For Each NewRow In SelectDS.Client.Rows
-                  Dim NewRow2 As SolvaRexDataSet.CertificateRow = MySolvaRex.Client.NewClientRow
+                  Dim NewRow2 As SolvaRexDataSet.ClientRow = MySolvaRex.Client.NewClientRow
                   NewRow2.Client_ID = NewRow.Client_ID
                   ' The trim stops a blank first name from leaving a leading space.
                   NewRow2.FullName = (NewRow.Fname.Trim + " " + NewRow.Lname).Trim
@@ -122,13 +122,13 @@ Public Class AccountReportForm
 
             BalanceBeforeDS.Merge(DatabaseHelper.FillPbDataSet(SelectString, "OnAccount"))
 
-            Dim x As SolvaRexDataSet.CertificateRow22()
-            Dim y As SolvaRexDataSet.CertificateRow22
+            Dim x As SolvaRexDataSet.OnAccountRow()
+            Dim y As SolvaRexDataSet.OnAccountRow
 
             Dim ClientID As Integer = 0
             Dim RunningBalance As Double = 0
 
-            For Each dr As SolvaRexDataSet.CertificateRow22 In OnAccountDS.OnAccount.Rows
+            For Each dr As SolvaRexDataSet.OnAccountRow In OnAccountDS.OnAccount.Rows
                   dr.ClientName = AppointmentUtilities.GetClientAddressLabel(dr.Client_ID)
                   dr.TxStr = dr.TxnID
 
@@ -143,7 +143,7 @@ Public Class AccountReportForm
                               ' All matching rows add up to the opening amount. For
                               ' example, an opening of 50 then rows of 20 and -10 give balances of
                               ' 70 and 60.
-                              For Each b As SolvaRexDataSet.CertificateRow22 In x
+                              For Each b As SolvaRexDataSet.OnAccountRow In x
                                     RunningBalance += CDbl(b.Amount)
                               Next
                         End If
@@ -168,7 +168,7 @@ Public Class AccountReportForm
 
             ' This adds opening lines for clients that have an earlier balance but no rows in the
             ' first query. Zero balances get no line.
-            For Each dr As SolvaRexDataSet.CertificateRow22 In BalanceBeforeDS.OnAccount.Rows
+            For Each dr As SolvaRexDataSet.OnAccountRow In BalanceBeforeDS.OnAccount.Rows
                   x = OnAccountDS.OnAccount.Select("Client_ID = " & dr.Client_ID)
 
                   If x.Length = 0 Then

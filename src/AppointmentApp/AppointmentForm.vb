@@ -28,19 +28,19 @@ Public Class AppointmentForm
     ''' </summary>
     Private Sub AddBlank()
         With SolvaRex
-            Dim c As SolvaRexDataSet.CertificateRow
+            Dim c As SolvaRexDataSet.ClientRow
             c = .Client.NewCertificateRow
             c.Client_ID = 0
             c.FullName = ""
             .Client.AddCertificateRow(c)
 
-            Dim s As SolvaRexDataSet.CertificateRow2
+            Dim s As SolvaRexDataSet.ServiceRow
             s = .Service.NewServiceRow
             s.Service_ID = 0
             s.Description = ""
             .Service.AddServiceRow(s)
 
-            Dim e As SolvaRexDataSet.CommissionRow
+            Dim e As SolvaRexDataSet.EmployeeRow
             e = .Employee.NewEmployeeRow
             e.Emp_ID = 0
             e.Name = "  No Employee Pref"
@@ -54,7 +54,7 @@ Public Class AppointmentForm
     Private Function lEmpID(ByVal sName As String) As Integer
         Dim res As Integer = 0
         With SolvaRex
-            Dim sr() As SolvaRexDataSet.CommissionRow
+            Dim sr() As SolvaRexDataSet.EmployeeRow
             sr = .Employee.Select("Name='" + Replace(sName, "'", "''") + "'")
             If sr.Length > 0 Then
                 res = sr(0).Emp_ID
@@ -71,7 +71,7 @@ Public Class AppointmentForm
     Private Sub PopulateTable()
 
         With SolvaRex
-            Dim sr As SolvaRexDataSet.CertificateRow20
+            Dim sr As SolvaRexDataSet.inetapptRow
             Dim l As String
             For Each sr In .inetappt.Rows
                 If sr.RowState <> DataRowState.Deleted Then
@@ -145,14 +145,14 @@ Public Class AppointmentForm
     Private Sub PopulateClientTable()
         With SolvaRex
             .Client.Clear()
-            Dim c As SolvaRexDataSet.CertificateRow
+            Dim c As SolvaRexDataSet.ClientRow
             c = .Client.NewCertificateRow
             c.Client_ID = 0
             c.FullName = ""
             .Client.AddCertificateRow(c)
 
             .Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM Client", "Client"))
-            Dim r As SolvaRexDataSet.CertificateRow
+            Dim r As SolvaRexDataSet.ClientRow
             For Each r In .Client.Rows
                 If r.IsFnameNull Then
                     r.Fname = ""
@@ -203,7 +203,7 @@ Public Class AppointmentForm
         SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM Service", "Service"))
 
         With SolvaRex
-            Dim r As SolvaRexDataSet.CertificateRow
+            Dim r As SolvaRexDataSet.ClientRow
             For Each r In .Client.Rows
                 If r.IsFnameNull Then
                     r.Fname = ""
@@ -218,7 +218,7 @@ Public Class AppointmentForm
         ' Emp_ID is also aliased as RefIndex, which lEmp_ID reads; lEmpID and the employee list read Emp_ID.
         EmpAdapter.SelectCommand.CommandText = "select Emp_ID, Emp_ID as RefIndex,Name,show,Account from Employee order by Name"
         EmpAdapter.Fill(SolvaRex)
-        Dim r2 As SolvaRexDataSet.CommissionRow
+        Dim r2 As SolvaRexDataSet.EmployeeRow
         For Each r2 In SolvaRex.Employee.Rows
             ' Names are cut to 20 characters before PopulateTable runs, and lEmpID matches against
             ' these cut names. A request whose employee name is longer than 20 characters
@@ -249,7 +249,7 @@ Public Class AppointmentForm
     ''' Returns 0 when no employee has this Emp_ID.
     ''' </summary>
     Private Function lEmp_ID(ByVal index As Integer) As Integer
-        Dim at() As SolvaRexDataSet.CommissionRow
+        Dim at() As SolvaRexDataSet.EmployeeRow
         Dim res As Integer = 0
         at = SolvaRex.Employee.Select("Emp_ID=" + CStr(index))
         If at.Length > 0 Then
@@ -277,7 +277,7 @@ Public Class AppointmentForm
         Dim d As New TimeSpan(0, 30, 0)
         If Service_ID > 0 Then
             With SolvaRex
-                Dim sr() As SolvaRexDataSet.CertificateRow2
+                Dim sr() As SolvaRexDataSet.ServiceRow
                 sr = .Service.Select("Service_ID=" + CStr(Service_ID))
                 If sr.Length > 0 Then
                     If sr(0).duration > 0 Then
@@ -293,7 +293,7 @@ Public Class AppointmentForm
         Dim d As String = ""
         If Service_ID > 0 Then
             With SolvaRex
-                Dim sr() As SolvaRexDataSet.CertificateRow2
+                Dim sr() As SolvaRexDataSet.ServiceRow
                 sr = .Service.Select("Service_ID=" + CStr(Service_ID))
                 If sr.Length > 0 Then
                     d = sr(0).Description
@@ -354,24 +354,24 @@ Public Class AppointmentForm
     ''' </summary>
     Private Function LookupClient(ByVal Client_ID As Integer, ByVal AreaCode As String, ByVal Phone As String) As String
         Dim res As String = ""
-        Dim sClient As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("Client_ID=" + CStr(Client_ID))
+        Dim sClient As SolvaRexDataSet.ClientRow() = SolvaRex.Client.Select("Client_ID=" + CStr(Client_ID))
         If sClient.Length > 0 And Not Client_ID = 0 Then
             res = sClient(0).FullName
         Else
             Dim sArea As String = Replace(AreaCode, "'", "''")
             Dim sPhone As String = Replace(Phone, "'", "''")
-            Dim sClientb As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("Area1='" + sArea + "' and Phone1='" + sPhone + "'")
+            Dim sClientb As SolvaRexDataSet.ClientRow() = SolvaRex.Client.Select("Area1='" + sArea + "' and Phone1='" + sPhone + "'")
             Dim iClient_ID As Integer = 0
             If sClientb.Length > 0 Then
                 res = sClientb(0).FullName
                 iClient_ID = sClientb(0).Client_ID
             Else
-                Dim sClientc As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("Area2='" + sArea + "' and Phone2='" + sPhone + "'")
+                Dim sClientc As SolvaRexDataSet.ClientRow() = SolvaRex.Client.Select("Area2='" + sArea + "' and Phone2='" + sPhone + "'")
                 If sClientc.Length > 0 Then
                     res = sClientc(0).FullName
                     iClient_ID = sClientc(0).Client_ID
                 Else
-                    Dim sClientd As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("Area3='" + sArea + "' and Phone3='" + sPhone + "'")
+                    Dim sClientd As SolvaRexDataSet.ClientRow() = SolvaRex.Client.Select("Area3='" + sArea + "' and Phone3='" + sPhone + "'")
                     If sClientd.Length > 0 Then
                         res = sClientd(0).FullName
                         iClient_ID = sClientd(0).Client_ID
@@ -693,7 +693,7 @@ Public Class AppointmentForm
         AppState.IsDemo = False
         addAc.IsAddingClient = True
         addAc.FillNewClientFields = True
-        Dim l As SolvaRexDataSet.CertificateRow20 = Me.SolvaRex.inetappt.Select("ID=" + CStr(Me.InetapptBindingSource.Current("ID")))(0)
+        Dim l As SolvaRexDataSet.inetapptRow = Me.SolvaRex.inetappt.Select("ID=" + CStr(Me.InetapptBindingSource.Current("ID")))(0)
         addAc.ApptFormData = l
 
         addAc.ShowDialog()
@@ -761,7 +761,7 @@ Public Class AppointmentForm
         If Not InSub Then
             If FullNameComboBox.SelectedIndex > 0 Then
                 'client has been updated manually or something
-                Dim so As SolvaRexDataSet.CertificateRow()
+                Dim so As SolvaRexDataSet.ClientRow()
                 If MsgBox("Are you sure you want to overwrite this with the client - " & InetapptBindingSource.Current("APPT_NAME") & "" & FullNameComboBox.Text & "?", vbYesNo) = vbYes Then
                     'then update record
                     InSub = True

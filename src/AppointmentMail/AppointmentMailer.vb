@@ -30,11 +30,11 @@ Namespace AppointmentMail
             Return Send(OwnAddress(), subject, body, Nothing, path)
         End Function
 
-        Public Function SendAppointmentEmail(ByVal client As SolvaRex.SolvaRexDataSet.CertificateRow, ByVal body As String, ByVal subject As String, ByVal extra As String) As Boolean
+        Public Function SendAppointmentEmail(ByVal client As SolvaRex.SolvaRexDataSet.ClientRow, ByVal body As String, ByVal subject As String, ByVal extra As String) As Boolean
             Return Send(CStr(client("Email")), subject, body, Nothing, Nothing)
         End Function
 
-        Public Function SendTemplatedEmail(ByVal client As SolvaRex.SolvaRexDataSet.CertificateRow, ByVal htmlBody As String, ByVal plainBody As String, ByVal subject As String, ByVal toAddress As String, ByVal flag As Boolean, ByVal extra As String) As Boolean
+        Public Function SendTemplatedEmail(ByVal client As SolvaRex.SolvaRexDataSet.ClientRow, ByVal htmlBody As String, ByVal plainBody As String, ByVal subject As String, ByVal toAddress As String, ByVal flag As Boolean, ByVal extra As String) As Boolean
             Return Send(toAddress, subject, plainBody, htmlBody, Nothing)
         End Function
 

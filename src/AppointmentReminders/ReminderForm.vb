@@ -44,13 +44,13 @@ Public Class ReminderForm
                 ' Takes the first tblEmailRules row. An empty table throws here, the outer Catch
                 ' takes it and the form closes without sending. GetEmailType reads acurSys, so
                 ' this must come before SendReminderEmails.
-                acurSys = CType(DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailRules ", "EmailRules").EmailRules.Rows(0), SolvaRexDataSet.CertificateRow5)
+                acurSys = CType(DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailRules ", "EmailRules").EmailRules.Rows(0), SolvaRexDataSet.EmailRulesRow)
                 If AppState.IsQueued = True Then
                     ' In queued mode SenReminder follows whether Auto.cng sits beside the
                     ' executable. Only the in-memory row changes; nothing here saves it.
                     acurSys.SenReminder = System.IO.File.Exists(AppointmentUtilities.GetDirectoryPath(Application.ExecutablePath) & "\" & "Auto.cng")
                 End If
-                AppState.RowSet = CType(AppState.SettingsCache.EmailSettings.Rows(0), SolvaRexDataSet.CertificateRow6)
+                AppState.RowSet = CType(AppState.SettingsCache.EmailSettings.Rows(0), SolvaRexDataSet.EmailSettingsRow)
                 If AppState.SysFlag1 = False Then
                     Try
                         ' Archive failures are swallowed so they never stop the sending steps.
@@ -90,7 +90,7 @@ Public Class ReminderForm
         End If
 
     End Sub
-    Dim acurSys As SolvaRexDataSet.CertificateRow5
+    Dim acurSys As SolvaRexDataSet.EmailRulesRow
     Private Function WriteConfirm(ByVal uid As Integer, ByVal ct As Integer) As Boolean
         Dim oCmd As New OleDbCommand
         Dim Results As Boolean = False
@@ -133,7 +133,7 @@ Public Class ReminderForm
         Dim strMessage As String = ""
         Dim EmailTextX As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailText where uid=" & uid, "EmailText")
         If EmailTextX.EmailText.Rows.Count > 0 Then
-            Dim EmailText As SolvaRexDataSet.EntryRow = CType(EmailTextX.EmailText.Rows(0), SolvaRexDataSet.EntryRow)
+            Dim EmailText As SolvaRexDataSet.EmailTextRow = CType(EmailTextX.EmailText.Rows(0), SolvaRexDataSet.EmailTextRow)
             If useHtml = False Then
                 strMessage = EmailText.message
             Else
@@ -149,7 +149,7 @@ Public Class ReminderForm
         Dim strMessage As String = ""
         Dim EmailTextX As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblEmailText where uid=" & uid, "EmailText")
         If EmailTextX.EmailText.Rows.Count > 0 Then
-            Dim EmailText As SolvaRexDataSet.EntryRow = CType(EmailTextX.EmailText.Rows(0), SolvaRexDataSet.EntryRow)
+            Dim EmailText As SolvaRexDataSet.EmailTextRow = CType(EmailTextX.EmailText.Rows(0), SolvaRexDataSet.EmailTextRow)
             strMessage = EmailText.SubLine
         End If
 
@@ -273,9 +273,9 @@ Public Class ReminderForm
         Dim MessageX As SolvaRexDataSet = New SolvaRexDataSet
 
         RequeueUnsentEmails()
-        AppState.ColumnSet = CType(AppState.SettingsCache.EmailTemplate.Rows(0), SolvaRexDataSet.ContentRow)
-        AppState.RowSet = CType(AppState.SettingsCache.EmailSettings.Rows(0), SolvaRexDataSet.CertificateRow6)
-        Dim xApptEmail As SolvaRexDataSet.CertRecordRow2
+        AppState.ColumnSet = CType(AppState.SettingsCache.EmailTemplate.Rows(0), SolvaRexDataSet.EmailTemplateRow)
+        AppState.RowSet = CType(AppState.SettingsCache.EmailSettings.Rows(0), SolvaRexDataSet.EmailSettingsRow)
+        Dim xApptEmail As SolvaRexDataSet.EmailRow
         ' Only rows returned by BuildDateRangeText for today are sent, after RequeueUnsentEmails
         ' has reset confirm.
         MessageX.Merge(LoadAppointmentsForDate(Today))
@@ -283,7 +283,7 @@ Public Class ReminderForm
         Dim olscriptX As New AppointmentMailer
         Dim strMessage1 As String
         Dim strEmail As String
-        Dim strMessage As SolvaRexDataSet.CertificateRow
+        Dim strMessage As SolvaRexDataSet.ClientRow
         Dim CphMessage1 As String
         Dim strSubLine As String
         Dim sms As Boolean
@@ -294,7 +294,7 @@ Public Class ReminderForm
         For Each xApptEmail In MessageX.Email.Rows
             ' The lookup sits outside the per-row Try. A client id with no Clients row throws
             ' here, which ends the whole pass, not just this row.
-            strMessage = CType(DatabaseHelper.FillPbDataSet("SELECT  * from Clients where clientid=" & xApptEmail.Client_ID, "Client").Client.Rows(0), SolvaRexDataSet.CertificateRow)
+            strMessage = CType(DatabaseHelper.FillPbDataSet("SELECT  * from Clients where clientid=" & xApptEmail.Client_ID, "Client").Client.Rows(0), SolvaRexDataSet.ClientRow)
             If xApptEmail.Isappt_timeNull() = False Then
                 ' Rebuilds the appointment as date plus the stored time text. The time text is
                 ' parsed by CDate under the current culture.
@@ -466,7 +466,7 @@ Public Class ReminderForm
         strSQL = "SELECT * from tblEmail where appt_date > cdate('" & Format(Now.AddDays(-1), "yyyy-MM-dd") & "')"
         Dim MessageX As SolvaRexDataSet = New SolvaRexDataSet
         MessageX = DatabaseHelper.FillPbDataSet(strSQL, "Email")
-        Dim xApptEmail As SolvaRexDataSet.CertRecordRow2
+        Dim xApptEmail As SolvaRexDataSet.EmailRow
         For Each xApptEmail In MessageX.Email.Rows
             strSQL = "Update tblEmail set confirm=0 where uid=" & xApptEmail.uid
             DatabaseHelper.TryExecuteCommand(strSQL)
@@ -630,7 +630,7 @@ Public Class ReminderForm
         Return SUccess
     End Function
 
-    Public Function InsertEmailRow(ByVal xRow As SolvaRexDataSet.CertRecordRow2) As Boolean
+    Public Function InsertEmailRow(ByVal xRow As SolvaRexDataSet.EmailRow) As Boolean
         Dim oCmd As New OleDbCommand
         Dim Results As Boolean = False
         ' Quotes are doubled for the SQL text, and dates are written as #yyyy-MM-dd# literals.
@@ -676,8 +676,8 @@ Public Class ReminderForm
         MaillmessageX.Merge(LoadTodayAppointments())
         ' This also sets AppState.ValueSet, which SendBeforeBirthday and SendClientFollowUps read.
         ' This method must run before them.
-        AppState.ValueSet = CType(AppState.SettingsCache.EmailRules.Rows(0), SolvaRexDataSet.CertificateRow5)
-        Dim xApptList As SolvaRexDataSet.CertificateRow7
+        AppState.ValueSet = CType(AppState.SettingsCache.EmailRules.Rows(0), SolvaRexDataSet.EmailRulesRow)
+        Dim xApptList As SolvaRexDataSet.ApptEmailRow
 
         If AppState.ValueSet.SendConfirmation = True Then
             For Each xApptList In MaillmessageX.ApptEmail.Rows
@@ -698,7 +698,7 @@ Public Class ReminderForm
                             If IsReminderEmailSent(xApptList.Client_ID, 0, xApptList.ApptDate) = False Then
                                 'if record exists skip
                                 WriteConfirm(xApptList.uid, 0)
-                                Dim Aptrow As SolvaRexDataSet.CertRecordRow2 = MaillmessageX.Email.NewEmailRow()
+                                Dim Aptrow As SolvaRexDataSet.EmailRow = MaillmessageX.Email.NewEmailRow()
                                 Aptrow.Client_ID = xApptList.Client_ID
                                 Aptrow.emailtype = 0
                                 Aptrow.last = Trim(xApptList.Lname.Replace(SysCnst.cSingleQ, ""))
@@ -747,7 +747,7 @@ Public Class ReminderForm
                             If IsReminderEmailSent(xApptList.Client_ID, 1, xApptList.ApptDate) = False Then
                                 'if record exists skip
                                 WriteConfirm(xApptList.uid, 1)
-                                Dim Aptrow As SolvaRexDataSet.CertRecordRow2 = MaillmessageX.Email.NewEmailRow()
+                                Dim Aptrow As SolvaRexDataSet.EmailRow = MaillmessageX.Email.NewEmailRow()
                                 Aptrow.Client_ID = xApptList.Client_ID
                                 Aptrow.emailtype = 1
                                 Aptrow.last = Trim(xApptList.Lname.Replace(SysCnst.cSingleQ, ""))
@@ -788,7 +788,7 @@ Public Class ReminderForm
         Dim MaillmessageX As SolvaRexDataSet
         MaillmessageX = New SolvaRexDataSet
         MaillmessageX.Merge(LoadBeforeBusinessDayAppointments())
-        Dim xApptList As SolvaRexDataSet.CertificateRow7
+        Dim xApptList As SolvaRexDataSet.ApptEmailRow
         Dim xNewDate As Date
         Dim xSaveDAte As Date
 
@@ -822,7 +822,7 @@ Public Class ReminderForm
                             ' date.
                             If IsBusinessDayEmailSent(xApptList.Client_ID, 2, xNewDate) = False Then
 
-                                Dim Aptrow As SolvaRexDataSet.CertRecordRow2 = MaillmessageX.Email.NewEmailRow()
+                                Dim Aptrow As SolvaRexDataSet.EmailRow = MaillmessageX.Email.NewEmailRow()
                                 Aptrow.Client_ID = xApptList.Client_ID
                                 Aptrow.emailtype = 2
                                 Aptrow.last = Trim(xApptList.Lname.Replace(SysCnst.cSingleQ, ""))
@@ -878,7 +878,7 @@ Public Class ReminderForm
                             End Try
                             If IsBusinessDayEmailSent(xApptList.Client_ID, 3, xSaveDAte) = False Then
 
-                                Dim Aptrow As SolvaRexDataSet.CertRecordRow2 = MaillmessageX.Email.NewEmailRow()
+                                Dim Aptrow As SolvaRexDataSet.EmailRow = MaillmessageX.Email.NewEmailRow()
                                 Aptrow.Client_ID = xApptList.Client_ID
                                 Aptrow.emailtype = 3
                                 Aptrow.last = Trim(xApptList.Lname.Replace(SysCnst.cSingleQ, ""))
@@ -947,7 +947,7 @@ Public Class ReminderForm
         xMessage = New SolvaRexDataSet
 
         xMessage.Merge(LoadWelcomeClients())
-        Dim xApptList As SolvaRexDataSet.CertificateRow7
+        Dim xApptList As SolvaRexDataSet.ApptEmailRow
 
         ' Null switches are treated as off, written into the in-memory settings row.
         If AppState.ValueSet.IsSendWelcomeNull() = True Then
@@ -975,7 +975,7 @@ Public Class ReminderForm
                                 ' Only clients whose last visit falls within the past month.
                                 If xNewDate >= Today.AddMonths(-1) Then
                                     If EmailExists(BuildEmailKey(xApptList.Client_ID, 4)) = False Then
-                                        Dim Aptrow As SolvaRexDataSet.CertRecordRow2 = xMessage.Email.NewEmailRow()
+                                        Dim Aptrow As SolvaRexDataSet.EmailRow = xMessage.Email.NewEmailRow()
                                         Aptrow.Client_ID = xApptList.Client_ID
                                         Aptrow.emailtype = 4
                                         Aptrow.last = Trim(xApptList.Lname.Replace(SysCnst.cSingleQ, ""))
@@ -1036,7 +1036,7 @@ Public Class ReminderForm
                                 Dim xNewDate As Date = CDate(Format(xApptList.LastIn, "yyyy-MM-dd"))
                                 If xNewDate >= Today.AddMonths(-1) Then
                                     If EmailExists(BuildEmailKey(xApptList.Client_ID, 5)) = False Then
-                                        Dim Aptrow As SolvaRexDataSet.CertRecordRow2 = xMessage.Email.NewEmailRow()
+                                        Dim Aptrow As SolvaRexDataSet.EmailRow = xMessage.Email.NewEmailRow()
                                         Aptrow.Client_ID = xApptList.Client_ID
                                         Aptrow.emailtype = 5
                                         Aptrow.last = Trim(xApptList.Lname.Replace(SysCnst.cSingleQ, ""))
@@ -1102,7 +1102,7 @@ Public Class ReminderForm
                                 ' ago does not. Such rows are sent today.
                                 If xNewDate <= Today.AddDays(-AppState.ValueSet.ltDays) And xNewDate >= Today.AddYears(-1) Then
                                     If EmailExists(BuildEmailKey(xApptList.Client_ID, 6)) = False Then
-                                        Dim Aptrow As SolvaRexDataSet.CertRecordRow2 = xMessage.Email.NewEmailRow()
+                                        Dim Aptrow As SolvaRexDataSet.EmailRow = xMessage.Email.NewEmailRow()
                                         Aptrow.Client_ID = xApptList.Client_ID
                                         Aptrow.emailtype = 6
                                         Aptrow.last = Trim(xApptList.Lname.Replace(SysCnst.cSingleQ, ""))

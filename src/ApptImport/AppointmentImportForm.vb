@@ -219,8 +219,8 @@ Public Class AppointmentImportForm
         SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select Client_ID, Client.Fname + ' ' + Client.Lname as FullName, Lname,Fname,HPhoneCountryCode,HPhone,Phone,Phone5,Email from Client where client.hide = 0 order by 3,4", "Client"))
         SolvaRex.Merge(DatabaseHelper.FillPbDataSet("Select * from Service order by Service_Name", "Service"))
 
-        Dim aRow As SolvaRexDataSet.CertificateRow
-        Dim aItmRow As SolvaRexDataSet.CertificateRow2
+        Dim aRow As SolvaRexDataSet.ClientRow
+        Dim aItmRow As SolvaRexDataSet.ServiceRow
         For Each aItmRow In SolvaRex.Service.Rows
             If aItmRow.IsService_NumberNull Then aItmRow.Service_Number = "0"
             If AppState.IsFirstLaunch Then
@@ -345,7 +345,7 @@ Public Class AppointmentImportForm
         Dim oValue As String
         oValue = ""
         For cnt = 1 To 999
-            Dim aRow1 As SolvaRexDataSet.CertificateRow2() = SolvaRex.Service.Select("Service_Number='" & Format(cnt, "0") & "'")
+            Dim aRow1 As SolvaRexDataSet.ServiceRow() = SolvaRex.Service.Select("Service_Number='" & Format(cnt, "0") & "'")
             If aRow1.Length = 0 Then
                 oValue = Format(cnt, "0")
                 Exit For
@@ -358,7 +358,7 @@ Public Class AppointmentImportForm
         oValue = "0"
 
 
-        Dim aemps As SolvaRexDataSet.CommissionRow() = SolvaRex.Employee.Select("EmpCode is NULL or EMpCode = '0'", "Emp_ID desc")
+        Dim aemps As SolvaRexDataSet.EmployeeRow() = SolvaRex.Employee.Select("EmpCode is NULL or EMpCode = '0'", "Emp_ID desc")
 
         If aemps.Length > 0 Then
             If IsNumeric(aemps(0)("EmpCode")) Then
@@ -377,7 +377,7 @@ Public Class AppointmentImportForm
         If price = 0 Then Exit Sub
 
 
-        Dim aRows As SolvaRexDataSet.CertificateRow2() = SolvaRex.Service.Select("Service_ID=" & NewServiceID)
+        Dim aRows As SolvaRexDataSet.ServiceRow() = SolvaRex.Service.Select("Service_ID=" & NewServiceID)
 
         If aRows.Length > 0 Then
             If aRows(0).IsCostNull Then aRows(0).cost = 0
@@ -397,7 +397,7 @@ Public Class AppointmentImportForm
         If Me.Name.Length = 0 Then Return 0
         If NewServ.Length > 50 Then NewServ = NewServ.Substring(0, 50)
         oValue = 0
-        Dim aRows As SolvaRexDataSet.CertificateRow2() = SolvaRex.Service.Select("Service_Name='" & NewServ.Replace("'", "''").ToUpper & "'")
+        Dim aRows As SolvaRexDataSet.ServiceRow() = SolvaRex.Service.Select("Service_Name='" & NewServ.Replace("'", "''").ToUpper & "'")
 
         If aRows.Length > 0 Then
             oValue = aRows(0).Service_ID
@@ -424,7 +424,7 @@ Public Class AppointmentImportForm
     Private Function IsBoothRenter(ByVal aEmpName As String) As Boolean
         If aEmpName.Length = 0 Then Return False
         Dim oValue As Boolean = False
-        Dim aRows2 As SolvaRexDataSet.CommissionRow() = SolvaRex.Employee.Select("FullName='" & aEmpName.Replace("'", "''") & "'")
+        Dim aRows2 As SolvaRexDataSet.EmployeeRow() = SolvaRex.Employee.Select("FullName='" & aEmpName.Replace("'", "''") & "'")
 
         If aRows2.Length > 0 Then
             oValue = aRows2(0).BoothRenter
@@ -441,7 +441,7 @@ Public Class AppointmentImportForm
             oValue As Integer
         If aEmpName.Length = 0 Then Return 0
         oValue = 0
-        Dim aRows As SolvaRexDataSet.CommissionRow() = SolvaRex.Employee.Select("FullName='" & aEmpName.Replace("'", "''") & "'")
+        Dim aRows As SolvaRexDataSet.EmployeeRow() = SolvaRex.Employee.Select("FullName='" & aEmpName.Replace("'", "''") & "'")
 
         If aRows.Length > 0 Then
             oValue = aRows(0).Emp_ID
@@ -491,7 +491,7 @@ Public Class AppointmentImportForm
     Private Function FindClientByPhone(ByVal aPhoneJunk As String) As Integer
 
         Dim CountryCode As String
-        Dim aRows As SolvaRexDataSet.CertificateRow()
+        Dim aRows As SolvaRexDataSet.ClientRow()
 
 
         Dim oValue As Integer = 0
@@ -534,7 +534,7 @@ myexit:
         aClientName = aClientName.Replace("'", "''")
         Dim oValue As Integer = 0
 
-        Dim aRows As SolvaRexDataSet.CertificateRow() = SolvaRex.Client.Select("FullName='" & aClientName & "'")
+        Dim aRows As SolvaRexDataSet.ClientRow() = SolvaRex.Client.Select("FullName='" & aClientName & "'")
 
         If aRows.Length > 0 And aClientName.Length <> 0 Then
             oValue = aRows(0).Client_ID
@@ -594,7 +594,7 @@ myexit:
 
             olSession.Merge(DatabaseHelper.FillPbDataSet("Select Client_ID, Fname + ' ' + Lname as FullName, Lname,Fname from Client where client.hide = 0 and Fname='" & Fname & "' and Lname='" & LName & "'", "Client"))
 
-            Dim aItmRow As SolvaRexDataSet.CertificateRow
+            Dim aItmRow As SolvaRexDataSet.ClientRow
             For Each aItmRow In olSession.Client.Rows
                 If aItmRow.IsFnameNull Then aItmRow.Fname = ""
                 If aItmRow.IsLnameNull Then aItmRow.Lname = ""
@@ -620,10 +620,10 @@ myexit:
 
     End Sub
     Private Sub FillLineFromService(ByRef anImportLine As SolvaRexDataSet.TransactionLineRow)
-        Dim Salelist As SolvaRexDataSet.CertificateRow2() = SolvaRex.Service.Select("Service_Name='" & anImportLine.Description.Replace("'", "''") & "'")
+        Dim Salelist As SolvaRexDataSet.ServiceRow() = SolvaRex.Service.Select("Service_Name='" & anImportLine.Description.Replace("'", "''") & "'")
         If Salelist.Length > 0 Then
 
-            Dim SalelistRow As SolvaRexDataSet.CertificateRow2 = Salelist(0)
+            Dim SalelistRow As SolvaRexDataSet.ServiceRow = Salelist(0)
             anImportLine.Taxable = SalelistRow.Taxable
 
             anImportLine.Item = SalelistRow.Service_Number
@@ -655,7 +655,7 @@ myexit:
         Dim old_client_id As Integer = 0
         Dim bskt As New SolvaRexDataSet
         Dim rcItem As SolvaRexDataSet.TransactionLineRow
-        Dim itx As SolvaRexDataSet.CertRow3
+        Dim itx As SolvaRexDataSet.TxnRow
         Dim dtrc As Date
         Dim I_BILLINGS As App.MainMenu.MainForm
         AnotherRow = myImp.ImportAppt.Select("", "Client_ID, ApptDate")

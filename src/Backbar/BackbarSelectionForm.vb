@@ -13,7 +13,7 @@ Public Class BackbarSelectionForm
 	Friend _selectedItems() As Utilities.AppointmentUtilities.Tally
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 		'collect the chosen items into the selection array
-		For Each RetRow As SolvaRex.SolvaRexDataSet.CertRow In Me.SolvaRex1.Retail
+		For Each RetRow As SolvaRex.SolvaRexDataSet.RetailRow In Me.SolvaRex1.Retail
 			' A row is taken only if it is ticked, ManageStock is not null and QtyonHand is above
 			' zero.
 			If RetRow.Backbar = True Then
@@ -63,7 +63,7 @@ Public Class BackbarSelectionForm
 		' Rows are filled into a separate dataset and reset before merging, so no row starts
 		' ticked or with stock, and OK returns only rows edited in this dialog.
 		Me.ItemAdapter.Fill(data)
-		For Each d As SolvaRex.SolvaRexDataSet.CertRow In data.Retail
+		For Each d As SolvaRex.SolvaRexDataSet.RetailRow In data.Retail
 			d.Backbar = False
 			d.QtyonHand = 0
 		Next
@@ -99,7 +99,7 @@ Public Class BackbarSelectionForm
 		End If
 		' Quotes are doubled so the typed text stays inside the LIKE literal, so O'Neil becomes
 		' O''Neil.
-		Dim foundRows() As SolvaRex.SolvaRexDataSet.CertRow = SolvaRex1.Retail.Select("Item_Num like '" & EscapeLikeText(Me.TextBox2.Text.Replace("'", "''")) & "%'", "Item_Num")
+		Dim foundRows() As SolvaRex.SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Item_Num like '" & EscapeLikeText(Me.TextBox2.Text.Replace("'", "''")) & "%'", "Item_Num")
 		If foundRows.Length > 0 Then
 			Dim nFound As Integer = Me.RetailBindingSource.Find("Item_Num", foundRows(0)("Item_Num"))
 			If nFound > -1 Then
@@ -122,7 +122,7 @@ Public Class BackbarSelectionForm
 		If Me.RetailC1FlexGrid.SortColumn.Name <> "Description" Then
 			Me.RetailC1FlexGrid.Sort(C1.Win.C1FlexGrid.SortFlags.Ascending, Me.RetailC1FlexGrid.Cols("Description").Index)
 		End If
-		Dim foundRows() As SolvaRex.SolvaRexDataSet.CertRow = SolvaRex1.Retail.Select("Description like '" & EscapeLikeText(Me.TextBox1.Text.Replace("'", "''")) & "%'", "Description")
+		Dim foundRows() As SolvaRex.SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Description like '" & EscapeLikeText(Me.TextBox1.Text.Replace("'", "''")) & "%'", "Description")
 
 		If foundRows.Length > 0 Then
 			Dim nFound As Integer = Me.RetailBindingSource.Find("Description", foundRows(0).Description)

@@ -63,7 +63,7 @@ Public Class CardChargeForm
                 Try
 
                     Dim myauthcode As String = mw.AuthCode
-                    Dim mycerts As Global.SolvaRex.SolvaRexDataSet.CertDetailRow3
+                    Dim mycerts As Global.SolvaRex.SolvaRexDataSet.CCDataRow
                     Dim myTxnID As String = mw.RefID
                     Dim mydsCC As New Global.SolvaRex.SolvaRexDataSet
                     mycerts = mydsCC.CCData.NewCCDataRow

@@ -161,7 +161,7 @@ Public Class CashDrawerForm
         rbStartingCash.Text = "Starting Cash " & Format(Today, "dd-MMM-yyyy") & " OPENED AT " & Format(AppointmentUtilities.GetDayTotal(Today), "##0.00")
         ' A blank employee with Emp_ID -1 is added before the fill. Enable_Update needs a
         ' non-blank name, so OK stays disabled until a real employee is picked.
-        Dim drw As Global.SolvaRex.SolvaRexDataSet.CommissionRow = SolvaRex.Employee.NewEmployeeRow
+        Dim drw As Global.SolvaRex.SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.NewEmployeeRow
         drw.Emp_ID = -1
         drw.Name = ""
         SolvaRex.Employee.AddEmployeeRow(drw)

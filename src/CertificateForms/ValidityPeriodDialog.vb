@@ -46,7 +46,7 @@ Public Class ValidityPeriodDialog
 
         ' These three choice rows are added before Fill so they head the list ahead of the fetched
         ' employees. Callers tell them apart by Emp_ID -2, -1 and 0.
-        Dim row As Global.SolvaRex.SolvaRexDataSet.CommissionRow
+        Dim row As Global.SolvaRex.SolvaRexDataSet.EmployeeRow
         row = Me.SolvaRex.Employee.NewEmployeeRow()
         row.Emp_ID = -2
         row.Name = "Visi Darbuotojai"

@@ -17,7 +17,7 @@ Public Class CertificateForm
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         If ResourceStrings.acec(1900) Then Return
 
-        Dim rows() As Global.SolvaRex.SolvaRexDataSet.ItemRecord
+        Dim rows() As Global.SolvaRex.SolvaRexDataSet.FacilityRow
         For Each s As DataGridViewColumn In DataGridView1.Columns
             ' Rows are found by the facility ID in the column Tag, since the column's position no
             ' longer matches the row order after dragging.
@@ -33,7 +33,7 @@ Public Class CertificateForm
 
     End Sub
 
-    Public Sub HandleRowChanged(ByVal table As Global.SolvaRex.SolvaRexDataSet.CommissionTable)
+    Public Sub HandleRowChanged(ByVal table As Global.SolvaRex.SolvaRexDataSet.EmployeeDataTable)
     End Sub
 
     Private Sub CertificateForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -43,7 +43,7 @@ Public Class CertificateForm
 
         Dim i As Integer = 0, j As Integer = 0
 
-        Dim row As Global.SolvaRex.SolvaRexDataSet.ItemRecord
+        Dim row As Global.SolvaRex.SolvaRexDataSet.FacilityRow
         ' Removes the designer column, which has no Tag.
         DataGridView1.Columns.Clear()
         For Each row In SolvaRex.Facility.Rows

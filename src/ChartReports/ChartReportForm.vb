@@ -162,7 +162,7 @@ Partial Public Class ChartReportForm
     Private Sub GetClientsGrafix()
         SolvaRex.Clear()
         bClientTotal = False
-        Dim RowP As SolvaRexDataSet.SchemaRow
+        Dim RowP As SolvaRexDataSet.ApptRow
         Dim daper As OleDb.OleDbDataAdapter
         Dim sql As String = ResourceStrings.aced(454770)
         sql &= ResourceStrings.aced(454876)
@@ -215,7 +215,7 @@ Partial Public Class ChartReportForm
         SolvaRex.Clear()
         Dim iReturn As Integer
         Dim daper As OleDb.OleDbDataAdapter
-        Dim rowC As SolvaRexDataSet.CertificateRow
+        Dim rowC As SolvaRexDataSet.ClientRow
         Dim sql As String = ResourceStrings.aced(455102)
         c1Chart1.Header.Text = ResourceStrings.aced(455186) & PickName
         ' A positive PickWhich replaces the whole query rather than appending a filter to it.
@@ -301,7 +301,7 @@ Partial Public Class ChartReportForm
     Private Sub GetDob()
         Dim kx As Integer
         Dim daper As OleDb.OleDbDataAdapter
-        Dim rowC As SolvaRexDataSet.CertificateRow
+        Dim rowC As SolvaRexDataSet.ClientRow
         Dim sql As String
         Dim kRow As SolvaRexDataSet.TransactionLineRow
 

@@ -121,7 +121,7 @@ Public Class PaymentForm
                 AuthCode = SP.AuthCode
                 RefId = SP.RefID
 
-                Dim tic As Global.SolvaRex.SolvaRexDataSet.CertDetailRow3
+                Dim tic As Global.SolvaRex.SolvaRexDataSet.CCDataRow
                 Dim tr As New Global.SolvaRex.SolvaRexDataSet
                 tic = tr.CCData.NewCCDataRow()
                 tic.TxnID = CStr(RefId)
@@ -206,7 +206,7 @@ Public Class PaymentForm
                 AuthCode = SP2.AuthCode
                 RefId = SP2.RefID
 
-                Dim tic As Global.SolvaRex.SolvaRexDataSet.CertDetailRow3
+                Dim tic As Global.SolvaRex.SolvaRexDataSet.CCDataRow
                 Dim tr As New Global.SolvaRex.SolvaRexDataSet
                 tic = tr.CCData.NewCCDataRow()
                 tic.TxnID = CStr(RefId)

@@ -49,7 +49,7 @@ Public Class TenderForm
     End Sub
 
     Private Sub TenderForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        Dim cd2 As SolvaRexDataSet.CertificateRow()
+        Dim cd2 As SolvaRexDataSet.ClientRow()
         Dim rw As SolvaRexDataSet.TransactionLineRow
         If AppState.CurrentCertId > 0 Then
 
@@ -390,7 +390,7 @@ Public Class TenderForm
                 RefID = s1.RefID
 
                 Dim cd As New SolvaRexDataSet
-                Dim i As SolvaRexDataSet.CertDetailRow3
+                Dim i As SolvaRexDataSet.CCDataRow
                 i = cd.CCData.NewCCDataRow()
                 i.TxnID = CStr(RefID)
                 i.Account = s1.CardType & "-" & s1.CardNo
@@ -485,7 +485,7 @@ Public Class TenderForm
                     RefID = sp.RefID
 
                     Dim ct As New SolvaRexDataSet()
-                    Dim nr As SolvaRexDataSet.CertDetailRow3 = ct.CCData.NewCCDataRow()
+                    Dim nr As SolvaRexDataSet.CCDataRow = ct.CCData.NewCCDataRow()
                     nr.TxnID = CStr(RefID)
                     nr.Account = sp.CardType & "-" & sp.CardNo
                     nr.ExpDate = sp.ExpDate
@@ -682,7 +682,7 @@ Public Class TenderForm
                     ' A line whose employee is not in the Employee table falls back to the
                     ' employee chosen on the parent form. That employee must exist, or ee(0)
                     ' fails.
-                    Dim ee() As SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select("Emp_ID=" & rwt.EmployeeId)
+                    Dim ee() As SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.Select("Emp_ID=" & rwt.EmployeeId)
                     If ee.Length = 0 Then
                         rwt.EmployeeId = CInt(Me._parentForm.EmployeeComboBox.SelectedValue)
                         ee = Me.SolvaRex.Employee.Select("Emp_ID=" & rwt.EmployeeId)
@@ -707,7 +707,7 @@ Public Class TenderForm
             UpD = Me.txnlineAdapter.Update(Me.SolvaRex.TxnLine)
             ' BackBarTxnLine rows get the new sale ID in memory only. They reach the parent
             ' through the dataset handed back below.
-            For Each rd As SolvaRexDataSet.CertificateRow18 In Me.SolvaRex.BackBarTxnLine.Rows
+            For Each rd As SolvaRexDataSet.BackBarTxnLineRow In Me.SolvaRex.BackBarTxnLine.Rows
                 rd.TxnID = Me._parentForm.LastInsertedId
             Next
         End If
@@ -984,7 +984,7 @@ Public Class TenderForm
                 Dim spF2 As SolvaRexDataSet = AppointmentUtilities.LoadCustomerByCode(CInt(_scannedCode))
 
                 If spF2.CertQuery.Rows.Count > 0 Then
-                    Dim SFrw As SolvaRexDataSet.CertificateDataRow = CType(spF2.CertQuery.Rows(0), SolvaRexDataSet.CertificateDataRow)
+                    Dim SFrw As SolvaRexDataSet.CertQueryRow = CType(spF2.CertQuery.Rows(0), SolvaRexDataSet.CertQueryRow)
                     ' The OrigQty guard keeps the unit rate from dividing by zero. The remaining
                     ' units are OrigQty minus PrePaidQty. For example, 300.00 over 6 units with 2
                     ' used passes 4 units at 50.00.

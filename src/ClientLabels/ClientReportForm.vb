@@ -29,7 +29,7 @@ Public Class ClientReportForm
             SolvaRex.ClientType.AddClientTypeRow(0, "All Visitors")
             SolvaRex.Merge(DataAccess.DatabaseHelper.FillPbDataSet(My.Resources.ClientTypeQuery, "ClientType"))
 
-            For Each EmpName As SolvaRexDataSet.CommissionRow In SolvaRex.Employee.Rows
+            For Each EmpName As SolvaRexDataSet.EmployeeRow In SolvaRex.Employee.Rows
                 ComboBox1.Items.Add(EmpName.Name)
             Next
             CustPanel.Visible = True
@@ -43,7 +43,7 @@ Public Class ClientReportForm
             ' earlier run.
             SolvaRex.Client.Clear()
             Dim SQL As String
-            Dim EmpRows() As SolvaRexDataSet.CommissionRow
+            Dim EmpRows() As SolvaRexDataSet.EmployeeRow
             SQL = ""
             SQL = My.Resources.ClientQuery
             If rbFirstIn.Checked Then
@@ -122,11 +122,11 @@ Public Class ClientReportForm
     Public Sub ExportLabels()
         If Utilities.AppointmentUtilities.CheckScreenAccess(Name, Nothing) = True Then
             If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim ClientRow As SolvaRexDataSet.CertificateRow
+                Dim ClientRow As SolvaRexDataSet.ClientRow
                 Cursor.Current = Cursors.WaitCursor
                 SolvaRex.Client.Clear()
                 Dim SQL As String
-                Dim EmpRows() As SolvaRexDataSet.CommissionRow
+                Dim EmpRows() As SolvaRexDataSet.EmployeeRow
                 SQL = ""
                 SQL = My.Resources.ClientQuery
                 If rbFirstIn.Checked Then

@@ -22,7 +22,7 @@ Partial Public Class ClientForm
                 ' Commits pending control edits to the row first, so the Firstin check and Update
                 ' both see what the user typed.
                 BindingParent.EndEdit()
-                Dim row As SolvaRexDataSet.CertificateRow
+                Dim row As SolvaRexDataSet.ClientRow
                 ' Stamps every client row with no first-visit date, not just the new one, and
                 ' keeps any date already set.
                 For Each row In mCerts.Client.Rows
@@ -108,7 +108,7 @@ Partial Public Class ClientForm
         Adapter = New OleDbDataAdapter("SELECT * From Client WHERE ParentID = " & FamID, Session.AppState.SecondaryConnection)
         Adapter.Fill(LclDS, "Client")
         If LclDS.Client.Rows.Count > 0 Then
-            For Each dr As SolvaRexDataSet.CertificateRow In LclDS.Client.Rows
+            For Each dr As SolvaRexDataSet.ClientRow In LclDS.Client.Rows
                 ' A null ParentID counts as 0. The change is made only on this local copy, which
                 ' is never saved.
                 If dr.IsParentIDNull() Then
@@ -130,8 +130,8 @@ Partial Public Class ClientForm
     ''' lists so both combo boxes can show it.
     ''' </summary>
     Private Sub LoadParentClient(ByVal PID As Object)
-        Dim Rw As SolvaRexDataSet.CertificateRow
-        Dim drw As SolvaRexDataSet.CertificateRow() = parentDS.Client.Select("Client_ID=" & CInt(PID))
+        Dim Rw As SolvaRexDataSet.ClientRow
+        Dim drw As SolvaRexDataSet.ClientRow() = parentDS.Client.Select("Client_ID=" & CInt(PID))
 
         If drw.Length = 0 Then
             Dim tmpDS As New SolvaRexDataSet
@@ -153,7 +153,7 @@ Partial Public Class ClientForm
             ' The copy is taken before the sentinel rows are added, so each list gets only its own
             ' entry.
             ReferredDS.Merge(parentDS.Client)
-            Dim drg As SolvaRexDataSet.CertificateRow = parentDS.Client.NewClientRow
+            Dim drg As SolvaRexDataSet.ClientRow = parentDS.Client.NewClientRow
             drg.FullName = "  //Add New Client//"
             ' Client_ID 0 marks the "Add New Client" choice; 0 marks "No Referral" in the other
             ' list.

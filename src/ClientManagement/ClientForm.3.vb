@@ -44,7 +44,7 @@ Partial Public Class ClientForm
 
         ' A blank employee (Emp_ID 0) and a blank client type (0) give the lookups an empty
         ' choice.
-        Dim cmyemp As SolvaRex.SolvaRexDataSet.CommissionRow = mCerts.Employee.NewEmployeeRow
+        Dim cmyemp As SolvaRex.SolvaRexDataSet.EmployeeRow = mCerts.Employee.NewEmployeeRow
         cmyemp.Emp_ID = 0
         cmyemp.Name = ""
         mCerts.Employee.AddEmployeeRow(cmyemp)
@@ -142,7 +142,7 @@ Partial Public Class ClientForm
 
         ' Every row still missing Firstin gets today's date, not only the edited row. This marks
         ' those rows modified, so Update writes them too.
-        For Each row As SolvaRex.SolvaRexDataSet.CertificateRow In mCerts.Client.Rows
+        For Each row As SolvaRex.SolvaRexDataSet.ClientRow In mCerts.Client.Rows
             If row.IsFirstinNull() Then
                 row.Firstin = VB.Today
             End If
@@ -218,7 +218,7 @@ Partial Public Class ClientForm
 
     Private Function GetClientFullName(ByVal eID As Integer) As String
         GetClientFullName = ""
-        Dim rows() As SolvaRex.SolvaRexDataSet.CertificateRow = mCerts.Client.Select("Client_ID=" & eID)
+        Dim rows() As SolvaRex.SolvaRexDataSet.ClientRow = mCerts.Client.Select("Client_ID=" & eID)
         If rows.Length > 0 Then
             ' Each part is trimmed, and the outer Trim drops the space when one name is empty.
             ' Returns "" when no row has that ID.
@@ -311,7 +311,7 @@ skipstep:
             If NewID = CInt(Me.Client_IDTextBox.Text) Then
                 Me.PointBalanceTextBox.Text = Session.AppState.Index
             Else
-                Dim rowcheck() As SolvaRex.SolvaRexDataSet.CertificateRow = mCerts.Client.Select("Client_ID=" & NewID)
+                Dim rowcheck() As SolvaRex.SolvaRexDataSet.ClientRow = mCerts.Client.Select("Client_ID=" & NewID)
                 If rowcheck.Length > 0 Then
                     rowcheck(0).PointBalance = Session.AppState.Index
                 End If
@@ -416,7 +416,7 @@ skipstep:
         Me.mCerts.Transactions.Clear()
         Me.TxnAdapter.Fill(Me.mCerts.Transactions)
         Dim txnsum As Decimal = 0
-        Dim dr As SolvaRex.SolvaRexDataSet.CertificateRow23
+        Dim dr As SolvaRex.SolvaRexDataSet.TransactionsRow
         Dim txnCount As Integer = 0
         Dim txnLast As Integer = 0
 
@@ -482,7 +482,7 @@ skipstep:
             If mCerts.Client.GetChanges.Rows.Count > 0 AndAlso (cur Is Nothing OrElse Not cur.IsNew AndAlso cur.Row.RowState <> DataRowState.Added) Then
                 Me.BindingParent.EndEdit()
 
-                For Each row As SolvaRex.SolvaRexDataSet.CertificateRow In mCerts.Client.Rows
+                For Each row As SolvaRex.SolvaRexDataSet.ClientRow In mCerts.Client.Rows
                     If row.IsFirstinNull() Then
                         row.Firstin = VB.Today
                     End If

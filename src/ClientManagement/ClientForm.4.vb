@@ -42,7 +42,7 @@ Partial Public Class ClientForm
         ' copies each column's DefaultValue into the new row. Moving them below would leave the
         ' placeholder with NULLs in those columns.
         If mCerts.Client.Rows.Count = 0 Then 'No clients yet, add one
-            Dim NewClientRow As SolvaRex.SolvaRexDataSet.CertificateRow = mCerts.Client.NewClientRow()
+            Dim NewClientRow As SolvaRex.SolvaRexDataSet.ClientRow = mCerts.Client.NewClientRow()
             NewClientRow.Lname = Localization.ResourceStrings.GetString(177168)
             mCerts.Client.AddClientRow(NewClientRow)
             ' With no clients, a placeholder row is added and tab 1 is opened instead of loading

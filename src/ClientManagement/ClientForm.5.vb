@@ -136,7 +136,7 @@ Partial Public Class ClientForm
             If LoyaltyTextBox.Text.Trim <> _previousLoyaltyNo Then
                 ' Single quotes are doubled because the value sits inside a quoted
                 ' DataTable.Select filter.
-                Dim ct() As SolvaRexDataSet.CertificateRow = mCerts.Client.Select("Loyalty='" & LoyaltyTextBox.Text.Trim.Replace("'", "''") & "'")
+                Dim ct() As SolvaRexDataSet.ClientRow = mCerts.Client.Select("Loyalty='" & LoyaltyTextBox.Text.Trim.Replace("'", "''") & "'")
                 If ct.Length > 0 Then
                     ' Only the first match is checked. A match with the current client is
                     ' accepted.
@@ -364,7 +364,7 @@ Partial Public Class ClientForm
         sender.Text = AppointmentUtilities.FormatPhoneNumber(sender.Text)
         CallByName(sender, ResourceStrings.GetString(179796), CallType.Let, 8)
         If sender.Text.Trim.Length > 0 Then
-            Dim rw() As SolvaRexDataSet.CertificateRow, s, fp As String
+            Dim rw() As SolvaRexDataSet.ClientRow, s, fp As String
             s = tbarea1.Text
             ' The area box is picked from the sender's Phone property, with tbarea1 as the
             ' default.

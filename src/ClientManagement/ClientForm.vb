@@ -69,7 +69,7 @@ Partial Public Class ClientForm
     Friend WithEvents Points As DataGridViewTextBoxColumn
     Friend WithEvents PointsUsed As DataGridViewTextBoxColumn
 
-    Private _clientTable As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+    Private _clientTable As Global.SolvaRex.SolvaRexDataSet.ClientRow
     ''' <summary>
     ''' This is a public field, so other code can set it directly. It is False until something
     ''' assigns it.
@@ -91,7 +91,7 @@ Partial Public Class ClientForm
     ''' This is Nothing until a caller assigns a row. Any member that reads its columns needs it
     ''' assigned first.
     ''' </summary>
-    Public ApptFormData As Global.SolvaRex.SolvaRexDataSet.CertificateRow20
+    Public ApptFormData As Global.SolvaRex.SolvaRexDataSet.inetapptRow
     Private SuppressBinding As Boolean
     Private PreviousTabIndex As Integer
     Private _lastPosition As Integer

@@ -22,7 +22,7 @@ Public Class ClientEditForm
         ClientBindingSource.EndEdit()
         If Me.ClientAdapter.Update(SolvaRex.Client) > 0 Then
             ' Rows(0) is the new client, since the table started empty.
-            AppointmentUtilities.SyncClientName(CType(SolvaRex.Client.Rows(0), Global.SolvaRex.SolvaRexDataSet.CertificateRow))
+            AppointmentUtilities.SyncClientName(CType(SolvaRex.Client.Rows(0), Global.SolvaRex.SolvaRexDataSet.ClientRow))
             BookApp = CType(AppointmentUtilities.FindOpenForm("Client"), ClientForm)
             If Not BookApp Is Nothing Then
                 BookApp.ReloadData(True)

@@ -7,7 +7,7 @@ Public Class SmsBlastForm
     Dim selectedRows As Integer = 0
 
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
-        Dim dr As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim dr As Global.SolvaRex.SolvaRexDataSet.ClientRow
         For Each dr In SolvaRex.Client.Rows
             ' Deleted rows are skipped because their fields cannot be written.
             If dr.RowState <> DataRowState.Deleted Then dr.checked = False
@@ -16,7 +16,7 @@ Public Class SmsBlastForm
     End Sub
 
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
-        Dim dr As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim dr As Global.SolvaRex.SolvaRexDataSet.ClientRow
         For Each dr In SolvaRex.Client.Rows
             ' Deleted rows are skipped because their fields cannot be written.
             If dr.RowState <> DataRowState.Deleted Then dr.checked = True
@@ -54,7 +54,7 @@ Public Class SmsBlastForm
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
-        Dim SMSRows() As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim SMSRows() As Global.SolvaRex.SolvaRexDataSet.ClientRow
         SMSRows = SolvaRex.Client.Select("")
         ' Every non-deleted client row counts toward the limit here, checked or not. With a limit
         ' of 500, 450 already sent and 60 rows listed, 510 > 500 and nothing is sent.
@@ -83,7 +83,7 @@ Public Class SmsBlastForm
 
         ' This takes the first EmailSettings row, so that table must have at least one row before
         ' sending starts.
-        Session.AppState.RowSet = CType(SolvaRex.EmailSettings.Rows(0), Global.SolvaRex.SolvaRexDataSet.CertificateRow6)
+        Session.AppState.RowSet = CType(SolvaRex.EmailSettings.Rows(0), Global.SolvaRex.SolvaRexDataSet.EmailSettingsRow)
 
         Dim emailSetting As New AppointmentMail.AppointmentMailer
 
@@ -113,14 +113,14 @@ Public Class SmsBlastForm
         SMSLog.WriteLine("Calendar's notes will be: " & CalAuthor, False)
         SMSLog.WriteLine("", False)
 
-        Dim ListData() As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim ListData() As Global.SolvaRex.SolvaRexDataSet.ClientRow
         ListData = SolvaRex.Client.Select("")
         SMSLog.WriteLine(ListData.Length & " Clients Were Found Earlier That Meet Your Criteria For Text Message Marketing.", False)
         SMSLog.WriteLine("", False)
 
         funcSMS.WriteLine("", True)
 
-        Dim dr As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim dr As Global.SolvaRex.SolvaRexDataSet.ClientRow
         For Each dr In SolvaRex.Client.Rows
             ProgressBar1.Value += 1
             ProgressBar1.Refresh()
@@ -275,7 +275,7 @@ Public Class SmsBlastForm
         Me.Focus()
         Me.ClientDataGridView2.Focus()
 
-        Dim SMSRows() As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim SMSRows() As Global.SolvaRex.SolvaRexDataSet.ClientRow
         SMSRows = SolvaRex.Client.Select("")
         Me.lblSelected.Text = "# of Rows Selected: " & CStr(SMSRows.Length) + Me.selectedRows
         selectedRows = 0

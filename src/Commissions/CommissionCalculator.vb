@@ -5,11 +5,11 @@ Namespace Commissions
         ''' Builds five (percent, scale) rows from the service columns, with null treated as 0. An
         ''' unknown ID gives an empty table. The defaults change only the loaded copy of the row.
         ''' </summary>
-        Private Function RetrieveEmployeeCommission(ByVal ID As Integer) As SolvaRex.SolvaRexDataSet.AmountTable3
+        Private Function RetrieveEmployeeCommission(ByVal ID As Integer) As SolvaRex.SolvaRexDataSet.CommisionDataTable
             Dim dataSet As New SolvaRex.SolvaRexDataSet
             Dim query As String = "SELECT * FROM Employee WHERE RecId = " & ID
             Dim ds = DataAccess.DatabaseHelper.FillPbDataSet(query, "Employee")
-            Dim er As SolvaRex.SolvaRexDataSet.CommissionRow
+            Dim er As SolvaRex.SolvaRexDataSet.EmployeeRow
 
             If ds.Employee.Rows.Count > 0 Then
                 er = ds.Employee.Rows(0)
@@ -65,12 +65,12 @@ Namespace Commissions
         ''' <summary>
         ''' Same as the service version, but reads the retail columns.
         ''' </summary>
-        Private Function RetrieveEmployeeCommRetail(ByVal ID As Integer) As SolvaRex.SolvaRexDataSet.AmountTable3
+        Private Function RetrieveEmployeeCommRetail(ByVal ID As Integer) As SolvaRex.SolvaRexDataSet.CommisionDataTable
             Dim dataSet As New SolvaRex.SolvaRexDataSet
             Dim query As String = "SELECT * FROM Employee WHERE RecId = " & ID
             Dim ds = DataAccess.DatabaseHelper.FillPbDataSet(query, "Employee")
 
-            Dim row As SolvaRex.SolvaRexDataSet.CommissionRow
+            Dim row As SolvaRex.SolvaRexDataSet.EmployeeRow
 
             If ds.Employee.Rows.Count > 0 Then
                 row = ds.Employee.Rows(0)
@@ -131,7 +131,7 @@ Namespace Commissions
             Dim query As String = "SELECT * FROM Employee WHERE RecId = " & ID
             Dim ds As SolvaRex.SolvaRexDataSet = DataAccess.DatabaseHelper.FillPbDataSet(query, "Employee")
 
-            Dim row As SolvaRex.SolvaRexDataSet.CommissionRow
+            Dim row As SolvaRex.SolvaRexDataSet.EmployeeRow
 
             If ds.Employee.Rows.Count > 0 Then
                 row = ds.Employee.Rows(0)
@@ -162,7 +162,7 @@ Namespace Commissions
         Private Function calcTieredCommissionValue(ByVal ecom As SolvaRex.SolvaRexDataSet, ByVal val As Double) As Double
             Dim commval As Double = 0
 
-            For Each e As SolvaRex.SolvaRexDataSet.AmountRow3 In ecom.Commision.Rows
+            For Each e As SolvaRex.SolvaRexDataSet.CommisionRow In ecom.Commision.Rows
                 If Convert.ToDouble(e.CommScale) <= val Then
                     commval += (val - Convert.ToDouble(e.CommScale)) * Convert.ToDouble(e.CommPct) / 100
                     val = Convert.ToDouble(e.CommScale)
@@ -180,7 +180,7 @@ Namespace Commissions
         Private Function calcNonTieredCommissionValue(ByVal ecomm As SolvaRex.SolvaRexDataSet, ByVal val As Double) As Double
             Dim commval As Double = 0
 
-            For Each e As SolvaRex.SolvaRexDataSet.AmountRow3 In ecomm.Commision.Rows
+            For Each e As SolvaRex.SolvaRexDataSet.CommisionRow In ecomm.Commision.Rows
                 If Convert.ToDouble(e.CommScale) <= val Then
                     commval = val * Convert.ToDouble(e.CommPct) / 100
                     Exit For
@@ -196,7 +196,7 @@ Namespace Commissions
         Public Function GetMiscDeduction(ByVal empID As Integer) As Double
             Dim rval As Double = 0
             Dim ds As SolvaRex.SolvaRexDataSet
-            Dim erow As SolvaRex.SolvaRexDataSet.CommissionRow
+            Dim erow As SolvaRex.SolvaRexDataSet.EmployeeRow
             ds = DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM Employee WHERE RecId = " & empID, "Employee")
             ' A missing employee or a null value gives 0.
             If ds.Employee.Rows.Count > 0 Then
@@ -212,7 +212,7 @@ Namespace Commissions
         Public Function GetBoothRental(ByVal empID As Integer) As Double
             Dim rval As Double = 0
             Dim ds As SolvaRex.SolvaRexDataSet
-            Dim erow As SolvaRex.SolvaRexDataSet.CommissionRow
+            Dim erow As SolvaRex.SolvaRexDataSet.EmployeeRow
             ds = DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM Employee WHERE RecId = " & empID, "Employee")
             If ds.Employee.Rows.Count > 0 Then
                 erow = ds.Employee.Rows(0)

@@ -19,7 +19,7 @@ Public Class EmailSenderForm
         EmailSettingsAdapter.Fill(SolvaRex1)
 
         If SolvaRex1.EmailSettings.Rows.Count > 0 Then
-            Dim m1 As SolvaRex.SolvaRexDataSet.CertificateRow6 = SolvaRex1.EmailSettings.Rows(0)
+            Dim m1 As SolvaRex.SolvaRexDataSet.EmailSettingsRow = SolvaRex1.EmailSettings.Rows(0)
             ' The four checks are ORed, so any one returning True sends the user to the settings
             ' screen.
             Dim sqlTestValid As Boolean = m1.IsEmailNull()

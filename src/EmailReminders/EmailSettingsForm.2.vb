@@ -76,7 +76,7 @@ Partial Public Class EmailSettingsForm
 
     Private Sub SaveSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_close.Click
         ' EmailSettings must hold at least one row; Rows(0) throws when the table is empty.
-        Dim dr As SolvaRex.SolvaRexDataSet.CertificateRow6 = SolvaRex1.EmailSettings.Rows(0)
+        Dim dr As SolvaRex.SolvaRexDataSet.EmailSettingsRow = SolvaRex1.EmailSettings.Rows(0)
         dr.NetPhone = AreaCode.Text & Suffix.Text & phone.Text
         ' A blank port marks automatic port selection, matching how LoadSettings reads it back.
         If cbAutoPort.Checked Then dr.port = ""
@@ -135,7 +135,7 @@ Partial Public Class EmailSettingsForm
         EmailSettingsAdapter.Fill(SolvaRex1)
         EmailRulesAdapter.Fill(SolvaRex1)
         ' The single settings row must exist here as well, or Rows(0) throws.
-        Dim dr As SolvaRex.SolvaRexDataSet.CertificateRow6 = SolvaRex1.EmailSettings.Rows(0)
+        Dim dr As SolvaRex.SolvaRexDataSet.EmailSettingsRow = SolvaRex1.EmailSettings.Rows(0)
         With dr
             .Email = dr.Email
             .smtp = dr.smtp
@@ -205,7 +205,7 @@ Partial Public Class EmailSettingsForm
     End Sub
 
     Private Sub SaveContactInfo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim dr As SolvaRex.SolvaRexDataSet.CertificateRow6 = SolvaRex1.EmailSettings.Rows(0)
+        Dim dr As SolvaRex.SolvaRexDataSet.EmailSettingsRow = SolvaRex1.EmailSettings.Rows(0)
         ' The three boxes are joined without separators, the same layout LoadSettings splits
         ' apart.
         dr.NetPhone = AreaCode.Text & Suffix.Text & phone.Text

@@ -5,7 +5,7 @@ Public Class EmailSettingsForm
     End Sub
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
 
-        Dim em As SolvaRex.SolvaRexDataSet.CertificateRow6 = SolvaRex1.EmailSettings.Rows(0)
+        Dim em As SolvaRex.SolvaRexDataSet.EmailSettingsRow = SolvaRex1.EmailSettings.Rows(0)
         ' This changes the row in memory only. Nothing is saved to the database here.
         em.NetPhone = AreaCode.Text & Suffix.Text & phone.Text
         Session.AppState.Details = em.NetPhone
@@ -30,7 +30,7 @@ Public Class EmailSettingsForm
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         ' This commits pending bound edits to the row before Email and Netzip are read.
         EmailSettingsBindingSource.EndEdit()
-        Dim em As SolvaRex.SolvaRexDataSet.CertificateRow6 = SolvaRex1.EmailSettings.Rows(0)
+        Dim em As SolvaRex.SolvaRexDataSet.EmailSettingsRow = SolvaRex1.EmailSettings.Rows(0)
         em.NetPhone = AreaCode.Text & Suffix.Text & phone.Text
         ' This replaces the designer update so that only NetPhone is written, matched by ID. OLE
         ' DB parameters bind by position, so the Add order must follow the "?" order.
@@ -63,7 +63,7 @@ Public Class EmailSettingsForm
             DataAccess.DatabaseHelper.TryExecuteCommand("INSERT INTO EmailSettings(ID,SMTPPort,Partner,NetPhone) VALUES(1,587,1,'6962TESTD')")
             EmailSettingsAdapter.Fill(SolvaRex1)
         End If
-        Dim drow As SolvaRex.SolvaRexDataSet.CertificateRow6 = SolvaRex1.EmailSettings.Rows(0)
+        Dim drow As SolvaRex.SolvaRexDataSet.EmailSettingsRow = SolvaRex1.EmailSettings.Rows(0)
         ' NetPhone is split by position: the first 3 characters go to AreaCode, the next 3 to
         ' Suffix, and the rest to phone. For example, "5551234567" gives "555", "123" and "4567".
         ' If the value is too short, a box keeps its designer default.

@@ -25,7 +25,7 @@ Public Class EmployeeLookupForm
         If aPasscode.Length <> 5 Then Exit Function
         ' True means no Employee row in this salon already uses the code, so the PIN is free; the
         ' name reads the other way round.
-        Dim arrResults() As Global.SolvaRex.SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select("sLoginCode=" & aPasscode & " and iSalonCode=" & CStr(EmployeeBindingSource.Current("iSalonCode")))
+        Dim arrResults() As Global.SolvaRex.SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.Select("sLoginCode=" & aPasscode & " and iSalonCode=" & CStr(EmployeeBindingSource.Current("iSalonCode")))
         EmployeeExists = (arrResults.Length = 0)
     End Function
 

@@ -100,7 +100,7 @@ Public Class EmployeeScheduleForm
 
             ' Weekdays are filtered here on the client, not in SQL. A row has only one weekday, so
             ' Delete runs at most once per row. If no day box is ticked, nothing is deleted.
-            For Each row As Global.SolvaRex.SolvaRexDataSet.CertRecordRow3 In SolvaRex.EmpSchedule.Rows
+            For Each row As Global.SolvaRex.SolvaRexDataSet.EmpScheduleRow In SolvaRex.EmpSchedule.Rows
 
                 If DOWCB.Checked Then
                     Dim apptDay As DayOfWeek = row.ApptDate.DayOfWeek

@@ -15,7 +15,7 @@ Partial Public Class EmployeeScheduleForm
     ''' which treats 0 as "leave ResourceIndex as it is".
     ''' </summary>
     Private Function empindex(ByVal nid As Integer) As Integer
-        Dim r() As SolvaRexDataSet.CommissionRow
+        Dim r() As SolvaRexDataSet.EmployeeRow
         Dim retval As Integer = 0
         r = SolvaRex.Employee.Select("emp_id=" & nid)
         If r.Length > 0 Then
@@ -37,9 +37,9 @@ Partial Public Class EmployeeScheduleForm
 
         Dim a As ComponentGo.Calendars.Appointment
 
-        For Each erow As SolvaRexDataSet.CommissionRow In SolvaRex.Employee.Rows
+        For Each erow As SolvaRexDataSet.EmployeeRow In SolvaRex.Employee.Rows
             nEmpIndex = empindex(erow.Emp_ID)
-            For Each t As SolvaRexDataSet.AnyContentRow In DirectCast(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & erow.Emp_ID), SolvaRexDataSet.AnyContentRow())
+            For Each t As SolvaRexDataSet.EmpWorkScheduleRow In DirectCast(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & erow.Emp_ID), SolvaRexDataSet.EmpWorkScheduleRow())
                 If t.DayOff Then
                     d = dt
                     ' d starts 14 days before today and steps 7 days while it is below today plus
@@ -122,8 +122,8 @@ Partial Public Class EmployeeScheduleForm
     ''' </summary>
     Private Sub LoadCalendarAppointments()
         Dim a As ComponentGo.Calendars.Appointment
-        Dim esrow As SolvaRexDataSet.CertRecordRow3
-        Dim r() As SolvaRexDataSet.CommissionRow
+        Dim esrow As SolvaRexDataSet.EmpScheduleRow
+        Dim r() As SolvaRexDataSet.EmployeeRow
         cal.Appointments.Clear()
 
         SolvaRex.EmpSchedule.Clear()
@@ -177,7 +177,7 @@ Partial Public Class EmployeeScheduleForm
         If lwas Then Utilities.AppointmentUtilities.IncrementUpdateCounter("EmployeeSchedule")
     End Sub
     Private Sub EmpGrid_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim er As SolvaRexDataSet.CommissionRow
+        Dim er As SolvaRexDataSet.EmployeeRow
         Dim lvi As ListViewItem
         Dim rsc As ComponentGo.Calendars.Resource
         If Not Utilities.AppointmentUtilities.CheckScreenAccess(Me.Name, Nothing) Then
@@ -324,7 +324,7 @@ Partial Public Class EmployeeScheduleForm
     ''' An index of 0 leaves the appointment's current ResourceIndex untouched. This includes the
     ''' first resource.
     ''' </summary>
-    Public Sub CopyScheduleToAppointment(ByVal drEmployee As SolvaRexDataSet.CertRecordRow3, ByVal newAppt As ComponentGo.Calendars.Appointment, Optional ByVal nEmpIndex As Integer = 0)
+    Public Sub CopyScheduleToAppointment(ByVal drEmployee As SolvaRexDataSet.EmpScheduleRow, ByVal newAppt As ComponentGo.Calendars.Appointment, Optional ByVal nEmpIndex As Integer = 0)
         newAppt.Text = drEmployee.Notes
         newAppt.Start = drEmployee.ApptDate
         newAppt.Duration = drEmployee.ApptDate.AddMinutes(drEmployee.duration).Subtract(drEmployee.ApptDate)
@@ -344,9 +344,9 @@ Partial Public Class EmployeeScheduleForm
     ''' A row must exist whose RefIndex equals the appointment's resource, or r(0) throws. Duration
     ''' is rounded to whole minutes by CInt. Notes are not copied.
     ''' </summary>
-    Public Sub CopyAppointmentToSchedule(ByVal newAppt As ComponentGo.Calendars.Appointment, ByVal drEmployee As SolvaRexDataSet.CertRecordRow3)
-        Dim r() As SolvaRexDataSet.CommissionRow
-        r = CType(SolvaRex.Employee.Select("Refindex=" & newAppt.ResourceIndex), SolvaRexDataSet.CommissionRow())
+    Public Sub CopyAppointmentToSchedule(ByVal newAppt As ComponentGo.Calendars.Appointment, ByVal drEmployee As SolvaRexDataSet.EmpScheduleRow)
+        Dim r() As SolvaRexDataSet.EmployeeRow
+        r = CType(SolvaRex.Employee.Select("Refindex=" & newAppt.ResourceIndex), SolvaRexDataSet.EmployeeRow())
         drEmployee.Emp_ID = r(0).Emp_ID
         drEmployee.ApptDate = newAppt.Start
         drEmployee.duration = CInt(newAppt.End.Subtract(newAppt.Start).TotalMinutes)
@@ -378,9 +378,9 @@ Partial Public Class EmployeeScheduleForm
     ''' Returns "" when the id is unknown.
     ''' </summary>
     Private Function GetEmpName(ByVal nID As Integer) As String
-        Dim r() As SolvaRexDataSet.CommissionRow
+        Dim r() As SolvaRexDataSet.EmployeeRow
         Dim retval As String = ""
-        r = CType(SolvaRex.Employee.Select("Emp_Id=" & nID), SolvaRexDataSet.CommissionRow())
+        r = CType(SolvaRex.Employee.Select("Emp_Id=" & nID), SolvaRexDataSet.EmployeeRow())
         If r.Length > 0 Then retval = r(0).Name
         Return retval
     End Function
@@ -388,9 +388,9 @@ Partial Public Class EmployeeScheduleForm
     ''' Returns the employee's name, despite the function name, or "" when none matches.
     ''' </summary>
     Private Function GetEmpIdFromResource(ByVal n As Integer) As String
-        Dim r() As SolvaRexDataSet.CommissionRow
+        Dim r() As SolvaRexDataSet.EmployeeRow
         Dim retval As String = ""
-        r = CType(SolvaRex.Employee.Select("RefIndex=" & n), SolvaRexDataSet.CommissionRow())
+        r = CType(SolvaRex.Employee.Select("RefIndex=" & n), SolvaRexDataSet.EmployeeRow())
         If r.Length > 0 Then retval = r(0).Name
         Return retval
     End Function
@@ -399,14 +399,14 @@ Partial Public Class EmployeeScheduleForm
     ''' index must belong to an employee.
     ''' </summary>
     Private Function GetIDFromResource(ByVal n As Integer) As String
-        Dim r() As SolvaRexDataSet.CommissionRow
+        Dim r() As SolvaRexDataSet.EmployeeRow
         Dim retval As String = ""
-        r = CType(SolvaRex.Employee.Select("RefIndex=" & n), SolvaRexDataSet.CommissionRow())
+        r = CType(SolvaRex.Employee.Select("RefIndex=" & n), SolvaRexDataSet.EmployeeRow())
         If r.Length > 0 Then retval = r(0).Emp_ID
         Return retval
     End Function
     Private Function empindexb(ByVal nid As Integer) As Integer
-        Dim r() As SolvaRexDataSet.CommissionRow
+        Dim r() As SolvaRexDataSet.EmployeeRow
         Dim retval As Integer = 0
         r = SolvaRex.Employee.Select("emp_id=" & nid)
         If r.Length > 0 Then
@@ -420,8 +420,8 @@ Partial Public Class EmployeeScheduleForm
     ''' </summary>
     Public Sub ShowNewAppointmentDialog()
         Dim ec As Scheduling2.AppointmentForm
-        Dim dr As SolvaRexDataSet.AnyContentRow
-        Dim drw() As SolvaRexDataSet.AnyContentRow
+        Dim dr As SolvaRexDataSet.EmpWorkScheduleRow
+        Dim drw() As SolvaRexDataSet.EmpWorkScheduleRow
         Dim nr As Integer
         ec = New Scheduling2.AppointmentForm
         ec.Record = SolvaRex.EmpSchedule.NewEmpScheduleRow()
@@ -437,7 +437,7 @@ Partial Public Class EmployeeScheduleForm
         ec.tbEmployee.Text = GetEmpIdFromResource(cal.SelectedResource)
         ec.CurrentAppointment = na
         ec.Record.Emp_ID = GetIDFromResource(cal.SelectedResource)
-        drw = CType(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & ec.Record.Emp_ID & " AND DOW=" & ec.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.AnyContentRow())
+        drw = CType(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & ec.Record.Emp_ID & " AND DOW=" & ec.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.EmpWorkScheduleRow())
         If drw.Length > 0 Then
             dr = drw(0)
             ec.StartTimeText = dr.StartMin
@@ -454,7 +454,7 @@ Partial Public Class EmployeeScheduleForm
             If SolvaRex.EmpSchedule.Rows.Count = 1 Then
                 SolvaRex.EmpSchedule.Clear()
                 EmpScheduleAdapter.Fill(SolvaRex)
-                ec.Record = CType(SolvaRex.EmpSchedule.Rows(0), SolvaRexDataSet.CertRecordRow3)
+                ec.Record = CType(SolvaRex.EmpSchedule.Rows(0), SolvaRexDataSet.EmpScheduleRow)
             End If
             Me.EmpScheduleBindingSource.ResumeBinding()
             CopyScheduleToAppointment(ec.Record, na, empindexb(ec.Record.Emp_ID))
@@ -464,7 +464,7 @@ Partial Public Class EmployeeScheduleForm
             ' days. RecurWeeks must be at least 1, or d never advances. Each copy is saved by its
             ' own Update, so a failure partway leaves the earlier copies in the database.
             If ec.IsRecurring Then
-                Dim nrow As SolvaRexDataSet.CertRecordRow3
+                Dim nrow As SolvaRexDataSet.EmpScheduleRow
                 Dim d As Date = na.Start
                 d = d.AddDays(7 * ec.RecurWeeks)
                 Do While d <= ec.RecurUntil
@@ -499,8 +499,8 @@ Partial Public Class EmployeeScheduleForm
     Private Sub EditEmployeeAppointment()
         Dim a As ComponentGo.Calendars.Appointment
         Dim sel As ComponentGo.Calendars.Appointment = Nothing
-        Dim dr As SolvaRexDataSet.CertRecordRow3
-        Dim drw() As SolvaRexDataSet.CertRecordRow3
+        Dim dr As SolvaRexDataSet.EmpScheduleRow
+        Dim drw() As SolvaRexDataSet.EmpScheduleRow
         Dim nr As Integer
         For Each a In cal.Appointments
             If a.Selected Then
@@ -511,7 +511,7 @@ Partial Public Class EmployeeScheduleForm
         If sel Is Nothing Then Exit Sub
         Dim oc As New Scheduling2.AppointmentForm
         nr = 0
-        drw = CType(SolvaRex.EmpSchedule.Select("uid=" & sel.Tag), SolvaRexDataSet.CertRecordRow3())
+        drw = CType(SolvaRex.EmpSchedule.Select("uid=" & sel.Tag), SolvaRexDataSet.EmpScheduleRow())
         If drw.Length > 0 Then
             dr = drw(0)
             dr.SchType = 0
@@ -523,7 +523,7 @@ Partial Public Class EmployeeScheduleForm
             oc.DurationTextBox.Text = dr.duration
             oc.ShowRecurrence = False
             oc.cbRecur.Enabled = False
-            Dim dw() As SolvaRexDataSet.AnyContentRow = CType(SolvaRex.EmpWorkSchedule.Select("EmpId=" & oc.Record.Emp_ID & " AND DOW=" & oc.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.AnyContentRow())
+            Dim dw() As SolvaRexDataSet.EmpWorkScheduleRow = CType(SolvaRex.EmpWorkSchedule.Select("EmpId=" & oc.Record.Emp_ID & " AND DOW=" & oc.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.EmpWorkScheduleRow())
             If dw.Length > 0 Then
                 oc.StartTimeText = dw(0).StartMin
                 oc.EndTimeText = dw(0).EndMin
@@ -581,12 +581,12 @@ Partial Public Class EmployeeScheduleForm
         Dim nc As Integer
 
         If e.ProposalDbAction = ComponentGo.Calendars.ProposalDbAction.ReqDel Then
-            Dim s() As SolvaRexDataSet.CertRecordRow3 = CType(SolvaRex.EmpSchedule.Select("uid=" & ap.Tag), SolvaRexDataSet.CertRecordRow3())
+            Dim s() As SolvaRexDataSet.EmpScheduleRow = CType(SolvaRex.EmpSchedule.Select("uid=" & ap.Tag), SolvaRexDataSet.EmpScheduleRow())
             If s.Length > 0 Then s(0).Delete()
             selectcount()
         Else
             If e.ProposalDbAction <> ComponentGo.Calendars.ProposalDbAction.ReqAdd Then
-                Dim s() As SolvaRexDataSet.CertRecordRow3 = CType(SolvaRex.EmpSchedule.Select("uid=" & ap.Tag), SolvaRexDataSet.CertRecordRow3())
+                Dim s() As SolvaRexDataSet.EmpScheduleRow = CType(SolvaRex.EmpSchedule.Select("uid=" & ap.Tag), SolvaRexDataSet.EmpScheduleRow())
                 CopyAppointmentToSchedule(ap, s(0))
             End If
         End If
@@ -610,12 +610,12 @@ Partial Public Class EmployeeScheduleForm
         e.Appointment.Selected = True
         btnEdit.Enabled = True
         If CType(e, Windows.Forms.MouseEventArgs).Clicks > 1 Then
-            Dim dr As SolvaRexDataSet.CertRecordRow3
-            Dim drw() As SolvaRexDataSet.CertRecordRow3
+            Dim dr As SolvaRexDataSet.EmpScheduleRow
+            Dim drw() As SolvaRexDataSet.EmpScheduleRow
 
             Dim oc As New Scheduling2.AppointmentForm
             Dim nr As Integer = 0
-            drw = CType(SolvaRex.EmpSchedule.Select("uid=" & e.Appointment.Tag), SolvaRexDataSet.CertRecordRow3())
+            drw = CType(SolvaRex.EmpSchedule.Select("uid=" & e.Appointment.Tag), SolvaRexDataSet.EmpScheduleRow())
             If drw.Length > 0 Then
                 dr = drw(0)
                 oc.Record = dr
@@ -648,8 +648,8 @@ Partial Public Class EmployeeScheduleForm
     ''' </summary>
     Private Sub cal_DateTimeClick(ByVal sender As Object, ByVal e As ComponentGo.Calendars.DateTimeClickEventArgs) Handles cal.DateTimeClick
         Dim newappt As ComponentGo.Calendars.Appointment
-        Dim dr As SolvaRexDataSet.AnyContentRow
-        Dim drw() As SolvaRexDataSet.AnyContentRow
+        Dim dr As SolvaRexDataSet.EmpWorkScheduleRow
+        Dim drw() As SolvaRexDataSet.EmpWorkScheduleRow
         If CType(e, Windows.Forms.MouseEventArgs).Clicks = 2 And e.ResourceIndex >= 0 Then
             Dim ec As New Scheduling2.AppointmentForm
             Dim nr As Integer = 0
@@ -659,7 +659,7 @@ Partial Public Class EmployeeScheduleForm
             ec.tbEmployee.Text = GetEmpIdFromResource(e.ResourceIndex)
             ec.CurrentAppointment = newappt
             ec.Record.Emp_ID = GetIDFromResource(cal.SelectedResource)
-            drw = CType(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & ec.Record.Emp_ID & " AND DOW=" & ec.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.AnyContentRow())
+            drw = CType(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & ec.Record.Emp_ID & " AND DOW=" & ec.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.EmpWorkScheduleRow())
             If drw.Length > 0 Then
                 dr = drw(0)
                 ec.StartTimeText = dr.StartMin
@@ -674,13 +674,13 @@ Partial Public Class EmployeeScheduleForm
                 If SolvaRex.EmpSchedule.Rows.Count = 1 Then
                     SolvaRex.EmpSchedule.Clear()
                     EmpScheduleAdapter.Fill(SolvaRex)
-                    ec.Record = CType(SolvaRex.EmpSchedule.Rows(0), SolvaRexDataSet.CertRecordRow3)
+                    ec.Record = CType(SolvaRex.EmpSchedule.Rows(0), SolvaRexDataSet.EmpScheduleRow)
                 End If
                 Me.EmpScheduleBindingSource.ResumeBinding()
                 CopyScheduleToAppointment(ec.Record, newappt, empindexb(ec.Record.Emp_ID))
                 cal.Appointments.Add(newappt)
                 If ec.IsRecurring Then
-                    Dim nrow As SolvaRexDataSet.CertRecordRow3
+                    Dim nrow As SolvaRexDataSet.EmpScheduleRow
                     Dim d As Date = newappt.Start
                     d = d.AddDays(7 * ec.RecurWeeks)
                     Do While d <= ec.RecurUntil

@@ -21,7 +21,7 @@ Public Class AppointmentForm
     Public _employeeName As String
     Public _facilityName As String
     Public _clientName As String
-    Public _appointment As SolvaRexDataSet.SchemaRow
+    Public _appointment As SolvaRexDataSet.ApptRow
     Public _isRecurring As Boolean = False
     Public _calendarAppointment As ComponentGo.Calendars.Appointment
     Public _isServiceMode As Boolean = False
@@ -31,7 +31,7 @@ Public Class AppointmentForm
 
     Private bEntry As Boolean
     Private data As New SolvaRexDataSet
-    Public _selectedServices() As SolvaRexDataSet.CertificateRow2
+    Public _selectedServices() As SolvaRexDataSet.ServiceRow
     Private Apptstring As String
     Private bViewOpen As Boolean
     Private dtLastView As Date
@@ -42,11 +42,11 @@ Public Class AppointmentForm
     End Sub
     Private Sub ApptForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim sSQL As String
-        Dim qp As SolvaRexDataSet.ItemRecord
+        Dim qp As SolvaRexDataSet.FacilityRow
         Dim dtOpen As DateTime
         Dim dtClose As DateTime
-        Dim serviceRow As SolvaRexDataSet.CertificateRow2
-        Dim packageRow As SolvaRexDataSet.CertificateRow2
+        Dim serviceRow As SolvaRexDataSet.ServiceRow
+        Dim packageRow As SolvaRexDataSet.ServiceRow
 
         ' Load stops at once after Close, so nothing else is filled.
         If Not AppointmentUtilities.CheckScreenAccess(Me.Name, Nothing) Then
@@ -213,11 +213,11 @@ Public Class AppointmentForm
         SolvaRex.Service.Clear()
         SolvaRex.Merge(data.Service)
         ep = AppointmentUtilities.ClearZeroServicePrices(e_ID)
-        Dim epr As SolvaRexDataSet.AnyContentRow2
+        Dim epr As SolvaRexDataSet.EmpServicePriceLevelRow
         For Each epr In ep.EmpServicePriceLevel.Rows
             If epr.RowState <> DataRowState.Deleted Then
-                Dim s() As SolvaRexDataSet.CertificateRow2 = CType(SolvaRex.Service.Select("Service_ID=" & CStr(epr.Service_ID)), SolvaRexDataSet.CertificateRow2())
-                Dim Service As SolvaRexDataSet.CertificateRow2
+                Dim s() As SolvaRexDataSet.ServiceRow = CType(SolvaRex.Service.Select("Service_ID=" & CStr(epr.Service_ID)), SolvaRexDataSet.ServiceRow())
+                Dim Service As SolvaRexDataSet.ServiceRow
                 For Each Service In s
                     Service.cost = epr.Amount
                     If Not epr.IsDurationNull() Then
@@ -249,9 +249,9 @@ Public Class AppointmentForm
     ''' </summary>
     Private Function itemincart(ByVal n As Integer) As Boolean
 
-        Dim s() As SolvaRexDataSet.CertificateRow2
+        Dim s() As SolvaRexDataSet.ServiceRow
         Dim b As Boolean = False
-        s = CType(SolvaRex.Service.Select("Service_ID=" & CStr(n)), SolvaRexDataSet.CertificateRow2())
+        s = CType(SolvaRex.Service.Select("Service_ID=" & CStr(n)), SolvaRexDataSet.ServiceRow())
 
         If s.Length > 0 Then
             b = CBool(s(0)("IsPackagePart"))
@@ -469,12 +469,12 @@ Public Class AppointmentForm
 
     Private Sub updateLabelsOfService()
         Dim duration As Integer = 0
-        Dim s As SolvaRexDataSet.CertificateRow2
+        Dim s As SolvaRexDataSet.ServiceRow
         ' EndEdit commits a check box the grid is still editing, so the Include filter below sees
         ' it.
         ServiceBindingSource.EndEdit()
 
-        _selectedServices = CType(SolvaRex.Service.Select("Include"), SolvaRexDataSet.CertificateRow2())
+        _selectedServices = CType(SolvaRex.Service.Select("Include"), SolvaRexDataSet.ServiceRow())
         ServiceBindingSource.ResumeBinding()
 
         lblService.Text = ""
@@ -500,9 +500,9 @@ Public Class AppointmentForm
 
     Private Sub buildService()
         If ServiceComboBox.SelectedValue Is Nothing Then Exit Sub
-        Dim s() As SolvaRexDataSet.CertificateRow2
+        Dim s() As SolvaRexDataSet.ServiceRow
 
-        s = CType(SolvaRex.Service.Select("Service_ID=" & ServiceComboBox.SelectedValue), SolvaRexDataSet.CertificateRow2())
+        s = CType(SolvaRex.Service.Select("Service_ID=" & ServiceComboBox.SelectedValue), SolvaRexDataSet.ServiceRow())
         If s.Length > 0 Then
             lblService.Text = s(0).Description
             If s(0).IsdurationNull() Then s(0).duration = 30
@@ -571,7 +571,7 @@ Public Class AppointmentForm
             SolvaRex.Client.Clear()
             ClientAdapter.Fill(SolvaRex)
             If AppState.Warnings > 0 Then
-                Dim c() As SolvaRexDataSet.CertificateRow = CType(SolvaRex.Client.Select("Client_ID=" & CStr(AppState.Warnings)), SolvaRexDataSet.CertificateRow())
+                Dim c() As SolvaRexDataSet.ClientRow = CType(SolvaRex.Client.Select("Client_ID=" & CStr(AppState.Warnings)), SolvaRexDataSet.ClientRow())
                 If c.Length > 0 Then FullNameComboBox.SelectedIndex = FullNameComboBox.FindStringExact(c(0).FullName)
 
             End If
@@ -780,10 +780,10 @@ Public Class AppointmentForm
 
 
         End If
-        Dim s() As SolvaRexDataSet.CertificateRow2
+        Dim s() As SolvaRexDataSet.ServiceRow
         ' Quotes are doubled for the filter expression. The first match in Service_Number order
         ' becomes the current row.
-        s = CType(SolvaRex.Service.Select("Service_Number Like " + "'%" + SNSearch.Text.Replace("'", "''") + "%'", "Service_Number"), SolvaRexDataSet.CertificateRow2())
+        s = CType(SolvaRex.Service.Select("Service_Number Like " + "'%" + SNSearch.Text.Replace("'", "''") + "%'", "Service_Number"), SolvaRexDataSet.ServiceRow())
 
         If s.Length > 0 Then
             Dim n As Integer = ServiceBindingSource.Find("Service_Number", s(0).Service_Number)
@@ -821,8 +821,8 @@ Public Class AppointmentForm
 
         End If
 
-        Dim s() As SolvaRexDataSet.CertificateRow2
-        s = CType(SolvaRex.Service.Select("Description Like " + "'%" + DescSearch.Text.Replace("'", "''") + "%'", "Description"), SolvaRexDataSet.CertificateRow2())
+        Dim s() As SolvaRexDataSet.ServiceRow
+        s = CType(SolvaRex.Service.Select("Description Like " + "'%" + DescSearch.Text.Replace("'", "''") + "%'", "Description"), SolvaRexDataSet.ServiceRow())
 
         If s.Length > 0 Then
             Dim n As Integer = ServiceBindingSource.Find("Description", s(0).Description)

@@ -36,7 +36,7 @@ Public Class TransactionForm
         runbal = 0
         ' Balance is the sum of every purchase minus every redemption so far; e.g. +50, then -20,
         ' then +10 gives 50, 30, 40.
-        For Each drow As SolvaRexDataSet.LookupRow In SolvaRex.TransactionQuery.Rows
+        For Each drow As SolvaRexDataSet.TransactionQueryRow In SolvaRex.TransactionQuery.Rows
             runbal = runbal + drow.Purchase - drow.Redeemed
             drow.Balance = runbal
         Next

@@ -9,7 +9,7 @@ Imports ClientSelection
 
 Namespace GiftCertificates2
 Public Class GiftCertificateForm
-    Private certDr As SolvaRexDataSet.CertRecordRow
+    Private certDr As SolvaRexDataSet.GiftCertsRow
     Private sDr As SolvaRexDataSet.ValroLixRow
     ''' <summary>
     ''' Indicates the default client to utilize for this form
@@ -40,9 +40,9 @@ Public Class GiftCertificateForm
             Me.Close()
         Else
             Dim ed As SolvaRexDataSet
-            Dim Edr As SolvaRexDataSet.CommissionRow
+            Dim Edr As SolvaRexDataSet.EmployeeRow
             ed = DatabaseHelper.FillPbDataSet("SELECT * FROM Service", "Service")
-            Dim dr As SolvaRexDataSet.CertificateRow2
+            Dim dr As SolvaRexDataSet.ServiceRow
             ' The blank Service row with ID 0 is added before the real services. mCertsChanged
             ' treats a SelectedValue of 0 as "no service chosen".
             dr = mCerts.Service.NewServiceRow
@@ -62,7 +62,7 @@ Public Class GiftCertificateForm
             mCerts.Merge(ed.Employee)
             dbadapter = DatabaseHelper.CreateAdapterWithAllCommands("SELECT Cert_ID, Emp_ID, Client_ID, CardNumber, Notes, CreateDate, ExpirationDate,   OrigAmount, PrePaid, Service_ID, Qty, Rate FROM GiftCerts")
             dbadapter.Fill(mCerts, "GiftCerts")
-            Dim pdr As SolvaRexDataSet.CertificateRow
+            Dim pdr As SolvaRexDataSet.ClientRow
             ' Client_ID -1 marks the blank client row. The FullName loop below keeps its name
             ' empty.
             pdr = mCerts.Client.NewClientRow
@@ -78,7 +78,7 @@ Public Class GiftCertificateForm
             mCerts.Merge(clientds.Client)
             ' Null names become "" so the join never meets a null. For example, Lname "Smith" and
             ' Fname "Ann" give "Smith, Ann".
-            For Each r As SolvaRexDataSet.CertificateRow In mCerts.Client.Rows
+            For Each r As SolvaRexDataSet.ClientRow In mCerts.Client.Rows
                 If r.IsLnameNull Then r.Lname = ""
                 If r.IsFnameNull Then r.Fname = ""
                 If r.Client_ID = -1 Then

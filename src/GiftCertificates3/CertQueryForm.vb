@@ -43,7 +43,7 @@ Public Class CertQueryForm
         ' Rows with a Service_ID get its service description. An empty lookup result becomes
         ' "No Description Available", and that exact text later decides ShowPrePaidQty, so both
         ' places must change together.
-        For Each rr As Global.SolvaRex.SolvaRexDataSet.CertificateDataRow In Me.SolvaRex.CertQuery.Rows
+        For Each rr As Global.SolvaRex.SolvaRexDataSet.CertQueryRow In Me.SolvaRex.CertQuery.Rows
             If Not rr.IsNull("Service_ID") Then
                 rr.Description = Utilities.AppointmentUtilities.GetServiceDescription(rr.Service_ID, 0)
                 If rr.Description.Trim.Length = 0 Then rr.Description = "No Description Available"
@@ -56,7 +56,7 @@ Public Class CertQueryForm
         ' it is only called right after a Fill.
         For Each rt As Global.SolvaRex.SolvaRexDataSet.ValroLixRow In nt.Transactions.Rows
             ' Select matches on CertID. When no row matches, the transaction is skipped.
-            Dim rows As Global.SolvaRex.SolvaRexDataSet.CertificateDataRow() = CType(SolvaRex.CertQuery.Select("CertID=" & rt.CertID), Global.SolvaRex.SolvaRexDataSet.CertificateDataRow())
+            Dim rows As Global.SolvaRex.SolvaRexDataSet.CertQueryRow() = CType(SolvaRex.CertQuery.Select("CertID=" & rt.CertID), Global.SolvaRex.SolvaRexDataSet.CertQueryRow())
             If rows.Length > 0 Then
                 rows(0).OrigAmount += rt.Amount
                 rows(0).Redeemed += rt.Amount
@@ -102,7 +102,7 @@ Public Class CertQueryForm
     Private Sub RecalcBalances()
         Dim rreid As Integer = 0
         Dim lastAmount As Double = 0
-        For Each RR As Global.SolvaRex.SolvaRexDataSet.CertificateDataRow In Me.SolvaRex.CertQuery.Rows
+        For Each RR As Global.SolvaRex.SolvaRexDataSet.CertQueryRow In Me.SolvaRex.CertQuery.Rows
             ' Balances run per CertID, so rows of one certificate must be consecutive. A new
             ' CertID restarts from its OrigAmount. For example, OrigAmount 100 with amounts -30
             ' and -20 gives balances 70 and 50.

@@ -200,7 +200,7 @@ Partial Public Class CertificateLookupForm
         ' balances 50, 30 and 20.
         Dim bal As Double = 0
         Dim np As Integer = _prepaidRemaining
-        For Each rw As Global.SolvaRex.SolvaRexDataSet.LookupRow In da.SolvaRex.TransactionQuery.Rows
+        For Each rw As Global.SolvaRex.SolvaRexDataSet.TransactionQueryRow In da.SolvaRex.TransactionQuery.Rows
             bal = bal + rw.Purchase - rw.Redeemed
             rw.Balance = bal
             ' Rows with a nonzero Redeemed add no prepaid quantity. Otherwise the count falls by

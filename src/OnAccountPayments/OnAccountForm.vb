@@ -32,7 +32,7 @@ Partial Public Class OnAccountForm
     Private Sub AddnewClient_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        Dim newRow As Global.SolvaRex.SolvaRexDataSet.CertificateRow = SolvaRex.Client.NewClientRow
+        Dim newRow As Global.SolvaRex.SolvaRexDataSet.ClientRow = SolvaRex.Client.NewClientRow
         newRow.Client_ID = 0
         newRow.FullName = "New Client"
         SolvaRex.Client.AddClientRow(newRow)
@@ -49,12 +49,12 @@ Partial Public Class OnAccountForm
         srv.Client.Clear()
         srv.Merge(DataAccess.DatabaseHelper.FillPbDataSet("Select * from Client Where Active <> 0 Order by LName", "Client"))
 
-        For Each crow As Global.SolvaRex.SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each crow As Global.SolvaRex.SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             If crow.Client_ID > 0 Then
                 ' A client that has no match in srv is shown with a balance of 0.
-                Dim foundrow As Global.SolvaRex.SolvaRexDataSet.CertificateRow() = srv.Client.Select("Client_ID=" & CStr(crow.Client_ID))
+                Dim foundrow As Global.SolvaRex.SolvaRexDataSet.ClientRow() = srv.Client.Select("Client_ID=" & CStr(crow.Client_ID))
                 If foundrow.Length > 0 Then
-                    Dim fnd As Global.SolvaRex.SolvaRexDataSet.CertificateRow = foundrow(0)
+                    Dim fnd As Global.SolvaRex.SolvaRexDataSet.ClientRow = foundrow(0)
                     mbal = fnd.TotalService
                 Else
                     mbal = 0
@@ -101,7 +101,7 @@ Partial Public Class OnAccountForm
     End Sub
     Private Sub refreshbalance()
 
-        Dim carr As Global.SolvaRex.SolvaRexDataSet.CertificateRow22()
+        Dim carr As Global.SolvaRex.SolvaRexDataSet.OnAccountRow()
         ' Rows are loaded newest first for the grid, but the running balance has to build oldest
         ' first. For example, amounts -50 then +20 give balances -50 and -30, and the label shows
         ' -30 in red.
@@ -109,7 +109,7 @@ Partial Public Class OnAccountForm
         Dim acal As Double
         acal = 0
 
-        For Each crow As Global.SolvaRex.SolvaRexDataSet.CertificateRow22 In carr
+        For Each crow As Global.SolvaRex.SolvaRexDataSet.OnAccountRow In carr
 
             acal = acal + Convert.ToDouble(crow.Amount)
 
@@ -161,7 +161,7 @@ Partial Public Class OnAccountForm
 
     End Sub
     Private Sub buildaccount()
-        For Each crow As Global.SolvaRex.SolvaRexDataSet.CertificateRow22 In SolvaRex.OnAccount.Rows
+        For Each crow As Global.SolvaRex.SolvaRexDataSet.OnAccountRow In SolvaRex.OnAccount.Rows
 
             ' Voided rows get TxnType -1 and a "VOIDED:" prefix in memory only. Every caller
             ' clears and reloads OnAccount first, so the prefix is added once per load.
@@ -186,7 +186,7 @@ Partial Public Class OnAccountForm
             Dim der As New Global.SolvaRex.SolvaRexDataSet
             txnadapter.Fill(der, "SELECT * FROM Txn")
 
-            Dim newrw As Global.SolvaRex.SolvaRexDataSet.CertRow3 = der.Txn.NewTxnRow
+            Dim newrw As Global.SolvaRex.SolvaRexDataSet.TxnRow = der.Txn.NewTxnRow
             newrw.Client_ID = _clientId
             newrw.TxnDate = Now
             newrw.Amount = dinvoice.Cash
@@ -228,7 +228,7 @@ Partial Public Class OnAccountForm
             Dim cmdKBNO As New OleDb.OleDbCommandBuilder(selKBNO)
             selKBNO.Fill(der, "OnAccount")
 
-            Dim newrwNO As Global.SolvaRex.SolvaRexDataSet.CertificateRow22 = der.OnAccount.NewOnAccountRow
+            Dim newrwNO As Global.SolvaRex.SolvaRexDataSet.OnAccountRow = der.OnAccount.NewOnAccountRow
 
             newrwNO.TxnDate = Now
             newrwNO.TxnID = newrw.TxnID
@@ -335,7 +335,7 @@ Partial Public Class OnAccountForm
 
         Dim txnType As Integer
         Dim intxid As Integer
-        Dim rettx As Global.SolvaRex.SolvaRexDataSet.AmountRow
+        Dim rettx As Global.SolvaRex.SolvaRexDataSet.CashDrawerRow
         Dim txnId As Integer
 
         txnType = OnAccountBindingSource.Current("TxnType")

@@ -138,7 +138,7 @@ Public Class OptionsForm
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim cs1 As New SolvaRex.SolvaRexDataSet
-        Dim serviceRow As SolvaRex.SolvaRexDataSet.CertificateRow2
+        Dim serviceRow As SolvaRex.SolvaRexDataSet.ServiceRow
         Dim outText As String
         Dim count As Integer
         Dim s As StreamWriter
@@ -217,7 +217,7 @@ Public Class OptionsForm
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Dim cs As New SolvaRex.SolvaRexDataSet
-        Dim service1 As SolvaRex.SolvaRexDataSet.CertificateRow2
+        Dim service1 As SolvaRex.SolvaRexDataSet.ServiceRow
         Dim outText As String
         Dim count As Integer
         Dim s As StreamWriter
@@ -277,7 +277,7 @@ Public Class OptionsForm
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim cs As New SolvaRex.SolvaRexDataSet
-        Dim employee As SolvaRex.SolvaRexDataSet.CommissionRow
+        Dim employee As SolvaRex.SolvaRexDataSet.EmployeeRow
         Dim outText As String
         Dim s As StreamWriter
 

@@ -14,7 +14,7 @@ Public Class PasswordForm
     Private failedAttempts As Integer = 0
     Private Function ValidatePin(pin As String) As Object
 
-        Dim matchRows As SolvaRex.SolvaRexDataSet.CommissionRow()
+        Dim matchRows As SolvaRex.SolvaRexDataSet.EmployeeRow()
         Dim isValid = False
         ' Cleared first so a failed check leaves PendingCount at 0.
         Session.AppState.PendingCount = 0

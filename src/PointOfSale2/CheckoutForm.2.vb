@@ -44,7 +44,7 @@ Partial Public Class CheckoutForm
             PrePaidsAdapter.Fill(SolvaRex)
             ' Null costs are set to 0 because reading a null typed column throws, and the cost is
             ' read when a service line is added.
-            For Each o As SolvaRexDataSet.CertificateRow2 In SolvaRex.Service.Rows
+            For Each o As SolvaRexDataSet.ServiceRow In SolvaRex.Service.Rows
                 If o.IscostNull() Then
                     o.cost = 0
                 End If
@@ -53,7 +53,7 @@ Partial Public Class CheckoutForm
             ItemAdapter1.SelectCommand.CommandText = ResourceStrings.GetString(478582)
             ItemAdapter1.Fill(SolvaRex)
             ' Retail rows get the same null-cost default as services.
-            For Each o As SolvaRexDataSet.CertRow In SolvaRex.Retail.Rows
+            For Each o As SolvaRexDataSet.RetailRow In SolvaRex.Retail.Rows
                 If o.IsCostNull() Then
                     o.Cost = 0
                 End If
@@ -65,7 +65,7 @@ Partial Public Class CheckoutForm
                 EmpAdapter.SelectCommand.CommandText = ResourceStrings.GetString(479124)
                 ' Outside trial mode, an employee row with Emp_ID 0 is added before staff are
                 ' loaded, so id 0 has an entry in the list.
-                Dim rw As SolvaRexDataSet.CommissionRow = SolvaRex.Employee.NewEmployeeRow()
+                Dim rw As SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.NewEmployeeRow()
                 rw.Emp_ID = 0
                 SolvaRex.Employee.AddEmployeeRow(rw)
             End If
@@ -188,7 +188,7 @@ Partial Public Class CheckoutForm
                 PosTab.Initialize()
                 If LineItems IsNot Nothing And Not _isLoadedFromParent Then
                     PosTab.IsFromInitialLoad = True
-                    Dim d As SolvaRexDataSet.SchemaRow
+                    Dim d As SolvaRexDataSet.ApptRow
                     For Each d In LineItems
                         ' A null PackagePart_ID is set to 0 first, because the typed comparison
                         ' below would throw on a null column.
@@ -202,11 +202,11 @@ Partial Public Class CheckoutForm
                         If d.Service_ID = JustAdded And d.PackagePart_ID <> 0 Then
                             '''''''''''''''''''''''do nothing
                         Else
-                            Dim rowsObj As SolvaRexDataSet.CommissionRow() = SolvaRex.Employee.Select(ResourceStrings.GetString(64900) & d.Emp_ID)
+                            Dim rowsObj As SolvaRexDataSet.EmployeeRow() = SolvaRex.Employee.Select(ResourceStrings.GetString(64900) & d.Emp_ID)
                             If rowsObj.Length > 0 Then
                                 EmployeeComboBox.SelectedIndex = EmployeeComboBox.FindStringExact(rowsObj(0).Name)
                             End If
-                            Dim rows As SolvaRexDataSet.CertificateRow2() = SolvaRex.Service.Select(ResourceStrings.GetString(23652) & d.Service_ID)
+                            Dim rows As SolvaRexDataSet.ServiceRow() = SolvaRex.Service.Select(ResourceStrings.GetString(23652) & d.Service_ID)
                             If rows.Length > 0 Then
                                 ' Lines from LineItems are priced by GetServicePrice for the
                                 ' line's employee and service. A single ServiceId further down
@@ -220,7 +220,7 @@ Partial Public Class CheckoutForm
                     Next
                 Else
                     If EmployeeId > 0 Then
-                        Dim rowsObj As SolvaRexDataSet.CommissionRow() = SolvaRex.Employee.Select(ResourceStrings.GetString(64900) & EmployeeId)
+                        Dim rowsObj As SolvaRexDataSet.EmployeeRow() = SolvaRex.Employee.Select(ResourceStrings.GetString(64900) & EmployeeId)
                         If rowsObj.Length > 0 Then
                             EmployeeComboBox.SelectedIndex = EmployeeComboBox.FindStringExact(rowsObj(0).Name)
                             PosTab.SetCurrentEmp(EmployeeComboBox.SelectedValue)
@@ -228,7 +228,7 @@ Partial Public Class CheckoutForm
                     End If
 
                     If ServiceId > 0 Then
-                        Dim rows As SolvaRexDataSet.CertificateRow2() = SolvaRex.Service.Select(ResourceStrings.GetString(23652) & ServiceId)
+                        Dim rows As SolvaRexDataSet.ServiceRow() = SolvaRex.Service.Select(ResourceStrings.GetString(23652) & ServiceId)
                         If rows.Length > 0 Then
                             AddTxnLine(0, rows(0).Service_ID, 1, rows(0).cost, Nothing, Nothing)
                         End If
@@ -483,7 +483,7 @@ Partial Public Class CheckoutForm
             Dim Amount As Decimal = 0
             Dim PackageDiscount As Decimal = 0
             Dim tax1 As Decimal = 0
-            Dim empRows As SolvaRexDataSet.CommissionRow() = Nothing
+            Dim empRows As SolvaRexDataSet.EmployeeRow() = Nothing
             For Each rw As SolvaRexDataSet.TransactionLineRow In SolvaRex.TxnLine
                 If rw.RowState <> DataRowState.Deleted Then
                     Amount += rw.Amount
@@ -551,12 +551,12 @@ Partial Public Class CheckoutForm
             End If
             ' Pre-paid sales and back-bar lines keyed to this line are deleted before the line
             ' itself, and then totals are rebuilt.
-            Dim PrePays() As SolvaRexDataSet.CertificateRow17 = SolvaRex.PrePaySales.Select(ResourceStrings.GetString(480094) & dr.Item(ResourceStrings.GetString(480118)).ToString)
-            For Each p As SolvaRexDataSet.CertificateRow17 In PrePays
+            Dim PrePays() As SolvaRexDataSet.PrePaySalesRow = SolvaRex.PrePaySales.Select(ResourceStrings.GetString(480094) & dr.Item(ResourceStrings.GetString(480118)).ToString)
+            For Each p As SolvaRexDataSet.PrePaySalesRow In PrePays
                 p.Delete()
             Next
-            Dim pp() As SolvaRexDataSet.CertificateRow18 = SolvaRex.BackBarTxnLine.Select(ResourceStrings.GetString(480094) & dr.Item(ResourceStrings.GetString(480118)).ToString)
-            For Each p As SolvaRexDataSet.CertificateRow18 In pp
+            Dim pp() As SolvaRexDataSet.BackBarTxnLineRow = SolvaRex.BackBarTxnLine.Select(ResourceStrings.GetString(480094) & dr.Item(ResourceStrings.GetString(480118)).ToString)
+            For Each p As SolvaRexDataSet.BackBarTxnLineRow In pp
                 p.Delete()
             Next
             dr.Delete()
@@ -587,8 +587,8 @@ Partial Public Class CheckoutForm
             Exit Function
         End If
         Dim ReturnAmount As Decimal = cost
-        Dim oleclientcert As SolvaRexDataSet.CertificateDataRow() = CurrentClient.CertQuery.Select(ResourceStrings.GetString(35502) & Service_ID)
-        For Each olec As SolvaRexDataSet.CertificateDataRow In oleclientcert
+        Dim oleclientcert As SolvaRexDataSet.CertQueryRow() = CurrentClient.CertQuery.Select(ResourceStrings.GetString(35502) & Service_ID)
+        For Each olec As SolvaRexDataSet.CertQueryRow In oleclientcert
             ' A certificate still counts on its expiration day. Only those that expired yesterday
             ' or earlier are skipped.
             If olec.ExpirationDate <= Today.AddDays(-1) Then

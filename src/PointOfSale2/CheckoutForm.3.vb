@@ -15,17 +15,17 @@ Namespace PointOfSale2
         ''' 5 prepaid. Type 2 adds nothing. Types 4 and 5 require PackageSale_Row. Totals are
         ''' recalculated whatever the outcome, including a cancelled gift-certificate dialog.
         ''' </summary>
-        Private Sub AddTxnLine(itemtype As Integer, itemID As Integer, qty As Integer, rate As Decimal, PackageSale_Row As SolvaRexDataSet.CertificateRow17, Optional cogs2 As AppointmentUtilities.Tally() = Nothing)
-            Dim NewServices() As SolvaRexDataSet.CertificateRow2
-            Dim NewRetail() As SolvaRexDataSet.CertRow
+        Private Sub AddTxnLine(itemtype As Integer, itemID As Integer, qty As Integer, rate As Decimal, PackageSale_Row As SolvaRexDataSet.PrePaySalesRow, Optional cogs2 As AppointmentUtilities.Tally() = Nothing)
+            Dim NewServices() As SolvaRexDataSet.ServiceRow
+            Dim NewRetail() As SolvaRexDataSet.RetailRow
             Dim NewAddRow As SolvaRexDataSet.TransactionLineRow
-            Dim NewPackageSale_Row As SolvaRexDataSet.CertificateRow17
-            Dim NewPackageSale_Rows() As SolvaRexDataSet.CertificateRow17
-            Dim NewPrePay_Row As SolvaRexDataSet.CertificateRow17
-            Dim NewPrePay_Rows() As SolvaRexDataSet.CertificateRow17
+            Dim NewPackageSale_Row As SolvaRexDataSet.PrePaySalesRow
+            Dim NewPackageSale_Rows() As SolvaRexDataSet.PrePaySalesRow
+            Dim NewPrePay_Row As SolvaRexDataSet.PrePaySalesRow
+            Dim NewPrePay_Rows() As SolvaRexDataSet.PrePaySalesRow
             Dim ClientCard_Form As GiftCertificates4.CertificateLookupForm
             Dim TaxRate As Decimal
-            Dim NewPrePaySale_Row As SolvaRexDataSet.CertificateRow17
+            Dim NewPrePaySale_Row As SolvaRexDataSet.PrePaySalesRow
             Dim Column1 As DataColumn
 
             Select Case itemtype
@@ -33,7 +33,7 @@ Namespace PointOfSale2
                     'service
                     NewServices = SolvaRex.Service.Select("Service_ID = " & itemID)
                     If NewServices.Length > 0 Then
-                        Dim NewService As SolvaRexDataSet.CertificateRow2
+                        Dim NewService As SolvaRexDataSet.ServiceRow
                         NewService = NewServices(0)
                         NewAddRow = SolvaRex.TxnLine.NewTxnLineRow
                         NewAddRow.ItemType = itemtype
@@ -78,7 +78,7 @@ Namespace PointOfSale2
                         ' in WholesaleCost, and Visits in Qty.
                         If cogs2 IsNot Nothing Then
                             For Each TallyItem As AppointmentUtilities.Tally In cogs2
-                                Dim BackBarRow As SolvaRexDataSet.CertificateRow18 = SolvaRex.BackBarTxnLine.NewBackBarTxnLineRow
+                                Dim BackBarRow As SolvaRexDataSet.BackBarTxnLineRow = SolvaRex.BackBarTxnLine.NewBackBarTxnLineRow
                                 BackBarRow.TxnLineID = NewAddRow.TxnLineID
                                 BackBarRow.Emp_ID = NewAddRow.EmployeeId
                                 BackBarRow.Retail_ID = TallyItem.Quantity
@@ -100,7 +100,7 @@ Namespace PointOfSale2
                     'retail
                     NewRetail = SolvaRex.Retail.Select("Retail_ID = " & itemID)
                     If NewRetail.Length > 0 Then
-                        Dim NewRetail2 As SolvaRexDataSet.CertRow
+                        Dim NewRetail2 As SolvaRexDataSet.RetailRow
                         NewRetail2 = NewRetail(0)
                         NewAddRow = SolvaRex.TxnLine.NewTxnLineRow
                         NewAddRow.ItemType = itemtype
@@ -338,7 +338,7 @@ Namespace PointOfSale2
             Next
 
             If Returningitems_Bool = False Then
-                For Each BackbarRow1 As SolvaRexDataSet.CertificateRow18 In SolvaRex.BackBarTxnLine
+                For Each BackbarRow1 As SolvaRexDataSet.BackBarTxnLineRow In SolvaRex.BackBarTxnLine
                     AppointmentUtilities.ApplyPayment(CStr(BackbarRow1.Retail_ID), BackbarRow1.Qty, True)
                 Next
             Else
@@ -353,7 +353,7 @@ Namespace PointOfSale2
         ''' </summary>
         Public Sub ApplyTxnIdToPrePays(txid As Integer)
 
-            Dim PrePaySale_Row1 As SolvaRexDataSet.CertificateRow17
+            Dim PrePaySale_Row1 As SolvaRexDataSet.PrePaySalesRow
 
 
             If SolvaRex.PrePaySales.Rows.Count > 0 Then
@@ -429,7 +429,7 @@ Namespace PointOfSale2
             Dim SalesClearForm As InputPrompts.TextInputDialog
 
             Dim Itemrow As SolvaRexDataSet.TransactionLineRow
-            Dim ClientRow1 As SolvaRexDataSet.CertificateRow
+            Dim ClientRow1 As SolvaRexDataSet.ClientRow
 
             Dim GiftCertificateBalanceForm1 As Tender.TenderDialog
 
@@ -884,7 +884,7 @@ Namespace PointOfSale2
             PosSaleDataSet = TxnPos.Copy
             Dim DiscountRowAmount As Decimal
             Dim NewTxnLine2 As SolvaRexDataSet.TransactionLineRow
-            Dim tn As SolvaRexDataSet.CertRow3
+            Dim tn As SolvaRexDataSet.TxnRow
             Dim itemrow1 As SolvaRexDataSet.TransactionLineRow
 
             tn = PosSaleDataSet.Txn.Rows(0)

@@ -63,7 +63,7 @@ Partial Public Class CheckoutForm
             ReceiptReport.DataSource.Recordset = DSReceipt.Txn
             line1 = ""
             line2 = ""
-            BuildPaymentLines(CType(DSReceipt.Txn.Rows(0), SolvaRexDataSet.CertRow3), line1, line2)
+            BuildPaymentLines(CType(DSReceipt.Txn.Rows(0), SolvaRexDataSet.TxnRow), line1, line2)
 
             SetSignaturePicture(AppState.IsWrapped, AppState.Filter, AppState.Zoom, AppState.Page, ReceiptReport)
 
@@ -106,7 +106,7 @@ Partial Public Class CheckoutForm
 
                 DSReceipt.Merge(CType(AppointmentUtilities.LoadSaleDetails(CInt(Client_IDTextBox.Text), False), DataTable))
                 If DSReceipt.ApptEmail.Rows.Count = 0 Then
-                    Dim ApptEmail As SolvaRexDataSet.CertificateRow7 = DSReceipt.ApptEmail.NewApptEmailRow
+                    Dim ApptEmail As SolvaRexDataSet.ApptEmailRow = DSReceipt.ApptEmail.NewApptEmailRow
                     DSReceipt.ApptEmail.AddApptEmailRow(ApptEmail)
                 End If
                 ReceiptReport.Fields(at.ResourceStrings.GetString(481840)).Subreport.DataSource.Recordset = DSReceipt.ApptEmail
@@ -244,7 +244,7 @@ Partial Public Class CheckoutForm
     ''' <summary>
     ''' This appends to whatever text the caller passes in, and the callers pass in empty strings.
     ''' </summary>
-    Public Sub BuildPaymentLines(row As SolvaRexDataSet.CertRow3, ByRef line1 As String, ByRef line2 As String)
+    Public Sub BuildPaymentLines(row As SolvaRexDataSet.TxnRow, ByRef line1 As String, ByRef line2 As String)
         If Not at.ResourceStrings.GetFlag(3440) Then
             ' Positive amounts are all listed first and negative amounts after them, so money
             ' given back appears at the end of both lines. Null and zero amounts add nothing, and
@@ -443,7 +443,7 @@ Partial Public Class CheckoutForm
                 Progress.Fields(at.ResourceStrings.GetString(482996)).Visible = True
             End If
             SetSignaturePicture(AppState.IsWrapped, AppState.Filter, AppState.Zoom, AppState.Page, Progress)
-            BuildPaymentLines(CType(DSReceipt.Txn.Rows(0), SolvaRexDataSet.CertRow3), line1, line2)
+            BuildPaymentLines(CType(DSReceipt.Txn.Rows(0), SolvaRexDataSet.TxnRow), line1, line2)
 
             Progress.Fields(at.ResourceStrings.GetString(481706)).Text = line1
             Progress.Fields(at.ResourceStrings.GetString(481722)).Text = line2
@@ -471,7 +471,7 @@ Partial Public Class CheckoutForm
                 ' A blank row is added so that Rows(0) below exists. A blank row takes the
                 ' null-date branch.
                 If DSReceipt.ApptEmail.Rows.Count = 0 Then
-                    Dim ApptEmail As SolvaRexDataSet.CertificateRow7 = DSReceipt.ApptEmail.NewApptEmailRow
+                    Dim ApptEmail As SolvaRexDataSet.ApptEmailRow = DSReceipt.ApptEmail.NewApptEmailRow
                     DSReceipt.ApptEmail.AddApptEmailRow(ApptEmail)
                 End If
 

@@ -542,7 +542,7 @@ Partial Public Class CheckoutForm
 
     Private Sub ShowPaymentDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTips.Click
         Dim TipEntry As New TenderForm
-        Dim trnline As SolvaRexDataSet.CertRow3 = Nothing
+        Dim trnline As SolvaRexDataSet.TxnRow = Nothing
 
         TipEntry._transactionId = LastInsertedId
         ' Comparing formatted short dates ignores the time of day. Tip amounts are only editable

@@ -66,7 +66,7 @@ Partial Public Class CheckoutForm
             LoyaltyApplied = True
         Else
             If Utilities.AppointmentUtilities.GetFirstClientId <> ClientId Then
-                Dim dd() As SolvaRexDataSet.CertificateRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & ClientId)
+                Dim dd() As SolvaRexDataSet.ClientRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & ClientId)
                 If dd.Length > 0 Then
                     ' A client with no loyalty code is never prompted, and LoyaltyApplied stays False.
                     If Not dd(0).IsLoyaltyNull() Then

@@ -885,7 +885,7 @@ Partial Public Class CheckoutForm
     Public LoyaltyApplied As Boolean
     Public EmployeeId As Integer
     Public ServiceId As Integer
-    Public LineItems As SolvaRexDataSet.SchemaRow()
+    Public LineItems As SolvaRexDataSet.ApptRow()
     Public ClientRefresher As ClientForm
     Private ReceiptLineHeight As Integer
     Private _pendingCertId As Integer

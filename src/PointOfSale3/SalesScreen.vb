@@ -29,7 +29,7 @@ Public Class SalesScreen
     Dim LbChooseMode As Boolean
     Dim LastLbChooseMouseDate As Date
 
-    Public _selectedSupplier As SolvaRex.SolvaRexDataSet.CertificateRow17
+    Public _selectedSupplier As SolvaRex.SolvaRexDataSet.PrePaySalesRow
     Public _mainForm As PointOfSale2.CheckoutForm
     Private xdata As New SolvaRex.SolvaRexDataSet
     Friend _selectedLots() As Utilities.AppointmentUtilities.Tally
@@ -90,11 +90,11 @@ Public Class SalesScreen
         SolvaRex1.Merge(xdata.Service)
 
         With Utilities.AppointmentUtilities.ClearZeroServicePrices(empid)
-            For Each r As SolvaRex.SolvaRexDataSet.AnyContentRow2 In .EmpServicePriceLevel.Rows
+            For Each r As SolvaRex.SolvaRexDataSet.EmpServicePriceLevelRow In .EmpServicePriceLevel.Rows
                 ' Deleted rows can't be read, so they are skipped.
                 If r.RowState <> DataRowState.Deleted Then
 
-                    For Each q As SolvaRex.SolvaRexDataSet.CertificateRow2 In SolvaRex1.Service.Select("Service_ID=" & r.Service_ID)
+                    For Each q As SolvaRex.SolvaRexDataSet.ServiceRow In SolvaRex1.Service.Select("Service_ID=" & r.Service_ID)
                         q.cost = r.Amount
                     Next
                 End If
@@ -231,7 +231,7 @@ Public Class SalesScreen
     End Sub
     Private Sub SNSearch_KeyDown(sender As Object, e As KeyEventArgs) Handles SNSearch.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Dim psc() As SolvaRex.SolvaRexDataSet.CertificateRow2
+            Dim psc() As SolvaRex.SolvaRexDataSet.ServiceRow
             psc = SolvaRex1.Service.Select("Service_Number = '" & SNSearch.Text.Replace("'", "''") & "'")
             If psc.Length > 0 Then
                 CloseList()
@@ -253,7 +253,7 @@ Public Class SalesScreen
 
     Private Sub RetailSNSearch_KeyDown(sender As Object, e As KeyEventArgs) Handles PNSearch.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Dim psc() As SolvaRex.SolvaRexDataSet.CertRow
+            Dim psc() As SolvaRex.SolvaRexDataSet.RetailRow
             psc = SolvaRex1.Retail.Select("Part_Number = '" & PNSearch.Text.Replace("'", "''") & "'")
             If psc.Length > 0 Then
 
@@ -286,7 +286,7 @@ Public Class SalesScreen
             Me.ServiceC1FlexGrid.Sort(SortFlags.Ascending, Me.ServiceC1FlexGrid.Cols("Service_Number").Index)
         End If
 
-        Dim psc() As SolvaRex.SolvaRexDataSet.CertificateRow2
+        Dim psc() As SolvaRex.SolvaRexDataSet.ServiceRow
         ' The search is a prefix match, and only single quotes are escaped. Empty text matches
         ' every row, so the first service by number is selected.
         psc = SolvaRex1.Service.Select("Service_Number LIKE '" & SNSearch.Text.Replace("'", "''") & "%'", "Service_Number")
@@ -325,7 +325,7 @@ Public Class SalesScreen
             Me.ServiceC1FlexGrid.Sort(SortFlags.Ascending, Me.ServiceC1FlexGrid.Cols("Description").Index)
         End If
 
-        Dim psc() As SolvaRex.SolvaRexDataSet.CertificateRow2
+        Dim psc() As SolvaRex.SolvaRexDataSet.ServiceRow
         psc = SolvaRex1.Service.Select("Description LIKE '" & DescSearch.Text.Replace("'", "''") & "%'", "Description")
         If psc.Length > 0 Then
             'SelectionChanged event will call built_dialog list
@@ -372,7 +372,7 @@ Public Class SalesScreen
     Private Sub SelectServiceItem(fff As Integer, Optional qty As Integer = 1)
         _selectedItemId = Me.ServiceBindingSource.Current("Service_ID")
         _selectedKind = 0
-        Dim srl() As SolvaRex.SolvaRexDataSet.CertificateRow2
+        Dim srl() As SolvaRex.SolvaRexDataSet.ServiceRow
         srl = SolvaRex1.Service.Select("Service_ID = " & _selectedItemId)
         If srl(0).FIxedPriceFlag() Then srl(0).cost = 0
 
@@ -401,7 +401,7 @@ Public Class SalesScreen
                 CloseList()
                 _selectedItemId = Me.ServiceBindingSource.Current("Service_ID")
                 _selectedKind = 0
-                Dim srl() As SolvaRex.SolvaRexDataSet.CertificateRow2
+                Dim srl() As SolvaRex.SolvaRexDataSet.ServiceRow
                 srl = SolvaRex1.Service.Select("Service_ID = " & _selectedItemId)
                 If srl(0).FIxedPriceFlag() Then srl(0).cost = 0
 
@@ -479,7 +479,7 @@ Public Class SalesScreen
     Private Sub SelectRetailItem(fff As Integer, Optional qty As Integer = 1)
         _selectedItemId = Me.RetailBindingSource.Current("Retail_ID")
         _selectedKind = 1
-        Dim srl() As SolvaRex.SolvaRexDataSet.CertRow
+        Dim srl() As SolvaRex.SolvaRexDataSet.RetailRow
         srl = SolvaRex1.Retail.Select("Retail_ID = " & _selectedItemId)
         If srl(0).FIxedPriceFlag() Then srl(0).Cost = 0
 
@@ -506,7 +506,7 @@ Public Class SalesScreen
 
                 _selectedItemId = Me.RetailBindingSource.Current("Retail_ID")
                 _selectedKind = 1
-                Dim srl() As SolvaRex.SolvaRexDataSet.CertRow
+                Dim srl() As SolvaRex.SolvaRexDataSet.RetailRow
                 srl = SolvaRex1.Retail.Select("Retail_ID = " & _selectedItemId)
                 If srl(0).FIxedPriceFlag() Then srl(0).Cost = 0
 
@@ -525,7 +525,7 @@ Public Class SalesScreen
 
             Me.RetailC1FlexGrid.Sort(SortFlags.Ascending, Me.RetailC1FlexGrid.Cols("Part_Number").Index)
         End If
-        Dim psc() As SolvaRex.SolvaRexDataSet.CertRow
+        Dim psc() As SolvaRex.SolvaRexDataSet.RetailRow
         psc = SolvaRex1.Retail.Select("Part_Number LIKE '" & PNSearch.Text.Replace("'", "''") & "%'", "Part_Number")
         If psc.Length > 0 Then
 
@@ -560,7 +560,7 @@ Public Class SalesScreen
             Me.RetailC1FlexGrid.Sort(SortFlags.Ascending, Me.RetailC1FlexGrid.Cols("Description").Index)
         End If
 
-        Dim psc() As SolvaRex.SolvaRexDataSet.CertRow
+        Dim psc() As SolvaRex.SolvaRexDataSet.RetailRow
         psc = SolvaRex1.Retail.Select("Description LIKE '" & RetailDescSearch.Text.Replace("'", "''") & "%'", "Description")
         If psc.Length > 0 Then
             'SelectionChanged event will call built_dialog list
@@ -808,7 +808,7 @@ PrePaidsTab.MouseMove, GiftCardTab.MouseMove
         If Session.AppState.Tier > 2 Then
             Dim f = New PrePayment.PrePayEntryForm()
             If f.ShowDialog() = DialogResult.OK Then
-                Dim entries(0) As SolvaRex.SolvaRexDataSet.EntryRow4
+                Dim entries(0) As SolvaRex.SolvaRexDataSet.PrePayTransactionsRow
                 entries(0) = f._receipt
                 ' The receipt is saved directly. Nothing is added to the current sale and
                 ' ItemAdded is not raised.
@@ -839,7 +839,7 @@ PrePaidsTab.MouseMove, GiftCardTab.MouseMove
                 _mainForm.AcceptButton = _mainForm.btnsave
             Else
 
-                Dim psc() As SolvaRex.SolvaRexDataSet.CertRow
+                Dim psc() As SolvaRex.SolvaRexDataSet.RetailRow
                 psc = SolvaRex1.Retail.Select("Part_Number = '" & ScanTextBox.Text.Replace("'", "''") & "'")
                 ScanTextBox.Text = ""
                 If psc.Length > 0 Then

@@ -72,7 +72,7 @@ Module DataMaintenance
       Dim data As SolvaRex.SolvaRexDataSet
       data = DataAccess.DatabaseHelper.FillPbDataSet(Localization.ResourceStrings.GetString(199284), Localization.ResourceStrings.GetString(38604))
 
-      For Each retailRow As SolvaRex.SolvaRexDataSet.CertRow In data.Retail.Rows
+      For Each retailRow As SolvaRex.SolvaRexDataSet.RetailRow In data.Retail.Rows
 
          DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.GetString(199592) & retailRow.Vendor.Replace(Localization.ResourceStrings.GetString(26240), Localization.ResourceStrings.GetString(27406)) & Localization.ResourceStrings.GetString(199648) & retailRow.Retail_ID)
 
@@ -471,8 +471,8 @@ Module DataMaintenance
       Dim scratchData As SolvaRex.SolvaRexDataSet
       Dim txnData As SolvaRex.SolvaRexDataSet
       Dim sql As String
-      Dim tokenRow As SolvaRex.SolvaRexDataSet.CertChangeRow
-      Dim txnRow As SolvaRex.SolvaRexDataSet.CertRow3
+      Dim tokenRow As SolvaRex.SolvaRexDataSet.TokensRow
+      Dim txnRow As SolvaRex.SolvaRexDataSet.TxnRow
 
       txnData = New SolvaRex.SolvaRexDataSet()
       sql = Localization.ResourceStrings.GetString(208886)
@@ -516,9 +516,9 @@ Module DataMaintenance
 
          retailData = New SolvaRex.SolvaRexDataSet()
          adapter.Fill(retailData, Localization.ResourceStrings.GetString(38604))
-         Dim vendorRows() As SolvaRex.SolvaRexDataSet.CertificateRow15
+         Dim vendorRows() As SolvaRex.SolvaRexDataSet.VendorRow
 
-         For Each retailRow As SolvaRex.SolvaRexDataSet.CertRow In retailData.Retail.Rows
+         For Each retailRow As SolvaRex.SolvaRexDataSet.RetailRow In retailData.Retail.Rows
             ' Replacing a null vendor with an empty string changes the row, so Update writes an
             ' empty string where the column was null.
             If retailRow.IsVendorNull() Then retailRow.Vendor = ""
@@ -570,7 +570,7 @@ Module DataMaintenance
          ' The table name must be that of the typed Client table, or no rows are reformatted.
          adapter.Fill(clientData, Localization.ResourceStrings.GetString(782))
 
-         Dim clientRow As SolvaRex.SolvaRexDataSet.CertificateRow
+         Dim clientRow As SolvaRex.SolvaRexDataSet.ClientRow
 
          For Each clientRow In clientData.Client.Rows
 
@@ -616,7 +616,7 @@ Module DataMaintenance
       If prefsData.PrinterPrefs.Rows.Count > 0 Then
          ' There should just be one row in the printerPrefs table.
 
-         Dim prefs As SolvaRex.SolvaRexDataSet.CertificateRow8 = prefsData.PrinterPrefs.Rows(0)
+         Dim prefs As SolvaRex.SolvaRexDataSet.PrinterPrefsRow = prefsData.PrinterPrefs.Rows(0)
 
          ' On success the file path is replaced with the fixed resource value 209312. If saving
          ' the image throws, logo printing is turned off and the path is cleared, so the settings
@@ -675,7 +675,7 @@ Module DataMaintenance
    ''' </summary>
    Private Sub CopyVendorsFromSettings()
       ' copy vendor info from the settings file to the database
-      Dim newVendor As SolvaRex.SolvaRexDataSet.CertificateRow15
+      Dim newVendor As SolvaRex.SolvaRexDataSet.VendorRow
       Dim adapter As OleDbDataAdapter
       Dim builder As OleDbCommandBuilder
 
@@ -695,7 +695,7 @@ Module DataMaintenance
 
          adapter.Fill(vendorData, Localization.ResourceStrings.GetString(61488))
 
-         For Each settingsVendor As SolvaRex.SolvaRexDataSet.CertificateRow15 In settingsData.Vendor.Rows
+         For Each settingsVendor As SolvaRex.SolvaRexDataSet.VendorRow In settingsData.Vendor.Rows
             If settingsVendor.IsNameNull() = False Then
                ' Blank or whitespace-only names are skipped. Address is set to empty so the new
                ' row holds no null there.
@@ -804,7 +804,7 @@ Module DataMaintenance
       Dim certData As SolvaRex.SolvaRexDataSet
       certData = DataAccess.DatabaseHelper.FillPbDataSet(Localization.ResourceStrings.GetString(212602), Localization.ResourceStrings.GetString(159612))
 
-      Dim certRow As SolvaRex.SolvaRexDataSet.CertRecordRow
+      Dim certRow As SolvaRex.SolvaRexDataSet.GiftCertsRow
       For Each certRow In certData.GiftCerts.Rows
          If certRow.IsExpireDateNull() Then
             ' AddYears keeps day and month and moves the year on by one. A certificate created on
@@ -824,8 +824,8 @@ Module DataMaintenance
    Private Sub RebuildClientTypes()
 
       Dim typeData As SolvaRex.SolvaRexDataSet
-      Dim clientRow As SolvaRex.SolvaRexDataSet.CertificateRow
-      Dim typeRows() As SolvaRex.SolvaRexDataSet.KeyValueRow
+      Dim clientRow As SolvaRex.SolvaRexDataSet.ClientRow
+      Dim typeRows() As SolvaRex.SolvaRexDataSet.ClientTypeRow
       Dim clientData As SolvaRex.SolvaRexDataSet
       Dim sql As String
 

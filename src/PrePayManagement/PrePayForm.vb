@@ -50,8 +50,8 @@ Public Class PrePayForm
         ' Fill would only return ID and LastDate.
         PrePaySalesAdapter.SelectCommand.CommandText = str
         PrePaySalesAdapter.Fill(pullLastDates, "PrePaySales")
-        For Each row As Global.SolvaRex.SolvaRexDataSet.CertificateRow17 In pullLastDates.PrePaySales.Rows
-            Dim founds As Global.SolvaRex.SolvaRexDataSet.CertificateRow17()
+        For Each row As Global.SolvaRex.SolvaRexDataSet.PrePaySalesRow In pullLastDates.PrePaySales.Rows
+            Dim founds As Global.SolvaRex.SolvaRexDataSet.PrePaySalesRow()
             founds = SolvaRex1.PrePaySales.Select("PrePaySales_ID=" & row.PrePaySales_ID)
             If founds.Length > 0 Then
                 founds(0).LastDate = row.LastDate

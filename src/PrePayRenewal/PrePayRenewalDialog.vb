@@ -9,7 +9,7 @@ Public Class PrePayRenewalDialog
   Public PrePayId As Integer = 0
   Public ServiceQty As Integer = 0
   Public TotalAmount As Decimal = Nothing
-  Public SelectedRow As SolvaRex.SolvaRexDataSet.CertificateRow17             ' to access the prepay table
+  Public SelectedRow As SolvaRex.SolvaRexDataSet.PrePaySalesRow             ' to access the prepay table
   '
   Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
 

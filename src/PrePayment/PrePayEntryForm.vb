@@ -1,7 +1,7 @@
 Namespace PrePayment
 Public Class PrePayEntryForm
     Private PrePayGood As Boolean = False
-    Public _receipt As SolvaRex.SolvaRexDataSet.EntryRow4
+    Public _receipt As SolvaRex.SolvaRexDataSet.PrePayTransactionsRow
     Private LookupStatus As String = ""
     Private OneTimeDateTime As Date
     Private AutoCloseActive As Boolean = False
@@ -30,7 +30,7 @@ Public Class PrePayEntryForm
         ' PrePayGood stays False.
         PrePayGood = If(Me.SolvaRex1.PrePaySales.Rows.Count > 0, True, False)
         If PrePayGood Then
-            Dim prp As SolvaRex.SolvaRexDataSet.CertificateRow17 = CType(Me.SolvaRex1.PrePaySales.Rows(0), SolvaRex.SolvaRexDataSet.CertificateRow17)
+            Dim prp As SolvaRex.SolvaRexDataSet.PrePaySalesRow = CType(Me.SolvaRex1.PrePaySales.Rows(0), SolvaRex.SolvaRexDataSet.PrePaySalesRow)
             If prp.Balance > 0 Then
                 If prp.IsExpDateNull Then
                     ' A card with no expiry date is given one a day ahead, so it always passes the

@@ -30,7 +30,7 @@ Partial Public Class PurchaseOrderForm
     Private Sub SavePurchaseOrders(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         POBindingSource.EndEdit()
 
-        For Each r As SolvaRexDataSet.CertificateRow14 In SolvaRex.PO.Rows
+        For Each r As SolvaRexDataSet.POMasterRow In SolvaRex.PO.Rows
             r.org_id = r.PO_ID
         Next
 
@@ -46,13 +46,13 @@ Partial Public Class PurchaseOrderForm
         POItemBindingSource.EndEdit()
         ' Lines still filed under PO id 0 are moved to the id of any order whose org_id is 0, and
         ' only then are the lines saved.
-        Dim poRws() As SolvaRexDataSet.CertificateRow14 = SolvaRex.PO.Select("org_id = 0")
+        Dim poRws() As SolvaRexDataSet.POMasterRow = SolvaRex.PO.Select("org_id = 0")
         If poRws.Length > 0 Then
-            Dim invRws() As SolvaRexDataSet.CertificateInfoRow
-            For Each p As SolvaRexDataSet.CertificateRow14 In poRws
+            Dim invRws() As SolvaRexDataSet.POItemRow
+            For Each p As SolvaRexDataSet.POMasterRow In poRws
                 invRws = SolvaRex.POItem.Select("PO_id = " & p.org_id)
                 If invRws.Length > 0 Then
-                    For Each inv As SolvaRexDataSet.CertificateInfoRow In invRws
+                    For Each inv As SolvaRexDataSet.POItemRow In invRws
                         inv.PO_ID = p.PO_ID
                     Next
                 End If
@@ -144,7 +144,7 @@ Partial Public Class PurchaseOrderForm
         ' Both outputs stay empty when no Retail row matches or when the matching field is null.
         pn = ""
         desc = ""
-        Dim RetailRow() As SolvaRexDataSet.CertRow
+        Dim RetailRow() As SolvaRexDataSet.RetailRow
         ' The id is concatenated into a filter expression, so it must be numeric.
         RetailRow = SolvaRex.Retail.Select("Retail_ID = " & CStr(retailId))
         If RetailRow.Length > 0 Then
@@ -155,7 +155,7 @@ Partial Public Class PurchaseOrderForm
 
     Private Function CalculateOrderTotal(ByVal poid As Integer) As Double
         Dim ReturnAmount As Double = 0
-        For Each r As SolvaRexDataSet.CertificateInfoRow In SolvaRex.POItem.Select("PO_id = " & poid)
+        For Each r As SolvaRexDataSet.POItemRow In SolvaRex.POItem.Select("PO_id = " & poid)
             ' The defaults and ExtendedPrice are written back into the rows, so computing a total
             ' can mark lines as changed.
             If r.IsQtyOrderedNull Then r.QtyOrdered = 0
@@ -175,7 +175,7 @@ Partial Public Class PurchaseOrderForm
     End Function
 
     Private Sub ToggleItemEditMode(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnItemEdit.Click
-        Dim poItemRow As SolvaRexDataSet.CertificateInfoRow
+        Dim poItemRow As SolvaRexDataSet.POItemRow
 
         ' An order with no lines offers a restock fill. An order with lines toggles between the
         ' view and edit grids.
@@ -213,7 +213,7 @@ Partial Public Class PurchaseOrderForm
                 RetailAdapter.Fill(UC.Retail)
                 ' Every generated line belongs to the order that is current when the fill runs.
                 Dim PoID As Integer = POBindingSource.Current("PO_ID")
-                For Each ret As SolvaRexDataSet.CertRow In UC.Retail.Rows
+                For Each ret As SolvaRexDataSet.RetailRow In UC.Retail.Rows
                     ' Only items below their Max get a line, and the order quantity is the
                     ' shortfall. For example, Max 10 with 4 on hand orders 6, and received is
                     ' preset to 6.
@@ -261,8 +261,8 @@ Partial Public Class PurchaseOrderForm
         ' description are refreshed from Retail before the total is recomputed.
         If POItemView.Visible Then
             Dim poid As Integer = POBindingSource.Current("PO_ID")
-            Dim piRows() As SolvaRexDataSet.CertificateInfoRow = SolvaRex.POItem.Select("PO_id = " & poid)
-            For Each piR As SolvaRexDataSet.CertificateInfoRow In piRows
+            Dim piRows() As SolvaRexDataSet.POItemRow = SolvaRex.POItem.Select("PO_id = " & poid)
+            For Each piR As SolvaRexDataSet.POItemRow In piRows
                 If piR.IsQtyOrderedNull Then piR.QtyOrdered = 0
                 If piR.IsPriceNull Then piR.Price = 0
                 If piR.IsQtyReceivedNull Then piR.QtyReceived = piR.QtyOrdered

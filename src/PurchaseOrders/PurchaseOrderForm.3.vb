@@ -29,7 +29,7 @@ Partial Public Class PurchaseOrderForm
         CloseToolStripMenuItem.Enabled = True
         ToolStripButton1.Enabled = True
 
-        Dim fld As Integer, POs() As SolvaRexDataSet.CertificateRow14
+        Dim fld As Integer, POs() As SolvaRexDataSet.POMasterRow
 
         If _isFiltering Then
             fld = AppointmentUtilities.QueryFirstInteger("PO")
@@ -131,8 +131,8 @@ Partial Public Class PurchaseOrderForm
                 POBindingSource.Current("PO_Close") = True
                 POBindingSource.Current("CloseDate") = Now
                 ' CInt keeps the filter a plain number comparison.
-                Dim PI() As SolvaRexDataSet.CertificateInfoRow = SolvaRex.POItem.Select("PO_ID" & " = " & CInt(POBindingSource.Current("PO_ID")))
-                Dim POI As SolvaRexDataSet.CertificateInfoRow
+                Dim PI() As SolvaRexDataSet.POItemRow = SolvaRex.POItem.Select("PO_ID" & " = " & CInt(POBindingSource.Current("PO_ID")))
+                Dim POI As SolvaRexDataSet.POItemRow
                 For Each POI In PI
                     ' Lines with no received quantity, or zero or less, never change inventory.
                     If Not POI.IsQtyReceivedNull Then
@@ -149,7 +149,7 @@ Partial Public Class PurchaseOrderForm
         If CStr(VendorComboBox.SelectedValue) <> "" Then
             ' Only the vendor row flagged Master supplies the address; with no match the current
             ' address stays.
-            Dim V() As SolvaRexDataSet.CertificateRow15 = SolvaRex.Vendor.Select("Vendor_ID" & " = " & VendorComboBox.SelectedValue & " AND Master" & " = True")
+            Dim V() As SolvaRexDataSet.VendorRow = SolvaRex.Vendor.Select("Vendor_ID" & " = " & VendorComboBox.SelectedValue & " AND Master" & " = True")
             If V.Length > 0 Then
                 AddressTextBox.Text = V(0).Address
             End If
@@ -165,8 +165,8 @@ Partial Public Class PurchaseOrderForm
         Me.Cursor = Cursors.WaitCursor
 
         Dim uis As New ReportForm
-        Dim POI As SolvaRexDataSet.CertificateInfoRow
-        Dim POItems() As SolvaRexDataSet.CertificateInfoRow
+        Dim POI As SolvaRexDataSet.POItemRow
+        Dim POItems() As SolvaRexDataSet.POItemRow
         Dim TempDataSet As New SolvaRexDataSet
         ' Merge puts copies of the rows into TempDataSet, so the defaults filled in below change
         ' only the printed data, not the bound tables.
@@ -299,13 +299,13 @@ Partial Public Class PurchaseOrderForm
     Private Function GetItemDescription(ByVal RetailID As Integer) As String
         ' Returns "" when no Retail row matches; looks up SolvaRex1, not SolvaRex.
         GetItemDescription = ""
-        Dim rs() As SolvaRexDataSet.CertRow = SolvaRex1.Retail.Select("Retail_ID = " & CStr(RetailID))
+        Dim rs() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Retail_ID = " & CStr(RetailID))
         If rs.Length > 0 Then GetItemDescription = rs(0).Description
     End Function
 
     Private Function GetItemPartNumber(ByVal RetailID As Integer) As String
         GetItemPartNumber = ""
-        Dim rs() As SolvaRexDataSet.CertRow = SolvaRex1.Retail.Select("Retail_ID = " & CStr(RetailID))
+        Dim rs() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Retail_ID = " & CStr(RetailID))
         If rs.Length > 0 Then GetItemPartNumber = rs(0).Part_Number
     End Function
 

@@ -13,7 +13,7 @@ Public Class ReceiveItemsForm
         ' Commits the cell still being edited, so the last quantity typed is counted below.
         Me.POItemBindingSource.EndEdit()
 
-        For Each POItem As Global.SolvaRex.SolvaRexDataSet.CertificateInfoRow In Me.SolvaRex.POItem.Rows
+        For Each POItem As Global.SolvaRex.SolvaRexDataSet.POItemRow In Me.SolvaRex.POItem.Rows
             ' Deleted rows and zero or negative quantities leave stock unchanged.
             If Not POItem.IsRowDeleted() AndAlso POItem.QtyReceived > 0 Then
                 Utilities.AppointmentUtilities.AdjustRetailBalance(POItem.Retail_ID, POItem.QtyReceived)

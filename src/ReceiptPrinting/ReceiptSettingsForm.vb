@@ -117,7 +117,7 @@ Public Class ReceiptSettingsForm
         ' Pushes pending edits from the bound controls into the row before the update.
         Me.PrinterPrefsBindingSource.EndEdit()
 
-        Dim row1 As Global.SolvaRex.SolvaRexDataSet.CertificateRow8 = Me.SolvaRex.PrinterPrefs.Rows(0)
+        Dim row1 As Global.SolvaRex.SolvaRexDataSet.PrinterPrefsRow = Me.SolvaRex.PrinterPrefs.Rows(0)
 
         row1.POS58 = isPos58
         Me.PPAdapter.Update(Me.SolvaRex.PrinterPrefs)
@@ -224,7 +224,7 @@ Public Class ReceiptSettingsForm
         End If
 
 
-        Dim row1 As Global.SolvaRex.SolvaRexDataSet.CertificateRow8 = Me.SolvaRex.PrinterPrefs.Rows(0)
+        Dim row1 As Global.SolvaRex.SolvaRexDataSet.PrinterPrefsRow = Me.SolvaRex.PrinterPrefs.Rows(0)
 
         AppointmentUtilities.ApplyPrinterSettings(row1)
         PrintReceipt(True)
@@ -240,10 +240,10 @@ Public Class ReceiptSettingsForm
         Me.SolvaRex.Txn.Clear()
         Me.SolvaRex.ApptEmail.Clear()
 
-        Dim rowAL1 As Global.SolvaRex.SolvaRexDataSet.CertificateRow7
+        Dim rowAL1 As Global.SolvaRex.SolvaRexDataSet.ApptEmailRow
 
         'REM Add in a new record
-        Dim rowTxn As Global.SolvaRex.SolvaRexDataSet.CertRow3 = Me.SolvaRex.Txn.NewTxnRow()
+        Dim rowTxn As Global.SolvaRex.SolvaRexDataSet.TxnRow = Me.SolvaRex.Txn.NewTxnRow()
         'REM Populate the record
         rowTxn.TxnDate = Now()
         rowTxn.TxnID = 1000

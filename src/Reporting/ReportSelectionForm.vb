@@ -26,14 +26,14 @@ Public Class ReportSelectionForm
 
         Me.SolvaRex.Merge(CType(DataAccess.DatabaseHelper.FillPbDataSet("", ""), DataSet))
         ' Tag holds Service_ID, which the service filter reads back.
-        For Each r As SolvaRexDataSet.CertificateRow2 In Me.SolvaRex.Service.Rows
+        For Each r As SolvaRexDataSet.ServiceRow In Me.SolvaRex.Service.Rows
             Dim Item As System.Windows.Forms.ListViewItem
             Item = New System.Windows.Forms.ListViewItem(r.Description)
             Item.Tag = r.Service_ID
             LVService.Items.Add(Item)
         Next
 
-        For Each r As SolvaRexDataSet.CertRow In Me.SolvaRex.Retail.Rows
+        For Each r As SolvaRexDataSet.RetailRow In Me.SolvaRex.Retail.Rows
             ' Retail rows with a null Visible value or a blank description are left out of the
             ' list.
             If Not r.IsVisibleNull Then
@@ -51,7 +51,7 @@ Public Class ReportSelectionForm
         Me.SolvaRex.Merge(CType(DataAccess.DatabaseHelper.FillPbDataSet("", ""), DataSet))
 
         Me.SolvaRex.Merge(CType(DataAccess.DatabaseHelper.FillPbDataSet("", ""), DataSet))
-        For Each r As SolvaRexDataSet.CommissionRow In Me.SolvaRex.Employee.Rows
+        For Each r As SolvaRexDataSet.EmployeeRow In Me.SolvaRex.Employee.Rows
             Dim Item As System.Windows.Forms.ListViewItem
             Item = New System.Windows.Forms.ListViewItem(r.Name)
             Item.Tag = r.Emp_ID
@@ -96,7 +96,7 @@ Public Class ReportSelectionForm
     ''' </summary>
     Private Function getEmpCode(ByVal EmpID As Integer) As String
         Dim ret As String = ""
-        Dim d() As SolvaRexDataSet.CommissionRow
+        Dim d() As SolvaRexDataSet.EmployeeRow
         d = SolvaRex.Employee.Select("Emp_ID=" & EmpID)
 
         If d.Length > 0 Then
@@ -223,7 +223,7 @@ Public Class ReportSelectionForm
 
         ' Typed rows throw when a null column is read, so null Area3 and Phone3 are set before
         ' they are joined.
-        For Each r As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each r As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             If r.IsPhone3Null Then r.Phone3 = ""
             If r.IsArea3Null Then r.Area3 = ""
             r.Phone3 = "" & r.Area3 & " " & r.Phone3

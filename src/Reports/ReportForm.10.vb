@@ -32,7 +32,7 @@ Namespace Reports
                 combolabel.Text = "Employee:"
                 ComboBox1.Items.Add("All Employees")
                 EmpNameAdapter.Fill(SolvaRex2)
-                For Each EmpRcd As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+                For Each EmpRcd As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                     ComboBox1.Items.Add(EmpRcd.Name)
                 Next
                 CustPanel.Visible = True
@@ -66,11 +66,11 @@ Namespace Reports
             End If
             If ComboBox1.SelectedIndex > 0 Then
                 Dim EmpID = ""
-                Dim EmpRcd() As SolvaRexDataSet.CommissionRow
+                Dim EmpRcd() As SolvaRexDataSet.EmployeeRow
                 ' Quotes are doubled so a name with an apostrophe still works as a DataTable
                 ' filter. The name must exist in SolvaRex2.Employee, or EmpRcd(0) throws. If
                 ' two employees share a name, the first match supplies the ID.
-                EmpRcd = CType(SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'"), SolvaRexDataSet.CommissionRow())
+                EmpRcd = CType(SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'"), SolvaRexDataSet.EmployeeRow())
                 EmpID = EmpRcd(0).Emp_ID
                 Basestr &= " AND Appointments.EmpPerf_ID = " & EmpID & " "
             End If
@@ -140,7 +140,7 @@ Namespace Reports
                 combolabel.Text = "Employee:"
                 ComboBox1.Items.Add("All Employees")
                 EmpNameAdapter.Fill(SolvaRex2)
-                For Each SelectedRcd As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+                For Each SelectedRcd As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                     ComboBox1.Items.Add(SelectedRcd.Name)
                 Next
                 CustPanel.Visible = True
@@ -162,9 +162,9 @@ Namespace Reports
             BaseStr += "WHERE Apptdate >= '" & Format(StartDate.Value, "yyyy-MM-dd") + " 00:00:00'  " + vbCr
             BaseStr += "AND Apptdate < '" & Format(StartDate.Value.AddDays(1), "yyyy-MM-dd") + " 00:00:00' " + vbCr
             If ComboBox1.SelectedIndex > 0 Then
-                Dim EmpRcd() As SolvaRexDataSet.CommissionRow
+                Dim EmpRcd() As SolvaRexDataSet.EmployeeRow
                 Dim Empname = ComboBox1.Text.Replace("'", "''")
-                EmpRcd = CType(SolvaRex2.Employee.Select("Name = '" & Empname & "'"), SolvaRexDataSet.CommissionRow())
+                EmpRcd = CType(SolvaRex2.Employee.Select("Name = '" & Empname & "'"), SolvaRexDataSet.EmployeeRow())
                 BaseStr &= ResourceStrings.aced(103976) & EmpRcd(0).Emp_ID & ResourceStrings.aced(28346)
             End If
             BaseStr += ResourceStrings.aced(104022)
@@ -178,7 +178,7 @@ Namespace Reports
             ' Slots are built when Emp_ID changes from the previous row. Rows must therefore come
             ' grouped by employee, or that employee's slots are generated again.
             Dim EEmp = 0
-            For Each Rcd As SolvaRexDataSet.CertificateRow9 In SolvaRex.EmployeeAppointment.Rows
+            For Each Rcd As SolvaRexDataSet.EmployeeAppointmentRow In SolvaRex.EmployeeAppointment.Rows
                 If EEmp <> Rcd.Emp_ID Then
                     FillEmployeeTimeSlots(Rcd.Name)
                     EEmp = Rcd.Emp_ID
@@ -191,7 +191,7 @@ Namespace Reports
                 ' including, start plus duration. For 10:00 with 45 minutes, that is 10:00, 10:15
                 ' and 10:30.
                 Empstr = "Emp='" & Rcd.Name.Replace("'", "''") & "' AND Tme>='" & ApptTme & "' AND Tme<" & "'" & EndTme & "'"
-                Dim ApptLstRcds() As SolvaRexDataSet.CertificateRow10 = CType(SolvaRex.EmpAptListing.Select(Empstr), SolvaRexDataSet.CertificateRow10())
+                Dim ApptLstRcds() As SolvaRexDataSet.EmpAptListingRow = CType(SolvaRex.EmpAptListing.Select(Empstr), SolvaRexDataSet.EmpAptListingRow())
                 ' Only the first matching slot carries the service, client and notes. The
                 ' remaining slots are marked "* *" as a continuation.
                 If ApptLstRcds.Length > 0 Then
@@ -221,7 +221,7 @@ Namespace Reports
             Dim Current As Date
             Dim Till As Date
             Dim AptDate As String
-            Dim AptRcd As SolvaRexDataSet.CertificateRow10
+            Dim AptRcd As SolvaRexDataSet.EmpAptListingRow
             AptDate = Format(StartDate.Value, "yyyy-MM-dd")
             Current = CDate(Format(StartDate.Value, "d") + AppState.Caption)
             Till = CDate(Format(StartDate.Value, "d") + AppState.LastMessage)
@@ -246,7 +246,7 @@ Namespace Reports
                 combolabel.Text = "Employee:"
                 ComboBox1.Items.Add("All Employees")
                 EmpNameAdapter.Fill(SolvaRex2)
-                For Each SelectedRcd As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+                For Each SelectedRcd As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                     ComboBox1.Items.Add(SelectedRcd.Name)
                 Next
                 CustPanel.Visible = True
@@ -273,7 +273,7 @@ Namespace Reports
             QueryStr = QueryStr & ResourceStrings.aced(78612) & Format(StartDate.Value, "yyyy-MM-dd") & " 00:00:00'  " + vbCr
             QueryStr = QueryStr & ResourceStrings.aced(78662) & Format(StartDate.Value.AddDays(1), "yyyy-MM-dd") & " 00:00:00' " + vbCr
             If ComboBox1.SelectedIndex > 0 Then
-                Dim EmpRcd1() As SolvaRexDataSet.CommissionRow = CType(SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'"), SolvaRexDataSet.CommissionRow())
+                Dim EmpRcd1() As SolvaRexDataSet.EmployeeRow = CType(SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'"), SolvaRexDataSet.EmployeeRow())
                 QueryStr &= ResourceStrings.aced(104378) & EmpRcd1(0).Emp_ID & ResourceStrings.aced(28346)
             End If
             ' The clause appended depends on the checked sort button. SortButton2's clause is used
@@ -296,13 +296,13 @@ Namespace Reports
         End Sub
 
         Private Sub AppendPrivateDescriptions()
-            For Each Rcd As SolvaRexDataSet.CertificateRow7 In SolvaRex.ApptEmail.Rows
+            For Each Rcd As SolvaRexDataSet.ApptEmailRow In SolvaRex.ApptEmail.Rows
                 If Rcd.pdesc.Length > 0 Then Rcd.Description = If(Rcd.IsDescriptionNull, "", Rcd.Description) + " - " + Rcd.pdesc.Trim + ResourceStrings.aced(28346)
             Next
         End Sub
 
         Private Sub FillOriginalEntryNames()
-            For Each Rcd As SolvaRexDataSet.CertificateRow7 In SolvaRex.ApptEmail.Rows
+            For Each Rcd As SolvaRexDataSet.ApptEmailRow In SolvaRex.ApptEmail.Rows
                 ' A value of 0 or less means there is no entry employee to look up, so the name is
                 ' left empty.
                 If Rcd.OrigEntryBy > 0 Then
@@ -318,7 +318,7 @@ Namespace Reports
         ''' Each over Rows from being disturbed.
         ''' </summary>
         Private Sub FillEmployeeSymbols()
-            For Each Rcd As SolvaRexDataSet.CertificateRow7 In SolvaRex.ApptEmail.Rows
+            For Each Rcd As SolvaRexDataSet.ApptEmailRow In SolvaRex.ApptEmail.Rows
                 Rcd.ESymbol = AppointmentUtilities.GetClientStatus(Rcd.Client_ID)
                 If Not Rcd.IsSequenceNull Then
                     ' Rows with a null sequence are kept. Only a sequence other than 1 is removed.
@@ -331,7 +331,7 @@ Namespace Reports
             ' The method does nothing unless the client table has this column. Rows where that
             ' column is null are deleted.
             If SolvaRex.Client.Columns.Contains(ResourceStrings.aced(104684)) Then
-                For Each Rcd As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+                For Each Rcd As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
                     If SolvaRex.Client.Columns.Contains(ResourceStrings.aced(104702)) Then
                         If Not (Rcd.IsNull(ResourceStrings.aced(104702))) Then Rcd(ResourceStrings.aced(2392)) = Rcd(ResourceStrings.aced(2392)) & " - " & Rcd(ResourceStrings.aced(104702)) & ResourceStrings.aced(28346)
                     End If
@@ -342,7 +342,7 @@ Namespace Reports
         End Sub
 
         Private Sub AppendEmployeeDescriptions()
-            For Each Rcd As SolvaRexDataSet.CertificateRow9 In SolvaRex.EmployeeAppointment.Rows
+            For Each Rcd As SolvaRexDataSet.EmployeeAppointmentRow In SolvaRex.EmployeeAppointment.Rows
                 If Rcd.pdesc.Length > 0 Then Rcd.Description = If(Rcd.IsDescriptionNull, "", Rcd.Description) + " - " + Rcd.pdesc.Trim + ResourceStrings.aced(28346)
             Next
         End Sub
@@ -363,7 +363,7 @@ Namespace Reports
                 combolabel.Text = "Employee:"
                 ComboBox1.Items.Add("All Employees")
                 EmpNameAdapter.Fill(SolvaRex2)
-                For Each SelectedEmp As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+                For Each SelectedEmp As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                     ComboBox1.Items.Add(SelectedEmp.Name)
                 Next
                 CustPanel.Visible = True
@@ -391,7 +391,7 @@ Namespace Reports
             ' StartDate equal to EndDate, the report covers that one full day.
             QueryStr = QueryStr & ResourceStrings.aced(107254) & Format(EndDate.Value.AddDays(1), "yyyy-MM-dd") & " 00:00:00' " + vbCr
             If ComboBox1.SelectedIndex > 0 Then
-                Dim EmpRcd() As SolvaRexDataSet.CommissionRow = CType(SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'"), SolvaRexDataSet.CommissionRow())
+                Dim EmpRcd() As SolvaRexDataSet.EmployeeRow = CType(SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'"), SolvaRexDataSet.EmployeeRow())
                 QueryStr &= ResourceStrings.aced(103976) & EmpRcd(0).Emp_ID & ResourceStrings.aced(28346)
             End If
 
@@ -431,7 +431,7 @@ Namespace Reports
                 combolabel.Text = "Employee:"
                 ComboBox1.Items.Add("All Employees")
                 EmpNameAdapter.Fill(SolvaRex2)
-                For Each SelectedEmp As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+                For Each SelectedEmp As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                     ComboBox1.Items.Add(SelectedEmp.Name)
                 Next
                 CustPanel.Visible = True
@@ -457,8 +457,8 @@ Namespace Reports
             ' The upper bound is midnight after EndDate, so all of EndDate is included.
             QueryStr = QueryStr & ResourceStrings.aced(108596) & Format(EndDate.Value.AddDays(1), "yyyy-MM-dd") & " 00:00:00' " + vbCr
             If ComboBox1.SelectedIndex > 0 Then
-                Dim EmpRcd() As SolvaRexDataSet.CommissionRow
-                EmpRcd = CType(SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'"), SolvaRexDataSet.CommissionRow())
+                Dim EmpRcd() As SolvaRexDataSet.EmployeeRow
+                EmpRcd = CType(SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'"), SolvaRexDataSet.EmployeeRow())
                 QueryStr &= ResourceStrings.aced(103976) & EmpRcd(0).Emp_ID & ResourceStrings.aced(28346)
             End If
 

@@ -35,7 +35,7 @@ Partial Public Class ReportForm
             combolabel.Text = "Employee:"
             ComboBox1.Items.Add("All Employees")
             EmpNameAdapter.Fill(SolvaRex2)
-            For Each myEmployee As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+            For Each myEmployee As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                 ComboBox1.Items.Add(myEmployee.Name)
             Next
             CustPanel.Visible = True
@@ -83,7 +83,7 @@ Partial Public Class ReportForm
             appointmentAdaptercommandText += " AND sh.Time IS NOT NULL"
         End If
         If ComboBox1.SelectedIndex > 0 Then
-            Dim selectedRows() As SolvaRexDataSet.CommissionRow
+            Dim selectedRows() As SolvaRexDataSet.EmployeeRow
             ' Single quotes are doubled for the DataTable filter expression. The first employee
             ' with a matching name supplies the ID.
             selectedRows = SolvaRex2.Employee.Select("Name='" & ComboBox1.Text.Replace("'", "''") & "'")
@@ -125,7 +125,7 @@ Partial Public Class ReportForm
             Else
                 ' CreateDate and DelDate are selected as NULL and reused here. They hold the
                 ' appointment's date text and time text, which the export sorts by.
-                For Each myRow As SolvaRexDataSet.CertificateRow7 In SolvaRex.ApptEmail.Rows
+                For Each myRow As SolvaRexDataSet.ApptEmailRow In SolvaRex.ApptEmail.Rows
                     myRow.CreateDate = Format(myRow.ApptDate, "MM/dd/yyyy")
                     myRow.DelDate = Format(myRow.ApptDate, "hh:mm tt")
                 Next
@@ -141,7 +141,7 @@ Partial Public Class ReportForm
     End Sub
     ''----------------------------------------------------------------------------------------------------------------------------------
     Public Sub ExportAppointmentPdf()
-        Dim currentappointment As SolvaRexDataSet.CertificateRow7
+        Dim currentappointment As SolvaRexDataSet.ApptEmailRow
         Dim appointmentAdaptercommandText As String
         If _hasDateFilter Then Exit Sub
         _hasDateFilter = True
@@ -230,7 +230,7 @@ Partial Public Class ReportForm
     End Sub
     ''---------------------------------------------------------------------------------
     Public Sub ShowClientReferrals()
-        Dim CurrentRow As SolvaRexDataSet.DetailRow2
+        Dim CurrentRow As SolvaRexDataSet.ClientReferralRow
         If ReportCode = 0 Then
             If Not AppointmentUtilities.CheckScreenAccess("74847", Nothing) Then
                 Me.Close()
@@ -273,7 +273,7 @@ Partial Public Class ReportForm
         ShowReport(ClientReferral)
     End Sub
     Public Sub ShowEmployeeClientReferrals()
-        Dim CurrentRow As SolvaRexDataSet.DetailRow2
+        Dim CurrentRow As SolvaRexDataSet.ClientReferralRow
         If ReportCode = 0 Then
             If Not AppointmentUtilities.CheckScreenAccess("74847", Nothing) Then
                 Me.Close()
@@ -398,7 +398,7 @@ Partial Public Class ReportForm
         ShowReport(PrePayListing)
     End Sub
     Public Sub ShowPrePayAccount()
-        Dim CurrentPrepaySale As SolvaRexDataSet.EntryRow4
+        Dim CurrentPrepaySale As SolvaRexDataSet.PrePayTransactionsRow
         If ReportCode = 0 Then
             If Not AppointmentUtilities.CheckScreenAccess("74526", Nothing) Then
                 Me.Close()
@@ -416,7 +416,7 @@ Partial Public Class ReportForm
             SortGroupBox.Visible = False
             combolabel.Text = "Client(from Sales):"
             ClientNamedapter.Fill(SolvaRex2)
-            For Each myClient As SolvaRexDataSet.CertificateRow In SolvaRex2.Client.Rows
+            For Each myClient As SolvaRexDataSet.ClientRow In SolvaRex2.Client.Rows
                 ComboBox1.Items.Add(myClient.FullName)
             Next
             CustPanel.Visible = True
@@ -433,7 +433,7 @@ Partial Public Class ReportForm
         Dim ClientIdNumber As Integer = 0
         ' With no client selected there is nothing to query, so the empty report is shown.
         If ComboBox1.SelectedIndex > -1 Then
-            Dim selectedRow() As SolvaRexDataSet.CertificateRow
+            Dim selectedRow() As SolvaRexDataSet.ClientRow
             ' Single quotes are doubled for the DataTable filter expression. The first row whose
             ' FullName matches supplies the client ID.
             selectedRow = SolvaRex2.Client.Select("FullName='" & ComboBox1.Text.Replace("'", "''") & "'")
@@ -459,7 +459,7 @@ Partial Public Class ReportForm
         myprepaysales = New System.Data.OleDb.OleDbDataAdapter(PrePaySalesCommandText, OleDbConnection1)
         myprepaysales.Fill(MyDataHolder, "PrePayTransactions")
 
-        Dim PrepaySalesArray() As SolvaRexDataSet.EntryRow4
+        Dim PrepaySalesArray() As SolvaRexDataSet.PrePayTransactionsRow
         ' Sorting by PrePaySales_ID and then TxnDate keeps each account's transactions together
         ' and in date order. The running total below relies on this, because a change of ID resets
         ' the balance.
@@ -469,7 +469,7 @@ Partial Public Class ReportForm
         Dim TempBalance As Integer = 0
 
         For Each CurrentPrepaySale In PrepaySalesArray
-            Dim AddedRow As SolvaRexDataSet.EntryRow4
+            Dim AddedRow As SolvaRexDataSet.PrePayTransactionsRow
             ' PrepaySalesNumber starts at 0, so the first transaction opens an account unless its
             ' ID is 0. Each new ID adds one Starting Balance row and sets TempBalance back to 0.
             If PrepaySalesNumber <> CurrentPrepaySale.PrePaySales_ID Then
@@ -504,7 +504,7 @@ Partial Public Class ReportForm
                 ' quantities -2 and 5 gives balances 4 and 9. Rows dated after EndDate are left
                 ' out.
                 If CurrentPrepaySale.TxnDate <= EndDate.Value Then
-                    Dim tempArray() As SolvaRexDataSet.EntryRow4
+                    Dim tempArray() As SolvaRexDataSet.PrePayTransactionsRow
                     ReDim tempArray(0)
                     tempArray(0) = CurrentPrepaySale
                     ' Balance must use the signed quantity. The sign is removed from ServiceQty

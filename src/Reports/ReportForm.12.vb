@@ -37,7 +37,7 @@ Partial Public Class ReportForm
 
             ClientNamedapter.Fill(SolvaRex2)
 
-            For Each sr As Global.SolvaRex.SolvaRexDataSet.CertificateRow In SolvaRex2.Client.Rows
+            For Each sr As Global.SolvaRex.SolvaRexDataSet.ClientRow In SolvaRex2.Client.Rows
 
                 ComboBox1.Items.Add(sr.FullName)
             Next
@@ -74,7 +74,7 @@ Partial Public Class ReportForm
 
         If ComboBox1.SelectedIndex > 0 Then
 
-            Dim sr() As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+            Dim sr() As Global.SolvaRex.SolvaRexDataSet.ClientRow
             sr = SolvaRex2.Client.Select(f115072 & ComboBox1.Text.Replace(f26240, f27406) & f26240)
             str &= f115486 & sr(0).Client_ID & f28346
         Else
@@ -120,7 +120,7 @@ Partial Public Class ReportForm
             ' Merge adds the client rows to SolvaRex2 rather than replacing its contents.
             SolvaRex2.Merge(DataAccess.DatabaseHelper.FillPbDataSet(f115694, f1960))
 
-            For Each sr As Global.SolvaRex.SolvaRexDataSet.CertificateRow In SolvaRex2.Client.Rows
+            For Each sr As Global.SolvaRex.SolvaRexDataSet.ClientRow In SolvaRex2.Client.Rows
                 ' An empty first name gives the last name alone, avoiding a leading separator.
                 If sr.Fname.Length = 0 Then
                     sr.FullName = sr.Lname.Trim()
@@ -129,7 +129,7 @@ Partial Public Class ReportForm
                 End If
             Next
 
-            For Each sr As Global.SolvaRex.SolvaRexDataSet.CertificateRow In SolvaRex2.Client.Rows
+            For Each sr As Global.SolvaRex.SolvaRexDataSet.ClientRow In SolvaRex2.Client.Rows
 
                 ComboBox1.Items.Add(sr.FullName)
             Next
@@ -162,7 +162,7 @@ Partial Public Class ReportForm
         str &= f116430 & Format(EndDate.Value.AddDays(1), f24666) & f60514
         If ComboBox1.SelectedIndex > 0 Then
 
-            Dim sr() As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+            Dim sr() As Global.SolvaRex.SolvaRexDataSet.ClientRow
             sr = SolvaRex2.Client.Select(f115072 & ComboBox1.Text.Replace(f26240, f27406) & f26240)
             ' The client filter is added only when the name matched a row. Otherwise the query
             ' covers all clients.
@@ -180,8 +180,8 @@ Partial Public Class ReportForm
         Adapter.Fill(SolvaRex, f49744)
         ' Each booth-rental row needs a matching Client_ID in SolvaRex2.Client, which is filled
         ' only during first-time setup. cr(0) fails when there is no match.
-        For Each srow As Global.SolvaRex.SolvaRexDataSet.AmountRow In SolvaRex.CashDrawer.Rows
-            Dim cr() As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        For Each srow As Global.SolvaRex.SolvaRexDataSet.CashDrawerRow In SolvaRex.CashDrawer.Rows
+            Dim cr() As Global.SolvaRex.SolvaRexDataSet.ClientRow
             cr = SolvaRex2.Client.Select(f64876 & srow.Client_ID)
             srow.ClientName = cr(0).FullName
         Next
@@ -213,7 +213,7 @@ Partial Public Class ReportForm
 
             ClientNamedapter.Fill(SolvaRex2)
 
-            For Each sr As Global.SolvaRex.SolvaRexDataSet.CertificateRow In SolvaRex2.Client.Rows
+            For Each sr As Global.SolvaRex.SolvaRexDataSet.ClientRow In SolvaRex2.Client.Rows
 
                 ComboBox1.Items.Add(sr.FullName)
             Next
@@ -246,7 +246,7 @@ Partial Public Class ReportForm
         str &= f117158 & Format(EndDate.Value.AddDays(1), f24666) & f60514
         If ComboBox1.SelectedIndex > 0 Then
 
-            Dim sr() As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+            Dim sr() As Global.SolvaRex.SolvaRexDataSet.ClientRow
             sr = SolvaRex2.Client.Select(f115072 & ComboBox1.Text.Replace(f26240, f27406) & f26240)
             str &= f117218 & sr(0).Client_ID & f28346
         End If
@@ -260,7 +260,7 @@ Partial Public Class ReportForm
         SolvaRex.LoyaltyPointAdj.Clear()
 
         Adapter.Fill(SolvaRex, f994)
-        For Each srow As Global.SolvaRex.SolvaRexDataSet.CertificateRow19 In SolvaRex.LoyaltyPointAdj.Rows
+        For Each srow As Global.SolvaRex.SolvaRexDataSet.LoyaltyPointAdjRow In SolvaRex.LoyaltyPointAdj.Rows
             srow.Name = srow.fname & f23544 & srow.lname
 
         Next

@@ -284,7 +284,7 @@ Namespace Reports
                 CertQueryReport.DataSource.Filter = ResourceStrings.GetString(58886) & Format(Today, ResourceStrings.GetString(24666)) & ResourceStrings.GetString(58924)
             End If
             GiftCertsAdapter.Fill(SolvaRex)
-            Dim om As SolvaRexDataSet.CertificateDataRow
+            Dim om As SolvaRexDataSet.CertQueryRow
             ' With no matching cards, one placeholder row is added so the report still has a
             ' record to render. It has zero amounts and an expiration of yesterday.
             If SolvaRex.CertQuery.Rows.Count = 0 Then
@@ -371,7 +371,7 @@ Namespace Reports
                 Me.ComboBox1.Items.Add(ResourceStrings.GetString(60592))
                 Dim FullList As SolvaRexDataSet = DatabaseHelper.FillPbDataSet(ResourceStrings.GetString(60636), ResourceStrings.GetString(60702))
                 Dim vendordistinct As SolvaRexDataSet = DatabaseHelper.FillPbDataSet(ResourceStrings.GetString(60718), ResourceStrings.GetString(60702))
-                Dim cc As SolvaRexDataSet.CertRow
+                Dim cc As SolvaRexDataSet.RetailRow
                 ' Makers with a null or blank name are marked deleted. Rows from a fill stay in
                 ' Rows while marked, so the loop keeps going. DataTable.Select skips deleted rows,
                 ' so they never reach the combo.
@@ -379,18 +379,18 @@ Namespace Reports
                     If cc.IsMFGNull Then cc.MFG = ""
                     If cc.MFG.Trim.Length = 0 Then cc.Delete()
                 Next
-                Dim ccd As SolvaRexDataSet.CertRow
+                Dim ccd As SolvaRexDataSet.RetailRow
                 ' Each vendor not already present as a maker is added as an extra row. The combo
                 ' then lists makers and vendors once each.
                 For Each ccd In vendordistinct.Retail.Rows
                     If ccd.IsVendorNull Then ccd.Vendor = ""
                     If ccd.Vendor.Trim.Length > 0 Then
-                        Dim foundRows() As SolvaRexDataSet.CertRow
+                        Dim foundRows() As SolvaRexDataSet.RetailRow
                         ' The vendor text goes through the same replacement used for the query
                         ' text below before entering the filter expression.
                         foundRows = FullList.Retail.Select(ResourceStrings.GetString(60790) & ccd.Vendor.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
                         If foundRows.Length = 0 Then
-                            Dim pouniq As SolvaRexDataSet.CertRow = FullList.Retail.NewRetailRow()
+                            Dim pouniq As SolvaRexDataSet.RetailRow = FullList.Retail.NewRetailRow()
                             pouniq.MFG = ccd.Vendor
                             FullList.Retail.AddRetailRow(pouniq)
                         End If
@@ -400,7 +400,7 @@ Namespace Reports
                 ' Merging the sorted selection into a new dataset fills the combo in that sort
                 ' order.
                 gg.Merge(FullList.Retail.Select("", ResourceStrings.GetString(60804)))
-                For Each cccs As SolvaRexDataSet.CertRow In gg.Retail.Rows
+                For Each cccs As SolvaRexDataSet.RetailRow In gg.Retail.Rows
                     Me.ComboBox1.Items.Add(cccs.MFG)
                 Next
                 ' The leading entry is selected, so the first run is unfiltered.
@@ -510,7 +510,7 @@ Namespace Reports
                 Me.combolabel.Text = ResourceStrings.GetString(62428)
                 Me.ComboBox1.Items.Add(ResourceStrings.GetString(62490))
                 VendorMfgAdapter.Fill(Me.SolvaRex2)
-                For Each kmg As SolvaRexDataSet.CertRow In Me.SolvaRex2.Retail.Rows
+                For Each kmg As SolvaRexDataSet.RetailRow In Me.SolvaRex2.Retail.Rows
                     Me.ComboBox1.Items.Add(kmg.MFG)
                 Next
 

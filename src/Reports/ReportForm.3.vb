@@ -37,7 +37,7 @@ Partial Public Class ReportForm
                 ' employee, so the employee filters below test SelectedIndex > 0.
                 ComboBox1.Items.Add(ResourceStrings.GetString(63950))
                 EmpNameAdapter.Fill(SolvaRex2)
-                For Each oRow As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+                For Each oRow As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                     ComboBox1.Items.Add(oRow.Name)
                 Next
                 ComboBox1.SelectedIndex = 0
@@ -106,7 +106,7 @@ Partial Public Class ReportForm
             ' When employee names come from sales lines, the employee is matched per client in the
             ' loop below instead of in the query.
             If ComboBox1.SelectedIndex > 0 And cbEmpfromSales.Checked = False Then
-                Dim empRow() As SolvaRexDataSet.CommissionRow
+                Dim empRow() As SolvaRexDataSet.EmployeeRow
                 ' The selected name is placed inside a DataTable filter expression. The same
                 ' Replace call is used in every lookup by name.
                 empRow = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
@@ -132,13 +132,13 @@ Partial Public Class ReportForm
             SQLAPP += ResourceStrings.GetString(64742)
             ClientAdapter.SelectCommand.CommandText = SQLAPP
             ClientAdapter.Fill(SolvaRex)
-            For Each ulrow As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+            For Each ulrow As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
                 ' Reset first so a client with no expense rows shows zero.
                 ulrow.TotalRetail = 0
                 ulrow.TotalService = 0
-                Dim total1Array() As SolvaRexDataSet.AmountRow2
+                Dim total1Array() As SolvaRexDataSet.ExpensesRow
                 total1Array = SolvaRex.Expenses.Select(ResourceStrings.GetString(64788) & ulrow.Client_ID)
-                For Each cRow As SolvaRexDataSet.AmountRow2 In total1Array
+                For Each cRow As SolvaRexDataSet.ExpensesRow In total1Array
                     ' Each match is assigned, not added. If several rows share an ItemType for one
                     ' client, the last one returned by Select is kept.
                     If cRow.ItemType = 0 Then
@@ -150,7 +150,7 @@ Partial Public Class ReportForm
                     End If
 
                 Next
-                Dim total2Array() As SolvaRexDataSet.PairRow
+                Dim total2Array() As SolvaRexDataSet.VisitsRow
                 total2Array = SolvaRex.Visits.Select(ResourceStrings.GetString(64788) & ulrow.Client_ID)
                 ' Only the first matching visit row is used. With none, the text from resource 444
                 ' is stored.
@@ -167,7 +167,7 @@ Partial Public Class ReportForm
                     ulrow.EmpName = ""
                     For Each empRow As SolvaRexDataSet.TransactionLineRow In empArray
                         If ComboBox1.SelectedIndex > 0 Then
-                            Dim empRow1() As SolvaRexDataSet.CommissionRow
+                            Dim empRow1() As SolvaRexDataSet.EmployeeRow
                             ' Looked up again on every line; the result is the same each time.
                             empRow1 = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
                             If empRow1.Length > 0 Then
@@ -190,7 +190,7 @@ SkipRecord:
 
                     ' If the employee id has no match, EmpName is left as it was filled.
                     If Not ulrow.IsEmp_IDNull Then
-                        Dim empArray() As SolvaRexDataSet.CommissionRow
+                        Dim empArray() As SolvaRexDataSet.EmployeeRow
                         empArray = SolvaRex.Employee.Select(ResourceStrings.GetString(64900) & ulrow.Emp_ID)
                         If empArray.Length > 0 Then
                             ulrow.EmpName = empArray(0).Name
@@ -205,7 +205,7 @@ SkipRecord:
             ' Clients with no sales lines for the selected employee end with an empty EmpName and
             ' are dropped here.
             If cbEmpfromSales.Checked = True And ComboBox1.SelectedIndex > 0 Then
-                For Each ulrow As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+                For Each ulrow As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
                     If ulrow.EmpName.Length = 0 Then
                         ulrow.Delete()
                     End If
@@ -248,7 +248,7 @@ SkipRecord:
 
                     ComboBox1.Items.Add(ResourceStrings.GetString(65120))
                     EmpNameAdapter.Fill(SolvaRex2)
-                    For Each oRow As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+                    For Each oRow As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                         ComboBox1.Items.Add(oRow.Name)
                     Next
                     ComboBox1.SelectedIndex = 0
@@ -364,7 +364,7 @@ SkipRecord:
                 ' Unlike the full report, the employee filter always goes into the query here,
                 ' whatever cbEmpfromSales is.
                 If ComboBox1.SelectedIndex > 0 Then
-                    Dim empRow() As SolvaRexDataSet.CommissionRow
+                    Dim empRow() As SolvaRexDataSet.EmployeeRow
                     empRow = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
                     If SQLAPP.ToUpper.Contains(ResourceStrings.GetString(64528)) Then
                         SQLAPP = SQLAPP & ResourceStrings.GetString(64588) & empRow(0).Emp_ID & ResourceStrings.GetString(57468)
@@ -389,12 +389,12 @@ SkipRecord:
                 ' Runs before the per-row loop, so the loop sees only the rows it leaves.
                 RemoveBlankClients(SolvaRex)
 
-                For Each ulrow As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+                For Each ulrow As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
                     ulrow.TotalRetail = 0
                     ulrow.TotalService = 0
-                    Dim total1Array() As SolvaRexDataSet.AmountRow2
+                    Dim total1Array() As SolvaRexDataSet.ExpensesRow
                     total1Array = SolvaRex.Expenses.Select(ResourceStrings.GetString(64788) & ulrow.Client_ID)
-                    For Each cRow As SolvaRexDataSet.AmountRow2 In total1Array
+                    For Each cRow As SolvaRexDataSet.ExpensesRow In total1Array
                         If cRow.ItemType = 0 Then
                             ulrow.TotalService = Format(cRow.Expense, ResourceStrings.GetString(64814))
                         End If
@@ -404,7 +404,7 @@ SkipRecord:
                         End If
 
                     Next
-                    Dim total2Array() As SolvaRexDataSet.PairRow
+                    Dim total2Array() As SolvaRexDataSet.VisitsRow
                     total2Array = SolvaRex.Visits.Select(ResourceStrings.GetString(64788) & ulrow.Client_ID)
                     If total2Array.Length > 0 Then
                         ulrow.TotalVisits = total2Array(0).Visits
@@ -416,7 +416,7 @@ SkipRecord:
                         ulrow.PointBalance = 0
                     End If
                     If Not ulrow.IsEmp_IDNull Then
-                        Dim empArray() As SolvaRexDataSet.CommissionRow
+                        Dim empArray() As SolvaRexDataSet.EmployeeRow
                         empArray = SolvaRex.Employee.Select(ResourceStrings.GetString(64900) & ulrow.Emp_ID)
                         If empArray.Length > 0 Then
                             ulrow.EmpName = empArray(0).Name

@@ -27,7 +27,7 @@ Partial Public Class ReportForm
             Me.combolabel.Text = My.Resources.Select_Am
             Me.ComboBox1.Items.Add(My.Resources.All_Emp)
             EmpNameAdapter.Fill(SolvaRex2)
-            For Each EmployeeRow As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+            For Each EmployeeRow As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                 Me.ComboBox1.Items.Add(EmployeeRow.Name)
             Next
             ' Index 0 is the all-employees entry. The stylist filter below runs only for
@@ -109,7 +109,7 @@ Partial Public Class ReportForm
         If ComboBox1.SelectedIndex > 0 Then 'employee selected
             ' EmpRow(0) expects at least one match. The combo names were read from this same
             ' table, so a match exists while that table is unchanged.
-            Dim EmpRow() As SolvaRexDataSet.CommissionRow = DirectCast(SolvaRex2.Employee.Select(My.Resources.Select_Display_Name_into_my_Panel_From_SolvaRex2_Employee_where_Name & ComboBox1.Text.Replace(My.Resources.Single_quota, My.Resources.Two_Single_Quota) & My.Resources.Single_quota), SolvaRexDataSet.CommissionRow())
+            Dim EmpRow() As SolvaRexDataSet.EmployeeRow = DirectCast(SolvaRex2.Employee.Select(My.Resources.Select_Display_Name_into_my_Panel_From_SolvaRex2_Employee_where_Name & ComboBox1.Text.Replace(My.Resources.Single_quota, My.Resources.Two_Single_Quota) & My.Resources.Single_quota), SolvaRexDataSet.EmployeeRow())
             ' The connector resource chosen depends on whether the query text already contains a
             ' LIKE condition.
             If Not SelectStr1.ToUpper.Contains(My.Resources.LIKE_) Then
@@ -138,12 +138,12 @@ Partial Public Class ReportForm
         RemoveBlankClients(SolvaRex)
 
 
-        For Each ClientRow As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each ClientRow As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             'Cash amount
             ClientRow.TotalRetail = 0
             ClientRow.TotalService = 0
-            Dim ChildExpense() As SolvaRexDataSet.AmountRow2 = DirectCast(SolvaRex.Expenses.Select(My.Resources.Client_ID_ & ClientRow.Client_ID), SolvaRexDataSet.AmountRow2())
-            For Each EXPRow As SolvaRexDataSet.AmountRow2 In ChildExpense
+            Dim ChildExpense() As SolvaRexDataSet.ExpensesRow = DirectCast(SolvaRex.Expenses.Select(My.Resources.Client_ID_ & ClientRow.Client_ID), SolvaRexDataSet.ExpensesRow())
+            For Each EXPRow As SolvaRexDataSet.ExpensesRow In ChildExpense
                 ' If several expense rows share an ItemType, the last one read wins. Types other
                 ' than 0 and 1 are ignored.
                 If EXPRow.ItemType = 0 Then ClientRow.TotalService = Format(EXPRow.Expense, My.Resources.ServiceAmountFormat)
@@ -151,13 +151,13 @@ Partial Public Class ReportForm
             Next
 
             'visits count
-            Dim ChildVisits() As SolvaRexDataSet.PairRow = DirectCast(SolvaRex.Visits.Select(My.Resources.Client_ID_ & ClientRow.Client_ID), SolvaRexDataSet.PairRow())
+            Dim ChildVisits() As SolvaRexDataSet.VisitsRow = DirectCast(SolvaRex.Visits.Select(My.Resources.Client_ID_ & ClientRow.Client_ID), SolvaRexDataSet.VisitsRow())
             ' The count comes from the first matching Visits row, or 0 when there is none.
             If ChildVisits.Length > 0 Then ClientRow.TotalVisits = ChildVisits(0).Visits Else ClientRow.TotalVisits = 0
 
             'Employee's Name
             If Not ClientRow.IsEmp_IDNull Then
-                Dim ChildEmployee() As SolvaRexDataSet.CommissionRow = DirectCast(SolvaRex.Employee.Select(My.Resources.Emp_ID_ & ClientRow.Emp_ID), SolvaRexDataSet.CommissionRow())
+                Dim ChildEmployee() As SolvaRexDataSet.EmployeeRow = DirectCast(SolvaRex.Employee.Select(My.Resources.Emp_ID_ & ClientRow.Emp_ID), SolvaRexDataSet.EmployeeRow())
                 If ChildEmployee.Length > 0 Then ClientRow.EmpName = ChildEmployee(0).Name
             Else
                 ClientRow.EmpName = ""
@@ -174,7 +174,7 @@ Partial Public Class ReportForm
     Private Sub RemoveBlankClients(ByVal CertsData As SolvaRexDataSet)
         ' Rows loaded by Fill are normally Unchanged, so Delete only marks them Deleted and the
         ' For Each can continue. The AcceptChanges call below then drops them from the table.
-        For Each ClientRow As SolvaRexDataSet.CertificateRow In CertsData.Client.Rows
+        For Each ClientRow As SolvaRexDataSet.ClientRow In CertsData.Client.Rows
             If ClientRow.IsFnameNull Then ClientRow.Fname = ""
             If ClientRow.IsLnameNull Then ClientRow.Lname = ""
             ' Null names become "" first so that Length can be read. A row is removed only when
@@ -252,7 +252,7 @@ Partial Public Class ReportForm
 
         ' Rows with no e-mail or a blank one are only marked Deleted. No AcceptChanges follows, so
         ' they stay in Client with RowState Deleted when the table is bound below.
-        For Each ClientRow As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each ClientRow As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             If ClientRow.IsEmailNull Then
                 ClientRow.Delete()
             ElseIf ClientRow.Email.Trim.Length = 0 Then
@@ -352,7 +352,7 @@ Partial Public Class ReportForm
         SalesAdapter.SelectCommand.CommandText = SelectStr
         SalesAdapter.Fill(SolvaRex)
 
-        For Each Txn As SolvaRexDataSet.CertRow3 In SolvaRex.Txn.Rows
+        For Each Txn As SolvaRexDataSet.TxnRow In SolvaRex.Txn.Rows
             ' Tips is overwritten for each loaded transaction before the line details are filled.
             Txn.Tips = AppointmentUtilities.GetDecimalTotal(Txn.TxnID, "", "")
         Next
@@ -433,7 +433,7 @@ Partial Public Class ReportForm
         End If
 
         Dim SelectStr As String = ""
-        Dim GiftRow As SolvaRexDataSet.CertDeletionRow
+        Dim GiftRow As SolvaRexDataSet.DeletedGiftCertsRow
 
 
         ReportCode = 37
@@ -488,7 +488,7 @@ Partial Public Class ReportForm
 
         End If
         Dim SelectStr As String = ""
-        Dim CashRow As SolvaRexDataSet.AmountRow
+        Dim CashRow As SolvaRexDataSet.CashDrawerRow
 
         ReportCode = 38
         If Not _isLoaded Then

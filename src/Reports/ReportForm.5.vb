@@ -20,7 +20,7 @@ Partial Public Class ReportForm
     '   Return:         n/a
     ' =====================================================================================
     Public Sub LoadDailyTotals()
-        Dim sSQL As String = "", dr As SolvaRexDataSet.EventRow()
+        Dim sSQL As String = "", dr As SolvaRexDataSet.DailySalesRow()
         Dim row As SolvaRexDataSet.TransactionLineRow
         ' The access check only runs while ReportCode is still 0. A failed check closes the form
         ' before anything is loaded.
@@ -81,7 +81,7 @@ Partial Public Class ReportForm
         ' creates it with the other amounts at zero, and later rows for that date fill in their
         ' own column. The argument order is date, Service, Retail, Tips, CCFee.
         For Each row In SolvaRex.TxnLine.Rows
-            dr = CType(SolvaRex.DailySales.Select("txnDate = '" & row.TxnDate & "'"), SolvaRexDataSet.EventRow())
+            dr = CType(SolvaRex.DailySales.Select("txnDate = '" & row.TxnDate & "'"), SolvaRexDataSet.DailySalesRow())
 
             If dr.Length = 0 Then
                 If row.ItemType = 0 Then
@@ -231,7 +231,7 @@ Partial Public Class ReportForm
         ' ExpectedTips after the drawer rows are loaded.
         Dim xCCSurTotal As Decimal = 0
 
-        For Each row3 As SolvaRexDataSet.CertRow3 In SolvaRex.Txn.Rows
+        For Each row3 As SolvaRexDataSet.TxnRow In SolvaRex.Txn.Rows
             ' The Tips value from the query is replaced by GetDecimalTotal, which is one call per
             ' transaction row.
             row3.Tips = AppointmentUtilities.GetDecimalTotal(row3.TxnID, "", "")
@@ -312,7 +312,7 @@ Partial Public Class ReportForm
         CashDrawerAdapter2.Fill(SolvaRex)
 
         '....Add Description for Cash Drawer Actions.....
-        For Each row6 As SolvaRexDataSet.AmountRow In SolvaRex.CashDrawer.Rows
+        For Each row6 As SolvaRexDataSet.CashDrawerRow In SolvaRex.CashDrawer.Rows
             ' A code with no case here leaves Operation unchanged.
             Select Case row6.Code
                 Case 0
@@ -338,7 +338,7 @@ Partial Public Class ReportForm
         ' The main report is bound to SysVals. When that table is empty, a single row carrying the
         ' company name is added so the main report has a row to bind to.
         If SolvaRex.SysVals.Rows.Count = 0 Then
-            Dim sysvalsrow As SolvaRexDataSet.CertificateRow3
+            Dim sysvalsrow As SolvaRexDataSet.SysValsRow
             sysvalsrow = SolvaRex.SysVals.NewSysValsRow()
             sysvalsrow.UID = 0
             sysvalsrow.CompanyName = CStr(AppState.State)
@@ -458,7 +458,7 @@ Partial Public Class ReportForm
         SalesAdapter.Fill(SolvaRex)
         Dim xCCSurTotal As Decimal = 0
 
-        For Each row3 As SolvaRexDataSet.CertRow3 In SolvaRex.Txn.Rows
+        For Each row3 As SolvaRexDataSet.TxnRow In SolvaRex.Txn.Rows
             row3.Tips = AppointmentUtilities.GetDecimalTotal(row3.TxnID, "", "")
             If row3.IsCCSurchargeNull() Then row3.CCSurcharge = 0
             ' CC is read on the next line, so a null value has to be replaced first or the typed
@@ -531,7 +531,7 @@ Partial Public Class ReportForm
         CashDrawerAdapter2.Fill(SolvaRex)
 
         '....Add Description for Cash Drawer Actions.....
-        For Each row6 As SolvaRexDataSet.AmountRow In SolvaRex.CashDrawer.Rows
+        For Each row6 As SolvaRexDataSet.CashDrawerRow In SolvaRex.CashDrawer.Rows
             Select Case row6.Code
                 Case 0
                     row6.Operation = "Tips Paid"
@@ -553,7 +553,7 @@ Partial Public Class ReportForm
 
 
         If SolvaRex.SysVals.Rows.Count = 0 Then
-            Dim sysvalsrow As SolvaRexDataSet.CertificateRow3
+            Dim sysvalsrow As SolvaRexDataSet.SysValsRow
             sysvalsrow = SolvaRex.SysVals.NewSysValsRow()
             sysvalsrow.UID = 0
             sysvalsrow.CompanyName = CStr(AppState.State)

@@ -53,7 +53,7 @@ Partial Public Class ReportForm
         SalesAdapter.SelectCommand.CommandText = sql
         SalesAdapter.Fill(SolvaRex)
         Dim surchargeTotal As Decimal = 0
-        For Each Record As SolvaRexDataSet.CertRow3 In SolvaRex.Txn.Rows
+        For Each Record As SolvaRexDataSet.TxnRow In SolvaRex.Txn.Rows
             ' A null column on a typed row throws when it is read, so CCSurcharge and CC are set
             ' to 0 before summing.
             If Record.IsCCSurchargeNull() Then Record.CCSurcharge = 0
@@ -78,7 +78,7 @@ Partial Public Class ReportForm
         CashDrawerAdapter2.SelectCommand.CommandText = sql
         CashDrawerAdapter2.Fill(SolvaRex)
         ' Codes 0 to 6 set Operation. Any other code leaves Operation as it came from the query.
-        For Each Rec As SolvaRexDataSet.AmountRow In SolvaRex.CashDrawer.Rows
+        For Each Rec As SolvaRexDataSet.CashDrawerRow In SolvaRex.CashDrawer.Rows
             Select Case Rec.Code
                 Case 0
                     Rec.Operation = ResourceStrings.GetString(69590)
@@ -134,7 +134,7 @@ Partial Public Class ReportForm
             ' an employee was picked.
             ComboBox1.Items.Add(ResourceStrings.GetString(65120))
             EmpNameAdapter.Fill(SolvaRex2)
-            For Each Rec As SolvaRexDataSet.CommissionRow In SolvaRex2.Employee.Rows
+            For Each Rec As SolvaRexDataSet.EmployeeRow In SolvaRex2.Employee.Rows
                 ComboBox1.Items.Add(Rec.Name)
             Next
             CustPanel.Visible = True
@@ -157,7 +157,7 @@ Partial Public Class ReportForm
         sql = sql & ResourceStrings.GetString(62074) & Format$(StartDate.Value.AddDays(-1), ResourceStrings.GetString(58642)) & ResourceStrings.GetString(58678)
         sql = sql & ResourceStrings.GetString(62110) & Format$(EndDate.Value.AddDays(+1), ResourceStrings.GetString(24666)) & ResourceStrings.GetString(60514)
         If ComboBox1.SelectedIndex > 0 Then
-            Dim Select2 As SolvaRexDataSet.CommissionRow()
+            Dim Select2 As SolvaRexDataSet.EmployeeRow()
             ' The chosen name is looked up in the employee table, and the first match supplies
             ' Emp_ID. If two employees share a name, whichever row comes first is used.
             Select2 = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
@@ -167,7 +167,7 @@ Partial Public Class ReportForm
         SalesAdapter.SelectCommand.CommandText = sql
         SalesAdapter.Fill(SolvaRex)
 
-        For Each Record As SolvaRexDataSet.CertRow3 In SolvaRex.Txn.Rows
+        For Each Record As SolvaRexDataSet.TxnRow In SolvaRex.Txn.Rows
             Record.Tips = AppointmentUtilities.GetDecimalTotal(Record.TxnID, "", "")
         Next
         sql = ResourceStrings.GetString(76638)
@@ -181,7 +181,7 @@ Partial Public Class ReportForm
         SalesDetailAdapter.Fill(SolvaRex)
 
 
-        For Each Rec As SolvaRexDataSet.CertRow3 In SolvaRex.Txn.Rows
+        For Each Rec As SolvaRexDataSet.TxnRow In SolvaRex.Txn.Rows
             ' SortDate holds the transaction date as formatted text.
             Rec.SortDate = Format$(Rec.TxnDate, ResourceStrings.GetString(24666))
             If AppState.IsHighContrast Then
@@ -252,11 +252,11 @@ Partial Public Class ReportForm
             combolabel.Text = ResourceStrings.GetString(77070)
             ComboBox1.Items.Add(ResourceStrings.GetString(77102))
             ClientNamedapter.Fill(SolvaRex2)
-            For Each Rec As SolvaRexDataSet.CertificateRow In SolvaRex2.Client.Rows
+            For Each Rec As SolvaRexDataSet.ClientRow In SolvaRex2.Client.Rows
                 ComboBox1.Items.Add(Rec.FullName)
             Next
             If e > 0 Then
-                Dim Select2 As SolvaRexDataSet.CertificateRow() = SolvaRex2.Client.Select(ResourceStrings.GetString(64876) & CStr(e))
+                Dim Select2 As SolvaRexDataSet.ClientRow() = SolvaRex2.Client.Select(ResourceStrings.GetString(64876) & CStr(e))
                 ' When the ID is not found in Client, SelectedIndex stays unset. Any index below 1
                 ' sends the query down the all-clients branch.
                 If Select2.Length > 0 Then ComboBox1.SelectedIndex = ComboBox1.FindStringExact(Select2(0).FullName)
@@ -288,7 +288,7 @@ Partial Public Class ReportForm
         Accel += ResourceStrings.GetString(23544)
         If ComboBox1.SelectedIndex > 0 Then
             Accel += ResourceStrings.GetString(78764)
-            Dim Select2 As SolvaRexDataSet.CertificateRow() = SolvaRex2.Client.Select(ResourceStrings.GetString(28138) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
+            Dim Select2 As SolvaRexDataSet.ClientRow() = SolvaRex2.Client.Select(ResourceStrings.GetString(28138) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
             Sql = Sql & ResourceStrings.GetString(78778) & CStr(Select2(0).Client_ID) & ResourceStrings.GetString(23544)
             Par = Par & ResourceStrings.GetString(78778) & CStr(Select2(0).Client_ID) & ResourceStrings.GetString(23544)
             ClientAdapter.SelectCommand.CommandText = Accel & ResourceStrings.GetString(78818) & CStr(Select2(0).Client_ID)
@@ -301,7 +301,7 @@ Partial Public Class ReportForm
             End If
             Dim I As Integer = 0
             If SolvaRex.Client.Rows.Count > 1 Then
-                For Each Rec As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+                For Each Rec As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
                     ' Only the first client row is kept. The rows are Unchanged after Fill, so
                     ' Delete only marks them as Deleted and the For Each over Rows can go on.
                     If I > 0 Then Rec.Delete()
@@ -341,7 +341,7 @@ Partial Public Class ReportForm
         Par += ResourceStrings.GetString(80206)
         Par += ResourceStrings.GetString(80726)
         If ComboBox1.SelectedIndex > 0 Then
-            Dim Select2 As SolvaRexDataSet.CertificateRow() = SolvaRex2.Client.Select(ResourceStrings.GetString(28138) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
+            Dim Select2 As SolvaRexDataSet.ClientRow() = SolvaRex2.Client.Select(ResourceStrings.GetString(28138) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
             Par = Par & ResourceStrings.GetString(80824) & CStr(Select2(0).Client_ID)
         End If
         Par += ResourceStrings.GetString(80896)
@@ -352,7 +352,7 @@ Partial Public Class ReportForm
         Sql = Sql & ResourceStrings.GetString(78612) & Format$(StartDate.Value, ResourceStrings.GetString(58750)) & ResourceStrings.GetString(58678)
         Sql = Sql & ResourceStrings.GetString(78662) & Format$(StartDate.Value.AddDays(+1), ResourceStrings.GetString(58750)) & ResourceStrings.GetString(60514)
         If ComboBox1.SelectedIndex > 0 Then
-            Dim Select2 As SolvaRexDataSet.CertificateRow() = SolvaRex2.Client.Select(ResourceStrings.GetString(28138) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
+            Dim Select2 As SolvaRexDataSet.ClientRow() = SolvaRex2.Client.Select(ResourceStrings.GetString(28138) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
             Sql = Sql & ResourceStrings.GetString(81434) & CStr(Select2(0).Client_ID)
         End If
         AppointmentAdapter.SelectCommand.CommandText = Sql
@@ -373,8 +373,8 @@ Partial Public Class ReportForm
         ClientHistory.Fields(ResourceStrings.GetString(81486)).Subreport.Fields(ResourceStrings.GetString(81618)).Text = ResourceStrings.GetString(81640) & Format$(StartDate.Value, ResourceStrings.GetString(24666))
         ' Each selected sale becomes a TxnLine row with PointsUsed as the Amount, no employee and
         ' ItemType 0.
-        Dim Sales() As SolvaRexDataSet.CertRow3 = HistorySet.Txn.Select(ResourceStrings.GetString(81678))
-        For Each Rec As SolvaRexDataSet.CertRow3 In Sales
+        Dim Sales() As SolvaRexDataSet.TxnRow = HistorySet.Txn.Select(ResourceStrings.GetString(81678))
+        For Each Rec As SolvaRexDataSet.TxnRow In Sales
             Dim T As SolvaRexDataSet.TransactionLineRow = SolvaRex.TxnLine.NewTxnLineRow()
             T.TxnId = Rec.TxnID : T.Amount = Rec.PointsUsed : T.EmployeeId = 0
             T.Client_ID = Rec.Client_ID : T.TxnDate = Rec.TxnDate : T.Description = ResourceStrings.GetString(81706) : T.EmpName = ""
@@ -388,7 +388,7 @@ Partial Public Class ReportForm
         Next
         ' Prepay entries are added with zero amount and no transaction ID. ItemType 99 keeps them
         ' apart from sale lines.
-        For Each Rec As SolvaRexDataSet.EntryRow4 In HistorySet.PrePayTransactions.Rows
+        For Each Rec As SolvaRexDataSet.PrePayTransactionsRow In HistorySet.PrePayTransactions.Rows
             Dim T As SolvaRexDataSet.TransactionLineRow = SolvaRex.TxnLine.NewTxnLineRow()
             T.TxnId = 0 : T.Amount = 0 : T.EmployeeId = 0
             T.Client_ID = Rec.Client_ID : T.TxnDate = Rec.TxnDate : T.Description = Rec.Description : T.EmpName = Rec.Facility : T.ItemType = 99

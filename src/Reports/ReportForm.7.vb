@@ -14,17 +14,17 @@ Partial Public Class ReportForm
         Dim clSQL, txnSQL, apptSQL As String
         Dim mtxn As SolvaRexDataSet
         Dim dr As SolvaRexDataSet
-        Dim crow As SolvaRexDataSet.CertificateRow
-        Dim crows As SolvaRexDataSet.CertificateRow()
-        Dim frows As SolvaRexDataSet.CertificateRow()
-        Dim tlrow As SolvaRexDataSet.CertRow3
-        Dim tlrows As SolvaRexDataSet.CertRow3()
+        Dim crow As SolvaRexDataSet.ClientRow
+        Dim crows As SolvaRexDataSet.ClientRow()
+        Dim frows As SolvaRexDataSet.ClientRow()
+        Dim tlrow As SolvaRexDataSet.TxnRow
+        Dim tlrows As SolvaRexDataSet.TxnRow()
         Dim nlrow As SolvaRexDataSet.TransactionLineRow
         Dim slrow As SolvaRexDataSet.TransactionLineRow
         Dim txnrow As SolvaRexDataSet.TransactionLineRow
         Dim txnrows As SolvaRexDataSet.TransactionLineRow()
         Dim txnnewrow As SolvaRexDataSet.TransactionLineRow
-        Dim prepayRow As SolvaRexDataSet.EntryRow4
+        Dim prepayRow As SolvaRexDataSet.PrePayTransactionsRow
         ' The access check runs only while ReportCode is still 0, which is the first report shown
         ' on this form. Reloads after that skip it, because ReportCode is set just below. If
         ' access is denied, the form closes and nothing else runs.
@@ -283,8 +283,8 @@ Partial Public Class ReportForm
     ''' </summary>
     Public Sub LoadFacilityReport()
 
-        Dim comp As SolvaRexDataSet.ItemRecord
-        Dim complist() As SolvaRexDataSet.ItemRecord
+        Dim comp As SolvaRexDataSet.FacilityRow
+        Dim complist() As SolvaRexDataSet.FacilityRow
         Dim SLX As String
 
         If ReportCode = 0 AndAlso Not Utilities.AppointmentUtilities.CheckScreenAccess("Facility_Report", Nothing) Then
@@ -347,8 +347,8 @@ Partial Public Class ReportForm
         Dim cert As SolvaRexDataSet.ValroLixRow
         Dim mtxn As SolvaRexDataSet
         Dim certid As Integer
-        Dim ClientRow As SolvaRexDataSet.CertificateRow
-        Dim crows() As SolvaRexDataSet.CertificateRow
+        Dim ClientRow As SolvaRexDataSet.ClientRow
+        Dim crows() As SolvaRexDataSet.ClientRow
         If ReportCode = 0 AndAlso ReportCode = 0 AndAlso Not Utilities.AppointmentUtilities.CheckScreenAccess("Client_History", Nothing) Then
             Me.Close()
             Return
@@ -463,9 +463,9 @@ Partial Public Class ReportForm
         'Create Inventory sold report
         Dim MFGSQL As String
         Dim mfgData As SolvaRexDataSet
-        Dim matches As SolvaRexDataSet.CertRow()
-        Dim mfgRow As SolvaRexDataSet.CertRow
-        Dim vendorRow As SolvaRexDataSet.CertRow
+        Dim matches As SolvaRexDataSet.RetailRow()
+        Dim mfgRow As SolvaRexDataSet.RetailRow
+        Dim vendorRow As SolvaRexDataSet.RetailRow
         Dim vendorData As SolvaRexDataSet
         If ReportCode = 0 AndAlso Not Utilities.AppointmentUtilities.CheckScreenAccess("Vendor_Sales_Report", Nothing) Then
             Me.Close()

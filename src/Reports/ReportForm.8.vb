@@ -115,7 +115,7 @@ Partial Public Class ReportForm
         ' TranType is only set in detail mode. TxnID 0 gets one label; every other TxnID gets the
         ' second.
         If backbarRBDetail.Checked Then
-            Dim BbRow As Global.SolvaRex.SolvaRexDataSet.CertificateRow18
+            Dim BbRow As Global.SolvaRex.SolvaRexDataSet.BackBarTxnLineRow
             For Each BbRow In SolvaRex.BackBarTxnLine.Rows
                 If BbRow.TxnID = 0 Then
                     BbRow.TranType = ResourceStrings.GetString(89624)
@@ -147,7 +147,7 @@ Partial Public Class ReportForm
 
             ' Load Employee Names from database
             EmpNameAdapter.Fill(SolvaRex2)
-            Dim EmpRow As Global.SolvaRex.SolvaRexDataSet.CommissionRow
+            Dim EmpRow As Global.SolvaRex.SolvaRexDataSet.EmployeeRow
             For Each EmpRow In SolvaRex2.Employee.Rows
                 ComboBox1.Items.Add(EmpRow.Name)
             Next
@@ -190,7 +190,7 @@ Partial Public Class ReportForm
         If ComboBox1.SelectedIndex > 0 Then
             ' The selected name must match an Employee row, or EmpRows(0) throws. If names repeat,
             ' the first match is used.
-            Dim EmpRows() As Global.SolvaRex.SolvaRexDataSet.CommissionRow = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
+            Dim EmpRows() As Global.SolvaRex.SolvaRexDataSet.EmployeeRow = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
             WS = WS & ResourceStrings.GetString(90844) & CStr(EmpRows(0).Emp_ID) & ResourceStrings.GetString(28346)
         End If
         Dim LocalServiceSelection As String = ""
@@ -224,7 +224,7 @@ Partial Public Class ReportForm
         GB = GB & ResourceStrings.GetString(62074) & Format(StartDate.Value.AddDays(-1), ResourceStrings.GetString(58642)) & ResourceStrings.GetString(58678)
         GB = GB & ResourceStrings.GetString(62110) & Format(EndDate.Value.AddDays(1), ResourceStrings.GetString(58750)) & ResourceStrings.GetString(91094)
         If ComboBox1.SelectedIndex > 0 Then
-            Dim EmpRows() As Global.SolvaRex.SolvaRexDataSet.CommissionRow = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
+            Dim EmpRows() As Global.SolvaRex.SolvaRexDataSet.EmployeeRow = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
             GB = GB & ResourceStrings.GetString(91104) & CStr(EmpRows(0).Emp_ID) & ResourceStrings.GetString(91152)
         Else
             GB = GB & ResourceStrings.GetString(57468)
@@ -299,7 +299,7 @@ Partial Public Class ReportForm
             ComboBox1.Items.Add(ResourceStrings.GetString(65120))
             ' Load Employee Names from database
             EmpNameAdapter.Fill(SolvaRex2)
-            Dim EmpRow As Global.SolvaRex.SolvaRexDataSet.CommissionRow
+            Dim EmpRow As Global.SolvaRex.SolvaRexDataSet.EmployeeRow
             For Each EmpRow In SolvaRex2.Employee.Rows
                 ComboBox1.Items.Add(EmpRow.Name)
             Next
@@ -329,7 +329,7 @@ Partial Public Class ReportForm
 
         Dim WSTEMP As String = ""
         If ComboBox1.SelectedIndex > 0 Then
-            Dim EmpRows() As Global.SolvaRex.SolvaRexDataSet.CommissionRow = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
+            Dim EmpRows() As Global.SolvaRex.SolvaRexDataSet.EmployeeRow = SolvaRex2.Employee.Select(ResourceStrings.GetString(27686) & ComboBox1.Text.Replace(ResourceStrings.GetString(26240), ResourceStrings.GetString(27406)) & ResourceStrings.GetString(26240))
             ' WSTEMP carries the employee condition into the tips query below. It stays empty when
             ' all employees are shown.
             WSTEMP = ResourceStrings.GetString(92704) & CStr(EmpRows(0).Emp_ID) & ResourceStrings.GetString(28346)
@@ -424,7 +424,7 @@ Partial Public Class ReportForm
         EmpCommPointsAdapter.SelectCommand.CommandText = WS
         EmpCommPointsAdapter.Fill(SolvaRex)
         Dim TxnID As Integer = 0
-        Dim CommRow As Global.SolvaRex.SolvaRexDataSet.DetailRow
+        Dim CommRow As Global.SolvaRex.SolvaRexDataSet.CommisionPointsRow
         Dim TotalPointsUsed As Double = 0
         ' PointsUsed counts once per run of equal TxnID. With TxnIDs 5, 5, 7 and points 10, 10, 4,
         ' the total is 14. Rows with the same TxnID must be adjacent, or they count again. Leading

@@ -50,7 +50,7 @@ Namespace Reports
                     ComboBox1.Items.Add(Scheduler.AllEmployeesString)
                     Me.EmpNameAdapter.Fill(Me.SolvaRex2)
 
-                    For Each EmpRow As SolvaRexDataSet.CommissionRow In Me.SolvaRex2.Employee.Rows
+                    For Each EmpRow As SolvaRexDataSet.EmployeeRow In Me.SolvaRex2.Employee.Rows
                         ComboBox1.Items.Add(EmpRow.Name)
                     Next
                     CustPanel.Visible = True
@@ -75,7 +75,7 @@ Namespace Reports
                     ' The combo holds names, so the employee is found by name. Quotes are doubled
                     ' for the Select filter. If two employees share a name, the first row's Emp_ID
                     ' is used.
-                    Dim EmpRows() As SolvaRexDataSet.CommissionRow = Me.SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'")
+                    Dim EmpRows() As SolvaRexDataSet.EmployeeRow = Me.SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'")
 
                     ' empclause holds the Emp_ID as text and is appended unquoted to each query.
                     ' Left empty, it means all employees.
@@ -173,8 +173,8 @@ Namespace Reports
                 ' Each third-pass row's totals are added to the first existing row for the same
                 ' employee, e.g. TotalAmount 100 plus 40 gives 140. An employee with no row yet
                 ' gets a new one carrying its ServiceCommision.
-                For Each empr As SolvaRexDataSet.CertRow2 In UCEmp.EmpCommision
-                    Dim EmpRows() As SolvaRexDataSet.CertRow2
+                For Each empr As SolvaRexDataSet.EmpCommisionRow In UCEmp.EmpCommision
+                    Dim EmpRows() As SolvaRexDataSet.EmpCommisionRow
                     EmpRows = SolvaRex.EmpCommision.Select("Emp_ID = " & empr.Emp_ID)
                     If EmpRows.Length > 0 Then
                         EmpRows(0).TotalAmount = EmpRows(0).TotalAmount + empr.TotalAmount
@@ -184,7 +184,7 @@ Namespace Reports
                                                                  empr.PreDiscountTotal, 0, 0, 0, 0, 0, empr.ServiceCommision, 0, 0, 0, 0, 0)
                     End If
                 Next
-                For Each empr As SolvaRexDataSet.CertRow2 In SolvaRex.EmpCommision.Rows
+                For Each empr As SolvaRexDataSet.EmpCommisionRow In SolvaRex.EmpCommision.Rows
                     If empr.IsSurchargeNull() Then
                         empr.Surcharge = 0
                     End If
@@ -226,8 +226,8 @@ Namespace Reports
                 If UCEmp2.Tables.Count > 0 Then
 
                     Dim LastEmp_Id As Integer = 0
-                    Dim UCRows() As SolvaRexDataSet.CertRow2
-                    Dim EmpComRow As SolvaRexDataSet.CertRow2
+                    Dim UCRows() As SolvaRexDataSet.EmpCommisionRow
+                    Dim EmpComRow As SolvaRexDataSet.EmpCommisionRow
 
                     ' Rows are walked in Emp_ID order so the tip goes on the first row of each
                     ' employee and later rows get 0. Summing Tips over rows then counts each
@@ -255,7 +255,7 @@ Namespace Reports
 
                     Dim emptotaltiprow As DataRow
                     For Each emptotaltiprow In UCEmp2.Tables(0).Rows
-                        Dim EmpTotalTipRows() As SolvaRexDataSet.CertRow2
+                        Dim EmpTotalTipRows() As SolvaRexDataSet.EmpCommisionRow
                         EmpTotalTipRows = SolvaRex.EmpCommision.Select("Emp_ID = " & CStr(emptotaltiprow.Item("Emp_ID")))
                         ' Employees with tips but no sales row get a tip-only row so their tips
                         ' still appear.
@@ -283,7 +283,7 @@ Namespace Reports
                 ' PointsUsed is counted once per run of equal TxnID. Only the previous row is
                 ' compared, so a TxnID repeated out of sequence is counted again. A TxnID of 0 is
                 ' never counted.
-                For Each TxnPointsRow As SolvaRexDataSet.DetailRow In Me.SolvaRex.CommisionPoints.Rows
+                For Each TxnPointsRow As SolvaRexDataSet.CommisionPointsRow In Me.SolvaRex.CommisionPoints.Rows
                     If Not TxnPointsRow.TxnID = tempTxnID Then
                         ttPointsUsed += CDbl(TxnPointsRow.PointsUsed)
                         tempTxnID = TxnPointsRow.TxnID
@@ -356,7 +356,7 @@ Namespace Reports
                 ComboBox1.Items.Add(Scheduler.AllEmployeesString)
                 Me.EmpNameAdapter.Fill(Me.SolvaRex2)
 
-                For Each EmpRow As SolvaRexDataSet.CommissionRow In Me.SolvaRex2.Employee.Rows
+                For Each EmpRow As SolvaRexDataSet.EmployeeRow In Me.SolvaRex2.Employee.Rows
                     ComboBox1.Items.Add(EmpRow.Name)
                 Next
                 CustPanel.Visible = True
@@ -378,7 +378,7 @@ Namespace Reports
             'if list box selection made move on
 
             If ComboBox1.SelectedIndex > 0 Then
-                Dim EmpRows() As SolvaRexDataSet.CommissionRow = Me.SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'")
+                Dim EmpRows() As SolvaRexDataSet.EmployeeRow = Me.SolvaRex2.Employee.Select("Name = '" & ComboBox1.Text.Replace("'", "''") & "'")
 
                 empclause = EmpRows(0).Emp_ID
             End If
@@ -458,8 +458,8 @@ Namespace Reports
 
             ' Third-pass totals are added to the first row for the employee, or a new row is
             ' added.
-            For Each empr As SolvaRexDataSet.CertRow2 In UCEmp.EmpCommision
-                Dim EmpRows() As SolvaRexDataSet.CertRow2
+            For Each empr As SolvaRexDataSet.EmpCommisionRow In UCEmp.EmpCommision
+                Dim EmpRows() As SolvaRexDataSet.EmpCommisionRow
                 EmpRows = SolvaRex.EmpCommision.Select("Emp_ID = " & empr.Emp_ID)
                 If EmpRows.Length > 0 Then
                     EmpRows(0).TotalAmount = EmpRows(0).TotalAmount + empr.TotalAmount
@@ -470,7 +470,7 @@ Namespace Reports
                 End If
             Next
 
-            For Each empr As SolvaRexDataSet.CertRow2 In SolvaRex.EmpCommision.Rows
+            For Each empr As SolvaRexDataSet.EmpCommisionRow In SolvaRex.EmpCommision.Rows
                 If empr.IsSurchargeNull() Then
                     empr.Surcharge = 0
                 End If
@@ -500,7 +500,7 @@ Namespace Reports
                 ' Booth rental and deduction go on the first row of the employee, rewritten on
                 ' each of that employee's rows, so each employee carries them once. Tip-only rows
                 ' added later get none.
-                Dim EmpRows() As SolvaRexDataSet.CertRow2
+                Dim EmpRows() As SolvaRexDataSet.EmpCommisionRow
                 EmpRows = SolvaRex.EmpCommision.Select("Emp_ID = " & empr.Emp_ID)
                 If EmpRows.Length > 0 Then
                     EmpRows(0).BoothRental = AppointmentUtilities.GetBoothRental(empr.Emp_ID)
@@ -514,8 +514,8 @@ Namespace Reports
             If UCEmp2.Tables.Count > 0 Then
 
                 Dim LastEmp_Id As Integer = 0
-                Dim UCRows() As SolvaRexDataSet.CertRow2
-                Dim EmpComRow As SolvaRexDataSet.CertRow2
+                Dim UCRows() As SolvaRexDataSet.EmpCommisionRow
+                Dim EmpComRow As SolvaRexDataSet.EmpCommisionRow
 
                 ' Tips go on the first row per employee in Emp_ID order. Rows with Emp_ID 0 always
                 ' get 0.
@@ -537,7 +537,7 @@ Namespace Reports
 
                 Dim emptotaltiprow As DataRow
                 For Each emptotaltiprow In UCEmp2.Tables(0).Rows
-                    Dim EmpTotalTipRows() As SolvaRexDataSet.CertRow2
+                    Dim EmpTotalTipRows() As SolvaRexDataSet.EmpCommisionRow
                     EmpTotalTipRows = SolvaRex.EmpCommision.Select("Emp_ID = " & CStr(emptotaltiprow.Item("Emp_ID")))
                     If EmpTotalTipRows.Length = 0 Then
                         If emptotaltiprow.IsNull("Tip") Then emptotaltiprow.Item("Tip") = 0
@@ -561,7 +561,7 @@ Namespace Reports
             Dim tempTxnID As Integer = 0
             Dim ttPointsUsed As Double = 0
             ' Counted once per run of equal TxnID; a TxnID of 0 is never counted.
-            For Each TxnPointsRow As SolvaRexDataSet.DetailRow In Me.SolvaRex.CommisionPoints.Rows
+            For Each TxnPointsRow As SolvaRexDataSet.CommisionPointsRow In Me.SolvaRex.CommisionPoints.Rows
                 If Not TxnPointsRow.TxnID = tempTxnID Then
                     ttPointsUsed += CDbl(TxnPointsRow.PointsUsed)
                     tempTxnID = TxnPointsRow.TxnID

@@ -61,7 +61,7 @@ Private ReloadString As String = ""
 
     Private Sub btnCheckall(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim trow As SolvaRexDataSet.CertRow
+        Dim trow As SolvaRexDataSet.RetailRow
         For Each trow In SolvaRex1.Retail.Rows
 
             trow.Checked = True
@@ -72,7 +72,7 @@ Private ReloadString As String = ""
 
     Private Sub btnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        Dim trow As SolvaRexDataSet.CertRow
+        Dim trow As SolvaRexDataSet.RetailRow
         For Each trow In SolvaRex1.Retail.Rows
             trow.Checked = False
         Next
@@ -81,7 +81,7 @@ Private ReloadString As String = ""
 
     Private Sub btnInactive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInactive.Click
 
-        Dim trow As SolvaRexDataSet.CertRow
+        Dim trow As SolvaRexDataSet.RetailRow
         If MsgBox("Mark All Checked Records Inactive?", 4) = vbYes Then
             For Each trow In SolvaRex1.Retail.Rows
                 If trow.Checked = True Then
@@ -96,7 +96,7 @@ Private ReloadString As String = ""
 
     Private Sub btn_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_del.Click
 
-        Dim trow As SolvaRexDataSet.CertRow
+        Dim trow As SolvaRexDataSet.RetailRow
         ' Style 4 is Yes/No; both prompts must be answered Yes.
         If MsgBox("Delete all checked Product Records?", 4) = vbYes Then
             If MsgBox("I am sure delete all the selected files ?", 4) = vbYes Then

@@ -215,7 +215,7 @@ Public Class SalesReportForm
             Dim mfgList As Global.SolvaRex.SolvaRexDataSet = DataAccess.DatabaseHelper.FillPbDataSet("OleDbSelectCommand4", "Retail Vendor List")
             Dim retailVendors As Global.SolvaRex.SolvaRexDataSet = DataAccess.DatabaseHelper.FillPbDataSet("OleDbSelectCommand5", "Retail Vendor List")
 
-            For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In mfgList.Retail.Rows
+            For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In mfgList.Retail.Rows
                 ' Blank or null manufacturer names are marked deleted; the sorted Select below
                 ' returns only current rows, so they never reach the combo.
                 If row.IsMFGNull Then row.MFG = ""
@@ -224,15 +224,15 @@ Public Class SalesReportForm
                 End If
             Next
 
-            For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In retailVendors.Retail.Rows
+            For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In retailVendors.Retail.Rows
                 If row.IsVendorNull Then row.Vendor = ""
                 If row.Vendor.Trim.Length > 0 Then
                     ' Double quotes become Chr(147) and single quotes are doubled so the name fits
                     ' inside the quoted filter. A vendor already present in the Vendor column is
                     ' not added again.
-                    Dim row2() As Global.SolvaRex.SolvaRexDataSet.CertRow = mfgList.Retail.Select("Vendor='" & row.Vendor.Replace(Chr(34), Chr(147)).Replace("'", "''") & "'")
+                    Dim row2() As Global.SolvaRex.SolvaRexDataSet.RetailRow = mfgList.Retail.Select("Vendor='" & row.Vendor.Replace(Chr(34), Chr(147)).Replace("'", "''") & "'")
                     If row2.Length = 0 Then
-                        Dim row3 As Global.SolvaRex.SolvaRexDataSet.CertRow = mfgList.Retail.NewCertRow
+                        Dim row3 As Global.SolvaRex.SolvaRexDataSet.RetailRow = mfgList.Retail.NewCertRow
                         ' A vendor missing from the list is added under MFG, the column the combo
                         ' shows.
                         row3.MFG = row.Vendor
@@ -246,7 +246,7 @@ Public Class SalesReportForm
             ' with the added vendors mixed among the manufacturers.
             sortedList.Merge(mfgList.Retail.Select("", "MFG ASC"))
 
-            For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In sortedList.Retail.Rows
+            For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In sortedList.Retail.Rows
                 ComboBox1.Items.Add(row.MFG)
             Next
 
@@ -375,7 +375,7 @@ Public Class SalesReportForm
             ' combo is built.
             VendorMfgAdapter.Fill(SolvaRex2)
 
-            For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In SolvaRex2.Retail.Rows
+            For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In SolvaRex2.Retail.Rows
                 ComboBox1.Items.Add(row.MFG)
             Next
             CustPanel.Visible = True
@@ -509,19 +509,19 @@ Public Class SalesReportForm
             Dim mfgList As Global.SolvaRex.SolvaRexDataSet = DataAccess.DatabaseHelper.FillPbDataSet("OleDbSelectCommand4", "Retail Vendor List")
             Dim retailVendors As Global.SolvaRex.SolvaRexDataSet = DataAccess.DatabaseHelper.FillPbDataSet("OleDbSelectCommand5", "Retail Vendor List")
 
-            For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In mfgList.Retail.Rows
+            For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In mfgList.Retail.Rows
                 If row.IsMFGNull Then row.MFG = ""
                 If row.MFG.Trim.Length = 0 Then
                     row.Delete()
                 End If
             Next
 
-            For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In retailVendors.Retail.Rows
+            For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In retailVendors.Retail.Rows
                 If row.IsVendorNull Then row.Vendor = ""
                 If row.Vendor.Trim.Length > 0 Then
-                    Dim row2() As Global.SolvaRex.SolvaRexDataSet.CertRow = mfgList.Retail.Select("Vendor='" & row.Vendor.Replace(Chr(34), Chr(147)).Replace("'", "''") & "'")
+                    Dim row2() As Global.SolvaRex.SolvaRexDataSet.RetailRow = mfgList.Retail.Select("Vendor='" & row.Vendor.Replace(Chr(34), Chr(147)).Replace("'", "''") & "'")
                     If row2.Length = 0 Then
-                        Dim row3 As Global.SolvaRex.SolvaRexDataSet.CertRow = mfgList.Retail.NewCertRow
+                        Dim row3 As Global.SolvaRex.SolvaRexDataSet.RetailRow = mfgList.Retail.NewCertRow
                         row3.MFG = row.Vendor
                         mfgList.Retail.AddCertRow(row3)
                     End If
@@ -531,7 +531,7 @@ Public Class SalesReportForm
             Dim sortedList As New Global.SolvaRex.SolvaRexDataSet
             sortedList.Merge(mfgList.Retail.Select("", "MFG ASC"))
 
-            For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In sortedList.Retail.Rows
+            For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In sortedList.Retail.Rows
                 ComboBox1.Items.Add(row.MFG)
             Next
 
@@ -706,7 +706,7 @@ Public Class SalesReportForm
         If backbarRBDetail.Checked Then
             ' In detail mode the loaded TranType is replaced: TxnID 0 reads as "Pay In", any other
             ' value as "Pay Out".
-            For Each row As Global.SolvaRex.SolvaRexDataSet.CertificateRow18 In SolvaRex.BackBarTxnLine.Rows
+            For Each row As Global.SolvaRex.SolvaRexDataSet.BackBarTxnLineRow In SolvaRex.BackBarTxnLine.Rows
                 If row.TxnID = 0 Then
                     row.TranType = "Pay In"
                 Else

@@ -4,7 +4,7 @@ Public Class AppointmentForm
     Public Subject As String
     Public Shadows Location As String
     Public Organizer As String
-    Public Record As Global.SolvaRex.SolvaRexDataSet.CertRecordRow3
+    Public Record As Global.SolvaRex.SolvaRexDataSet.EmpScheduleRow
 
     Public ShowRecurrence As Boolean = True         ' flag new entry
     Public CurrentAppointment As ComponentGo.Calendars.Appointment

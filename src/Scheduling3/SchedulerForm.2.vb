@@ -53,7 +53,7 @@ Partial Public Class SchedulerForm
     ''' Returns True when the calendar appointment and the stored row differ in start, length,
     ''' employee column or display text, and False only when all four match.
     ''' </summary>
-    Private Function IsSameAppointment(ByVal calAppt As ComponentGo.Calendars.Appointment, ByVal myAppt As SolvaRexDataSet.SchemaRow) As Boolean
+    Private Function IsSameAppointment(ByVal calAppt As ComponentGo.Calendars.Appointment, ByVal myAppt As SolvaRexDataSet.ApptRow) As Boolean
         ' When flag 2852 is set, the result is True whatever the row holds, and only the text
         ' check below still runs.
         If ResourceStrings.GetFlag(2852) Then

@@ -19,8 +19,8 @@ Partial Public Class SchedulerForm
 
         ' get selected appointment 
         Dim appt As Appointment
-        Dim row As SchemaRow
-        Dim apptRows() As SchemaRow
+        Dim row As ApptRow
+        Dim apptRows() As ApptRow
 
         Dim startDate As New DateTime
         Dim endDate As New DateTime
@@ -118,17 +118,17 @@ Partial Public Class SchedulerForm
             IsRefreshing = True
 
             Dim freshData As SolvaRexDataSet
-            Dim appt As SchemaRow
-            Dim sortedAppts() As SchemaRow
-            Dim employee As CommissionRow
-            Dim employees() As CommissionRow
+            Dim appt As ApptRow
+            Dim sortedAppts() As ApptRow
+            Dim employee As EmployeeRow
+            Dim employees() As EmployeeRow
             Dim index As Integer
             Dim empResource As Resource
             Dim listItem As ListViewItem
-            Dim schedule As CertRecordRow3
+            Dim schedule As EmpScheduleRow
             Dim blockAppt As Appointment
             Dim include As Boolean
-            Dim matches() As SchemaRow
+            Dim matches() As ApptRow
             Dim calAppt As Appointment
             Dim ex As Exception
             Dim b, bg As System.Drawing.Color
@@ -497,7 +497,7 @@ Partial Public Class SchedulerForm
     ''' </summary>
     Private Function GetEmployeeIndex(empId As Integer) As Integer
 
-        Dim employees() As CommissionRow
+        Dim employees() As EmployeeRow
         GetEmployeeIndex = 0
         employees = SolvaRex.Employee.Select("emp_id=" & empId)
         If employees.Length > 0 Then
@@ -512,7 +512,7 @@ Partial Public Class SchedulerForm
     ''' </summary>
     Private Function HasScheduleEntry(empId As Integer, fromDate As Date, toDate As Date) As Boolean
 
-        Dim entries() As CertRecordRow3
+        Dim entries() As EmpScheduleRow
 
 
         Dim filter As String
@@ -536,9 +536,9 @@ Partial Public Class SchedulerForm
         Dim block As Appointment
         Dim weekDate As Date
         Dim resIndex As Integer
-        Dim employee As CommissionRow
-        Dim workDay As AnyContentRow
-        Dim workDays() As AnyContentRow
+        Dim employee As EmployeeRow
+        Dim workDay As EmpWorkScheduleRow
+        Dim workDays() As EmpWorkScheduleRow
         Dim blockStart As Date
         Dim blockEnd As Date
 

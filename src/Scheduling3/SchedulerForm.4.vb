@@ -38,7 +38,7 @@ Partial Public Class SchedulerForm
                     Dim frm As New PasswordPrompt.PasswordForm
                     If frm.ShowDialog = DialogResult.OK Then
                     Else
-                        Dim d() As SolvaRexDataSet.SchemaRow = SolvaRex.Appt.Select(Localization.ResourceStrings.aced(311342) & e.Appointment.Tag)
+                        Dim d() As SolvaRexDataSet.ApptRow = SolvaRex.Appt.Select(Localization.ResourceStrings.aced(311342) & e.Appointment.Tag)
 
                         If d.Length > 0 Then
                             myAppointment.Start = d(0).ApptDate
@@ -84,7 +84,7 @@ Partial Public Class SchedulerForm
                 If myAppointment.Tag < 0 Then
                     If myAppointment.Tag < -1 Then NotifyCancellation(CInt(myAppointment.Tag))
                 Else
-                    Dim dDel() As SolvaRexDataSet.SchemaRow = SolvaRex.Appt.Select(Localization.ResourceStrings.aced(332324) & myAppointment.Tag)
+                    Dim dDel() As SolvaRexDataSet.ApptRow = SolvaRex.Appt.Select(Localization.ResourceStrings.aced(332324) & myAppointment.Tag)
 
                     If dDel.Length > 0 Then dDel(0).Delete()
 
@@ -110,7 +110,7 @@ Partial Public Class SchedulerForm
             Dim iRes As Integer
             Dim bGood As Boolean = True
             ' The row for this tag must exist, because every step below reads d(0).
-            Dim d() As SolvaRexDataSet.SchemaRow = SolvaRex.Appt.Select(Localization.ResourceStrings.aced(332324) & myAppointment.Tag)
+            Dim d() As SolvaRexDataSet.ApptRow = SolvaRex.Appt.Select(Localization.ResourceStrings.aced(332324) & myAppointment.Tag)
 
             ' The day-off warning takes precedence. The unavailable warning is asked only when the
             ' day is not off.
@@ -285,7 +285,7 @@ Partial Public Class SchedulerForm
             ClientAdapter.Fill(SolvaRex)
         End If
 
-        Dim d() As SolvaRexDataSet.CertificateRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & e)
+        Dim d() As SolvaRexDataSet.ClientRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & e)
 
         ' An unknown client gives an empty message.
         If d.Length = 0 Then Return sReturn
@@ -315,7 +315,7 @@ Partial Public Class SchedulerForm
             SolvaRex.Client.Clear()
             ClientAdapter.Fill(SolvaRex)
         End If
-        Dim d() As SolvaRexDataSet.CertificateRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & e)
+        Dim d() As SolvaRexDataSet.ClientRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & e)
 
         If d.Length = 0 Then Return sAppend
 
@@ -379,7 +379,7 @@ Partial Public Class SchedulerForm
             ClientAdapter.Fill(SolvaRex)
         End If
 
-        Dim d() As SolvaRexDataSet.CertificateRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & e)
+        Dim d() As SolvaRexDataSet.ClientRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & e)
 
         If d.Length = 0 Then Return sReturn
 
@@ -400,7 +400,7 @@ Partial Public Class SchedulerForm
             ClientAdapter.Fill(SolvaRex)
         End If
 
-        Dim d() As SolvaRexDataSet.CertificateRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & e)
+        Dim d() As SolvaRexDataSet.ClientRow = SolvaRex.Client.Select(Localization.ResourceStrings.aced(24698) & e)
 
         If d.Length > 0 Then
             sReturn = d(0).Email & ""
@@ -411,7 +411,7 @@ Partial Public Class SchedulerForm
 
     Private Function GetFacilityName(e As Integer) As String
         Dim sReturn As String = Localization.ResourceStrings.aced(17500)
-        Dim d() As SolvaRexDataSet.ItemRecord = SolvaRex.Facility.Select(Localization.ResourceStrings.aced(348514) & e)
+        Dim d() As SolvaRexDataSet.FacilityRow = SolvaRex.Facility.Select(Localization.ResourceStrings.aced(348514) & e)
 
         If d.Length > 0 Then
             sReturn = d(0).Name
@@ -426,7 +426,7 @@ Partial Public Class SchedulerForm
         If Localization.ResourceStrings.acec(2900) = False Then
             sReturn = ""
 
-            Dim d() As SolvaRexDataSet.CertificateRow2 = SolvaRex.Service.Select(Localization.ResourceStrings.aced(23652) & e)
+            Dim d() As SolvaRexDataSet.ServiceRow = SolvaRex.Service.Select(Localization.ResourceStrings.aced(23652) & e)
             If d.Length > 0 Then
                 sReturn = d(0).Description
             End If
@@ -435,7 +435,7 @@ Partial Public Class SchedulerForm
             If txs = 0 Then Return sReturn
         End If
 
-        Dim dd() As SolvaRexDataSet.EntryRow3 = SolvaRex.PackagePart.Select(Localization.ResourceStrings.aced(441894) & txs)
+        Dim dd() As SolvaRexDataSet.PackagePartRow = SolvaRex.PackagePart.Select(Localization.ResourceStrings.aced(441894) & txs)
 
         If dd.Length > 0 Then
             sReturn = sReturn & Localization.ResourceStrings.aced(16418) & dd(0).Item(Localization.ResourceStrings.aced(422644))
@@ -451,7 +451,7 @@ Partial Public Class SchedulerForm
         Dim sReturn As String = Localization.ResourceStrings.aced(444)
         ' Any failure in the lookup returns the default colour value.
         Try
-            Dim d() As SolvaRexDataSet.CertificateRow2 = SolvaRex.Service.Select(Localization.ResourceStrings.aced(23652) & e)
+            Dim d() As SolvaRexDataSet.ServiceRow = SolvaRex.Service.Select(Localization.ResourceStrings.aced(23652) & e)
 
             If d.Length > 0 Then
                 sReturn = d(0).Color
@@ -465,7 +465,7 @@ Partial Public Class SchedulerForm
 
     Public Function GetEmployeeName(e As Integer) As String
         Dim sReturn As String = ""
-        Dim d() As SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(64900) & e)
+        Dim d() As SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(64900) & e)
 
 
         If d.Length > 0 Then
@@ -482,7 +482,7 @@ Partial Public Class SchedulerForm
     Private Function GetEmployeeRefIndex(e As Integer) As Integer
         Dim iReturn As Integer = 0
         ' uses the calendar resource index stored in RefIndex
-        Dim d() As SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(64900) & e)
+        Dim d() As SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(64900) & e)
 
         If d.Length > 0 Then
             iReturn = d(0).RefIndex
@@ -493,7 +493,7 @@ Partial Public Class SchedulerForm
 
     Private Function GetEmployeeNameByEmpId(e As Integer) As String
         Dim sReturn As String = ""
-        Dim d() As SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(332210) & e)
+        Dim d() As SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(332210) & e)
 
         If d.Length > 0 Then
             sReturn = d(0).Name
@@ -506,7 +506,7 @@ Partial Public Class SchedulerForm
     ''' </summary>
     Public Function GetEmployeeId(ByVal e As Integer) As Integer
         Dim sReturn As Integer = 0
-        Dim d() As SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(332210) & e)
+        Dim d() As SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(332210) & e)
         If d.Length > 0 Then
             sReturn = d(0).Emp_ID
         End If
@@ -521,7 +521,7 @@ Partial Public Class SchedulerForm
     ''' SaveAppointment calls this before it overwrites the row, so the history holds the values
     ''' from before the edit.
     ''' </summary>
-    Private Sub AddToUndoHistory(ByVal e As Appointment, ByVal s As SolvaRexDataSet.SchemaRow)
+    Private Sub AddToUndoHistory(ByVal e As Appointment, ByVal s As SolvaRexDataSet.ApptRow)
         If Localization.ResourceStrings.acec(2904) Then Exit Sub
         If SavedAppointments Is Nothing Then
             ReDim SavedAppointments(0)
@@ -542,13 +542,13 @@ Partial Public Class SchedulerForm
         End If
     End Sub
 
-    Public Sub SaveAppointment(ByVal e As Appointment, ByVal s As SolvaRexDataSet.SchemaRow)
+    Public Sub SaveAppointment(ByVal e As Appointment, ByVal s As SolvaRexDataSet.ApptRow)
         If Localization.ResourceStrings.acec(2908) Then Exit Sub
         AddToUndoHistory(e, s)  'save the current appointment for later undo
         UnDoToolStripMenuItem.Enabled = True
 
         ' The employee must exist for this column, because d(0) is read without a length check.
-        Dim d() As SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(332210) & e.ResourceIndex)
+        Dim d() As SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.Select(Localization.ResourceStrings.aced(332210) & e.ResourceIndex)
         s.Emp_ID = d(0).Emp_ID
         s.ApptDate = e.Start
 
@@ -564,7 +564,7 @@ Partial Public Class SchedulerForm
         End If
     End Sub
 
-    Public Function BuildAppointmentText(e As SolvaRexDataSet.SchemaRow) As String
+    Public Function BuildAppointmentText(e As SolvaRexDataSet.ApptRow) As String
         Dim sReturn As String = Nothing
         If Localization.ResourceStrings.acec(2912) = False Then
             sReturn = ""
@@ -587,7 +587,7 @@ Partial Public Class SchedulerForm
 
 
 
-    Public Sub UpdateCalendarAppointment(ByVal e As SolvaRexDataSet.SchemaRow, ByVal s As Appointment, Optional ByVal aa As Integer = 0)
+    Public Sub UpdateCalendarAppointment(ByVal e As SolvaRexDataSet.ApptRow, ByVal s As Appointment, Optional ByVal aa As Integer = 0)
         If Localization.ResourceStrings.acec(2916) = False Then Exit Sub
         Debug.WriteLine(s.Start)
 

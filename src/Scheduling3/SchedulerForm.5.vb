@@ -86,10 +86,10 @@ Partial Public Class SchedulerForm
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Function GetSelectedAppointmentRecord() As SolvaRexDataSet.SchemaRow
-        Dim iRowAppt As SolvaRexDataSet.SchemaRow
+    Private Function GetSelectedAppointmentRecord() As SolvaRexDataSet.ApptRow
+        Dim iRowAppt As SolvaRexDataSet.ApptRow
 
-        Dim clRowAppts() As SolvaRexDataSet.SchemaRow
+        Dim clRowAppts() As SolvaRexDataSet.ApptRow
         For Each Ap As Appointment In Calendar.Appointments
 
             If Ap.Selected Then
@@ -141,8 +141,8 @@ Partial Public Class SchedulerForm
     End Function
     Private Sub OpenClientMessageForm(ByVal selApp As Appointment)
         If DatabaseHelper.NoViewOnly Then Exit Sub
-        Dim appRw As SolvaRexDataSet.SchemaRow
-        Dim clApptRows() As SolvaRexDataSet.SchemaRow
+        Dim appRw As SolvaRexDataSet.ApptRow
+        Dim clApptRows() As SolvaRexDataSet.ApptRow
         Dim clientEmail As String = ""
         clApptRows = SolvaRex.Appt.Select("uid=" & selApp.Tag)
         If clApptRows.Length > 0 Then
@@ -163,18 +163,18 @@ Partial Public Class SchedulerForm
         End If
     End Sub
 
-    Private Sub CreatePackageParts(ByVal etPt1 As SolvaRexDataSet.SchemaRow, ByVal IsStatingApp As Boolean, ds As SolvaRexDataSet)
+    Private Sub CreatePackageParts(ByVal etPt1 As SolvaRexDataSet.ApptRow, ByVal IsStatingApp As Boolean, ds As SolvaRexDataSet)
 
 
         If DatabaseHelper.NoViewOnly Then Exit Sub
         ' etPt is the caller's row, not a copy, so each ApptDate advance here is visible to the
         ' caller; a recurring caller must reset ApptDate before each call.
-        Dim etPt As SolvaRexDataSet.SchemaRow = etPt1
+        Dim etPt As SolvaRexDataSet.ApptRow = etPt1
         Dim cnt As Integer = 0
-        Dim pckPart() As SolvaRexDataSet.EntryRow3 = SolvaRex.PackagePart.Select("Service_ID=" & etPt.Service_ID, "")
-        Dim pckPtApptRow As SolvaRexDataSet.SchemaRow
+        Dim pckPart() As SolvaRexDataSet.PackagePartRow = SolvaRex.PackagePart.Select("Service_ID=" & etPt.Service_ID, "")
+        Dim pckPtApptRow As SolvaRexDataSet.ApptRow
         Dim appt As Appointment
-        For Each pkPart As SolvaRexDataSet.EntryRow3 In pckPart
+        For Each pkPart As SolvaRexDataSet.PackagePartRow In pckPart
             ' A break part creates no record and only pushes the start of the next part. For
             ' example, parts of 60, break 15 and 30 minutes starting at 10:00 give records at
             ' 10:00 and 11:15.
@@ -217,9 +217,9 @@ Partial Public Class SchedulerForm
         DatabaseHelper.TryExecuteCommand("Select * from Appt where IsPackagePart = True and PackagePart_ID = " & ptVal)
         AppointmentUtilities.IncrementUpdateCounter("Appt")
     End Sub
-    Private Sub SaveAppointmentRecord(ByVal ApptR As SolvaRexDataSet.SchemaRow)
+    Private Sub SaveAppointmentRecord(ByVal ApptR As SolvaRexDataSet.ApptRow)
         If DatabaseHelper.NoViewOnly Then Exit Sub
-        Dim cApp As SolvaRexDataSet.SchemaRow
+        Dim cApp As SolvaRexDataSet.ApptRow
         Dim apCs1 As OleDbCommand
         Dim apCs2 As OleDbCommandBuilder
         Dim apapAp As OleDbDataAdapter
@@ -259,8 +259,8 @@ Partial Public Class SchedulerForm
         End If
 
     End Sub
-    Private Sub UpdateAppointmentRecord(ByVal ApptR As SolvaRexDataSet.SchemaRow)
-        Dim selAppt As SolvaRexDataSet.SchemaRow
+    Private Sub UpdateAppointmentRecord(ByVal ApptR As SolvaRexDataSet.ApptRow)
+        Dim selAppt As SolvaRexDataSet.ApptRow
         Dim apCs2 As OleDbCommandBuilder
         Dim apapAp As OleDbDataAdapter
         Dim apdsApp As SolvaRexDataSet
@@ -372,9 +372,9 @@ Partial Public Class SchedulerForm
             appb._appointment.ParentAppt = 0
             appb._appointment.IsStandingApp = appb._isRecurring
             Dim iRes As Integer = 0
-            For Each srvx As SolvaRexDataSet.CertificateRow2 In appb._selectedServices
+            For Each srvx As SolvaRexDataSet.ServiceRow In appb._selectedServices
                 Dim ds As New SolvaRexDataSet
-                Dim apptDt As SolvaRexDataSet.SchemaRow
+                Dim apptDt As SolvaRexDataSet.ApptRow
 
                 apptDt = ds.Appt.NewRow
                 apptDt.Client_ID = appb._appointment.Client_ID
@@ -419,7 +419,7 @@ Partial Public Class SchedulerForm
                     Calendar.Appointments.Add(nwApp)
                     If appb._isRecurring Then
                         Dim stRng As Date = apptDt.ApptDate.AddDays(7 * appb._weeksBetween)
-                        Dim uRow As SolvaRexDataSet.SchemaRow
+                        Dim uRow As SolvaRexDataSet.ApptRow
                         uRow = SolvaRex.Appt.NewRow
 
                         Do Until stRng > appb._recurrenceEnd

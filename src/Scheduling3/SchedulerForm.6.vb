@@ -7,8 +7,8 @@ Partial Public Class SchedulerForm
 
     Public Sub AddAppointmentAt(ByVal uid As Integer, ByVal sender As Appointment, ByVal startDate1 As Date)
         Dim newItem As New Appointment
-        Dim item As SolvaRexDataSet.SchemaRow
-        Dim ApptSelected2 As SolvaRexDataSet.SchemaRow()
+        Dim item As SolvaRexDataSet.ApptRow
+        Dim ApptSelected2 As SolvaRexDataSet.ApptRow()
         Dim ApptForm As New Forms.AppointmentForm
         Dim makearecuracce As Boolean = False
         ApptForm._appointment = SolvaRex.Appt.NewApptRow()
@@ -138,7 +138,7 @@ Partial Public Class SchedulerForm
                     Dim mstestframe As Date = ApptForm._appointment.ApptDate
                     Dim mstartDate As Date = mstestframe.AddDays(7 * ApptForm._weeksBetween)
                     Do Until mstartDate > ApptForm._recurrenceEnd
-                        Dim item1 As SolvaRexDataSet.SchemaRow = SolvaRex.Appt.NewApptRow()
+                        Dim item1 As SolvaRexDataSet.ApptRow = SolvaRex.Appt.NewApptRow()
                         item1.Client_ID = ApptForm._appointment.Client_ID
                         item1.Emp_ID = ApptForm._appointment.Emp_ID
                         item1.duration = ApptForm._appointment.duration
@@ -167,8 +167,8 @@ Partial Public Class SchedulerForm
     Private Sub EditAppointment(ByVal uid As Integer, ByVal sender As Appointment, Optional ByVal clicknew As Boolean = False)
         IsBooking = True
         Dim makearecuracce As Boolean = False
-        Dim apptep As SolvaRexDataSet.SchemaRow
-        Dim ApptSelected2 As SolvaRexDataSet.SchemaRow()
+        Dim apptep As SolvaRexDataSet.ApptRow
+        Dim ApptSelected2 As SolvaRexDataSet.ApptRow()
         Dim ApptForm As New Forms.AppointmentForm
         Dim index As Integer = 0
 
@@ -268,15 +268,15 @@ Partial Public Class SchedulerForm
 
     Private Sub OpenAppointmentReport()
         Dim appt As Appointment
-        Dim ApptType1 As SolvaRexDataSet.SchemaRow
-        Dim ApptSelected2 As SolvaRexDataSet.SchemaRow()
+        Dim ApptType1 As SolvaRexDataSet.ApptRow
+        Dim ApptSelected2 As SolvaRexDataSet.ApptRow()
         Dim ApptSelected As Appointment = Nothing
         Dim clientid, servy, emp, ClientId1 As Integer
         Dim loyal As String
         Dim dateFrom As String
         Dim dateTo As String
         Dim i As Integer
-        Dim ClientSelected() As SolvaRexDataSet.CertificateRow
+        Dim ClientSelected() As SolvaRexDataSet.ClientRow
         Dim Rpt As TicketManagement.TicketListForm
         Dim Parameter As PointOfSale2.CheckoutForm
 
@@ -363,14 +363,14 @@ Partial Public Class SchedulerForm
     ''' </summary>
     Public Sub RefreshMarkedAppointments()
         Dim appt As Appointment
-        Dim ApptSelected2 As SolvaRexDataSet.SchemaRow()
+        Dim ApptSelected2 As SolvaRexDataSet.ApptRow()
         Dim index As Integer = 0
         Dim itime As Integer
         For Each itime In Session.AppState.SelectedIds
             index = itime
             ApptSelected2 = SolvaRex.Appt.Select("Uid = " & index)
             If ApptSelected2.Length > 0 Then
-                Dim ApptType1 As SolvaRexDataSet.SchemaRow = ApptSelected2(0)
+                Dim ApptType1 As SolvaRexDataSet.ApptRow = ApptSelected2(0)
                 ApptType1.Status = 3
                 Dim itrm As Appointment = Nothing
                 For Each appt In Calendar.Appointments
@@ -427,7 +427,7 @@ Partial Public Class SchedulerForm
 
     Private Sub OnClientHistoryClick(ByVal sender As Object, ByVal e As EventArgs) Handles PrintClientHistoryToolStripMenuItem.Click
         Dim appt As Appointment
-        Dim ApptSelected2 As SolvaRexDataSet.SchemaRow()
+        Dim ApptSelected2 As SolvaRexDataSet.ApptRow()
         Dim ApptSelected As Appointment = Nothing
         For Each appt In Calendar.Appointments
             If appt.Selected Then
@@ -465,8 +465,8 @@ Partial Public Class SchedulerForm
         Next
         If itrm Is Nothing Then Exit Sub
 
-        Dim ApptType1 As SolvaRexDataSet.SchemaRow
-        Dim ApptSelected2 As SolvaRexDataSet.SchemaRow()
+        Dim ApptType1 As SolvaRexDataSet.ApptRow
+        Dim ApptSelected2 As SolvaRexDataSet.ApptRow()
         ApptSelected2 = SolvaRex.Appt.Select("Uid = " & itrm.Tag)
         If ApptSelected2.Length > 0 Then
             ApptType1 = ApptSelected2(0)
@@ -621,8 +621,8 @@ Partial Public Class SchedulerForm
         Next
         If itrm Is Nothing Then Exit Sub
 
-        Dim ApptType1 As SolvaRexDataSet.SchemaRow
-        Dim ApptSelected2 As SolvaRexDataSet.SchemaRow()
+        Dim ApptType1 As SolvaRexDataSet.ApptRow
+        Dim ApptSelected2 As SolvaRexDataSet.ApptRow()
         ApptSelected2 = SolvaRex.Appt.Select("Uid = " & itrm.Tag)
         If ApptSelected2.Length > 0 Then
             ApptType1 = ApptSelected2(0)

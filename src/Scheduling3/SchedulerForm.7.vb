@@ -21,7 +21,7 @@ Partial Public Class SchedulerForm
 
         If y Is Nothing Then Exit Sub
 
-        Dim dr As SolvaRexDataSet.SchemaRow
+        Dim dr As SolvaRexDataSet.ApptRow
 
         Dim x As New Dialogs5.ConfirmDialog
         Dim cellphone As Boolean = False
@@ -40,7 +40,7 @@ Partial Public Class SchedulerForm
         Dim intSelected As Integer = 0
         ' Only the first matching row is used. y.Tag is appended straight into the filter text, so
         ' it must form a valid filter value.
-        Dim Dr1() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(311342) & y.Tag), SolvaRexDataSet.SchemaRow())
+        Dim Dr1() As SolvaRexDataSet.ApptRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(311342) & y.Tag), SolvaRexDataSet.ApptRow())
         If Dr1.Length > 0 Then
             dr = Dr1(0)
 
@@ -123,9 +123,9 @@ Partial Public Class SchedulerForm
         If y Is Nothing Then Exit Sub
 
         Dim intSelected As Integer = 0
-        Dim Dr As SolvaRexDataSet.SchemaRow
+        Dim Dr As SolvaRexDataSet.ApptRow
 
-        Dim Dr1() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(311342) & y.Tag), SolvaRexDataSet.SchemaRow())
+        Dim Dr1() As SolvaRexDataSet.ApptRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(311342) & y.Tag), SolvaRexDataSet.ApptRow())
         If Dr1.Length > 0 Then
             If AppState.IsReviewed Then
                 NextApptReport.Clear()
@@ -193,9 +193,9 @@ Partial Public Class SchedulerForm
     Private Sub UpdateAppointmentText(sender As Object, e As EventArgs) Handles ConfirmApptToolStripMenuItem.Click
         For Each y As ComponentGo.Calendars.Appointment In Calendar.Appointments
             If y.Selected = True Then
-                Dim dr() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(311342) & y.Tag), SolvaRexDataSet.SchemaRow())
+                Dim dr() As SolvaRexDataSet.ApptRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(311342) & y.Tag), SolvaRexDataSet.ApptRow())
                 If dr.Length > 0 Then
-                    Dim pa As SolvaRexDataSet.SchemaRow = dr(0)
+                    Dim pa As SolvaRexDataSet.ApptRow = dr(0)
                     ' Only statuses 0 and 6 move to 4. Any other status is kept and shown as is.
                     If pa.Status = 0 Or pa.Status = 6 Then pa.Status = 4
                     If AppState.IsPrinting = False Then
@@ -234,7 +234,7 @@ Partial Public Class SchedulerForm
 
             ' When the appointment is no longer on the calendar, its history entry is dropped without a restore.
 
-            Dim docard() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(332324) & CStr(SavedAppointments(UBound(SavedAppointments)).Tag)), SolvaRexDataSet.SchemaRow())
+            Dim docard() As SolvaRexDataSet.ApptRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(332324) & CStr(SavedAppointments(UBound(SavedAppointments)).Tag)), SolvaRexDataSet.ApptRow())
             If x IsNot Nothing AndAlso docard.Length > 0 Then
                 Dim oldStart = x.Start
                 Dim oldDuration = x.Duration
@@ -276,7 +276,7 @@ Partial Public Class SchedulerForm
             Next
 
 
-            Dim docard() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(332324) & CStr(SavedAppointments(UBound(SavedAppointments)).Tag)), SolvaRexDataSet.SchemaRow())
+            Dim docard() As SolvaRexDataSet.ApptRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(332324) & CStr(SavedAppointments(UBound(SavedAppointments)).Tag)), SolvaRexDataSet.ApptRow())
             If x IsNot Nothing AndAlso docard.Length > 0 Then
                 ' Answering No leaves both the appointment and the history unchanged.
                 If MsgBox(ResourceStrings.aced(443076), MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
@@ -436,9 +436,9 @@ Partial Public Class SchedulerForm
 
         For Each x As ComponentGo.Calendars.Appointment In Calendar.Appointments
             If x.Selected = True Then
-                Dim dr() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(311342) & x.Tag), SolvaRexDataSet.SchemaRow())
+                Dim dr() As SolvaRexDataSet.ApptRow = CType(SolvaRex.Appt.Select(ResourceStrings.aced(311342) & x.Tag), SolvaRexDataSet.ApptRow())
                 If dr.Length > 0 Then
-                    Dim pa As SolvaRexDataSet.SchemaRow = dr(0)
+                    Dim pa As SolvaRexDataSet.ApptRow = dr(0)
                     Dim Card As New Scheduling5.AppointmentPickerForm
                     Card.Text = ResourceStrings.aced(81640) & (GetEmployeeName(pa.Emp_ID))
                     Card.Calendar.FirstHour = Calendar.FirstHour
@@ -537,7 +537,7 @@ Partial Public Class SchedulerForm
             If x.ShowDialog = DialogResult.OK Then
                 ' This is a one-element array with upper bound 0, because SaveTransactions takes
                 ' an array of entries.
-                Dim dr(0) As SolvaRexDataSet.EntryRow4
+                Dim dr(0) As SolvaRexDataSet.PrePayTransactionsRow
                 dr(0) = x._receipt
                 AppointmentUtilities.SaveTransactions(dr, True)
             End If

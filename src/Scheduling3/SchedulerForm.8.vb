@@ -37,7 +37,7 @@ Partial Public Class SchedulerForm
 
         Dim cliid As Integer = 0
 
-        Dim s() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select("uid=" & Selected.Tag), SolvaRexDataSet.SchemaRow())
+        Dim s() As SolvaRexDataSet.ApptRow = CType(SolvaRex.Appt.Select("uid=" & Selected.Tag), SolvaRexDataSet.ApptRow())
 
         If s.Length > 0 Then
             cliid = s(0).Client_ID
@@ -102,7 +102,7 @@ Partial Public Class SchedulerForm
         Dim emt As New Scheduling2.AppointmentForm
         Dim id As Integer = 0
 
-        Dim apptemp As SolvaRexDataSet.CertRecordRow3 = SolvaRex.EmpSchedule.NewEmpScheduleRow
+        Dim apptemp As SolvaRexDataSet.EmpScheduleRow = SolvaRex.EmpSchedule.NewEmpScheduleRow
 
         emt.Record = apptemp
 
@@ -122,8 +122,8 @@ Partial Public Class SchedulerForm
             AppointmentUtilities.IncrementUpdateCounter("EmployeeSchedule")
 
             Dim NewAppt As Appointment = New Appointment
-            Dim s() As SolvaRexDataSet.CommissionRow
-            s = CType(SolvaRex.Employee.Select("Emp_ID=" & apptemp.Emp_ID), SolvaRexDataSet.CommissionRow())
+            Dim s() As SolvaRexDataSet.EmployeeRow
+            s = CType(SolvaRex.Employee.Select("Emp_ID=" & apptemp.Emp_ID), SolvaRexDataSet.EmployeeRow())
             If s.Length > 0 Then
                 NewAppt.ResourceIndex = s(0).RefIndex
 
@@ -219,12 +219,12 @@ Partial Public Class SchedulerForm
     Private Sub UpdateAppointmentStatus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoShowToolStripMenuItem.Click
 
 
-        Dim Selected As SolvaRexDataSet.SchemaRow = Nothing
+        Dim Selected As SolvaRexDataSet.ApptRow = Nothing
         For Each i In Calendar.Appointments
 
             If i.Selected Then
 
-                Dim s() As SolvaRexDataSet.SchemaRow = CType(SolvaRex.Appt.Select("uid=" & i.Tag), SolvaRexDataSet.SchemaRow())
+                Dim s() As SolvaRexDataSet.ApptRow = CType(SolvaRex.Appt.Select("uid=" & i.Tag), SolvaRexDataSet.ApptRow())
 
                 If s.Length > 0 Then
                     Selected = s(0)

@@ -104,7 +104,7 @@ Partial Public Class SchedulerForm
     Private LastEditDate As DateTime
     Private IsRefreshing As Boolean
     Private _certStore As Global.SolvaRex.SolvaRexDataSet
-    Private _certStoreItem As Global.SolvaRex.SolvaRexDataSet.CertRecordTable3
+    Private _certStoreItem As Global.SolvaRex.SolvaRexDataSet.EmpScheduleDataTable
     Private _clickedResourceIndex As Integer
     ''' <summary>
     ''' This stays Nothing, not an empty array, until something is assigned. Check for Nothing

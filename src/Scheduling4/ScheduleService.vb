@@ -59,7 +59,7 @@ Module ScheduleService
         If dataSet.TableItems.Count > 0 Then
             If dataSet.EmployeeAppointment.Rows.Count > 0 Then
 
-                For Each row As SolvaRex.SolvaRexDataSet.CertificateRow9 In dataSet.EmployeeAppointment.Rows
+                For Each row As SolvaRex.SolvaRexDataSet.EmployeeAppointmentRow In dataSet.EmployeeAppointment.Rows
                     overlaps = False
                     endTime = row.ApptDate.AddMinutes(row("duration"))
 
@@ -88,8 +88,8 @@ Module ScheduleService
 
         Dim summary As String = ""
         Dim dataSet As SolvaRex.SolvaRexDataSet
-        Dim rows() As SolvaRex.SolvaRexDataSet.CertificateRow9
-        Dim row As SolvaRex.SolvaRexDataSet.CertificateRow9
+        Dim rows() As SolvaRex.SolvaRexDataSet.EmployeeAppointmentRow
+        Dim row As SolvaRex.SolvaRexDataSet.EmployeeAppointmentRow
         Dim parts(9) As String
 
         Dim sql As String
@@ -153,7 +153,7 @@ Module ScheduleService
 
             If dataSet.EmployeeAppointment.Rows.Count > 0 Then
 
-                For Each row As SolvaRex.SolvaRexDataSet.CertificateRow9 In dataSet.EmployeeAppointment.Rows
+                For Each row As SolvaRex.SolvaRexDataSet.EmployeeAppointmentRow In dataSet.EmployeeAppointment.Rows
                     overlaps = False
                     endTime = row.ApptDate.AddMinutes(row("duration"))
 
@@ -176,7 +176,7 @@ Module ScheduleService
     ''' on that day, or 0 when there is none. Database errors are not caught here and reach the
     ''' caller.
     ''' </summary>
-    Public Function CountExistingAppointments(appointment As SolvaRex.SolvaRexDataSet.SchemaRow) As Integer
+    Public Function CountExistingAppointments(appointment As SolvaRex.SolvaRexDataSet.ApptRow) As Integer
 
         Dim existingUid As Integer = 0
 
@@ -222,7 +222,7 @@ Module ScheduleService
         Dim sql As String = "SELECT * FROM EmpWorkSchedule WHERE Emp_ID = " & resourceId & " AND DOW = " & dayNumber
         Dim schedule = FillDataSet(sql, "EmpWorkSchedule")
 
-        Dim workRows() As SolvaRex.SolvaRexDataSet.AnyContentRow
+        Dim workRows() As SolvaRex.SolvaRexDataSet.EmpWorkScheduleRow
 
         workRows = schedule.EmpWorkSchedule.Select
 
@@ -241,8 +241,8 @@ Module ScheduleService
         Dim resourceId = Session.AppState.CurrentSession.GetEmployeeId(appointment.ResourceIndex)
         Dim sql As String = "SELECT * FROM EmpWorkSchedule WHERE Emp_ID = " & resourceId & " AND DOW = " & dayNumber
         Dim schedule = FillDataSet(sql, "EmpWorkSchedule")
-        Dim selectedRows() As SolvaRex.SolvaRexDataSet.AnyContentRow
-        Dim workRows() As SolvaRex.SolvaRexDataSet.AnyContentRow
+        Dim selectedRows() As SolvaRex.SolvaRexDataSet.EmpWorkScheduleRow
+        Dim workRows() As SolvaRex.SolvaRexDataSet.EmpWorkScheduleRow
 
         selectedRows = schedule.EmpWorkSchedule.Select
 
@@ -266,7 +266,7 @@ Module ScheduleService
 
         Dim dayNumber As Integer
         Dim unavailable As Boolean = False
-        Dim workRows() As SolvaRex.SolvaRexDataSet.AnyContentRow
+        Dim workRows() As SolvaRex.SolvaRexDataSet.EmpWorkScheduleRow
 
         dayNumber = startTime.DayOfWeek
 
@@ -316,7 +316,7 @@ Module ScheduleService
 
             schedule = FillDataSet(sql, "EmpSchedule")
 
-            Dim bookedRows() As SolvaRex.SolvaRexDataSet.CertRecordRow3
+            Dim bookedRows() As SolvaRex.SolvaRexDataSet.EmpScheduleRow
 
             bookedRows = schedule.EmpSchedule.Select
 
@@ -360,8 +360,8 @@ Module ScheduleService
 
         Dim sql As String
         Dim schedule As SolvaRex.SolvaRexDataSet
-        Dim workRows() As SolvaRex.SolvaRexDataSet.AnyContentRow
-        Dim bookedRows() As SolvaRex.SolvaRexDataSet.CertRecordRow3
+        Dim workRows() As SolvaRex.SolvaRexDataSet.EmpWorkScheduleRow
+        Dim bookedRows() As SolvaRex.SolvaRexDataSet.EmpScheduleRow
 
 
         dayNumber = appointment.Start.DayOfWeek
@@ -430,7 +430,7 @@ Module ScheduleService
 
         Return unavailable
     End Function
-    Public Sub ApplyBusyColors(appointment As ComponentGo.Calendars.Appointment, row As SolvaRex.SolvaRexDataSet.SchemaRow)
+    Public Sub ApplyBusyColors(appointment As ComponentGo.Calendars.Appointment, row As SolvaRex.SolvaRexDataSet.ApptRow)
 
         ' Order matters because later checks overwrite earlier colours. A package part is red and
         ' a standing booking is green. When both are true the colour is YellowGreen. An online

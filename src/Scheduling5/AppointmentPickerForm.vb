@@ -43,7 +43,7 @@ Public Class AppointmentPickerForm
     ''' Call this before the user can change NameComboBox. The NameComboBox handler walks apps and
     ''' fails while apps is Nothing.
     ''' </summary>
-    Public Sub LoadAppointments(ByVal ds As ComponentGo.Calendars.AppointmentCollection, ByVal SelResource As Integer, ByVal dt As Global.SolvaRex.SolvaRexDataSet.CommissionTable)
+    Public Sub LoadAppointments(ByVal ds As ComponentGo.Calendars.AppointmentCollection, ByVal SelResource As Integer, ByVal dt As Global.SolvaRex.SolvaRexDataSet.EmployeeDataTable)
         ' apps is assigned before the merge because filling the bound data set can raise
         ' NameComboBox.SelectedIndexChanged, which reads apps.
         apps = ds
@@ -119,10 +119,10 @@ Public Class AppointmentPickerForm
     End Sub
 
     Private Function getSalonerName(ByVal salonerId As Integer) As String
-        Dim employeeRow As Global.SolvaRex.SolvaRexDataSet.CommissionRow()
+        Dim employeeRow As Global.SolvaRex.SolvaRexDataSet.EmployeeRow()
         Dim res As String = ""
         ' The argument is a calendar column (RefIndex), as the callers pass it.
-        employeeRow = CType(SolvaRex.Employee.Select("RefIndex=" & salonerId), Global.SolvaRex.SolvaRexDataSet.CommissionRow())
+        employeeRow = CType(SolvaRex.Employee.Select("RefIndex=" & salonerId), Global.SolvaRex.SolvaRexDataSet.EmployeeRow())
         If employeeRow.Length > 0 Then
             res = employeeRow(0).Name
 
@@ -134,9 +134,9 @@ Public Class AppointmentPickerForm
     ''' Returns the Emp_ID of the employee in that calendar column, and 0 otherwise.
     ''' </summary>
     Private Function getSalonerId(ByVal salonerId As Integer) As Integer
-        Dim employeeRow As Global.SolvaRex.SolvaRexDataSet.CommissionRow()
+        Dim employeeRow As Global.SolvaRex.SolvaRexDataSet.EmployeeRow()
         Dim res As Integer = 0
-        employeeRow = CType(SolvaRex.Employee.Select("RefIndex=" & salonerId), Global.SolvaRex.SolvaRexDataSet.CommissionRow())
+        employeeRow = CType(SolvaRex.Employee.Select("RefIndex=" & salonerId), Global.SolvaRex.SolvaRexDataSet.EmployeeRow())
         If employeeRow.Length > 0 Then
             res = employeeRow(0).Emp_ID
 

@@ -28,7 +28,7 @@ Public Class ServiceGroupForm
     Private Function GetServiceDuration(serviceid As Integer) As Integer
         ' Returns 0 when the service id is not found, otherwise the duration of the first match.
         GetServiceDuration = 0
-        Dim ServicegGRows() As Global.SolvaRex.SolvaRexDataSet.CertificateRow2 = SolvaRex.Service.Select("service_id=" + serviceid.ToString)
+        Dim ServicegGRows() As Global.SolvaRex.SolvaRexDataSet.ServiceRow = SolvaRex.Service.Select("service_id=" + serviceid.ToString)
         If ServicegGRows.Length > 0 Then
             GetServiceDuration = ServicegGRows(0).duration
         End If
@@ -58,9 +58,9 @@ Public Class ServiceGroupForm
         Me.Close()
     End Sub
     Private Sub updatedatabase()
-        Dim SourceMatch() As Global.SolvaRex.SolvaRexDataSet.CertificateRow24
-        Dim ServiceMatch() As Global.SolvaRex.SolvaRexDataSet.ItemRow
-        Dim ServiceMatchRow As Global.SolvaRex.SolvaRexDataSet.ItemRow
+        Dim SourceMatch() As Global.SolvaRex.SolvaRexDataSet.ServiceGroupRow
+        Dim ServiceMatch() As Global.SolvaRex.SolvaRexDataSet.ServiceGroupItemRow
+        Dim ServiceMatchRow As Global.SolvaRex.SolvaRexDataSet.ServiceGroupItemRow
         Dim SequenceNumber As Integer
         ' Grid edits still in progress are committed first; otherwise GetChanges would not see
         ' them and they would not be saved.
@@ -68,7 +68,7 @@ Public Class ServiceGroupForm
         Me.ServiceGroupItemBindingSource.EndEdit()
         ' The current Group_ID of each live row is copied into org_id before saving. Deleted rows
         ' are skipped because their fields cannot be written.
-        For Each CurrentRow As Global.SolvaRex.SolvaRexDataSet.CertificateRow24 In Me.SolvaRex.ServiceGroup.Rows
+        For Each CurrentRow As Global.SolvaRex.SolvaRexDataSet.ServiceGroupRow In Me.SolvaRex.ServiceGroup.Rows
             If CurrentRow.RowState <> DataRowState.Deleted Then CurrentRow.org_id = CurrentRow.Group_ID
         Next
         Dim DataTableChange As DataTable
@@ -88,7 +88,7 @@ Public Class ServiceGroupForm
         ' matched here. Their items are found by that saved id.
         SourceMatch = Me.SolvaRex.ServiceGroup.Select("Group_ID=org_id")
         If SourceMatch.Length > 0 Then
-            For Each SourceRow As Global.SolvaRex.SolvaRexDataSet.CertificateRow24 In SourceMatch
+            For Each SourceRow As Global.SolvaRex.SolvaRexDataSet.ServiceGroupRow In SourceMatch
                 ServiceMatch = Me.SolvaRex.ServiceGroupItem.Select("group_id=" + SourceRow.org_id.ToString)
                 If ServiceMatch.Length > 0 Then
                     ' The sequence restarts for each group and follows the order Select returns. A

@@ -254,7 +254,7 @@ Public Class SyncClient
             'loop the services
             Dim wk_sql As [String] = String.Empty
             For Each services In prizm.Service.Rows
-                Dim st = DirectCast(services, SolvaRex.SolvaRexDataSet.CertificateRow2)
+                Dim st = DirectCast(services, SolvaRex.SolvaRexDataSet.ServiceRow)
                 Dim matchedservice = CType(soft.Service.Select(Localization.ResourceStrings.aced(162324) & st.Service_ID), SalonWeb.SalonDataSet.ServiceRow())
                 ' The duration is changed only in the in-memory row. Both a vol row and a zero
                 ' duration go out as 15.
@@ -279,7 +279,7 @@ Public Class SyncClient
             'delete services
             For Each services In soft.Service.Rows
                 Dim st = DirectCast(services, SalonWeb.SalonDataSet.ServiceRow)
-                Dim matchedservice = CType(prizm.Service.Select(Localization.ResourceStrings.aced(162624) & st.soft_serviceid), SolvaRex.SolvaRexDataSet.CertificateRow2())
+                Dim matchedservice = CType(prizm.Service.Select(Localization.ResourceStrings.aced(162624) & st.soft_serviceid), SolvaRex.SolvaRexDataSet.ServiceRow())
                 If (matchedservice.Length = 0) Then
                     'delete query
                     wk_sql = Localization.ResourceStrings.aced(162650) & st.id
@@ -288,7 +288,7 @@ Public Class SyncClient
             Next
             'loop the employee
             For Each employee In prizm.Employee.Rows
-                Dim emp = DirectCast(employee, SolvaRex.SolvaRexDataSet.CommissionRow)
+                Dim emp = DirectCast(employee, SolvaRex.SolvaRexDataSet.EmployeeRow)
                 Dim matchedemployee = CType(soft.Employee.Select(Localization.ResourceStrings.aced(162724) & emp.Emp_ID), SalonWeb.SalonDataSet.EmployeeRow())
                 If (matchedemployee.Length = 0) Then
                     'match not found! add the new record
@@ -310,7 +310,7 @@ Public Class SyncClient
             'loop the employee; delete
             For Each employee In soft.Employee.Rows
                 Dim emp = DirectCast(employee, SalonWeb.SalonDataSet.EmployeeRow)
-                Dim matchedemployee = CType(prizm.Employee.Select(Localization.ResourceStrings.aced(35484) & emp.soft_employeeid), SolvaRex.SolvaRexDataSet.CommissionRow())
+                Dim matchedemployee = CType(prizm.Employee.Select(Localization.ResourceStrings.aced(35484) & emp.soft_employeeid), SolvaRex.SolvaRexDataSet.EmployeeRow())
                 If (matchedemployee.Length = 0) Then
                     'delete query
                     wk_sql = Localization.ResourceStrings.aced(162980) & emp.id

@@ -187,9 +187,9 @@ Namespace Session
         Public SecondaryConnection As New OleDbConnection()
         Public BackupConnection As New OleDbConnection()
         Public Repository As Reminders.ReminderDataSet
-        Public ValueSet As SolvaRex.SolvaRexDataSet.CertificateRow5
-        Public RowSet As SolvaRex.SolvaRexDataSet.CertificateRow6
-        Public ColumnSet As SolvaRex.SolvaRexDataSet.ContentRow
+        Public ValueSet As SolvaRex.SolvaRexDataSet.EmailRulesRow
+        Public RowSet As SolvaRex.SolvaRexDataSet.EmailSettingsRow
+        Public ColumnSet As SolvaRex.SolvaRexDataSet.EmailTemplateRow
         Public IsSyncing As Boolean = False
         Public LastSync As Date
         Public NextSync As Date
@@ -215,7 +215,7 @@ Namespace Session
         Public IsReady As Boolean = False
         Public IsEnabledByDefault As Boolean = True
         Public IsPaused As Boolean = False
-        Public SettingsRow As SolvaRex.SolvaRexDataSet.SchemaRow
+        Public SettingsRow As SolvaRex.SolvaRexDataSet.ApptRow
         ''' <summary>
         ''' Raw flag text from the first SysVals row. LoadSystemFlags turns character positions 0 to
         ''' 11 into SysFlag0 to SysFlag11.
@@ -289,7 +289,7 @@ Namespace Session
         Public Sub LoadSystemFlags()
             Dim ds As New SolvaRex.SolvaRexDataSet()
             ds = DataAccess.DatabaseHelper.FillPbDataSet("SELECT * FROM SysVals", "SysVals")
-            Dim sysRows As SolvaRex.SolvaRexDataSet.CertificateRow3() = CType(ds.SysVals.Select(), SolvaRex.SolvaRexDataSet.CertificateRow3())
+            Dim sysRows As SolvaRex.SolvaRexDataSet.SysValsRow() = CType(ds.SysVals.Select(), SolvaRex.SolvaRexDataSet.SysValsRow())
             ' With no SysVals row, both strings keep whatever they held from the previous load or
             ' save, and the flags are derived from those values. If either string is too short,
             ' the flags keep their current values.

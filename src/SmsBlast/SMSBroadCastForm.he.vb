@@ -64,10 +64,10 @@ Partial Public Class SmsBlastForm
             ' The counter starts one ahead. With RowLimit 3, the third accepted row raises i1 to 4
             ' and the loop stops, so at most RowLimit rows are added.
             Dim i1 = 1
-            For Each row As SolvaRexDataSet.CertificateRow In uds.Client.Rows
+            For Each row As SolvaRexDataSet.ClientRow In uds.Client.Rows
 
                 ' Merge takes a row array, so a one-element array merges just this row.
-                Dim rowdim(0) As SolvaRexDataSet.CertificateRow
+                Dim rowdim(0) As SolvaRexDataSet.ClientRow
                 rowdim(0) = row
                 Dim busychecked = False
                 If row.RowState <> DataRowState.Deleted Then
@@ -76,8 +76,8 @@ Partial Public Class SmsBlastForm
                 ' The area code is folded into Phone3: "123" and "4567890" give "(123)4567890".
                 ' The duplicate checks compare this formatted value.
                 row.Phone3 = "(" & row.Area3 & ")" & row.Phone3
-                Dim txnrows As SolvaRexDataSet.CertRow3() = CType(SolvaRex.Txn.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.CertRow3())
-                Dim Clientrows As SolvaRexDataSet.CertificateRow() = CType(_clientLookupSet.Client.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.CertificateRow())
+                Dim txnrows As SolvaRexDataSet.TxnRow() = CType(SolvaRex.Txn.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.TxnRow())
+                Dim Clientrows As SolvaRexDataSet.ClientRow() = CType(_clientLookupSet.Client.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.ClientRow())
                 If Clientrows.Length > 0 Then
                     row.TotalVisits = Clientrows(0).TotalVisits
                 Else
@@ -95,7 +95,7 @@ Partial Public Class SmsBlastForm
                             txnrows(0).EntryEmployee = 0
                         End If
                         row.Emp_ID = txnrows(0).EntryEmployee
-                        Dim emprows As SolvaRexDataSet.CommissionRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.CommissionRow())
+                        Dim emprows As SolvaRexDataSet.EmployeeRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.EmployeeRow())
                         If emprows.Length > 0 Then
                             row.EmpName = emprows(0).Name + ""
                             busychecked = True
@@ -110,7 +110,7 @@ Partial Public Class SmsBlastForm
                         ' Every transaction is matched against every selected ID. Emp_ID ends as
                         ' the last match, and a name is appended once per matching transaction,
                         ' joined with ", ".
-                        For Each rowt As SolvaRexDataSet.CertRow3 In txnrows
+                        For Each rowt As SolvaRexDataSet.TxnRow In txnrows
                             If rowt.IsEntryEmployeeNull() Then
                                 rowt.EntryEmployee = 0
                             End If
@@ -119,7 +119,7 @@ Partial Public Class SmsBlastForm
                                 If CStr(rowt.EntryEmployee) = cont1 Then
                                     busychecked = True
                                     row.Emp_ID = rowt.EntryEmployee
-                                    Dim emprows As SolvaRexDataSet.CommissionRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.CommissionRow())
+                                    Dim emprows As SolvaRexDataSet.EmployeeRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.EmployeeRow())
                                     If emprows.Length > 0 Then
                                         If row.EmpName.Length = 0 Then
                                             row.EmpName = emprows(0).Name + ""
@@ -149,7 +149,7 @@ Partial Public Class SmsBlastForm
 
                 ' A client whose formatted phone is already in the list is skipped, so the first
                 ' client seen with a number wins.
-                Dim clifilter As SolvaRexDataSet.CertificateRow() = CType(SolvaRex.Client.Select("Phone3 = '" + row.Phone3 + "'"), SolvaRexDataSet.CertificateRow())
+                Dim clifilter As SolvaRexDataSet.ClientRow() = CType(SolvaRex.Client.Select("Phone3 = '" + row.Phone3 + "'"), SolvaRexDataSet.ClientRow())
                 If clifilter.Length > 0 Then
                     busychecked = False
                 End If
@@ -273,7 +273,7 @@ Partial Public Class SmsBlastForm
         ' The client with this ID is removed from the list below.
         compid = AppointmentUtilities.GetFirstClientId()
 
-        For Each row As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each row As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             If row.Client_ID = compid Then
                 row.Delete()
             Else
@@ -292,7 +292,7 @@ Partial Public Class SmsBlastForm
                     row.SMS = "Can not Send"
                 End If
 
-                Dim vrows As SolvaRexDataSet.CertificateRow() = CType(_clientLookupSet.Client.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.CertificateRow())
+                Dim vrows As SolvaRexDataSet.ClientRow() = CType(_clientLookupSet.Client.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.ClientRow())
                 If vrows.Length > 0 Then
                     row.TotalVisits = vrows(0).TotalVisits
                 Else
@@ -303,7 +303,7 @@ Partial Public Class SmsBlastForm
                     row.Emp_ID = 0
                 End If
 
-                Dim emprows As SolvaRexDataSet.CommissionRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.CommissionRow())
+                Dim emprows As SolvaRexDataSet.EmployeeRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.EmployeeRow())
                 If emprows.Length > 0 Then
                     row.EmpName = emprows(0).Name + ""
                 End If
@@ -325,9 +325,9 @@ Partial Public Class SmsBlastForm
         If ResourceStrings.acec(664) Then Exit Sub
         ' Select returns a separate array, so deleting rows while walking it does not disturb the
         ' loop.
-        Dim rows As SolvaRexDataSet.CertificateRow() = CType(SolvaRex.Client.Select("", ResourceStrings.aced(142612)), SolvaRexDataSet.CertificateRow())
+        Dim rows As SolvaRexDataSet.ClientRow() = CType(SolvaRex.Client.Select("", ResourceStrings.aced(142612)), SolvaRexDataSet.ClientRow())
         Dim lastPhone As String = ""
-        For Each row As SolvaRexDataSet.CertificateRow In rows
+        For Each row As SolvaRexDataSet.ClientRow In rows
             ' Only neighbouring rows are compared, so a repeat is removed only when the sort puts
             ' equal Phone3 values next to each other. The first row of each run is kept.
             If lastPhone = row.Phone3 Then
@@ -412,7 +412,7 @@ Partial Public Class SmsBlastForm
         Dim compid As Integer = 0
         compid = AppointmentUtilities.GetFirstClientId()
 
-        For Each row As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each row As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             If row.Client_ID = compid Then
                 row.Delete()
             Else
@@ -427,7 +427,7 @@ Partial Public Class SmsBlastForm
                     row.SMS = "Can not Send"
                 End If
 
-                Dim vrows As SolvaRexDataSet.CertificateRow() = CType(_clientLookupSet.Client.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.CertificateRow())
+                Dim vrows As SolvaRexDataSet.ClientRow() = CType(_clientLookupSet.Client.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.ClientRow())
                 If vrows.Length > 0 Then
                     row.TotalVisits = vrows(0).TotalVisits
                 Else
@@ -440,7 +440,7 @@ Partial Public Class SmsBlastForm
                     row.Emp_ID = 0
                 End If
 
-                Dim emprows As SolvaRexDataSet.CommissionRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.CommissionRow())
+                Dim emprows As SolvaRexDataSet.EmployeeRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.EmployeeRow())
                 If emprows.Length > 0 Then
                     row.EmpName = emprows(0).Name + ""
                 End If
@@ -560,12 +560,12 @@ Partial Public Class SmsBlastForm
         Dim compid As Integer = 0
         compid = AppointmentUtilities.GetFirstClientId()
 
-        For Each row As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each row As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             If row.Client_ID = compid Then
                 row.Delete()
             Else
 
-                Dim uds2row As SolvaRexDataSet.CertificateRow() = CType(uds2.Client.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.CertificateRow())
+                Dim uds2row As SolvaRexDataSet.ClientRow() = CType(uds2.Client.Select("Client_ID = " + row.Client_ID.ToString), SolvaRexDataSet.ClientRow())
                 If uds2row.Length > 0 Then
                     ' The trimmed names are joined with one space: " Ann " and "Lee" give
                     ' "Ann Lee".
@@ -583,7 +583,7 @@ Partial Public Class SmsBlastForm
 
                     If row.IsEmp_IDNull() Then row.Emp_ID = 0
 
-                    Dim emprows As SolvaRexDataSet.CommissionRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.CommissionRow())
+                    Dim emprows As SolvaRexDataSet.EmployeeRow() = CType(SolvaRex.Employee.Select("Emp_ID = " + row.Emp_ID.ToString), SolvaRexDataSet.EmployeeRow())
                     If emprows.Length > 0 Then
                         row.EmpName = emprows(0).Name + ""
                     End If
@@ -606,7 +606,7 @@ Partial Public Class SmsBlastForm
     End Sub
 
     Private Sub CheckAllClients(sender As Object, e As EventArgs)
-        For Each Row As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each Row As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             ' Deleted rows are skipped because reading or writing their fields throws.
             If Row.RowState <> DataRowState.Deleted Then
                 Row.checked = True
@@ -615,7 +615,7 @@ Partial Public Class SmsBlastForm
     End Sub
 
     Private Sub UncheckAllClients(sender As Object, e As EventArgs)
-        For Each Row As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each Row As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             If Row.RowState <> DataRowState.Deleted Then
                 Row.checked = False
             End If

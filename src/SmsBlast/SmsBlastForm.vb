@@ -37,7 +37,7 @@ Partial Public Class SmsBlastForm
 
         ' LVEmp takes the employee rows merged so far; the other employee lists are filled in
         ' LoadLists after a further merge.
-        For Each drow As SolvaRexDataSet.CommissionRow In SolvaRex.Employee.Rows
+        For Each drow As SolvaRexDataSet.EmployeeRow In SolvaRex.Employee.Rows
 
             Dim eitem As ListViewItem
 
@@ -78,7 +78,7 @@ Partial Public Class SmsBlastForm
 
         SolvaRex.Merge(DatabaseHelper.FillPbDataSet(ResourceStrings.MsgE(139642), ResourceStrings.MsgE(60702)))
 
-        For Each drow As SolvaRexDataSet.CertificateRow2 In SolvaRex.Service.Rows
+        For Each drow As SolvaRexDataSet.ServiceRow In SolvaRex.Service.Rows
 
             Dim seritem As ListViewItem
 
@@ -92,7 +92,7 @@ Partial Public Class SmsBlastForm
             Servicelv3.Items.Add(seritem.Clone)
         Next
 
-        For Each drow As SolvaRexDataSet.CertRow In SolvaRex.Retail.Rows
+        For Each drow As SolvaRexDataSet.RetailRow In SolvaRex.Retail.Rows
             ' Items not for sale or with a blank description never reach any retail list.
             If drow.donotsell = True Then Continue For
             If drow.Description.Trim.Length = 0 Then Continue For 'skip if desc is empty
@@ -115,7 +115,7 @@ Partial Public Class SmsBlastForm
 
 
 
-        For Each drow As SolvaRexDataSet.CommissionRow In SolvaRex.Employee.Rows
+        For Each drow As SolvaRexDataSet.EmployeeRow In SolvaRex.Employee.Rows
 
             Dim eitem As ListViewItem
 

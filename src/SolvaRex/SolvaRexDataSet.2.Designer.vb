@@ -2,8 +2,8 @@ Namespace SolvaRex
 Partial Public Class SolvaRexDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class CertificateDataTable
-        Inherits Global.System.Data.TypedTableBase(Of CertificateRow)
+    Partial Public Class ClientDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ClientRow)
         
         Private _columnId As Global.System.Data.DataColumn
         
@@ -91,13 +91,13 @@ Partial Public Class SolvaRexDataSet
         
         Private _column43 As Global.System.Data.DataColumn
         
-        Private _changingHandler As CertificateRowChangeEventHandler
+        Private _changingHandler As ClientRowChangeEventHandler
         
-        Private _changedHandler As CertificateRowChangeEventHandler
+        Private _changedHandler As ClientRowChangeEventHandler
         
-        Private _deletingHandler As CertificateRowChangeEventHandler
+        Private _deletingHandler As ClientRowChangeEventHandler
         
-        Private _deletedHandler As CertificateRowChangeEventHandler
+        Private _deletedHandler As ClientRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
@@ -269,20 +269,20 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function NewCertificateRow() As CertificateRow
-            Return CType(Me.NewRow,CertificateRow)
+        Public Function NewCertificateRow() As ClientRow
+            Return CType(Me.NewRow,ClientRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertificateRow(builder)
+            Return New ClientRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertificateRow)
+            Return GetType(ClientRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -290,7 +290,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
             If (Not (Me._changedHandler) Is Nothing) Then
-                Me._changedHandler.Invoke(Me, New ValroLixRowChangeEvent(CType(e.Row,CertificateRow), e.Action))
+                Me._changedHandler.Invoke(Me, New ClientRowChangeEvent(CType(e.Row,ClientRow), e.Action))
             End If
         End Sub
         
@@ -299,7 +299,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
             If (Not (Me._changingHandler) Is Nothing) Then
-                Me._changingHandler.Invoke(Me, New ValroLixRowChangeEvent(CType(e.Row,CertificateRow), e.Action))
+                Me._changingHandler.Invoke(Me, New ClientRowChangeEvent(CType(e.Row,ClientRow), e.Action))
             End If
         End Sub
         
@@ -308,7 +308,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
             If (Not (Me._deletedHandler) Is Nothing) Then
-                Me._deletedHandler.Invoke(Me, New ValroLixRowChangeEvent(CType(e.Row,CertificateRow), e.Action))
+                Me._deletedHandler.Invoke(Me, New ClientRowChangeEvent(CType(e.Row,ClientRow), e.Action))
             End If
         End Sub
         
@@ -317,13 +317,13 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             If (Not (Me._deletingHandler) Is Nothing) Then
-                Me._deletingHandler.Invoke(Me, New ValroLixRowChangeEvent(CType(e.Row,CertificateRow), e.Action))
+                Me._deletingHandler.Invoke(Me, New ClientRowChangeEvent(CType(e.Row,ClientRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub RemoveCertificateRow(ByVal row As CertificateRow)
+        Public Sub RemoveCertificateRow(ByVal row As ClientRow)
             Me.Rows.Remove(row)
         End Sub
         
@@ -399,8 +399,8 @@ Partial Public Class SolvaRexDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class CertTable
-        Inherits Global.System.Data.TypedTableBase(Of CertRow)
+    Partial Public Class RetailDataTable
+        Inherits Global.System.Data.TypedTableBase(Of RetailRow)
         
         Private _keyColumn As Global.System.Data.DataColumn
         
@@ -660,14 +660,14 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CertRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As RetailRow
             Get
-                Return CType(Me.Rows(index),CertRow)
+                Return CType(Me.Rows(index),RetailRow)
             End Get
         End Property
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Event SummaryRowChanged As CertRowChangeEventHandler
+        Public Event SummaryRowChanged As RetailRowChangeEventHandler
     End Class
     
 End Class

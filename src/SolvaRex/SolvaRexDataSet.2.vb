@@ -2,7 +2,7 @@ Namespace SolvaRex
 Partial Public Class SolvaRexDataSet
     Inherits System.Data.DataSet
 
-    Partial Public Class CertificateRow3
+    Partial Public Class SysValsRow
         Inherits System.Data.DataRow
 
         ''' <summary>
@@ -11,7 +11,7 @@ Partial Public Class SolvaRexDataSet
         ''' NullReferenceException before the column is reached. Column objects come from the owning
         ''' typed table, so a row only works against that table type.
         ''' </summary>
-        Private _table As CertificateTable2
+        Private _table As SysValsDataTable
 
         ''' <summary>
         ''' These attributes make the debugger step over the accessor and mark it as typed DataSet

@@ -7,8 +7,8 @@ Partial Public Class SolvaRexDataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class CommissionTable
-        Inherits Global.System.Data.TypedTableBase(Of CommissionRow)
+    Partial Public Class EmployeeDataTable
+        Inherits Global.System.Data.TypedTableBase(Of EmployeeRow)
         
         Private _idColumn As Global.System.Data.DataColumn
         
@@ -185,34 +185,34 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CommissionRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As EmployeeRow
             Get
-                Return CType(Me.Rows(index), CommissionRow)
+                Return CType(Me.Rows(index), EmployeeRow)
             End Get
         End Property
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Event ValroLixRowChanging As RecordRowChangeEventHandler
+        Public Event ValroLixRowChanging As EmployeeRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Event ValroLixRowChanged As RecordRowChangeEventHandler
+        Public Event ValroLixRowChanged As EmployeeRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Event ValroLixRowDeleting As RecordRowChangeEventHandler
+        Public Event ValroLixRowDeleting As EmployeeRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Event ValroLixRowDeleted As RecordRowChangeEventHandler
+        Public Event ValroLixRowDeleted As EmployeeRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Overloads Sub AddValroLixRow(ByVal row As CommissionRow)
+        Public Overloads Sub AddValroLixRow(ByVal row As EmployeeRow)
             Me.Rows.Add(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Overloads Function AddValroLixRow(ByVal name As String, ByVal opening As Decimal, ByVal closing As Decimal, ByVal countValue As Integer, ByVal note As String, ByVal code As Date, ByVal firstName As String, ByVal lastName As String, ByVal age As String, ByVal active As Boolean, ByVal record12 As String, ByVal record13 As Integer, ByVal record14 As Boolean, ByVal record15 As Boolean, ByVal record16 As Integer, ByVal period As Integer, ByVal record18 As Integer, ByVal premium As Decimal, ByVal deductible As Decimal, ByVal record21 As Decimal, ByVal rebate As Decimal, ByVal record23 As Decimal, ByVal record24 As Decimal, ByVal height As Decimal, ByVal record26 As Decimal, ByVal depth As Decimal, ByVal ratio As Decimal, ByVal record29 As Decimal, ByVal endValue As Decimal, ByVal record31 As Decimal, ByVal band As Decimal, ByVal price As Decimal, ByVal record34 As Decimal, ByVal grade As Decimal, ByVal record36 As Decimal, ByVal rank As Decimal, ByVal phase As Decimal, ByVal cycle As Decimal, ByVal issued As Boolean, ByVal record41 As Boolean, ByVal fee As Decimal) As CommissionRow
-            Dim newRow As CommissionRow = CType(Me.NewRow, CommissionRow)
+        Public Overloads Function AddValroLixRow(ByVal name As String, ByVal opening As Decimal, ByVal closing As Decimal, ByVal countValue As Integer, ByVal note As String, ByVal code As Date, ByVal firstName As String, ByVal lastName As String, ByVal age As String, ByVal active As Boolean, ByVal record12 As String, ByVal record13 As Integer, ByVal record14 As Boolean, ByVal record15 As Boolean, ByVal record16 As Integer, ByVal period As Integer, ByVal record18 As Integer, ByVal premium As Decimal, ByVal deductible As Decimal, ByVal record21 As Decimal, ByVal rebate As Decimal, ByVal record23 As Decimal, ByVal record24 As Decimal, ByVal height As Decimal, ByVal record26 As Decimal, ByVal depth As Decimal, ByVal ratio As Decimal, ByVal record29 As Decimal, ByVal endValue As Decimal, ByVal record31 As Decimal, ByVal band As Decimal, ByVal price As Decimal, ByVal record34 As Decimal, ByVal grade As Decimal, ByVal record36 As Decimal, ByVal rank As Decimal, ByVal phase As Decimal, ByVal cycle As Decimal, ByVal issued As Boolean, ByVal record41 As Boolean, ByVal fee As Decimal) As EmployeeRow
+            Dim newRow As EmployeeRow = CType(Me.NewRow, EmployeeRow)
             Dim values() As Object = New Object(41) {}
             values(0) = Nothing
             values(1) = name
@@ -264,14 +264,14 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindById(ByVal id As Integer) As CommissionRow
-            Return CType(Me.Rows.Find(New Object() {id}), CommissionRow)
+        Public Function FindById(ByVal id As Integer) As EmployeeRow
+            Return CType(Me.Rows.Find(New Object() {id}), EmployeeRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As CommissionTable = CType(MyBase.Clone, CommissionTable)
+            Dim cln As EmployeeDataTable = CType(MyBase.Clone, EmployeeDataTable)
             cln.InitVars()
             Return cln
         End Function
@@ -279,7 +279,7 @@ Partial Public Class SolvaRexDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CommissionTable()
+            Return New EmployeeDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -475,53 +475,53 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function NewValroLixRow() As CommissionRow
-            Return CType(Me.NewRow, CommissionRow)
+        Public Function NewValroLixRow() As EmployeeRow
+            Return CType(Me.NewRow, EmployeeRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CommissionRow(builder)
+            Return New EmployeeRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CommissionRow)
+            Return GetType(EmployeeRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            RaiseEvent ValroLixRowChanged(Me, New ValroLixRowChangeEvent2(CType(e.Row, CommissionRow), e.Action))
+            RaiseEvent ValroLixRowChanged(Me, New EmployeeRowChangeEvent(CType(e.Row, EmployeeRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            RaiseEvent ValroLixRowChanging(Me, New ValroLixRowChangeEvent2(CType(e.Row, CommissionRow), e.Action))
+            RaiseEvent ValroLixRowChanging(Me, New EmployeeRowChangeEvent(CType(e.Row, EmployeeRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            RaiseEvent ValroLixRowDeleted(Me, New ValroLixRowChangeEvent2(CType(e.Row, CommissionRow), e.Action))
+            RaiseEvent ValroLixRowDeleted(Me, New EmployeeRowChangeEvent(CType(e.Row, EmployeeRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            RaiseEvent ValroLixRowDeleting(Me, New ValroLixRowChangeEvent2(CType(e.Row, CommissionRow), e.Action))
+            RaiseEvent ValroLixRowDeleting(Me, New EmployeeRowChangeEvent(CType(e.Row, EmployeeRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub RemoveValroLixRow(ByVal row As CommissionRow)
+        Public Sub RemoveValroLixRow(ByVal row As EmployeeRow)
             Me.Rows.Remove(row)
         End Sub
         

@@ -5,8 +5,8 @@ Namespace SolvaRex
 Partial Public Class SolvaRexDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class CertificateTable2
-        Inherits Global.System.Data.TypedTableBase(Of CertificateRow3)
+    Partial Public Class SysValsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of SysValsRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
@@ -238,20 +238,20 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function NewCertificateRow() As CertificateRow3
-            Return CType(Me.NewRow,CertificateRow3)
+        Public Function NewCertificateRow() As SysValsRow
+            Return CType(Me.NewRow,SysValsRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal e As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertificateRow3(e)
+            Return New SysValsRow(e)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertificateRow3)
+            Return GetType(SysValsRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -259,7 +259,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
             If (Not (Me._detailLink2) Is Nothing) Then
-                Me._detailLink2.Invoke(Me, New RowChangeEvent2(CType(e.Row,CertificateRow3), e.Action))
+                Me._detailLink2.Invoke(Me, New SysValsRowChangeEvent(CType(e.Row,SysValsRow), e.Action))
             End If
         End Sub
         
@@ -268,7 +268,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
             If (Not (Me._detailLink1) Is Nothing) Then
-                Me._detailLink1.Invoke(Me, New RowChangeEvent2(CType(e.Row,CertificateRow3), e.Action))
+                Me._detailLink1.Invoke(Me, New SysValsRowChangeEvent(CType(e.Row,SysValsRow), e.Action))
             End If
         End Sub
         
@@ -277,7 +277,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
             If (Not (Me._detailLink4) Is Nothing) Then
-                Me._detailLink4.Invoke(Me, New RowChangeEvent2(CType(e.Row,CertificateRow3), e.Action))
+                Me._detailLink4.Invoke(Me, New SysValsRowChangeEvent(CType(e.Row,SysValsRow), e.Action))
             End If
         End Sub
         
@@ -286,13 +286,13 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             If (Not (Me._detailLink3) Is Nothing) Then
-                Me._detailLink3.Invoke(Me, New RowChangeEvent2(CType(e.Row,CertificateRow3), e.Action))
+                Me._detailLink3.Invoke(Me, New SysValsRowChangeEvent(CType(e.Row,SysValsRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub RemoveRow(ByVal e As CertificateRow3)
+        Public Sub RemoveRow(ByVal e As SysValsRow)
             Me.Rows.Remove(e)
         End Sub
         
@@ -368,8 +368,8 @@ Partial Public Class SolvaRexDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class SecondaryTable
-        Inherits Global.System.Data.TypedTableBase(Of SecondaryRow)
+    Partial Public Class ClientPixDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ClientPixRow)
         
         Private _secondaryColumn1 As Global.System.Data.DataColumn
         

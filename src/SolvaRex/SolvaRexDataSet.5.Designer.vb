@@ -425,8 +425,8 @@ Partial Public Class SolvaRexDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class CertificateTable3
-        Inherits Global.System.Data.TypedTableBase(Of CertificateRow4)
+    Partial Public Class DelTxnDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DelTxnRow)
         
         Private _idColumn As Global.System.Data.DataColumn
         
@@ -528,9 +528,9 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CertificateRow4
+        Public Default ReadOnly Property Item(ByVal index As Integer) As DelTxnRow
             Get
-                Return CType(Me.Rows(index),CertificateRow4)
+                Return CType(Me.Rows(index),DelTxnRow)
             End Get
         End Property
         
@@ -548,7 +548,7 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub AddCertificateRow(ByVal row As CertificateRow4)
+        Public Sub AddCertificateRow(ByVal row As DelTxnRow)
             
             Me.Rows.Add(row)
         End Sub

@@ -10,8 +10,8 @@ Partial Public Class SolvaRexDataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class CertificateDataTable2
-        Inherits Global.System.Data.TypedTableBase(Of CertificateRow5)
+    Partial Public Class EmailRulesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of EmailRulesRow)
         
         Private _recordColumn01 As Global.System.Data.DataColumn
         
@@ -97,11 +97,11 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Overloads Function AddCertificate(ByVal recordColumn01 As Integer, ByVal isEnabled As Boolean, ByVal isLocked As Boolean, ByVal isArchived As Boolean, ByVal recordColumn05 As Integer, ByVal isDefault As Boolean, ByVal priority As Integer, ByVal isHidden As Boolean, ByVal rank As Integer, ByVal isReadOnly As Boolean, ByVal level As Integer, ByVal isPinned As Boolean, ByVal recordColumn13 As Integer, ByVal isSynced As Boolean, ByVal recordColumn15 As Integer, ByVal isCached As Boolean, ByVal attemptCount As Integer, ByVal isApproved As Boolean, ByVal createdAt As Date, ByVal isCompleted As Boolean, ByVal recordColumn21 As Date, ByVal isVerified As Boolean, ByVal modifiedAt As Date, ByVal isFailed As Boolean, ByVal lastSeenAt As Date, ByVal expiresAt As Date, ByVal isPublished As Boolean, ByVal recordColumn28 As Date, ByVal batchSize As Integer, ByVal pageSize As Integer, ByVal pageCount As Integer, ByVal offset As Integer, ByVal limit As Integer, ByVal maxItems As Integer, ByVal recordColumn35 As Integer, ByVal cacheMinutes As Integer, ByVal recordColumn37 As Integer, ByVal isEnabledByDefault As Boolean, ByVal recordColumn39 As Integer, ByVal recordColumn40 As String, ByVal isLegacy As Boolean) As CertificateRow5
-            Dim certificateRow As CertificateRow5 = Nothing
+        Public Overloads Function AddCertificate(ByVal recordColumn01 As Integer, ByVal isEnabled As Boolean, ByVal isLocked As Boolean, ByVal isArchived As Boolean, ByVal recordColumn05 As Integer, ByVal isDefault As Boolean, ByVal priority As Integer, ByVal isHidden As Boolean, ByVal rank As Integer, ByVal isReadOnly As Boolean, ByVal level As Integer, ByVal isPinned As Boolean, ByVal recordColumn13 As Integer, ByVal isSynced As Boolean, ByVal recordColumn15 As Integer, ByVal isCached As Boolean, ByVal attemptCount As Integer, ByVal isApproved As Boolean, ByVal createdAt As Date, ByVal isCompleted As Boolean, ByVal recordColumn21 As Date, ByVal isVerified As Boolean, ByVal modifiedAt As Date, ByVal isFailed As Boolean, ByVal lastSeenAt As Date, ByVal expiresAt As Date, ByVal isPublished As Boolean, ByVal recordColumn28 As Date, ByVal batchSize As Integer, ByVal pageSize As Integer, ByVal pageCount As Integer, ByVal offset As Integer, ByVal limit As Integer, ByVal maxItems As Integer, ByVal recordColumn35 As Integer, ByVal cacheMinutes As Integer, ByVal recordColumn37 As Integer, ByVal isEnabledByDefault As Boolean, ByVal recordColumn39 As Integer, ByVal recordColumn40 As String, ByVal isLegacy As Boolean) As EmailRulesRow
+            Dim certificateRow As EmailRulesRow = Nothing
             Dim columnValuesArray() As Object = Nothing
             If Not ResourceStrings.IsFlagSet(4808) Then
-                certificateRow = CType(Me.NewRow,CertificateRow5)
+                certificateRow = CType(Me.NewRow,EmailRulesRow)
                 columnValuesArray = New Object(40) {}
                 columnValuesArray(0) = recordColumn01
                 columnValuesArray(1) = isEnabled
@@ -152,14 +152,14 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindByRecordId(ByVal recordId As Integer) As CertificateRow5
-            Return CType(Me.Rows.Find(New Object() {recordId}),CertificateRow5)
+        Public Function FindByRecordId(ByVal recordId As Integer) As EmailRulesRow
+            Return CType(Me.Rows.Find(New Object() {recordId}),EmailRulesRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As CertificateDataTable2 = CType(MyBase.Clone,CertificateDataTable2)
+            Dim cln As EmailRulesDataTable = CType(MyBase.Clone,EmailRulesDataTable)
             cln.BindColumns
             Return cln
         End Function
@@ -167,7 +167,7 @@ Partial Public Class SolvaRexDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateDataTable2()
+            Return New EmailRulesDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -343,20 +343,20 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function NewCertificateRow() As CertificateRow5
-            Return CType(Me.NewRow,CertificateRow5)
+        Public Function NewCertificateRow() As EmailRulesRow
+            Return CType(Me.NewRow,EmailRulesRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertificateRow5(builder)
+            Return New EmailRulesRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertificateRow5)
+            Return GetType(EmailRulesRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -364,7 +364,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
             If (Not (Me.RowChangedEvent) Is Nothing) Then
-                RaiseEvent RowChanged(Me, New CertificateRowChangeEventArgs2(CType(e.Row,CertificateRow5), e.Action))
+                RaiseEvent RowChanged(Me, New EmailRulesRowChangeEvent(CType(e.Row,EmailRulesRow), e.Action))
             End If
         End Sub
         
@@ -373,7 +373,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
             If (Not (Me.RowChangingEvent) Is Nothing) Then
-                RaiseEvent RowChanging(Me, New CertificateRowChangeEventArgs2(CType(e.Row,CertificateRow5), e.Action))
+                RaiseEvent RowChanging(Me, New EmailRulesRowChangeEvent(CType(e.Row,EmailRulesRow), e.Action))
             End If
         End Sub
         
@@ -382,7 +382,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
             If (Not (Me.RowDeletedEvent) Is Nothing) Then
-                RaiseEvent RowDeleted(Me, New CertificateRowChangeEventArgs2(CType(e.Row,CertificateRow5), e.Action))
+                RaiseEvent RowDeleted(Me, New EmailRulesRowChangeEvent(CType(e.Row,EmailRulesRow), e.Action))
             End If
         End Sub
         
@@ -391,13 +391,13 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             If (Not (Me.RowDeletingEvent) Is Nothing) Then
-                RaiseEvent RowDeleting(Me, New CertificateRowChangeEventArgs2(CType(e.Row,CertificateRow5), e.Action))
+                RaiseEvent RowDeleting(Me, New EmailRulesRowChangeEvent(CType(e.Row,EmailRulesRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub RemoveCertificateRow(ByVal row As CertificateRow5)
+        Public Sub RemoveCertificateRow(ByVal row As EmailRulesRow)
             Me.Rows.Remove(row)
         End Sub
         
@@ -473,8 +473,8 @@ Partial Public Class SolvaRexDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class CertificateTable4
-        Inherits Global.System.Data.TypedTableBase(Of CertificateRow6)
+    Partial Public Class EmailSettingsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of EmailSettingsRow)
         
         Private _idColumn As Global.System.Data.DataColumn
         

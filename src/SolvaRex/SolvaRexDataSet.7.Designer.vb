@@ -5,8 +5,8 @@ Namespace SolvaRex
 Partial Public Class SolvaRexDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class CashReportTable
-        Inherits Global.System.Data.TypedTableBase(Of CashReportRow)
+    Partial Public Class CashDrawerMgtDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CashDrawerMgtRow)
         
         Private _certificateColumn1 As Global.System.Data.DataColumn
         
@@ -85,7 +85,7 @@ Partial Public Class SolvaRexDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CashReportTable()
+            Return New CashDrawerMgtDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -235,20 +235,20 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function NewCertificateRow() As CashReportRow
-            Return CType(Me.NewRow,CashReportRow)
+        Public Function NewCertificateRow() As CashDrawerMgtRow
+            Return CType(Me.NewRow,CashDrawerMgtRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CashReportRow(builder)
+            Return New CashDrawerMgtRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CashReportRow)
+            Return GetType(CashDrawerMgtRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -256,7 +256,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
             If (Not (Me._certificateRowChangedHandler) Is Nothing) Then
-                Me._certificateRowChangedHandler.Invoke(Me, New CertificateRowChangeEvent19(CType(e.Row,CashReportRow), e.Action))
+                Me._certificateRowChangedHandler.Invoke(Me, New CashDrawerMgtRowChangeEvent(CType(e.Row,CashDrawerMgtRow), e.Action))
             End If
         End Sub
         
@@ -265,7 +265,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
             If (Not (Me._certificateRowChangingHandler) Is Nothing) Then
-                Me._certificateRowChangingHandler.Invoke(Me, New CertificateRowChangeEvent19(CType(e.Row,CashReportRow), e.Action))
+                Me._certificateRowChangingHandler.Invoke(Me, New CashDrawerMgtRowChangeEvent(CType(e.Row,CashDrawerMgtRow), e.Action))
             End If
         End Sub
         
@@ -274,7 +274,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
             If (Not (Me._certificateRowDeletedHandler) Is Nothing) Then
-                Me._certificateRowDeletedHandler.Invoke(Me, New CertificateRowChangeEvent19(CType(e.Row,CashReportRow), e.Action))
+                Me._certificateRowDeletedHandler.Invoke(Me, New CashDrawerMgtRowChangeEvent(CType(e.Row,CashDrawerMgtRow), e.Action))
             End If
         End Sub
         
@@ -283,13 +283,13 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             If (Not (Me._certificateRowDeletingHandler) Is Nothing) Then
-                Me._certificateRowDeletingHandler.Invoke(Me, New CertificateRowChangeEvent19(CType(e.Row,CashReportRow), e.Action))
+                Me._certificateRowDeletingHandler.Invoke(Me, New CashDrawerMgtRowChangeEvent(CType(e.Row,CashDrawerMgtRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub RemoveCertificateRow(ByVal row As CashReportRow)
+        Public Sub RemoveCertificateRow(ByVal row As CashDrawerMgtRow)
             Me.Rows.Remove(row)
         End Sub
         
@@ -365,8 +365,8 @@ Partial Public Class SolvaRexDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class CertificateTable9
-        Inherits Global.System.Data.TypedTableBase(Of CertificateRow12)
+    Partial Public Class EODDataTable
+        Inherits Global.System.Data.TypedTableBase(Of EODRow)
         
         Private _checkinColumn1 As Global.System.Data.DataColumn
         
@@ -626,27 +626,27 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CertificateRow12
+        Public Default ReadOnly Property Item(ByVal index As Integer) As EODRow
             Get
-                Return CType(Me.Rows(index),CertificateRow12)
+                Return CType(Me.Rows(index),EODRow)
             End Get
         End Property
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Event CheckinRowUpdating As CertificateRowChangeHandler5
+        Public Event CheckinRowUpdating As EODRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Event CheckinRowUpdated As CertificateRowChangeHandler5
+        Public Event CheckinRowUpdated As EODRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Event CheckinRowRemoving As CertificateRowChangeHandler5
+        Public Event CheckinRowRemoving As EODRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Event CheckinRowRemoved As CertificateRowChangeHandler5
+        Public Event CheckinRowRemoved As EODRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub AddCheckinRow(ByVal row As CertificateRow12)
+        Public Sub AddCheckinRow(ByVal row As EODRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -5,8 +5,8 @@ Namespace SolvaRex
 Partial Public Class SolvaRexDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class CertificateTable17
-        Inherits Global.System.Data.TypedTableBase(Of CertificateRow20)
+    Partial Public Class inetapptDataTable
+        Inherits Global.System.Data.TypedTableBase(Of inetapptRow)
         
         Private _column00 As Global.System.Data.DataColumn
         
@@ -196,20 +196,20 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function NewCertificateRow() As CertificateRow20
-            Return CType(Me.NewRow,CertificateRow20)
+        Public Function NewCertificateRow() As inetapptRow
+            Return CType(Me.NewRow,inetapptRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal e As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertificateRow20(e)
+            Return New inetapptRow(e)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertificateRow20)
+            Return GetType(inetapptRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -217,7 +217,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
             If (Not (Me.UniqueAccountsRowChangedEvent) Is Nothing) Then
-                RaiseEvent UniqueAccountsRowChanged(Me, New CertificateRowChangeEvent2(CType(e.Row,CertificateRow20), e.Action))
+                RaiseEvent UniqueAccountsRowChanged(Me, New inetapptRowChangeEvent(CType(e.Row,inetapptRow), e.Action))
             End If
         End Sub
         
@@ -226,7 +226,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
             If (Not (Me.UniqueAccountsRowChangingEvent) Is Nothing) Then
-                RaiseEvent UniqueAccountsRowChanging(Me, New CertificateRowChangeEvent2(CType(e.Row,CertificateRow20), e.Action))
+                RaiseEvent UniqueAccountsRowChanging(Me, New inetapptRowChangeEvent(CType(e.Row,inetapptRow), e.Action))
             End If
         End Sub
         
@@ -235,7 +235,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
             If (Not (Me.UniqueAccountsRowDeletedEvent) Is Nothing) Then
-                RaiseEvent UniqueAccountsRowDeleted(Me, New CertificateRowChangeEvent2(CType(e.Row,CertificateRow20), e.Action))
+                RaiseEvent UniqueAccountsRowDeleted(Me, New inetapptRowChangeEvent(CType(e.Row,inetapptRow), e.Action))
             End If
         End Sub
         
@@ -244,13 +244,13 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             If (Not (Me.UniqueAccountsRowDeletingEvent) Is Nothing) Then
-                RaiseEvent UniqueAccountsRowDeleting(Me, New CertificateRowChangeEvent2(CType(e.Row,CertificateRow20), e.Action))
+                RaiseEvent UniqueAccountsRowDeleting(Me, New inetapptRowChangeEvent(CType(e.Row,inetapptRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub RemoveRow(ByVal row As CertificateRow20)
+        Public Sub RemoveRow(ByVal row As inetapptRow)
             Me.Rows.Remove(row)
         End Sub
         
@@ -326,8 +326,8 @@ Partial Public Class SolvaRexDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class KeyValueTable
-        Inherits Global.System.Data.TypedTableBase(Of KeyValueRow)
+    Partial Public Class ClientTypeDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ClientTypeRow)
         
         Private _firstColumn As Global.System.Data.DataColumn
         
@@ -377,34 +377,34 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As KeyValueRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ClientTypeRow
             Get
-                Return CType(Me.Rows(index),KeyValueRow)
+                Return CType(Me.Rows(index),ClientTypeRow)
             End Get
         End Property
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Shadows Event RowChanging As KeyValueRowChangeHandler
+        Public Shadows Event RowChanging As ClientTypeRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Shadows Event RowChanged As KeyValueRowChangeHandler
+        Public Shadows Event RowChanged As ClientTypeRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Shadows Event RowDeleting As KeyValueRowChangeHandler
+        Public Shadows Event RowDeleting As ClientTypeRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Shadows Event RowDeleted As KeyValueRowChangeHandler
+        Public Shadows Event RowDeleted As ClientTypeRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Overloads Sub AddRow(ByVal row As KeyValueRow)
+        Public Overloads Sub AddRow(ByVal row As ClientTypeRow)
             Me.Rows.Add(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Overloads Function AddKeyValueRow(ByVal firstValue As Integer, ByVal secondValue As String) As KeyValueRow
-            Dim row As KeyValueRow = CType(Me.NewRow,KeyValueRow)
+        Public Overloads Function AddKeyValueRow(ByVal firstValue As Integer, ByVal secondValue As String) As ClientTypeRow
+            Dim row As ClientTypeRow = CType(Me.NewRow,ClientTypeRow)
             Dim columnValuesArray() As Object = New Object() {firstValue, secondValue}
             row.ItemArray = columnValuesArray
             Me.Rows.Add(row)
@@ -414,7 +414,7 @@ Partial Public Class SolvaRexDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As KeyValueTable = CType(MyBase.Clone,KeyValueTable)
+            Dim cln As ClientTypeDataTable = CType(MyBase.Clone,ClientTypeDataTable)
             cln.BindColumns
             Return cln
         End Function
@@ -422,7 +422,7 @@ Partial Public Class SolvaRexDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New KeyValueTable
+            Return New ClientTypeDataTable
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -443,20 +443,20 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function NewKeyValueRow() As KeyValueRow
-            Return CType(Me.NewRow,KeyValueRow)
+        Public Function NewKeyValueRow() As ClientTypeRow
+            Return CType(Me.NewRow,ClientTypeRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal e As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New KeyValueRow(e)
+            Return New ClientTypeRow(e)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(KeyValueRow)
+            Return GetType(ClientTypeRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -464,7 +464,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
             If (Not (Me.RowChangedEvent) Is Nothing) Then
-                RaiseEvent RowChanged(Me, New KeyValueRowChangeEvent(CType(e.Row,KeyValueRow), e.Action))
+                RaiseEvent RowChanged(Me, New ClientTypeRowChangeEvent(CType(e.Row,ClientTypeRow), e.Action))
             End If
         End Sub
         
@@ -473,7 +473,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
             If (Not (Me.RowChangingEvent) Is Nothing) Then
-                RaiseEvent RowChanging(Me, New KeyValueRowChangeEvent(CType(e.Row,KeyValueRow), e.Action))
+                RaiseEvent RowChanging(Me, New ClientTypeRowChangeEvent(CType(e.Row,ClientTypeRow), e.Action))
             End If
         End Sub
         
@@ -482,7 +482,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
             If (Not (Me.RowDeletedEvent) Is Nothing) Then
-                RaiseEvent RowDeleted(Me, New KeyValueRowChangeEvent(CType(e.Row,KeyValueRow), e.Action))
+                RaiseEvent RowDeleted(Me, New ClientTypeRowChangeEvent(CType(e.Row,ClientTypeRow), e.Action))
             End If
         End Sub
         
@@ -491,13 +491,13 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             If (Not (Me.RowDeletingEvent) Is Nothing) Then
-                RaiseEvent RowDeleting(Me, New KeyValueRowChangeEvent(CType(e.Row,KeyValueRow), e.Action))
+                RaiseEvent RowDeleting(Me, New ClientTypeRowChangeEvent(CType(e.Row,ClientTypeRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub RemoveRow(ByVal row As KeyValueRow)
+        Public Sub RemoveRow(ByVal row As ClientTypeRow)
             Me.Rows.Remove(row)
         End Sub
         

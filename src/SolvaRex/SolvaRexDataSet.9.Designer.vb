@@ -5,8 +5,8 @@ Namespace SolvaRex
 Partial Public Class SolvaRexDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class CertificateDataTable5
-        Inherits Global.System.Data.TypedTableBase(Of CertificateRow21)
+    Partial Public Class TknLineDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TknLineRow)
         
         Private _column01 As Global.System.Data.DataColumn
         
@@ -68,13 +68,13 @@ Partial Public Class SolvaRexDataSet
         
         Private _column30 As Global.System.Data.DataColumn
         
-        Private _rowChangedHandler As CertificateRowChangeEventHandler14
+        Private _rowChangedHandler As TknLineRowChangeEventHandler
         
-        Private _rowChangedHandler2 As CertificateRowChangeEventHandler14
+        Private _rowChangedHandler2 As TknLineRowChangeEventHandler
         
-        Private _rowDeletedHandler As CertificateRowChangeEventHandler14
+        Private _rowDeletedHandler As TknLineRowChangeEventHandler
         
-        Private _rowDeletedHandler2 As CertificateRowChangeEventHandler14
+        Private _rowDeletedHandler2 As TknLineRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
@@ -167,20 +167,20 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function NewCertificateRow() As CertificateRow21
-            Return CType(Me.NewRow,CertificateRow21)
+        Public Function NewCertificateRow() As TknLineRow
+            Return CType(Me.NewRow,TknLineRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertificateRow21(builder)
+            Return New TknLineRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertificateRow21)
+            Return GetType(TknLineRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -188,7 +188,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
             If (Not (Me._rowChangedHandler2) Is Nothing) Then
-                Me._rowChangedHandler2.Invoke(Me, New CertificateRowChangeEvent4(CType(e.Row,CertificateRow21), e.Action))
+                Me._rowChangedHandler2.Invoke(Me, New TknLineRowChangeEvent(CType(e.Row,TknLineRow), e.Action))
             End If
         End Sub
         
@@ -197,7 +197,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
             If (Not (Me._rowChangedHandler) Is Nothing) Then
-                Me._rowChangedHandler.Invoke(Me, New CertificateRowChangeEvent4(CType(e.Row,CertificateRow21), e.Action))
+                Me._rowChangedHandler.Invoke(Me, New TknLineRowChangeEvent(CType(e.Row,TknLineRow), e.Action))
             End If
         End Sub
         
@@ -206,7 +206,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
             If (Not (Me._rowDeletedHandler2) Is Nothing) Then
-                Me._rowDeletedHandler2.Invoke(Me, New CertificateRowChangeEvent4(CType(e.Row,CertificateRow21), e.Action))
+                Me._rowDeletedHandler2.Invoke(Me, New TknLineRowChangeEvent(CType(e.Row,TknLineRow), e.Action))
             End If
         End Sub
         
@@ -215,13 +215,13 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             If (Not (Me._rowDeletedHandler) Is Nothing) Then
-                Me._rowDeletedHandler.Invoke(Me, New CertificateRowChangeEvent4(CType(e.Row,CertificateRow21), e.Action))
+                Me._rowDeletedHandler.Invoke(Me, New TknLineRowChangeEvent(CType(e.Row,TknLineRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Sub RemoveCertificateRow(ByVal row As CertificateRow21)
+        Public Sub RemoveCertificateRow(ByVal row As TknLineRow)
             Me.Rows.Remove(row)
         End Sub
         
@@ -298,8 +298,8 @@ Partial Public Class SolvaRexDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class CertificateTable18
-        Inherits Global.System.Data.TypedTableBase(Of CertificateRow22)
+    Partial Public Class OnAccountDataTable
+        Inherits Global.System.Data.TypedTableBase(Of OnAccountRow)
         
         Private _idColumn As Global.System.Data.DataColumn
         
@@ -479,34 +479,34 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CertificateRow22
+        Public Default ReadOnly Property Item(ByVal index As Integer) As OnAccountRow
             Get
-                Return CType(Me.Rows(index),CertificateRow22)
+                Return CType(Me.Rows(index),OnAccountRow)
             End Get
         End Property
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Shadows Event RowChanged As CertificateRowChangeEventHandler15
+        Public Shadows Event RowChanged As OnAccountRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Shadows Event RowChanging As CertificateRowChangeEventHandler15
+        Public Shadows Event RowChanging As OnAccountRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Shadows Event RowDeleted As CertificateRowChangeEventHandler15
+        Public Shadows Event RowDeleted As OnAccountRowChangeEventHandler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Shadows Event RowDeleting As CertificateRowChangeEventHandler15
+        Public Shadows Event RowDeleting As OnAccountRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Overloads Sub AddRow(ByVal row As CertificateRow22)
+        Public Overloads Sub AddRow(ByVal row As OnAccountRow)
             Me.Rows.Add(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Overloads Function AddRow(ByVal name As Integer, ByVal serial As Integer, ByVal version As Date, ByVal title As Integer, ByVal size As Decimal, ByVal code As String, ByVal description As Decimal, ByVal sequence As String, ByVal total As Decimal, ByVal balance As String, ByVal status As String, ByVal category As String, ByVal ratio As String, ByVal note As Boolean) As CertificateRow22
-            Dim newRow As CertificateRow22 = CType(Me.NewRow,CertificateRow22)
+        Public Overloads Function AddRow(ByVal name As Integer, ByVal serial As Integer, ByVal version As Date, ByVal title As Integer, ByVal size As Decimal, ByVal code As String, ByVal description As Decimal, ByVal sequence As String, ByVal total As Decimal, ByVal balance As String, ByVal status As String, ByVal category As String, ByVal ratio As String, ByVal note As Boolean) As OnAccountRow
+            Dim newRow As OnAccountRow = CType(Me.NewRow,OnAccountRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, name, serial, version, title, size, code, description, sequence, total, balance, status, category, ratio, note}
             newRow.ItemArray = columnValuesArray
             Me.Rows.Add(newRow)
@@ -515,14 +515,14 @@ Partial Public Class SolvaRexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindById(ByVal id As Integer) As CertificateRow22
-            Return CType(Me.Rows.Find(New Object() {id}),CertificateRow22)
+        Public Function FindById(ByVal id As Integer) As OnAccountRow
+            Return CType(Me.Rows.Find(New Object() {id}),OnAccountRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As CertificateTable18 = CType(MyBase.Clone,CertificateTable18)
+            Dim cln As OnAccountDataTable = CType(MyBase.Clone,OnAccountDataTable)
             cln.InitVars
             Return cln
         End Function
@@ -530,7 +530,7 @@ Partial Public Class SolvaRexDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateTable18
+            Return New OnAccountDataTable
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -2,153 +2,153 @@ Namespace SolvaRex
 Partial Public Class SolvaRexDataSet
     Inherits Global.System.Data.DataSet
     
-    Private _ryTable As PrimaryTable
+    Private _ryTable As CertQueryDataTable
     
-    Private _rzTable As LookupDataTable
+    Private _rzTable As TransactionQueryDataTable
     
-    Private _certificateDataTable As CertificateDataTable
+    Private _certificateDataTable As ClientDataTable
     
-    Private _certTable As CertTable
+    Private _certTable As RetailDataTable
     
-    Private _commissionTable As CommissionTable
+    Private _commissionTable As EmployeeDataTable
     
-    Private _certificateTable As CertificateTable
+    Private _certificateTable As ServiceDataTable
     
     Private _valroLixTable As ValroLixTable
     
-    Private _certRecordTable As CertRecordTable
+    Private _certRecordTable As GiftCertsDataTable
     
-    Private _certificateTable2 As CertificateTable2
+    Private _certificateTable2 As SysValsDataTable
     
-    Private _secondaryTable As SecondaryTable
+    Private _secondaryTable As ClientPixDataTable
     
     Private _transactionLineTable As TransactionLineTable
     
-    Private _certificateTable3 As CertificateTable3
+    Private _certificateTable3 As DelTxnDataTable
     
-    Private _certRecordTable2 As CertRecordTable2
+    Private _certRecordTable2 As EmailDataTable
     
-    Private _certificateDataTable2 As CertificateDataTable2
+    Private _certificateDataTable2 As EmailRulesDataTable
     
-    Private _certificateTable4 As CertificateTable4
+    Private _certificateTable4 As EmailSettingsDataTable
     
-    Private _contentTable As ContentTable
+    Private _contentTable As EmailTemplateDataTable
     
-    Private _certSchemaTable As CertSchemaTable
+    Private _certSchemaTable As ApptDataTable
     
-    Private _certificateTable5 As CertificateTable5
+    Private _certificateTable5 As ApptEmailDataTable
     
     Private _keyTable As KeyTable
     
-    Private _certTable2 As CertTable2
+    Private _certTable2 As EmpCommisionDataTable
     
-    Private _certTable3 As CertTable3
+    Private _certTable3 As TxnDataTable
     
-    Private _certificateDataTable3 As CertificateDataTable3
+    Private _certificateDataTable3 As PrinterPrefsDataTable
     
-    Private _certRecordTable3 As CertRecordTable3
+    Private _certRecordTable3 As EmpScheduleDataTable
     
-    Private _amountTable As AmountTable
+    Private _amountTable As CashDrawerDataTable
     
-    Private _anyContentTable As AnyContentTable
+    Private _anyContentTable As EmpWorkScheduleDataTable
     
-    Private _valroLixTable2 As ValroLixTable2
+    Private _valroLixTable2 As EmpTimeClockDataTable
     
     Private _certDetailTable As CertDetailTable
     
-    Private _certificateTable6 As CertificateTable6
+    Private _certificateTable6 As EmployeeAppointmentDataTable
     
-    Private _amountTable2 As AmountTable2
+    Private _amountTable2 As ExpensesDataTable
     
-    Private _pairTable As PairTable
+    Private _pairTable As VisitsDataTable
     
-    Private _certificateTable7 As CertificateTable7
+    Private _certificateTable7 As EmpAptListingDataTable
     
-    Private _detailTable As DetailTable
+    Private _detailTable As CommisionPointsDataTable
     
-    Private _certificateTable8 As CertificateTable8
+    Private _certificateTable8 As DailySalesDataTable
     
-    Private _cashReportTable As CashReportTable
+    Private _cashReportTable As CashDrawerMgtDataTable
     
-    Private _certificateTable9 As CertificateTable9
+    Private _certificateTable9 As EODDataTable
     
-    Private _entryTable As EntryTable
+    Private _entryTable As EmailTextDataTable
     
-    Private _certificateTable10 As CertificateTable10
+    Private _certificateTable10 As ChartDataDataTable
     
-    Private _entryTable2 As EntryTable2
+    Private _entryTable2 As ClientReferralDataTable
     
-    Private _entryTable3 As EntryTable3
+    Private _entryTable3 As PackagePartDataTable
     
-    Private _appointmentTable As AppointmentTable
+    Private _appointmentTable As DelApptDataTable
     
-    Private _certDetailTable2 As CertDetailTable2
+    Private _certDetailTable2 As CancelLogDataTable
     
-    Private _itemTable As ItemTable
+    Private _itemTable As FacilityDataTable
     
-    Private _ledgerTable As LedgerTable
+    Private _ledgerTable As TipsDataTable
     
-    Private _certificateTable11 As CertificateTable11
+    Private _certificateTable11 As POMasterDataTable
     
-    Private _certificateInfoTable As CertificateInfoTable
+    Private _certificateInfoTable As POItemDataTable
     
-    Private _certDetailTable3 As CertDetailTable3
+    Private _certDetailTable3 As CCDataDataTable
     
-    Private _certificateTable12 As CertificateTable12
+    Private _certificateTable12 As VendorDataTable
     
-    Private _certificateSummaryTable As CertificateSummaryTable
+    Private _certificateSummaryTable As GiftCardUsageDataTable
     
-    Private _certificateDetailTable As CertificateDetailTable
+    Private _certificateDetailTable As GiftCardUsageDetailDataTable
     
-    Private _keyTable2 As KeyTable2
+    Private _keyTable2 As PrePaysDataTable
     
-    Private _certificateRecordTable As CertificateRecordTable
+    Private _certificateRecordTable As PrePayTransactionsDataTable
     
-    Private _certificateDataTable4 As CertificateDataTable4
+    Private _certificateDataTable4 As PrePaySalesDataTable
     
-    Private _recordDataTable As RecordDataTable
+    Private _recordDataTable As ScreenDataTable
     
     Private _certificateTable13 As CertificateTable13
     
-    Private _certificateTable14 As CertificateTable14
+    Private _certificateTable14 As BackBarTxnLineDataTable
     
     Private _decimalTable As DecimalTable
     
-    Private _certificateTable15 As CertificateTable15
+    Private _certificateTable15 As LoyaltyPointAdjDataTable
     
-    Private _anyContentTable2 As AnyContentTable2
+    Private _anyContentTable2 As EmpServicePriceLevelDataTable
     
-    Private _amountTable3 As AmountTable3
+    Private _amountTable3 As CommisionDataTable
     
-    Private _certDeletionTable As CertDeletionTable
+    Private _certDeletionTable As DeletedGiftCertsDataTable
     
-    Private _certificateTable16 As CertificateTable16
+    Private _certificateTable16 As ServicePriceLevelDataTable
     
-    Private _rowChangeTable As RowChangeTable
+    Private _rowChangeTable As CarrierDataTable
     
-    Private _certificateTable17 As CertificateTable17
+    Private _certificateTable17 As inetapptDataTable
     
-    Private _keyValueTable As KeyValueTable
+    Private _keyValueTable As ClientTypeDataTable
     
-    Private _tokenTable As CertChangeTable
+    Private _tokenTable As TokensDataTable
     
-    Private _tokenLineTable As CertificateDataTable5
+    Private _tokenLineTable As TknLineDataTable
     
-    Private _onAccountTable As CertificateTable18
+    Private _onAccountTable As OnAccountDataTable
     
-    Private _transactionTable As CertificateTable19
+    Private _transactionTable As TransactionsDataTable
     
     Private _smsTextTable As SmsTextTable
     
-    Private _serviceGroupTable As CertificateTable20
+    Private _serviceGroupTable As ServiceGroupDataTable
     
-    Private _serviceGroupItemTable As ItemTable2
+    Private _serviceGroupItemTable As ServiceGroupItemDataTable
     
-    Private _invoiceTable As CertPairTable
+    Private _invoiceTable As InvoiceDataTable
     
-    Private _retailCategoryTable As NameTable
+    Private _retailCategoryTable As RetailCategoryDataTable
     
-    Private _smsBlastMessageTable As CertificateDataTable6
+    Private _smsBlastMessageTable As SmsBlastMsgtDataTable
     
     Private _tokenRelation As Global.System.Data.DataRelation
     
@@ -162,7 +162,7 @@ Partial Public Class SolvaRexDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property Tokens() As CertChangeTable
+    Public ReadOnly Property Tokens() As TokensDataTable
         Get
             Return Me._tokenTable
         End Get
@@ -172,7 +172,7 @@ Partial Public Class SolvaRexDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property TknLine() As CertificateDataTable5
+    Public ReadOnly Property TknLine() As TknLineDataTable
         Get
             Return Me._tokenLineTable
         End Get
@@ -182,7 +182,7 @@ Partial Public Class SolvaRexDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property OnAccount() As CertificateTable18
+    Public ReadOnly Property OnAccount() As OnAccountDataTable
         Get
             Return Me._onAccountTable
         End Get
@@ -192,7 +192,7 @@ Partial Public Class SolvaRexDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property Transactions() As CertificateTable19
+    Public ReadOnly Property Transactions() As TransactionsDataTable
         Get
             Return Me._transactionTable
         End Get
@@ -212,7 +212,7 @@ Partial Public Class SolvaRexDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property ServiceGroup() As CertificateTable20
+    Public ReadOnly Property ServiceGroup() As ServiceGroupDataTable
         Get
             Return Me._serviceGroupTable
         End Get
@@ -222,7 +222,7 @@ Partial Public Class SolvaRexDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property ServiceGroupItem() As ItemTable2
+    Public ReadOnly Property ServiceGroupItem() As ServiceGroupItemDataTable
         Get
             Return Me._serviceGroupItemTable
         End Get
@@ -232,7 +232,7 @@ Partial Public Class SolvaRexDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property Invoice() As CertPairTable
+    Public ReadOnly Property Invoice() As InvoiceDataTable
         Get
             Return Me._invoiceTable
         End Get
@@ -242,7 +242,7 @@ Partial Public Class SolvaRexDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property RetailCategory() As NameTable
+    Public ReadOnly Property RetailCategory() As RetailCategoryDataTable
         Get
             Return Me._retailCategoryTable
         End Get
@@ -252,7 +252,7 @@ Partial Public Class SolvaRexDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property SmsBlastMsgt() As CertificateDataTable6
+    Public ReadOnly Property SmsBlastMsgt() As SmsBlastMsgtDataTable
         Get
             Return Me._smsBlastMessageTable
         End Get
@@ -329,226 +329,226 @@ Partial Public Class SolvaRexDataSet
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(38370))) Is Nothing) Then
-                Me.Tables.Add(New PrimaryTable(ds.Tables(Localization.ResourceStrings.GetString(38370))))
+                Me.Tables.Add(New CertQueryDataTable(ds.Tables(Localization.ResourceStrings.GetString(38370))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(2200))) Is Nothing) Then
-                Me.Tables.Add(New LookupDataTable(ds.Tables(Localization.ResourceStrings.GetString(2200))))
+                Me.Tables.Add(New TransactionQueryDataTable(ds.Tables(Localization.ResourceStrings.GetString(2200))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(782))) Is Nothing) Then
-                Me.Tables.Add(New CertificateDataTable(ds.Tables(Localization.ResourceStrings.GetString(782))))
+                Me.Tables.Add(New ClientDataTable(ds.Tables(Localization.ResourceStrings.GetString(782))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(38604))) Is Nothing) Then
-                Me.Tables.Add(New CertTable(ds.Tables(Localization.ResourceStrings.GetString(38604))))
+                Me.Tables.Add(New RetailDataTable(ds.Tables(Localization.ResourceStrings.GetString(38604))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(17884))) Is Nothing) Then
-                Me.Tables.Add(New CommissionTable(ds.Tables(Localization.ResourceStrings.GetString(17884))))
+                Me.Tables.Add(New EmployeeDataTable(ds.Tables(Localization.ResourceStrings.GetString(17884))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(17904))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable(ds.Tables(Localization.ResourceStrings.GetString(17904))))
+                Me.Tables.Add(New ServiceDataTable(ds.Tables(Localization.ResourceStrings.GetString(17904))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(2868))) Is Nothing) Then
                 Me.Tables.Add(New ValroLixTable(ds.Tables(Localization.ResourceStrings.GetString(2868))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(159612))) Is Nothing) Then
-                Me.Tables.Add(New CertRecordTable(ds.Tables(Localization.ResourceStrings.GetString(159612))))
+                Me.Tables.Add(New GiftCertsDataTable(ds.Tables(Localization.ResourceStrings.GetString(159612))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(6758))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable2(ds.Tables(Localization.ResourceStrings.GetString(6758))))
+                Me.Tables.Add(New SysValsDataTable(ds.Tables(Localization.ResourceStrings.GetString(6758))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(177190))) Is Nothing) Then
-                Me.Tables.Add(New SecondaryTable(ds.Tables(Localization.ResourceStrings.GetString(177190))))
+                Me.Tables.Add(New ClientPixDataTable(ds.Tables(Localization.ResourceStrings.GetString(177190))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(41088))) Is Nothing) Then
                 Me.Tables.Add(New TransactionLineTable(ds.Tables(Localization.ResourceStrings.GetString(41088))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(467784))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable3(ds.Tables(Localization.ResourceStrings.GetString(467784))))
+                Me.Tables.Add(New DelTxnDataTable(ds.Tables(Localization.ResourceStrings.GetString(467784))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(25648))) Is Nothing) Then
-                Me.Tables.Add(New CertRecordTable2(ds.Tables(Localization.ResourceStrings.GetString(25648))))
+                Me.Tables.Add(New EmailDataTable(ds.Tables(Localization.ResourceStrings.GetString(25648))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(127380))) Is Nothing) Then
-                Me.Tables.Add(New CertificateDataTable2(ds.Tables(Localization.ResourceStrings.GetString(127380))))
+                Me.Tables.Add(New EmailRulesDataTable(ds.Tables(Localization.ResourceStrings.GetString(127380))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(281880))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable4(ds.Tables(Localization.ResourceStrings.GetString(281880))))
+                Me.Tables.Add(New EmailSettingsDataTable(ds.Tables(Localization.ResourceStrings.GetString(281880))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(316032))) Is Nothing) Then
-                Me.Tables.Add(New ContentTable(ds.Tables(Localization.ResourceStrings.GetString(316032))))
+                Me.Tables.Add(New EmailTemplateDataTable(ds.Tables(Localization.ResourceStrings.GetString(316032))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(20728))) Is Nothing) Then
-                Me.Tables.Add(New CertSchemaTable(ds.Tables(Localization.ResourceStrings.GetString(20728))))
+                Me.Tables.Add(New ApptDataTable(ds.Tables(Localization.ResourceStrings.GetString(20728))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(42196))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable5(ds.Tables(Localization.ResourceStrings.GetString(42196))))
+                Me.Tables.Add(New ApptEmailDataTable(ds.Tables(Localization.ResourceStrings.GetString(42196))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(168600))) Is Nothing) Then
                 Me.Tables.Add(New KeyTable(ds.Tables(Localization.ResourceStrings.GetString(168600))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(44778))) Is Nothing) Then
-                Me.Tables.Add(New CertTable2(ds.Tables(Localization.ResourceStrings.GetString(44778))))
+                Me.Tables.Add(New EmpCommisionDataTable(ds.Tables(Localization.ResourceStrings.GetString(44778))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(41966))) Is Nothing) Then
-                Me.Tables.Add(New CertTable3(ds.Tables(Localization.ResourceStrings.GetString(41966))))
+                Me.Tables.Add(New TxnDataTable(ds.Tables(Localization.ResourceStrings.GetString(41966))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(209284))) Is Nothing) Then
-                Me.Tables.Add(New CertificateDataTable3(ds.Tables(Localization.ResourceStrings.GetString(209284))))
+                Me.Tables.Add(New PrinterPrefsDataTable(ds.Tables(Localization.ResourceStrings.GetString(209284))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(279374))) Is Nothing) Then
-                Me.Tables.Add(New CertRecordTable3(ds.Tables(Localization.ResourceStrings.GetString(279374))))
+                Me.Tables.Add(New EmpScheduleDataTable(ds.Tables(Localization.ResourceStrings.GetString(279374))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(49744))) Is Nothing) Then
-                Me.Tables.Add(New AmountTable(ds.Tables(Localization.ResourceStrings.GetString(49744))))
+                Me.Tables.Add(New CashDrawerDataTable(ds.Tables(Localization.ResourceStrings.GetString(49744))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(331738))) Is Nothing) Then
-                Me.Tables.Add(New AnyContentTable(ds.Tables(Localization.ResourceStrings.GetString(331738))))
+                Me.Tables.Add(New EmpWorkScheduleDataTable(ds.Tables(Localization.ResourceStrings.GetString(331738))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(16290))) Is Nothing) Then
-                Me.Tables.Add(New ValroLixTable2(ds.Tables(Localization.ResourceStrings.GetString(16290))))
+                Me.Tables.Add(New EmpTimeClockDataTable(ds.Tables(Localization.ResourceStrings.GetString(16290))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(516692))) Is Nothing) Then
                 Me.Tables.Add(New CertDetailTable(ds.Tables(Localization.ResourceStrings.GetString(516692))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(47066))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable6(ds.Tables(Localization.ResourceStrings.GetString(47066))))
+                Me.Tables.Add(New EmployeeAppointmentDataTable(ds.Tables(Localization.ResourceStrings.GetString(47066))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(554988))) Is Nothing) Then
-                Me.Tables.Add(New AmountTable2(ds.Tables(Localization.ResourceStrings.GetString(554988))))
+                Me.Tables.Add(New ExpensesDataTable(ds.Tables(Localization.ResourceStrings.GetString(554988))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(46344))) Is Nothing) Then
-                Me.Tables.Add(New PairTable(ds.Tables(Localization.ResourceStrings.GetString(46344))))
+                Me.Tables.Add(New VisitsDataTable(ds.Tables(Localization.ResourceStrings.GetString(46344))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(555008))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable7(ds.Tables(Localization.ResourceStrings.GetString(555008))))
+                Me.Tables.Add(New EmpAptListingDataTable(ds.Tables(Localization.ResourceStrings.GetString(555008))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(47760))) Is Nothing) Then
-                Me.Tables.Add(New DetailTable(ds.Tables(Localization.ResourceStrings.GetString(47760))))
+                Me.Tables.Add(New CommisionPointsDataTable(ds.Tables(Localization.ResourceStrings.GetString(47760))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(49372))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable8(ds.Tables(Localization.ResourceStrings.GetString(49372))))
+                Me.Tables.Add(New DailySalesDataTable(ds.Tables(Localization.ResourceStrings.GetString(49372))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(47850))) Is Nothing) Then
-                Me.Tables.Add(New CashReportTable(ds.Tables(Localization.ResourceStrings.GetString(47850))))
+                Me.Tables.Add(New CashDrawerMgtDataTable(ds.Tables(Localization.ResourceStrings.GetString(47850))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(340248))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable9(ds.Tables(Localization.ResourceStrings.GetString(340248))))
+                Me.Tables.Add(New EODDataTable(ds.Tables(Localization.ResourceStrings.GetString(340248))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(281784))) Is Nothing) Then
-                Me.Tables.Add(New EntryTable(ds.Tables(Localization.ResourceStrings.GetString(281784))))
+                Me.Tables.Add(New EmailTextDataTable(ds.Tables(Localization.ResourceStrings.GetString(281784))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(51696))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable10(ds.Tables(Localization.ResourceStrings.GetString(51696))))
+                Me.Tables.Add(New ChartDataDataTable(ds.Tables(Localization.ResourceStrings.GetString(51696))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(51782))) Is Nothing) Then
-                Me.Tables.Add(New EntryTable2(ds.Tables(Localization.ResourceStrings.GetString(51782))))
+                Me.Tables.Add(New ClientReferralDataTable(ds.Tables(Localization.ResourceStrings.GetString(51782))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(422618))) Is Nothing) Then
-                Me.Tables.Add(New EntryTable3(ds.Tables(Localization.ResourceStrings.GetString(422618))))
+                Me.Tables.Add(New PackagePartDataTable(ds.Tables(Localization.ResourceStrings.GetString(422618))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(442206))) Is Nothing) Then
-                Me.Tables.Add(New AppointmentTable(ds.Tables(Localization.ResourceStrings.GetString(442206))))
+                Me.Tables.Add(New DelApptDataTable(ds.Tables(Localization.ResourceStrings.GetString(442206))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(52382))) Is Nothing) Then
-                Me.Tables.Add(New CertDetailTable2(ds.Tables(Localization.ResourceStrings.GetString(52382))))
+                Me.Tables.Add(New CancelLogDataTable(ds.Tables(Localization.ResourceStrings.GetString(52382))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(21406))) Is Nothing) Then
-                Me.Tables.Add(New ItemTable(ds.Tables(Localization.ResourceStrings.GetString(21406))))
+                Me.Tables.Add(New FacilityDataTable(ds.Tables(Localization.ResourceStrings.GetString(21406))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(555038))) Is Nothing) Then
-                Me.Tables.Add(New LedgerTable(ds.Tables(Localization.ResourceStrings.GetString(555038))))
+                Me.Tables.Add(New TipsDataTable(ds.Tables(Localization.ResourceStrings.GetString(555038))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(459626))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable11(ds.Tables(Localization.ResourceStrings.GetString(459626))))
+                Me.Tables.Add(New POMasterDataTable(ds.Tables(Localization.ResourceStrings.GetString(459626))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(462732))) Is Nothing) Then
-                Me.Tables.Add(New CertificateInfoTable(ds.Tables(Localization.ResourceStrings.GetString(462732))))
+                Me.Tables.Add(New POItemDataTable(ds.Tables(Localization.ResourceStrings.GetString(462732))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(470254))) Is Nothing) Then
-                Me.Tables.Add(New CertDetailTable3(ds.Tables(Localization.ResourceStrings.GetString(470254))))
+                Me.Tables.Add(New CCDataDataTable(ds.Tables(Localization.ResourceStrings.GetString(470254))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(61488))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable12(ds.Tables(Localization.ResourceStrings.GetString(61488))))
+                Me.Tables.Add(New VendorDataTable(ds.Tables(Localization.ResourceStrings.GetString(61488))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(405076))) Is Nothing) Then
-                Me.Tables.Add(New CertificateSummaryTable(ds.Tables(Localization.ResourceStrings.GetString(405076))))
+                Me.Tables.Add(New GiftCardUsageDataTable(ds.Tables(Localization.ResourceStrings.GetString(405076))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(110590))) Is Nothing) Then
-                Me.Tables.Add(New CertificateDetailTable(ds.Tables(Localization.ResourceStrings.GetString(110590))))
+                Me.Tables.Add(New GiftCardUsageDetailDataTable(ds.Tables(Localization.ResourceStrings.GetString(110590))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(473984))) Is Nothing) Then
-                Me.Tables.Add(New KeyTable2(ds.Tables(Localization.ResourceStrings.GetString(473984))))
+                Me.Tables.Add(New PrePaysDataTable(ds.Tables(Localization.ResourceStrings.GetString(473984))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(80972))) Is Nothing) Then
-                Me.Tables.Add(New CertificateRecordTable(ds.Tables(Localization.ResourceStrings.GetString(80972))))
+                Me.Tables.Add(New PrePayTransactionsDataTable(ds.Tables(Localization.ResourceStrings.GetString(80972))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(115046))) Is Nothing) Then
-                Me.Tables.Add(New CertificateDataTable4(ds.Tables(Localization.ResourceStrings.GetString(115046))))
+                Me.Tables.Add(New PrePaySalesDataTable(ds.Tables(Localization.ResourceStrings.GetString(115046))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(54236))) Is Nothing) Then
-                Me.Tables.Add(New RecordDataTable(ds.Tables(Localization.ResourceStrings.GetString(54236))))
+                Me.Tables.Add(New ScreenDataTable(ds.Tables(Localization.ResourceStrings.GetString(54236))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(54636))) Is Nothing) Then
                 Me.Tables.Add(New CertificateTable13(ds.Tables(Localization.ResourceStrings.GetString(54636))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(334648))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable14(ds.Tables(Localization.ResourceStrings.GetString(334648))))
+                Me.Tables.Add(New BackBarTxnLineDataTable(ds.Tables(Localization.ResourceStrings.GetString(334648))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(455900))) Is Nothing) Then
                 Me.Tables.Add(New DecimalTable(ds.Tables(Localization.ResourceStrings.GetString(455900))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(425582))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable15(ds.Tables(Localization.ResourceStrings.GetString(425582))))
+                Me.Tables.Add(New LoyaltyPointAdjDataTable(ds.Tables(Localization.ResourceStrings.GetString(425582))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(425116))) Is Nothing) Then
-                Me.Tables.Add(New AnyContentTable2(ds.Tables(Localization.ResourceStrings.GetString(425116))))
+                Me.Tables.Add(New EmpServicePriceLevelDataTable(ds.Tables(Localization.ResourceStrings.GetString(425116))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(474048))) Is Nothing) Then
-                Me.Tables.Add(New AmountTable3(ds.Tables(Localization.ResourceStrings.GetString(474048))))
+                Me.Tables.Add(New CommisionDataTable(ds.Tables(Localization.ResourceStrings.GetString(474048))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(68968))) Is Nothing) Then
-                Me.Tables.Add(New CertDeletionTable(ds.Tables(Localization.ResourceStrings.GetString(68968))))
+                Me.Tables.Add(New DeletedGiftCertsDataTable(ds.Tables(Localization.ResourceStrings.GetString(68968))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(994))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable16(ds.Tables(Localization.ResourceStrings.GetString(994))))
+                Me.Tables.Add(New ServicePriceLevelDataTable(ds.Tables(Localization.ResourceStrings.GetString(994))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(164462))) Is Nothing) Then
-                Me.Tables.Add(New RowChangeTable(ds.Tables(Localization.ResourceStrings.GetString(164462))))
+                Me.Tables.Add(New CarrierDataTable(ds.Tables(Localization.ResourceStrings.GetString(164462))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(29038))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable17(ds.Tables(Localization.ResourceStrings.GetString(29038))))
+                Me.Tables.Add(New inetapptDataTable(ds.Tables(Localization.ResourceStrings.GetString(29038))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(37958))) Is Nothing) Then
-                Me.Tables.Add(New KeyValueTable(ds.Tables(Localization.ResourceStrings.GetString(37958))))
+                Me.Tables.Add(New ClientTypeDataTable(ds.Tables(Localization.ResourceStrings.GetString(37958))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(209022))) Is Nothing) Then
-                Me.Tables.Add(New CertChangeTable(ds.Tables(Localization.ResourceStrings.GetString(209022))))
+                Me.Tables.Add(New TokensDataTable(ds.Tables(Localization.ResourceStrings.GetString(209022))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(555062))) Is Nothing) Then
-                Me.Tables.Add(New CertificateDataTable5(ds.Tables(Localization.ResourceStrings.GetString(555062))))
+                Me.Tables.Add(New TknLineDataTable(ds.Tables(Localization.ResourceStrings.GetString(555062))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(339456))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable18(ds.Tables(Localization.ResourceStrings.GetString(339456))))
+                Me.Tables.Add(New OnAccountDataTable(ds.Tables(Localization.ResourceStrings.GetString(339456))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(168304))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable19(ds.Tables(Localization.ResourceStrings.GetString(168304))))
+                Me.Tables.Add(New TransactionsDataTable(ds.Tables(Localization.ResourceStrings.GetString(168304))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(555080))) Is Nothing) Then
                 Me.Tables.Add(New SmsTextTable(ds.Tables(Localization.ResourceStrings.GetString(555080))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(527010))) Is Nothing) Then
-                Me.Tables.Add(New CertificateTable20(ds.Tables(Localization.ResourceStrings.GetString(527010))))
+                Me.Tables.Add(New ServiceGroupDataTable(ds.Tables(Localization.ResourceStrings.GetString(527010))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(424682))) Is Nothing) Then
-                Me.Tables.Add(New ItemTable2(ds.Tables(Localization.ResourceStrings.GetString(424682))))
+                Me.Tables.Add(New ServiceGroupItemDataTable(ds.Tables(Localization.ResourceStrings.GetString(424682))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(119750))) Is Nothing) Then
-                Me.Tables.Add(New CertPairTable(ds.Tables(Localization.ResourceStrings.GetString(119750))))
+                Me.Tables.Add(New InvoiceDataTable(ds.Tables(Localization.ResourceStrings.GetString(119750))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(391640))) Is Nothing) Then
-                Me.Tables.Add(New NameTable(ds.Tables(Localization.ResourceStrings.GetString(391640))))
+                Me.Tables.Add(New RetailCategoryDataTable(ds.Tables(Localization.ResourceStrings.GetString(391640))))
             End If
             If (Not (ds.Tables(Localization.ResourceStrings.GetString(134046))) Is Nothing) Then
-                Me.Tables.Add(New CertificateDataTable6(ds.Tables(Localization.ResourceStrings.GetString(134046))))
+                Me.Tables.Add(New SmsBlastMsgtDataTable(ds.Tables(Localization.ResourceStrings.GetString(134046))))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -585,37 +585,37 @@ Partial Public Class SolvaRexDataSet
         If (Localization.ResourceStrings.IsFlagSet(4588)) Then
             Return
         End If
-        Me._ryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(38370)),PrimaryTable)
+        Me._ryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(38370)),CertQueryDataTable)
         If (initTable = true) Then
             If (Not (Me._ryTable) Is Nothing) Then
                 Me._ryTable.InitVars
             End If
         End If
-        Me._rzTable = CType(Me.Tables(Localization.ResourceStrings.GetString(2200)),LookupDataTable)
+        Me._rzTable = CType(Me.Tables(Localization.ResourceStrings.GetString(2200)),TransactionQueryDataTable)
         If (initTable = true) Then
             If (Not (Me._rzTable) Is Nothing) Then
                 Me._rzTable.InitVars
             End If
         End If
-        Me._certificateDataTable = CType(Me.Tables(Localization.ResourceStrings.GetString(782)),CertificateDataTable)
+        Me._certificateDataTable = CType(Me.Tables(Localization.ResourceStrings.GetString(782)),ClientDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateDataTable) Is Nothing) Then
                 Me._certificateDataTable.InitVars
             End If
         End If
-        Me._certTable = CType(Me.Tables(Localization.ResourceStrings.GetString(38604)),CertTable)
+        Me._certTable = CType(Me.Tables(Localization.ResourceStrings.GetString(38604)),RetailDataTable)
         If (initTable = true) Then
             If (Not (Me._certTable) Is Nothing) Then
                 Me._certTable.InitVars
             End If
         End If
-        Me._commissionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(17884)),CommissionTable)
+        Me._commissionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(17884)),EmployeeDataTable)
         If (initTable = true) Then
             If (Not (Me._commissionTable) Is Nothing) Then
                 Me._commissionTable.InitVars
             End If
         End If
-        Me._certificateTable = CType(Me.Tables(Localization.ResourceStrings.GetString(17904)),CertificateTable)
+        Me._certificateTable = CType(Me.Tables(Localization.ResourceStrings.GetString(17904)),ServiceDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable) Is Nothing) Then
                 Me._certificateTable.InitVars
@@ -627,19 +627,19 @@ Partial Public Class SolvaRexDataSet
                 Me._valroLixTable.BindColumns
             End If
         End If
-        Me._certRecordTable = CType(Me.Tables(Localization.ResourceStrings.GetString(159612)),CertRecordTable)
+        Me._certRecordTable = CType(Me.Tables(Localization.ResourceStrings.GetString(159612)),GiftCertsDataTable)
         If (initTable = true) Then
             If (Not (Me._certRecordTable) Is Nothing) Then
                 Me._certRecordTable.InitVars
             End If
         End If
-        Me._certificateTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(6758)),CertificateTable2)
+        Me._certificateTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(6758)),SysValsDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable2) Is Nothing) Then
                 Me._certificateTable2.InitClass
             End If
         End If
-        Me._secondaryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(177190)),SecondaryTable)
+        Me._secondaryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(177190)),ClientPixDataTable)
         If (initTable = true) Then
             If (Not (Me._secondaryTable) Is Nothing) Then
                 Me._secondaryTable.InitVars
@@ -651,43 +651,43 @@ Partial Public Class SolvaRexDataSet
                 Me._transactionLineTable.InitVars
             End If
         End If
-        Me._certificateTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(467784)),CertificateTable3)
+        Me._certificateTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(467784)),DelTxnDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable3) Is Nothing) Then
                 Me._certificateTable3.InitVars
             End If
         End If
-        Me._certRecordTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(25648)),CertRecordTable2)
+        Me._certRecordTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(25648)),EmailDataTable)
         If (initTable = true) Then
             If (Not (Me._certRecordTable2) Is Nothing) Then
                 Me._certRecordTable2.InitVars
             End If
         End If
-        Me._certificateDataTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(127380)),CertificateDataTable2)
+        Me._certificateDataTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(127380)),EmailRulesDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateDataTable2) Is Nothing) Then
                 Me._certificateDataTable2.BindColumns
             End If
         End If
-        Me._certificateTable4 = CType(Me.Tables(Localization.ResourceStrings.GetString(281880)),CertificateTable4)
+        Me._certificateTable4 = CType(Me.Tables(Localization.ResourceStrings.GetString(281880)),EmailSettingsDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable4) Is Nothing) Then
                 Me._certificateTable4.InitVars
             End If
         End If
-        Me._contentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(316032)),ContentTable)
+        Me._contentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(316032)),EmailTemplateDataTable)
         If (initTable = true) Then
             If (Not (Me._contentTable) Is Nothing) Then
                 Me._contentTable.InitVars
             End If
         End If
-        Me._certSchemaTable = CType(Me.Tables(Localization.ResourceStrings.GetString(20728)),CertSchemaTable)
+        Me._certSchemaTable = CType(Me.Tables(Localization.ResourceStrings.GetString(20728)),ApptDataTable)
         If (initTable = true) Then
             If (Not (Me._certSchemaTable) Is Nothing) Then
                 Me._certSchemaTable.InitVars
             End If
         End If
-        Me._certificateTable5 = CType(Me.Tables(Localization.ResourceStrings.GetString(42196)),CertificateTable5)
+        Me._certificateTable5 = CType(Me.Tables(Localization.ResourceStrings.GetString(42196)),ApptEmailDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable5) Is Nothing) Then
                 Me._certificateTable5.InitVars
@@ -699,43 +699,43 @@ Partial Public Class SolvaRexDataSet
                 Me._keyTable.BindColumns
             End If
         End If
-        Me._certTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(44778)),CertTable2)
+        Me._certTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(44778)),EmpCommisionDataTable)
         If (initTable = true) Then
             If (Not (Me._certTable2) Is Nothing) Then
                 Me._certTable2.InitVars
             End If
         End If
-        Me._certTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(41966)),CertTable3)
+        Me._certTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(41966)),TxnDataTable)
         If (initTable = true) Then
             If (Not (Me._certTable3) Is Nothing) Then
                 Me._certTable3.InitColumns
             End If
         End If
-        Me._certificateDataTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(209284)),CertificateDataTable3)
+        Me._certificateDataTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(209284)),PrinterPrefsDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateDataTable3) Is Nothing) Then
                 Me._certificateDataTable3.InitColumns
             End If
         End If
-        Me._certRecordTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(279374)),CertRecordTable3)
+        Me._certRecordTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(279374)),EmpScheduleDataTable)
         If (initTable = true) Then
             If (Not (Me._certRecordTable3) Is Nothing) Then
                 Me._certRecordTable3.InitVars
             End If
         End If
-        Me._amountTable = CType(Me.Tables(Localization.ResourceStrings.GetString(49744)),AmountTable)
+        Me._amountTable = CType(Me.Tables(Localization.ResourceStrings.GetString(49744)),CashDrawerDataTable)
         If (initTable = true) Then
             If (Not (Me._amountTable) Is Nothing) Then
                 Me._amountTable.InitVars
             End If
         End If
-        Me._anyContentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(331738)),AnyContentTable)
+        Me._anyContentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(331738)),EmpWorkScheduleDataTable)
         If (initTable = true) Then
             If (Not (Me._anyContentTable) Is Nothing) Then
                 Me._anyContentTable.InitCertificateColumns
             End If
         End If
-        Me._valroLixTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(16290)),ValroLixTable2)
+        Me._valroLixTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(16290)),EmpTimeClockDataTable)
         If (initTable = true) Then
             If (Not (Me._valroLixTable2) Is Nothing) Then
                 Me._valroLixTable2.InitColumns
@@ -747,157 +747,157 @@ Partial Public Class SolvaRexDataSet
                 Me._certDetailTable.InitColumns
             End If
         End If
-        Me._certificateTable6 = CType(Me.Tables(Localization.ResourceStrings.GetString(47066)),CertificateTable6)
+        Me._certificateTable6 = CType(Me.Tables(Localization.ResourceStrings.GetString(47066)),EmployeeAppointmentDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable6) Is Nothing) Then
                 Me._certificateTable6.InitColumns
             End If
         End If
-        Me._amountTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(554988)),AmountTable2)
+        Me._amountTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(554988)),ExpensesDataTable)
         If (initTable = true) Then
             If (Not (Me._amountTable2) Is Nothing) Then
                 Me._amountTable2.InitColumns
             End If
         End If
-        Me._pairTable = CType(Me.Tables(Localization.ResourceStrings.GetString(46344)),PairTable)
+        Me._pairTable = CType(Me.Tables(Localization.ResourceStrings.GetString(46344)),VisitsDataTable)
         If (initTable = true) Then
             If (Not (Me._pairTable) Is Nothing) Then
                 Me._pairTable.BindColumns
             End If
         End If
-        Me._certificateTable7 = CType(Me.Tables(Localization.ResourceStrings.GetString(555008)),CertificateTable7)
+        Me._certificateTable7 = CType(Me.Tables(Localization.ResourceStrings.GetString(555008)),EmpAptListingDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable7) Is Nothing) Then
                 Me._certificateTable7.BindColumns
             End If
         End If
-        Me._detailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(47760)),DetailTable)
+        Me._detailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(47760)),CommisionPointsDataTable)
         If (initTable = true) Then
             If (Not (Me._detailTable) Is Nothing) Then
                 Me._detailTable.InitVars
             End If
         End If
-        Me._certificateTable8 = CType(Me.Tables(Localization.ResourceStrings.GetString(49372)),CertificateTable8)
+        Me._certificateTable8 = CType(Me.Tables(Localization.ResourceStrings.GetString(49372)),DailySalesDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable8) Is Nothing) Then
                 Me._certificateTable8.BindColumns
             End If
         End If
-        Me._cashReportTable = CType(Me.Tables(Localization.ResourceStrings.GetString(47850)),CashReportTable)
+        Me._cashReportTable = CType(Me.Tables(Localization.ResourceStrings.GetString(47850)),CashDrawerMgtDataTable)
         If (initTable = true) Then
             If (Not (Me._cashReportTable) Is Nothing) Then
                 Me._cashReportTable.InitVars
             End If
         End If
-        Me._certificateTable9 = CType(Me.Tables(Localization.ResourceStrings.GetString(340248)),CertificateTable9)
+        Me._certificateTable9 = CType(Me.Tables(Localization.ResourceStrings.GetString(340248)),EODDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable9) Is Nothing) Then
                 Me._certificateTable9.InitVars
             End If
         End If
-        Me._entryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(281784)),EntryTable)
+        Me._entryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(281784)),EmailTextDataTable)
         If (initTable = true) Then
             If (Not (Me._entryTable) Is Nothing) Then
                 Me._entryTable.InitVars
             End If
         End If
-        Me._certificateTable10 = CType(Me.Tables(Localization.ResourceStrings.GetString(51696)),CertificateTable10)
+        Me._certificateTable10 = CType(Me.Tables(Localization.ResourceStrings.GetString(51696)),ChartDataDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable10) Is Nothing) Then
                 Me._certificateTable10.BindColumns
             End If
         End If
-        Me._entryTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(51782)),EntryTable2)
+        Me._entryTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(51782)),ClientReferralDataTable)
         If (initTable = true) Then
             If (Not (Me._entryTable2) Is Nothing) Then
                 Me._entryTable2.BindColumns
             End If
         End If
-        Me._entryTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(422618)),EntryTable3)
+        Me._entryTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(422618)),PackagePartDataTable)
         If (initTable = true) Then
             If (Not (Me._entryTable3) Is Nothing) Then
                 Me._entryTable3.InitVars
             End If
         End If
-        Me._appointmentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(442206)),AppointmentTable)
+        Me._appointmentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(442206)),DelApptDataTable)
         If (initTable = true) Then
             If (Not (Me._appointmentTable) Is Nothing) Then
                 Me._appointmentTable.BindColumns
             End If
         End If
-        Me._certDetailTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(52382)),CertDetailTable2)
+        Me._certDetailTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(52382)),CancelLogDataTable)
         If (initTable = true) Then
             If (Not (Me._certDetailTable2) Is Nothing) Then
                 Me._certDetailTable2.BindColumns
             End If
         End If
-        Me._itemTable = CType(Me.Tables(Localization.ResourceStrings.GetString(21406)),ItemTable)
+        Me._itemTable = CType(Me.Tables(Localization.ResourceStrings.GetString(21406)),FacilityDataTable)
         If (initTable = true) Then
             If (Not (Me._itemTable) Is Nothing) Then
                 Me._itemTable.BindColumns
             End If
         End If
-        Me._ledgerTable = CType(Me.Tables(Localization.ResourceStrings.GetString(555038)),LedgerTable)
+        Me._ledgerTable = CType(Me.Tables(Localization.ResourceStrings.GetString(555038)),TipsDataTable)
         If (initTable = true) Then
             If (Not (Me._ledgerTable) Is Nothing) Then
                 Me._ledgerTable.BindColumns
             End If
         End If
-        Me._certificateTable11 = CType(Me.Tables(Localization.ResourceStrings.GetString(459626)),CertificateTable11)
+        Me._certificateTable11 = CType(Me.Tables(Localization.ResourceStrings.GetString(459626)),POMasterDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable11) Is Nothing) Then
                 Me._certificateTable11.InitColumns
             End If
         End If
-        Me._certificateInfoTable = CType(Me.Tables(Localization.ResourceStrings.GetString(462732)),CertificateInfoTable)
+        Me._certificateInfoTable = CType(Me.Tables(Localization.ResourceStrings.GetString(462732)),POItemDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateInfoTable) Is Nothing) Then
                 Me._certificateInfoTable.BindColumns
             End If
         End If
-        Me._certDetailTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(470254)),CertDetailTable3)
+        Me._certDetailTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(470254)),CCDataDataTable)
         If (initTable = true) Then
             If (Not (Me._certDetailTable3) Is Nothing) Then
                 Me._certDetailTable3.BindColumns
             End If
         End If
-        Me._certificateTable12 = CType(Me.Tables(Localization.ResourceStrings.GetString(61488)),CertificateTable12)
+        Me._certificateTable12 = CType(Me.Tables(Localization.ResourceStrings.GetString(61488)),VendorDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable12) Is Nothing) Then
                 Me._certificateTable12.InitVars
             End If
         End If
-        Me._certificateSummaryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(405076)),CertificateSummaryTable)
+        Me._certificateSummaryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(405076)),GiftCardUsageDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateSummaryTable) Is Nothing) Then
                 Me._certificateSummaryTable.InitVars
             End If
         End If
-        Me._certificateDetailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(110590)),CertificateDetailTable)
+        Me._certificateDetailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(110590)),GiftCardUsageDetailDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateDetailTable) Is Nothing) Then
                 Me._certificateDetailTable.InitVars
             End If
         End If
-        Me._keyTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(473984)),KeyTable2)
+        Me._keyTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(473984)),PrePaysDataTable)
         If (initTable = true) Then
             If (Not (Me._keyTable2) Is Nothing) Then
                 Me._keyTable2.InitColumns
             End If
         End If
-        Me._certificateRecordTable = CType(Me.Tables(Localization.ResourceStrings.GetString(80972)),CertificateRecordTable)
+        Me._certificateRecordTable = CType(Me.Tables(Localization.ResourceStrings.GetString(80972)),PrePayTransactionsDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateRecordTable) Is Nothing) Then
                 Me._certificateRecordTable.InitColumns
             End If
         End If
-        Me._certificateDataTable4 = CType(Me.Tables(Localization.ResourceStrings.GetString(115046)),CertificateDataTable4)
+        Me._certificateDataTable4 = CType(Me.Tables(Localization.ResourceStrings.GetString(115046)),PrePaySalesDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateDataTable4) Is Nothing) Then
                 Me._certificateDataTable4.InitializeColumnAccessors
             End If
         End If
-        Me._recordDataTable = CType(Me.Tables(Localization.ResourceStrings.GetString(54236)),RecordDataTable)
+        Me._recordDataTable = CType(Me.Tables(Localization.ResourceStrings.GetString(54236)),ScreenDataTable)
         If (initTable = true) Then
             If (Not (Me._recordDataTable) Is Nothing) Then
                 Me._recordDataTable.InitVars
@@ -909,7 +909,7 @@ Partial Public Class SolvaRexDataSet
                 Me._certificateTable13.InitVars
             End If
         End If
-        Me._certificateTable14 = CType(Me.Tables(Localization.ResourceStrings.GetString(334648)),CertificateTable14)
+        Me._certificateTable14 = CType(Me.Tables(Localization.ResourceStrings.GetString(334648)),BackBarTxnLineDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable14) Is Nothing) Then
                 Me._certificateTable14.InitVars
@@ -921,73 +921,73 @@ Partial Public Class SolvaRexDataSet
                 Me._decimalTable.InitVars
             End If
         End If
-        Me._certificateTable15 = CType(Me.Tables(Localization.ResourceStrings.GetString(425582)),CertificateTable15)
+        Me._certificateTable15 = CType(Me.Tables(Localization.ResourceStrings.GetString(425582)),LoyaltyPointAdjDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable15) Is Nothing) Then
                 Me._certificateTable15.InitColumns
             End If
         End If
-        Me._anyContentTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(425116)),AnyContentTable2)
+        Me._anyContentTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(425116)),EmpServicePriceLevelDataTable)
         If (initTable = true) Then
             If (Not (Me._anyContentTable2) Is Nothing) Then
                 Me._anyContentTable2.InitColumns
             End If
         End If
-        Me._amountTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(474048)),AmountTable3)
+        Me._amountTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(474048)),CommisionDataTable)
         If (initTable = true) Then
             If (Not (Me._amountTable3) Is Nothing) Then
                 Me._amountTable3.InitColumns
             End If
         End If
-        Me._certDeletionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(68968)),CertDeletionTable)
+        Me._certDeletionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(68968)),DeletedGiftCertsDataTable)
         If (initTable = true) Then
             If (Not (Me._certDeletionTable) Is Nothing) Then
                 Me._certDeletionTable.InitColumns
             End If
         End If
-        Me._certificateTable16 = CType(Me.Tables(Localization.ResourceStrings.GetString(994)),CertificateTable16)
+        Me._certificateTable16 = CType(Me.Tables(Localization.ResourceStrings.GetString(994)),ServicePriceLevelDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable16) Is Nothing) Then
                 Me._certificateTable16.InitVars
             End If
         End If
-        Me._rowChangeTable = CType(Me.Tables(Localization.ResourceStrings.GetString(164462)),RowChangeTable)
+        Me._rowChangeTable = CType(Me.Tables(Localization.ResourceStrings.GetString(164462)),CarrierDataTable)
         If (initTable = true) Then
             If (Not (Me._rowChangeTable) Is Nothing) Then
                 Me._rowChangeTable.InitVars
             End If
         End If
-        Me._certificateTable17 = CType(Me.Tables(Localization.ResourceStrings.GetString(29038)),CertificateTable17)
+        Me._certificateTable17 = CType(Me.Tables(Localization.ResourceStrings.GetString(29038)),inetapptDataTable)
         If (initTable = true) Then
             If (Not (Me._certificateTable17) Is Nothing) Then
                 Me._certificateTable17.InitColumns
             End If
         End If
-        Me._keyValueTable = CType(Me.Tables(Localization.ResourceStrings.GetString(37958)),KeyValueTable)
+        Me._keyValueTable = CType(Me.Tables(Localization.ResourceStrings.GetString(37958)),ClientTypeDataTable)
         If (initTable = true) Then
             If (Not (Me._keyValueTable) Is Nothing) Then
                 Me._keyValueTable.BindColumns
             End If
         End If
-        Me._tokenTable = CType(Me.Tables(Localization.ResourceStrings.GetString(209022)),CertChangeTable)
+        Me._tokenTable = CType(Me.Tables(Localization.ResourceStrings.GetString(209022)),TokensDataTable)
         If (initTable = true) Then
             If (Not (Me._tokenTable) Is Nothing) Then
                 Me._tokenTable.BindColumns
             End If
         End If
-        Me._tokenLineTable = CType(Me.Tables(Localization.ResourceStrings.GetString(555062)),CertificateDataTable5)
+        Me._tokenLineTable = CType(Me.Tables(Localization.ResourceStrings.GetString(555062)),TknLineDataTable)
         If (initTable = true) Then
             If (Not (Me._tokenLineTable) Is Nothing) Then
                 Me._tokenLineTable.InitVars
             End If
         End If
-        Me._onAccountTable = CType(Me.Tables(Localization.ResourceStrings.GetString(339456)),CertificateTable18)
+        Me._onAccountTable = CType(Me.Tables(Localization.ResourceStrings.GetString(339456)),OnAccountDataTable)
         If (initTable = true) Then
             If (Not (Me._onAccountTable) Is Nothing) Then
                 Me._onAccountTable.InitVars
             End If
         End If
-        Me._transactionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(168304)),CertificateTable19)
+        Me._transactionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(168304)),TransactionsDataTable)
         If (initTable = true) Then
             If (Not (Me._transactionTable) Is Nothing) Then
                 Me._transactionTable.BindColumns
@@ -999,31 +999,31 @@ Partial Public Class SolvaRexDataSet
                 Me._smsTextTable.InitVars
             End If
         End If
-        Me._serviceGroupTable = CType(Me.Tables(Localization.ResourceStrings.GetString(527010)),CertificateTable20)
+        Me._serviceGroupTable = CType(Me.Tables(Localization.ResourceStrings.GetString(527010)),ServiceGroupDataTable)
         If (initTable = true) Then
             If (Not (Me._serviceGroupTable) Is Nothing) Then
                 Me._serviceGroupTable.InitVars
             End If
         End If
-        Me._serviceGroupItemTable = CType(Me.Tables(Localization.ResourceStrings.GetString(424682)),ItemTable2)
+        Me._serviceGroupItemTable = CType(Me.Tables(Localization.ResourceStrings.GetString(424682)),ServiceGroupItemDataTable)
         If (initTable = true) Then
             If (Not (Me._serviceGroupItemTable) Is Nothing) Then
                 Me._serviceGroupItemTable.InitVars
             End If
         End If
-        Me._invoiceTable = CType(Me.Tables(Localization.ResourceStrings.GetString(119750)),CertPairTable)
+        Me._invoiceTable = CType(Me.Tables(Localization.ResourceStrings.GetString(119750)),InvoiceDataTable)
         If (initTable = true) Then
             If (Not (Me._invoiceTable) Is Nothing) Then
                 Me._invoiceTable.InitPairColumns
             End If
         End If
-        Me._retailCategoryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(391640)),NameTable)
+        Me._retailCategoryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(391640)),RetailCategoryDataTable)
         If (initTable = true) Then
             If (Not (Me._retailCategoryTable) Is Nothing) Then
                 Me._retailCategoryTable.InitNameColumns
             End If
         End If
-        Me._smsBlastMessageTable = CType(Me.Tables(Localization.ResourceStrings.GetString(134046)),CertificateDataTable6)
+        Me._smsBlastMessageTable = CType(Me.Tables(Localization.ResourceStrings.GetString(134046)),SmsBlastMsgtDataTable)
         If (initTable = true) Then
             If (Not (Me._smsBlastMessageTable) Is Nothing) Then
                 Me._smsBlastMessageTable.InitVars

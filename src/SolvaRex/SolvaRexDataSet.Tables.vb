@@ -10,197 +10,197 @@ Partial Public Class SolvaRexDataSet
 
     Private Sub InitClass()
         Me.DataSetName = "SolvaRexDataSet"
-        Me._ryTable = New PrimaryTable()
+        Me._ryTable = New CertQueryDataTable()
         MyBase.Tables.Add(Me._ryTable)
-        Me._rzTable = New LookupDataTable()
+        Me._rzTable = New TransactionQueryDataTable()
         MyBase.Tables.Add(Me._rzTable)
-        Me._certificateDataTable = New CertificateDataTable()
+        Me._certificateDataTable = New ClientDataTable()
         MyBase.Tables.Add(Me._certificateDataTable)
-        Me._certTable = New CertTable()
+        Me._certTable = New RetailDataTable()
         MyBase.Tables.Add(Me._certTable)
-        Me._commissionTable = New CommissionTable()
+        Me._commissionTable = New EmployeeDataTable()
         MyBase.Tables.Add(Me._commissionTable)
-        Me._certificateTable = New CertificateTable()
+        Me._certificateTable = New ServiceDataTable()
         MyBase.Tables.Add(Me._certificateTable)
-        Me._certRecordTable = New CertRecordTable()
+        Me._certRecordTable = New GiftCertsDataTable()
         MyBase.Tables.Add(Me._certRecordTable)
-        Me._certificateTable2 = New CertificateTable2()
+        Me._certificateTable2 = New SysValsDataTable()
         MyBase.Tables.Add(Me._certificateTable2)
-        Me._secondaryTable = New SecondaryTable()
+        Me._secondaryTable = New ClientPixDataTable()
         MyBase.Tables.Add(Me._secondaryTable)
         Me._transactionLineTable = New TransactionLineTable()
         MyBase.Tables.Add(Me._transactionLineTable)
-        Me._certificateTable3 = New CertificateTable3()
+        Me._certificateTable3 = New DelTxnDataTable()
         MyBase.Tables.Add(Me._certificateTable3)
-        Me._certRecordTable2 = New CertRecordTable2()
+        Me._certRecordTable2 = New EmailDataTable()
         MyBase.Tables.Add(Me._certRecordTable2)
-        Me._certificateDataTable2 = New CertificateDataTable2()
+        Me._certificateDataTable2 = New EmailRulesDataTable()
         MyBase.Tables.Add(Me._certificateDataTable2)
-        Me._certificateTable4 = New CertificateTable4()
+        Me._certificateTable4 = New EmailSettingsDataTable()
         MyBase.Tables.Add(Me._certificateTable4)
-        Me._contentTable = New ContentTable()
+        Me._contentTable = New EmailTemplateDataTable()
         MyBase.Tables.Add(Me._contentTable)
-        Me._certSchemaTable = New CertSchemaTable()
+        Me._certSchemaTable = New ApptDataTable()
         MyBase.Tables.Add(Me._certSchemaTable)
-        Me._certificateTable5 = New CertificateTable5()
+        Me._certificateTable5 = New ApptEmailDataTable()
         MyBase.Tables.Add(Me._certificateTable5)
-        Me._certTable2 = New CertTable2()
+        Me._certTable2 = New EmpCommisionDataTable()
         MyBase.Tables.Add(Me._certTable2)
-        Me._certTable3 = New CertTable3()
+        Me._certTable3 = New TxnDataTable()
         MyBase.Tables.Add(Me._certTable3)
-        Me._certificateDataTable3 = New CertificateDataTable3()
+        Me._certificateDataTable3 = New PrinterPrefsDataTable()
         MyBase.Tables.Add(Me._certificateDataTable3)
-        Me._certRecordTable3 = New CertRecordTable3()
+        Me._certRecordTable3 = New EmpScheduleDataTable()
         MyBase.Tables.Add(Me._certRecordTable3)
-        Me._amountTable = New AmountTable()
+        Me._amountTable = New CashDrawerDataTable()
         MyBase.Tables.Add(Me._amountTable)
-        Me._anyContentTable = New AnyContentTable()
+        Me._anyContentTable = New EmpWorkScheduleDataTable()
         MyBase.Tables.Add(Me._anyContentTable)
-        Me._valroLixTable2 = New ValroLixTable2()
+        Me._valroLixTable2 = New EmpTimeClockDataTable()
         MyBase.Tables.Add(Me._valroLixTable2)
-        Me._certificateTable6 = New CertificateTable6()
+        Me._certificateTable6 = New EmployeeAppointmentDataTable()
         MyBase.Tables.Add(Me._certificateTable6)
-        Me._amountTable2 = New AmountTable2()
+        Me._amountTable2 = New ExpensesDataTable()
         MyBase.Tables.Add(Me._amountTable2)
-        Me._pairTable = New PairTable()
+        Me._pairTable = New VisitsDataTable()
         MyBase.Tables.Add(Me._pairTable)
-        Me._certificateTable7 = New CertificateTable7()
+        Me._certificateTable7 = New EmpAptListingDataTable()
         MyBase.Tables.Add(Me._certificateTable7)
-        Me._detailTable = New DetailTable()
+        Me._detailTable = New CommisionPointsDataTable()
         MyBase.Tables.Add(Me._detailTable)
-        Me._certificateTable8 = New CertificateTable8()
+        Me._certificateTable8 = New DailySalesDataTable()
         MyBase.Tables.Add(Me._certificateTable8)
-        Me._cashReportTable = New CashReportTable()
+        Me._cashReportTable = New CashDrawerMgtDataTable()
         MyBase.Tables.Add(Me._cashReportTable)
-        Me._certificateTable9 = New CertificateTable9()
+        Me._certificateTable9 = New EODDataTable()
         MyBase.Tables.Add(Me._certificateTable9)
-        Me._entryTable = New EntryTable()
+        Me._entryTable = New EmailTextDataTable()
         MyBase.Tables.Add(Me._entryTable)
-        Me._certificateTable10 = New CertificateTable10()
+        Me._certificateTable10 = New ChartDataDataTable()
         MyBase.Tables.Add(Me._certificateTable10)
-        Me._entryTable2 = New EntryTable2()
+        Me._entryTable2 = New ClientReferralDataTable()
         MyBase.Tables.Add(Me._entryTable2)
-        Me._entryTable3 = New EntryTable3()
+        Me._entryTable3 = New PackagePartDataTable()
         MyBase.Tables.Add(Me._entryTable3)
-        Me._appointmentTable = New AppointmentTable()
+        Me._appointmentTable = New DelApptDataTable()
         MyBase.Tables.Add(Me._appointmentTable)
-        Me._certDetailTable2 = New CertDetailTable2()
+        Me._certDetailTable2 = New CancelLogDataTable()
         MyBase.Tables.Add(Me._certDetailTable2)
-        Me._itemTable = New ItemTable()
+        Me._itemTable = New FacilityDataTable()
         MyBase.Tables.Add(Me._itemTable)
-        Me._ledgerTable = New LedgerTable()
+        Me._ledgerTable = New TipsDataTable()
         MyBase.Tables.Add(Me._ledgerTable)
-        Me._certificateTable11 = New CertificateTable11()
+        Me._certificateTable11 = New POMasterDataTable()
         MyBase.Tables.Add(Me._certificateTable11)
-        Me._certificateInfoTable = New CertificateInfoTable()
+        Me._certificateInfoTable = New POItemDataTable()
         MyBase.Tables.Add(Me._certificateInfoTable)
-        Me._certDetailTable3 = New CertDetailTable3()
+        Me._certDetailTable3 = New CCDataDataTable()
         MyBase.Tables.Add(Me._certDetailTable3)
-        Me._certificateTable12 = New CertificateTable12()
+        Me._certificateTable12 = New VendorDataTable()
         MyBase.Tables.Add(Me._certificateTable12)
-        Me._certificateSummaryTable = New CertificateSummaryTable()
+        Me._certificateSummaryTable = New GiftCardUsageDataTable()
         MyBase.Tables.Add(Me._certificateSummaryTable)
-        Me._certificateDetailTable = New CertificateDetailTable()
+        Me._certificateDetailTable = New GiftCardUsageDetailDataTable()
         MyBase.Tables.Add(Me._certificateDetailTable)
-        Me._keyTable2 = New KeyTable2()
+        Me._keyTable2 = New PrePaysDataTable()
         MyBase.Tables.Add(Me._keyTable2)
-        Me._certificateRecordTable = New CertificateRecordTable()
+        Me._certificateRecordTable = New PrePayTransactionsDataTable()
         MyBase.Tables.Add(Me._certificateRecordTable)
-        Me._certificateDataTable4 = New CertificateDataTable4()
+        Me._certificateDataTable4 = New PrePaySalesDataTable()
         MyBase.Tables.Add(Me._certificateDataTable4)
-        Me._recordDataTable = New RecordDataTable()
+        Me._recordDataTable = New ScreenDataTable()
         MyBase.Tables.Add(Me._recordDataTable)
-        Me._certificateTable14 = New CertificateTable14()
+        Me._certificateTable14 = New BackBarTxnLineDataTable()
         MyBase.Tables.Add(Me._certificateTable14)
-        Me._certificateTable15 = New CertificateTable15()
+        Me._certificateTable15 = New LoyaltyPointAdjDataTable()
         MyBase.Tables.Add(Me._certificateTable15)
-        Me._anyContentTable2 = New AnyContentTable2()
+        Me._anyContentTable2 = New EmpServicePriceLevelDataTable()
         MyBase.Tables.Add(Me._anyContentTable2)
-        Me._amountTable3 = New AmountTable3()
+        Me._amountTable3 = New CommisionDataTable()
         MyBase.Tables.Add(Me._amountTable3)
-        Me._certDeletionTable = New CertDeletionTable()
+        Me._certDeletionTable = New DeletedGiftCertsDataTable()
         MyBase.Tables.Add(Me._certDeletionTable)
-        Me._certificateTable16 = New CertificateTable16()
+        Me._certificateTable16 = New ServicePriceLevelDataTable()
         MyBase.Tables.Add(Me._certificateTable16)
-        Me._rowChangeTable = New RowChangeTable()
+        Me._rowChangeTable = New CarrierDataTable()
         MyBase.Tables.Add(Me._rowChangeTable)
-        Me._certificateTable17 = New CertificateTable17()
+        Me._certificateTable17 = New inetapptDataTable()
         MyBase.Tables.Add(Me._certificateTable17)
-        Me._keyValueTable = New KeyValueTable()
+        Me._keyValueTable = New ClientTypeDataTable()
         MyBase.Tables.Add(Me._keyValueTable)
-        Me._tokenTable = New CertChangeTable()
+        Me._tokenTable = New TokensDataTable()
         MyBase.Tables.Add(Me._tokenTable)
-        Me._tokenLineTable = New CertificateDataTable5()
+        Me._tokenLineTable = New TknLineDataTable()
         MyBase.Tables.Add(Me._tokenLineTable)
-        Me._onAccountTable = New CertificateTable18()
+        Me._onAccountTable = New OnAccountDataTable()
         MyBase.Tables.Add(Me._onAccountTable)
-        Me._transactionTable = New CertificateTable19()
+        Me._transactionTable = New TransactionsDataTable()
         MyBase.Tables.Add(Me._transactionTable)
         Me._smsTextTable = New SmsTextTable()
         MyBase.Tables.Add(Me._smsTextTable)
-        Me._serviceGroupTable = New CertificateTable20()
+        Me._serviceGroupTable = New ServiceGroupDataTable()
         MyBase.Tables.Add(Me._serviceGroupTable)
-        Me._serviceGroupItemTable = New ItemTable2()
+        Me._serviceGroupItemTable = New ServiceGroupItemDataTable()
         MyBase.Tables.Add(Me._serviceGroupItemTable)
-        Me._invoiceTable = New CertPairTable()
+        Me._invoiceTable = New InvoiceDataTable()
         MyBase.Tables.Add(Me._invoiceTable)
-        Me._retailCategoryTable = New NameTable()
+        Me._retailCategoryTable = New RetailCategoryDataTable()
         MyBase.Tables.Add(Me._retailCategoryTable)
-        Me._smsBlastMessageTable = New CertificateDataTable6()
+        Me._smsBlastMessageTable = New SmsBlastMsgtDataTable()
         MyBase.Tables.Add(Me._smsBlastMessageTable)
         Me.Relations.Add(New Global.System.Data.DataRelation("POMaster_POItem", Me._certificateTable11.Columns("PO_ID"), Me._certificateInfoTable.Columns("PO_ID"), False))
         Me.Relations.Add(New Global.System.Data.DataRelation("FK_ServiceGroupItem_ServiceGroup", Me._serviceGroupTable.Columns("Group_ID"), Me._serviceGroupItemTable.Columns("Group_ID"), False))
     End Sub
 
-    Public ReadOnly Property CertQuery() As PrimaryTable
+    Public ReadOnly Property CertQuery() As CertQueryDataTable
         Get
             Return Me._ryTable
         End Get
     End Property
 
-    Public ReadOnly Property TransactionQuery() As LookupDataTable
+    Public ReadOnly Property TransactionQuery() As TransactionQueryDataTable
         Get
             Return Me._rzTable
         End Get
     End Property
 
-    Public ReadOnly Property Client() As CertificateDataTable
+    Public ReadOnly Property Client() As ClientDataTable
         Get
             Return Me._certificateDataTable
         End Get
     End Property
 
-    Public ReadOnly Property Retail() As CertTable
+    Public ReadOnly Property Retail() As RetailDataTable
         Get
             Return Me._certTable
         End Get
     End Property
 
-    Public ReadOnly Property Employee() As CommissionTable
+    Public ReadOnly Property Employee() As EmployeeDataTable
         Get
             Return Me._commissionTable
         End Get
     End Property
 
-    Public ReadOnly Property Service() As CertificateTable
+    Public ReadOnly Property Service() As ServiceDataTable
         Get
             Return Me._certificateTable
         End Get
     End Property
 
-    Public ReadOnly Property GiftCerts() As CertRecordTable
+    Public ReadOnly Property GiftCerts() As GiftCertsDataTable
         Get
             Return Me._certRecordTable
         End Get
     End Property
 
-    Public ReadOnly Property SysVals() As CertificateTable2
+    Public ReadOnly Property SysVals() As SysValsDataTable
         Get
             Return Me._certificateTable2
         End Get
     End Property
 
-    Public ReadOnly Property ClientPix() As SecondaryTable
+    Public ReadOnly Property ClientPix() As ClientPixDataTable
         Get
             Return Me._secondaryTable
         End Get
@@ -212,314 +212,314 @@ Partial Public Class SolvaRexDataSet
         End Get
     End Property
 
-    Public ReadOnly Property DelTxn() As CertificateTable3
+    Public ReadOnly Property DelTxn() As DelTxnDataTable
         Get
             Return Me._certificateTable3
         End Get
     End Property
 
-    Public ReadOnly Property Email() As CertRecordTable2
+    Public ReadOnly Property Email() As EmailDataTable
         Get
             Return Me._certRecordTable2
         End Get
     End Property
 
-    Public ReadOnly Property EmailRules() As CertificateDataTable2
+    Public ReadOnly Property EmailRules() As EmailRulesDataTable
         Get
             Return Me._certificateDataTable2
         End Get
     End Property
 
-    Public ReadOnly Property EmailSettings() As CertificateTable4
+    Public ReadOnly Property EmailSettings() As EmailSettingsDataTable
         Get
             Return Me._certificateTable4
         End Get
     End Property
 
-    Public ReadOnly Property EmailTemplate() As ContentTable
+    Public ReadOnly Property EmailTemplate() As EmailTemplateDataTable
         Get
             Return Me._contentTable
         End Get
     End Property
 
-    Public ReadOnly Property Appt() As CertSchemaTable
+    Public ReadOnly Property Appt() As ApptDataTable
         Get
             Return Me._certSchemaTable
         End Get
     End Property
 
-    Public ReadOnly Property ApptEmail() As CertificateTable5
+    Public ReadOnly Property ApptEmail() As ApptEmailDataTable
         Get
             Return Me._certificateTable5
         End Get
     End Property
 
-    Public ReadOnly Property EmpCommision() As CertTable2
+    Public ReadOnly Property EmpCommision() As EmpCommisionDataTable
         Get
             Return Me._certTable2
         End Get
     End Property
 
-    Public ReadOnly Property Txn() As CertTable3
+    Public ReadOnly Property Txn() As TxnDataTable
         Get
             Return Me._certTable3
         End Get
     End Property
 
-    Public ReadOnly Property PrinterPrefs() As CertificateDataTable3
+    Public ReadOnly Property PrinterPrefs() As PrinterPrefsDataTable
         Get
             Return Me._certificateDataTable3
         End Get
     End Property
 
-    Public ReadOnly Property EmpSchedule() As CertRecordTable3
+    Public ReadOnly Property EmpSchedule() As EmpScheduleDataTable
         Get
             Return Me._certRecordTable3
         End Get
     End Property
 
-    Public ReadOnly Property CashDrawer() As AmountTable
+    Public ReadOnly Property CashDrawer() As CashDrawerDataTable
         Get
             Return Me._amountTable
         End Get
     End Property
 
-    Public ReadOnly Property EmpWorkSchedule() As AnyContentTable
+    Public ReadOnly Property EmpWorkSchedule() As EmpWorkScheduleDataTable
         Get
             Return Me._anyContentTable
         End Get
     End Property
 
-    Public ReadOnly Property EmpTimeClock() As ValroLixTable2
+    Public ReadOnly Property EmpTimeClock() As EmpTimeClockDataTable
         Get
             Return Me._valroLixTable2
         End Get
     End Property
 
-    Public ReadOnly Property EmployeeAppointment() As CertificateTable6
+    Public ReadOnly Property EmployeeAppointment() As EmployeeAppointmentDataTable
         Get
             Return Me._certificateTable6
         End Get
     End Property
 
-    Public ReadOnly Property Expenses() As AmountTable2
+    Public ReadOnly Property Expenses() As ExpensesDataTable
         Get
             Return Me._amountTable2
         End Get
     End Property
 
-    Public ReadOnly Property Visits() As PairTable
+    Public ReadOnly Property Visits() As VisitsDataTable
         Get
             Return Me._pairTable
         End Get
     End Property
 
-    Public ReadOnly Property EmpAptListing() As CertificateTable7
+    Public ReadOnly Property EmpAptListing() As EmpAptListingDataTable
         Get
             Return Me._certificateTable7
         End Get
     End Property
 
-    Public ReadOnly Property CommisionPoints() As DetailTable
+    Public ReadOnly Property CommisionPoints() As CommisionPointsDataTable
         Get
             Return Me._detailTable
         End Get
     End Property
 
-    Public ReadOnly Property DailySales() As CertificateTable8
+    Public ReadOnly Property DailySales() As DailySalesDataTable
         Get
             Return Me._certificateTable8
         End Get
     End Property
 
-    Public ReadOnly Property CashDrawerMgt() As CashReportTable
+    Public ReadOnly Property CashDrawerMgt() As CashDrawerMgtDataTable
         Get
             Return Me._cashReportTable
         End Get
     End Property
 
-    Public ReadOnly Property EOD() As CertificateTable9
+    Public ReadOnly Property EOD() As EODDataTable
         Get
             Return Me._certificateTable9
         End Get
     End Property
 
-    Public ReadOnly Property EmailText() As EntryTable
+    Public ReadOnly Property EmailText() As EmailTextDataTable
         Get
             Return Me._entryTable
         End Get
     End Property
 
-    Public ReadOnly Property ChartData() As CertificateTable10
+    Public ReadOnly Property ChartData() As ChartDataDataTable
         Get
             Return Me._certificateTable10
         End Get
     End Property
 
-    Public ReadOnly Property ClientReferral() As EntryTable2
+    Public ReadOnly Property ClientReferral() As ClientReferralDataTable
         Get
             Return Me._entryTable2
         End Get
     End Property
 
-    Public ReadOnly Property PackagePart() As EntryTable3
+    Public ReadOnly Property PackagePart() As PackagePartDataTable
         Get
             Return Me._entryTable3
         End Get
     End Property
 
-    Public ReadOnly Property DelAppt() As AppointmentTable
+    Public ReadOnly Property DelAppt() As DelApptDataTable
         Get
             Return Me._appointmentTable
         End Get
     End Property
 
-    Public ReadOnly Property CancelLog() As CertDetailTable2
+    Public ReadOnly Property CancelLog() As CancelLogDataTable
         Get
             Return Me._certDetailTable2
         End Get
     End Property
 
-    Public ReadOnly Property Facility() As ItemTable
+    Public ReadOnly Property Facility() As FacilityDataTable
         Get
             Return Me._itemTable
         End Get
     End Property
 
-    Public ReadOnly Property Tips() As LedgerTable
+    Public ReadOnly Property Tips() As TipsDataTable
         Get
             Return Me._ledgerTable
         End Get
     End Property
 
-    Public ReadOnly Property PO() As CertificateTable11
+    Public ReadOnly Property PO() As POMasterDataTable
         Get
             Return Me._certificateTable11
         End Get
     End Property
 
-    Public ReadOnly Property POItem() As CertificateInfoTable
+    Public ReadOnly Property POItem() As POItemDataTable
         Get
             Return Me._certificateInfoTable
         End Get
     End Property
 
-    Public ReadOnly Property CCData() As CertDetailTable3
+    Public ReadOnly Property CCData() As CCDataDataTable
         Get
             Return Me._certDetailTable3
         End Get
     End Property
 
-    Public ReadOnly Property Vendor() As CertificateTable12
+    Public ReadOnly Property Vendor() As VendorDataTable
         Get
             Return Me._certificateTable12
         End Get
     End Property
 
-    Public ReadOnly Property GiftCardUsage() As CertificateSummaryTable
+    Public ReadOnly Property GiftCardUsage() As GiftCardUsageDataTable
         Get
             Return Me._certificateSummaryTable
         End Get
     End Property
 
-    Public ReadOnly Property GiftCardUsageDetail() As CertificateDetailTable
+    Public ReadOnly Property GiftCardUsageDetail() As GiftCardUsageDetailDataTable
         Get
             Return Me._certificateDetailTable
         End Get
     End Property
 
-    Public ReadOnly Property PrePays() As KeyTable2
+    Public ReadOnly Property PrePays() As PrePaysDataTable
         Get
             Return Me._keyTable2
         End Get
     End Property
 
-    Public ReadOnly Property PrePayTransactions() As CertificateRecordTable
+    Public ReadOnly Property PrePayTransactions() As PrePayTransactionsDataTable
         Get
             Return Me._certificateRecordTable
         End Get
     End Property
 
-    Public ReadOnly Property PrePaySales() As CertificateDataTable4
+    Public ReadOnly Property PrePaySales() As PrePaySalesDataTable
         Get
             Return Me._certificateDataTable4
         End Get
     End Property
 
-    Public ReadOnly Property Screen() As RecordDataTable
+    Public ReadOnly Property Screen() As ScreenDataTable
         Get
             Return Me._recordDataTable
         End Get
     End Property
 
-    Public ReadOnly Property BackBarTxnLine() As CertificateTable14
+    Public ReadOnly Property BackBarTxnLine() As BackBarTxnLineDataTable
         Get
             Return Me._certificateTable14
         End Get
     End Property
 
-    Public ReadOnly Property LoyaltyPointAdj() As CertificateTable15
+    Public ReadOnly Property LoyaltyPointAdj() As LoyaltyPointAdjDataTable
         Get
             Return Me._certificateTable15
         End Get
     End Property
 
-    Public ReadOnly Property EmpServicePriceLevel() As AnyContentTable2
+    Public ReadOnly Property EmpServicePriceLevel() As EmpServicePriceLevelDataTable
         Get
             Return Me._anyContentTable2
         End Get
     End Property
 
-    Public ReadOnly Property Commision() As AmountTable3
+    Public ReadOnly Property Commision() As CommisionDataTable
         Get
             Return Me._amountTable3
         End Get
     End Property
 
-    Public ReadOnly Property DeletedGiftCerts() As CertDeletionTable
+    Public ReadOnly Property DeletedGiftCerts() As DeletedGiftCertsDataTable
         Get
             Return Me._certDeletionTable
         End Get
     End Property
 
-    Public ReadOnly Property ServicePriceLevel() As CertificateTable16
+    Public ReadOnly Property ServicePriceLevel() As ServicePriceLevelDataTable
         Get
             Return Me._certificateTable16
         End Get
     End Property
 
-    Public ReadOnly Property Carrier() As RowChangeTable
+    Public ReadOnly Property Carrier() As CarrierDataTable
         Get
             Return Me._rowChangeTable
         End Get
     End Property
 
-    Public ReadOnly Property inetappt() As CertificateTable17
+    Public ReadOnly Property inetappt() As inetapptDataTable
         Get
             Return Me._certificateTable17
         End Get
     End Property
 
-    Public ReadOnly Property ClientType() As KeyValueTable
+    Public ReadOnly Property ClientType() As ClientTypeDataTable
         Get
             Return Me._keyValueTable
         End Get
     End Property
 
-    Public Delegate Sub CertificateRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub ClientRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
     Public Delegate Sub CertificateRowChangeEventHandler2(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
     Public Delegate Sub CertificateRowChangeEventHandler3(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
     Public Delegate Sub CertificateRowChangeEventHandler7(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
-    Public Delegate Sub CertificateRowChangeEventHandler14(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
-    Public Delegate Sub CertificateRowChangeEventHandler15(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
-    Public Delegate Sub CertificateRowChangeHandler5(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
-    Public Delegate Sub CertRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
-    Public Delegate Sub RecordRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub TknLineRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub OnAccountRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub EODRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub RetailRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub EmployeeRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
     Public Delegate Sub TransactionLineRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
     Public Delegate Sub KeyRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
-    Public Delegate Sub KeyValueRowChangeHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
+    Public Delegate Sub ClientTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As Global.System.Data.DataRowChangeEventArgs)
 
-    Public Class CertificateRowChangeEvent14
+    Public Class ApptEmailRowChangeEvent
         Inherits Global.System.Data.DataRowChangeEventArgs
 
         Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
@@ -527,7 +527,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
     End Class
 
-    Public Class CertificateRowChangeEvent19
+    Public Class CashDrawerMgtRowChangeEvent
         Inherits Global.System.Data.DataRowChangeEventArgs
 
         Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
@@ -535,7 +535,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
     End Class
 
-    Public Class CertificateRowChangeEvent2
+    Public Class inetapptRowChangeEvent
         Inherits Global.System.Data.DataRowChangeEventArgs
 
         Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
@@ -543,7 +543,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
     End Class
 
-    Public Class CertificateRowChangeEvent4
+    Public Class TknLineRowChangeEvent
         Inherits Global.System.Data.DataRowChangeEventArgs
 
         Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
@@ -551,7 +551,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
     End Class
 
-    Public Class CertificateRowChangeEventArgs2
+    Public Class EmailRulesRowChangeEvent
         Inherits Global.System.Data.DataRowChangeEventArgs
 
         Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
@@ -567,7 +567,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
     End Class
 
-    Public Class KeyValueRowChangeEvent
+    Public Class ClientTypeRowChangeEvent
         Inherits Global.System.Data.DataRowChangeEventArgs
 
         Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
@@ -575,7 +575,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
     End Class
 
-    Public Class RowChangeEvent2
+    Public Class SysValsRowChangeEvent
         Inherits Global.System.Data.DataRowChangeEventArgs
 
         Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
@@ -591,7 +591,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
     End Class
 
-    Public Class ValroLixRowChangeEvent
+    Public Class ClientRowChangeEvent
         Inherits Global.System.Data.DataRowChangeEventArgs
 
         Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
@@ -599,7 +599,7 @@ Partial Public Class SolvaRexDataSet
         End Sub
     End Class
 
-    Public Class ValroLixRowChangeEvent2
+    Public Class EmployeeRowChangeEvent
         Inherits Global.System.Data.DataRowChangeEventArgs
 
         Public Sub New(ByVal row As Global.System.Data.DataRow, ByVal action As Global.System.Data.DataRowAction)
@@ -655,8 +655,8 @@ Partial Public Class SolvaRexDataSet
         End Function
     End Class
 
-    Partial Public Class PrimaryTable
-        Inherits TypedTable(Of CertificateDataRow)
+    Partial Public Class CertQueryDataTable
+        Inherits TypedTable(Of CertQueryRow)
 
         Public Sub New()
             Me.TableName = "CertQuery"
@@ -672,17 +672,17 @@ Partial Public Class SolvaRexDataSet
             AddColumns(Me, "Amount", GetType(Decimal), "Balance", GetType(Decimal), "CardNumber", GetType(String), "CertID", GetType(String), "Client_ID", GetType(Integer), "Clientname", GetType(String), "CreateDate", GetType(Date), "Description", GetType(String), "ExpirationDate", GetType(Date), "Expr1", GetType(String), "Expr2", GetType(String), "FirstName", GetType(String), "Fname", GetType(String), "LastName", GetType(String), "Lname", GetType(String), "Notes", GetType(String), "OrigAmount", GetType(Decimal), "OrigQty", GetType(Integer), "PrePaidQty", GetType(Integer), "Purchase", GetType(Decimal), "Redeemed", GetType(Decimal), "Service_ID", GetType(Integer), "TransNum", GetType(String))
         End Sub
 
-        Public Overloads Sub AddCertQueryRow(ByVal row As CertificateDataRow)
+        Public Overloads Sub AddCertQueryRow(ByVal row As CertQueryRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewCertQueryRow() As CertificateDataRow
-            Return CType(Me.NewRow(), CertificateDataRow)
+        Public Function NewCertQueryRow() As CertQueryRow
+            Return CType(Me.NewRow(), CertQueryRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateDataRow
+    Partial Public Class CertQueryRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -812,8 +812,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class LookupDataTable
-        Inherits TypedTable(Of LookupRow)
+    Partial Public Class TransactionQueryDataTable
+        Inherits TypedTable(Of TransactionQueryRow)
 
         Public Sub New()
             Me.TableName = "TransactionQuery"
@@ -832,7 +832,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class LookupRow
+    Partial Public Class TransactionQueryRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -877,7 +877,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateDataTable
+    Partial Public Class ClientDataTable
         Public Sub New()
             Me.TableName = "Client"
             Me.AddPlainColumns()
@@ -902,31 +902,31 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow
+        Default Public ReadOnly Property Item(ByVal index As Integer) As ClientRow
             Get
-                Return CType(Me.Rows(index), CertificateRow)
+                Return CType(Me.Rows(index), ClientRow)
             End Get
         End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateDataTable()
+            Return New ClientDataTable()
         End Function
 
-        Public Overloads Sub AddCertificateRow(ByVal row As CertificateRow)
+        Public Overloads Sub AddCertificateRow(ByVal row As ClientRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Sub AddClientRow(ByVal row As CertificateRow)
+        Public Overloads Sub AddClientRow(ByVal row As ClientRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewClientRow() As CertificateRow
-            Return CType(Me.NewRow(), CertificateRow)
+        Public Function NewClientRow() As ClientRow
+            Return CType(Me.NewRow(), ClientRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow
+    Partial Public Class ClientRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -1382,7 +1382,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertTable
+    Partial Public Class RetailDataTable
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             Me.New()
             Me.TableName = table.TableName
@@ -1398,36 +1398,36 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertTable()
+            Return New RetailDataTable()
         End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertRow(builder)
+            Return New RetailRow(builder)
         End Function
 
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertRow)
+            Return GetType(RetailRow)
         End Function
 
-        Public Overloads Sub AddCertRow(ByVal row As CertRow)
+        Public Overloads Sub AddCertRow(ByVal row As RetailRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Sub AddRetailRow(ByVal row As CertRow)
+        Public Overloads Sub AddRetailRow(ByVal row As RetailRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewCertRow() As CertRow
-            Return CType(Me.NewRow(), CertRow)
+        Public Function NewCertRow() As RetailRow
+            Return CType(Me.NewRow(), RetailRow)
         End Function
 
-        Public Function NewRetailRow() As CertRow
-            Return CType(Me.NewRow(), CertRow)
+        Public Function NewRetailRow() As RetailRow
+            Return CType(Me.NewRow(), RetailRow)
         End Function
 
     End Class
 
-    Partial Public Class CertRow
+    Partial Public Class RetailRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -1634,7 +1634,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CommissionTable
+    Partial Public Class EmployeeDataTable
         Public Sub New()
             Me.TableName = "Employee"
             Me.AddPlainColumns()
@@ -1650,17 +1650,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("Emp_ID"))
         End Sub
 
-        Public Overloads Sub AddEmployeeRow(ByVal row As CommissionRow)
+        Public Overloads Sub AddEmployeeRow(ByVal row As EmployeeRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewEmployeeRow() As CommissionRow
-            Return CType(Me.NewRow(), CommissionRow)
+        Public Function NewEmployeeRow() As EmployeeRow
+            Return CType(Me.NewRow(), EmployeeRow)
         End Function
 
     End Class
 
-    Partial Public Class CommissionRow
+    Partial Public Class EmployeeRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -2092,8 +2092,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable
-        Inherits TypedTable(Of CertificateRow2)
+    Partial Public Class ServiceDataTable
+        Inherits TypedTable(Of ServiceRow)
 
         Public Sub New()
             Me.TableName = "Service"
@@ -2110,17 +2110,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("Service_ID"))
         End Sub
 
-        Public Overloads Sub AddServiceRow(ByVal row As CertificateRow2)
+        Public Overloads Sub AddServiceRow(ByVal row As ServiceRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewServiceRow() As CertificateRow2
-            Return CType(Me.NewRow(), CertificateRow2)
+        Public Function NewServiceRow() As ServiceRow
+            Return CType(Me.NewRow(), ServiceRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow2
+    Partial Public Class ServiceRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -2362,8 +2362,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertRecordTable
-        Inherits TypedTable(Of CertRecordRow)
+    Partial Public Class GiftCertsDataTable
+        Inherits TypedTable(Of GiftCertsRow)
 
         Public Sub New()
             Me.TableName = "GiftCerts"
@@ -2380,21 +2380,21 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("Cert_ID"))
         End Sub
 
-        Public Overloads Sub AddGiftCertsRow(ByVal row As CertRecordRow)
+        Public Overloads Sub AddGiftCertsRow(ByVal row As GiftCertsRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewGiftCertsRow() As CertRecordRow
-            Return CType(Me.NewRow(), CertRecordRow)
+        Public Function NewGiftCertsRow() As GiftCertsRow
+            Return CType(Me.NewRow(), GiftCertsRow)
         End Function
 
-        Public Sub RemoveGiftCertsRow(ByVal row As CertRecordRow)
+        Public Sub RemoveGiftCertsRow(ByVal row As GiftCertsRow)
             Me.Rows.Remove(row)
         End Sub
 
     End Class
 
-    Partial Public Class CertRecordRow
+    Partial Public Class GiftCertsRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -2515,7 +2515,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable2
+    Partial Public Class SysValsDataTable
         Public Sub New()
             Me.TableName = "SysVals"
             Me.InitClass()
@@ -2537,14 +2537,14 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow3
+        Default Public ReadOnly Property Item(ByVal index As Integer) As SysValsRow
             Get
-                Return CType(Me.Rows(index), CertificateRow3)
+                Return CType(Me.Rows(index), SysValsRow)
             End Get
         End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateTable2()
+            Return New SysValsDataTable()
         End Function
 
         Public ReadOnly Property DetailColumn15() As Global.System.Data.DataColumn
@@ -2823,12 +2823,12 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Public Overloads Sub AddSysValsRow(ByVal row As CertificateRow3)
+        Public Overloads Sub AddSysValsRow(ByVal row As SysValsRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewSysValsRow() As CertificateRow3
-            Return CType(Me.NewRow(), CertificateRow3)
+        Public Function NewSysValsRow() As SysValsRow
+            Return CType(Me.NewRow(), SysValsRow)
         End Function
 
         Private _certColumn01 As Global.System.Data.DataColumn
@@ -2916,10 +2916,10 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow3
+    Partial Public Class SysValsRow
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._table = CType(Me.Table, CertificateTable2)
+            Me._table = CType(Me.Table, SysValsDataTable)
         End Sub
 
         Public Property Address() As String
@@ -3144,7 +3144,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class SecondaryTable
+    Partial Public Class ClientPixDataTable
         Public Sub New()
             Me.TableName = "ClientPix"
             Me.InitVars()
@@ -3166,27 +3166,27 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As SecondaryRow
+        Default Public ReadOnly Property Item(ByVal index As Integer) As ClientPixRow
             Get
-                Return CType(Me.Rows(index), SecondaryRow)
+                Return CType(Me.Rows(index), ClientPixRow)
             End Get
         End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New SecondaryTable()
+            Return New ClientPixDataTable()
         End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New SecondaryRow(builder)
+            Return New ClientPixRow(builder)
         End Function
 
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(SecondaryRow)
+            Return GetType(ClientPixRow)
         End Function
 
     End Class
 
-    Partial Public Class SecondaryRow
+    Partial Public Class ClientPixRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -3533,7 +3533,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable3
+    Partial Public Class DelTxnDataTable
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             Me.New()
             Me.TableName = table.TableName
@@ -3549,20 +3549,20 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateTable3()
+            Return New DelTxnDataTable()
         End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertificateRow4(builder)
+            Return New DelTxnRow(builder)
         End Function
 
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertificateRow4)
+            Return GetType(DelTxnRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow4
+    Partial Public Class DelTxnRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -3571,8 +3571,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertRecordTable2
-        Inherits TypedTable(Of CertRecordRow2)
+    Partial Public Class EmailDataTable
+        Inherits TypedTable(Of EmailRow)
 
         Public Sub New()
             Me.TableName = "Email"
@@ -3589,17 +3589,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("Email_id"))
         End Sub
 
-        Public Overloads Sub AddEmailRow(ByVal row As CertRecordRow2)
+        Public Overloads Sub AddEmailRow(ByVal row As EmailRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewEmailRow() As CertRecordRow2
-            Return CType(Me.NewRow(), CertRecordRow2)
+        Public Function NewEmailRow() As EmailRow
+            Return CType(Me.NewRow(), EmailRow)
         End Function
 
     End Class
 
-    Partial Public Class CertRecordRow2
+    Partial Public Class EmailRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -3737,7 +3737,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateDataTable2
+    Partial Public Class EmailRulesDataTable
         Public Sub New()
             Me.TableName = "EmailRules"
             Me.AddPlainColumns()
@@ -3759,9 +3759,9 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow5
+        Default Public ReadOnly Property Item(ByVal index As Integer) As EmailRulesRow
             Get
-                Return CType(Me.Rows(index), CertificateRow5)
+                Return CType(Me.Rows(index), EmailRulesRow)
             End Get
         End Property
 
@@ -3772,7 +3772,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow5
+    Partial Public Class EmailRulesRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -4075,7 +4075,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable4
+    Partial Public Class EmailSettingsDataTable
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             Me.New()
             Me.TableName = table.TableName
@@ -4096,27 +4096,27 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow6
+        Default Public ReadOnly Property Item(ByVal index As Integer) As EmailSettingsRow
             Get
-                Return CType(Me.Rows(index), CertificateRow6)
+                Return CType(Me.Rows(index), EmailSettingsRow)
             End Get
         End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateTable4()
+            Return New EmailSettingsDataTable()
         End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertificateRow6(builder)
+            Return New EmailSettingsRow(builder)
         End Function
 
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertificateRow6)
+            Return GetType(EmailSettingsRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow6
+    Partial Public Class EmailSettingsRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -4208,8 +4208,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class ContentTable
-        Inherits TypedTable(Of ContentRow)
+    Partial Public Class EmailTemplateDataTable
+        Inherits TypedTable(Of EmailTemplateRow)
 
         Public Sub New()
             Me.TableName = "EmailTemplate"
@@ -4228,7 +4228,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class ContentRow
+    Partial Public Class EmailTemplateRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -4237,8 +4237,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertSchemaTable
-        Inherits TypedTable(Of SchemaRow)
+    Partial Public Class ApptDataTable
+        Inherits TypedTable(Of ApptRow)
 
         Public Sub New()
             Me.TableName = "Appt"
@@ -4255,17 +4255,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("uid"))
         End Sub
 
-        Public Overloads Sub AddApptRow(ByVal row As SchemaRow)
+        Public Overloads Sub AddApptRow(ByVal row As ApptRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewApptRow() As SchemaRow
-            Return CType(Me.NewRow(), SchemaRow)
+        Public Function NewApptRow() As ApptRow
+            Return CType(Me.NewRow(), ApptRow)
         End Function
 
     End Class
 
-    Partial Public Class SchemaRow
+    Partial Public Class ApptRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -4482,7 +4482,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable5
+    Partial Public Class ApptEmailDataTable
         Public Sub New()
             Me.TableName = "ApptEmail"
             Me.InitVars()
@@ -4504,31 +4504,31 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow7
+        Default Public ReadOnly Property Item(ByVal index As Integer) As ApptEmailRow
             Get
-                Return CType(Me.Rows(index), CertificateRow7)
+                Return CType(Me.Rows(index), ApptEmailRow)
             End Get
         End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateTable5()
+            Return New ApptEmailDataTable()
         End Function
 
-        Public Overloads Sub AddApptEmailRow(ByVal row As CertificateRow7)
+        Public Overloads Sub AddApptEmailRow(ByVal row As ApptEmailRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Sub AddRow(ByVal row As CertificateRow7)
+        Public Overloads Sub AddRow(ByVal row As ApptEmailRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewApptEmailRow() As CertificateRow7
-            Return CType(Me.NewRow(), CertificateRow7)
+        Public Function NewApptEmailRow() As ApptEmailRow
+            Return CType(Me.NewRow(), ApptEmailRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow7
+    Partial Public Class ApptEmailRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -4768,8 +4768,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertTable2
-        Inherits TypedTable(Of CertRow2)
+    Partial Public Class EmpCommisionDataTable
+        Inherits TypedTable(Of EmpCommisionRow)
 
         Public Sub New()
             Me.TableName = "EmpCommision"
@@ -4785,8 +4785,8 @@ Partial Public Class SolvaRexDataSet
             AddColumns(Me, "BoothRental", GetType(Decimal), "Emp_ID", GetType(Integer), "ItemType", GetType(Integer), "MiscDeduct", GetType(Decimal), "Name", GetType(String), "PreDiscountTotal", GetType(Decimal), "RetailCommision", GetType(Decimal), "RetailTotal", GetType(Decimal), "ServiceCommision", GetType(Decimal), "ServiceTotal", GetType(Decimal), "Surcharge", GetType(Decimal), "SurchargePct", GetType(Decimal), "Tips", GetType(Decimal), "TotalAmount", GetType(Decimal), "TotalSurcharge", GetType(Decimal), "TotalTips", GetType(Decimal))
         End Sub
 
-        Public Overloads Function AddEmpCommision(ByVal Emp_ID As Integer, ByVal Name As String, ByVal ItemType As Integer, ByVal TotalAmount As Decimal, ByVal PreDiscountTotal As Decimal, ByVal ServiceTotal As Decimal, ByVal RetailTotal As Decimal, ByVal RetailCommision As Decimal, ByVal BoothRental As Decimal, ByVal MiscDeduct As Decimal, ByVal ServiceCommision As Decimal, ByVal Tips As Decimal, ByVal Surcharge As Decimal, ByVal SurchargePct As Decimal, ByVal TotalSurcharge As Decimal, ByVal TotalTips As Decimal) As CertRow2
-            Dim row As CertRow2 = CType(Me.NewRow(), CertRow2)
+        Public Overloads Function AddEmpCommision(ByVal Emp_ID As Integer, ByVal Name As String, ByVal ItemType As Integer, ByVal TotalAmount As Decimal, ByVal PreDiscountTotal As Decimal, ByVal ServiceTotal As Decimal, ByVal RetailTotal As Decimal, ByVal RetailCommision As Decimal, ByVal BoothRental As Decimal, ByVal MiscDeduct As Decimal, ByVal ServiceCommision As Decimal, ByVal Tips As Decimal, ByVal Surcharge As Decimal, ByVal SurchargePct As Decimal, ByVal TotalSurcharge As Decimal, ByVal TotalTips As Decimal) As EmpCommisionRow
+            Dim row As EmpCommisionRow = CType(Me.NewRow(), EmpCommisionRow)
             row("Emp_ID") = Emp_ID
             row("Name") = Name
             row("ItemType") = ItemType
@@ -4809,7 +4809,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertRow2
+    Partial Public Class EmpCommisionRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -4961,8 +4961,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertTable3
-        Inherits TypedTable(Of CertRow3)
+    Partial Public Class TxnDataTable
+        Inherits TypedTable(Of TxnRow)
 
         Public Sub New()
             Me.TableName = "Txn"
@@ -4985,17 +4985,17 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Public Overloads Sub AddTxnRow(ByVal row As CertRow3)
+        Public Overloads Sub AddTxnRow(ByVal row As TxnRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewTxnRow() As CertRow3
-            Return CType(Me.NewRow(), CertRow3)
+        Public Function NewTxnRow() As TxnRow
+            Return CType(Me.NewRow(), TxnRow)
         End Function
 
     End Class
 
-    Partial Public Class CertRow3
+    Partial Public Class TxnRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -5251,8 +5251,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateDataTable3
-        Inherits TypedTable(Of CertificateRow8)
+    Partial Public Class PrinterPrefsDataTable
+        Inherits TypedTable(Of PrinterPrefsRow)
 
         Public Sub New()
             Me.TableName = "PrinterPrefs"
@@ -5270,7 +5270,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow8
+    Partial Public Class PrinterPrefsRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -5520,8 +5520,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertRecordTable3
-        Inherits TypedTable(Of CertRecordRow3)
+    Partial Public Class EmpScheduleDataTable
+        Inherits TypedTable(Of EmpScheduleRow)
 
         Public Sub New()
             Me.TableName = "EmpSchedule"
@@ -5538,17 +5538,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("uid"))
         End Sub
 
-        Public Overloads Sub AddEmpScheduleRow(ByVal row As CertRecordRow3)
+        Public Overloads Sub AddEmpScheduleRow(ByVal row As EmpScheduleRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewEmpScheduleRow() As CertRecordRow3
-            Return CType(Me.NewRow(), CertRecordRow3)
+        Public Function NewEmpScheduleRow() As EmpScheduleRow
+            Return CType(Me.NewRow(), EmpScheduleRow)
         End Function
 
     End Class
 
-    Partial Public Class CertRecordRow3
+    Partial Public Class EmpScheduleRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -5628,8 +5628,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AmountTable
-        Inherits TypedTable(Of AmountRow)
+    Partial Public Class CashDrawerDataTable
+        Inherits TypedTable(Of CashDrawerRow)
 
         Public Sub New()
             Me.TableName = "CashDrawer"
@@ -5648,7 +5648,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AmountRow
+    Partial Public Class CashDrawerRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -5782,8 +5782,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AnyContentTable
-        Inherits TypedTable(Of AnyContentRow)
+    Partial Public Class EmpWorkScheduleDataTable
+        Inherits TypedTable(Of EmpWorkScheduleRow)
 
         Public Sub New()
             Me.TableName = "EmpWorkSchedule"
@@ -5801,7 +5801,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AnyContentRow
+    Partial Public Class EmpWorkScheduleRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -5863,8 +5863,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class ValroLixTable2
-        Inherits TypedTable(Of ValroLixRow3)
+    Partial Public Class EmpTimeClockDataTable
+        Inherits TypedTable(Of EmpTimeClockRow)
 
         Public Sub New()
             Me.TableName = "EmpTimeClock"
@@ -5880,17 +5880,17 @@ Partial Public Class SolvaRexDataSet
             AddColumns(Me, "ClockTime", GetType(Date), "EmpName", GetType(String), "Emp_ID", GetType(Integer), "INorOut", GetType(String), "InTime", GetType(Date), "OUTuid", GetType(Integer), "OutTime", GetType(Date), "TotalTime", GetType(Integer), "TotalTimeDisplay", GetType(String), "uid", GetType(Integer))
         End Sub
 
-        Public Overloads Sub AddEmpTimeClockRow(ByVal row As ValroLixRow3)
+        Public Overloads Sub AddEmpTimeClockRow(ByVal row As EmpTimeClockRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewEmpTimeClockRow() As ValroLixRow3
-            Return CType(Me.NewRow(), ValroLixRow3)
+        Public Function NewEmpTimeClockRow() As EmpTimeClockRow
+            Return CType(Me.NewRow(), EmpTimeClockRow)
         End Function
 
     End Class
 
-    Partial Public Class ValroLixRow3
+    Partial Public Class EmpTimeClockRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6055,8 +6055,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable6
-        Inherits TypedTable(Of CertificateRow9)
+    Partial Public Class EmployeeAppointmentDataTable
+        Inherits TypedTable(Of EmployeeAppointmentRow)
 
         Public Sub New()
             Me.TableName = "EmployeeAppointment"
@@ -6074,7 +6074,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow9
+    Partial Public Class EmployeeAppointmentRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6168,8 +6168,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AmountTable2
-        Inherits TypedTable(Of AmountRow2)
+    Partial Public Class ExpensesDataTable
+        Inherits TypedTable(Of ExpensesRow)
 
         Public Sub New()
             Me.TableName = "Expenses"
@@ -6187,7 +6187,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AmountRow2
+    Partial Public Class ExpensesRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6214,8 +6214,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class PairTable
-        Inherits TypedTable(Of PairRow)
+    Partial Public Class VisitsDataTable
+        Inherits TypedTable(Of VisitsRow)
 
         Public Sub New()
             Me.TableName = "Visits"
@@ -6233,7 +6233,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class PairRow
+    Partial Public Class VisitsRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6255,8 +6255,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable7
-        Inherits TypedTable(Of CertificateRow10)
+    Partial Public Class EmpAptListingDataTable
+        Inherits TypedTable(Of EmpAptListingRow)
 
         Public Sub New()
             Me.TableName = "EmpAptListing"
@@ -6272,17 +6272,17 @@ Partial Public Class SolvaRexDataSet
             AddColumns(Me, "Client", GetType(String), "Emp", GetType(String), "Notes", GetType(String), "Service", GetType(Decimal), "Tme", GetType(String))
         End Sub
 
-        Public Overloads Sub AddEmpAptListingRow(ByVal row As CertificateRow10)
+        Public Overloads Sub AddEmpAptListingRow(ByVal row As EmpAptListingRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewEmpAptListingRow() As CertificateRow10
-            Return CType(Me.NewRow(), CertificateRow10)
+        Public Function NewEmpAptListingRow() As EmpAptListingRow
+            Return CType(Me.NewRow(), EmpAptListingRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow10
+    Partial Public Class EmpAptListingRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6336,8 +6336,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class DetailTable
-        Inherits TypedTable(Of DetailRow)
+    Partial Public Class CommisionPointsDataTable
+        Inherits TypedTable(Of CommisionPointsRow)
 
         Public Sub New()
             Me.TableName = "CommisionPoints"
@@ -6355,7 +6355,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class DetailRow
+    Partial Public Class CommisionPointsRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6382,8 +6382,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable8
-        Inherits TypedTable(Of EventRow)
+    Partial Public Class DailySalesDataTable
+        Inherits TypedTable(Of DailySalesRow)
 
         Public Sub New()
             Me.TableName = "DailySales"
@@ -6399,12 +6399,12 @@ Partial Public Class SolvaRexDataSet
             AddColumns(Me, "CCFee", GetType(Decimal), "Retail", GetType(Decimal), "Service", GetType(Decimal), "Tips", GetType(Decimal), "TxnDate", GetType(Date))
         End Sub
 
-        Public Overloads Sub AddDailySalesRow(ByVal row As EventRow)
+        Public Overloads Sub AddDailySalesRow(ByVal row As DailySalesRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddDailySalesRow(ByVal TxnDate As Date, ByVal Service As Decimal, ByVal Retail As Decimal, ByVal Tips As Decimal, ByVal CCFee As Decimal) As EventRow
-            Dim row As EventRow = CType(Me.NewRow(), EventRow)
+        Public Overloads Function AddDailySalesRow(ByVal TxnDate As Date, ByVal Service As Decimal, ByVal Retail As Decimal, ByVal Tips As Decimal, ByVal CCFee As Decimal) As DailySalesRow
+            Dim row As DailySalesRow = CType(Me.NewRow(), DailySalesRow)
             row("TxnDate") = TxnDate
             row("Service") = Service
             row("Retail") = Retail
@@ -6416,7 +6416,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class EventRow
+    Partial Public Class DailySalesRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6461,7 +6461,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CashReportTable
+    Partial Public Class CashDrawerMgtDataTable
         Public Sub New()
             Me.TableName = "CashDrawerMgt"
             Me.AddPlainColumns()
@@ -6482,23 +6482,23 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As CashReportRow
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CashDrawerMgtRow
             Get
-                Return CType(Me.Rows(index), CashReportRow)
+                Return CType(Me.Rows(index), CashDrawerMgtRow)
             End Get
         End Property
 
-        Public Overloads Sub AddCashDrawerMgtRow(ByVal row As CashReportRow)
+        Public Overloads Sub AddCashDrawerMgtRow(ByVal row As CashDrawerMgtRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewCashDrawerMgtRow() As CashReportRow
-            Return CType(Me.NewRow(), CashReportRow)
+        Public Function NewCashDrawerMgtRow() As CashDrawerMgtRow
+            Return CType(Me.NewRow(), CashDrawerMgtRow)
         End Function
 
     End Class
 
-    Partial Public Class CashReportRow
+    Partial Public Class CashDrawerMgtRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6525,7 +6525,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable9
+    Partial Public Class EODDataTable
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             Me.New()
             Me.TableName = table.TableName
@@ -6540,28 +6540,28 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateTable9()
+            Return New EODDataTable()
         End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertificateRow12(builder)
+            Return New EODRow(builder)
         End Function
 
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertificateRow12)
+            Return GetType(EODRow)
         End Function
 
-        Public Overloads Sub AddEODRow(ByVal row As CertificateRow12)
+        Public Overloads Sub AddEODRow(ByVal row As EODRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewEODRow() As CertificateRow12
-            Return CType(Me.NewRow(), CertificateRow12)
+        Public Function NewEODRow() As EODRow
+            Return CType(Me.NewRow(), EODRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow12
+    Partial Public Class EODRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6696,8 +6696,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class EntryTable
-        Inherits TypedTable(Of EntryRow)
+    Partial Public Class EmailTextDataTable
+        Inherits TypedTable(Of EmailTextRow)
 
         Public Sub New()
             Me.TableName = "EmailText"
@@ -6715,7 +6715,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class EntryRow
+    Partial Public Class EmailTextRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6751,7 +6751,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable10
+    Partial Public Class ChartDataDataTable
         Inherits TypedTable(Of ChartDataRow)
 
         Public Sub New()
@@ -6844,8 +6844,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class EntryTable2
-        Inherits TypedTable(Of DetailRow2)
+    Partial Public Class ClientReferralDataTable
+        Inherits TypedTable(Of ClientReferralRow)
 
         Public Sub New()
             Me.TableName = "ClientReferral"
@@ -6864,7 +6864,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class DetailRow2
+    Partial Public Class ClientReferralRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -6961,8 +6961,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class EntryTable3
-        Inherits TypedTable(Of EntryRow3)
+    Partial Public Class PackagePartDataTable
+        Inherits TypedTable(Of PackagePartRow)
 
         Public Sub New()
             Me.TableName = "PackagePart"
@@ -6981,12 +6981,12 @@ Partial Public Class SolvaRexDataSet
             Me.Columns("Tag").DefaultValue = 0
         End Sub
 
-        Public Overloads Sub AddPackagePartRow(ByVal row As EntryRow3)
+        Public Overloads Sub AddPackagePartRow(ByVal row As PackagePartRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddPackagePartRow(ByVal PP_ID As Integer, ByVal Service_ID As Integer, ByVal Description As String, ByVal Sequence As Integer, ByVal Duration As Integer, ByVal isbreak As Boolean, ByVal Tag As Integer) As EntryRow3
-            Dim row As EntryRow3 = CType(Me.NewRow(), EntryRow3)
+        Public Overloads Function AddPackagePartRow(ByVal PP_ID As Integer, ByVal Service_ID As Integer, ByVal Description As String, ByVal Sequence As Integer, ByVal Duration As Integer, ByVal isbreak As Boolean, ByVal Tag As Integer) As PackagePartRow
+            Dim row As PackagePartRow = CType(Me.NewRow(), PackagePartRow)
             row("PP_ID") = PP_ID
             row("Service_ID") = Service_ID
             row("Description") = Description
@@ -7000,7 +7000,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class EntryRow3
+    Partial Public Class PackagePartRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7076,8 +7076,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AppointmentTable
-        Inherits TypedTable(Of AppointmentRow)
+    Partial Public Class DelApptDataTable
+        Inherits TypedTable(Of DelApptRow)
 
         Public Sub New()
             Me.TableName = "DelAppt"
@@ -7095,7 +7095,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AppointmentRow
+    Partial Public Class DelApptRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7104,8 +7104,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertDetailTable2
-        Inherits TypedTable(Of CertDetailRow2)
+    Partial Public Class CancelLogDataTable
+        Inherits TypedTable(Of CancelLogRow)
 
         Public Sub New()
             Me.TableName = "CancelLog"
@@ -7124,7 +7124,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertDetailRow2
+    Partial Public Class CancelLogRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7133,8 +7133,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class ItemTable
-        Inherits TypedTable(Of ItemRecord)
+    Partial Public Class FacilityDataTable
+        Inherits TypedTable(Of FacilityRow)
 
         Public Sub New()
             Me.TableName = "Facility"
@@ -7151,16 +7151,16 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("Facility_ID"))
         End Sub
 
-        Public Overloads Sub AddFacilityRow(ByVal row As ItemRecord)
+        Public Overloads Sub AddFacilityRow(ByVal row As FacilityRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewFacilityRow() As ItemRecord
-            Return CType(Me.NewRow(), ItemRecord)
+        Public Function NewFacilityRow() As FacilityRow
+            Return CType(Me.NewRow(), FacilityRow)
         End Function
 
-        Public Overloads Function AddFacilityRow(ByVal Facility_ID As Integer, ByVal Name As String, ByVal Salon_ID As Integer, ByVal DispOrder As Integer) As ItemRecord
-            Dim row As ItemRecord = CType(Me.NewRow(), ItemRecord)
+        Public Overloads Function AddFacilityRow(ByVal Facility_ID As Integer, ByVal Name As String, ByVal Salon_ID As Integer, ByVal DispOrder As Integer) As FacilityRow
+            Dim row As FacilityRow = CType(Me.NewRow(), FacilityRow)
             row("Facility_ID") = Facility_ID
             row("Name") = Name
             row("Salon_ID") = Salon_ID
@@ -7171,7 +7171,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class ItemRecord
+    Partial Public Class FacilityRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7207,8 +7207,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class LedgerTable
-        Inherits TypedTable(Of LedgerRow)
+    Partial Public Class TipsDataTable
+        Inherits TypedTable(Of TipsRow)
 
         Public Sub New()
             Me.TableName = "Tips"
@@ -7226,7 +7226,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class LedgerRow
+    Partial Public Class TipsRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7235,8 +7235,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable11
-        Inherits TypedTable(Of CertificateRow14)
+    Partial Public Class POMasterDataTable
+        Inherits TypedTable(Of POMasterRow)
 
         Public Sub New()
             Me.TableName = "POMaster"
@@ -7257,7 +7257,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow14
+    Partial Public Class POMasterRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7284,8 +7284,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateInfoTable
-        Inherits TypedTable(Of CertificateInfoRow)
+    Partial Public Class POItemDataTable
+        Inherits TypedTable(Of POItemRow)
 
         Public Sub New()
             Me.TableName = "POItem"
@@ -7302,17 +7302,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("POItem_ID"))
         End Sub
 
-        Public Overloads Sub AddPOItemRow(ByVal row As CertificateInfoRow)
+        Public Overloads Sub AddPOItemRow(ByVal row As POItemRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewPOItemRow() As CertificateInfoRow
-            Return CType(Me.NewRow(), CertificateInfoRow)
+        Public Function NewPOItemRow() As POItemRow
+            Return CType(Me.NewRow(), POItemRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateInfoRow
+    Partial Public Class POItemRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7409,8 +7409,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertDetailTable3
-        Inherits TypedTable(Of CertDetailRow3)
+    Partial Public Class CCDataDataTable
+        Inherits TypedTable(Of CCDataRow)
 
         Public Sub New()
             Me.TableName = "CCData"
@@ -7426,17 +7426,17 @@ Partial Public Class SolvaRexDataSet
             AddColumns(Me, "Account", GetType(String), "Amount", GetType(Decimal), "AuthCode", GetType(String), "CopyName", GetType(String), "ExpDate", GetType(String), "Invoice", GetType(String), "Name", GetType(String), "TxnID", GetType(Integer))
         End Sub
 
-        Public Overloads Sub AddCCDataRow(ByVal row As CertDetailRow3)
+        Public Overloads Sub AddCCDataRow(ByVal row As CCDataRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewCCDataRow() As CertDetailRow3
-            Return CType(Me.NewRow(), CertDetailRow3)
+        Public Function NewCCDataRow() As CCDataRow
+            Return CType(Me.NewRow(), CCDataRow)
         End Function
 
     End Class
 
-    Partial Public Class CertDetailRow3
+    Partial Public Class CCDataRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7517,8 +7517,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable12
-        Inherits TypedTable(Of CertificateRow15)
+    Partial Public Class VendorDataTable
+        Inherits TypedTable(Of VendorRow)
 
         Public Sub New()
             Me.TableName = "Vendor"
@@ -7535,17 +7535,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("Vendor_ID"))
         End Sub
 
-        Public Overloads Sub AddVendorRow(ByVal row As CertificateRow15)
+        Public Overloads Sub AddVendorRow(ByVal row As VendorRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewVendorRow() As CertificateRow15
-            Return CType(Me.NewRow(), CertificateRow15)
+        Public Function NewVendorRow() As VendorRow
+            Return CType(Me.NewRow(), VendorRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow15
+    Partial Public Class VendorRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7585,8 +7585,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateSummaryTable
-        Inherits TypedTable(Of CertificateRow16)
+    Partial Public Class GiftCardUsageDataTable
+        Inherits TypedTable(Of GiftCardUsageRow)
 
         Public Sub New()
             Me.TableName = "GiftCardUsage"
@@ -7604,7 +7604,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow16
+    Partial Public Class GiftCardUsageRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7613,8 +7613,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateDetailTable
-        Inherits TypedTable(Of CertificateDetailRow)
+    Partial Public Class GiftCardUsageDetailDataTable
+        Inherits TypedTable(Of GiftCardUsageDetailRow)
 
         Public Sub New()
             Me.TableName = "GiftCardUsageDetail"
@@ -7632,7 +7632,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateDetailRow
+    Partial Public Class GiftCardUsageDetailRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7641,8 +7641,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class KeyTable2
-        Inherits TypedTable(Of KeyRow2)
+    Partial Public Class PrePaysDataTable
+        Inherits TypedTable(Of PrePaysRow)
 
         Public Sub New()
             Me.TableName = "PrePays"
@@ -7661,7 +7661,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class KeyRow2
+    Partial Public Class PrePaysRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7670,8 +7670,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRecordTable
-        Inherits TypedTable(Of EntryRow4)
+    Partial Public Class PrePayTransactionsDataTable
+        Inherits TypedTable(Of PrePayTransactionsRow)
 
         Public Sub New()
             Me.TableName = "PrePayTransactions"
@@ -7687,17 +7687,17 @@ Partial Public Class SolvaRexDataSet
             AddColumns(Me, "Balance", GetType(Decimal), "Client_ID", GetType(Integer), "Daily_Code", GetType(Integer), "Daily_TranDate", GetType(Date), "Description", GetType(String), "Emp_Code", GetType(String), "Emp_ID", GetType(Integer), "Facility", GetType(String), "Facility_ID", GetType(Integer), "LastUpdate", GetType(Integer), "PrePayRedeem_WID", GetType(Integer), "PrePaySales_ID", GetType(Integer), "Redeem_ID", GetType(Integer), "ServiceQty", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "UsageMinutes", GetType(Integer), "UserID", GetType(Integer), "Wk_ID", GetType(Integer))
         End Sub
 
-        Public Overloads Sub AddPrePayTransactionsRow(ByVal row As EntryRow4)
+        Public Overloads Sub AddPrePayTransactionsRow(ByVal row As PrePayTransactionsRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewPrePayTransactionsRow() As EntryRow4
-            Return CType(Me.NewRow(), EntryRow4)
+        Public Function NewPrePayTransactionsRow() As PrePayTransactionsRow
+            Return CType(Me.NewRow(), PrePayTransactionsRow)
         End Function
 
     End Class
 
-    Partial Public Class EntryRow4
+    Partial Public Class PrePayTransactionsRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -7787,8 +7787,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateDataTable4
-        Inherits TypedTable(Of CertificateRow17)
+    Partial Public Class PrePaySalesDataTable
+        Inherits TypedTable(Of PrePaySalesRow)
 
         Public Sub New()
             Me.TableName = "PrePaySales"
@@ -7805,17 +7805,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("PrePaySales_ID"))
         End Sub
 
-        Public Overloads Sub AddPrePaySalesRow(ByVal row As CertificateRow17)
+        Public Overloads Sub AddPrePaySalesRow(ByVal row As PrePaySalesRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewPrePaySalesRow() As CertificateRow17
-            Return CType(Me.NewRow(), CertificateRow17)
+        Public Function NewPrePaySalesRow() As PrePaySalesRow
+            Return CType(Me.NewRow(), PrePaySalesRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow17
+    Partial Public Class PrePaySalesRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8006,8 +8006,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class RecordDataTable
-        Inherits TypedTable(Of RecordDataRow)
+    Partial Public Class ScreenDataTable
+        Inherits TypedTable(Of ScreenRow)
 
         Public Sub New()
             Me.TableName = "Screen"
@@ -8026,7 +8026,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class RecordDataRow
+    Partial Public Class ScreenRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8063,8 +8063,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable14
-        Inherits TypedTable(Of CertificateRow18)
+    Partial Public Class BackBarTxnLineDataTable
+        Inherits TypedTable(Of BackBarTxnLineRow)
 
         Public Sub New()
             Me.TableName = "BackBarTxnLine"
@@ -8081,17 +8081,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("TxnLineID"))
         End Sub
 
-        Public Overloads Sub AddBackBarTxnLineRow(ByVal row As CertificateRow18)
+        Public Overloads Sub AddBackBarTxnLineRow(ByVal row As BackBarTxnLineRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewBackBarTxnLineRow() As CertificateRow18
-            Return CType(Me.NewRow(), CertificateRow18)
+        Public Function NewBackBarTxnLineRow() As BackBarTxnLineRow
+            Return CType(Me.NewRow(), BackBarTxnLineRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow18
+    Partial Public Class BackBarTxnLineRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8209,8 +8209,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable15
-        Inherits TypedTable(Of CertificateRow19)
+    Partial Public Class LoyaltyPointAdjDataTable
+        Inherits TypedTable(Of LoyaltyPointAdjRow)
 
         Public Sub New()
             Me.TableName = "LoyaltyPointAdj"
@@ -8228,7 +8228,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow19
+    Partial Public Class LoyaltyPointAdjRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8264,8 +8264,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AnyContentTable2
-        Inherits TypedTable(Of AnyContentRow2)
+    Partial Public Class EmpServicePriceLevelDataTable
+        Inherits TypedTable(Of EmpServicePriceLevelRow)
 
         Public Sub New()
             Me.TableName = "EmpServicePriceLevel"
@@ -8282,17 +8282,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("UID"))
         End Sub
 
-        Public Overloads Sub AddEmpServicePriceLevelRow(ByVal row As AnyContentRow2)
+        Public Overloads Sub AddEmpServicePriceLevelRow(ByVal row As EmpServicePriceLevelRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewEmpServicePriceLevelRow() As AnyContentRow2
-            Return CType(Me.NewRow(), AnyContentRow2)
+        Public Function NewEmpServicePriceLevelRow() As EmpServicePriceLevelRow
+            Return CType(Me.NewRow(), EmpServicePriceLevelRow)
         End Function
 
     End Class
 
-    Partial Public Class AnyContentRow2
+    Partial Public Class EmpServicePriceLevelRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8362,8 +8362,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AmountTable3
-        Inherits TypedTable(Of AmountRow3)
+    Partial Public Class CommisionDataTable
+        Inherits TypedTable(Of CommisionRow)
 
         Public Sub New()
             Me.TableName = "Commision"
@@ -8379,12 +8379,12 @@ Partial Public Class SolvaRexDataSet
             AddColumns(Me, "CommPct", GetType(Decimal), "CommScale", GetType(Decimal))
         End Sub
 
-        Public Overloads Sub AddAmountRow(ByVal row As AmountRow3)
+        Public Overloads Sub AddAmountRow(ByVal row As CommisionRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddAmountRow(ByVal CommPct As Decimal, ByVal CommScale As Decimal) As AmountRow3
-            Dim row As AmountRow3 = CType(Me.NewRow(), AmountRow3)
+        Public Overloads Function AddAmountRow(ByVal CommPct As Decimal, ByVal CommScale As Decimal) As CommisionRow
+            Dim row As CommisionRow = CType(Me.NewRow(), CommisionRow)
             row("CommPct") = CommPct
             row("CommScale") = CommScale
             Me.Rows.Add(row)
@@ -8393,7 +8393,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class AmountRow3
+    Partial Public Class CommisionRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8420,8 +8420,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertDeletionTable
-        Inherits TypedTable(Of CertDeletionRow)
+    Partial Public Class DeletedGiftCertsDataTable
+        Inherits TypedTable(Of DeletedGiftCertsRow)
 
         Public Sub New()
             Me.TableName = "DeletedGiftCerts"
@@ -8439,7 +8439,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertDeletionRow
+    Partial Public Class DeletedGiftCertsRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8475,8 +8475,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable16
-        Inherits TypedTable(Of CertRow4)
+    Partial Public Class ServicePriceLevelDataTable
+        Inherits TypedTable(Of ServicePriceLevelRow)
 
         Public Sub New()
             Me.TableName = "ServicePriceLevel"
@@ -8493,17 +8493,17 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("UID"))
         End Sub
 
-        Public Overloads Sub AddServicePriceLevelRow(ByVal row As CertRow4)
+        Public Overloads Sub AddServicePriceLevelRow(ByVal row As ServicePriceLevelRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewServicePriceLevelRow() As CertRow4
-            Return CType(Me.NewRow(), CertRow4)
+        Public Function NewServicePriceLevelRow() As ServicePriceLevelRow
+            Return CType(Me.NewRow(), ServicePriceLevelRow)
         End Function
 
     End Class
 
-    Partial Public Class CertRow4
+    Partial Public Class ServicePriceLevelRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8557,8 +8557,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class RowChangeTable
-        Inherits TypedTable(Of RowChangeRow)
+    Partial Public Class CarrierDataTable
+        Inherits TypedTable(Of CarrierRow)
 
         Public Sub New()
             Me.TableName = "Carrier"
@@ -8576,7 +8576,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class RowChangeRow
+    Partial Public Class CarrierRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8585,7 +8585,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable17
+    Partial Public Class inetapptDataTable
         Public Sub New()
             Me.TableName = "inetappt"
             Me.InitColumns()
@@ -8607,14 +8607,14 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow20
+        Default Public ReadOnly Property Item(ByVal index As Integer) As inetapptRow
             Get
-                Return CType(Me.Rows(index), CertificateRow20)
+                Return CType(Me.Rows(index), inetapptRow)
             End Get
         End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateTable17()
+            Return New inetapptDataTable()
         End Function
 
         Public Event UniqueAccountsRowChanging As CertificateRowChangeEventHandler7
@@ -8624,7 +8624,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow20
+    Partial Public Class inetapptRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8867,7 +8867,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class KeyValueTable
+    Partial Public Class ClientTypeDataTable
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             Me.New()
             Me.TableName = table.TableName
@@ -8883,12 +8883,12 @@ Partial Public Class SolvaRexDataSet
             Me.AddPlainColumns()
         End Sub
 
-        Public Overloads Sub AddClientTypeRow(ByVal row As KeyValueRow)
+        Public Overloads Sub AddClientTypeRow(ByVal row As ClientTypeRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddClientTypeRow(ByVal RecId As Integer, ByVal Description As String) As KeyValueRow
-            Dim row As KeyValueRow = CType(Me.NewRow(), KeyValueRow)
+        Public Overloads Function AddClientTypeRow(ByVal RecId As Integer, ByVal Description As String) As ClientTypeRow
+            Dim row As ClientTypeRow = CType(Me.NewRow(), ClientTypeRow)
             row("RecId") = RecId
             row("Description") = Description
             Me.Rows.Add(row)
@@ -8897,7 +8897,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class KeyValueRow
+    Partial Public Class ClientTypeRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -8906,8 +8906,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertChangeTable
-        Inherits TypedTable(Of CertChangeRow)
+    Partial Public Class TokensDataTable
+        Inherits TypedTable(Of TokensRow)
 
         Public Sub New()
             Me.TableName = "Tokens"
@@ -8923,17 +8923,17 @@ Partial Public Class SolvaRexDataSet
             AddColumns(Me, "Amount", GetType(Decimal), "Client_ID", GetType(Integer), "Department", GetType(String), "PaymentType", GetType(Boolean), "Points", GetType(Decimal), "TicketNumber", GetType(Integer), "TxnDate", GetType(Date), "TxnID", GetType(Integer), "TxnID2", GetType(Integer), "WebStat", GetType(String), "cadd1", GetType(String), "caddr", GetType(String), "client", GetType(String), "dept", GetType(String), "deptt", GetType(String))
         End Sub
 
-        Public Overloads Sub AddTokensRow(ByVal row As CertChangeRow)
+        Public Overloads Sub AddTokensRow(ByVal row As TokensRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewTokensRow() As CertChangeRow
-            Return CType(Me.NewRow(), CertChangeRow)
+        Public Function NewTokensRow() As TokensRow
+            Return CType(Me.NewRow(), TokensRow)
         End Function
 
     End Class
 
-    Partial Public Class CertChangeRow
+    Partial Public Class TokensRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -9032,7 +9032,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateDataTable5
+    Partial Public Class TknLineDataTable
         Public Sub New()
             Me.TableName = "TknLine"
             Me.InitVars()
@@ -9053,27 +9053,27 @@ Partial Public Class SolvaRexDataSet
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As CertificateRow21
+        Default Public ReadOnly Property Item(ByVal index As Integer) As TknLineRow
             Get
-                Return CType(Me.Rows(index), CertificateRow21)
+                Return CType(Me.Rows(index), TknLineRow)
             End Get
         End Property
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New CertificateDataTable5()
+            Return New TknLineDataTable()
         End Function
 
-        Public Overloads Sub AddTknLineRow(ByVal row As CertificateRow21)
+        Public Overloads Sub AddTknLineRow(ByVal row As TknLineRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewTknLineRow() As CertificateRow21
-            Return CType(Me.NewRow(), CertificateRow21)
+        Public Function NewTknLineRow() As TknLineRow
+            Return CType(Me.NewRow(), TknLineRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow21
+    Partial Public Class TknLineRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -9347,7 +9347,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable18
+    Partial Public Class OnAccountDataTable
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             Me.New()
             Me.TableName = table.TableName
@@ -9362,24 +9362,24 @@ Partial Public Class SolvaRexDataSet
         End Sub
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New CertificateRow22(builder)
+            Return New OnAccountRow(builder)
         End Function
 
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(CertificateRow22)
+            Return GetType(OnAccountRow)
         End Function
 
-        Public Overloads Sub AddOnAccountRow(ByVal row As CertificateRow22)
+        Public Overloads Sub AddOnAccountRow(ByVal row As OnAccountRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Function NewOnAccountRow() As CertificateRow22
-            Return CType(Me.NewRow(), CertificateRow22)
+        Public Function NewOnAccountRow() As OnAccountRow
+            Return CType(Me.NewRow(), OnAccountRow)
         End Function
 
     End Class
 
-    Partial Public Class CertificateRow22
+    Partial Public Class OnAccountRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -9505,8 +9505,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable19
-        Inherits TypedTable(Of CertificateRow23)
+    Partial Public Class TransactionsDataTable
+        Inherits TypedTable(Of TransactionsRow)
 
         Public Sub New()
             Me.TableName = "Transactions"
@@ -9523,12 +9523,12 @@ Partial Public Class SolvaRexDataSet
             SetIdentity(Me.Columns("IDX"))
         End Sub
 
-        Public Overloads Sub AddTransactionsRow(ByVal row As CertificateRow23)
+        Public Overloads Sub AddTransactionsRow(ByVal row As TransactionsRow)
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddTransactionsRow(ByVal IDAddress As Integer, ByVal IDMember As Integer, ByVal TxnDate As Date, ByVal Purchase As Decimal, ByVal Description As String, ByVal Redeemed As Decimal, ByVal Fname As String, ByVal Lname As String, ByVal Amount As Decimal, ByVal Balance As Decimal) As CertificateRow23
-            Dim row As CertificateRow23 = CType(Me.NewRow(), CertificateRow23)
+        Public Overloads Function AddTransactionsRow(ByVal IDAddress As Integer, ByVal IDMember As Integer, ByVal TxnDate As Date, ByVal Purchase As Decimal, ByVal Description As String, ByVal Redeemed As Decimal, ByVal Fname As String, ByVal Lname As String, ByVal Amount As Decimal, ByVal Balance As Decimal) As TransactionsRow
+            Dim row As TransactionsRow = CType(Me.NewRow(), TransactionsRow)
             row("IDAddress") = IDAddress
             row("IDMember") = IDMember
             row("TxnDate") = TxnDate
@@ -9545,7 +9545,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow23
+    Partial Public Class TransactionsRow
         Inherits ValroLixRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -9623,8 +9623,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateTable20
-        Inherits TypedTable(Of CertificateRow24)
+    Partial Public Class ServiceGroupDataTable
+        Inherits TypedTable(Of ServiceGroupRow)
 
         Public Sub New()
             Me.TableName = "ServiceGroup"
@@ -9643,7 +9643,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateRow24
+    Partial Public Class ServiceGroupRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -9670,8 +9670,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class ItemTable2
-        Inherits TypedTable(Of ItemRow)
+    Partial Public Class ServiceGroupItemDataTable
+        Inherits TypedTable(Of ServiceGroupItemRow)
 
         Public Sub New()
             Me.TableName = "ServiceGroupItem"
@@ -9690,7 +9690,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class ItemRow
+    Partial Public Class ServiceGroupItemRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -9726,8 +9726,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertPairTable
-        Inherits TypedTable(Of CertPairRow)
+    Partial Public Class InvoiceDataTable
+        Inherits TypedTable(Of InvoiceRow)
 
         Public Sub New()
             Me.TableName = "Invoice"
@@ -9745,7 +9745,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertPairRow
+    Partial Public Class InvoiceRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -9754,8 +9754,8 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class NameTable
-        Inherits TypedTable(Of NameRow)
+    Partial Public Class RetailCategoryDataTable
+        Inherits TypedTable(Of RetailCategoryRow)
 
         Public Sub New()
             Me.TableName = "RetailCategory"
@@ -9774,7 +9774,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class NameRow
+    Partial Public Class RetailCategoryRow
         Inherits Global.System.Data.DataRow
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -9783,7 +9783,7 @@ Partial Public Class SolvaRexDataSet
 
     End Class
 
-    Partial Public Class CertificateDataTable6
+    Partial Public Class SmsBlastMsgtDataTable
         Inherits TypedTable(Of SmsBlastMsgtRow)
 
         Public Sub New()

@@ -5,8 +5,8 @@ Namespace SolvaRex
 Partial Public Class SolvaRexDataSet
     Inherits DataSet
 
-    Partial Public Class CertificateTable5
-        Inherits TypedTableBase(Of CertificateRow7)
+    Partial Public Class ApptEmailDataTable
+        Inherits TypedTableBase(Of ApptEmailRow)
 
         ''' <summary>
         ''' Each field holds the column that InitializeColumns creates and adds. The order of the
@@ -186,24 +186,24 @@ Partial Public Class SolvaRexDataSet
         End Sub
         <DebuggerNonUserCodeAttribute(), _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")> _
-        Public Function NewCertificateRow() As CertificateRow7
+        Public Function NewCertificateRow() As ApptEmailRow
             ' The row comes back detached. It joins the table only once it is added to Rows, and
             ' until then it raises no change events.
-            Return CType(Me.NewRow, CertificateRow7)
+            Return CType(Me.NewRow, ApptEmailRow)
         End Function
 
         <DebuggerNonUserCodeAttribute(), _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")> _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
-            ' DataTable calls this for every row it creates. Returning CertificateRow7 here is
+            ' DataTable calls this for every row it creates. Returning ApptEmailRow here is
             ' what keeps the casts in NewCertificateRow and in the event overrides valid.
-            Return New CertificateRow7(builder)
+            Return New ApptEmailRow(builder)
         End Function
 
         <DebuggerNonUserCodeAttribute(), _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")> _
         Protected Overrides Function GetRowType() As System.Type
-            Return GetType(CertificateRow7)
+            Return GetType(ApptEmailRow)
         End Function
 
         <DebuggerNonUserCodeAttribute(), _
@@ -213,7 +213,7 @@ Partial Public Class SolvaRexDataSet
             ' the change before the typed handler does.
             MyBase.OnRowChanged(e)
             If (Not (Me._rowChangedHandler) Is Nothing) Then
-                Me._rowChangedHandler.Invoke(Me, New CertificateRowChangeEvent14(CType(e.Row, CertificateRow7), e.Action))
+                Me._rowChangedHandler.Invoke(Me, New ApptEmailRowChangeEvent(CType(e.Row, ApptEmailRow), e.Action))
             End If
 
         End Sub
@@ -225,7 +225,7 @@ Partial Public Class SolvaRexDataSet
             ' in progress.
             MyBase.OnRowChanging(e)
             If (Not (Me._rowChangingHandler) Is Nothing) Then
-                Me._rowChangingHandler.Invoke(Me, New CertificateRowChangeEvent14(CType(e.Row, CertificateRow7), e.Action))
+                Me._rowChangingHandler.Invoke(Me, New ApptEmailRowChangeEvent(CType(e.Row, ApptEmailRow), e.Action))
             End If
 
         End Sub
@@ -235,7 +235,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleted(ByVal e As DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
             If (Not (Me._rowDeletedHandler) Is Nothing) Then
-                Me._rowDeletedHandler.Invoke(Me, New CertificateRowChangeEvent14(CType(e.Row, CertificateRow7), e.Action))
+                Me._rowDeletedHandler.Invoke(Me, New ApptEmailRowChangeEvent(CType(e.Row, ApptEmailRow), e.Action))
             End If
 
         End Sub
@@ -245,14 +245,14 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowDeleting(ByVal e As DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
             If (Not (Me._rowDeletingHandler) Is Nothing) Then
-                Me._rowDeletingHandler.Invoke(Me, New CertificateRowChangeEvent14(CType(e.Row, CertificateRow7), e.Action))
+                Me._rowDeletingHandler.Invoke(Me, New ApptEmailRowChangeEvent(CType(e.Row, ApptEmailRow), e.Action))
             End If
 
         End Sub
 
         <DebuggerNonUserCodeAttribute(), _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")> _
-        Public Sub RemoveCertificateRow(ByVal row As CertificateRow7)
+        Public Sub RemoveCertificateRow(ByVal row As ApptEmailRow)
             ' Remove takes the row out of the collection at once. No Deleted row stays behind to
             ' record the removal, unlike calling Delete on the row.
             Me.Rows.Remove(row)
@@ -557,7 +557,7 @@ Partial Public Class SolvaRexDataSet
         Protected Overrides Sub OnRowChanged(ByVal e As DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
             ' RaiseEvent does nothing when there are no subscribers, so no null check is needed
-            ' here, unlike the delegate fields in CertificateTable5.
+            ' here, unlike the delegate fields in ApptEmailDataTable.
             RaiseEvent KeyRowChanged(Me, New KeyRowChangeEvent(CType(e.Row, KeyRow), e.Action))
 
         End Sub

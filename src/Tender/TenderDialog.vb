@@ -38,7 +38,7 @@ Public Class TenderDialog
 
         TxnLineBindingSource.EndEdit()
 
-        Dim empRowArray() As Global.SolvaRex.SolvaRexDataSet.CommissionRow
+        Dim empRowArray() As Global.SolvaRex.SolvaRexDataSet.EmployeeRow
 
         For Each TxnLineRow As Global.SolvaRex.SolvaRexDataSet.TransactionLineRow In SolvaRex.TxnLine.Rows
             ' Fields of a deleted row can't be read, so those rows are skipped.
@@ -67,7 +67,7 @@ Public Class TenderDialog
 
         iNrChanged = Me.txnlineAdapter.Update(Me.SolvaRex.TxnLine)
 
-        For Each BackBarTxnLine As Global.SolvaRex.SolvaRexDataSet.CertificateRow18 In SolvaRex.BackBarTxnLine.Rows
+        For Each BackBarTxnLine As Global.SolvaRex.SolvaRexDataSet.BackBarTxnLineRow In SolvaRex.BackBarTxnLine.Rows
             BackBarTxnLine.TxnID = _sourceForm.LastInsertedId
         Next
 

@@ -103,7 +103,7 @@ Public Class TicketListForm
         Dim uptickets As SolvaRexDataSet
         If AppState.IsQueued Then
             Try
-                For Each t As SolvaRexDataSet.CertChangeRow In SolvaRex.Tokens.Rows
+                For Each t As SolvaRexDataSet.TokensRow In SolvaRex.Tokens.Rows
                     uptickets = New SolvaRexDataSet
                     uptickets.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM ApptForm WHERE TicketNbr = " & t.PaymentType & " ORDER BY Start", ""))
                     If uptickets.Appt.Rows.Count > 0 Then
@@ -156,7 +156,7 @@ Public Class TicketListForm
             If VoidForm.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 If VoidForm._deleteOneChosen Then ' Void the ticket
                     If MsgBox("Void this Ticket?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        For Each Row As SolvaRexDataSet.CertChangeRow In SolvaRex.Tokens.Rows
+                        For Each Row As SolvaRexDataSet.TokensRow In SolvaRex.Tokens.Rows
                             If Not Row Is CType(TknBindingSource.Current, System.Data.DataRowView).Row Then Continue For
                             If AppState.IsQueued Then
                                 Dim Day As String = AppointmentUtilities.GetDailyValue(Row.TxnDate)
@@ -283,7 +283,7 @@ Public Class TicketListForm
         PromptForm.Cancel_Button.Visible = True
         PromptForm.Cancel_Button.TabIndex = 0
         If PromptForm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            For Each Row As SolvaRexDataSet.CertChangeRow In SolvaRex.Tokens.Rows
+            For Each Row As SolvaRexDataSet.TokensRow In SolvaRex.Tokens.Rows
                 If AppState.IsQueued Then
                     Dim Day As String = AppointmentUtilities.GetDailyValue(Row.TxnDate)
                     If Day.Length > 0 Then

@@ -11,7 +11,7 @@ Public Class ClockInForm
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
-        Dim UserTimeClock As Global.SolvaRex.SolvaRexDataSet.ValroLixRow3
+        Dim UserTimeClock As Global.SolvaRex.SolvaRexDataSet.EmpTimeClockRow
         ' Commits the pending combo and picker bindings into the row before it is read.
         EmpTimeClockBindingSource.EndEdit()
 
@@ -115,7 +115,7 @@ Public Class ClockInForm
 
         If e.KeyCode = Keys.Enter Then
 
-            Dim EmpBarCode() As Global.SolvaRex.SolvaRexDataSet.CommissionRow
+            Dim EmpBarCode() As Global.SolvaRex.SolvaRexDataSet.EmployeeRow
             ' Doubling single quotes keeps the typed code from breaking the filter string; only an
             ' exact single match moves the position.
             EmpBarCode = SolvaRex.Employee.Select("Emp_ID = '" & Me.EmpCodeTextBox.Text.Trim.Replace("'", "''") & "'")

@@ -34,8 +34,8 @@ Public Class TimeClockForm
     ''' </summary>
     Private Sub FillEmployeeTimes()
         Dim myDB As New SolvaRexDataSet
-        Dim DetailRow As SolvaRexDataSet.ValroLixRow3
-        Dim foundRows() As SolvaRexDataSet.ValroLixRow3
+        Dim DetailRow As SolvaRexDataSet.EmpTimeClockRow
+        Dim foundRows() As SolvaRexDataSet.EmpTimeClockRow
         Dim InOutTableSQL As String
         Dim OrderBySQL As String
         Dim InOutDB As New SolvaRexDataSet
@@ -121,9 +121,9 @@ Public Class TimeClockForm
     ''' </summary>
     Private Sub SaveEmployeeTimes()
         Dim myDB As New SolvaRexDataSet
-        Dim DetailRow As SolvaRexDataSet.ValroLixRow3
-        Dim EditRow As SolvaRexDataSet.ValroLixRow3
-        Dim foundRows() As SolvaRexDataSet.ValroLixRow3
+        Dim DetailRow As SolvaRexDataSet.EmpTimeClockRow
+        Dim EditRow As SolvaRexDataSet.EmpTimeClockRow
+        Dim foundRows() As SolvaRexDataSet.EmpTimeClockRow
 
         EmpTimeClockAdapter.SelectCommand.CommandText = "SELECT * FROM EmpTimeClock Where Emp_ID=" & CInt(miEmpID)
         EmpTimeClockAdapter.Fill(myDB)

@@ -20,8 +20,8 @@ Public Class TimeClockReportForm
     End Sub
     Private Sub LoadTimeClock()
         Dim inRecords As New SolvaRexDataSet
-        Dim row As SolvaRexDataSet.ValroLixRow3
-        Dim outRows() As SolvaRexDataSet.ValroLixRow3
+        Dim row As SolvaRexDataSet.EmpTimeClockRow
+        Dim outRows() As SolvaRexDataSet.EmpTimeClockRow
 
         Dim outRecords As New SolvaRexDataSet
         Dim incmd As String
@@ -85,7 +85,7 @@ Public Class TimeClockReportForm
 
     End Sub
     Private Sub ComputeTotalTime()
-        Dim row As SolvaRexDataSet.ValroLixRow3
+        Dim row As SolvaRexDataSet.EmpTimeClockRow
         Dim totalMinutes As Integer = 0
         For Each row In Me.SolvaRex.EmpTimeClock.Rows
             If row.IsTotalTimeNull = False Then totalMinutes += row.TotalTime
@@ -93,9 +93,9 @@ Public Class TimeClockReportForm
         totalTimeText = Format(totalMinutes \ 60, My.Resources.Resources2.hh) & My.Resources.Resources2.hcp & Format(totalMinutes - (60 * (totalMinutes \ 60)), My.Resources.Resources2.hdb)
     End Sub
     Private Sub ComputeEmployeeTotals()
-        Dim row As SolvaRexDataSet.ValroLixRow3
+        Dim row As SolvaRexDataSet.EmpTimeClockRow
         Dim sourceData As SolvaRexDataSet = New SolvaRexDataSet
-        Dim totalRow As SolvaRexDataSet.ValroLixRow3 = Nothing
+        Dim totalRow As SolvaRexDataSet.EmpTimeClockRow = Nothing
         Dim currentEmpId As Integer
         Dim totalMinutes As Integer
         ' Clear empties the bound EmpTimeClock table, so the rows are read from a copy.
@@ -155,7 +155,7 @@ Public Class TimeClockReportForm
                             Me.EmployeeComboBox.SelectedIndex += 1
                         Loop
                     Else
-                        Dim row As SolvaRexDataSet.CommissionRow
+                        Dim row As SolvaRexDataSet.EmployeeRow
                         ' An Emp_ID 0 row gives the combo box an entry for all employees.
                         row = Me.SolvaRex.Employee.NewEmployeeRow
                         row.Emp_ID = 0

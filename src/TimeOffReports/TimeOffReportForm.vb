@@ -17,15 +17,15 @@ Public Class TimeOffReportForm
     Private Sub EmployeeTimeOff_Preview_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Adds an "All" entry with Emp_ID 0 before the real employees so it is listed first;
         ' RefreshReport reads 0 as "no employee filter".
-        Dim row1 As SolvaRexDataSet.CommissionRow = MySolvaRex.Employee.NewEmployeeRow
+        Dim row1 As SolvaRexDataSet.EmployeeRow = MySolvaRex.Employee.NewEmployeeRow
         row1.Emp_ID = 0
         row1.Name = "All"
         MySolvaRex.Employee.AddEmployeeRow(row1)
 
         Dim dst1 As New SolvaRexDataSet
         dst1.Merge(DatabaseHelper.FillPbDataSet("SELECT Emp_ID, Name FROM Employee ORDER BY NAME", "Employee"))
-        For Each row As SolvaRexDataSet.CommissionRow In dst1.Employee.Rows
-            Dim row2 As SolvaRexDataSet.CommissionRow = MySolvaRex.Employee.NewEmployeeRow
+        For Each row As SolvaRexDataSet.EmployeeRow In dst1.Employee.Rows
+            Dim row2 As SolvaRexDataSet.EmployeeRow = MySolvaRex.Employee.NewEmployeeRow
             row2.Emp_ID = row.Emp_ID
             row2.Name = row.Name
             MySolvaRex.Employee.AddEmployeeRow(row2)
@@ -77,7 +77,7 @@ Public Class TimeOffReportForm
     End Sub
 
     Public Sub RefreshReport()
-        Dim dtw As SolvaRexDataSet.CertRecordRow3
+        Dim dtw As SolvaRexDataSet.EmpScheduleRow
         Dim Sql As String = ""
 
         Sql = "SELECT " & _

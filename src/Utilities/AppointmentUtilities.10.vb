@@ -94,14 +94,14 @@ Partial Friend Module AppointmentUtilities
         If dstickets.Tokens.Rows.Count = 0 Then
             TicketNumber = 0
         End If
-        Dim DR As SolvaRexDataSet.CertChangeRow
+        Dim DR As SolvaRexDataSet.TokensRow
         If TicketNumber > 0 Then
             DR = dstickets.Tokens.Rows(0)
         Else
             DR = dstickets.Tokens.NewTokensRow()
         End If
 
-        Dim rh As SolvaRexDataSet.CertRow3
+        Dim rh As SolvaRexDataSet.TxnRow
 
 
         rh = Cash.Txn.Rows(0)
@@ -149,7 +149,7 @@ Partial Friend Module AppointmentUtilities
 
         DAETickets.Fill(dstickets, "TknLine")
         For Each rows As SolvaRexDataSet.TransactionLineRow In Cash.TxnLine.Rows
-            Dim RL As SolvaRexDataSet.CertificateRow21
+            Dim RL As SolvaRexDataSet.TknLineRow
 
             If rows.IsEmployeeIdNull() = True Then
             Else
@@ -202,14 +202,14 @@ Partial Friend Module AppointmentUtilities
         If dstickets.Tokens.Rows.Count = 0 Then
             TicketNumber = 0
         End If
-        Dim DR As SolvaRexDataSet.CertChangeRow
+        Dim DR As SolvaRexDataSet.TokensRow
         If TicketNumber > 0 Then
             DR = dstickets.Tokens.Rows(0)
         Else
             DR = dstickets.Tokens.NewTokensRow()
         End If
 
-        Dim rh As SolvaRexDataSet.CertRow3
+        Dim rh As SolvaRexDataSet.TxnRow
 
 
         rh = Cash.Txn.Rows(0)
@@ -263,7 +263,7 @@ Partial Friend Module AppointmentUtilities
 
         DAETickets.Fill(dstickets, "ticketsline")
         For Each rows As SolvaRexDataSet.TransactionLineRow In Cash.TxnLine.Rows
-            Dim RL As SolvaRexDataSet.CertificateRow21
+            Dim RL As SolvaRexDataSet.TknLineRow
 
             If rows.IsEmployeeIdNull() = True Then
             Else
@@ -308,7 +308,7 @@ Partial Friend Module AppointmentUtilities
     Public Sub ApplyServiceTax(ByVal TLRow As SolvaRexDataSet.TransactionLineRow)
 
         Dim ds = DatabaseHelper.FillPbDataSet("Service Where ID =" & TLRow.Item_ID, "Service")
-        Dim SR As SolvaRexDataSet.CertificateRow2
+        Dim SR As SolvaRexDataSet.ServiceRow
         TLRow.Tax = 0
         TLRow.TaxRate = 0
         TLRow.Taxable = False
@@ -396,7 +396,7 @@ Partial Friend Module AppointmentUtilities
 
     End Sub
 
-    Public Function GetEmployeeSchedule(ByVal startDate As Date, ByVal endDate As Date) As SolvaRexDataSet.CertRecordTable3
+    Public Function GetEmployeeSchedule(ByVal startDate As Date, ByVal endDate As Date) As SolvaRexDataSet.EmpScheduleDataTable
         Dim ds As SolvaRexDataSet
         Dim whereClause As String
         whereClause = ResourceStrings.aced(431212) & Format(startDate.AddDays(1), "Short Date") & ResourceStrings.aced(174912) & Format(endDate.AddDays(-1), "Short Date") & ResourceStrings.aced(75544)
@@ -418,7 +418,7 @@ Partial Friend Module AppointmentUtilities
         Return count > 0
     End Function
 
-    Public Function InsertEmailRecord(ByVal emailRow As SolvaRexDataSet.CertRecordRow2) As Boolean
+    Public Function InsertEmailRecord(ByVal emailRow As SolvaRexDataSet.EmailRow) As Boolean
         Dim cmd As New OleDbCommand()
         Dim result As Boolean = False
         Dim SQLStr As String = ResourceStrings.aced(431528)
@@ -478,10 +478,10 @@ Partial Friend Module AppointmentUtilities
         Dim RMDDS As New SolvaRexDataSet
         Dim NewDS As New SolvaRexDataSet
         Dim MGDS As New SolvaRexDataSet
-        Dim DR As SolvaRexDataSet.CertificateRow2
-        Dim MGDR As SolvaRexDataSet.CertRecordRow2
+        Dim DR As SolvaRexDataSet.ServiceRow
+        Dim MGDR As SolvaRexDataSet.EmailRow
 
-        Dim MGR As SolvaRexDataSet.CertRecordRow2
+        Dim MGR As SolvaRexDataSet.EmailRow
         Dim dc As DataColumn
 
         RMDDS = DatabaseHelper.FillPbDataSet(ResourceStrings.aced(132304), ResourceStrings.aced(17904))
@@ -565,7 +565,7 @@ Partial Friend Module AppointmentUtilities
         Dim sqlstring As String = ResourceStrings.aced(432648) & Startdate & ResourceStrings.aced(432782) & Enddate & "#"
 
         Dim ds = DatabaseHelper.FillPbDataSet(sqlstring, ResourceStrings.aced(432820))
-        Dim DR As SolvaRexDataSet.PairRow
+        Dim DR As SolvaRexDataSet.VisitsRow
         If ds.Visits.Rows.Count > 0 Then
             DR = ds.Visits.Rows(0)
             If DR.IsVisitsNull() Then
@@ -582,8 +582,8 @@ Partial Friend Module AppointmentUtilities
     Public Sub AssignArea3Codes()
         Exit Sub
 
-        Dim clientRow As SolvaRexDataSet.CertificateRow
-        Dim matches() As SolvaRexDataSet.CertificateRow
+        Dim clientRow As SolvaRexDataSet.ClientRow
+        Dim matches() As SolvaRexDataSet.ClientRow
         Dim found As Boolean
         Dim sql As String
         Dim clients As SolvaRexDataSet

@@ -9,7 +9,7 @@ Partial Module AppointmentUtilities
         ' already open, and it is left open for later calls.
         If Session.AppState.SecondaryConnection.State <> 1 Then Session.AppState.SecondaryConnection.Open()
         Dim parentId As Integer = CInt(clientId)
-        Dim clientRow As SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim clientRow As SolvaRex.SolvaRexDataSet.ClientRow
         Dim certData As New SolvaRex.SolvaRexDataSet
         Dim clientAdapter As New OleDb.OleDbDataAdapter("Select * From dbo.account_Client Where Client_ID = " & parentId, Session.AppState.SecondaryConnection)
         clientAdapter.Fill(certData, "Client")
@@ -139,7 +139,7 @@ Partial Module AppointmentUtilities
 
 
         Dim clientFilter As String = "Select * from account_Client where Reference_Id = " & clientId & " and ParentID = 0"
-        Dim clientRow As SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim clientRow As SolvaRex.SolvaRexDataSet.ClientRow
         Dim certData As New SolvaRex.SolvaRexDataSet
         Dim clientAdapter As New OleDb.OleDbDataAdapter("Select * From dbo.account_Client Where ParentID = 0 AND Reference_ID = " & clientId, Session.AppState.SecondaryConnection)
         clientAdapter.Fill(certData, "Client")
@@ -325,7 +325,7 @@ Partial Module AppointmentUtilities
     ''' <summary>
     ''' Returns Nothing when the drawer does not exist, so callers must check before use.
     ''' </summary>
-    Public Function GetCashDrawerRow(ByVal drawerId As Integer) As SolvaRex.SolvaRexDataSet.AmountRow
+    Public Function GetCashDrawerRow(ByVal drawerId As Integer) As SolvaRex.SolvaRexDataSet.CashDrawerRow
         Dim certData As New SolvaRex.SolvaRexDataSet
         certData = DataAccess.DatabaseHelper.FillPbDataSet("Select * from cash_Drawer where CashDrawer_ID = " & drawerId, "CashDrawer")
         If certData.CashDrawer.Rows.Count > 0 Then

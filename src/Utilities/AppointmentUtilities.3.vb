@@ -21,7 +21,7 @@ Namespace Utilities
             ' first EOD row are used.
             If Not DS.CashDrawerMgt.Rows(0)("Reconciled") Then
                 DS.Merge(LoadDayRecords(dDate))
-                Dim dr As SolvaRex.SolvaRexDataSet.CertificateRow12
+                Dim dr As SolvaRex.SolvaRexDataSet.EODRow
                 ' An EOD row is created when none exists, so that the reads of EOD.Rows(0) below
                 ' always find a row.
                 If DS.EOD.Rows.Count = 0 Then
@@ -180,7 +180,7 @@ Namespace Utilities
             End If
             If Not DS.CashDrawerMgt.Rows(0)("Reconciled") Then
                 DS.Merge(LoadRangeRecords(StartDate, EndDate))
-                Dim dr As SolvaRex.SolvaRexDataSet.CertificateRow12
+                Dim dr As SolvaRex.SolvaRexDataSet.EODRow
                 If DS.EOD.Rows.Count = 0 Then
                     dr = DS.EOD.NewEODRow
                     dr.EODDate = StartDate

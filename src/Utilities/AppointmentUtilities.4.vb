@@ -182,13 +182,13 @@ Namespace Utilities
             Return result
         End Function
 
-        Public Function LoadSaleDetails(ByVal saleId As Integer, Optional ByVal todayOnly As Boolean = False) As SolvaRexDataSet.CertificateTable5
-            Dim result As New SolvaRexDataSet.CertificateTable5
-            Dim blankRow As SolvaRexDataSet.CertificateRow7 = result.NewCertificateRow()
+        Public Function LoadSaleDetails(ByVal saleId As Integer, Optional ByVal todayOnly As Boolean = False) As SolvaRexDataSet.ApptEmailDataTable
+            Dim result As New SolvaRexDataSet.ApptEmailDataTable
+            Dim blankRow As SolvaRexDataSet.ApptEmailRow = result.NewCertificateRow()
             blankRow.Name = ""
             blankRow.Description = ""
             result.AddRow(blankRow)
-            Dim schema As New SolvaRexDataSet.CertSchemaTable
+            Dim schema As New SolvaRexDataSet.ApptDataTable
             Dim sql As String = ""
             If todayOnly Then
                 sql = ResourceStrings.GetString(413720) & Format(Today, ResourceStrings.GetString(58750)) & ResourceStrings.GetString(413882) & Format(Today.AddDays(1), ResourceStrings.GetString(58750)) & ResourceStrings.GetString(413936) & saleId & ResourceStrings.GetString(413990)
@@ -206,19 +206,19 @@ Namespace Utilities
                 sql = sql & ResourceStrings.GetString(414706) & dayBefore & ResourceStrings.GetString(414764) & dayAfter & ResourceStrings.GetString(414822) & saleId & ResourceStrings.GetString(91152)
                 sql &= ResourceStrings.GetString(414884)
                 adapter = New OleDbDataAdapter(sql, AppState.SecondaryConnection)
-                result = New SolvaRexDataSet.CertificateTable5
+                result = New SolvaRexDataSet.ApptEmailDataTable
                 adapter.Fill(result)
             End If
             Return result
         End Function
 
-        Public Function LoadSaleDetailsByDate(ByVal saleId As Integer, ByVal saleDate As Date) As SolvaRexDataSet.CertificateTable5
-            Dim result As New SolvaRexDataSet.CertificateTable5
-            Dim blankRow As SolvaRexDataSet.CertificateRow7 = result.NewCertificateRow()
+        Public Function LoadSaleDetailsByDate(ByVal saleId As Integer, ByVal saleDate As Date) As SolvaRexDataSet.ApptEmailDataTable
+            Dim result As New SolvaRexDataSet.ApptEmailDataTable
+            Dim blankRow As SolvaRexDataSet.ApptEmailRow = result.NewCertificateRow()
             blankRow.Name = ""
             blankRow.Description = ""
             result.AddRow(blankRow)
-            Dim schema As New SolvaRexDataSet.CertSchemaTable
+            Dim schema As New SolvaRexDataSet.ApptDataTable
             Dim sql As String = ""
             sql = ResourceStrings.GetString(413720) & Format(saleDate, ResourceStrings.GetString(58750)) & ResourceStrings.GetString(413882) & Format(saleDate.AddDays(1), ResourceStrings.GetString(58750)) & ResourceStrings.GetString(413936) & saleId & ResourceStrings.GetString(413990)
             Dim adapter As New OleDbDataAdapter(sql, AppState.SecondaryConnection)
@@ -232,7 +232,7 @@ Namespace Utilities
                 sql = sql & ResourceStrings.GetString(414706) & dayBefore & ResourceStrings.GetString(414764) & dayAfter & ResourceStrings.GetString(414822) & saleId & ResourceStrings.GetString(91152)
                 sql &= ResourceStrings.GetString(414884)
                 adapter = New OleDbDataAdapter(sql, AppState.SecondaryConnection)
-                result = New SolvaRexDataSet.CertificateTable5
+                result = New SolvaRexDataSet.ApptEmailDataTable
                 adapter.Fill(result)
             End If
             Return result
@@ -301,7 +301,7 @@ Namespace Utilities
             If Screen.PrimaryScreen.Bounds.Width < form.Width Then form.Width = Screen.PrimaryScreen.Bounds.Width - 10
         End Sub
 
-        Public Sub ApplyPrinterSettings(ByVal settings As SolvaRexDataSet.CertificateRow8)
+        Public Sub ApplyPrinterSettings(ByVal settings As SolvaRexDataSet.PrinterPrefsRow)
             AppState.Notes = My.Settings.PrinterName
             If AppState.Notes.Trim.Length = 0 And Not AppState.EnableSync Then DataMaintenance.ApplyPrinterPrefs()
             AppState.Notes = My.Settings.PrinterName

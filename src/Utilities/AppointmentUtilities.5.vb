@@ -128,9 +128,9 @@ Partial Module AppointmentUtilities
                     For Each serverRow As DataRow In serverData.Tables("Internet_Appointments").Rows
                         ' Rows whose appt_id is already in the local table are skipped, so a
                         ' repeated server row is never inserted twice.
-                        Dim existingRows() As SolvaRexDataSet.CertificateRow20 = appointments.inetappt.Select(CStr("appt_id=" & serverRow("appt_id") & ""))
+                        Dim existingRows() As SolvaRexDataSet.inetapptRow = appointments.inetappt.Select(CStr("appt_id=" & serverRow("appt_id") & ""))
                         If existingRows.Length = 0 Then
-                            Dim newRow As SolvaRexDataSet.CertificateRow20
+                            Dim newRow As SolvaRexDataSet.inetapptRow
                             newRow = appointments.inetappt.NewRow
                             newRow("confirmed") = serverRow("confirmed")
                             newRow.APPT_ID = serverRow("appt_id")

@@ -471,7 +471,7 @@ ErrorHandler:
             dapCommand = New OleDbDataAdapter(ResourceStrings.aced(419370) & intClientId, AppState.SecondaryConnection)
             dapCommand.Fill(datCMM, ResourceStrings.aced(782))
             If datCMM.Client.Rows.Count > 0 Then
-                With CType(datCMM.Client.Rows(0), SolvaRexDataSet.CertificateRow)
+                With CType(datCMM.Client.Rows(0), SolvaRexDataSet.ClientRow)
                     If .IsPhone3Null() Then .Phone3 = ""
                     If .IsArea3Null() Then .Area3 = ""
                     ' And does not short-circuit, so both trims run. True only when the area and
@@ -511,7 +511,7 @@ ErrorHandler:
             dapCommand = New OleDbDataAdapter(ResourceStrings.aced(419370) & intClientId, AppState.SecondaryConnection)
             dapCommand.Fill(datCMM, ResourceStrings.aced(782))
             If datCMM.Client.Rows.Count > 0 Then
-                With CType(datCMM.Client.Rows(0), SolvaRexDataSet.CertificateRow)
+                With CType(datCMM.Client.Rows(0), SolvaRexDataSet.ClientRow)
                     If .UseSMS Then
                         ' Gives the area code followed by the phone number with its separators
                         ' removed, and only for clients with UseSMS set. Everyone else gets "".
@@ -534,7 +534,7 @@ ErrorHandler:
             dapCommand = New OleDbDataAdapter(ResourceStrings.aced(419370) & intClientId, AppState.SecondaryConnection)
             dapCommand.Fill(datCMM, ResourceStrings.aced(782))
             If datCMM.Client.Rows.Count > 0 Then
-                With CType(datCMM.Client.Rows(0), SolvaRexDataSet.CertificateRow)
+                With CType(datCMM.Client.Rows(0), SolvaRexDataSet.ClientRow)
                     If Not .IsEmailNull() Then
                         strMBK = .Email
                     End If
@@ -621,7 +621,7 @@ ErrorHandler:
             dapCommand = New OleDbDataAdapter(ResourceStrings.aced(419370) & intClientId, AppState.SecondaryConnection)
             dapCommand.Fill(datClient, ResourceStrings.aced(782))
             If datClient.Client.Rows.Count > 0 Then
-                With CType(datClient.Client.Rows(0), SolvaRexDataSet.CertificateRow)
+                With CType(datClient.Client.Rows(0), SolvaRexDataSet.ClientRow)
                     If .IsLnameNull() Then .Lname = ""
                     If .IsFnameNull() Then .Fname = ""
                     If .IsArea3Null() Then .Area3 = ""
@@ -652,7 +652,7 @@ ErrorHandler:
             dapCommand = New OleDbDataAdapter(ResourceStrings.aced(419370) & intClientId, AppState.SecondaryConnection)
             dapCommand.Fill(datCMM, ResourceStrings.aced(782))
             If datCMM.Client.Rows.Count > 0 Then
-                With CType(datCMM.Client.Rows(0), SolvaRexDataSet.CertificateRow)
+                With CType(datCMM.Client.Rows(0), SolvaRexDataSet.ClientRow)
                     If .IsArea3Null() Then .Area3 = ""
                     If .IsPhone3Null() Then .Phone3 = ""
                     strMBK = .Area3 & .Phone3.Replace(ResourceStrings.aced(26352), "")

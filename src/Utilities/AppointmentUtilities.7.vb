@@ -56,7 +56,7 @@ Partial Friend Module AppointmentUtilities
         Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT * FROM EmailRules ", AppState.SecondaryConnection)
         da.Fill(ds, "EmailRules")
         If ds.EmailRules.Rows.Count > 0 Then
-            Dim rule As SolvaRexDataSet.CertificateRow5 = ds.EmailRules.Rows(0)
+            Dim rule As SolvaRexDataSet.EmailRulesRow = ds.EmailRules.Rows(0)
             returnv = rule.DaysToSend
         End If
         Return returnv
@@ -71,7 +71,7 @@ Partial Friend Module AppointmentUtilities
         Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT * FROM EmailRules ", AppState.SecondaryConnection)
         da.Fill(ds, "EmailRules")
         If ds.EmailRules.Rows.Count > 0 Then
-            Dim rule As SolvaRexDataSet.CertificateRow5 = ds.EmailRules.Rows(0)
+            Dim rule As SolvaRexDataSet.EmailRulesRow = ds.EmailRules.Rows(0)
             returnv = rule.DaysToSend2
         End If
         Return returnv
@@ -87,7 +87,7 @@ Partial Friend Module AppointmentUtilities
             da.Fill(ds, "EmailRules")
 
             ' With an empty EmailRules table, Rows(0) throws and the Catch returns False.
-            Dim rule As SolvaRexDataSet.CertificateRow5 = ds.EmailRules.Rows(0)
+            Dim rule As SolvaRexDataSet.EmailRulesRow = ds.EmailRules.Rows(0)
 
             ' This opens the log form when none is open yet, before any time is checked, so
             ' calling this can show a window even when nothing is due.
@@ -212,8 +212,8 @@ Partial Friend Module AppointmentUtilities
     ''' When no client matches, this returns a row from NewClientRow holding column defaults, and
     ''' the row is not added to the table. Nothing comes back only when the open or Fill throws.
     ''' </summary>
-    Public Function GetClient(ByVal iClientId As Integer) As SolvaRexDataSet.CertificateRow
-        Dim returnr As SolvaRexDataSet.CertificateRow = Nothing
+    Public Function GetClient(ByVal iClientId As Integer) As SolvaRexDataSet.ClientRow
+        Dim returnr As SolvaRexDataSet.ClientRow = Nothing
         Try
             If AppState.SecondaryConnection.State <> ConnectionState.Open Then AppState.SecondaryConnection.Open()
             Dim ds As SolvaRexDataSet = New SolvaRexDataSet
@@ -234,14 +234,14 @@ Partial Friend Module AppointmentUtilities
         Dim returnv As String = ""
         Dim ds As SolvaRexDataSet
         Dim da As OleDb.OleDbDataAdapter
-        Dim client As SolvaRexDataSet.CertificateRow()
+        Dim client As SolvaRexDataSet.ClientRow()
         Try
             If AppState.SecondaryConnection.State <> ConnectionState.Open Then AppState.SecondaryConnection.Open()
             ds = New SolvaRexDataSet
             da = New OleDb.OleDbDataAdapter("SELECT * FROM Client WHERE Client_ID = " & iClientId, AppState.SecondaryConnection)
             da.Fill(ds, "Client")
             If ds.Client.Rows.Count > 0 Then
-                client = CType(ds.Client.Select, SolvaRexDataSet.CertificateRow())
+                client = CType(ds.Client.Select, SolvaRexDataSet.ClientRow())
                 If client.Length = 0 Then Return returnv
                 ' Null optional fields are set to "" so the concatenation below can use them.
                 ' These changes stay in this local dataset and are never written back.
@@ -267,7 +267,7 @@ Partial Friend Module AppointmentUtilities
         Dim returnv As String = ""
         Dim ds As SolvaRexDataSet
         Dim da As OleDb.OleDbDataAdapter
-        Dim client As SolvaRexDataSet.CertificateRow()
+        Dim client As SolvaRexDataSet.ClientRow()
         Try
             If AppState.SecondaryConnection.State <> ConnectionState.Open Then AppState.SecondaryConnection.Open()
             ds = New SolvaRexDataSet
@@ -275,7 +275,7 @@ Partial Friend Module AppointmentUtilities
             da.Fill(ds, "Client")
             If ds.Client.Rows.Count > 0 Then
 
-                client = CType(ds.Client.Select, SolvaRexDataSet.CertificateRow())
+                client = CType(ds.Client.Select, SolvaRexDataSet.ClientRow())
                 If client.Length = 0 Then Return returnv
                 If client(0).IsPhone1Null Then client(0).Phone1 = ""
                 If client(0).IsArea1Null Then client(0).Area1 = ""
@@ -292,7 +292,7 @@ Partial Friend Module AppointmentUtilities
         End Try
         Return returnv
     End Function
-    Public Function LoadVendors() As SolvaRexDataSet.CertificateTable12
+    Public Function LoadVendors() As SolvaRexDataSet.VendorDataTable
         Dim ds As New SolvaRexDataSet
         Try
             If AppState.SecondaryConnection.State <> ConnectionState.Open Then AppState.SecondaryConnection.Open()
@@ -309,7 +309,7 @@ Partial Friend Module AppointmentUtilities
         ' from no vendors.
         Return ds.Vendor
     End Function
-    Public Function LoadVendorsAlt() As SolvaRexDataSet.CertificateTable12
+    Public Function LoadVendorsAlt() As SolvaRexDataSet.VendorDataTable
         Dim VendorsDs As New SolvaRexDataSet
         Try
             If AppState.SecondaryConnection.State <> ConnectionState.Open Then AppState.SecondaryConnection.Open()
@@ -383,7 +383,7 @@ Partial Friend Module AppointmentUtilities
             da.SelectCommand.Parameters.AddWithValue("@Retail_ID", If(Retail_ID, ""))
             da.Fill(ds, "Retail")
             If ds.Retail.Rows.Count > 0 Then
-                Dim rw As SolvaRexDataSet.CertRow
+                Dim rw As SolvaRexDataSet.RetailRow
                 ' True means no rows matched or every row's Retail_ID equals index. The first
                 ' mismatch sets False but the loop keeps going, and an error keeps whatever value
                 ' was reached.
@@ -412,7 +412,7 @@ Partial Friend Module AppointmentUtilities
             da = New OleDb.OleDbDataAdapter(sqlstr, AppState.SecondaryConnection)
             da.Fill(ds, "Service")
             ' If several rows matched, the last one would set the result.
-            For Each Row As SolvaRexDataSet.CertificateRow2 In ds.Service.Rows
+            For Each Row As SolvaRexDataSet.ServiceRow In ds.Service.Rows
                 If Row.SurchargePct > 0 Then
                     returnv = (SurChargeAmount * Convert.ToDouble(Row.SurchargePct) / 100)
                 Else
@@ -484,8 +484,8 @@ Partial Friend Module AppointmentUtilities
     ''' rows as modified. A failed lookup writes 0 because GetServiceDuration returns 0 on error.
     ''' </summary>
     Public Sub AssignServiceDurations(ByRef ds As SolvaRexDataSet)
-        Dim svc As SolvaRexDataSet.CertificateRow2
-        Dim services As SolvaRexDataSet.CertificateRow2() = CType(ds.Service.Select(ResourceStrings.aced(422234)), SolvaRexDataSet.CertificateRow2())
+        Dim svc As SolvaRexDataSet.ServiceRow
+        Dim services As SolvaRexDataSet.ServiceRow() = CType(ds.Service.Select(ResourceStrings.aced(422234)), SolvaRexDataSet.ServiceRow())
         For Each svc In services
             svc.duration = GetServiceDuration(svc.Service_ID)
         Next
@@ -516,7 +516,7 @@ Partial Friend Module AppointmentUtilities
             da = New OleDb.OleDbDataAdapter(ResourceStrings.aced(422438) & iServiceId, AppState.SecondaryConnection)
             da.Fill(ds, ResourceStrings.aced(17904))
             If ds.Service.Rows.Count > 0 Then
-                Dim services As SolvaRexDataSet.CertificateRow2() = CType(ds.Service.Select, SolvaRexDataSet.CertificateRow2())
+                Dim services As SolvaRexDataSet.ServiceRow() = CType(ds.Service.Select, SolvaRexDataSet.ServiceRow())
                 If services.Length = 0 Then Return returnv
                 If services.Length > 0 Then returnv = services(0).Description
                 ' A part id of 0 means no part, and the part text is appended only when that part
@@ -524,7 +524,7 @@ Partial Friend Module AppointmentUtilities
                 If iPartId <> 0 Then
                     da = New OleDb.OleDbDataAdapter(ResourceStrings.aced(422520) & iPartId, AppState.SecondaryConnection)
                     da.Fill(ds, ResourceStrings.aced(422618))
-                    Dim parts As SolvaRexDataSet.EntryRow3() = CType(ds.PackagePart.Select, SolvaRexDataSet.EntryRow3())
+                    Dim parts As SolvaRexDataSet.PackagePartRow() = CType(ds.PackagePart.Select, SolvaRexDataSet.PackagePartRow())
                     If parts.Length > 0 Then returnv = returnv & ResourceStrings.aced(16418) & parts(0).Item(ResourceStrings.aced(422644))
                 End If
             End If
@@ -548,7 +548,7 @@ Partial Friend Module AppointmentUtilities
         ' below throws, because this method has no Try.
         If iTxnId = 0 Then _cachedData = DatabaseHelper.FillPbDataSet(ResourceStrings.aced(422670), ResourceStrings.aced(190528))
         Dim returnv As Boolean = False
-        Dim txns As SolvaRexDataSet.CertificateRow23() = CType(_cachedData.Transactions.Select(ResourceStrings.aced(141000) & iTxnId), SolvaRexDataSet.CertificateRow23())
+        Dim txns As SolvaRexDataSet.TransactionsRow() = CType(_cachedData.Transactions.Select(ResourceStrings.aced(141000) & iTxnId), SolvaRexDataSet.TransactionsRow())
         returnv = txns.Length = 0
         Return returnv
     End Function

@@ -67,7 +67,7 @@ Namespace Utilities
             Return If(value, "").Replace(delimiter, delimiter & delimiter)
         End Function
 
-        Private Function ShouldSendReminder(myEmp As SolvaRexDataSet.CommissionRow) As Boolean
+        Private Function ShouldSendReminder(myEmp As SolvaRexDataSet.EmployeeRow) As Boolean
             Dim bRead As Boolean = False
             bRead = Not myEmp.IsEmailNull
             If AppState.IsQueued Then
@@ -79,7 +79,7 @@ Namespace Utilities
         Public Function SendAppointmentEmails(bMonth As Date, eMonth As Date) As Integer
             Dim emailadapt As OleDbDataAdapter
             Dim emp3 As SolvaRexDataSet
-            Dim Email1 As SolvaRexDataSet.CommissionRow
+            Dim Email1 As SolvaRexDataSet.EmployeeRow
             Dim empAdapt As OleDbDataAdapter
             Dim objemail As AppointmentMailer
             Dim sMsg = ""
@@ -92,14 +92,14 @@ Namespace Utilities
             emailadapt = New OleDbDataAdapter(ResourceStrings.aced(423514), AppState.SecondaryConnection)
             emailadapt.Fill(lp, ResourceStrings.aced(281880))
 
-            Dim sr As SolvaRexDataSet.CertificateRow7
+            Dim sr As SolvaRexDataSet.ApptEmailRow
             Dim startdate As String
             Dim mydate As Date
 
             If lp.EmailSettings.Rows.Count = 0 Then
                 Return 0
             Else
-                AppState.RowSet = CType(lp.EmailSettings.Rows(0), SolvaRexDataSet.CertificateRow6)
+                AppState.RowSet = CType(lp.EmailSettings.Rows(0), SolvaRexDataSet.EmailSettingsRow)
 
                 empAdapt = New OleDbDataAdapter(ResourceStrings.aced(423604), AppState.SecondaryConnection)
                 empAdapt.Fill(lp, ResourceStrings.aced(17884))
@@ -147,7 +147,7 @@ Namespace Utilities
             Dim startdate As String
             Dim emailadapt As OleDbDataAdapter
             Dim emp3 As SolvaRexDataSet
-            Dim Email1 As SolvaRexDataSet.CommissionRow
+            Dim Email1 As SolvaRexDataSet.EmployeeRow
             Dim empAdapt As OleDbDataAdapter
             Dim SendM As AppointmentMailer
             Dim sMsg = ""
@@ -160,13 +160,13 @@ Namespace Utilities
             emailadapt = New OleDbDataAdapter(ResourceStrings.aced(423514), AppState.SecondaryConnection)
             emailadapt.Fill(lp, ResourceStrings.aced(281880))
 
-            Dim sr As SolvaRexDataSet.CertificateRow7
+            Dim sr As SolvaRexDataSet.ApptEmailRow
             Dim mydate As Date
 
             If lp.EmailSettings.Rows.Count = 0 Then
                 Return 0
             Else
-                AppState.RowSet = CType(lp.EmailSettings.Rows(0), SolvaRexDataSet.CertificateRow6)
+                AppState.RowSet = CType(lp.EmailSettings.Rows(0), SolvaRexDataSet.EmailSettingsRow)
 
                 empAdapt = New OleDbDataAdapter(ResourceStrings.aced(423604), AppState.SecondaryConnection)
                 empAdapt.Fill(lp, ResourceStrings.aced(17884))
@@ -218,7 +218,7 @@ Namespace Utilities
             Dim sg As Integer
             Dim mymultipleSelect As New SolvaRexDataSet
             Dim Temp3 As String
-            Dim CurrentUpdate As SolvaRexDataSet.CertificateRow2 = Nothing
+            Dim CurrentUpdate As SolvaRexDataSet.ServiceRow = Nothing
             Dim MultipleReturn As New SolvaRexDataSet
 
             Temp3 = ""
@@ -232,7 +232,7 @@ Namespace Utilities
 
             sg = 0
 
-            For Each rt As SolvaRexDataSet.CertificateRow2 In mymultipleSelect.Service.Rows
+            For Each rt As SolvaRexDataSet.ServiceRow In mymultipleSelect.Service.Rows
 
                 If (sg <> rt.Color) Then
 
@@ -273,9 +273,9 @@ Namespace Utilities
         End Function
 
         Public Sub SelectGroupServices(services As SolvaRexDataSet)
-            Dim serviceRow As SolvaRexDataSet.CertificateRow2
-            Dim matches As SolvaRexDataSet.CertificateRow2()
-            Dim groupItem As SolvaRexDataSet.ItemRow
+            Dim serviceRow As SolvaRexDataSet.ServiceRow
+            Dim matches As SolvaRexDataSet.ServiceRow()
+            Dim groupItem As SolvaRexDataSet.ServiceGroupItemRow
             Dim selectSql As String
             Dim groupDs As SolvaRexDataSet
 
@@ -287,7 +287,7 @@ Namespace Utilities
                         selectSql = ResourceStrings.aced(424564) & -serviceRow.Service_ID & ResourceStrings.aced(424718)
                         groupDs = DatabaseHelper.FillPbDataSet(selectSql, ResourceStrings.aced(424682))
                         For Each groupItem In groupDs.ServiceGroupItem.Rows
-                            matches = CType(services.Service.Select(ResourceStrings.aced(162624) & groupItem.Service_ID), SolvaRexDataSet.CertificateRow2())
+                            matches = CType(services.Service.Select(ResourceStrings.aced(162624) & groupItem.Service_ID), SolvaRexDataSet.ServiceRow())
                             If matches.Length > 0 Then
                                 matches(0).Selected = True
                             End If
@@ -298,11 +298,11 @@ Namespace Utilities
         End Sub
 
         Public Function GetPricingLevel(empId As Integer) As Integer
-            Dim empRow As SolvaRexDataSet.CommissionRow
+            Dim empRow As SolvaRexDataSet.EmployeeRow
             Dim level As Integer = 0
             Dim empDs As SolvaRexDataSet = DatabaseHelper.FillPbDataSet(ResourceStrings.aced(424758) & empId, ResourceStrings.aced(17884))
             If empDs.Employee.Rows.Count > 0 Then
-                empRow = CType(empDs.Employee.Rows(0), SolvaRexDataSet.CommissionRow)
+                empRow = CType(empDs.Employee.Rows(0), SolvaRexDataSet.EmployeeRow)
                 If Not empRow.IsPricingLevelNull Then
                     level = empRow.PricingLevel
                 End If
@@ -311,11 +311,11 @@ Namespace Utilities
         End Function
 
         Public Function GetBoothRental(empId As Integer) As Double
-            Dim empRow As SolvaRexDataSet.CommissionRow
+            Dim empRow As SolvaRexDataSet.EmployeeRow
             Dim rental As Double = 0
             Dim empDs As SolvaRexDataSet = DatabaseHelper.FillPbDataSet(ResourceStrings.aced(424860) & empId, ResourceStrings.aced(17884))
             If empDs.Employee.Rows.Count > 0 Then
-                empRow = CType(empDs.Employee.Rows(0), SolvaRexDataSet.CommissionRow)
+                empRow = CType(empDs.Employee.Rows(0), SolvaRexDataSet.EmployeeRow)
                 If Not empRow.IsBoothRentalNull Then
                     rental = CDbl(empRow.BoothRental)
                 End If
@@ -325,7 +325,7 @@ Namespace Utilities
 
         Public Function ClearZeroServicePrices(empId As Integer) As SolvaRexDataSet
             Dim priceDs As New SolvaRexDataSet
-            Dim priceRow As SolvaRexDataSet.AnyContentRow2
+            Dim priceRow As SolvaRexDataSet.EmpServicePriceLevelRow
             Dim level As Integer = GetPricingLevel(empId)
 
             If level = 0 Then
@@ -446,7 +446,7 @@ Namespace Utilities
             saveDialog.Filter = ResourceStrings.aced(426176)
             saveDialog.DefaultExt = ResourceStrings.aced(396486)
             Dim fileName As String
-            Dim client As SolvaRexDataSet.CertificateRow
+            Dim client As SolvaRexDataSet.ClientRow
             Dim writer As TextLogWriter
             Dim line As String
             Dim clientDs As SolvaRexDataSet
@@ -501,7 +501,7 @@ Namespace Utilities
         End Sub
 
         Public Sub ExportClientsToAppFolder()
-            Dim client As SolvaRexDataSet.CertificateRow
+            Dim client As SolvaRexDataSet.ClientRow
             Dim filePath As String
             Dim writer As TextLogWriter
             Dim line As String

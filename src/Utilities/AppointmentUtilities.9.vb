@@ -29,7 +29,7 @@ Partial Friend Module AppointmentUtilities
         Dim clx As String = ""
         wExpts.WriteLine("Client-first,Client-Last, Address,City, State,Zip,Area1,Phone1,Area2,Phone2,Area3,Phone3,DOB,Email,Notes", False)
         '------------------------------------------------------------------------------------------------
-        For Each ROW As SolvaRexDataSet.CertificateRow In tc.Client.Rows
+        For Each ROW As SolvaRexDataSet.ClientRow In tc.Client.Rows
 
             clx = CsvQuote(ROW.Fname) & "," & _
                 CsvQuote(ROW.Lname) & "," & _
@@ -65,7 +65,7 @@ Partial Friend Module AppointmentUtilities
     Public Sub ExportServices(Optional doOpen As Boolean = True)
 
         Dim ts As String = ""
-        Dim ws As SolvaRexDataSet.CertificateRow2
+        Dim ws As SolvaRexDataSet.ServiceRow
         Dim vopen As AppointmentMailer
 
         Dim ServiceX As SolvaRexDataSet = DatabaseHelper.FillPbDataSet(ResourceStrings.GetString(427146), "Service")
@@ -102,7 +102,7 @@ Partial Friend Module AppointmentUtilities
     Public Sub ExportEmployeeNames(Optional doOpen As Boolean = True)
 
         Dim ts As String = ""
-        Dim ws As SolvaRexDataSet.CommissionRow
+        Dim ws As SolvaRexDataSet.EmployeeRow
         Dim vopen As AppointmentMailer
 
         Dim EmpX As SolvaRexDataSet = DatabaseHelper.FillPbDataSet(ResourceStrings.GetString(427322), "Employee")
@@ -377,13 +377,13 @@ Partial Friend Module AppointmentUtilities
         Dim tns As SolvaRexDataSet
         Dim ss As String = ResourceStrings.GetString(428520) & CStr(tkid)
         Dim line As SolvaRexDataSet.TransactionLineRow
-        Dim newTxn As SolvaRexDataSet.CertRow3
+        Dim newTxn As SolvaRexDataSet.TxnRow
         Dim SelAdpt As New OleDbDataAdapter(ss, AppState.SecondaryConnection)
         CurrentCount = 0
         tns = New SolvaRexDataSet
         SelAdpt.Fill(tns, ResourceStrings.GetString(428584))
 
-        For Each chg As SolvaRexDataSet.CertChangeRow In tns.Tokens.Rows
+        For Each chg As SolvaRexDataSet.TokensRow In tns.Tokens.Rows
             newTxn = target.Txn.NewTxnRow()
             newTxn.Amount = chg.Amount
             newTxn.Client_ID = chg.Client_ID
@@ -403,7 +403,7 @@ Partial Friend Module AppointmentUtilities
         SelAdpt.Fill(tns, ResourceStrings.GetString(177790))
 
         dd = 0
-        For Each rlln As SolvaRexDataSet.CertificateRow21 In tns.TknLine.Rows
+        For Each rlln As SolvaRexDataSet.TknLineRow In tns.TknLine.Rows
             line = target.TxnLine.NewTxnLineRow()
             With line
                 If Not rlln.IsAmountNull() Then .Amount = rlln.Amount

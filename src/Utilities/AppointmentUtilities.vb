@@ -41,7 +41,7 @@ Partial Module AppointmentUtilities
         Dim patientds As New SolvaRexDataSet
         daidacd1.Fill(patientds, ResourceStrings.GetString(115046))
         If patientds.PrePaySales.Rows.Count > 0 Then
-            Dim ddatr As SolvaRexDataSet.CertificateRow17 = patientds.PrePaySales.Rows(0)
+            Dim ddatr As SolvaRexDataSet.PrePaySalesRow = patientds.PrePaySales.Rows(0)
             dda5pp = ddatr.Description
 
         End If
@@ -63,7 +63,7 @@ Partial Module AppointmentUtilities
             drca.Fill(patientds, ResourceStrings.GetString(115046))
         End If
         If patientds.PrePaySales.Rows.Count > 0 Then
-            Dim ddatr As SolvaRexDataSet.CertificateRow17 = patientds.PrePaySales.Rows(0)
+            Dim ddatr As SolvaRexDataSet.PrePaySalesRow = patientds.PrePaySales.Rows(0)
             ddatr.ExpDate = agExpDate
             UpdateExpiry = IIf(drca.Update(patientds, ResourceStrings.GetString(115046)) = 0, False, True)
         End If
@@ -92,7 +92,7 @@ Partial Module AppointmentUtilities
 
         If patientds.PrePaySales.Rows.Count > 0 Then
 
-            Dim ddatr As SolvaRexDataSet.CertificateRow17 = patientds.PrePaySales.Rows(0)
+            Dim ddatr As SolvaRexDataSet.PrePaySalesRow = patientds.PrePaySales.Rows(0)
             ddatr.UnitPrice = ((ChangeExisting * ddatr.UnitPrice) + (agqty * agprice)) / (ChangeExisting + agqty)
             ddatr.ExpDate = agexpired
             UpdatePrePaySale = IIf(drca.Update(patientds, ResourceStrings.GetString(115046)) = 0, False, True)
@@ -104,7 +104,7 @@ Partial Module AppointmentUtilities
     '12-23-10 added to manage PrePayTransactions that have no linking Gift
     'also used to add a prepay without a sale to the patient
     '8-6-11 added field to detect existing updates
-    Function SaveTransactions(htia() As SolvaRexDataSet.EntryRow4, existing As Boolean) As Boolean
+    Function SaveTransactions(htia() As SolvaRexDataSet.PrePayTransactionsRow, existing As Boolean) As Boolean
         SaveTransactions = False
         Try
             Dim sqlfetch As String = ResourceStrings.GetString(403382)
@@ -115,7 +115,7 @@ Partial Module AppointmentUtilities
             Dim Ds5 As New SolvaRexDataSet
             DrAGC1.Fill(Ds5, ResourceStrings.GetString(80972))
 
-            For Each htib As SolvaRexDataSet.EntryRow4 In htia
+            For Each htib As SolvaRexDataSet.PrePayTransactionsRow In htia
                 htib.TxnDate = Now
                 If existing Then
                     htib.Description = ResourceStrings.GetString(168288)
@@ -137,10 +137,10 @@ Partial Module AppointmentUtilities
     End Function
 
     '03-14-15 added to manage user assorts
-    Function ProcessPrePaySales(htia() As SolvaRexDataSet.CertificateRow17) As Boolean
+    Function ProcessPrePaySales(htia() As SolvaRexDataSet.PrePaySalesRow) As Boolean
         ProcessPrePaySales = False
-        Dim dducd1 As SolvaRexDataSet.CertificateRow17
-        Dim dducd3 As SolvaRexDataSet.EntryRow4, dducd4 As SolvaRexDataSet.EntryRow4
+        Dim dducd1 As SolvaRexDataSet.PrePaySalesRow
+        Dim dducd3 As SolvaRexDataSet.PrePayTransactionsRow, dducd4 As SolvaRexDataSet.PrePayTransactionsRow
 
         Try
             Dim sqlfetch As String = ResourceStrings.GetString(403488)
@@ -151,9 +151,9 @@ Partial Module AppointmentUtilities
 
             DrAGC1.Fill(Ds5, ResourceStrings.GetString(115046))
 
-            For Each htib As SolvaRexDataSet.CertificateRow17 In htia
+            For Each htib As SolvaRexDataSet.PrePaySalesRow In htia
                 If htib.Renewal Then
-                    Dim clid(0) As SolvaRexDataSet.EntryRow4
+                    Dim clid(0) As SolvaRexDataSet.PrePayTransactionsRow
                     dducd3 = Ds5.PrePayTransactions.NewPrePayTransactionsRow
                     dducd3.Client_ID = htib.Client_ID
                     dducd3.TxnID = htib.TxnID
@@ -187,7 +187,7 @@ Partial Module AppointmentUtilities
             daaiicd1 = New OleDbCommandBuilder(DrAGC1)
             DrAGC1.Fill(Ds5, ResourceStrings.GetString(403684))
 
-            For Each htib As SolvaRexDataSet.CertificateRow17 In Ds5.PrePaySales.Rows
+            For Each htib As SolvaRexDataSet.PrePaySalesRow In Ds5.PrePaySales.Rows
                 dducd4 = Ds5.PrePayTransactions.NewPrePayTransactionsRow
                 dducd4.Client_ID = htib.Client_ID
                 dducd4.TxnID = htib.TxnID
@@ -205,7 +205,7 @@ Partial Module AppointmentUtilities
     End Function
 
     '03-18-15 added for deleting tx
-    Function MergeTransactions(htia() As SolvaRexDataSet.EntryRow4) As Boolean
+    Function MergeTransactions(htia() As SolvaRexDataSet.PrePayTransactionsRow) As Boolean
         MergeTransactions = False
         Try
             Dim sqlfetch As String = ResourceStrings.GetString(403382)
@@ -249,13 +249,13 @@ Partial Module AppointmentUtilities
     End Function
 
 
-    Sub SyncClientName(epti As SolvaRexDataSet.CertificateRow)
+    Sub SyncClientName(epti As SolvaRexDataSet.ClientRow)
 
         If Not ResourceStrings.GetFlag(2432) Then Return
         If epti.IsLnameNull() Then epti.Lname = ""
         If epti.IsFnameNull() Then epti.Fname = ""
         epti.FullName = epti.Fname.Trim + ResourceStrings.GetString(23544) + epti.Lname.Trim
-        Dim SaveCId As SolvaRexDataSet.CertificateRow = AppState.LocalCache.Client.NewClientRow
+        Dim SaveCId As SolvaRexDataSet.ClientRow = AppState.LocalCache.Client.NewClientRow
         SaveCId.Client_ID = epti.Client_ID
         SaveCId.FullName = epti.FullName
         SaveCId.Fname = epti.Fname
@@ -279,7 +279,7 @@ Partial Module AppointmentUtilities
             DravZ = New OleDbDataAdapter(sqlfetch, AppState.SecondaryConnection)
             AppState.LocalCache.Client.Clear()
             DravZ.Fill(AppState.LocalCache, ResourceStrings.GetString(782))
-            For Each fctisey As SolvaRexDataSet.CertificateRow In AppState.LocalCache.Client.Rows
+            For Each fctisey As SolvaRexDataSet.ClientRow In AppState.LocalCache.Client.Rows
                 If fctisey.IsLnameNull() Then fctisey.Lname = ""
                 If fctisey.IsFnameNull() Then fctisey.Fname = ""
                 If lfnf Then
@@ -615,12 +615,12 @@ Partial Module AppointmentUtilities
     '11-19-13
     Sub NotifyAppointments(clid As Integer, cldate As Date)
         If ResourceStrings.GetFlag(2456) Then
-            Dim eapstalf As SolvaRexDataSet.SchemaRow()
+            Dim eapstalf As SolvaRexDataSet.ApptRow()
 
 
             eapstalf = DatabaseHelper.FillPbDataSet(ResourceStrings.GetString(406566) + CStr(clid) + ResourceStrings.GetString(174840) + CStr(cldate) + ResourceStrings.GetString(26326), ResourceStrings.GetString(177178)).Appt.Select()
 
-            For Each ea1 As SolvaRexDataSet.SchemaRow In eapstalf
+            For Each ea1 As SolvaRexDataSet.ApptRow In eapstalf
                 LogAppointmentNotice(ea1.uid)
 
 
@@ -644,11 +644,11 @@ Partial Module AppointmentUtilities
 
     Sub NotifyAppointmentsById(clid As Integer)
         If ResourceStrings.GetFlag(2464) Then
-            Dim apstalf As SolvaRexDataSet.SchemaRow()
+            Dim apstalf As SolvaRexDataSet.ApptRow()
 
             apstalf = DatabaseHelper.FillPbDataSet(ResourceStrings.GetString(407046) + CStr(clid) + ResourceStrings.GetString(407108) + CStr(clid), ResourceStrings.GetString(177178)).Appt.Select()
 
-            For Each ea1 As SolvaRexDataSet.SchemaRow In apstalf
+            For Each ea1 As SolvaRexDataSet.ApptRow In apstalf
                 LogAppointmentNotice(ea1.uid)
 
 

@@ -25,7 +25,7 @@ Public Class Exporter
             ' mfgAdapter fills SolvaRex2.Retail only with the distinct MFG values. They are
             ' copied into the combo list, and the table is then cleared so no retail data stays in
             ' SolvaRex2.
-            For Each item As SolvaRexDataSet.CertRow In SolvaRex2.Retail.Rows
+            For Each item As SolvaRexDataSet.RetailRow In SolvaRex2.Retail.Rows
                 MFGComboBox.Items.Add(item.MFG)
             Next
             SolvaRex2.Retail.Clear()
@@ -39,7 +39,7 @@ Public Class Exporter
             ' Fills the display-only RetailCategory on each row. A category id of 0 means no
             ' category. If the id has no matching category row, the value is left as it was.
             ' Appending "" turns a DBNull name into an empty string.
-            For Each item As SolvaRexDataSet.CertRow In Me.SolvaRex1.Retail.Rows
+            For Each item As SolvaRexDataSet.RetailRow In Me.SolvaRex1.Retail.Rows
                 If item.RetailCategory_UID <> 0 Then
                     Dim categoryRows() As DataRow = SolvaRex2.RetailCategory.Select("RetailCategory_UID = " & item.RetailCategory_UID)
                     If categoryRows.Length > 0 Then
@@ -284,7 +284,7 @@ Public Class Exporter
                 Dim lineBuilder As New OleDbCommandBuilder(lineAdapter)
                 lineAdapter.Fill(lineData)
                 For Each item As AppointmentUtilities.Tally In backbarForm._selectedItems
-                    Dim line As SolvaRexDataSet.CertificateRow18 = lineData.BackBarTxnLine.NewBackBarTxnLineRow()
+                    Dim line As SolvaRexDataSet.BackBarTxnLineRow = lineData.BackBarTxnLine.NewBackBarTxnLineRow()
                     line.TxnDate = Now
                     line.Emp_ID = empId
                     line.TxnID = 0
@@ -366,7 +366,7 @@ Public Class Exporter
         ' Single quotes are doubled for the DataTable filter. LIKE with a trailing % is a prefix
         ' match, so "AB" finds "AB100" and "ABC". Sorting by Part_Number makes the first match the
         ' lowest number.
-        Dim aList() As SolvaRexDataSet.CertRow = SolvaRex1.Retail.Select("Part_Number LIKE '" & EscapeLikeText(SNSearch.Text.Replace("'", "''")) & "%'", "Part_Number")
+        Dim aList() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Part_Number LIKE '" & EscapeLikeText(SNSearch.Text.Replace("'", "''")) & "%'", "Part_Number")
         If aList.Length > 0 Then
             ' The grid is sorted on the same column so the found row sits next to its neighbours
             ' in the list.
@@ -385,7 +385,7 @@ Public Class Exporter
 
     Private Sub DescSearch_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DescSearch.TextChanged
         If DescSearch.Text.Trim.Length = 0 Then Exit Sub
-        Dim aList() As SolvaRexDataSet.CertRow = SolvaRex1.Retail.Select("Description LIKE '" & EscapeLikeText(DescSearch.Text.ToUpper.Replace("'", "''")) & "%'", "Description")
+        Dim aList() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Description LIKE '" & EscapeLikeText(DescSearch.Text.ToUpper.Replace("'", "''")) & "%'", "Description")
         If aList.Length > 0 Then
             If Not RetailDataGridView.SortedColumn Is DataGridViewTextBoxColumn3 Then
                 RetailDataGridView.Sort(DataGridViewTextBoxColumn3, System.ComponentModel.ListSortDirection.Ascending)
@@ -404,7 +404,7 @@ Public Class Exporter
 
     Private Sub VendSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendSearch.TextChanged
         If VendSearch.Text.Trim.Length = 0 Then Exit Sub
-        Dim aList() As SolvaRexDataSet.CertRow = SolvaRex1.Retail.Select("Vendor LIKE '" & EscapeLikeText(VendSearch.Text.ToUpper.Replace("'", "''")) & "%'", "Vendor")
+        Dim aList() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Vendor LIKE '" & EscapeLikeText(VendSearch.Text.ToUpper.Replace("'", "''")) & "%'", "Vendor")
         If aList.Length > 0 Then
             If Not RetailDataGridView.SortedColumn Is Vendor Then
                 RetailDataGridView.Sort(Vendor, System.ComponentModel.ListSortDirection.Ascending)

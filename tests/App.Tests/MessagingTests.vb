@@ -115,7 +115,7 @@ Public Class MessagingTests
             Dim port As Integer
             Dim server = MailServer(port)
             Dim settings = New SolvaRex.SolvaRexDataSet().EmailSettings
-            Dim row = CType(settings.NewRow(), SolvaRex.SolvaRexDataSet.CertificateRow6)
+            Dim row = CType(settings.NewRow(), SolvaRex.SolvaRexDataSet.EmailSettingsRow)
             row.Email = "shop@example.test" : row.smtp = "127.0.0.1" : row.port = CStr(port)
             settings.Rows.Add(row)
             Session.AppState.RowSet = row
@@ -243,7 +243,7 @@ Public Class MessagingTests
     Public Sub AReportReplyThatFailsIsNotSentAgainAsPlainEmail()
         Using db As New TestDatabase()
             Dim settings = New SolvaRex.SolvaRexDataSet().EmailSettings
-            Dim row = CType(settings.NewRow(), SolvaRex.SolvaRexDataSet.CertificateRow6)
+            Dim row = CType(settings.NewRow(), SolvaRex.SolvaRexDataSet.EmailSettingsRow)
             row.Email = "shop@example.test" : row.smtp = "127.0.0.1" : row.port = "1"
             settings.Rows.Add(row)
             Session.AppState.RowSet = row

@@ -48,7 +48,7 @@ Public Class BarcodePrintForm
         SolvaRex1.Clear()
         Dim Total As Integer = 0
 
-        For Each Row As Global.SolvaRex.SolvaRexDataSet.CertRow In Barcode1.Retail.Rows
+        For Each Row As Global.SolvaRex.SolvaRexDataSet.RetailRow In Barcode1.Retail.Rows
 
             If Row.IsToPrintNull = False Then
 
@@ -56,7 +56,7 @@ Public Class BarcodePrintForm
                 ' gives none.
                 For i = 0 To Row.ToPrint - 1
 
-                    Dim NewRow As Global.SolvaRex.SolvaRexDataSet.CertRow
+                    Dim NewRow As Global.SolvaRex.SolvaRexDataSet.RetailRow
                     NewRow = SolvaRex1.Retail.NewRetailRow()
                     NewRow.Cost = Row.Cost
                     NewRow.Description = Row.Description
@@ -76,7 +76,7 @@ Public Class BarcodePrintForm
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In Barcode1.Retail.Rows
+        For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In Barcode1.Retail.Rows
             ' Text that is not numeric resets the box to 0 so that CInt cannot fail.
             If Not IsNumeric(tbToPrint.Text) Then tbToPrint.Text = "0"
             row.ToPrint = CInt(tbToPrint.Text)
@@ -93,13 +93,13 @@ Public Class BarcodePrintForm
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In Barcode1.Retail.Rows
+        For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In Barcode1.Retail.Rows
             row.ToPrint = 0
         Next
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        For Each row As Global.SolvaRex.SolvaRexDataSet.CertRow In Barcode1.Retail.Rows
+        For Each row As Global.SolvaRex.SolvaRexDataSet.RetailRow In Barcode1.Retail.Rows
             ' A missing stock count is stored as 0 before being copied into ToPrint.
             If row.IsQtyonHandNull Then
                 row.QtyonHand = 0

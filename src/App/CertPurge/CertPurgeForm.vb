@@ -30,8 +30,8 @@ Public Class CertPurgeForm
     End Sub
 
     Private Sub PurgeEm_Click(sender As Object, e As EventArgs) Handles PurgeEm.Click
-        Dim CD As SolvaRexDataSet.CertificateRow
-        Dim TD As SolvaRexDataSet.CertRow3
+        Dim CD As SolvaRexDataSet.ClientRow
+        Dim TD As SolvaRexDataSet.TxnRow
         Cursor = Cursors.WaitCursor
         ' The bar moves one step per listed client, so Value reaches Maximum exactly after the
         ' last one. A Value above Maximum throws ArgumentOutOfRangeException.
@@ -87,7 +87,7 @@ Public Class CertPurgeForm
         Dim PM As New SolvaRexDataSet
         PM.Merge(DatabaseHelper.FillPbDataSet(Selector, "Client"))
         Dim FindDate As Date
-        For Each AC As SolvaRexDataSet.CertificateRow In PM.Client.Rows
+        For Each AC As SolvaRexDataSet.ClientRow In PM.Client.Rows
             FindDate = AppointmentUtilities.GetDrawerDateOrDefault(AC.Client_ID, "06/30/2018")
             DatabaseHelper.TryExecuteCommand("Update Visit SET Visit_Selector = '" & Format(FindDate, "MM/dd/yyyy") & "' WHERE ClientVisit_ClientID = " & AC.Client_ID)
         Next
@@ -106,7 +106,7 @@ Public Class CertPurgeForm
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim cnt As Integer = DatabaseHelper.CountRecords("Txn", "txnDate < '" & Format(DateTimePicker1.Value, "MM/dd/yyyy") & "'")
         If MsgBox("Do you really want to clear " & cnt & " TXNs prior to " & Format(DateTimePicker1.Value, "MM/dd/yyyy"), MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-            Dim TD As SolvaRexDataSet.CertRow3
+            Dim TD As SolvaRexDataSet.TxnRow
             ' The whole form is disabled while the loop runs, so no other button can start work in
             ' the middle of it.
             Enabled = False

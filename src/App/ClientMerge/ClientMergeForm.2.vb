@@ -8,7 +8,7 @@ Namespace App.ClientMerge
 Partial Public Class ClientMergeForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub QueueSmsForClient(ByVal e As SolvaRexDataSet.CertificateRow)
+    Private Sub QueueSmsForClient(ByVal e As SolvaRexDataSet.ClientRow)
         BuildMatchList(e.Client_ID)
         e.SMS = _filterText
         Dim emails() As String = e.SMS.Split(",")
@@ -23,7 +23,7 @@ Partial Public Class ClientMergeForm
         str = "UPDATE Client Set InvClient = False WHERE Client_ID = " & e.Client_ID
         DatabaseHelper.TryExecuteCommand(str)
     End Sub
-    Private Sub QueueSmsForClientWithId(ByVal e As SolvaRexDataSet.CertificateRow, ByVal Keep_ID As Integer)
+    Private Sub QueueSmsForClientWithId(ByVal e As SolvaRexDataSet.ClientRow, ByVal Keep_ID As Integer)
         BuildMatchList(e.Client_ID)
         e.SMS = _filterText
         Dim emails() As String = e.SMS.Split(",")
@@ -77,7 +77,7 @@ Partial Public Class ClientMergeForm
             SolvaRex.Merge(DatabaseHelper.FillPbDataSet("SELECT * FROM Client WHERE Nz(Fname,'') = '' AND Nz(Lname,'') = '' AND Nz(InvClient,True) <> False ORDER BY Client_ID", "Client"))
             Label1.Text = SolvaRex.Client.Rows.Count & " - AAA'S were found"
             SetProgressMaximum(SolvaRex.Client.Rows.Count + 1)
-            Dim tmprow As SolvaRexDataSet.CertificateRow
+            Dim tmprow As SolvaRexDataSet.ClientRow
             For Each tmprow In SolvaRex.Client.Rows
                 FormatFullName(tmprow)
                 tmprow.IsAccount = DatabaseHelper.CountRecords("OnAccount", "Client_ID = " & tmprow.Client_ID) > 0
@@ -95,7 +95,7 @@ Partial Public Class ClientMergeForm
             End If
             If MsgBox("Are you about to delete all Checked Clients. ", vbYesNo) = MsgBoxResult.Yes Then
 
-                Dim tmprow As SolvaRexDataSet.CertificateRow
+                Dim tmprow As SolvaRexDataSet.ClientRow
                 For Each tmprow In SolvaRex.Client.Rows
                     If tmprow.IsCheckedNull() Then
                         tmprow.Checked = False
@@ -119,21 +119,21 @@ Partial Public Class ClientMergeForm
     End Sub
 
     Private Sub SelectAllClients(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectBtn.Click
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         For Each tmprow In SolvaRex.Client.Rows
             tmprow.Checked = True
         Next
     End Sub
 
     Private Sub ClearAllClients(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeselectBtn.Click
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         For Each tmprow In SolvaRex.Client.Rows
             tmprow.Checked = False
         Next
     End Sub
 
     Private Sub SelectAllClientRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         For Each tmprow In SolvaRex.Client.Rows
             tmprow.Checked = True
         Next
@@ -141,7 +141,7 @@ Partial Public Class ClientMergeForm
 
     Private Sub ClearAllClientRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         For Each tmprow In SolvaRex.Client.Rows
             tmprow.Checked = False
         Next
@@ -165,7 +165,7 @@ Partial Public Class ClientMergeForm
     Private Sub LoadMergeByRadioSelection(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMergeRecBtn.Click
         Me.Cursor = Cursors.WaitCursor
         Dim Str As String = ""
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         Dim AppointCount As Integer = 0
         If _pageIndex = 0 Then
             If RadioButton1.Checked Then
@@ -256,7 +256,7 @@ Partial Public Class ClientMergeForm
                 Exit Sub
             Else
                 _pageIndex = 1
-                Dim tmprow As SolvaRexDataSet.CertificateRow
+                Dim tmprow As SolvaRexDataSet.ClientRow
                 Dim tmpTable As New SolvaRexDataSet
                 Dim tmpRows() = SolvaRex.Client.Select("Checked = True")
                 tmpTable.Merge(tmpRows)
@@ -282,7 +282,7 @@ Partial Public Class ClientMergeForm
                 Exit Sub
             End If
             If MsgBox("Are you about to delete the primary client marked unchecked.", vbYesNo) = MsgBoxResult.Yes Then
-                Dim tmprow As SolvaRexDataSet.CertificateRow
+                Dim tmprow As SolvaRexDataSet.ClientRow
                 Dim TmpPAssIDTosend As Integer = CInt(SolvaRex.Client.Select("Checked = True")(0)("Client_ID"))
                 For Each tmprow In SolvaRex.Client.Rows
                     If tmprow.IsCheckedNull() Then
@@ -323,7 +323,7 @@ Partial Public Class ClientMergeForm
         tmpTxnData = DatabaseHelper.FillPbDataSet(str, "Transactions")
         SolvaRex.Transactions.Clear()
         SolvaRex.Merge(tmpTxnData.Transactions)
-        Dim tmprow As SolvaRexDataSet.CertificateRow23
+        Dim tmprow As SolvaRexDataSet.TransactionsRow
         Dim Total As Decimal = 0
         Dim TxnLc As Integer = 0
         Dim count As Integer = 0
@@ -360,7 +360,7 @@ Partial Public Class ClientMergeForm
 
     Private Sub LoadFilteredClients(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Me.Cursor = Cursors.WaitCursor
-        Dim tmpGetEmpty As SolvaRexDataSet.CertificateRow
+        Dim tmpGetEmpty As SolvaRexDataSet.ClientRow
         Dim tmpSqlStr As String = ""
 
         tmpSqlStr = "SELECT * FROM Client WHERE Nz(InvClient,True) <> False AND Nz(Email,'') <> ''"
@@ -395,14 +395,14 @@ Partial Public Class ClientMergeForm
     End Sub
 
     Private Sub MarkAllClientsChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         For Each tmprow In SolvaRex.Client.Rows
             tmprow.Checked = True
         Next
     End Sub
 
     Private Sub MarkAllClientsUnchecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         For Each tmprow In SolvaRex.Client.Rows
             tmprow.Checked = False
         Next
@@ -410,7 +410,7 @@ Partial Public Class ClientMergeForm
 
     Private Sub NotifyCheckedClients(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If MsgBox("Do you want to overright the existing NULL EmpEmail with the client email?", vbYesNo Or MsgBoxStyle.DefaultButton2) = MsgBoxResult.Yes Then
-            Dim tmprow As SolvaRexDataSet.CertificateRow
+            Dim tmprow As SolvaRexDataSet.ClientRow
             For Each tmprow In SolvaRex.Client.Rows
                 If tmprow.Checked Then 'Make sure that the row is checked
                     If cbIncludeAssigned.Checked Then
@@ -439,7 +439,7 @@ Partial Public Class ClientMergeForm
         If cbIncludeAssigned.Checked = False Then
             Exit Sub
         End If
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         For Each tmprow In SolvaRex.Client.Rows
             If tmprow.IsAddressNull() Then
                 tmprow.Address = ""
@@ -458,7 +458,7 @@ Partial Public Class ClientMergeForm
     Private Sub RemoveDuplicateClients(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRemoveDupsBut1.Click
 
         'Looking for duplicate phones
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
 
         Dim TmpClientTable As New SolvaRexDataSet
         TmpClientTable.Client.Clear()
@@ -486,7 +486,7 @@ Partial Public Class ClientMergeForm
 
     Private Sub RefreshLoyaltyCount(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Me.Cursor = Cursors.WaitCursor
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         Dim tmpSQLstr As String = ""
 
         tmpSQLstr = "select * from Client where Client_ID in(" &
@@ -503,19 +503,19 @@ Partial Public Class ClientMergeForm
     End Sub
 
     Private Sub MarkAllLoyaltyChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         For Each tmprow In SolvaRex.Client.Rows
             tmprow.Checked = True
         Next
     End Sub
 
     Private Sub MarkAllLoyaltyUnchecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Dim tmprow As SolvaRexDataSet.CertificateRow
+        Dim tmprow As SolvaRexDataSet.ClientRow
         For Each tmprow In SolvaRex.Client.Rows
             tmprow.Checked = False
         Next
     End Sub
-    Public Function GenerateLoyaltyCode(ByVal e() As SolvaRexDataSet.CertificateRow) As String
+    Public Function GenerateLoyaltyCode(ByVal e() As SolvaRexDataSet.ClientRow) As String
         Dim CurrentAlpha As String
         Dim Count As Integer
         Dim str As String = ""
@@ -531,9 +531,9 @@ Partial Public Class ClientMergeForm
         Me.Cursor = Cursors.WaitCursor
 
 
-        Dim currentClientList() As SolvaRexDataSet.CertificateRow
-        Dim tmpclient As SolvaRexDataSet.CertificateRow
-        Dim matchingClientloyaltyCode() As SolvaRexDataSet.CertificateRow
+        Dim currentClientList() As SolvaRexDataSet.ClientRow
+        Dim tmpclient As SolvaRexDataSet.ClientRow
+        Dim matchingClientloyaltyCode() As SolvaRexDataSet.ClientRow
 
         Dim tmpClientTable As New SolvaRexDataSet
         Dim CurrentuseRLoyality As String = ""
@@ -573,7 +573,7 @@ Partial Public Class ClientMergeForm
     Private Sub SaveLoyaltyAssignments(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' This code will take all of the checked rows and set the Loyalty field
         Me.Cursor = Cursors.WaitCursor
-        For Each Tmpclient As SolvaRexDataSet.CertificateRow In SolvaRex.Client.Rows
+        For Each Tmpclient As SolvaRexDataSet.ClientRow In SolvaRex.Client.Rows
             If Tmpclient.Checked = True Then
                 DatabaseHelper.TryExecuteCommand("UPDATE Client SET Loyalty = '" & Tmpclient.Loyalty.Replace("'", "''") & "' Where Client_ID = " & Tmpclient.Client_ID)
             End If

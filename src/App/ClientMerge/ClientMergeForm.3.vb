@@ -12,7 +12,7 @@ Partial Public Class ClientMergeForm
 
     Private Sub ProcessCheckedRows(ByVal e As Object, ByVal s As EventArgs) Handles cmdDeactivate.Click
         If Not Localization.ResourceStrings.CheckCondition(1116) Then Exit Sub
-        Dim dr As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim dr As Global.SolvaRex.SolvaRexDataSet.ClientRow
         For Each dr In SolvaRex.Client.Rows
             ' Excluded rows are unticked here, so they are skipped even if staff ticked them.
             If dr.IsExcluded() Then dr.checked = False
@@ -32,14 +32,14 @@ Partial Public Class ClientMergeForm
     End Sub
 
     Private Sub CheckAllRows(ByVal e As Object, ByVal s As EventArgs) Handles Button13.Click
-        Dim dr As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim dr As Global.SolvaRex.SolvaRexDataSet.ClientRow
         For Each dr In SolvaRex.Client.Rows
             dr.checked = True
         Next
     End Sub
 
     Private Sub UncheckAllRows(ByVal e As Object, ByVal s As EventArgs) Handles Button12.Click
-        Dim dr As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim dr As Global.SolvaRex.SolvaRexDataSet.ClientRow
         For Each dr In SolvaRex.Client.Rows
             dr.checked = False
         Next
@@ -50,7 +50,7 @@ Partial Public Class ClientMergeForm
         If Localization.ResourceStrings.CheckCondition(1112) Then Exit Sub
         Cursor = Cursors.WaitCursor
 
-        Dim dr As Global.SolvaRex.SolvaRexDataSet.CertificateRow
+        Dim dr As Global.SolvaRex.SolvaRexDataSet.ClientRow
         Dim instr As String = ""
         ' Clearing first keeps the merge below from mixing in rows from an earlier load.
         SolvaRex.Client.Clear()

@@ -15,13 +15,13 @@ Partial Public Class ClientMergeForm
         Next
     End Sub
 
-    Private Sub FormatFullName(ByVal row As Global.SolvaRex.SolvaRexDataSet.CertificateRow)
+    Private Sub FormatFullName(ByVal row As Global.SolvaRex.SolvaRexDataSet.ClientRow)
         row.FullName = Trim(row("Fname").ToString & " " & row("Lname").ToString)
         row("FirstName") = row.FullName
     End Sub
 
     ''' <summary>Queues an e-mail to the client in the program's outgoing e-mail table.</summary>
-    Private Sub QueueClientEmail(ByVal row As Global.SolvaRex.SolvaRexDataSet.CertificateRow)
+    Private Sub QueueClientEmail(ByVal row As Global.SolvaRex.SolvaRexDataSet.ClientRow)
         If Session.AppState.SecondaryConnection.State <> ConnectionState.Open Then Session.AppState.SecondaryConnection.Open()
         Dim cmd As New OleDb.OleDbCommand("INSERT INTO email (Entity_Id, client_email, FirstName, LastName, issent, Entered_Date) VALUES (?, ?, ?, ?, False, Date())", Session.AppState.SecondaryConnection)
         cmd.Parameters.AddWithValue("Entity_Id", row.Client_ID)

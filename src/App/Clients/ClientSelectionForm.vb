@@ -14,12 +14,12 @@ Public Class ClientSelectionForm
     Private Sub ClientSelectionForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.SolvaRex.Merge(DatabaseHelper.FillPbDataSet(ResourceStrings.aced(139494), ResourceStrings.aced(139624)))
         Me.SolvaRex.Merge(DatabaseHelper.FillPbDataSet(ResourceStrings.aced(139642), ResourceStrings.aced(60702)))
-        For Each service As SolvaRexDataSet.CertificateRow2 In Me.SolvaRex.Service.Rows
+        For Each service As SolvaRexDataSet.ServiceRow In Me.SolvaRex.Service.Rows
             Dim listitem As New ListViewItem(service.Description)
             listitem.Tag = service.Service_ID
             Me.LVService.Items.Add(listitem)
         Next
-        For Each service As SolvaRexDataSet.CertRow In Me.SolvaRex.Retail.Rows
+        For Each service As SolvaRexDataSet.RetailRow In Me.SolvaRex.Retail.Rows
             ' Rows with no description, and rows with a blank or all-space description, get no
             ' list entry.
             If service.IsDescriptionNull() Then Continue For
@@ -32,7 +32,7 @@ Public Class ClientSelectionForm
         Me.SolvaRex.ClientType.AddClientTypeRow(0, ResourceStrings.aced(139778))
         Me.SolvaRex.Merge(DatabaseHelper.FillPbDataSet(ResourceStrings.aced(64038), ResourceStrings.aced(64090)))
         Me.SolvaRex.Merge(DatabaseHelper.FillPbDataSet(ResourceStrings.aced(398498), ResourceStrings.aced(27014)))
-        For Each employee As SolvaRexDataSet.CommissionRow In Me.SolvaRex.Employee.Rows
+        For Each employee As SolvaRexDataSet.EmployeeRow In Me.SolvaRex.Employee.Rows
             Dim listitem As New ListViewItem(employee.Name)
             listitem.Tag = employee.Emp_ID
             Me.EmployeeList.Items.Add(listitem)
@@ -146,7 +146,7 @@ Public Class ClientSelectionForm
 
         ' In phone mode, SMS clients get their phone number in the Email column. Otherwise, rows
         ' whose Email lacks the required text are deleted.
-        For Each c As SolvaRexDataSet.CertificateRow In Me.SolvaRex.Client.Rows
+        For Each c As SolvaRexDataSet.ClientRow In Me.SolvaRex.Client.Rows
             If c.IsEmailNull() Then c.Email = ""
             If c.UseSMS Then
                 c.SMS = ResourceStrings.aced(142588)
@@ -167,7 +167,7 @@ Public Class ClientSelectionForm
     ''' </summary>
     Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If Me.ShowEmails Then
-            For Each c As SolvaRexDataSet.CertificateRow In Me.SolvaRex.Client
+            For Each c As SolvaRexDataSet.ClientRow In Me.SolvaRex.Client
                 c.Phone3 = c.Email & ""
             Next
         End If

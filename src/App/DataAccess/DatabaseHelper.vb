@@ -122,7 +122,7 @@ Module DatabaseHelper
 
             da.Fill(ra, "Employee")
 
-            For Each Row As SolvaRexDataSet.CommissionRow In ra.Employee.Rows()
+            For Each Row As SolvaRexDataSet.EmployeeRow In ra.Employee.Rows()
                 EnsureEmployee(Row.Name, Row.EmpCode)
             Next
 

@@ -99,7 +99,7 @@ Partial Public Class EmployeeForm
     ''' </summary>
     Private Function NextEmployeeCode() As String
         Dim code As String = Localization.ResourceStrings.aced(26880)
-        Dim rows() As SolvaRex.SolvaRexDataSet.CommissionRow = SolvaRex1.Employee.Select(Localization.ResourceStrings.aced(27240))
+        Dim rows() As SolvaRex.SolvaRexDataSet.EmployeeRow = SolvaRex1.Employee.Select(Localization.ResourceStrings.aced(27240))
         ' Only the first row returned by the query is used. With no rows, the default code stands.
         If rows.Length > 0 Then
             If IsNumeric(rows(0).EmpCode) Then

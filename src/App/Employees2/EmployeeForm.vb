@@ -14,7 +14,7 @@ Public Class EmployeeForm
 
             ' Tag holds the Emp_ID set on load; a column with no matching row is left unchanged.
             Dim sFilter As String = "Emp_ID = '" & col.Tag & "'"
-            Dim eRows() As Global.SolvaRex.SolvaRexDataSet.CommissionRow = SolvaRex.Employee.Select(sFilter)
+            Dim eRows() As Global.SolvaRex.SolvaRexDataSet.EmployeeRow = SolvaRex.Employee.Select(sFilter)
             If eRows.Length > 0 Then
                 ' DisplayIndex is the dragged position, while Index keeps load order, so only
                 ' DisplayIndex reflects the user's arrangement.
@@ -28,7 +28,7 @@ Public Class EmployeeForm
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
-    Public Sub HandleRowChange(ByVal table As Global.SolvaRex.SolvaRexDataSet.CommissionTable)
+    Public Sub HandleRowChange(ByVal table As Global.SolvaRex.SolvaRexDataSet.EmployeeDataTable)
 
     End Sub
 
@@ -37,7 +37,7 @@ Public Class EmployeeForm
         ' Ordering by DispOrder makes the columns open in the last saved order.
         EmpAdapter.SelectCommand.CommandText = "SELECT Emp_ID, Name, DispOrder, Active,Frequent FROM Employee WHERE Active = True ORDER BY DispOrder;"
         EmpAdapter.Fill(SolvaRex)
-        Dim er As Global.SolvaRex.SolvaRexDataSet.CommissionRow
+        Dim er As Global.SolvaRex.SolvaRexDataSet.EmployeeRow
         Dim i As Integer = 0
         Dim j As Integer = 0
 

@@ -346,8 +346,8 @@ Partial Public Class MainForm
         AppState.SkipIntro = AppState.SkipIntro And Not AppState.EnableSync
         If AppState.IsExpanded = True Then Timer1.Interval = 60000
         PPDataAdapter.Fill(SolvaRex)
-        Dim ppk As Global.SolvaRex.SolvaRexDataSet.CertificateRow8
-        ppk = DirectCast(SolvaRex.PrinterPrefs.Rows(0), Global.SolvaRex.SolvaRexDataSet.CertificateRow8)
+        Dim ppk As Global.SolvaRex.SolvaRexDataSet.PrinterPrefsRow
+        ppk = DirectCast(SolvaRex.PrinterPrefs.Rows(0), Global.SolvaRex.SolvaRexDataSet.PrinterPrefsRow)
         AppointmentUtilities.ApplyPrinterSettings(ppk)
         AppointmentUtilities.LoadSettingsTable()
         ' [try] is set True at the start and never changed, so this block always runs and the Else

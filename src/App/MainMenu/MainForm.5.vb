@@ -13,7 +13,7 @@ Partial Public Class MainForm
 
         ' SysVals must hold at least one row; Rows(0) throws IndexOutOfRangeException on an empty
         ' table, and every read below uses that first row.
-        Dim sysVals As Global.SolvaRex.SolvaRexDataSet.CertificateRow3 = SolvaRex.SysVals.Rows(0)
+        Dim sysVals As Global.SolvaRex.SolvaRexDataSet.SysValsRow = SolvaRex.SysVals.Rows(0)
 
         If SolvaRex.SysVals.Columns.Contains(ResourceStrings.GetString(365688)) Then
             AppState.Timeout = CInt(SolvaRex.SysVals.Rows(0)(ResourceStrings.GetString(377390)))
@@ -718,7 +718,7 @@ Partial Public Class MainForm
             If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' SaveTransactions takes an array, so the single receipt is wrapped in a
                 ' one-element array.
-                Dim db As Global.SolvaRex.SolvaRexDataSet.EntryRow4() = New Global.SolvaRex.SolvaRexDataSet.EntryRow4(0) {}
+                Dim db As Global.SolvaRex.SolvaRexDataSet.PrePayTransactionsRow() = New Global.SolvaRex.SolvaRexDataSet.PrePayTransactionsRow(0) {}
 
                 db(0) = frm._receipt
 

@@ -753,7 +753,7 @@ Partial Public Class MainForm
 
         Dim BBADT As OleDbDataAdapter
         Dim PickedItem As AppointmentUtilities.Tally
-        Dim EditBBRow As SolvaRex.SolvaRexDataSet.CertificateRow18
+        Dim EditBBRow As SolvaRex.SolvaRexDataSet.BackBarTxnLineRow
         Dim BBCB As OleDbCommandBuilder
 
         Dim DS As New SolvaRex.SolvaRexDataSet

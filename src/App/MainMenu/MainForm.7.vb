@@ -319,7 +319,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub ExportEmployeeNames(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportEmployeesToolStripMenuItem.Click
         If Localization.ResourceStrings.acec(2048) Then Return
-        Dim employeeRow As SolvaRex.SolvaRexDataSet.CommissionRow
+        Dim employeeRow As SolvaRex.SolvaRexDataSet.EmployeeRow
         Dim employeeData As New SolvaRex.SolvaRexDataSet
         employeeData = Global.DataAccess.DatabaseHelper.FillPbDataSet(((Localization.ResourceStrings.aced(381288))), ((Localization.ResourceStrings.aced(27014))))
         Dim employeeName As String = ""
@@ -345,7 +345,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub ExportServiceReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportServicesToolStripMenuItem.Click
         If Localization.ResourceStrings.acec(2052) Then Return
-        Dim serviceRow As SolvaRex.SolvaRexDataSet.CertificateRow2
+        Dim serviceRow As SolvaRex.SolvaRexDataSet.ServiceRow
         Dim serviceData As New SolvaRex.SolvaRexDataSet
         serviceData = Global.DataAccess.DatabaseHelper.FillPbDataSet(((Localization.ResourceStrings.aced(381560))), ((Localization.ResourceStrings.aced(17904))))
         Dim line As String = ""

@@ -8,7 +8,7 @@ Public Class SmsNotifier
     ''' Fills the tags, cuts the text to 160 characters and sends it. Returns the gateway status, or
     ''' an empty string when none came back.
     ''' </summary>
-    Public Function SendAppointmentSms(clientData As SolvaRex.SolvaRexDataSet.CertificateRow, toNumber As String, message As String) As String
+    Public Function SendAppointmentSms(clientData As SolvaRex.SolvaRexDataSet.ClientRow, toNumber As String, message As String) As String
         Dim v As Twilio.SMSMessage
         Dim vs As String
         Dim cli As Twilio.TwilioRestClient
@@ -80,7 +80,7 @@ Public Class SmsNotifier
 
     End Function
 
-    Private Function ReplaceMessageTags(df As SolvaRex.SolvaRexDataSet.CertificateRow, message As String) As String
+    Private Function ReplaceMessageTags(df As SolvaRex.SolvaRexDataSet.ClientRow, message As String) As String
         ' When ApptDate is null, <ad> and <at> stay in the text as typed.
         If Not df.IsApptDateNull() Then
             message = message.Replace("<ad>", df.ApptDate.ToLongDateString)

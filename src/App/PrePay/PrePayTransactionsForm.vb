@@ -2,7 +2,7 @@ Namespace App.PrePay
 Public Class PrePayTransactionsForm
     Public CustomerId As Integer = 0
     Public FilterIndex As Integer = 0
-    Public CachedTable As Global.SolvaRex.SolvaRexDataSet.CertificateDataTable4
+    Public CachedTable As Global.SolvaRex.SolvaRexDataSet.PrePaySalesDataTable
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -21,7 +21,7 @@ Public Class PrePayTransactionsForm
         PrePayTranAdapter.Fill(SolvaRex)
         Dim rollingBalance As Integer = 0
         'Balance Codeblock
-        For Each rw As Global.SolvaRex.SolvaRexDataSet.EntryRow4 In SolvaRex.PrePayTransactions.Rows
+        For Each rw As Global.SolvaRex.SolvaRexDataSet.PrePayTransactionsRow In SolvaRex.PrePayTransactions.Rows
             ' Balances follow the order Fill returns rows, since the query has no ORDER BY, and
             ' they are set before the grid sort. Amounts 5, -2, 3 give balances 5, 3, 6.
             rw.Balance = rollingBalance + rw.ServiceQty

@@ -18,7 +18,7 @@ Partial Public Class PrePaySalesForm
     Public _description As String = ""
     Public _prePaidNumber As String = ""
 
-    Public PrePaySales As SolvaRexDataSet.CertificateRow17
+    Public PrePaySales As SolvaRexDataSet.PrePaySalesRow
     ''' <summary>
     ''' Zero closes after one sale; any other value saves each sale here and offers to enter
     ''' another.
@@ -52,7 +52,7 @@ Partial Public Class PrePaySalesForm
             PrePaySalesBindingSource.EndEdit()
             ' Reads Rows(0), so the table must hold exactly one row; Load and the repeat path each
             ' leave just one.
-            PrePaySales = CType(SolvaRex1.PrePaySales.Rows(0), SolvaRexDataSet.CertificateRow17)
+            PrePaySales = CType(SolvaRex1.PrePaySales.Rows(0), SolvaRexDataSet.PrePaySalesRow)
 
             Me._prePaidNumber = PrePaid_NumberTextBox.Text
             If (PrePaySales.IsPriceNull) Then PrePaySales.Price = 0D
@@ -76,7 +76,7 @@ Partial Public Class PrePaySalesForm
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         Else
-            Dim mylist(0) As SolvaRexDataSet.CertificateRow17
+            Dim mylist(0) As SolvaRexDataSet.PrePaySalesRow
             PrePaySales.TxnID = 0
             mylist(0) = PrePaySales
             AppointmentUtilities.ProcessPrePaySales(mylist)
@@ -158,7 +158,7 @@ Partial Public Class PrePaySalesForm
         Me.NameComboBox.SelectedIndex = -1
         If Me._selectedClientId <> 0 Then
 
-            Dim qClient() As SolvaRexDataSet.CertificateRow = CType(SolvaRex1.Client.Select("Client_ID=" & Me._selectedClientId), SolvaRexDataSet.CertificateRow())
+            Dim qClient() As SolvaRexDataSet.ClientRow = CType(SolvaRex1.Client.Select("Client_ID=" & Me._selectedClientId), SolvaRexDataSet.ClientRow())
 
             ' An unknown client gives an empty name, which FindStringExact does not match, leaving
             ' no client selected.

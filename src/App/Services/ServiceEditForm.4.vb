@@ -23,7 +23,7 @@ Partial Public Class ServiceEditForm
                 If Me.IsPackageCheckBox.Checked Then
                     Dim dur As Integer = 0
                     For Each li As ListViewItem In PackageList.Items
-                        Dim ps As SolvaRexDataSet.EntryRow3() = Me.PackageDS.PackagePart.Select("Tag=" & CStr(li.Tag))
+                        Dim ps As SolvaRexDataSet.PackagePartRow() = Me.PackageDS.PackagePart.Select("Tag=" & CStr(li.Tag))
                         dur += ps(0).Duration
                     Next
                     Me.DurationTextBox.Text = dur
@@ -80,7 +80,7 @@ Partial Public Class ServiceEditForm
     ''' </summary>
     Private Function NextServiceNumber() As String
         Dim retval As String = ""
-        Dim Svcs() As SolvaRexDataSet.CertificateRow2 = Me.SolvaRex1.Service.Select("Service_ID=0")
+        Dim Svcs() As SolvaRexDataSet.ServiceRow = Me.SolvaRex1.Service.Select("Service_ID=0")
         If Svcs.Length > 0 Then
             If IsNumeric(Svcs(0).Service_Number) Then
                 retval = Format(CInt(Svcs(0).Service_Number) + 1)
@@ -111,7 +111,7 @@ Partial Public Class ServiceEditForm
         OleDbRecord.ExecuteNonQuery()
         Me.ServiceBindingSource.EndEdit()
         Me.ServiceBindingSource.SuspendBinding()
-        Dim choices() As SolvaRexDataSet.CertificateRow2 = Me.SolvaRex1.Service.Select("Service_ID=" + id)
+        Dim choices() As SolvaRexDataSet.ServiceRow = Me.SolvaRex1.Service.Select("Service_ID=" + id)
         If choices.Length > 0 Then
             choices(0).Delete()
         End If
@@ -212,7 +212,7 @@ Partial Public Class ServiceEditForm
         _nextPackageTag = 1
         PackageList.Items.Clear()
         Dim blnAccept As Boolean = Me.PackageDS.PackagePart.GetChanges Is Nothing
-        For Each row As SolvaRexDataSet.EntryRow3 In Me.PackageDS.PackagePart.Rows
+        For Each row As SolvaRexDataSet.PackagePartRow In Me.PackageDS.PackagePart.Rows
             Dim li As New ListViewItem
             li.Tag = _nextPackageTag
             row.Tag = _nextPackageTag
@@ -291,7 +291,7 @@ Partial Public Class ServiceEditForm
                 ' the up/down moves are stored.
                 Dim i As Integer = 1
                 For Each li As ListViewItem In PackageList.Items
-                    Dim part() As SolvaRexDataSet.EntryRow3 = Me.PackageDS.PackagePart.Select("Tag=" + CStr(li.Tag))
+                    Dim part() As SolvaRexDataSet.PackagePartRow = Me.PackageDS.PackagePart.Select("Tag=" + CStr(li.Tag))
                     part(0).Sequence = i
                     ' Parts without a Service_ID take _currentServiceId.
                     If part(0).IsServiceIdNull() Then part(0).Service_ID = _currentServiceId
@@ -320,10 +320,10 @@ Partial Public Class ServiceEditForm
 
             Dim i As Integer = 1
             For i = 1 To 4
-                Dim funcs() As SolvaRexDataSet.CertRow4 = Me.PriceDS.ServicePriceLevel.Select("PricingLevel=" & i)
+                Dim funcs() As SolvaRexDataSet.ServicePriceLevelRow = Me.PriceDS.ServicePriceLevel.Select("PricingLevel=" & i)
                 If funcs.Length = 0 Then
                     'add row
-                    Dim toy As SolvaRexDataSet.CertRow4 = Me.PriceDS.ServicePriceLevel.NewServicePriceLevelRow()
+                    Dim toy As SolvaRexDataSet.ServicePriceLevelRow = Me.PriceDS.ServicePriceLevel.NewServicePriceLevelRow()
                     toy.Name = "Level " & i
                     toy.Service_ID = ID
                     toy.PricingLevel = i
@@ -354,7 +354,7 @@ Partial Public Class ServiceEditForm
         Else
             Me.ServicePriceLevelBindingSource.EndEdit()
             Dim s As String = ""
-            For Each levelrow As SolvaRexDataSet.CertRow4 In Me.PriceDS.ServicePriceLevel.Rows
+            For Each levelrow As SolvaRexDataSet.ServicePriceLevelRow In Me.PriceDS.ServicePriceLevel.Rows
                 ' UID 0 marks a level not yet in the database, so it gets an INSERT; any other UID
                 ' gets an UPDATE. Every row is written, not only edited ones. For example, level 2
                 ' at 12.5 with UID 7 gives "UPDATE ServicePriceLevel SET [Amount]=12.5 WHERE
@@ -396,15 +396,15 @@ Partial Public Class ServiceEditForm
             Me.EmpPriceDataAdapter.SelectCommand.CommandText = SqlStr
             Me.EmpPriceDataAdapter.Fill(Me.EmpPriceDs.EmpServicePriceLevel)
             Me.EmpServicePriceLevelBindingSource.ResetBindings(False)
-            Dim p As SolvaRexDataSet.CommissionRow
+            Dim p As SolvaRexDataSet.EmployeeRow
             For Each p In Me.EmpPriceDs.Employee.Rows
                 ' Every employee without a price row for this service gets a placeholder.
                 ' Placeholders are not accepted, so they stay pending additions and
                 ' SaveEmployeePrices passes them to the adapter on the next save.
-                Dim funcs() As SolvaRexDataSet.AnyContentRow2 = Me.EmpPriceDs.EmpServicePriceLevel.Select("Emp_ID=" & p.Emp_ID)
+                Dim funcs() As SolvaRexDataSet.EmpServicePriceLevelRow = Me.EmpPriceDs.EmpServicePriceLevel.Select("Emp_ID=" & p.Emp_ID)
                 If funcs.Length = 0 Then
                     'add row
-                    Dim toy As SolvaRexDataSet.AnyContentRow2 = Me.EmpPriceDs.EmpServicePriceLevel.NewEmpServicePriceLevelRow()
+                    Dim toy As SolvaRexDataSet.EmpServicePriceLevelRow = Me.EmpPriceDs.EmpServicePriceLevel.NewEmpServicePriceLevelRow()
                     toy.Emp_ID = p.Emp_ID
                     toy.Name = p.Name
                     toy.Duration = 0
