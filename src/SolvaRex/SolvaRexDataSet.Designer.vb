@@ -2,133 +2,133 @@ Namespace SolvaRex
 Partial Public Class SolvaRexDataSet
     Inherits Global.System.Data.DataSet
     
-    Private _ryTable As CertQueryDataTable
+    Private _certQueryTable As CertQueryDataTable
     
-    Private _rzTable As TransactionQueryDataTable
+    Private _transactionQueryTable As TransactionQueryDataTable
     
-    Private _certificateDataTable As ClientDataTable
+    Private _clientTable As ClientDataTable
     
-    Private _certTable As RetailDataTable
+    Private _retailTable As RetailDataTable
     
-    Private _commissionTable As EmployeeDataTable
+    Private _employeeTable As EmployeeDataTable
     
-    Private _certificateTable As ServiceDataTable
+    Private _serviceTable As ServiceDataTable
     
     Private _valroLixTable As ValroLixTable
     
-    Private _certRecordTable As GiftCertsDataTable
+    Private _giftCertsTable As GiftCertsDataTable
     
-    Private _certificateTable2 As SysValsDataTable
+    Private _sysValsTable As SysValsDataTable
     
-    Private _secondaryTable As ClientPixDataTable
+    Private _clientPixTable As ClientPixDataTable
     
     Private _transactionLineTable As TransactionLineTable
     
-    Private _certificateTable3 As DelTxnDataTable
+    Private _delTxnTable As DelTxnDataTable
     
-    Private _certRecordTable2 As EmailDataTable
+    Private _emailTable As EmailDataTable
     
-    Private _certificateDataTable2 As EmailRulesDataTable
+    Private _emailRulesTable As EmailRulesDataTable
     
-    Private _certificateTable4 As EmailSettingsDataTable
+    Private _emailSettingsTable As EmailSettingsDataTable
     
-    Private _contentTable As EmailTemplateDataTable
+    Private _emailTemplateTable As EmailTemplateDataTable
     
-    Private _certSchemaTable As ApptDataTable
+    Private _apptTable As ApptDataTable
     
-    Private _certificateTable5 As ApptEmailDataTable
+    Private _apptEmailTable As ApptEmailDataTable
     
     Private _keyTable As KeyTable
     
-    Private _certTable2 As EmpCommisionDataTable
+    Private _empCommisionTable As EmpCommisionDataTable
     
-    Private _certTable3 As TxnDataTable
+    Private _txnTable As TxnDataTable
     
-    Private _certificateDataTable3 As PrinterPrefsDataTable
+    Private _printerPrefsTable As PrinterPrefsDataTable
     
-    Private _certRecordTable3 As EmpScheduleDataTable
+    Private _empScheduleTable As EmpScheduleDataTable
     
-    Private _amountTable As CashDrawerDataTable
+    Private _cashDrawerTable As CashDrawerDataTable
     
-    Private _anyContentTable As EmpWorkScheduleDataTable
+    Private _empWorkScheduleTable As EmpWorkScheduleDataTable
     
-    Private _valroLixTable2 As EmpTimeClockDataTable
+    Private _empTimeClockTable As EmpTimeClockDataTable
     
     Private _certDetailTable As CertDetailTable
     
-    Private _certificateTable6 As EmployeeAppointmentDataTable
+    Private _employeeAppointmentTable As EmployeeAppointmentDataTable
     
-    Private _amountTable2 As ExpensesDataTable
+    Private _expensesTable As ExpensesDataTable
     
-    Private _pairTable As VisitsDataTable
+    Private _visitsTable As VisitsDataTable
     
-    Private _certificateTable7 As EmpAptListingDataTable
+    Private _empAptListingTable As EmpAptListingDataTable
     
-    Private _detailTable As CommisionPointsDataTable
+    Private _commisionPointsTable As CommisionPointsDataTable
     
-    Private _certificateTable8 As DailySalesDataTable
+    Private _dailySalesTable As DailySalesDataTable
     
-    Private _cashReportTable As CashDrawerMgtDataTable
+    Private _cashDrawerMgtTable As CashDrawerMgtDataTable
     
-    Private _certificateTable9 As EODDataTable
+    Private _eodTable As EODDataTable
     
-    Private _entryTable As EmailTextDataTable
+    Private _emailTextTable As EmailTextDataTable
     
-    Private _certificateTable10 As ChartDataDataTable
+    Private _chartDataTable As ChartDataDataTable
     
-    Private _entryTable2 As ClientReferralDataTable
+    Private _clientReferralTable As ClientReferralDataTable
     
-    Private _entryTable3 As PackagePartDataTable
+    Private _packagePartTable As PackagePartDataTable
     
-    Private _appointmentTable As DelApptDataTable
+    Private _delApptTable As DelApptDataTable
     
-    Private _certDetailTable2 As CancelLogDataTable
+    Private _cancelLogTable As CancelLogDataTable
     
-    Private _itemTable As FacilityDataTable
+    Private _facilityTable As FacilityDataTable
     
-    Private _ledgerTable As TipsDataTable
+    Private _tipsTable As TipsDataTable
     
-    Private _certificateTable11 As POMasterDataTable
+    Private _poMasterTable As POMasterDataTable
     
-    Private _certificateInfoTable As POItemDataTable
+    Private _poItemTable As POItemDataTable
     
-    Private _certDetailTable3 As CCDataDataTable
+    Private _ccDataTable As CCDataDataTable
     
-    Private _certificateTable12 As VendorDataTable
+    Private _vendorTable As VendorDataTable
     
-    Private _certificateSummaryTable As GiftCardUsageDataTable
+    Private _giftCardUsageTable As GiftCardUsageDataTable
     
-    Private _certificateDetailTable As GiftCardUsageDetailDataTable
+    Private _giftCardUsageDetailTable As GiftCardUsageDetailDataTable
     
-    Private _keyTable2 As PrePaysDataTable
+    Private _prePaysTable As PrePaysDataTable
     
-    Private _certificateRecordTable As PrePayTransactionsDataTable
+    Private _prePayTransactionsTable As PrePayTransactionsDataTable
     
-    Private _certificateDataTable4 As PrePaySalesDataTable
+    Private _prePaySalesTable As PrePaySalesDataTable
     
-    Private _recordDataTable As ScreenDataTable
+    Private _screenTable As ScreenDataTable
     
     Private _certificateTable13 As CertificateTable13
     
-    Private _certificateTable14 As BackBarTxnLineDataTable
+    Private _backBarTxnLineTable As BackBarTxnLineDataTable
     
     Private _decimalTable As DecimalTable
     
-    Private _certificateTable15 As LoyaltyPointAdjDataTable
+    Private _loyaltyPointAdjTable As LoyaltyPointAdjDataTable
     
-    Private _anyContentTable2 As EmpServicePriceLevelDataTable
+    Private _empServicePriceLevelTable As EmpServicePriceLevelDataTable
     
-    Private _amountTable3 As CommisionDataTable
+    Private _commisionTable As CommisionDataTable
     
-    Private _certDeletionTable As DeletedGiftCertsDataTable
+    Private _deletedGiftCertsTable As DeletedGiftCertsDataTable
     
-    Private _certificateTable16 As ServicePriceLevelDataTable
+    Private _servicePriceLevelTable As ServicePriceLevelDataTable
     
-    Private _rowChangeTable As CarrierDataTable
+    Private _carrierTable As CarrierDataTable
     
-    Private _certificateTable17 As inetapptDataTable
+    Private _inetapptTable As inetapptDataTable
     
-    Private _keyValueTable As ClientTypeDataTable
+    Private _clientTypeTable As ClientTypeDataTable
     
     Private _tokenTable As TokensDataTable
     
@@ -585,40 +585,40 @@ Partial Public Class SolvaRexDataSet
         If (Localization.ResourceStrings.IsFlagSet(4588)) Then
             Return
         End If
-        Me._ryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(38370)),CertQueryDataTable)
+        Me._certQueryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(38370)),CertQueryDataTable)
         If (initTable = true) Then
-            If (Not (Me._ryTable) Is Nothing) Then
-                Me._ryTable.InitVars
+            If (Not (Me._certQueryTable) Is Nothing) Then
+                Me._certQueryTable.InitVars
             End If
         End If
-        Me._rzTable = CType(Me.Tables(Localization.ResourceStrings.GetString(2200)),TransactionQueryDataTable)
+        Me._transactionQueryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(2200)),TransactionQueryDataTable)
         If (initTable = true) Then
-            If (Not (Me._rzTable) Is Nothing) Then
-                Me._rzTable.InitVars
+            If (Not (Me._transactionQueryTable) Is Nothing) Then
+                Me._transactionQueryTable.InitVars
             End If
         End If
-        Me._certificateDataTable = CType(Me.Tables(Localization.ResourceStrings.GetString(782)),ClientDataTable)
+        Me._clientTable = CType(Me.Tables(Localization.ResourceStrings.GetString(782)),ClientDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateDataTable) Is Nothing) Then
-                Me._certificateDataTable.InitVars
+            If (Not (Me._clientTable) Is Nothing) Then
+                Me._clientTable.InitVars
             End If
         End If
-        Me._certTable = CType(Me.Tables(Localization.ResourceStrings.GetString(38604)),RetailDataTable)
+        Me._retailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(38604)),RetailDataTable)
         If (initTable = true) Then
-            If (Not (Me._certTable) Is Nothing) Then
-                Me._certTable.InitVars
+            If (Not (Me._retailTable) Is Nothing) Then
+                Me._retailTable.InitVars
             End If
         End If
-        Me._commissionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(17884)),EmployeeDataTable)
+        Me._employeeTable = CType(Me.Tables(Localization.ResourceStrings.GetString(17884)),EmployeeDataTable)
         If (initTable = true) Then
-            If (Not (Me._commissionTable) Is Nothing) Then
-                Me._commissionTable.InitVars
+            If (Not (Me._employeeTable) Is Nothing) Then
+                Me._employeeTable.InitVars
             End If
         End If
-        Me._certificateTable = CType(Me.Tables(Localization.ResourceStrings.GetString(17904)),ServiceDataTable)
+        Me._serviceTable = CType(Me.Tables(Localization.ResourceStrings.GetString(17904)),ServiceDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable) Is Nothing) Then
-                Me._certificateTable.InitVars
+            If (Not (Me._serviceTable) Is Nothing) Then
+                Me._serviceTable.InitVars
             End If
         End If
         Me._valroLixTable = CType(Me.Tables(Localization.ResourceStrings.GetString(2868)),ValroLixTable)
@@ -627,22 +627,22 @@ Partial Public Class SolvaRexDataSet
                 Me._valroLixTable.BindColumns
             End If
         End If
-        Me._certRecordTable = CType(Me.Tables(Localization.ResourceStrings.GetString(159612)),GiftCertsDataTable)
+        Me._giftCertsTable = CType(Me.Tables(Localization.ResourceStrings.GetString(159612)),GiftCertsDataTable)
         If (initTable = true) Then
-            If (Not (Me._certRecordTable) Is Nothing) Then
-                Me._certRecordTable.InitVars
+            If (Not (Me._giftCertsTable) Is Nothing) Then
+                Me._giftCertsTable.InitVars
             End If
         End If
-        Me._certificateTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(6758)),SysValsDataTable)
+        Me._sysValsTable = CType(Me.Tables(Localization.ResourceStrings.GetString(6758)),SysValsDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable2) Is Nothing) Then
-                Me._certificateTable2.InitClass
+            If (Not (Me._sysValsTable) Is Nothing) Then
+                Me._sysValsTable.InitClass
             End If
         End If
-        Me._secondaryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(177190)),ClientPixDataTable)
+        Me._clientPixTable = CType(Me.Tables(Localization.ResourceStrings.GetString(177190)),ClientPixDataTable)
         If (initTable = true) Then
-            If (Not (Me._secondaryTable) Is Nothing) Then
-                Me._secondaryTable.InitVars
+            If (Not (Me._clientPixTable) Is Nothing) Then
+                Me._clientPixTable.InitVars
             End If
         End If
         Me._transactionLineTable = CType(Me.Tables(Localization.ResourceStrings.GetString(41088)),TransactionLineTable)
@@ -651,46 +651,46 @@ Partial Public Class SolvaRexDataSet
                 Me._transactionLineTable.InitVars
             End If
         End If
-        Me._certificateTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(467784)),DelTxnDataTable)
+        Me._delTxnTable = CType(Me.Tables(Localization.ResourceStrings.GetString(467784)),DelTxnDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable3) Is Nothing) Then
-                Me._certificateTable3.InitVars
+            If (Not (Me._delTxnTable) Is Nothing) Then
+                Me._delTxnTable.InitVars
             End If
         End If
-        Me._certRecordTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(25648)),EmailDataTable)
+        Me._emailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(25648)),EmailDataTable)
         If (initTable = true) Then
-            If (Not (Me._certRecordTable2) Is Nothing) Then
-                Me._certRecordTable2.InitVars
+            If (Not (Me._emailTable) Is Nothing) Then
+                Me._emailTable.InitVars
             End If
         End If
-        Me._certificateDataTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(127380)),EmailRulesDataTable)
+        Me._emailRulesTable = CType(Me.Tables(Localization.ResourceStrings.GetString(127380)),EmailRulesDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateDataTable2) Is Nothing) Then
-                Me._certificateDataTable2.BindColumns
+            If (Not (Me._emailRulesTable) Is Nothing) Then
+                Me._emailRulesTable.BindColumns
             End If
         End If
-        Me._certificateTable4 = CType(Me.Tables(Localization.ResourceStrings.GetString(281880)),EmailSettingsDataTable)
+        Me._emailSettingsTable = CType(Me.Tables(Localization.ResourceStrings.GetString(281880)),EmailSettingsDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable4) Is Nothing) Then
-                Me._certificateTable4.InitVars
+            If (Not (Me._emailSettingsTable) Is Nothing) Then
+                Me._emailSettingsTable.InitVars
             End If
         End If
-        Me._contentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(316032)),EmailTemplateDataTable)
+        Me._emailTemplateTable = CType(Me.Tables(Localization.ResourceStrings.GetString(316032)),EmailTemplateDataTable)
         If (initTable = true) Then
-            If (Not (Me._contentTable) Is Nothing) Then
-                Me._contentTable.InitVars
+            If (Not (Me._emailTemplateTable) Is Nothing) Then
+                Me._emailTemplateTable.InitVars
             End If
         End If
-        Me._certSchemaTable = CType(Me.Tables(Localization.ResourceStrings.GetString(20728)),ApptDataTable)
+        Me._apptTable = CType(Me.Tables(Localization.ResourceStrings.GetString(20728)),ApptDataTable)
         If (initTable = true) Then
-            If (Not (Me._certSchemaTable) Is Nothing) Then
-                Me._certSchemaTable.InitVars
+            If (Not (Me._apptTable) Is Nothing) Then
+                Me._apptTable.InitVars
             End If
         End If
-        Me._certificateTable5 = CType(Me.Tables(Localization.ResourceStrings.GetString(42196)),ApptEmailDataTable)
+        Me._apptEmailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(42196)),ApptEmailDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable5) Is Nothing) Then
-                Me._certificateTable5.InitVars
+            If (Not (Me._apptEmailTable) Is Nothing) Then
+                Me._apptEmailTable.InitVars
             End If
         End If
         Me._keyTable = CType(Me.Tables(Localization.ResourceStrings.GetString(168600)),KeyTable)
@@ -699,46 +699,46 @@ Partial Public Class SolvaRexDataSet
                 Me._keyTable.BindColumns
             End If
         End If
-        Me._certTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(44778)),EmpCommisionDataTable)
+        Me._empCommisionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(44778)),EmpCommisionDataTable)
         If (initTable = true) Then
-            If (Not (Me._certTable2) Is Nothing) Then
-                Me._certTable2.InitVars
+            If (Not (Me._empCommisionTable) Is Nothing) Then
+                Me._empCommisionTable.InitVars
             End If
         End If
-        Me._certTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(41966)),TxnDataTable)
+        Me._txnTable = CType(Me.Tables(Localization.ResourceStrings.GetString(41966)),TxnDataTable)
         If (initTable = true) Then
-            If (Not (Me._certTable3) Is Nothing) Then
-                Me._certTable3.InitColumns
+            If (Not (Me._txnTable) Is Nothing) Then
+                Me._txnTable.InitColumns
             End If
         End If
-        Me._certificateDataTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(209284)),PrinterPrefsDataTable)
+        Me._printerPrefsTable = CType(Me.Tables(Localization.ResourceStrings.GetString(209284)),PrinterPrefsDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateDataTable3) Is Nothing) Then
-                Me._certificateDataTable3.InitColumns
+            If (Not (Me._printerPrefsTable) Is Nothing) Then
+                Me._printerPrefsTable.InitColumns
             End If
         End If
-        Me._certRecordTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(279374)),EmpScheduleDataTable)
+        Me._empScheduleTable = CType(Me.Tables(Localization.ResourceStrings.GetString(279374)),EmpScheduleDataTable)
         If (initTable = true) Then
-            If (Not (Me._certRecordTable3) Is Nothing) Then
-                Me._certRecordTable3.InitVars
+            If (Not (Me._empScheduleTable) Is Nothing) Then
+                Me._empScheduleTable.InitVars
             End If
         End If
-        Me._amountTable = CType(Me.Tables(Localization.ResourceStrings.GetString(49744)),CashDrawerDataTable)
+        Me._cashDrawerTable = CType(Me.Tables(Localization.ResourceStrings.GetString(49744)),CashDrawerDataTable)
         If (initTable = true) Then
-            If (Not (Me._amountTable) Is Nothing) Then
-                Me._amountTable.InitVars
+            If (Not (Me._cashDrawerTable) Is Nothing) Then
+                Me._cashDrawerTable.InitVars
             End If
         End If
-        Me._anyContentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(331738)),EmpWorkScheduleDataTable)
+        Me._empWorkScheduleTable = CType(Me.Tables(Localization.ResourceStrings.GetString(331738)),EmpWorkScheduleDataTable)
         If (initTable = true) Then
-            If (Not (Me._anyContentTable) Is Nothing) Then
-                Me._anyContentTable.InitCertificateColumns
+            If (Not (Me._empWorkScheduleTable) Is Nothing) Then
+                Me._empWorkScheduleTable.InitCertificateColumns
             End If
         End If
-        Me._valroLixTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(16290)),EmpTimeClockDataTable)
+        Me._empTimeClockTable = CType(Me.Tables(Localization.ResourceStrings.GetString(16290)),EmpTimeClockDataTable)
         If (initTable = true) Then
-            If (Not (Me._valroLixTable2) Is Nothing) Then
-                Me._valroLixTable2.InitColumns
+            If (Not (Me._empTimeClockTable) Is Nothing) Then
+                Me._empTimeClockTable.InitColumns
             End If
         End If
         Me._certDetailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(516692)),CertDetailTable)
@@ -747,160 +747,160 @@ Partial Public Class SolvaRexDataSet
                 Me._certDetailTable.InitColumns
             End If
         End If
-        Me._certificateTable6 = CType(Me.Tables(Localization.ResourceStrings.GetString(47066)),EmployeeAppointmentDataTable)
+        Me._employeeAppointmentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(47066)),EmployeeAppointmentDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable6) Is Nothing) Then
-                Me._certificateTable6.InitColumns
+            If (Not (Me._employeeAppointmentTable) Is Nothing) Then
+                Me._employeeAppointmentTable.InitColumns
             End If
         End If
-        Me._amountTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(554988)),ExpensesDataTable)
+        Me._expensesTable = CType(Me.Tables(Localization.ResourceStrings.GetString(554988)),ExpensesDataTable)
         If (initTable = true) Then
-            If (Not (Me._amountTable2) Is Nothing) Then
-                Me._amountTable2.InitColumns
+            If (Not (Me._expensesTable) Is Nothing) Then
+                Me._expensesTable.InitColumns
             End If
         End If
-        Me._pairTable = CType(Me.Tables(Localization.ResourceStrings.GetString(46344)),VisitsDataTable)
+        Me._visitsTable = CType(Me.Tables(Localization.ResourceStrings.GetString(46344)),VisitsDataTable)
         If (initTable = true) Then
-            If (Not (Me._pairTable) Is Nothing) Then
-                Me._pairTable.BindColumns
+            If (Not (Me._visitsTable) Is Nothing) Then
+                Me._visitsTable.BindColumns
             End If
         End If
-        Me._certificateTable7 = CType(Me.Tables(Localization.ResourceStrings.GetString(555008)),EmpAptListingDataTable)
+        Me._empAptListingTable = CType(Me.Tables(Localization.ResourceStrings.GetString(555008)),EmpAptListingDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable7) Is Nothing) Then
-                Me._certificateTable7.BindColumns
+            If (Not (Me._empAptListingTable) Is Nothing) Then
+                Me._empAptListingTable.BindColumns
             End If
         End If
-        Me._detailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(47760)),CommisionPointsDataTable)
+        Me._commisionPointsTable = CType(Me.Tables(Localization.ResourceStrings.GetString(47760)),CommisionPointsDataTable)
         If (initTable = true) Then
-            If (Not (Me._detailTable) Is Nothing) Then
-                Me._detailTable.InitVars
+            If (Not (Me._commisionPointsTable) Is Nothing) Then
+                Me._commisionPointsTable.InitVars
             End If
         End If
-        Me._certificateTable8 = CType(Me.Tables(Localization.ResourceStrings.GetString(49372)),DailySalesDataTable)
+        Me._dailySalesTable = CType(Me.Tables(Localization.ResourceStrings.GetString(49372)),DailySalesDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable8) Is Nothing) Then
-                Me._certificateTable8.BindColumns
+            If (Not (Me._dailySalesTable) Is Nothing) Then
+                Me._dailySalesTable.BindColumns
             End If
         End If
-        Me._cashReportTable = CType(Me.Tables(Localization.ResourceStrings.GetString(47850)),CashDrawerMgtDataTable)
+        Me._cashDrawerMgtTable = CType(Me.Tables(Localization.ResourceStrings.GetString(47850)),CashDrawerMgtDataTable)
         If (initTable = true) Then
-            If (Not (Me._cashReportTable) Is Nothing) Then
-                Me._cashReportTable.InitVars
+            If (Not (Me._cashDrawerMgtTable) Is Nothing) Then
+                Me._cashDrawerMgtTable.InitVars
             End If
         End If
-        Me._certificateTable9 = CType(Me.Tables(Localization.ResourceStrings.GetString(340248)),EODDataTable)
+        Me._eodTable = CType(Me.Tables(Localization.ResourceStrings.GetString(340248)),EODDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable9) Is Nothing) Then
-                Me._certificateTable9.InitVars
+            If (Not (Me._eodTable) Is Nothing) Then
+                Me._eodTable.InitVars
             End If
         End If
-        Me._entryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(281784)),EmailTextDataTable)
+        Me._emailTextTable = CType(Me.Tables(Localization.ResourceStrings.GetString(281784)),EmailTextDataTable)
         If (initTable = true) Then
-            If (Not (Me._entryTable) Is Nothing) Then
-                Me._entryTable.InitVars
+            If (Not (Me._emailTextTable) Is Nothing) Then
+                Me._emailTextTable.InitVars
             End If
         End If
-        Me._certificateTable10 = CType(Me.Tables(Localization.ResourceStrings.GetString(51696)),ChartDataDataTable)
+        Me._chartDataTable = CType(Me.Tables(Localization.ResourceStrings.GetString(51696)),ChartDataDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable10) Is Nothing) Then
-                Me._certificateTable10.BindColumns
+            If (Not (Me._chartDataTable) Is Nothing) Then
+                Me._chartDataTable.BindColumns
             End If
         End If
-        Me._entryTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(51782)),ClientReferralDataTable)
+        Me._clientReferralTable = CType(Me.Tables(Localization.ResourceStrings.GetString(51782)),ClientReferralDataTable)
         If (initTable = true) Then
-            If (Not (Me._entryTable2) Is Nothing) Then
-                Me._entryTable2.BindColumns
+            If (Not (Me._clientReferralTable) Is Nothing) Then
+                Me._clientReferralTable.BindColumns
             End If
         End If
-        Me._entryTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(422618)),PackagePartDataTable)
+        Me._packagePartTable = CType(Me.Tables(Localization.ResourceStrings.GetString(422618)),PackagePartDataTable)
         If (initTable = true) Then
-            If (Not (Me._entryTable3) Is Nothing) Then
-                Me._entryTable3.InitVars
+            If (Not (Me._packagePartTable) Is Nothing) Then
+                Me._packagePartTable.InitVars
             End If
         End If
-        Me._appointmentTable = CType(Me.Tables(Localization.ResourceStrings.GetString(442206)),DelApptDataTable)
+        Me._delApptTable = CType(Me.Tables(Localization.ResourceStrings.GetString(442206)),DelApptDataTable)
         If (initTable = true) Then
-            If (Not (Me._appointmentTable) Is Nothing) Then
-                Me._appointmentTable.BindColumns
+            If (Not (Me._delApptTable) Is Nothing) Then
+                Me._delApptTable.BindColumns
             End If
         End If
-        Me._certDetailTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(52382)),CancelLogDataTable)
+        Me._cancelLogTable = CType(Me.Tables(Localization.ResourceStrings.GetString(52382)),CancelLogDataTable)
         If (initTable = true) Then
-            If (Not (Me._certDetailTable2) Is Nothing) Then
-                Me._certDetailTable2.BindColumns
+            If (Not (Me._cancelLogTable) Is Nothing) Then
+                Me._cancelLogTable.BindColumns
             End If
         End If
-        Me._itemTable = CType(Me.Tables(Localization.ResourceStrings.GetString(21406)),FacilityDataTable)
+        Me._facilityTable = CType(Me.Tables(Localization.ResourceStrings.GetString(21406)),FacilityDataTable)
         If (initTable = true) Then
-            If (Not (Me._itemTable) Is Nothing) Then
-                Me._itemTable.BindColumns
+            If (Not (Me._facilityTable) Is Nothing) Then
+                Me._facilityTable.BindColumns
             End If
         End If
-        Me._ledgerTable = CType(Me.Tables(Localization.ResourceStrings.GetString(555038)),TipsDataTable)
+        Me._tipsTable = CType(Me.Tables(Localization.ResourceStrings.GetString(555038)),TipsDataTable)
         If (initTable = true) Then
-            If (Not (Me._ledgerTable) Is Nothing) Then
-                Me._ledgerTable.BindColumns
+            If (Not (Me._tipsTable) Is Nothing) Then
+                Me._tipsTable.BindColumns
             End If
         End If
-        Me._certificateTable11 = CType(Me.Tables(Localization.ResourceStrings.GetString(459626)),POMasterDataTable)
+        Me._poMasterTable = CType(Me.Tables(Localization.ResourceStrings.GetString(459626)),POMasterDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable11) Is Nothing) Then
-                Me._certificateTable11.InitColumns
+            If (Not (Me._poMasterTable) Is Nothing) Then
+                Me._poMasterTable.InitColumns
             End If
         End If
-        Me._certificateInfoTable = CType(Me.Tables(Localization.ResourceStrings.GetString(462732)),POItemDataTable)
+        Me._poItemTable = CType(Me.Tables(Localization.ResourceStrings.GetString(462732)),POItemDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateInfoTable) Is Nothing) Then
-                Me._certificateInfoTable.BindColumns
+            If (Not (Me._poItemTable) Is Nothing) Then
+                Me._poItemTable.BindColumns
             End If
         End If
-        Me._certDetailTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(470254)),CCDataDataTable)
+        Me._ccDataTable = CType(Me.Tables(Localization.ResourceStrings.GetString(470254)),CCDataDataTable)
         If (initTable = true) Then
-            If (Not (Me._certDetailTable3) Is Nothing) Then
-                Me._certDetailTable3.BindColumns
+            If (Not (Me._ccDataTable) Is Nothing) Then
+                Me._ccDataTable.BindColumns
             End If
         End If
-        Me._certificateTable12 = CType(Me.Tables(Localization.ResourceStrings.GetString(61488)),VendorDataTable)
+        Me._vendorTable = CType(Me.Tables(Localization.ResourceStrings.GetString(61488)),VendorDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable12) Is Nothing) Then
-                Me._certificateTable12.InitVars
+            If (Not (Me._vendorTable) Is Nothing) Then
+                Me._vendorTable.InitVars
             End If
         End If
-        Me._certificateSummaryTable = CType(Me.Tables(Localization.ResourceStrings.GetString(405076)),GiftCardUsageDataTable)
+        Me._giftCardUsageTable = CType(Me.Tables(Localization.ResourceStrings.GetString(405076)),GiftCardUsageDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateSummaryTable) Is Nothing) Then
-                Me._certificateSummaryTable.InitVars
+            If (Not (Me._giftCardUsageTable) Is Nothing) Then
+                Me._giftCardUsageTable.InitVars
             End If
         End If
-        Me._certificateDetailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(110590)),GiftCardUsageDetailDataTable)
+        Me._giftCardUsageDetailTable = CType(Me.Tables(Localization.ResourceStrings.GetString(110590)),GiftCardUsageDetailDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateDetailTable) Is Nothing) Then
-                Me._certificateDetailTable.InitVars
+            If (Not (Me._giftCardUsageDetailTable) Is Nothing) Then
+                Me._giftCardUsageDetailTable.InitVars
             End If
         End If
-        Me._keyTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(473984)),PrePaysDataTable)
+        Me._prePaysTable = CType(Me.Tables(Localization.ResourceStrings.GetString(473984)),PrePaysDataTable)
         If (initTable = true) Then
-            If (Not (Me._keyTable2) Is Nothing) Then
-                Me._keyTable2.InitColumns
+            If (Not (Me._prePaysTable) Is Nothing) Then
+                Me._prePaysTable.InitColumns
             End If
         End If
-        Me._certificateRecordTable = CType(Me.Tables(Localization.ResourceStrings.GetString(80972)),PrePayTransactionsDataTable)
+        Me._prePayTransactionsTable = CType(Me.Tables(Localization.ResourceStrings.GetString(80972)),PrePayTransactionsDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateRecordTable) Is Nothing) Then
-                Me._certificateRecordTable.InitColumns
+            If (Not (Me._prePayTransactionsTable) Is Nothing) Then
+                Me._prePayTransactionsTable.InitColumns
             End If
         End If
-        Me._certificateDataTable4 = CType(Me.Tables(Localization.ResourceStrings.GetString(115046)),PrePaySalesDataTable)
+        Me._prePaySalesTable = CType(Me.Tables(Localization.ResourceStrings.GetString(115046)),PrePaySalesDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateDataTable4) Is Nothing) Then
-                Me._certificateDataTable4.InitializeColumnAccessors
+            If (Not (Me._prePaySalesTable) Is Nothing) Then
+                Me._prePaySalesTable.InitializeColumnAccessors
             End If
         End If
-        Me._recordDataTable = CType(Me.Tables(Localization.ResourceStrings.GetString(54236)),ScreenDataTable)
+        Me._screenTable = CType(Me.Tables(Localization.ResourceStrings.GetString(54236)),ScreenDataTable)
         If (initTable = true) Then
-            If (Not (Me._recordDataTable) Is Nothing) Then
-                Me._recordDataTable.InitVars
+            If (Not (Me._screenTable) Is Nothing) Then
+                Me._screenTable.InitVars
             End If
         End If
         Me._certificateTable13 = CType(Me.Tables(Localization.ResourceStrings.GetString(54636)),CertificateTable13)
@@ -909,10 +909,10 @@ Partial Public Class SolvaRexDataSet
                 Me._certificateTable13.InitVars
             End If
         End If
-        Me._certificateTable14 = CType(Me.Tables(Localization.ResourceStrings.GetString(334648)),BackBarTxnLineDataTable)
+        Me._backBarTxnLineTable = CType(Me.Tables(Localization.ResourceStrings.GetString(334648)),BackBarTxnLineDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable14) Is Nothing) Then
-                Me._certificateTable14.InitVars
+            If (Not (Me._backBarTxnLineTable) Is Nothing) Then
+                Me._backBarTxnLineTable.InitVars
             End If
         End If
         Me._decimalTable = CType(Me.Tables(Localization.ResourceStrings.GetString(455900)),DecimalTable)
@@ -921,52 +921,52 @@ Partial Public Class SolvaRexDataSet
                 Me._decimalTable.InitVars
             End If
         End If
-        Me._certificateTable15 = CType(Me.Tables(Localization.ResourceStrings.GetString(425582)),LoyaltyPointAdjDataTable)
+        Me._loyaltyPointAdjTable = CType(Me.Tables(Localization.ResourceStrings.GetString(425582)),LoyaltyPointAdjDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable15) Is Nothing) Then
-                Me._certificateTable15.InitColumns
+            If (Not (Me._loyaltyPointAdjTable) Is Nothing) Then
+                Me._loyaltyPointAdjTable.InitColumns
             End If
         End If
-        Me._anyContentTable2 = CType(Me.Tables(Localization.ResourceStrings.GetString(425116)),EmpServicePriceLevelDataTable)
+        Me._empServicePriceLevelTable = CType(Me.Tables(Localization.ResourceStrings.GetString(425116)),EmpServicePriceLevelDataTable)
         If (initTable = true) Then
-            If (Not (Me._anyContentTable2) Is Nothing) Then
-                Me._anyContentTable2.InitColumns
+            If (Not (Me._empServicePriceLevelTable) Is Nothing) Then
+                Me._empServicePriceLevelTable.InitColumns
             End If
         End If
-        Me._amountTable3 = CType(Me.Tables(Localization.ResourceStrings.GetString(474048)),CommisionDataTable)
+        Me._commisionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(474048)),CommisionDataTable)
         If (initTable = true) Then
-            If (Not (Me._amountTable3) Is Nothing) Then
-                Me._amountTable3.InitColumns
+            If (Not (Me._commisionTable) Is Nothing) Then
+                Me._commisionTable.InitColumns
             End If
         End If
-        Me._certDeletionTable = CType(Me.Tables(Localization.ResourceStrings.GetString(68968)),DeletedGiftCertsDataTable)
+        Me._deletedGiftCertsTable = CType(Me.Tables(Localization.ResourceStrings.GetString(68968)),DeletedGiftCertsDataTable)
         If (initTable = true) Then
-            If (Not (Me._certDeletionTable) Is Nothing) Then
-                Me._certDeletionTable.InitColumns
+            If (Not (Me._deletedGiftCertsTable) Is Nothing) Then
+                Me._deletedGiftCertsTable.InitColumns
             End If
         End If
-        Me._certificateTable16 = CType(Me.Tables(Localization.ResourceStrings.GetString(994)),ServicePriceLevelDataTable)
+        Me._servicePriceLevelTable = CType(Me.Tables(Localization.ResourceStrings.GetString(994)),ServicePriceLevelDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable16) Is Nothing) Then
-                Me._certificateTable16.InitVars
+            If (Not (Me._servicePriceLevelTable) Is Nothing) Then
+                Me._servicePriceLevelTable.InitVars
             End If
         End If
-        Me._rowChangeTable = CType(Me.Tables(Localization.ResourceStrings.GetString(164462)),CarrierDataTable)
+        Me._carrierTable = CType(Me.Tables(Localization.ResourceStrings.GetString(164462)),CarrierDataTable)
         If (initTable = true) Then
-            If (Not (Me._rowChangeTable) Is Nothing) Then
-                Me._rowChangeTable.InitVars
+            If (Not (Me._carrierTable) Is Nothing) Then
+                Me._carrierTable.InitVars
             End If
         End If
-        Me._certificateTable17 = CType(Me.Tables(Localization.ResourceStrings.GetString(29038)),inetapptDataTable)
+        Me._inetapptTable = CType(Me.Tables(Localization.ResourceStrings.GetString(29038)),inetapptDataTable)
         If (initTable = true) Then
-            If (Not (Me._certificateTable17) Is Nothing) Then
-                Me._certificateTable17.InitColumns
+            If (Not (Me._inetapptTable) Is Nothing) Then
+                Me._inetapptTable.InitColumns
             End If
         End If
-        Me._keyValueTable = CType(Me.Tables(Localization.ResourceStrings.GetString(37958)),ClientTypeDataTable)
+        Me._clientTypeTable = CType(Me.Tables(Localization.ResourceStrings.GetString(37958)),ClientTypeDataTable)
         If (initTable = true) Then
-            If (Not (Me._keyValueTable) Is Nothing) Then
-                Me._keyValueTable.BindColumns
+            If (Not (Me._clientTypeTable) Is Nothing) Then
+                Me._clientTypeTable.BindColumns
             End If
         End If
         Me._tokenTable = CType(Me.Tables(Localization.ResourceStrings.GetString(209022)),TokensDataTable)

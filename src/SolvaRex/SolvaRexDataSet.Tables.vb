@@ -10,124 +10,124 @@ Partial Public Class SolvaRexDataSet
 
     Private Sub InitClass()
         Me.DataSetName = "SolvaRexDataSet"
-        Me._ryTable = New CertQueryDataTable()
-        MyBase.Tables.Add(Me._ryTable)
-        Me._rzTable = New TransactionQueryDataTable()
-        MyBase.Tables.Add(Me._rzTable)
-        Me._certificateDataTable = New ClientDataTable()
-        MyBase.Tables.Add(Me._certificateDataTable)
-        Me._certTable = New RetailDataTable()
-        MyBase.Tables.Add(Me._certTable)
-        Me._commissionTable = New EmployeeDataTable()
-        MyBase.Tables.Add(Me._commissionTable)
-        Me._certificateTable = New ServiceDataTable()
-        MyBase.Tables.Add(Me._certificateTable)
-        Me._certRecordTable = New GiftCertsDataTable()
-        MyBase.Tables.Add(Me._certRecordTable)
-        Me._certificateTable2 = New SysValsDataTable()
-        MyBase.Tables.Add(Me._certificateTable2)
-        Me._secondaryTable = New ClientPixDataTable()
-        MyBase.Tables.Add(Me._secondaryTable)
+        Me._certQueryTable = New CertQueryDataTable()
+        MyBase.Tables.Add(Me._certQueryTable)
+        Me._transactionQueryTable = New TransactionQueryDataTable()
+        MyBase.Tables.Add(Me._transactionQueryTable)
+        Me._clientTable = New ClientDataTable()
+        MyBase.Tables.Add(Me._clientTable)
+        Me._retailTable = New RetailDataTable()
+        MyBase.Tables.Add(Me._retailTable)
+        Me._employeeTable = New EmployeeDataTable()
+        MyBase.Tables.Add(Me._employeeTable)
+        Me._serviceTable = New ServiceDataTable()
+        MyBase.Tables.Add(Me._serviceTable)
+        Me._giftCertsTable = New GiftCertsDataTable()
+        MyBase.Tables.Add(Me._giftCertsTable)
+        Me._sysValsTable = New SysValsDataTable()
+        MyBase.Tables.Add(Me._sysValsTable)
+        Me._clientPixTable = New ClientPixDataTable()
+        MyBase.Tables.Add(Me._clientPixTable)
         Me._transactionLineTable = New TransactionLineTable()
         MyBase.Tables.Add(Me._transactionLineTable)
-        Me._certificateTable3 = New DelTxnDataTable()
-        MyBase.Tables.Add(Me._certificateTable3)
-        Me._certRecordTable2 = New EmailDataTable()
-        MyBase.Tables.Add(Me._certRecordTable2)
-        Me._certificateDataTable2 = New EmailRulesDataTable()
-        MyBase.Tables.Add(Me._certificateDataTable2)
-        Me._certificateTable4 = New EmailSettingsDataTable()
-        MyBase.Tables.Add(Me._certificateTable4)
-        Me._contentTable = New EmailTemplateDataTable()
-        MyBase.Tables.Add(Me._contentTable)
-        Me._certSchemaTable = New ApptDataTable()
-        MyBase.Tables.Add(Me._certSchemaTable)
-        Me._certificateTable5 = New ApptEmailDataTable()
-        MyBase.Tables.Add(Me._certificateTable5)
-        Me._certTable2 = New EmpCommisionDataTable()
-        MyBase.Tables.Add(Me._certTable2)
-        Me._certTable3 = New TxnDataTable()
-        MyBase.Tables.Add(Me._certTable3)
-        Me._certificateDataTable3 = New PrinterPrefsDataTable()
-        MyBase.Tables.Add(Me._certificateDataTable3)
-        Me._certRecordTable3 = New EmpScheduleDataTable()
-        MyBase.Tables.Add(Me._certRecordTable3)
-        Me._amountTable = New CashDrawerDataTable()
-        MyBase.Tables.Add(Me._amountTable)
-        Me._anyContentTable = New EmpWorkScheduleDataTable()
-        MyBase.Tables.Add(Me._anyContentTable)
-        Me._valroLixTable2 = New EmpTimeClockDataTable()
-        MyBase.Tables.Add(Me._valroLixTable2)
-        Me._certificateTable6 = New EmployeeAppointmentDataTable()
-        MyBase.Tables.Add(Me._certificateTable6)
-        Me._amountTable2 = New ExpensesDataTable()
-        MyBase.Tables.Add(Me._amountTable2)
-        Me._pairTable = New VisitsDataTable()
-        MyBase.Tables.Add(Me._pairTable)
-        Me._certificateTable7 = New EmpAptListingDataTable()
-        MyBase.Tables.Add(Me._certificateTable7)
-        Me._detailTable = New CommisionPointsDataTable()
-        MyBase.Tables.Add(Me._detailTable)
-        Me._certificateTable8 = New DailySalesDataTable()
-        MyBase.Tables.Add(Me._certificateTable8)
-        Me._cashReportTable = New CashDrawerMgtDataTable()
-        MyBase.Tables.Add(Me._cashReportTable)
-        Me._certificateTable9 = New EODDataTable()
-        MyBase.Tables.Add(Me._certificateTable9)
-        Me._entryTable = New EmailTextDataTable()
-        MyBase.Tables.Add(Me._entryTable)
-        Me._certificateTable10 = New ChartDataDataTable()
-        MyBase.Tables.Add(Me._certificateTable10)
-        Me._entryTable2 = New ClientReferralDataTable()
-        MyBase.Tables.Add(Me._entryTable2)
-        Me._entryTable3 = New PackagePartDataTable()
-        MyBase.Tables.Add(Me._entryTable3)
-        Me._appointmentTable = New DelApptDataTable()
-        MyBase.Tables.Add(Me._appointmentTable)
-        Me._certDetailTable2 = New CancelLogDataTable()
-        MyBase.Tables.Add(Me._certDetailTable2)
-        Me._itemTable = New FacilityDataTable()
-        MyBase.Tables.Add(Me._itemTable)
-        Me._ledgerTable = New TipsDataTable()
-        MyBase.Tables.Add(Me._ledgerTable)
-        Me._certificateTable11 = New POMasterDataTable()
-        MyBase.Tables.Add(Me._certificateTable11)
-        Me._certificateInfoTable = New POItemDataTable()
-        MyBase.Tables.Add(Me._certificateInfoTable)
-        Me._certDetailTable3 = New CCDataDataTable()
-        MyBase.Tables.Add(Me._certDetailTable3)
-        Me._certificateTable12 = New VendorDataTable()
-        MyBase.Tables.Add(Me._certificateTable12)
-        Me._certificateSummaryTable = New GiftCardUsageDataTable()
-        MyBase.Tables.Add(Me._certificateSummaryTable)
-        Me._certificateDetailTable = New GiftCardUsageDetailDataTable()
-        MyBase.Tables.Add(Me._certificateDetailTable)
-        Me._keyTable2 = New PrePaysDataTable()
-        MyBase.Tables.Add(Me._keyTable2)
-        Me._certificateRecordTable = New PrePayTransactionsDataTable()
-        MyBase.Tables.Add(Me._certificateRecordTable)
-        Me._certificateDataTable4 = New PrePaySalesDataTable()
-        MyBase.Tables.Add(Me._certificateDataTable4)
-        Me._recordDataTable = New ScreenDataTable()
-        MyBase.Tables.Add(Me._recordDataTable)
-        Me._certificateTable14 = New BackBarTxnLineDataTable()
-        MyBase.Tables.Add(Me._certificateTable14)
-        Me._certificateTable15 = New LoyaltyPointAdjDataTable()
-        MyBase.Tables.Add(Me._certificateTable15)
-        Me._anyContentTable2 = New EmpServicePriceLevelDataTable()
-        MyBase.Tables.Add(Me._anyContentTable2)
-        Me._amountTable3 = New CommisionDataTable()
-        MyBase.Tables.Add(Me._amountTable3)
-        Me._certDeletionTable = New DeletedGiftCertsDataTable()
-        MyBase.Tables.Add(Me._certDeletionTable)
-        Me._certificateTable16 = New ServicePriceLevelDataTable()
-        MyBase.Tables.Add(Me._certificateTable16)
-        Me._rowChangeTable = New CarrierDataTable()
-        MyBase.Tables.Add(Me._rowChangeTable)
-        Me._certificateTable17 = New inetapptDataTable()
-        MyBase.Tables.Add(Me._certificateTable17)
-        Me._keyValueTable = New ClientTypeDataTable()
-        MyBase.Tables.Add(Me._keyValueTable)
+        Me._delTxnTable = New DelTxnDataTable()
+        MyBase.Tables.Add(Me._delTxnTable)
+        Me._emailTable = New EmailDataTable()
+        MyBase.Tables.Add(Me._emailTable)
+        Me._emailRulesTable = New EmailRulesDataTable()
+        MyBase.Tables.Add(Me._emailRulesTable)
+        Me._emailSettingsTable = New EmailSettingsDataTable()
+        MyBase.Tables.Add(Me._emailSettingsTable)
+        Me._emailTemplateTable = New EmailTemplateDataTable()
+        MyBase.Tables.Add(Me._emailTemplateTable)
+        Me._apptTable = New ApptDataTable()
+        MyBase.Tables.Add(Me._apptTable)
+        Me._apptEmailTable = New ApptEmailDataTable()
+        MyBase.Tables.Add(Me._apptEmailTable)
+        Me._empCommisionTable = New EmpCommisionDataTable()
+        MyBase.Tables.Add(Me._empCommisionTable)
+        Me._txnTable = New TxnDataTable()
+        MyBase.Tables.Add(Me._txnTable)
+        Me._printerPrefsTable = New PrinterPrefsDataTable()
+        MyBase.Tables.Add(Me._printerPrefsTable)
+        Me._empScheduleTable = New EmpScheduleDataTable()
+        MyBase.Tables.Add(Me._empScheduleTable)
+        Me._cashDrawerTable = New CashDrawerDataTable()
+        MyBase.Tables.Add(Me._cashDrawerTable)
+        Me._empWorkScheduleTable = New EmpWorkScheduleDataTable()
+        MyBase.Tables.Add(Me._empWorkScheduleTable)
+        Me._empTimeClockTable = New EmpTimeClockDataTable()
+        MyBase.Tables.Add(Me._empTimeClockTable)
+        Me._employeeAppointmentTable = New EmployeeAppointmentDataTable()
+        MyBase.Tables.Add(Me._employeeAppointmentTable)
+        Me._expensesTable = New ExpensesDataTable()
+        MyBase.Tables.Add(Me._expensesTable)
+        Me._visitsTable = New VisitsDataTable()
+        MyBase.Tables.Add(Me._visitsTable)
+        Me._empAptListingTable = New EmpAptListingDataTable()
+        MyBase.Tables.Add(Me._empAptListingTable)
+        Me._commisionPointsTable = New CommisionPointsDataTable()
+        MyBase.Tables.Add(Me._commisionPointsTable)
+        Me._dailySalesTable = New DailySalesDataTable()
+        MyBase.Tables.Add(Me._dailySalesTable)
+        Me._cashDrawerMgtTable = New CashDrawerMgtDataTable()
+        MyBase.Tables.Add(Me._cashDrawerMgtTable)
+        Me._eodTable = New EODDataTable()
+        MyBase.Tables.Add(Me._eodTable)
+        Me._emailTextTable = New EmailTextDataTable()
+        MyBase.Tables.Add(Me._emailTextTable)
+        Me._chartDataTable = New ChartDataDataTable()
+        MyBase.Tables.Add(Me._chartDataTable)
+        Me._clientReferralTable = New ClientReferralDataTable()
+        MyBase.Tables.Add(Me._clientReferralTable)
+        Me._packagePartTable = New PackagePartDataTable()
+        MyBase.Tables.Add(Me._packagePartTable)
+        Me._delApptTable = New DelApptDataTable()
+        MyBase.Tables.Add(Me._delApptTable)
+        Me._cancelLogTable = New CancelLogDataTable()
+        MyBase.Tables.Add(Me._cancelLogTable)
+        Me._facilityTable = New FacilityDataTable()
+        MyBase.Tables.Add(Me._facilityTable)
+        Me._tipsTable = New TipsDataTable()
+        MyBase.Tables.Add(Me._tipsTable)
+        Me._poMasterTable = New POMasterDataTable()
+        MyBase.Tables.Add(Me._poMasterTable)
+        Me._poItemTable = New POItemDataTable()
+        MyBase.Tables.Add(Me._poItemTable)
+        Me._ccDataTable = New CCDataDataTable()
+        MyBase.Tables.Add(Me._ccDataTable)
+        Me._vendorTable = New VendorDataTable()
+        MyBase.Tables.Add(Me._vendorTable)
+        Me._giftCardUsageTable = New GiftCardUsageDataTable()
+        MyBase.Tables.Add(Me._giftCardUsageTable)
+        Me._giftCardUsageDetailTable = New GiftCardUsageDetailDataTable()
+        MyBase.Tables.Add(Me._giftCardUsageDetailTable)
+        Me._prePaysTable = New PrePaysDataTable()
+        MyBase.Tables.Add(Me._prePaysTable)
+        Me._prePayTransactionsTable = New PrePayTransactionsDataTable()
+        MyBase.Tables.Add(Me._prePayTransactionsTable)
+        Me._prePaySalesTable = New PrePaySalesDataTable()
+        MyBase.Tables.Add(Me._prePaySalesTable)
+        Me._screenTable = New ScreenDataTable()
+        MyBase.Tables.Add(Me._screenTable)
+        Me._backBarTxnLineTable = New BackBarTxnLineDataTable()
+        MyBase.Tables.Add(Me._backBarTxnLineTable)
+        Me._loyaltyPointAdjTable = New LoyaltyPointAdjDataTable()
+        MyBase.Tables.Add(Me._loyaltyPointAdjTable)
+        Me._empServicePriceLevelTable = New EmpServicePriceLevelDataTable()
+        MyBase.Tables.Add(Me._empServicePriceLevelTable)
+        Me._commisionTable = New CommisionDataTable()
+        MyBase.Tables.Add(Me._commisionTable)
+        Me._deletedGiftCertsTable = New DeletedGiftCertsDataTable()
+        MyBase.Tables.Add(Me._deletedGiftCertsTable)
+        Me._servicePriceLevelTable = New ServicePriceLevelDataTable()
+        MyBase.Tables.Add(Me._servicePriceLevelTable)
+        Me._carrierTable = New CarrierDataTable()
+        MyBase.Tables.Add(Me._carrierTable)
+        Me._inetapptTable = New inetapptDataTable()
+        MyBase.Tables.Add(Me._inetapptTable)
+        Me._clientTypeTable = New ClientTypeDataTable()
+        MyBase.Tables.Add(Me._clientTypeTable)
         Me._tokenTable = New TokensDataTable()
         MyBase.Tables.Add(Me._tokenTable)
         Me._tokenLineTable = New TknLineDataTable()
@@ -148,61 +148,61 @@ Partial Public Class SolvaRexDataSet
         MyBase.Tables.Add(Me._retailCategoryTable)
         Me._smsBlastMessageTable = New SmsBlastMsgtDataTable()
         MyBase.Tables.Add(Me._smsBlastMessageTable)
-        Me.Relations.Add(New Global.System.Data.DataRelation("POMaster_POItem", Me._certificateTable11.Columns("PO_ID"), Me._certificateInfoTable.Columns("PO_ID"), False))
+        Me.Relations.Add(New Global.System.Data.DataRelation("POMaster_POItem", Me._poMasterTable.Columns("PO_ID"), Me._poItemTable.Columns("PO_ID"), False))
         Me.Relations.Add(New Global.System.Data.DataRelation("FK_ServiceGroupItem_ServiceGroup", Me._serviceGroupTable.Columns("Group_ID"), Me._serviceGroupItemTable.Columns("Group_ID"), False))
     End Sub
 
     Public ReadOnly Property CertQuery() As CertQueryDataTable
         Get
-            Return Me._ryTable
+            Return Me._certQueryTable
         End Get
     End Property
 
     Public ReadOnly Property TransactionQuery() As TransactionQueryDataTable
         Get
-            Return Me._rzTable
+            Return Me._transactionQueryTable
         End Get
     End Property
 
     Public ReadOnly Property Client() As ClientDataTable
         Get
-            Return Me._certificateDataTable
+            Return Me._clientTable
         End Get
     End Property
 
     Public ReadOnly Property Retail() As RetailDataTable
         Get
-            Return Me._certTable
+            Return Me._retailTable
         End Get
     End Property
 
     Public ReadOnly Property Employee() As EmployeeDataTable
         Get
-            Return Me._commissionTable
+            Return Me._employeeTable
         End Get
     End Property
 
     Public ReadOnly Property Service() As ServiceDataTable
         Get
-            Return Me._certificateTable
+            Return Me._serviceTable
         End Get
     End Property
 
     Public ReadOnly Property GiftCerts() As GiftCertsDataTable
         Get
-            Return Me._certRecordTable
+            Return Me._giftCertsTable
         End Get
     End Property
 
     Public ReadOnly Property SysVals() As SysValsDataTable
         Get
-            Return Me._certificateTable2
+            Return Me._sysValsTable
         End Get
     End Property
 
     Public ReadOnly Property ClientPix() As ClientPixDataTable
         Get
-            Return Me._secondaryTable
+            Return Me._clientPixTable
         End Get
     End Property
 
@@ -214,295 +214,295 @@ Partial Public Class SolvaRexDataSet
 
     Public ReadOnly Property DelTxn() As DelTxnDataTable
         Get
-            Return Me._certificateTable3
+            Return Me._delTxnTable
         End Get
     End Property
 
     Public ReadOnly Property Email() As EmailDataTable
         Get
-            Return Me._certRecordTable2
+            Return Me._emailTable
         End Get
     End Property
 
     Public ReadOnly Property EmailRules() As EmailRulesDataTable
         Get
-            Return Me._certificateDataTable2
+            Return Me._emailRulesTable
         End Get
     End Property
 
     Public ReadOnly Property EmailSettings() As EmailSettingsDataTable
         Get
-            Return Me._certificateTable4
+            Return Me._emailSettingsTable
         End Get
     End Property
 
     Public ReadOnly Property EmailTemplate() As EmailTemplateDataTable
         Get
-            Return Me._contentTable
+            Return Me._emailTemplateTable
         End Get
     End Property
 
     Public ReadOnly Property Appt() As ApptDataTable
         Get
-            Return Me._certSchemaTable
+            Return Me._apptTable
         End Get
     End Property
 
     Public ReadOnly Property ApptEmail() As ApptEmailDataTable
         Get
-            Return Me._certificateTable5
+            Return Me._apptEmailTable
         End Get
     End Property
 
     Public ReadOnly Property EmpCommision() As EmpCommisionDataTable
         Get
-            Return Me._certTable2
+            Return Me._empCommisionTable
         End Get
     End Property
 
     Public ReadOnly Property Txn() As TxnDataTable
         Get
-            Return Me._certTable3
+            Return Me._txnTable
         End Get
     End Property
 
     Public ReadOnly Property PrinterPrefs() As PrinterPrefsDataTable
         Get
-            Return Me._certificateDataTable3
+            Return Me._printerPrefsTable
         End Get
     End Property
 
     Public ReadOnly Property EmpSchedule() As EmpScheduleDataTable
         Get
-            Return Me._certRecordTable3
+            Return Me._empScheduleTable
         End Get
     End Property
 
     Public ReadOnly Property CashDrawer() As CashDrawerDataTable
         Get
-            Return Me._amountTable
+            Return Me._cashDrawerTable
         End Get
     End Property
 
     Public ReadOnly Property EmpWorkSchedule() As EmpWorkScheduleDataTable
         Get
-            Return Me._anyContentTable
+            Return Me._empWorkScheduleTable
         End Get
     End Property
 
     Public ReadOnly Property EmpTimeClock() As EmpTimeClockDataTable
         Get
-            Return Me._valroLixTable2
+            Return Me._empTimeClockTable
         End Get
     End Property
 
     Public ReadOnly Property EmployeeAppointment() As EmployeeAppointmentDataTable
         Get
-            Return Me._certificateTable6
+            Return Me._employeeAppointmentTable
         End Get
     End Property
 
     Public ReadOnly Property Expenses() As ExpensesDataTable
         Get
-            Return Me._amountTable2
+            Return Me._expensesTable
         End Get
     End Property
 
     Public ReadOnly Property Visits() As VisitsDataTable
         Get
-            Return Me._pairTable
+            Return Me._visitsTable
         End Get
     End Property
 
     Public ReadOnly Property EmpAptListing() As EmpAptListingDataTable
         Get
-            Return Me._certificateTable7
+            Return Me._empAptListingTable
         End Get
     End Property
 
     Public ReadOnly Property CommisionPoints() As CommisionPointsDataTable
         Get
-            Return Me._detailTable
+            Return Me._commisionPointsTable
         End Get
     End Property
 
     Public ReadOnly Property DailySales() As DailySalesDataTable
         Get
-            Return Me._certificateTable8
+            Return Me._dailySalesTable
         End Get
     End Property
 
     Public ReadOnly Property CashDrawerMgt() As CashDrawerMgtDataTable
         Get
-            Return Me._cashReportTable
+            Return Me._cashDrawerMgtTable
         End Get
     End Property
 
     Public ReadOnly Property EOD() As EODDataTable
         Get
-            Return Me._certificateTable9
+            Return Me._eodTable
         End Get
     End Property
 
     Public ReadOnly Property EmailText() As EmailTextDataTable
         Get
-            Return Me._entryTable
+            Return Me._emailTextTable
         End Get
     End Property
 
     Public ReadOnly Property ChartData() As ChartDataDataTable
         Get
-            Return Me._certificateTable10
+            Return Me._chartDataTable
         End Get
     End Property
 
     Public ReadOnly Property ClientReferral() As ClientReferralDataTable
         Get
-            Return Me._entryTable2
+            Return Me._clientReferralTable
         End Get
     End Property
 
     Public ReadOnly Property PackagePart() As PackagePartDataTable
         Get
-            Return Me._entryTable3
+            Return Me._packagePartTable
         End Get
     End Property
 
     Public ReadOnly Property DelAppt() As DelApptDataTable
         Get
-            Return Me._appointmentTable
+            Return Me._delApptTable
         End Get
     End Property
 
     Public ReadOnly Property CancelLog() As CancelLogDataTable
         Get
-            Return Me._certDetailTable2
+            Return Me._cancelLogTable
         End Get
     End Property
 
     Public ReadOnly Property Facility() As FacilityDataTable
         Get
-            Return Me._itemTable
+            Return Me._facilityTable
         End Get
     End Property
 
     Public ReadOnly Property Tips() As TipsDataTable
         Get
-            Return Me._ledgerTable
+            Return Me._tipsTable
         End Get
     End Property
 
     Public ReadOnly Property PO() As POMasterDataTable
         Get
-            Return Me._certificateTable11
+            Return Me._poMasterTable
         End Get
     End Property
 
     Public ReadOnly Property POItem() As POItemDataTable
         Get
-            Return Me._certificateInfoTable
+            Return Me._poItemTable
         End Get
     End Property
 
     Public ReadOnly Property CCData() As CCDataDataTable
         Get
-            Return Me._certDetailTable3
+            Return Me._ccDataTable
         End Get
     End Property
 
     Public ReadOnly Property Vendor() As VendorDataTable
         Get
-            Return Me._certificateTable12
+            Return Me._vendorTable
         End Get
     End Property
 
     Public ReadOnly Property GiftCardUsage() As GiftCardUsageDataTable
         Get
-            Return Me._certificateSummaryTable
+            Return Me._giftCardUsageTable
         End Get
     End Property
 
     Public ReadOnly Property GiftCardUsageDetail() As GiftCardUsageDetailDataTable
         Get
-            Return Me._certificateDetailTable
+            Return Me._giftCardUsageDetailTable
         End Get
     End Property
 
     Public ReadOnly Property PrePays() As PrePaysDataTable
         Get
-            Return Me._keyTable2
+            Return Me._prePaysTable
         End Get
     End Property
 
     Public ReadOnly Property PrePayTransactions() As PrePayTransactionsDataTable
         Get
-            Return Me._certificateRecordTable
+            Return Me._prePayTransactionsTable
         End Get
     End Property
 
     Public ReadOnly Property PrePaySales() As PrePaySalesDataTable
         Get
-            Return Me._certificateDataTable4
+            Return Me._prePaySalesTable
         End Get
     End Property
 
     Public ReadOnly Property Screen() As ScreenDataTable
         Get
-            Return Me._recordDataTable
+            Return Me._screenTable
         End Get
     End Property
 
     Public ReadOnly Property BackBarTxnLine() As BackBarTxnLineDataTable
         Get
-            Return Me._certificateTable14
+            Return Me._backBarTxnLineTable
         End Get
     End Property
 
     Public ReadOnly Property LoyaltyPointAdj() As LoyaltyPointAdjDataTable
         Get
-            Return Me._certificateTable15
+            Return Me._loyaltyPointAdjTable
         End Get
     End Property
 
     Public ReadOnly Property EmpServicePriceLevel() As EmpServicePriceLevelDataTable
         Get
-            Return Me._anyContentTable2
+            Return Me._empServicePriceLevelTable
         End Get
     End Property
 
     Public ReadOnly Property Commision() As CommisionDataTable
         Get
-            Return Me._amountTable3
+            Return Me._commisionTable
         End Get
     End Property
 
     Public ReadOnly Property DeletedGiftCerts() As DeletedGiftCertsDataTable
         Get
-            Return Me._certDeletionTable
+            Return Me._deletedGiftCertsTable
         End Get
     End Property
 
     Public ReadOnly Property ServicePriceLevel() As ServicePriceLevelDataTable
         Get
-            Return Me._certificateTable16
+            Return Me._servicePriceLevelTable
         End Get
     End Property
 
     Public ReadOnly Property Carrier() As CarrierDataTable
         Get
-            Return Me._rowChangeTable
+            Return Me._carrierTable
         End Get
     End Property
 
     Public ReadOnly Property inetappt() As inetapptDataTable
         Get
-            Return Me._certificateTable17
+            Return Me._inetapptTable
         End Get
     End Property
 
     Public ReadOnly Property ClientType() As ClientTypeDataTable
         Get
-            Return Me._keyValueTable
+            Return Me._clientTypeTable
         End Get
     End Property
 
