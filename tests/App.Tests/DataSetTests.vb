@@ -82,7 +82,7 @@ Public Class DataSetTests
                                    f.Close()
                                End Sub
             t.Start()
-            Run(main, "RunYearEndClose", main, EventArgs.Empty)
+            Run(main, "AccountInvoicesToolStripMenuItem_Click", main, EventArgs.Empty)
             Assert.Equal("SELECT ALL,Ann Lee", names)
         End Using
     End Sub

@@ -2,7 +2,7 @@ Namespace App.MainMenu
 Partial Public Class MainForm
     Inherits Form
 
-    Private Sub HandleFormLoad(ByVal e As System.Object, ByVal s As System.EventArgs) Handles HelpToolStripMenuItem.Click
+    Private Sub HelpToolStripMenuItem_Click(ByVal e As System.Object, ByVal s As System.EventArgs) Handles HelpToolStripMenuItem.Click
     End Sub
 
     Private Sub ShowStartupDialog(ByVal e As System.Object, ByVal s As System.EventArgs)
@@ -13,7 +13,7 @@ Partial Public Class MainForm
         mExportForm.Dispose()
     End Sub
 
-    Private Sub ExitMenuItemClick(ByVal e As System.Object, ByVal s As System.EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(ByVal e As System.Object, ByVal s As System.EventArgs) Handles Button5.Click
         Me.Close()
     End Sub
 

@@ -628,7 +628,7 @@ Partial Public Class MainForm
 
         GetApplicationFolder = e.Substring(0, i + 1)
     End Function
-    Private Sub OpenDashboard(ByVal e As Object, ByVal s As System.EventArgs) Handles btnCheckout.Click
+    Private Sub btnCheckout_Click(ByVal e As Object, ByVal s As System.EventArgs) Handles btnCheckout.Click
 
 
         AppointmentUtilities.ShowPendingReminder()
@@ -665,7 +665,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ShowFirstDialog(ByVal e As Object, ByVal s As System.EventArgs) Handles ClientsToolStripMenuItem.Click
+    Private Sub ClientsToolStripMenuItem_Click(ByVal e As Object, ByVal s As System.EventArgs) Handles ClientsToolStripMenuItem.Click
 
         AppointmentUtilities.ShowPendingReminder()
 
@@ -677,7 +677,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OpenSecondaryForm(ByVal e As Object, ByVal s As System.EventArgs) Handles EmployeesToolStripMenuItem.Click
+    Private Sub EmployeesToolStripMenuItem_Click(ByVal e As Object, ByVal s As System.EventArgs) Handles EmployeesToolStripMenuItem.Click
 
         AppointmentUtilities.ShowPendingReminder()
         Dim checker As EmployeeForm
@@ -694,7 +694,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub CloseForm(ByVal e As Object, ByVal s As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal e As Object, ByVal s As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -705,10 +705,10 @@ Partial Public Class MainForm
         checker.ShowDialog()
     End Sub
 
-    Private Sub OnEmptyActionOne(ByVal e As Object, ByVal s As System.EventArgs) Handles PictureBox1.Click
+    Private Sub PictureBox1_Click(ByVal e As Object, ByVal s As System.EventArgs) Handles PictureBox1.Click
     End Sub
 
-    Private Sub ShowThirdDialog(ByVal e As Object, ByVal s As System.EventArgs) Handles PasswordsToolStripMenuItem.Click
+    Private Sub PasswordsToolStripMenuItem_Click(ByVal e As Object, ByVal s As System.EventArgs) Handles PasswordsToolStripMenuItem.Click
         Dim checker As PasswordForm
         checker = New PasswordForm
         checker.ShowDialog()

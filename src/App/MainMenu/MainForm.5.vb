@@ -117,7 +117,7 @@ Partial Public Class MainForm
         If Not sysVals.IsIngenicoAuthOnlyNull() Then AppState.ShowTotals = sysVals.IngenicoAuthOnly
     End Sub
 
-    Private Sub ReloadAfterSettingsDialog(ByVal sender As Object, ByVal e As EventArgs) Handles ManageCompanyInfoToolStripMenuItem.Click
+    Private Sub ManageCompanyInfoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ManageCompanyInfoToolStripMenuItem.Click
         If Not ResourceStrings.CheckGuard(2004) Then Return
 
         Dim f As App.Forms.SettingsForm
@@ -188,7 +188,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OpenCalendarThenDialog(ByVal sender As Object, ByVal e As EventArgs) Handles ServicesToolStripMenuItem.Click
+    Private Sub ServicesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ServicesToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         If AppState.CurrentSession IsNot Nothing Then
@@ -201,19 +201,19 @@ Partial Public Class MainForm
         f.ShowDialog()
     End Sub
 
-    Private Sub OpenDkDialog(ByVal sender As Object, ByVal e As EventArgs) Handles RetailToolStripMenuItem.Click
+    Private Sub RetailToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RetailToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New dk.Exporter
         f.ShowDialog()
     End Sub
 
-    Private Sub OnPlaceholderClick1(ByVal sender As Object, ByVal e As EventArgs) Handles GiftCardBalancesToolStripMenuItem.Click
+    Private Sub GiftCardBalancesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GiftCardBalancesToolStripMenuItem.Click
     End Sub
 
     Private Sub OnPlaceholderClick2(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub OpenReportByk(ByVal sender As Object, ByVal e As EventArgs) Handles ServiceReportToolStripMenuItem.Click
+    Private Sub ServiceReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ServiceReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New Reports.ReportForm
         f.LoadServiceReport()
@@ -229,10 +229,10 @@ Partial Public Class MainForm
         If Not f.IsDisposed Then f.ShowDialog()
     End Sub
 
-    Private Sub OnPlaceholderClick3(ByVal sender As Object, ByVal e As EventArgs) Handles InventorySoldReportToolStripMenuItem.Click
+    Private Sub InventorySoldReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles InventorySoldReportToolStripMenuItem.Click
     End Sub
 
-    Private Sub OpenReportByq(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeSalesTotalReportToolStripMenuItem1.Click
+    Private Sub EmployeeSalesTotalReportToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeSalesTotalReportToolStripMenuItem1.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New Reports.ReportForm
         f.LoadEmpSalesReport()
@@ -253,7 +253,7 @@ Partial Public Class MainForm
         If Not f.IsDisposed Then f.ShowDialog()
     End Sub
 
-    Private Sub OpenReportBxw(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeSalesTotalReportToolStripMenuItem.Click
+    Private Sub EmployeeSalesTotalReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeSalesTotalReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New Reports.ReportForm
         f.LoadDailySalesReport()
@@ -263,7 +263,7 @@ Partial Public Class MainForm
     Public Sub NoOpAction()
     End Sub
 
-    Private Sub ShowIcwWindow(ByVal sender As Object, ByVal e As EventArgs) Handles EmailPreferencesToolStripMenuItem.Click
+    Private Sub EmailPreferencesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EmailPreferencesToolStripMenuItem.Click
         ' Keeps a single e-mail window. A new one is built only when none is open under this name,
         ' after the old reference is closed.
         If AppointmentUtilities.FindOpenForm(ResourceStrings.GetString(297720)) Is Nothing Then
@@ -315,7 +315,7 @@ Partial Public Class MainForm
 #Region "Reports menu"
 
 
-    Private Sub OpenTodayReport(ByVal sender As Object, ByVal e As EventArgs) Handles ClientHistoryToolStripMenuItem.Click
+    Private Sub ClientHistoryToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClientHistoryToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New Reports.ReportForm
         f.StartDate.Value = Today()
@@ -323,7 +323,7 @@ Partial Public Class MainForm
         If Not f.IsDisposed Then f.ShowDialog()
     End Sub
 
-    Private Sub OpenDateRangeReport(ByVal sender As Object, ByVal e As EventArgs) Handles ClientHistoryLastVisitToolStripMenuItem.Click
+    Private Sub ClientHistoryLastVisitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClientHistoryLastVisitToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New Reports.ReportForm
         f.StartDate.Value = Today()
@@ -332,31 +332,31 @@ Partial Public Class MainForm
         If Not f.IsDisposed Then f.ShowDialog()
     End Sub
 
-    Private Sub OpenReportBxqAlt(ByVal sender As Object, ByVal e As EventArgs) Handles ClientReportToolStripMenuItem1.Click
+    Private Sub ClientReportToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClientReportToolStripMenuItem1.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New Reports.ReportForm
         f.LoadClientReport()
         If Not f.IsDisposed Then f.ShowDialog()
     End Sub
 
-    Private Sub OpenLfDialogAlt(ByVal sender As Object, ByVal e As EventArgs) Handles ClientLabelsToolStripMenuItem.Click
+    Private Sub ClientLabelsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClientLabelsToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New ClientLabels.ClientReportForm
         f.PrintLabels()
         If Not f.IsDisposed Then f.ShowDialog()
     End Sub
 
-    Private Sub OnPlaceholderClick5(ByVal sender As Object, ByVal e As EventArgs) Handles AppointmentListingToolStripMenuItem.Click
+    Private Sub AppointmentListingToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AppointmentListingToolStripMenuItem.Click
     End Sub
 
-    Private Sub OpenLdReportIsu(ByVal sender As Object, ByVal e As EventArgs) Handles InventoryListingReportToolStripMenuItem.Click
+    Private Sub InventoryListingReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles InventoryListingReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New SalesReports2.SalesReportForm()
         f.LoadRetailReport()
         If Not f.IsDisposed Then f.ShowDialog()
     End Sub
 
-    Private Sub OpenLdReportIsy(ByVal sender As Object, ByVal e As EventArgs) Handles InventorySalesReportToolStripMenuItem.Click
+    Private Sub InventorySalesReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles InventorySalesReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New SalesReports2.SalesReportForm()
         f.LoadInvoicedSalesReport()
@@ -365,7 +365,7 @@ Partial Public Class MainForm
 #End Region
 
 #Region "Backup/Restore"
-    Private Sub StartExternalHelp(ByVal sender As Object, ByVal e As EventArgs) Handles BackupToolStripMenuItem.Click
+    Private Sub BackupToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BackupToolStripMenuItem.Click
         ' Tier 0 only gets the message and never reaches the access check.
         If AppState.Tier = 0 Then
             MsgBox(ResourceStrings.GetString(123456), vbExclamation)
@@ -382,7 +382,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ResetDatabaseWithConfirm(ByVal sender As Object, ByVal e As EventArgs) Handles RestoreToolStripMenuItem.Click
+    Private Sub RestoreToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RestoreToolStripMenuItem.Click
 
         If ResourceStrings.CheckGuard(2008) Then Return
 
@@ -482,7 +482,7 @@ Partial Public Class MainForm
 #End Region
 
 #Region "Employee"
-    Private Sub OpenReportBys(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeCommisionReportToolStripMenuItem.Click
+    Private Sub EmployeeCommisionReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeCommisionReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim f As New Reports.ReportForm
         f.LoadCommissionReport()
@@ -528,7 +528,7 @@ Partial Public Class MainForm
 
 #Region "Help"
 
-    Private Sub OpenConfigDialog(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
         Dim f As New Dialogs8.ReminderForm
         f.ShowDialog()
     End Sub
@@ -570,14 +570,14 @@ Partial Public Class MainForm
 #Region "Order"
 
 
-    Private Sub OnPlaceholderClick7(ByVal sender As Object, ByVal e As EventArgs) Handles OrderToolStripMenuItem.Click
+    Private Sub OrderToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OrderToolStripMenuItem.Click
 
     End Sub
 
 #End Region
 
 #Region "Gift Card"
-    Private Sub OpenNfDialog(ByVal sender As Object, ByVal e As EventArgs) Handles LookUpGiftCardToolStripMenuItem.Click
+    Private Sub LookUpGiftCardToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LookUpGiftCardToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim f As New GiftCertificates3.CertQueryForm
@@ -586,7 +586,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub OpenHnDialog(ByVal sender As Object, ByVal e As EventArgs) Handles AddExistingGiftCardToolStripMenuItem.Click
+    Private Sub AddExistingGiftCardToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddExistingGiftCardToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim f As New GiftCertificates2.GiftCertificateForm
@@ -689,25 +689,25 @@ Partial Public Class MainForm
     End Sub
 #End Region
 
-    Private Sub OpenMtDialog(ByVal sender As Object, ByVal e As EventArgs) Handles PrinterPreferencesToolStripMenuItem.Click
+    Private Sub PrinterPreferencesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrinterPreferencesToolStripMenuItem.Click
         Dim f As New ReceiptPrinting.ReceiptSettingsForm
 
         f.ShowDialog()
     End Sub
 
-    Private Sub OpenBrowserHome(ByVal sender As Object, ByVal e As EventArgs) Handles VisitUsOnTheWebToolStripMenuItem.Click
+    Private Sub VisitUsOnTheWebToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles VisitUsOnTheWebToolStripMenuItem.Click
         Try
             Process.Start(ResourceStrings.GetString(378124))
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub OpenOyDialog(ByVal sender As Object, ByVal e As EventArgs) Handles btnBackup.Click
+    Private Sub btnBackup_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBackup.Click
         Dim f As New TimeClock.ClockInForm
         f.ShowDialog()
     End Sub
 
-    Private Sub SendSelectedItemToDevice(ByVal sender As Object, ByVal e As EventArgs) Handles btn_GiftCard.Click
+    Private Sub btn_GiftCard_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_GiftCard.Click
         AppointmentUtilities.ShowPendingReminder()
 
 
@@ -731,7 +731,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ShowIcsWindow(ByVal sender As Object, ByVal e As EventArgs) Handles btnInventory.Click
+    Private Sub btnInventory_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnInventory.Click
         AppointmentUtilities.ShowPendingReminder()
 
         ' The previous exporter window is closed before a new one replaces the shared reference.

@@ -18,7 +18,7 @@ Partial Public Class MainForm
     ''' without asking. Only one service form is kept: the one in AppState.Importer is closed before
     ''' a new one is made.
     ''' </summary>
-    Private Sub OpenPrimaryWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnService.Click
+    Private Sub btnService_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnService.Click
 
         AppointmentUtilities.ShowPendingReminder()
 
@@ -35,7 +35,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ShowHiDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCashDrawer.Click
+    Private Sub btnCashDrawer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCashDrawer.Click
         Dim CashMngmt As New CashDrawer2.CashDrawerForm
         CashMngmt.ShowDialog()
 
@@ -45,7 +45,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Here the new employee form is created before the session is closed and shown after it.
     ''' </summary>
-    Private Sub OpenSecondaryWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEmployee.Click
+    Private Sub btnEmployee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEmployee.Click
         AppointmentUtilities.ShowPendingReminder()
         AppointmentUtilities.CloseFormByName(AppState.Logger)
         AppState.Logger = New App.Employees.EmployeeForm
@@ -61,7 +61,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Unlike the service and employee buttons, this leaves the open session as it is.
     ''' </summary>
-    Private Sub OpenThirdWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClients.Click
+    Private Sub btnClients_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClients.Click
 
         AppointmentUtilities.ShowPendingReminder()
         AppointmentUtilities.CloseFormByName(AppState.Mailer)
@@ -79,7 +79,7 @@ Partial Public Class MainForm
     ''' A Tier of 0 blocks this screen. An open form found by name is reused and brought forward.
     ''' Only when none is found is the stored form closed and replaced.
     ''' </summary>
-    Private Sub OpenPendingWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         If AppState.Tier = 0 Then
             MsgBox(ResourceStrings.GetString(378284), MsgBoxStyle.Critical)
@@ -97,7 +97,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowSetupDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecurityLevelsToolStripMenuItem.Click
+    Private Sub SecurityLevelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecurityLevelsToolStripMenuItem.Click
         Dim secForm As New App.Screens.ScreenForm
         secForm.ShowDialog()
 
@@ -110,7 +110,7 @@ Partial Public Class MainForm
     ''' exists. Calling it on a disposed form would throw. When AppState.IsQueued is set, the config
     ''' file is imported before the report loads. The other report handlers follow the same pattern.
     ''' </summary>
-    Private Sub ShowReportDialogA(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyAppointmentListingToolStripMenuItem.Click
+    Private Sub DailyAppointmentListingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyAppointmentListingToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         If AppState.IsQueued Then
             AppointmentUtilities.ImportConfigFile()
@@ -125,7 +125,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogB(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyAppointmentCallListingToolStripMenuItem.Click
+    Private Sub DailyAppointmentCallListingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyAppointmentCallListingToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         If AppState.IsQueued Then
             AppointmentUtilities.ImportConfigFile()
@@ -140,7 +140,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowLedgerDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickOrderReportToolStripMenuItem.Click
+    Private Sub QuickOrderReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickOrderReportToolStripMenuItem.Click
 
         AppointmentUtilities.ShowPendingReminder()
 
@@ -151,7 +151,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub PrintPayrollReport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         ' A False flag ends the click before any reminder or check is shown.
         If Not ResourceStrings.GetFlag(2020) Then Exit Sub
@@ -240,7 +240,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ShowReportDialogC(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeAppointmentScheduleToolStripMenuItem.Click
+    Private Sub EmployeeAppointmentScheduleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeAppointmentScheduleToolStripMenuItem.Click
 
         AppointmentUtilities.ShowPendingReminder()
         If AppState.IsQueued Then
@@ -264,7 +264,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenHelpLinkTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderPlasticGiftCardsToolStripMenuItem.Click
+    Private Sub OrderPlasticGiftCardsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderPlasticGiftCardsToolStripMenuItem.Click
         Try
 
             Process.Start(ResourceStrings.GetString(378610))
@@ -275,7 +275,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Unlike Button1, this always replaces the stored form and discards any open one.
     ''' </summary>
-    Private Sub OpenBillingWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecialEmailToolStripMenuItem1.Click
+    Private Sub SpecialEmailToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecialEmailToolStripMenuItem1.Click
         If AppState.Tier = 0 Then
             MsgBox(ResourceStrings.GetString(378284), MsgBoxStyle.Critical)
             Exit Sub
@@ -292,7 +292,7 @@ Partial Public Class MainForm
     ''' The backup folder is read from the ini file beside the executable and defaults to an empty
     ''' string when the key is missing. It is written back only when the selector returns OK.
     ''' </summary>
-    Private Sub EditIniSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetBackupDriveToolStripMenuItem.Click
+    Private Sub SetBackupDriveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetBackupDriveToolStripMenuItem.Click
 
         Dim WriteFilename As String = GetApplicationFolder(System.Windows.Forms.Application.ExecutablePath) & ResourceStrings.GetString(378638)
 
@@ -314,7 +314,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OpenHelpLinkThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailTechSupportToolStripMenuItem.Click
+    Private Sub EmailTechSupportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailTechSupportToolStripMenuItem.Click
 
         Try
 
@@ -326,7 +326,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub IgnoreClickTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
 
     End Sub
 
@@ -350,7 +350,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub IgnoreClickThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepairDatabaseToolStripMenuItem.Click
+    Private Sub RepairDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepairDatabaseToolStripMenuItem.Click
 
     End Sub
 
@@ -364,11 +364,11 @@ Partial Public Class MainForm
     ''' ToolStripMenuItem4 is shown only while AppState.IsClosed is set. The check runs on each
     ''' click of the Admin menu.
     ''' </summary>
-    Private Sub SyncToolStripVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminToolStripMenuItem.Click
+    Private Sub AdminToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminToolStripMenuItem.Click
         ToolStripMenuItem4.Visible = AppState.IsClosed
     End Sub
 
-    Private Sub ShowReportDialogD(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
 
         AppointmentUtilities.ShowPendingReminder()
 
@@ -384,7 +384,7 @@ Partial Public Class MainForm
     ''' ToolStripMenuItem2 is shown only while AppState.IsClosed is set. The check runs on each
     ''' click of the Reports menu.
     ''' </summary>
-    Private Sub SyncMenuItemTwoVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportsToolStripMenuItem.Click
+    Private Sub ReportsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportsToolStripMenuItem.Click
         ToolStripMenuItem2.Visible = AppState.IsClosed
     End Sub
 
@@ -392,7 +392,7 @@ Partial Public Class MainForm
     ''' The drop-down is checked again each time it opens, so a change in screen access takes effect
     ''' at once. A denied check leaves the menu visible but disabled.
     ''' </summary>
-    Private Sub UpdateReportsMenuEnabled(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportsToolStripMenuItem.DropDownOpening
+    Private Sub ReportsToolStripMenuItem_DropDownOpening(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportsToolStripMenuItem.DropDownOpening
 
         ReportsToolStripMenuItem.DropDown.Enabled = AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(378782), Nothing)
 
@@ -402,11 +402,11 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub IgnoreToolStripClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MenuStrip1.ItemClicked
+    Private Sub MenuStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MenuStrip1.ItemClicked
 
     End Sub
 
-    Private Sub ShowReportDialogE(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiftCardBalancesToolStripMenuItem1.Click
+    Private Sub GiftCardBalancesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiftCardBalancesToolStripMenuItem1.Click
 
         AppointmentUtilities.ShowPendingReminder()
 
@@ -417,7 +417,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ShowReportDialogF(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiftCardPurchasesToolStripMenuItem.Click
+    Private Sub GiftCardPurchasesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiftCardPurchasesToolStripMenuItem.Click
 
         AppointmentUtilities.ShowPendingReminder()
 
@@ -429,7 +429,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ShowReportDialogG(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiftCardHistoryReportToolStripMenuItem.Click
+    Private Sub GiftCardHistoryReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiftCardHistoryReportToolStripMenuItem.Click
 
         AppointmentUtilities.ShowPendingReminder()
 
@@ -469,7 +469,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowAboutMessage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowSToolStripMenuItem.Click
+    Private Sub ShowSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowSToolStripMenuItem.Click
         MsgBox(ResourceStrings.GetString(379066) & _pathResolver.GetRequestCode(), MsgBoxStyle.Information, ResourceStrings.GetString(379090))
 
     End Sub
@@ -483,7 +483,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogH(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiftCardUsageReportToolStripMenuItem.Click
+    Private Sub GiftCardUsageReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiftCardUsageReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()
@@ -494,7 +494,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogI(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoyaltyPointsUsageReportToolStripMenuItem.Click
+    Private Sub LoyaltyPointsUsageReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoyaltyPointsUsageReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()
@@ -504,7 +504,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ShowReportDialogJ(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletedTransactionReportToolStripMenuItem1.Click
+    Private Sub DeletedTransactionReportToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletedTransactionReportToolStripMenuItem1.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()
@@ -514,7 +514,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ShowReportDialogK(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletedAppointmentReportToolStripMenuItem1.Click
+    Private Sub DeletedAppointmentReportToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletedAppointmentReportToolStripMenuItem1.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()
@@ -529,7 +529,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogL(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecificClientAppointmentReportToolStripMenuItem.Click
+    Private Sub SpecificClientAppointmentReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecificClientAppointmentReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()
@@ -542,7 +542,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' StartDate is set to today before the report runs with 0.
     ''' </summary>
-    Private Sub ShowDatedReport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CliToolStripMenuItem.Click
+    Private Sub CliToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CliToolStripMenuItem.Click
 
         AppointmentUtilities.ShowPendingReminder()
         If AppState.IsQueued Then
@@ -559,7 +559,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OpenHelpLinkFive(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintUserManualToolStripMenuItem.Click
+    Private Sub PrintUserManualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintUserManualToolStripMenuItem.Click
 
         Try
             Process.Start(ResourceStrings.GetString(379210))
@@ -568,7 +568,7 @@ Partial Public Class MainForm
 
 
     End Sub
-    Private Sub ShowReportDialogM(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientQuickListReportToolStripMenuItem.Click
+    Private Sub ClientQuickListReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientQuickListReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim rForm As New Reports.ReportForm()
@@ -578,7 +578,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ShowReportDialogN(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyTotalsReportToolStripMenuItem.Click
+    Private Sub DailyTotalsReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyTotalsReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()
@@ -587,7 +587,7 @@ Partial Public Class MainForm
             orForm.ShowDialog()
         End If
     End Sub
-    Private Sub ShowReportDialogO(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyFacilityListingToolStripMenuItem.Click
+    Private Sub DailyFacilityListingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyFacilityListingToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()
@@ -596,11 +596,11 @@ Partial Public Class MainForm
             orForm.ShowDialog()
         End If
     End Sub
-    Private Sub ShowSupportDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BarcodeLabelsToolStripMenuItem.Click
+    Private Sub BarcodeLabelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BarcodeLabelsToolStripMenuItem.Click
         Dim BCForm As New App.Barcodes.BarcodePrintForm
         BCForm.ShowDialog()
     End Sub
-    Private Sub ShowReportDialogP(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StandingAppointmentReportToolStripMenuItem.Click
+    Private Sub StandingAppointmentReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StandingAppointmentReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()
@@ -614,7 +614,7 @@ Partial Public Class MainForm
     ''' Uses the same close form as Button2, but review only and dated today. Timers are not stopped
     ''' and the databases are not reconnected.
     ''' </summary>
-    Private Sub OpenDateFilteredForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CashRegisterStatusToolStripMenuItem.Click
+    Private Sub CashRegisterStatusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CashRegisterStatusToolStripMenuItem.Click
         If Not AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(11114), Nothing) Then Exit Sub
 
         Dim PrntForm As New CashDrawer3.CashDrawerCloseForm
@@ -627,7 +627,7 @@ Partial Public Class MainForm
     ''' Process.Start returns Nothing when no new process was started, and only then is the second
     ''' target started with its argument. Exceptions from either call are ignored.
     ''' </summary>
-    Private Sub OpenPrinterSetupLink(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WordProcessingToolStripMenuItem1.Click
+    Private Sub WordProcessingToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WordProcessingToolStripMenuItem1.Click
         Try
             If Process.Start(ResourceStrings.GetString(379234)) Is Nothing Then
                 Process.Start(ResourceStrings.GetString(379260), ResourceStrings.GetString(17482))
@@ -687,7 +687,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ShowReportDialogQ(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientReferralReportToolStripMenuItem.Click
+    Private Sub ClientReferralReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientReferralReportToolStripMenuItem.Click
 
         AppointmentUtilities.ShowPendingReminder()
         Dim orForm As New Reports.ReportForm()
@@ -698,7 +698,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogR(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeClientReferralReportToolStripMenuItem.Click
+    Private Sub EmployeeClientReferralReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeClientReferralReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim orForm As New Reports.ReportForm()
         orForm.ShowEmployeeClientReferrals()
@@ -708,7 +708,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogS(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientEmailReportToolStripMenuItem.Click
+    Private Sub ClientEmailReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientEmailReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim orForm As New Reports.ReportForm()
         orForm.LoadClientEmailReport()
@@ -718,7 +718,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub IgnoreClickSeven(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MerchantWareVirtualTerminalToolStripMenuItem.Click
+    Private Sub MerchantWareVirtualTerminalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MerchantWareVirtualTerminalToolStripMenuItem.Click
 
     End Sub
 
@@ -726,7 +726,7 @@ Partial Public Class MainForm
     ''' Back-bar usage entry. One employee and one or more retail items become BackBarTxnLine rows
     ''' that carry TxnID and TxnLineID of 0.
     ''' </summary>
-    Private Sub ImportBackBarTransactions(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         If Not ResourceStrings.GetFlag(2028) Then Exit Sub
         Dim AddNewBB As New App.Employees3.EmployeeSelectionForm
         Dim BBEmpID As Integer
@@ -793,7 +793,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ShowLicenseDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
 
         Dim SvGift As New Global.CashDrawer.CashDrawerForm
 
@@ -801,7 +801,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogT(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CanceledTxnReport.Click
+    Private Sub CanceledTxnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CanceledTxnReport.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()
@@ -812,7 +812,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogU(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackBarUsageReportToolStripMenuItem.Click
+    Private Sub BackBarUsageReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackBarUsageReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         Dim orForm As New Reports.ReportForm()
         orForm.LoadBackBarReport()
@@ -821,7 +821,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ShowPromoDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddExistingPreSaleToolStripMenuItem.Click
+    Private Sub AddExistingPreSaleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddExistingPreSaleToolStripMenuItem.Click
 
         If Not AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(379366), Nothing) Then Exit Sub
 
@@ -835,7 +835,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowBatchDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LookUpPreSaleToolStripMenuItem.Click
+    Private Sub LookUpPreSaleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LookUpPreSaleToolStripMenuItem.Click
         Dim VBillF As New PrePayManagement.PrePayForm
         VBillF.ShowDialog()
 
@@ -844,7 +844,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' The reminder shows before the access check, so it appears even when access is then denied.
     ''' </summary>
-    Private Sub ShowGuardedReportO(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrePayAccountReportToolStripMenuItem.Click
+    Private Sub PrePayAccountReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrePayAccountReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         If Not AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(379400), Nothing) Then Exit Sub
 
@@ -855,7 +855,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ShowGuardedReportN(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrePayAccountListingToolStripMenuItem.Click
+    Private Sub PrePayAccountListingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrePayAccountListingToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         If Not AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(379400), Nothing) Then Exit Sub
 
@@ -866,7 +866,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ShowGuardedReportM(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrepaidActivityReportToolStripMenuItem.Click
+    Private Sub PrepaidActivityReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrepaidActivityReportToolStripMenuItem.Click
         AppointmentUtilities.ShowPendingReminder()
         If Not AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(379400), Nothing) Then Exit Sub
 
@@ -877,7 +877,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenHelpLinkSix(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
 
         Try
 
@@ -894,7 +894,7 @@ Partial Public Class MainForm
         AdminToolStripMenuItem.DropDown.Enabled = AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(379428), Nothing)
     End Sub
 
-    Private Sub ShowReportDialogV(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
 
         AppointmentUtilities.ShowPendingReminder()
 
@@ -945,7 +945,7 @@ Partial Public Class MainForm
     ''' Here a True flag lets the click go on, while Button6 and Button7 end on True. The order is
     ''' access check, then external program, then address.
     ''' </summary>
-    Private Sub LaunchHelpDocument(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillPaymentCheckingToolStripMenuItem.Click
+    Private Sub BillPaymentCheckingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillPaymentCheckingToolStripMenuItem.Click
         If Not ResourceStrings.GetFlag(2032) Then Exit Sub
         If Not AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(379760), Nothing) Then
             Exit Sub
@@ -969,7 +969,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub LaunchHelpDocumentTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PayrollTaxesToolStripMenuItem.Click
+    Private Sub PayrollTaxesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PayrollTaxesToolStripMenuItem.Click
 
         If Not AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(379760), Nothing) Then
             Exit Sub
@@ -989,7 +989,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub IgnoreClickNine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinancialsToolStripMenuItem.Click
+    Private Sub FinancialsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinancialsToolStripMenuItem.Click
 
     End Sub
 
@@ -997,7 +997,7 @@ Partial Public Class MainForm
     ''' The value is the access check result, despite the name. True enables all four payroll items
     ''' and False disables them, each time the menu opens.
     ''' </summary>
-    Private Sub UpdatePayrollMenuEnabled(ByVal sender As Object, ByVal e As System.EventArgs) Handles FinancialsToolStripMenuItem.DropDownOpening
+    Private Sub FinancialsToolStripMenuItem_DropDownOpening(ByVal sender As Object, ByVal e As System.EventArgs) Handles FinancialsToolStripMenuItem.DropDownOpening
 
         Dim PasswordRequired As Boolean = False
 
@@ -1027,7 +1027,7 @@ Partial Public Class MainForm
     ''' Needs both AppState.IsSearching and screen access. The form opens modeless, so more than one
     ''' copy can be open at once.
     ''' </summary>
-    Private Sub ShowSubscriptionWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If AppState.IsSearching Then
 
             If Not AppointmentUtilities.CheckScreenAccess(ResourceStrings.GetString(380222), Nothing) Then Exit Sub
@@ -1043,7 +1043,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportsDropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ReportsToolStripMenuItem.ShowDropDown()
     End Sub
 
@@ -1052,7 +1052,7 @@ Partial Public Class MainForm
     ''' A True flag ends the click here. With HasUpdate set, a file in the application folder is
     ''' started instead of the address, and a failure to start it gives no message.
     ''' </summary>
-    Private Sub LaunchHelpOrDocument(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         If ResourceStrings.GetFlag(2036) Then
             Exit Sub
@@ -1089,7 +1089,7 @@ Partial Public Class MainForm
     ''' Same flow as Button6, but the external program is tried first. The address comes from the
     ''' first of the two files found, in the order checked, or else from the default.
     ''' </summary>
-    Private Sub LaunchHelpOrDocumentTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         If ResourceStrings.GetFlag(2040) Then
             Exit Sub
@@ -1145,7 +1145,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogW(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletedGiftCardReportToolStripMenuItem.Click
+    Private Sub DeletedGiftCardReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletedGiftCardReportToolStripMenuItem.Click
 
         AppointmentUtilities.ShowPendingReminder()
 
@@ -1158,7 +1158,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ShowReportDialogX(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
         AppointmentUtilities.ShowPendingReminder()
 
         Dim orForm As New Reports.ReportForm()

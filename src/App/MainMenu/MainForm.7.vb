@@ -9,7 +9,7 @@ Partial Public Class MainForm
     ''' All three client export items use the same access key, 380418. Only the two Boolean
     ''' arguments to ExportClientList differ.
     ''' </summary>
-    Private Sub LockSession(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
+    Private Sub ToolStripMenuItem8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
         If Utilities.AppointmentUtilities.CheckScreenAccess(Localization.ResourceStrings.aced(380418), Nothing) = False Then Exit Sub
         Utilities.AppointmentUtilities.ExportClientList(False, False)
     End Sub
@@ -17,20 +17,20 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Both ends of the range are the current moment.
     ''' </summary>
-    Private Sub ShowDailyOverview(ByVal sender As Object, ByVal e As System.EventArgs) Handles TotalsReportToolStripMenuItem.Click
+    Private Sub TotalsReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TotalsReportToolStripMenuItem.Click
         Dim report As New TimeClockReports.TimeClockReportForm
         report.ShowTotalsReport(Now, Now)
         report.ShowDialog()
     End Sub
 
-    Private Sub ShowEmployeePanelOverview(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimeClockDetailsReportToolStripMenuItem.Click
+    Private Sub TimeClockDetailsReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimeClockDetailsReportToolStripMenuItem.Click
         Dim report As New TimeClockReports.TimeClockReportForm
         report.EmpPanel.Visible = True
         report.ShowDetailReport(-1, Now, Now)
         report.ShowDialog()
     End Sub
 
-    Private Sub OpenCustomerList(ByVal sender As Object, ByVal e As System.EventArgs) Handles BonusPointsLoyaltyReportToolStripMenuItem1.Click
+    Private Sub BonusPointsLoyaltyReportToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BonusPointsLoyaltyReportToolStripMenuItem1.Click
         ' Report handlers call ShowPendingReminder before they create the report form.
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
@@ -42,7 +42,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenCustomerReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoothRentalReportToolStripMenuItem.Click
+    Private Sub BoothRentalReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoothRentalReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.LoadBoothRentalReport()
@@ -51,12 +51,12 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub UnlockSession(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportClientCellPhonesToolStripMenuItem.Click
+    Private Sub ExportClientCellPhonesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportClientCellPhonesToolStripMenuItem.Click
         If Utilities.AppointmentUtilities.CheckScreenAccess(Localization.ResourceStrings.aced(380418), Nothing) = False Then Exit Sub
         Utilities.AppointmentUtilities.ExportClientList(True, False)
     End Sub
 
-    Private Sub OpenCustomerSearch(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientServedReportToolStripMenuItem.Click
+    Private Sub ClientServedReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientServedReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.RunClientServedReport("")
@@ -65,7 +65,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenSupplierList(ByVal sender As Object, ByVal e As System.EventArgs) Handles InventorySalesTaxReportToolStripMenuItem.Click
+    Private Sub InventorySalesTaxReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InventorySalesTaxReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim salesReport As New SalesReports2.SalesReportForm
         salesReport.LoadInvoicedTaxReport()
@@ -84,7 +84,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OpenWebsite(ByVal sender As Object, ByVal e As System.EventArgs) Handles MerchantwareLinkToolStripMenuItem.Click
+    Private Sub MerchantwareLinkToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MerchantwareLinkToolStripMenuItem.Click
         Try
             ' The target comes from the Remarks setting at click time, not from a resource string.
             System.Diagnostics.Process.Start(Session.AppState.Remarks)
@@ -92,7 +92,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenSettingsDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles StandAloneMerchantwareToolStripMenuItem.Click
+    Private Sub StandAloneMerchantwareToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StandAloneMerchantwareToolStripMenuItem.Click
         Try
             Dim chargeForm As New CardPayment.CardChargeForm
             chargeForm.ShowDialog()
@@ -100,7 +100,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenCustomerBalance(ByVal sender As Object, ByVal e As System.EventArgs) Handles RolodexListingReportToolStripMenuItem.Click
+    Private Sub RolodexListingReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RolodexListingReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.LoadVendorReport(True)
@@ -109,7 +109,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenSupplierBalance(ByVal sender As Object, ByVal e As System.EventArgs) Handles VendorListingToolStripMenuItem.Click
+    Private Sub VendorListingToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles VendorListingToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim salesReport As New Reports.ReportForm
         salesReport.LoadVendorReport(False)
@@ -118,18 +118,18 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenTimeSheet(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim contacts As New Global.VendorContacts.VendorForm
         contacts.ShowDialog()
     End Sub
 
-    Private Sub OpenEquipmentList(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintGiftCardReceiptToolStripMenuItem.Click
+    Private Sub PrintGiftCardReceiptToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintGiftCardReceiptToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim receiptForm As New GiftCardReceipts.CertQueryForm
         receiptForm.ShowDialog()
     End Sub
 
-    Private Sub OpenCustomerInvoices(ByVal sender As Object, ByVal e As System.EventArgs) Handles MakeAppointmentReportToolStripMenuItem.Click
+    Private Sub MakeAppointmentReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MakeAppointmentReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.LoadMakeAppointmentReport()
@@ -139,14 +139,14 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OpenManualPdf(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaycheckPayrollToolStripMenuItem.Click
+    Private Sub PaycheckPayrollToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaycheckPayrollToolStripMenuItem.Click
         Try
             System.Diagnostics.Process.Start(Localization.ResourceStrings.aced(380514))
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub OpenReleaseNotes(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button10.Click
+    Private Sub Button10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button10.Click
         Try
             System.Diagnostics.Process.Start(Localization.ResourceStrings.aced(380602))
         Catch ex As Exception
@@ -160,7 +160,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenExecutableFolder(ByVal sender As Object, ByVal e As System.EventArgs) Handles UniqueAccountingPayrollToolStripMenuItem.Click
+    Private Sub UniqueAccountingPayrollToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UniqueAccountingPayrollToolStripMenuItem.Click
         Try
             ' The target is the application folder joined with a resource name, so it follows
             ' wherever the executable runs from.
@@ -169,7 +169,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenCustomerStatements(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
+    Private Sub ToolStripMenuItem9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.LoadInvSoldTaxReport()
@@ -178,30 +178,30 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenAboutBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles MessagingReportsToolStripMenuItem.Click
+    Private Sub MessagingReportsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MessagingReportsToolStripMenuItem.Click
         Dim reminders As New App.Reminders.ReminderForm
         If reminders.IsDisposed = False Then
             reminders.ShowDialog()
         End If
     End Sub
 
-    Private Sub RunYearEndClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles AccountInvoicesToolStripMenuItem.Click
+    Private Sub AccountInvoicesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AccountInvoicesToolStripMenuItem.Click
         Dim accountReport As New AccountReports.AccountReportForm
         accountReport.RefreshReport()
         accountReport.ShowDialog()
     End Sub
 
-    Private Sub UnlockAdmin(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportClientEmailAndCellPhonesToolStripMenuItem.Click
+    Private Sub ExportClientEmailAndCellPhonesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportClientEmailAndCellPhonesToolStripMenuItem.Click
         If Utilities.AppointmentUtilities.CheckScreenAccess(Localization.ResourceStrings.aced(380418), Nothing) = False Then Exit Sub
         Utilities.AppointmentUtilities.ExportClientList(True, True)
     End Sub
 
-    Private Sub OpenLicenseDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImportTicketsToolStripMenuItem.Click
+    Private Sub ImportTicketsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImportTicketsToolStripMenuItem.Click
         Dim importForm As New ec.AppointmentImportForm
         importForm.ShowDialog()
     End Sub
 
-    Private Sub ShowLegalNotices(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteTicketsToolStripMenuItem.Click
+    Private Sub DeleteTicketsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteTicketsToolStripMenuItem.Click
         ' These three commands always run, in this order. Nothing checks one command's result
         ' before the next runs.
         Global.DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(380798))
@@ -209,7 +209,7 @@ Partial Public Class MainForm
         Global.DataAccess.DatabaseHelper.TryExecuteCommand(Localization.ResourceStrings.aced(380882))
     End Sub
 
-    Private Sub OpenSecurityDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles PurgeClientsToolStripMenuItem.Click
+    Private Sub PurgeClientsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PurgeClientsToolStripMenuItem.Click
         Dim purgeForm As New App.CertPurge.CertPurgeForm
         purgeForm.ShowDialog()
     End Sub
@@ -218,7 +218,7 @@ Partial Public Class MainForm
     ''' The skin is off only while the scheduler dialog is open; it is turned back on once
     ''' ShowDialog returns.
     ''' </summary>
-    Private Sub ShowDateSelector(ByVal sender As Object, ByVal e As System.EventArgs) Handles FacilityScheduleToolStripMenuItem.Click
+    Private Sub FacilityScheduleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FacilityScheduleToolStripMenuItem.Click
         Session.AppState.ReportSettings.SkinUI1.Active = False
         Dim scheduler As New AppointmentScheduler.SchedulerForm
         ' TodayDate gets the current date as formatted text, not a Date value.
@@ -227,7 +227,7 @@ Partial Public Class MainForm
         Session.AppState.ReportSettings.SkinUI1.Active = True
     End Sub
 
-    Private Sub OpenCustomerDetails(ByVal sender As Object, ByVal e As System.EventArgs) Handles MultiDayEndofDayReportToolStripMenuItem.Click
+    Private Sub MultiDayEndofDayReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MultiDayEndofDayReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.LoadMultiDayCashReport("")
@@ -236,7 +236,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenMonthEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatsToolStripMenuItem.Click
+    Private Sub StatsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatsToolStripMenuItem.Click
         If Utilities.AppointmentUtilities.CheckScreenAccess(Localization.ResourceStrings.aced(11114), Nothing) = False Then Exit Sub
         Dim priceForm As New ServicePriceReports.ServicePriceLevelForm
         priceForm.SelectedDate = Today
@@ -252,9 +252,9 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Options open only after the password dialog returns OK. The Gifts caption is then recomputed
     ''' from SysFlag8. The caption text used for a set flag differs from the one
-    ''' RefreshMenuVisibility sets, and clicking the Gifts menu replaces it.
+    ''' GiftsToolStripMenuItem_Click sets, and clicking the Gifts menu replaces it.
     ''' </summary>
-    Private Sub ToggleGiftsMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles SystemMaintenanceToolStripMenuItem.Click
+    Private Sub SystemMaintenanceToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SystemMaintenanceToolStripMenuItem.Click
         Dim passwordForm As New Global.Prompts.PasswordDialog
         If passwordForm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim settingsForm As New OptionsForms.OptionsForm
@@ -278,7 +278,7 @@ Partial Public Class MainForm
     ''' path reopen the connections in the same order. Unlike the other acec checks in this file,
     ''' this one returns when the value is False.
     ''' </summary>
-    Private Sub BackupDatabase(ByVal sender As Object, ByVal e As System.EventArgs) Handles RebuildDataFileToolStripMenuItem1.Click
+    Private Sub RebuildDataFileToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RebuildDataFileToolStripMenuItem1.Click
         If Not Localization.ResourceStrings.acec(2044) Then Return
         If Session.AppState.Tier = 0 Then
             MsgBox(((Localization.ResourceStrings.aced(380982))), MsgBoxStyle.Critical, Nothing)
@@ -377,7 +377,7 @@ Partial Public Class MainForm
         System.Diagnostics.Process.Start(GetApplicationFolder(System.Windows.Forms.Application.ExecutablePath) & ((Localization.ResourceStrings.aced(381762))))
     End Sub
 
-    Private Sub OpenGiftCardEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles BillingPaymentToolStripMenuItem.Click
+    Private Sub BillingPaymentToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BillingPaymentToolStripMenuItem.Click
         Dim rec As New CashDrawer2.CashDrawerForm()
         Dim payForm As New OnAccountPayments.OnAccountForm()
         ' The amount box starts empty each time the payment form opens.
@@ -388,7 +388,7 @@ Partial Public Class MainForm
         payForm.ShowDialog()
     End Sub
 
-    Private Sub OpenInventoryList(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeeStandingReportToolStripMenuItem.Click
+    Private Sub EmployeeStandingReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeeStandingReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.LoadEmployeeStanding()
@@ -400,7 +400,7 @@ Partial Public Class MainForm
     Private Sub OnSpacerClickB(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub OpenPurchaseOrders(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeeCommisionAndDeductionsReportToolStripMenuItem.Click
+    Private Sub EmployeeCommisionAndDeductionsReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeeCommisionAndDeductionsReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.LoadCommissionReportWithBooth()
@@ -412,13 +412,13 @@ Partial Public Class MainForm
     Private Sub OnSpacerClickC(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub OpenCommissionSheet(ByVal sender As Object, ByVal e As System.EventArgs) Handles ManageClientsToolStripMenuItem.Click
+    Private Sub ManageClientsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ManageClientsToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim mergeForm As New App.ClientMerge.ClientMergeForm
         mergeForm.ShowDialog()
     End Sub
 
-    Private Sub OpenSupplierReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles BestMovingReportToolStripMenuItem.Click
+    Private Sub BestMovingReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BestMovingReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim salesReport As New SalesReports2.SalesReportForm
         salesReport.LoadBestMoverReport()
@@ -427,7 +427,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenLicenseKeys(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientListingServiceReportToolStripMenuItem.Click
+    Private Sub ClientListingServiceReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientListingServiceReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim cltlist As New Global.Reporting.ReportSelectionForm
         If cltlist.IsDisposed = False Then
@@ -439,7 +439,7 @@ Partial Public Class MainForm
     ''' The steps run in this order. An exception stops the remaining steps and is discarded. The
     ''' cursor is reset either way, because nothing escapes the Try.
     ''' </summary>
-    Private Sub RefreshSystemData(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmailExportToUniqueToolStripMenuItem.Click
+    Private Sub EmailExportToUniqueToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmailExportToUniqueToolStripMenuItem.Click
         ' The wait cursor stays on until all four steps finish or one of them fails.
         Me.Cursor = Cursors.WaitCursor
         Try
@@ -452,7 +452,7 @@ Partial Public Class MainForm
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub ShowBalanceDue(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetAllServicesToTaxableToolStripMenuItem.Click
+    Private Sub SetAllServicesToTaxableToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetAllServicesToTaxableToolStripMenuItem.Click
         ' A zero Discount stops with a message before any prompt, so the command below never runs
         ' with 0.
         If Session.AppState.Discount = 0 Then
@@ -465,7 +465,7 @@ Partial Public Class MainForm
         If MsgBox(((Localization.ResourceStrings.aced(382068))) & 100 * Session.AppState.Discount & ((Localization.ResourceStrings.aced(5650))), MsgBoxStyle.YesNo, Nothing) = MsgBoxResult.Yes Then Global.DataAccess.DatabaseHelper.TryExecuteCommand(((Localization.ResourceStrings.aced(382222))) & Session.AppState.Discount * 100 & ((Localization.ResourceStrings.aced(382284))))
     End Sub
 
-    Private Sub OpenSalesLedger(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientVisitationReportToolStripMenuItem.Click
+    Private Sub ClientVisitationReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientVisitationReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.LoadClientQuickList()
@@ -473,7 +473,7 @@ Partial Public Class MainForm
         report.ShowDialog()
     End Sub
 
-    Private Sub OpenAccountsReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles AppointmentPhoneListingReportToolStripMenuItem.Click
+    Private Sub AppointmentPhoneListingReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AppointmentPhoneListingReportToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         ' The config import runs only when IsQueued is set, and before the report form is created.
         If Session.AppState.IsQueued Then
@@ -490,7 +490,7 @@ Partial Public Class MainForm
     ''' file names that ExportEmployeeNames and ExportServiceReport in this form write to the
     ''' application folder.
     ''' </summary>
-    Private Sub ResetAndRestart(ByVal sender As Object, ByVal e As System.EventArgs) Handles SendAppointmentSetupInfoToolStripMenuItem.Click
+    Private Sub SendAppointmentSetupInfoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SendAppointmentSetupInfoToolStripMenuItem.Click
         If Localization.ResourceStrings.acec(2056) Then Return
 
         'Perform Reports
@@ -520,7 +520,7 @@ Partial Public Class MainForm
         mailer.SendViaFixedServer(emfnames, Session.AppState.State & ((Localization.ResourceStrings.aced(382430))) & Format$(Now, ((Localization.ResourceStrings.aced(1816)))), Session.AppState.State & ((Localization.ResourceStrings.aced(382430))) & Format$(Now, ((Localization.ResourceStrings.aced(1816)))), "")
     End Sub
 
-    Private Sub OpenTaxReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActiveEmployeeWorkScheduleToolStripMenuItem.Click
+    Private Sub ActiveEmployeeWorkScheduleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActiveEmployeeWorkScheduleToolStripMenuItem.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim report As New Reports.ReportForm
         report.LoadEmployeeSchedule()
@@ -528,21 +528,21 @@ Partial Public Class MainForm
         report.ShowDialog()
     End Sub
 
-    Private Sub OpenHelpPage(ByVal sender As Object, ByVal e As System.EventArgs) Handles ingenicohelp.Click
+    Private Sub ingenicohelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ingenicohelp.Click
         Try
             System.Diagnostics.Process.Start(((Localization.ResourceStrings.aced(382458))))
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub OpenForumPage(ByVal sender As Object, ByVal e As System.EventArgs) Handles ingenico.Click
+    Private Sub ingenico_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ingenico.Click
         Try
             System.Diagnostics.Process.Start(((Localization.ResourceStrings.aced(382562))))
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub OpenReminders(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeeScheduledTimeOffReportToolStripMenuItem1.Click
+    Private Sub EmployeeScheduledTimeOffReportToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeeScheduledTimeOffReportToolStripMenuItem1.Click
         Utilities.AppointmentUtilities.ShowPendingReminder()
         Dim timeOffReport As New TimeOffReports.TimeOffReportForm
         If timeOffReport.IsDisposed Then Exit Sub
@@ -553,7 +553,7 @@ Partial Public Class MainForm
     ''' Visibility and caption are recomputed on every click of the Gifts menu, so flag changes show
     ''' the next time it opens.
     ''' </summary>
-    Private Sub RefreshMenuVisibility(ByVal sender As Object, ByVal e As System.EventArgs) Handles GiftsToolStripMenuItem.Click
+    Private Sub GiftsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GiftsToolStripMenuItem.Click
         AddExistingGiftCardToolStripMenuItem.Visible = Session.AppState.SysFlag4
         AddExistingPreSaleToolStripMenuItem.Visible = Session.AppState.SysFlag8
         LookUpPreSaleToolStripMenuItem.Visible = Session.AppState.SysFlag8
@@ -564,7 +564,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OpenFaq(ByVal sender As Object, ByVal e As System.EventArgs) Handles NabVelocityLoginToolStripMenuItem.Click
+    Private Sub NabVelocityLoginToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NabVelocityLoginToolStripMenuItem.Click
         Try
             System.Diagnostics.Process.Start(((Localization.ResourceStrings.aced(382712))))
         Catch ex As Exception
