@@ -531,7 +531,7 @@ skipstep:
 
     End Sub
 
-    Private Sub HandleEmptyEventOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.TabIndexChanged
+    Private Sub TabControl1_TabIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.TabIndexChanged
     End Sub
 
     Private Sub ResetPointBalance()
@@ -590,7 +590,7 @@ skipstep:
         Return Fname
     End Function
 
-    Private Sub HandleEmptyEventTwo(sender As Object, e As EventArgs) Handles tbFname.LostFocus
+    Private Sub tbFname_LostFocus(sender As Object, e As EventArgs) Handles tbFname.LostFocus
     End Sub
 
     Private Sub OnLastNameLeave(sender As Object, e As EventArgs) Handles tblname.LostFocus
@@ -607,7 +607,7 @@ skipstep:
 
     End Sub
 
-    Private Sub HandleEmptyKeyDown(sender As Object, e As KeyEventArgs) Handles tbFname.KeyDown
+    Private Sub tbFname_KeyDown(sender As Object, e As KeyEventArgs) Handles tbFname.KeyDown
     End Sub
 
     Private Sub OnFirstNameKeyPress(sender As Object, e As KeyPressEventArgs) Handles tbFname.KeyPress
@@ -624,7 +624,7 @@ skipstep:
         End If
     End Sub
 
-    Private Sub HandleEmptyEventThree(sender As Object, e As EventArgs) Handles tbFname.TextChanged
+    Private Sub tbFname_TextChanged(sender As Object, e As EventArgs) Handles tbFname.TextChanged
 
     End Sub
 

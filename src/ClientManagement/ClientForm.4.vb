@@ -114,10 +114,10 @@ Partial Public Class ClientForm
         End If
 
     End Sub
-    Private Sub HandleKeyDown2(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
+    Private Sub DataGridView1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
 
     End Sub
-    Private Sub HandleKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
+    Private Sub DataGridView1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
 
     End Sub
 

@@ -85,7 +85,7 @@ Partial Public Class ClientForm
 
 #End Region
 
-    Private Sub OnEmptyEventA(sender As Object, e As EventArgs) Handles TabPage2.Click
+    Private Sub TabPage2_Click(sender As Object, e As EventArgs) Handles TabPage2.Click
 
     End Sub
 
@@ -108,7 +108,7 @@ Partial Public Class ClientForm
 
     End Sub
 
-    Private Sub OnGridCellEmpty(sender As Object, e As DataGridViewCellEventArgs) Handles ServiceHistoryDataGridView.CellContentClick
+    Private Sub ServiceHistoryDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles ServiceHistoryDataGridView.CellContentClick
     End Sub
 
     Private Sub OnEmpNameSelected(sender As Object, e As EventArgs) Handles ComboBox1.SelectionChangeCommitted
@@ -151,7 +151,7 @@ Partial Public Class ClientForm
 
     End Sub
 
-    Private Sub OnEmptyEventB(sender As Object, e As EventArgs) Handles LoyaltyTextBox.TextChanged
+    Private Sub LoyaltyTextBox_TextChanged(sender As Object, e As EventArgs) Handles LoyaltyTextBox.TextChanged
     End Sub
 
     Private Sub ResetParentIfInvalid(sender As Object, e As EventArgs) Handles cboParent.SelectionChangeCommitted
@@ -251,7 +251,7 @@ Partial Public Class ClientForm
 
     End Sub
 
-    Private Sub OnRowUpdatedEmpty(sender As Object, e As OleDb.OleDbRowUpdatedEventArgs) Handles ParentAdapter.RowUpdated
+    Private Sub ParentAdapter_RowUpdated(sender As Object, e As OleDb.OleDbRowUpdatedEventArgs) Handles ParentAdapter.RowUpdated
 
     End Sub
 
@@ -265,11 +265,11 @@ Partial Public Class ClientForm
         If e.Status = UpdateStatus.Continue AndAlso e.StatementType <> StatementType.Delete Then e.Row("FullName") = Trim(e.Row("Fname").ToString & " " & e.Row("Lname").ToString)
     End Sub
 
-    Private Sub OnMouseEmpty(sender As Object, e As MouseEventArgs) Handles cboReferral.MouseDown
+    Private Sub cboReferral_MouseDown(sender As Object, e As MouseEventArgs) Handles cboReferral.MouseDown
 
     End Sub
 
-    Private Sub OnEmptyEventC(sender As Object, e As EventArgs) Handles cboReferral.SelectedIndexChanged
+    Private Sub cboReferral_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboReferral.SelectedIndexChanged
 
     End Sub
 
@@ -423,7 +423,7 @@ Partial Public Class ClientForm
         e.Handled = AppointmentUtilities.IsSignedKeyAllowed(CStr(e.KeyChar), Me, sender, True)
     End Sub
 
-    Private Sub OnEmptyEventE(sender As Object, e As EventArgs) Handles tbphone2.TextChanged
+    Private Sub tbphone2_TextChanged(sender As Object, e As EventArgs) Handles tbphone2.TextChanged
 
     End Sub
 
@@ -492,11 +492,11 @@ Partial Public Class ClientForm
 
     End Sub
 
-    Private Sub OnEmptyEventG(sender As Object, e As EventArgs) Handles tbphone3.TextChanged
+    Private Sub tbphone3_TextChanged(sender As Object, e As EventArgs) Handles tbphone3.TextChanged
 
     End Sub
 
-    Private Sub OnEmptyEventH(sender As Object, e As EventArgs) Handles tbNotes.TextChanged
+    Private Sub tbNotes_TextChanged(sender As Object, e As EventArgs) Handles tbNotes.TextChanged
 
     End Sub
 

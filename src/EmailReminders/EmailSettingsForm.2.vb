@@ -242,7 +242,7 @@ Partial Public Class EmailSettingsForm
         End If
     End Sub
 
-    Private Sub OnPlaceholderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Click
+    Private Sub TabPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Click
 
     End Sub
 
@@ -268,7 +268,7 @@ Partial Public Class EmailSettingsForm
         Process.Start("http://www.vendor.example/EmailSetup/email.html")
     End Sub
 
-    Private Sub OnPaintEmpty(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel2.Paint
+    Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel2.Paint
 
     End Sub
 End Class

@@ -111,7 +111,7 @@ Partial Public Class PurchaseOrderForm
         Me.Close()
     End Sub
 
-    Private Sub OnPlaceholderOne(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+    Private Sub BindingNavigatorAddNewItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
 
     End Sub
 

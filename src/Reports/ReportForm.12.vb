@@ -378,7 +378,7 @@ Partial Public Class ReportForm
         C1PrintPreview1.PreviewPane.Print()
     End Sub
 
-    Private Sub OnPlaceholderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbQVal.CheckedChanged
+    Private Sub rbQVal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbQVal.CheckedChanged
 
     End Sub
 
@@ -487,7 +487,7 @@ Partial Public Class ReportForm
         End If
     End Sub
 
-    Private Sub OnPlaceholderChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbFirstIn.CheckedChanged
+    Private Sub rbFirstIn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbFirstIn.CheckedChanged
 
     End Sub
 

@@ -330,11 +330,11 @@ Partial Public Class SchedulerForm
         AppState.ReportSettings.SkinUI1.Active = My.MySettings.Default.SkinActive
     End Sub
 
-    Private Sub NoOpHandlerA(sender As Object, e As EventArgs) Handles EmployeeList.SelectedIndexChanged
+    Private Sub EmployeeList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles EmployeeList.SelectedIndexChanged
 
     End Sub
 
-    Private Sub NoOpHandlerB(sender As Object, e As EventArgs) Handles Label8.Click
+    Private Sub Label8_Click(sender As Object, e As EventArgs) Handles Label8.Click
 
     End Sub
 

@@ -93,7 +93,7 @@ Partial Public Class SchedulerForm
 
     End Sub
 
-    Private Sub HandleNoOpClick(ByVal sender As Object, ByVal e As EventArgs) Handles rbShowService.CheckedChanged
+    Private Sub rbShowService_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rbShowService.CheckedChanged
 
     End Sub
 
@@ -155,7 +155,7 @@ Partial Public Class SchedulerForm
         emt.Dispose()
 
     End Sub
-    Private Sub OnValidateEmpty(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip3.Opening
+    Private Sub ContextMenuStrip3_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip3.Opening
 
     End Sub
 

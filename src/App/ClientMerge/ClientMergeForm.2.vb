@@ -451,7 +451,7 @@ Partial Public Class ClientMergeForm
         Next
     End Sub
 
-    Private Sub OnNoOp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 
     End Sub
 

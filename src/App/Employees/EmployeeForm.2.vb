@@ -202,11 +202,11 @@ Partial Public Class EmployeeForm
 
     End Sub
 
-    Private Sub HandlePlaceholderA(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveLastItem.Click
+    Private Sub BindingNavigatorMoveLastItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveLastItem.Click
 
     End Sub
 
-    Private Sub HandleGridCellPlaceholderA(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class EmployeeForm
         Me.BindingSource1.ResumeBinding()
     End Sub
 
-    Private Sub HandlePlaceholderB(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveNextItem.Click
+    Private Sub BindingNavigatorMoveNextItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveNextItem.Click
 
     End Sub
 
@@ -318,7 +318,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub HandlePlaceholderC(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
 
     End Sub
 
@@ -342,7 +342,7 @@ Partial Public Class EmployeeForm
 
     End Sub
 
-    Private Sub HandlePlaceholderF(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSource1.CurrentChanged
+    Private Sub BindingSource1_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSource1.CurrentChanged
 
     End Sub
 
@@ -354,7 +354,7 @@ Partial Public Class EmployeeForm
 
     End Sub
 
-    Private Sub HandlePlaceholderG(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSource1.CurrentItemChanged
+    Private Sub BindingSource1_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSource1.CurrentItemChanged
     End Sub
 
 End Class

@@ -440,11 +440,11 @@ Partial Public Class ServiceEditForm
         End If
     End Sub
 
-    Private Sub OnEmptyHandlerTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
 
     End Sub
 
-    Private Sub OnEmptyHandlerThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Click
+    Private Sub TabPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Click
 
     End Sub
 
@@ -468,7 +468,7 @@ Partial Public Class ServiceEditForm
         AppointmentUtilities.IncrementLateBoundValue(sender)
     End Sub
 
-    Private Sub OnEmptyHandlerFour(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CostTextBox.TextChanged
+    Private Sub CostTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CostTextBox.TextChanged
 
     End Sub
 
@@ -503,7 +503,7 @@ Partial Public Class ServiceEditForm
     End Sub
 
 
-    Private Sub OnEmptyHandlerFive(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DurationTextBox.TextChanged
+    Private Sub DurationTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DurationTextBox.TextChanged
 
     End Sub
 
@@ -573,7 +573,7 @@ Partial Public Class ServiceEditForm
 
     End Sub
 
-    Private Sub OnEmptyHandlerSix(ByVal sender As Object, ByVal e As System.EventArgs) Handles PackagePartBindingSource.CurrentChanged
+    Private Sub PackagePartBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PackagePartBindingSource.CurrentChanged
 
     End Sub
 
@@ -684,7 +684,7 @@ Partial Public Class ServiceEditForm
         End If
     End Sub
 
-    Private Sub OnEmptyHandlerSeven(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SurchargePctTextBox.TextChanged
+    Private Sub SurchargePctTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SurchargePctTextBox.TextChanged
     End Sub
     Private Sub ToggleTaxPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxableCheckBox.CheckedChanged
         TaxPanel.Enabled = Me.TaxableCheckBox.Checked
@@ -702,7 +702,7 @@ Partial Public Class ServiceEditForm
         AppointmentUtilities.IncrementLateBoundValue(sender)
     End Sub
 
-    Private Sub OnEmptyHandlerEight(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxRateTextBox.TextChanged
+    Private Sub TaxRateTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxRateTextBox.TextChanged
     End Sub
 
     Private Sub EmpAdapter_RowUpdated(sender As Object, e As OleDbRowUpdatedEventArgs) Handles EmpAdapter.RowUpdated

@@ -16,7 +16,7 @@ Partial Class ServiceEditForm
         e.Handled = (Utilities.AppointmentUtilities.IsSignedKeyAllowed(e.KeyChar, Me, sender, True))
     End Sub
 
-    Private Sub NoOpChanged(sender As System.Object, e As System.EventArgs) Handles Service_NumberTextBox.TextChanged
+    Private Sub Service_NumberTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles Service_NumberTextBox.TextChanged
 
     End Sub
 
@@ -90,7 +90,7 @@ Partial Class ServiceEditForm
         e.Handled = (Utilities.AppointmentUtilities.IsNumericKeyAllowed(e.KeyChar, Me, sender))
     End Sub
 
-    Private Sub NoOpClick(sender As System.Object, e As System.EventArgs) Handles PrepaidRateTextBox.TextChanged
+    Private Sub PrepaidRateTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles PrepaidRateTextBox.TextChanged
 
     End Sub
 
