@@ -6,7 +6,7 @@ Namespace ClientLabels
 Public Class ClientReportForm
     ' The address file's field quote and field separator.
     Private Const quote As String = """"
-    Private Const ditto As String = ","
+    Private Const separator As String = ","
     Private Sub ClientReportForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The offsets are saved on close and restored in Load, so label alignment carries over
         ' between sessions.
@@ -193,10 +193,10 @@ Public Class ClientReportForm
                     If ClientRow.IsStateNull Then ClientRow.State = ""
                     If ClientRow.IsZipNull Then ClientRow.Zip = ""
                     ' Each output line holds three fields, in this order: full name, street
-                    ' address, and city, state and zip. The fields are joined by ditto and each
+                    ' address, and city, state and zip. The fields are joined by separator and each
                     ' one is wrapped by QuoteWrap.
-                    Address = QuoteWrap(ClientRow.Fname.Trim & " " & ClientRow.Lname.Trim) & ditto & _
-                                                        QuoteWrap(ClientRow.Address.Trim) & ditto & _
+                    Address = QuoteWrap(ClientRow.Fname.Trim & " " & ClientRow.Lname.Trim) & separator & _
+                                                        QuoteWrap(ClientRow.Address.Trim) & separator & _
                                                         QuoteWrap(ClientRow.City.Trim & " " & ClientRow.State.Trim & " " & ClientRow.Zip.Trim)
                     ClientFile.WriteLine(Address, False)
                 Next
@@ -206,14 +206,14 @@ Public Class ClientReportForm
         End If
     End Sub
     ''' <summary>
-    ''' Removes quote, ditto and apostrophe-space sequences from inside the value, then wraps the
+    ''' Removes quote, separator and apostrophe-space sequences from inside the value, then wraps the
     ''' result in quote. This keeps a value from splitting or closing its field early.
     ''' </summary>
     Private Function QuoteWrap(ByVal Addressline As String) As String
         QuoteWrap = Addressline.Replace("' ", "")
         QuoteWrap = QuoteWrap.Replace("' ", "")
         QuoteWrap = QuoteWrap.Replace(quote, "")
-        QuoteWrap = QuoteWrap.Replace(ditto, "")
+        QuoteWrap = QuoteWrap.Replace(separator, "")
         QuoteWrap = QuoteWrap.Replace("' ", "")
         QuoteWrap = quote & QuoteWrap & quote
     End Function

@@ -20,7 +20,7 @@ Public Class CertQueryForm
     Private Sub CertQuerySearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim strSQL As String = ""
-        strSQL = bk.CertSqlBuilder.ogx()
+        strSQL = bk.CertSqlBuilder.BuildAllSql()
         CertQueryAdapter.SelectCommand.CommandText = strSQL
         CertQueryAdapter.Fill(SolvaRex)
         fillPrevious()

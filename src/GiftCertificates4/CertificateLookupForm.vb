@@ -82,7 +82,7 @@ Partial Public Class CertificateLookupForm
         _currentQuery = "SELECT certs.certid, certs.cardnumber, certs.clientname,certs.datetime, MIN(transactions.SaleDate), MAX(transactions.SaleDate), SUM(purchase) AS purchase, sum(redeemed) redeemed,sum(purchase - redeemed) AS Balance, certs.PrePaidPeriod, certs.PrePaidAmount, certs.PrePaidQty " & _
                                     "FROM certs INNER JOIN transactions ON certs.certid = transactions.CertID "
         _currentQuery = _currentQuery & "where certs.certid=" & _certId & " "
-        _currentQuery = bk.CertSqlBuilder.ogz(_certId)
+        _currentQuery = bk.CertSqlBuilder.BuildCertIdSql(_certId)
         CertQueryAdapter.SelectCommand.CommandText = _currentQuery
         CertQueryAdapter.Fill(Me.SolvaRex)
         ' The Process button shows only when the lookup returned rows and the caller set
@@ -99,7 +99,7 @@ Partial Public Class CertificateLookupForm
         _currentQuery = "SELECT certs.certid, certs.cardnumber, certs.clientname, certs.datetime,MIN(transactions.SaleDate), MAX(transactions.SaleDate), SUM(transactions.purchase) AS purchase, sum(redeemed) redeemed, sum(purchase - redeemed) AS Balance, certs.PrePaidPeriod, certs.PrePaidAmount, certs.PrePaidQty " & _
         "FROM certs INNER JOIN transactions ON certs.certid = transactions.certid "
         _currentQuery = _currentQuery & "where cardnumber = '" & _cardNumber & "' GROUP BY certs.certid, certs.cardnumber"
-        _currentQuery = bk.CertSqlBuilder.ogy(_cardNumber)
+        _currentQuery = bk.CertSqlBuilder.BuildCardNumberSql(_cardNumber)
         CertQueryAdapter.SelectCommand.CommandText = _currentQuery
         CertQueryAdapter.Fill(Me.SolvaRex)
         btnOK.Visible = (SolvaRex.CertQuery.Rows.Count > 0) And _showOkButton
@@ -190,7 +190,7 @@ Partial Public Class CertificateLookupForm
         SolvaRex.TransactionQuery.Clear()
         _currentQuery = "SELECT transactions.Account, transactions.line2, transactions.SaleDate, transactions.Purchase, transactions.Redeemed,transactions.id, transactions.certid, transactions.balance FROM " & _
         "Transactions WHERE certid = " & CertIDTextBox.Text & " "
-        _currentQuery = CStr(bk.CertSqlBuilder.oha(CInt("$" & CertIDTextBox.Text)))
+        _currentQuery = CStr(bk.CertSqlBuilder.BuildTransactionsSql(CInt("$" & CertIDTextBox.Text)))
         TransactionAdapter.SelectCommand.CommandText = _currentQuery
         Dim da As New CardTransactions.TransactionHistoryForm
         TransactionAdapter.Fill(da.SolvaRex)

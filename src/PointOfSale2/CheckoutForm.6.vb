@@ -195,12 +195,12 @@ Partial Public Class CheckoutForm
         If f.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Set before selecting so OnCustomerChanged skips the loyalty code prompt.
             SkipLoyaltyPrompt = True
-            If f.ixz = 0 Then
+            If f.ClientId = 0 Then
                 MsgBox(Localization.ResourceStrings.aced(483718))
                 SkipLoyaltyPrompt = False
                 Exit Sub
             Else
-                FullNameComboBox.SelectedValue = f.ixz
+                FullNameComboBox.SelectedValue = f.ClientId
             End If
         End If
 

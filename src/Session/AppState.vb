@@ -36,7 +36,7 @@ Namespace Session
         ''' Keep this below UpdateService, because module fields initialise in declaration order and
         ''' it reads UpdateService.
         ''' </summary>
-        Public CurrentUpdate As k.UpdateService.UpdateInfo = UpdateService.Updates.mwe()
+        Public CurrentUpdate As k.UpdateService.UpdateInfo = UpdateService.Updates.NewUpdateInfo()
         Public LoginAttempts As Integer = 0
         Public ErrorCount As Integer = 0
         Public RetryCount As Integer = 0

@@ -13,7 +13,7 @@ Public Class TimeOffReportForm
 
     Dim m_DesignMode As Boolean = False
     ' Date format of the range (screen and SQL).
-    Private Const gCxb As String = "MM/dd/yyyy"
+    Private Const DateTextFormat As String = "MM/dd/yyyy"
     Private Sub EmployeeTimeOff_Preview_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Adds an "All" entry with Emp_ID 0 before the real employees so it is listed first;
         ' RefreshReport reads 0 as "no employee filter".
@@ -34,7 +34,7 @@ Public Class TimeOffReportForm
         ' The default range starts 30 days back and ends one day short of a month later, so
         ' starting on the 10th ends on the 9th of the next month.
         StartDate.Value = CDate(Format(Today.AddDays(-30), "d"))
-        EndDate.Value = CDate(Format(StartDate.Value.AddMonths(1).AddDays(-1), gCxb))
+        EndDate.Value = CDate(Format(StartDate.Value.AddMonths(1).AddDays(-1), DateTextFormat))
 
         m_DesignMode = True
         RefreshReport()
@@ -56,7 +56,7 @@ Public Class TimeOffReportForm
         If dd.Fields.Contains("Salon_name") Then dd2.Fields("Salon_name").Text = CStr(AppState.State)
         If dd.Fields.Contains("Salon_Address") Then dd2.Fields("Salon_Address").Text = CStr(AppState.State & ", " & AppState.FilterText & ", " & AppState.Title & " " & AppState.Subtitle & " " & AppState.Footer & ", " & " " & AppState.SearchText & " " & AppState.SelectedCode)
         If dd.Fields.Contains("Heading1") Then
-            DateRangeText = Format(StartDate.Value, gCxb) & " - " & Format(EndDate.Value, gCxb)
+            DateRangeText = Format(StartDate.Value, DateTextFormat) & " - " & Format(EndDate.Value, DateTextFormat)
             dd2.Fields("Heading1").Text = DateRangeText
         End If
         If dd.Fields.Contains("Heading2") Then dd2.Fields("Heading2").Text = Format(StartDate.Value, "MM/dd") & " - " & Format(EndDate.Value, "MM/dd")
@@ -87,7 +87,7 @@ Public Class TimeOffReportForm
         Sql = Sql & "WHERE EmpSchedule.Status in ('Sched Off','Sick Day','Personal Day', 'Vacation') "
 
         ' Adding a day to the end date keeps appointments at any time on the last chosen day.
-        Sql = Sql & "AND EmpSchedule.ApptDate Between #" & Format(StartDate.Value, gCxb) & "# And #" & Format(EndDate.Value.AddDays(1), gCxb) & "# "
+        Sql = Sql & "AND EmpSchedule.ApptDate Between #" & Format(StartDate.Value, DateTextFormat) & "# And #" & Format(EndDate.Value.AddDays(1), DateTextFormat) & "# "
         If FullNameComboBox.SelectedValue <> 0 Then
             Sql = Sql & " And EmpSchedule.Emp_Id = " & CStr(FullNameComboBox.SelectedValue) & " "
         End If

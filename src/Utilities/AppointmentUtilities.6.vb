@@ -70,7 +70,7 @@ Partial Module AppointmentUtilities
                 If IsMissingExportFile() Then
                     Dim mailer As AppointmentMailer
                     Dim archiver As bc.FileArchiver = New bc.FileArchiver(BuildExportPath(""))
-                    archiver.accr(strArchive)
+                    archiver.AddFile(strArchive)
                     mailer = New AppointmentMailer
                     mailer.SendToPipeList(BuildExportPath(""),
                     ResourceStrings.aced(418602) & BuildExportPath(""), ResourceStrings.aced(418646))

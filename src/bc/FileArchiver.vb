@@ -9,7 +9,7 @@ Namespace bc
             _archivePath = archivePath
         End Sub
 
-        Public Sub accr(ByVal fileName As String)
+        Public Sub AddFile(ByVal fileName As String)
             Using zip As IO.Compression.ZipArchive = IO.Compression.ZipFile.Open(_archivePath, IO.Compression.ZipArchiveMode.Update)
                 IO.Compression.ZipFileExtensions.CreateEntryFromFile(zip, fileName, IO.Path.GetFileName(fileName))
             End Using

@@ -10,22 +10,22 @@ Namespace bk
         Private Const CertGroup As String = " GROUP BY GiftCerts.Cert_ID, GiftCerts.Client_ID, Client.Lname, Client.Fname, GiftCerts.CardNumber, GiftCerts.Notes, GiftCerts.CreateDate, GiftCerts.ExpirationDate, GiftCerts.OrigAmount, GiftCerts.Service_ID, Service.Description, GiftCerts.Qty, GiftCerts.Rate"
 
         ''' <summary>Every certificate.</summary>
-        Public Function ogx() As String
+        Public Function BuildAllSql() As String
             Return CertSelect & CertGroup
         End Function
 
         ''' <summary>The certificate with this card number.</summary>
-        Public Function ogy(ByVal cardNumber As String) As String
+        Public Function BuildCardNumberSql(ByVal cardNumber As String) As String
             Return CertSelect & "WHERE GiftCerts.CardNumber = '" & cardNumber.Replace("'", "''") & "'" & CertGroup
         End Function
 
         ''' <summary>The certificate with this id.</summary>
-        Public Function ogz(ByVal certId As Integer) As String
+        Public Function BuildCertIdSql(ByVal certId As Integer) As String
             Return CertSelect & "WHERE GiftCerts.Cert_ID = " & certId & CertGroup
         End Function
 
         ''' <summary>The transactions of a certificate.</summary>
-        Public Function oha(ByVal certId As Integer) As String
+        Public Function BuildTransactionsSql(ByVal certId As Integer) As String
             Return "SELECT IDX, IDAddress, IDMember, TxnDate, Description, Purchase, Redeemed, PrePaidQty FROM Transactions WHERE IDAddress = " & certId & " ORDER BY TxnDate, IDX"
         End Function
 
@@ -36,7 +36,7 @@ Namespace bk
 
         ''' <summary>The certificate whose card number is the scanned code.</summary>
         Public Function BuildCustomerCodeSql(ByVal code As Integer) As String
-            Return ogy(CStr(code))
+            Return BuildCardNumberSql(CStr(code))
         End Function
     End Module
 End Namespace

@@ -3,12 +3,12 @@ Imports System.Data.OleDb
 Namespace cu
 ''' <summary>
 ''' Takes a scanned or typed loyalty card number. OK looks up the client whose Loyalty number it
-''' is and hands back the client id in ixz (0 when no client has it).
+''' is and hands back the client id in ClientId (0 when no client has it).
 ''' </summary>
 Public Class LoyaltySearchForm
     Inherits System.Windows.Forms.Form
 
-    Public ixz As Integer
+    Public ClientId As Integer
     Friend WithEvents Label1 As New Label
     Friend WithEvents CodeTextBox As New TextBox
     Friend WithEvents OK_Button As New Button
@@ -30,14 +30,14 @@ Public Class LoyaltySearchForm
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        ixz = 0
+        ClientId = 0
         If CodeTextBox.Text.Trim.Length > 0 Then
             Using cn As New OleDbConnection(My.Settings.uniquegiftConnectionString)
                 cn.Open()
                 Dim cmd As New OleDbCommand("SELECT Client_ID FROM Client WHERE Loyalty = ?", cn)
                 cmd.Parameters.AddWithValue("Loyalty", CodeTextBox.Text.Trim)
                 Dim id As Object = cmd.ExecuteScalar()
-                If id IsNot Nothing AndAlso Not IsDBNull(id) Then ixz = CInt(id)
+                If id IsNot Nothing AndAlso Not IsDBNull(id) Then ClientId = CInt(id)
             End Using
         End If
         DialogResult = DialogResult.OK

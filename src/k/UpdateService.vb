@@ -23,7 +23,7 @@ Namespace k
                 Next
             End Sub
 
-            Public Function mwe() As UpdateInfo
+            Public Function NewUpdateInfo() As UpdateInfo
                 Return CType(NewRow(), UpdateInfo)
             End Function
 

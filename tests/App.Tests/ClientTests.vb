@@ -349,7 +349,7 @@ Public Class ClientTests
                 f.Show()
                 f.CodeTextBox.Text = "a0001"
                 f.OK_Button.PerformClick()
-                Assert.Equal(5, f.ixz)
+                Assert.Equal(5, f.ClientId)
             End Using
         End Using
     End Sub
