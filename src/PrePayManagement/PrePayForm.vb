@@ -238,7 +238,7 @@ Public Class PrePayForm
         ' The form is never shown. It prints the receipt and is then closed.
         Dim frmhis As New Global.Receipts.ReceiptPrintForm
 
-        frmhis.CopyCount = Me.PrePaySalesBindingSource.Current("PrePaySales_ID")
+        frmhis.PrePaySalesId = Me.PrePaySalesBindingSource.Current("PrePaySales_ID")
         frmhis.PrintReceipt()
         frmhis.Close()
 

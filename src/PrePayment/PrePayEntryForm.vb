@@ -13,7 +13,7 @@ Public Class PrePayEntryForm
 
         If cbPrintReceipt.Checked Then
             Dim rp = New Receipts.ReceiptPrintForm
-            rp.CopyCount = CInt(Me.PrePaySalesBindingSource.Current("PrePaySales_ID"))
+            rp.PrePaySalesId = CInt(Me.PrePaySalesBindingSource.Current("PrePaySales_ID"))
             rp.PrintReceipt()
             rp.Close()
         End If
@@ -182,7 +182,7 @@ Public Class PrePayEntryForm
                 Me.PrePayTransactionsBindingSource.EndEdit()
                 If cbPrintReceipt.Checked Then
                     Dim rp = New Receipts.ReceiptPrintForm
-                    rp.CopyCount = CInt(Me.PrePaySalesBindingSource.Current("PrePaySales_ID"))
+                    rp.PrePaySalesId = CInt(Me.PrePaySalesBindingSource.Current("PrePaySales_ID"))
                     rp.PrintReceipt()
                     rp.Close()
                 End If

@@ -2,13 +2,13 @@ Imports System.Drawing.Printing
 
 Namespace Receipts
     ''' <summary>
-    ''' Prints the receipt of one prepaid sale (PrePaySales row CopyCount) on the receipt printer: each filled column of
+    ''' Prints the receipt of one prepaid sale (PrePaySales row PrePaySalesId) on the receipt printer: each filled column of
     ''' the row on a line of its own.
     ''' </summary>
     Public Class ReceiptPrintForm
         Inherits System.Windows.Forms.Form
 
-        Public CopyCount As Integer
+        Public PrePaySalesId As Integer
         Private WithEvents ReceiptDocument As New PrintDocument
         Private _lines As New List(Of String)
 
@@ -16,7 +16,7 @@ Namespace Receipts
             Dim cmd = Session.AppState.SecondaryConnection.CreateCommand()
             cmd.CommandText = "SELECT * FROM PrePaySales WHERE PrePaySales_ID = ?"
             Dim p = cmd.CreateParameter()
-            p.Value = CopyCount
+            p.Value = PrePaySalesId
             cmd.Parameters.Add(p)
             Dim sale As New DataTable
             Dim wasOpen As Boolean = Session.AppState.SecondaryConnection.State = ConnectionState.Open

@@ -5,7 +5,7 @@ Public Class DeleteOneDialog
     ''' <summary>
     ''' Stays False until a radio button changes, so OK without touching them returns False.
     ''' </summary>
-    Public _deleteOneChosen As Boolean = False
+    Public _deleteSeriesChosen As Boolean = False
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
@@ -20,11 +20,11 @@ Public Class DeleteOneDialog
     ''' CheckedChanged fires on check and uncheck, so either change sets False.
     ''' </summary>
     Private Sub rbDeleteOne_CheckedChanged(sender As Object, e As EventArgs) Handles rbDeleteOne.CheckedChanged
-        _deleteOneChosen = False
+        _deleteSeriesChosen = False
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
-        _deleteOneChosen = True
+        _deleteSeriesChosen = True
     End Sub
 End Class
 End Namespace

@@ -154,7 +154,7 @@ Public Class TicketListForm
         If Not TknBindingSource.Current Is Nothing Then
             Dim VoidForm As New DeleteOneDialog
             If VoidForm.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-                If VoidForm._deleteOneChosen Then ' Void the ticket
+                If VoidForm._deleteSeriesChosen Then ' Void the ticket
                     If MsgBox("Void this Ticket?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         For Each Row As SolvaRexDataSet.TokensRow In SolvaRex.Tokens.Rows
                             If Not Row Is CType(TknBindingSource.Current, System.Data.DataRowView).Row Then Continue For

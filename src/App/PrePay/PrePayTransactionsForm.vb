@@ -70,7 +70,7 @@ Public Class PrePayTransactionsForm
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim frm As New Global.Receipts.ReceiptPrintForm
-        frm.CopyCount = CustomerId
+        frm.PrePaySalesId = CustomerId
         frm.PrintReceipt()
         frm.Close()
 
