@@ -1,7 +1,7 @@
 Namespace Reports
 Partial Public Class ReportForm
 
-    ' Hidden strings of ReportForm.12.vb, named after their string-table ids.
+    ' Hidden strings of ReportForm.OptionsAndMiscReports.vb, named after their string-table ids.
     Private Shared ReadOnly f994 As String = Localization.ResourceStrings.GetString(994)
     Private Shared ReadOnly f1960 As String = Localization.ResourceStrings.GetString(1960)
     Private Shared ReadOnly f8688 As String = Localization.ResourceStrings.GetString(8688)
@@ -69,7 +69,7 @@ Partial Public Class ReportForm
     Private Shared ReadOnly f117802 As String = Localization.ResourceStrings.GetString(117802)
     Private Shared ReadOnly f117862 As String = Localization.ResourceStrings.GetString(117862)
 
-    ' Hidden strings of ReportForm.9.vb (commission screen name and employee captions), taking the
+    ' Hidden strings of ReportForm.CommissionReports.vb (commission screen name and employee captions), taking the
     ' ids of the same captions in the other loaders.
     Private Shared ReadOnly sixfive As String = Localization.ResourceStrings.GetString(65)
     Private Class Scheduler
@@ -78,7 +78,7 @@ Partial Public Class ReportForm
         Public Shared ReadOnly EmployeeString As String = Localization.ResourceStrings.GetString(37248)
     End Class
 
-    ' Date format of the database's date text, used by ReportForm.4.vb.
+    ' Date format of the database's date text, used by ReportForm.ClientAndDailyReports.vb.
     Private Const DBDateFormat As String = "yyyy-MM-dd"
 
 End Class
