@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Cash drawer and its device path (issue 9), through the program's own forms on a fresh database. Modal screens are
+' Cash drawer and its device path, through the program's own forms on a fresh database. Modal screens are
 ' driven from a timer inside their ShowDialog loop.
 <Collection("Forms")>
 Public Class CashDrawerTests

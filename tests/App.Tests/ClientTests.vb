@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Clients (issue 6): the client file, quick add, picker and loyalty search, client types, points, merge, purge,
+' Clients: the client file, quick add, picker and loyalty search, client types, points, merge, purge,
 ' appointment e-mails and the date picker, through the program's own forms on a fresh database.
 <Collection("Forms")>
 Public Class ClientTests

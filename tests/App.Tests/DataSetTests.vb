@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' The typed data set (issue 3): a typed table filled through a designer adapter from the database, changed, and
+' The typed data set: a typed table filled through a designer adapter from the database, changed, and
 ' saved back through the same adapter's commands.
 <Collection("Forms")>
 Public Class DataSetTests
@@ -30,7 +30,7 @@ Public Class DataSetTests
         End Using
     End Sub
 
-    ' Issue 20, case 1: a vendor put in with its Yes/No columns left out holds No in them (as in Jet, not Null), so
+    ' A vendor put in with its Yes/No columns left out holds No in them (as in Jet, not Null), so
     ' Contacts shows it, and closing Contacts leaves it whole.
     <Fact>
     Public Sub ContactsShowsAndKeepsAVendorWhoseYesNoColumnsWereLeftOut()
@@ -46,7 +46,7 @@ Public Class DataSetTests
         End Using
     End Sub
 
-    ' Issue 20, case 2: Billing Payment, as the Gifts menu opens it, lists the client with a balance of $0.00 (nothing
+    ' Billing Payment, as the Gifts menu opens it, lists the client with a balance of $0.00 (nothing
     ' writes Client.TotalService, which starts at 0 as an Access number does).
     <Fact>
     Public Sub BillingPaymentOpensWithTheClientsBalance()
@@ -64,7 +64,7 @@ Public Class DataSetTests
         End Using
     End Sub
 
-    ' Issue 20, cases 1 and 3: Reports > Account Invoices lists a client put in without Inactive (No, not Null) and
+    ' Reports > Account Invoices lists a client put in without Inactive (No, not Null) and
     ' runs over the Txns, PayPlan and ClientCredit tables it reads.
     <Fact>
     Public Sub AccountInvoicesListsTheClientAndReadsItsTables()
@@ -87,7 +87,7 @@ Public Class DataSetTests
         End Using
     End Sub
 
-    ' Issue 20, case 4: Client file > New Sale reads today's open appointments from AppTXN (closed, Appt) into the
+    ' Client file > New Sale reads today's open appointments from AppTXN (closed, Appt) into the
     ' typed Appt table and hands them to the sale as its lines.
     <Fact>
     Public Sub NewSaleTakesTodaysOpenAppointmentsAsItsLines()
@@ -114,7 +114,7 @@ Public Class DataSetTests
         End Using
     End Sub
 
-    ' Issue 20, case 5: the loyalty Adjust dialog, as the client file opens it, shows the client's adjustments from
+    ' The loyalty Adjust dialog, as the client file opens it, shows the client's adjustments from
     ' GiftCardAdj, newest first, through the typed LoyaltyPointAdj table.
     <Fact>
     Public Sub LoyaltyAdjustShowsTheClientsAdjustmentsNewestFirst()
@@ -129,7 +129,7 @@ Public Class DataSetTests
         End Using
     End Sub
 
-    ' Issue 20, case 6: on the Prepaid entry window a chosen Facility goes into the redemption row's Facility_ID, and OK
+    ' On the Prepaid entry window a chosen Facility goes into the redemption row's Facility_ID, and OK
     ' closes the window.
     <Fact>
     Public Sub PrepaidEntryTakesTheChosenFacility()

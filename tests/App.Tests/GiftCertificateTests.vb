@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' Gift certificates, gift cards and prepaid services (issue 10), on a fresh database.
+' Gift certificates, gift cards and prepaid services, on a fresh database.
 <Collection("Forms")>
 Public Class GiftCertificateTests
 

@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' The main window and its administration screens (issue 5). Modal screens are driven from a timer that runs inside
+' The main window and its administration screens. Modal screens are driven from a timer that runs inside
 ' their ShowDialog loop, as a person would click them.
 <Collection("Forms")>
 Public Class MainWindowTests

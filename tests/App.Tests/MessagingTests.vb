@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Text messages and the messaging screens (issue 14); texts land in the SMS stand-in's outbox in the data folder.
+' Text messages and the messaging screens; texts land in the SMS stand-in's outbox in the data folder.
 <Collection("Forms")>
 Public Class MessagingTests
 
@@ -221,7 +221,7 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' Issue 24: the client SMS list's Save Changes keeps a template name still being typed (the box keeps the focus). The
+    ' The client SMS list's Save Changes keeps a template name still being typed (the box keeps the focus). The
     ' marketing page, which opens this list, does not show under Mono: its start stops at its templates' hidden query.
     <Fact>
     Public Sub TheClientSmsListSavesATemplateNameStillBeingTyped()

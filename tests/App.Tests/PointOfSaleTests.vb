@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Point of sale (issue 8): the sale screen with its item picker, the tender form, the card terminal and the tip dialog,
+' Point of sale: the sale screen with its item picker, the tender form, the card terminal and the tip dialog,
 ' through the program's own forms on a fresh database.
 <Collection("Forms")>
 Public Class PointOfSaleTests

@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Report screens (issue 13) on a fresh database, each from the call its menu item makes.
+' Report screens on a fresh database, each from the call its menu item makes.
 <Collection("Forms")>
 Public Class ReportTests
 

@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Retail stock, vendors, categories, back-bar use and barcode labels (issue 11), on a fresh database.
+' Retail stock, vendors, categories, back-bar use and barcode labels, on a fresh database.
 <Collection("Forms")>
 Public Class RetailTests
 
@@ -26,7 +26,7 @@ Public Class RetailTests
     End Sub
 
     ' Contacts as the main window opens it, with one vendor listed (seeded with its Yes/No columns set): "Add New
-    ' Vendor", a name, Save, OK adds a vendor and leaves the first one as it was (issue 19 case 1).
+    ' Vendor", a name, Save, OK adds a vendor and leaves the first one as it was.
     <Fact>
     Public Sub ContactsAddNewVendorSavesASecondVendor()
         Using db As New TestDatabase()
@@ -43,7 +43,7 @@ Public Class RetailTests
         End Using
     End Sub
 
-    ' Contacts: after Cancel (which reloads the vendors) an edit is still saved (issue 21 case 4).
+    ' Contacts: after Cancel (which reloads the vendors) an edit is still saved.
     <Fact>
     Public Sub ContactsSavesAnEditAfterCancel()
         Using db As New TestDatabase()
@@ -59,7 +59,7 @@ Public Class RetailTests
         End Using
     End Sub
 
-    ' Contacts: a name typed into the box that keeps the focus reaches its vendor when the navigator moves on (issue 24 case 1).
+    ' Contacts: a name typed into the box that keeps the focus reaches its vendor when the navigator moves on.
     <Fact>
     Public Sub ContactsKeepsTheTypedNameWhenTheNavigatorMoves()
         Using db As New TestDatabase()

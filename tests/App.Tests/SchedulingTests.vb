@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Appointment book, bookings, employee hours and the schedule rules (issue 7).
+' Appointment book, bookings, employee hours and the schedule rules.
 <Collection("Forms")>
 Public Class SchedulingTests
 

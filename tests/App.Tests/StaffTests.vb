@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-' Employees, the employee picker, PINs, the time clock, services and service groups (issue 12). Forms are shown as the
+' Employees, the employee picker, PINs, the time clock, services and service groups. Forms are shown as the
 ' program shows them; values are typed into bound controls and left, so their bindings write them into the rows.
 <Collection("Forms")>
 Public Class StaffTests
@@ -181,7 +181,7 @@ Public Class StaffTests
 
     ' Services as the main window opens it (its load stops at its hidden adapter SQL, so the list starts empty): a
     ' service is added and saved, then a second one; "Connect to POS.." makes the new row current, so each is saved under
-    ' its own number, without an error (issue 19 case 1). A change of tab or row stops at the hidden property name of
+    ' its own number, without an error. A change of tab or row stops at the hidden property name of
     ' IncrementLateBoundValue (ResourceStrings.aced(179784)), as the first Add does; a person answers it and goes on.
     <Fact>
     Public Sub ServicesAddNewSavesASecondServiceOfItsOwn()
@@ -197,7 +197,7 @@ Public Class StaffTests
     End Sub
 
     ' Package ticked on a new service (as above): a part chosen in the list stays chosen (no stray part), and the parts' Add
-    ' makes the new part current and lists it (issue 19 case 1); typed into, it is saved as the sixth part once another
+    ' makes the new part current and lists it; typed into, it is saved as the sixth part once another
     ' part is chosen (the save reads committed parts, as on .NET).
     <Fact>
     Public Sub PackagePartAddMakesTheNewPartCurrentAndListsIt()
@@ -220,7 +220,7 @@ Public Class StaffTests
     End Sub
 
     ' Services as above: a description typed into its box, the focus left there, reaches its row when the navigator's Add
-    ' acts (issue 24 case 1).
+    ' acts.
     <Fact>
     Public Sub ServicesATypedDescriptionReachesItsRowWhenTheNavigatorActs()
         Using db As New TestDatabase()
@@ -234,7 +234,7 @@ Public Class StaffTests
     End Sub
 
     ' Services as above: a saved package is edited and the navigator moves to a plain service (the move stops at the
-    ' hidden property name, as Add does); the save that the move runs keeps the plain service's duration (issue 27).
+    ' hidden property name, as Add does); the save that the move runs keeps the plain service's duration.
     <Fact>
     Public Sub ServicesAMoveFromAnEditedPackageKeepsTheNextServicesDuration()
         Using db As New TestDatabase()
