@@ -211,7 +211,7 @@ Partial Public Class ClientForm
 
     Private Sub HandleEnterKeyAsTab(sender As Object, e As PreviewKeyDownEventArgs)
         ' Enter (key 13) moves focus the same way Tab does.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.ProcessDialogKey(Keys.Tab)
         End If
     End Sub

@@ -74,7 +74,7 @@ Public Class OptionsForm
                     strSubLine = " not found or not updated"
                 End If
                 countO = countO + result
-                TextBox1.Text = TextBox1.Text & strSubLine & TaxID & Chr(13)
+                TextBox1.Text = TextBox1.Text & strSubLine & TaxID & vbCr
             Loop
             lblStatus.Text = Str(countO) & " found, out of " & countN & " altogether"
             s.Close()
@@ -129,7 +129,7 @@ Public Class OptionsForm
                     strSubLine = " not found or not updated"
                     countO = countO + result
                 End If
-                TextBox1.Text = TextBox1.Text + strSubLine & TaxID & " maps to:" & dbName.Trim() & Chr(13)
+                TextBox1.Text = TextBox1.Text + strSubLine & TaxID & " maps to:" & dbName.Trim() & vbCr
             Loop
             lblStatus.Text = Str(countO) & " updated, out of " & countN & " altogether"
             s.Close()
@@ -195,7 +195,7 @@ Public Class OptionsForm
                     strSubLine = " updated "
                     countO = countO + 1
                 End If
-                TextBox1.Text = TextBox1.Text & strSubLine & description & Chr(13)
+                TextBox1.Text = TextBox1.Text & strSubLine & description & vbCr
             Loop
             lblStatus.Text = Str(countO) & " updated, out of " & countN & " altogether"
             s.Close()

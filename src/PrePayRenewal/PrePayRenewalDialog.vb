@@ -29,7 +29,7 @@ Public Class PrePayRenewalDialog
     SelectedRow.ServiceQty = ServiceQty
     ' Each renewal puts the new quantity in front of the stored text, e.g. quantity 3 gives "3 @@
     ' " followed by the old description.
-    SelectedRow.Description = (CStr(NewQty.Text)) + " @@  " + SelectedRow.Description
+    SelectedRow.Description = NewQty.Text + " @@  " + SelectedRow.Description
 
     SelectedRow.Price = CDec(NewPrice.Text)
 

@@ -82,7 +82,7 @@ Private ReloadString As String = ""
     Private Sub btnInactive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInactive.Click
 
         Dim trow As SolvaRexDataSet.RetailRow
-        If MsgBox("Mark All Checked Records Inactive?", 4) = vbYes Then
+        If MsgBox("Mark All Checked Records Inactive?", MsgBoxStyle.YesNo) = vbYes Then
             For Each trow In SolvaRex1.Retail.Rows
                 If trow.Checked = True Then
                     DatabaseHelper.TryExecuteCommand("Update Inventory Set Inactive=1  where Retail_ID=" & trow.Retail_ID)
@@ -97,9 +97,9 @@ Private ReloadString As String = ""
     Private Sub btn_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_del.Click
 
         Dim trow As SolvaRexDataSet.RetailRow
-        ' Style 4 is Yes/No; both prompts must be answered Yes.
-        If MsgBox("Delete all checked Product Records?", 4) = vbYes Then
-            If MsgBox("I am sure delete all the selected files ?", 4) = vbYes Then
+        ' Both prompts must be answered Yes.
+        If MsgBox("Delete all checked Product Records?", MsgBoxStyle.YesNo) = vbYes Then
+            If MsgBox("I am sure delete all the selected files ?", MsgBoxStyle.YesNo) = vbYes Then
                 For Each trow In SolvaRex1.Retail.Rows
                     If trow.Checked = True Then
                         ' Deletion only sets REMARKS; the row stays in Inventory and comes back in

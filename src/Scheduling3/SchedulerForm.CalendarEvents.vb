@@ -17,7 +17,7 @@ Partial Public Class SchedulerForm
         Dim j As Integer
 
         'AppointmentChangeReason 8 is a drag, 9 is a stretch
-        If e.Reason = 8 Then   ' drag only action.
+        If e.Reason = AppointmentChangeReason.Move Then   ' drag only action.
             ' A tag of -1000 only writes its date, employee and edit time to the settings row and
             ' refreshes. It skips snapping and the update path.
             If e.Appointment.Tag = -1000 Then
@@ -127,7 +127,7 @@ Partial Public Class SchedulerForm
             ' confirmed. For example, with a 60-minute service stretched to 45, answering No keeps
             ' 60, and End is reset to Start plus 60 below.
             iRes = Utilities.AppointmentUtilities.GetServiceDuration(GetEmployeeId(myAppointment.ResourceIndex), d(0).Service_ID, d(0).PackagePart_ID)
-            If e.Reason = 8 Then
+            If e.Reason = AppointmentChangeReason.Move Then
                 iRes = myAppointment.End.Subtract(myAppointment.Start).TotalMinutes
             End If
             If e.Reason = 9 Then

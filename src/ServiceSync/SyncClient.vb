@@ -31,8 +31,7 @@ Public Class SyncClient
         Return fn_out
     End Function
     Private Function s_OK() As String
-        Dim fn_out As String = ""
-        Return fn_out
+        Return ""
     End Function
     ''' <summary>
     ''' DownloadData calls on the shared wb resolve relative method paths against BaseAddress.

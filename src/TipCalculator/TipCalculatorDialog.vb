@@ -50,7 +50,7 @@ Public Class TipCalculatorDialog
         If AppState.IsSorted Then
             UpdateTips()
             _finalTotal = _billAmount
-            _finalTip = CDec(0.0)
+            _finalTip = 0
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         End If
@@ -120,7 +120,7 @@ Public Class TipCalculatorDialog
             lblTotal.Text = Format(_billAmount, ResourceStrings.GetString(4934))
         Else
             _finalTotal = _billAmount
-            _finalTip = CDec(0.0)
+            _finalTip = 0
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         End If

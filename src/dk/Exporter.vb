@@ -196,7 +196,7 @@ Public Class Exporter
     End Sub
 
     Private Sub Retail_Maint_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        If e.KeyValue = 13 Then Me.ProcessDialogKey(Keys.Tab)
+        If e.KeyValue = Keys.Enter Then Me.ProcessDialogKey(Keys.Tab)
     End Sub
 
     Private Sub DescriptionLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

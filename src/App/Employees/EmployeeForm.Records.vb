@@ -167,7 +167,7 @@ Partial Public Class EmployeeForm
 
         ' This does not mark the key as handled, so the KeyPress handler still sees the same
         ' Enter.
-        If s.KeyValue = 13 Then
+        If s.KeyValue = Keys.Enter Then
             Me.ProcessDialogKey(Keys.Tab)
         End If
 

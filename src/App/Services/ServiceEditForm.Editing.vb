@@ -428,8 +428,7 @@ Partial Public Class ServiceEditForm
         If Col = 0 Then
             Return Drawing.Color.Blue
         Else
-            Dim mycolor As Color = Drawing.Color.FromArgb(Col)
-            Return mycolor
+            Return Drawing.Color.FromArgb(Col)
         End If
     End Function
     Private Sub PickColorFromButton(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
