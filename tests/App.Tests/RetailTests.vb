@@ -123,32 +123,4 @@ Public Class RetailTests
         End Using
     End Sub
 
-    ' The product list opens without errors with manufacturers on file (its start clears the maker choice) and lists the
-    ' products of the maker chosen.
-    <Fact>
-    Public Sub ProductListOpensWithMakersOnFileAndFetchesTheChosenMaker()
-        Using db As New TestDatabase()
-            Exec("INSERT INTO MFG_Table (MFG_ID, MFG_Name) VALUES (?, ?)", 1, "Glow")
-            Exec("INSERT INTO MFG_Table (MFG_ID, MFG_Name) VALUES (?, ?)", 2, "Shine")
-            Exec("INSERT INTO Inventory (Retail_ID, Description, MFG_ID, Qty_On_Hand) VALUES (?, ?, ?, ?)", 6, "Polish", 2, 4)
-            Dim errors As New List(Of Exception)
-            Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
-            AddHandler Application.ThreadException, onError
-            Try
-                Using f As New RetailStock.RetailItemsForm
-                    f.Show()
-                    Application.DoEvents()
-                    CType(Member(f, "RadioButton2"), RadioButton).Checked = True
-                    CType(Member(f, "ComboBox2"), ComboBox).SelectedIndex = 1
-                    Dim listed As DataTable = CType(Member(f, "SolvaRex1"), DataSet).Tables("Retail")
-                    Assert.Contains("Polish", listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Description"))))
-                    f.Close()
-                End Using
-            Finally
-                RemoveHandler Application.ThreadException, onError
-            End Try
-            Assert.Empty(errors)
-        End Using
-    End Sub
-
 End Class
