@@ -590,6 +590,7 @@ Partial Public Class CheckoutForm
 
             End If
         End If
+        TipEntry.Dispose()
 
     End Sub
 
