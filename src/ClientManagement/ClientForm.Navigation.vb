@@ -36,7 +36,6 @@ Partial Public Class ClientForm
         End Select
 
         fo10.Merge(AppointmentUtilities.LoadSaleDetails(CInt(Client_IDTextBox.Text), ok))
-        If fo10.ApptEmail.Rows.Count = 0 Then fo10.ApptEmail.AddApptEmailRow(fo10.ApptEmail.NewApptEmailRow)
 
         AppointmentUtilities.SaveCurrentPrinter()
         If AppState.IsReviewed Or AppState.IsArchived Then

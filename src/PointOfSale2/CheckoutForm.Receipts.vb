@@ -105,10 +105,6 @@ Partial Public Class CheckoutForm
             If AppState.IsCaseSensitive And Cert And Not (AppState.IsQueued) Then
 
                 DSReceipt.Merge(CType(AppointmentUtilities.LoadSaleDetails(CInt(Client_IDTextBox.Text), False), DataTable))
-                If DSReceipt.ApptEmail.Rows.Count = 0 Then
-                    Dim ApptEmail As SolvaRexDataSet.ApptEmailRow = DSReceipt.ApptEmail.NewApptEmailRow
-                    DSReceipt.ApptEmail.AddApptEmailRow(ApptEmail)
-                End If
                 ReceiptReport.Fields(at.ResourceStrings.GetString(481840)).Subreport.DataSource.Recordset = DSReceipt.ApptEmail
                 ReceiptReport.Fields(at.ResourceStrings.GetString(481840)).Subreport.Fields(at.ResourceStrings.GetString(481840)).Text = AppState.Extension
                 If DSReceipt.ApptEmail.Rows(0).IsNull(at.ResourceStrings.GetString(179148)) Then
@@ -468,12 +464,8 @@ Partial Public Class CheckoutForm
             If AppState.IsCaseSensitive And DepOnly And Not (AppState.IsQueued) Then
 
                 DSReceipt.Merge(CType(AppointmentUtilities.LoadSaleDetails(CInt(Client_IDTextBox.Text), False), DataTable))
-                ' A blank row is added so that Rows(0) below exists. A blank row takes the
-                ' null-date branch.
-                If DSReceipt.ApptEmail.Rows.Count = 0 Then
-                    Dim ApptEmail As SolvaRexDataSet.ApptEmailRow = DSReceipt.ApptEmail.NewApptEmailRow
-                    DSReceipt.ApptEmail.AddApptEmailRow(ApptEmail)
-                End If
+                ' LoadSaleDetails hands back a blank row when nothing is found, so Rows(0) below
+                ' exists. A blank row takes the null-date branch.
 
                 Progress.Fields(at.ResourceStrings.GetString(481840)).Subreport.DataSource.Recordset = DSReceipt.ApptEmail
 

@@ -56,7 +56,6 @@ Partial Public Class SchedulerForm
                 NextApptReport.CopyFrom(NextApptReportPOS582)
             End If
             pb.Merge(AppointmentUtilities.LoadSaleDetails(dr.Client_ID, cellphone))
-            If pb.ApptEmail.Rows.Count = 0 Then pb.ApptEmail.AddApptEmailRow(pb.ApptEmail.NewApptEmailRow)
             ' This runs after the layout copy so the picture settings land on the layout that is
             ' rendered.
             ShowReportPicture(AppState.IsWrapped, AppState.Filter, AppState.Zoom, AppState.Page)
@@ -142,7 +141,6 @@ Partial Public Class SchedulerForm
             ' Sale details here are loaded by the appointment's start date, and the cellphone
             ' question is not asked.
             pb.Merge(AppointmentUtilities.LoadSaleDetailsByDate(Dr.Client_ID, y.DateBegin))
-            If pb.ApptEmail.Rows.Count = 0 Then pb.ApptEmail.AddApptEmailRow(pb.ApptEmail.NewApptEmailRow)
             NextApptReport.DataSource.Recordset = pb.ApptEmail
             ShowReportPicture(AppState.IsWrapped, AppState.Filter, AppState.Zoom, AppState.Page)
             NextApptReport.Fields(ResourceStrings.aced(12276)).Text = AppState.State & ResourceStrings.aced(16418) & AppState.FilterText & ResourceStrings.aced(16418) & ResourceStrings.aced(57462) & AppState.SearchText & ResourceStrings.aced(57468) & AppState.SelectedCode

@@ -206,8 +206,10 @@ Namespace Utilities
                 sql = sql & ResourceStrings.GetString(414706) & dayBefore & ResourceStrings.GetString(414764) & dayAfter & ResourceStrings.GetString(414822) & saleId & ResourceStrings.GetString(91152)
                 sql &= ResourceStrings.GetString(414884)
                 adapter = New OleDbDataAdapter(sql, AppState.SecondaryConnection)
-                result = New SolvaRexDataSet.ApptEmailDataTable
-                adapter.Fill(result)
+                Dim details As New SolvaRexDataSet.ApptEmailDataTable
+                adapter.Fill(details)
+                ' With no detail rows the blank row stays, so callers can read Rows(0).
+                If details.Rows.Count > 0 Then result = details
             End If
             Return result
         End Function
@@ -232,8 +234,10 @@ Namespace Utilities
                 sql = sql & ResourceStrings.GetString(414706) & dayBefore & ResourceStrings.GetString(414764) & dayAfter & ResourceStrings.GetString(414822) & saleId & ResourceStrings.GetString(91152)
                 sql &= ResourceStrings.GetString(414884)
                 adapter = New OleDbDataAdapter(sql, AppState.SecondaryConnection)
-                result = New SolvaRexDataSet.ApptEmailDataTable
-                adapter.Fill(result)
+                Dim details As New SolvaRexDataSet.ApptEmailDataTable
+                adapter.Fill(details)
+                ' With no detail rows the blank row stays, so callers can read Rows(0).
+                If details.Rows.Count > 0 Then result = details
             End If
             Return result
         End Function
