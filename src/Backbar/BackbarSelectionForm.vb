@@ -99,7 +99,7 @@ Public Class BackbarSelectionForm
 		End If
 		' Quotes are doubled so the typed text stays inside the LIKE literal, so O'Neil becomes
 		' O''Neil.
-		Dim foundRows() As SolvaRex.SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Item_Num like '" & EscapeLikeText(Me.TextBox2.Text.Replace("'", "''")) & "%'", "Item_Num")
+		Dim foundRows() As SolvaRex.SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Item_Num like '" & Utilities.AppointmentUtilities.EscapeLikeText(Me.TextBox2.Text.Replace("'", "''")) & "%'", "Item_Num")
 		If foundRows.Length > 0 Then
 			Dim nFound As Integer = Me.RetailBindingSource.Find("Item_Num", foundRows(0)("Item_Num"))
 			If nFound > -1 Then
@@ -122,7 +122,7 @@ Public Class BackbarSelectionForm
 		If Me.RetailC1FlexGrid.SortColumn.Name <> "Description" Then
 			Me.RetailC1FlexGrid.Sort(C1.Win.C1FlexGrid.SortFlags.Ascending, Me.RetailC1FlexGrid.Cols("Description").Index)
 		End If
-		Dim foundRows() As SolvaRex.SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Description like '" & EscapeLikeText(Me.TextBox1.Text.Replace("'", "''")) & "%'", "Description")
+		Dim foundRows() As SolvaRex.SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Description like '" & Utilities.AppointmentUtilities.EscapeLikeText(Me.TextBox1.Text.Replace("'", "''")) & "%'", "Description")
 
 		If foundRows.Length > 0 Then
 			Dim nFound As Integer = Me.RetailBindingSource.Find("Description", foundRows(0).Description)
@@ -141,18 +141,6 @@ Public Class BackbarSelectionForm
 		End If
 
 	End Sub
-
-	Private Shared Function EscapeLikeText(ByVal text As String) As String
-		Dim sb As New System.Text.StringBuilder()
-		For Each c As Char In text
-			If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
-				sb.Append("["c).Append(c).Append("]"c)
-			Else
-				sb.Append(c)
-			End If
-		Next
-		Return sb.ToString()
-	End Function
 
 	Private Sub RetailId_Click(sender As Object, e As EventArgs) Handles RetailC1FlexGrid.Click
 

@@ -289,7 +289,7 @@ Public Class SalesScreen
         Dim psc() As SolvaRex.SolvaRexDataSet.ServiceRow
         ' The search is a prefix match, and only single quotes are escaped. Empty text matches
         ' every row, so the first service by number is selected.
-        psc = SolvaRex1.Service.Select("Service_Number LIKE '" & EscapeLikeText(SNSearch.Text.Replace("'", "''")) & "%'", "Service_Number")
+        psc = SolvaRex1.Service.Select("Service_Number LIKE '" & Utilities.AppointmentUtilities.EscapeLikeText(SNSearch.Text.Replace("'", "''")) & "%'", "Service_Number")
         If psc.Length > 0 Then
 
             ' The grid's current row follows the binding position, so moving the position selects
@@ -326,7 +326,7 @@ Public Class SalesScreen
         End If
 
         Dim psc() As SolvaRex.SolvaRexDataSet.ServiceRow
-        psc = SolvaRex1.Service.Select("Description LIKE '" & EscapeLikeText(DescSearch.Text.Replace("'", "''")) & "%'", "Description")
+        psc = SolvaRex1.Service.Select("Description LIKE '" & Utilities.AppointmentUtilities.EscapeLikeText(DescSearch.Text.Replace("'", "''")) & "%'", "Description")
         If psc.Length > 0 Then
             'SelectionChanged event will call built_dialog list
 
@@ -526,7 +526,7 @@ Public Class SalesScreen
             Me.RetailC1FlexGrid.Sort(SortFlags.Ascending, Me.RetailC1FlexGrid.Cols("Part_Number").Index)
         End If
         Dim psc() As SolvaRex.SolvaRexDataSet.RetailRow
-        psc = SolvaRex1.Retail.Select("Part_Number LIKE '" & EscapeLikeText(PNSearch.Text.Replace("'", "''")) & "%'", "Part_Number")
+        psc = SolvaRex1.Retail.Select("Part_Number LIKE '" & Utilities.AppointmentUtilities.EscapeLikeText(PNSearch.Text.Replace("'", "''")) & "%'", "Part_Number")
         If psc.Length > 0 Then
 
             Dim i = Me.RetailBindingSource.Find("Part_Number", psc(0).Part_Number)
@@ -561,7 +561,7 @@ Public Class SalesScreen
         End If
 
         Dim psc() As SolvaRex.SolvaRexDataSet.RetailRow
-        psc = SolvaRex1.Retail.Select("Description LIKE '" & EscapeLikeText(RetailDescSearch.Text.Replace("'", "''")) & "%'", "Description")
+        psc = SolvaRex1.Retail.Select("Description LIKE '" & Utilities.AppointmentUtilities.EscapeLikeText(RetailDescSearch.Text.Replace("'", "''")) & "%'", "Description")
         If psc.Length > 0 Then
             'SelectionChanged event will call built_dialog list
 
@@ -882,11 +882,6 @@ PrePaidsTab.MouseMove, GiftCardTab.MouseMove
     Public Delegate Sub TabChangedHandler()
     Public Delegate Sub ItemAddedHandler()
     Public Delegate Sub StatusChangedHandler2(description As String)
-
-    ' Brackets and wildcards typed in a search box are matched as themselves.
-    Private Shared Function EscapeLikeText(ByVal text As String) As String
-        Return System.Text.RegularExpressions.Regex.Replace(text, "[\[\]*%]", "[$0]")
-    End Function
 
 End Class
 End Namespace

@@ -513,5 +513,10 @@ Partial Module AppointmentUtilities
         DeleteStaleFiles()
     End Sub
 
+    ' Brackets and wildcards typed in a search box are matched as themselves in a LIKE filter.
+    Public Function EscapeLikeText(ByVal text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[\[\]*%]", "[$0]")
+    End Function
+
 End Module
 End Namespace

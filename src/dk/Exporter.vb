@@ -366,7 +366,7 @@ Public Class Exporter
         ' Single quotes are doubled for the DataTable filter. LIKE with a trailing % is a prefix
         ' match, so "AB" finds "AB100" and "ABC". Sorting by Part_Number makes the first match the
         ' lowest number.
-        Dim aList() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Part_Number LIKE '" & EscapeLikeText(SNSearch.Text.Replace("'", "''")) & "%'", "Part_Number")
+        Dim aList() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Part_Number LIKE '" & AppointmentUtilities.EscapeLikeText(SNSearch.Text.Replace("'", "''")) & "%'", "Part_Number")
         If aList.Length > 0 Then
             ' The grid is sorted on the same column so the found row sits next to its neighbours
             ' in the list.
@@ -385,7 +385,7 @@ Public Class Exporter
 
     Private Sub DescSearch_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DescSearch.TextChanged
         If DescSearch.Text.Trim.Length = 0 Then Exit Sub
-        Dim aList() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Description LIKE '" & EscapeLikeText(DescSearch.Text.ToUpper.Replace("'", "''")) & "%'", "Description")
+        Dim aList() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Description LIKE '" & AppointmentUtilities.EscapeLikeText(DescSearch.Text.ToUpper.Replace("'", "''")) & "%'", "Description")
         If aList.Length > 0 Then
             If Not RetailDataGridView.SortedColumn Is DataGridViewTextBoxColumn3 Then
                 RetailDataGridView.Sort(DataGridViewTextBoxColumn3, System.ComponentModel.ListSortDirection.Ascending)
@@ -404,7 +404,7 @@ Public Class Exporter
 
     Private Sub VendSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendSearch.TextChanged
         If VendSearch.Text.Trim.Length = 0 Then Exit Sub
-        Dim aList() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Vendor LIKE '" & EscapeLikeText(VendSearch.Text.ToUpper.Replace("'", "''")) & "%'", "Vendor")
+        Dim aList() As SolvaRexDataSet.RetailRow = SolvaRex1.Retail.Select("Vendor LIKE '" & AppointmentUtilities.EscapeLikeText(VendSearch.Text.ToUpper.Replace("'", "''")) & "%'", "Vendor")
         If aList.Length > 0 Then
             If Not RetailDataGridView.SortedColumn Is Vendor Then
                 RetailDataGridView.Sort(Vendor, System.ComponentModel.ListSortDirection.Ascending)
@@ -421,11 +421,6 @@ Public Class Exporter
         End If
     End Sub
 
-
-    ' Brackets and wildcards typed in a search box are matched as themselves.
-    Private Shared Function EscapeLikeText(ByVal text As String) As String
-        Return System.Text.RegularExpressions.Regex.Replace(text, "[\[\]*%]", "[$0]")
-    End Function
 
     Private Sub WholesaleCostTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WholesaleCostTextBox.TextChanged
 
