@@ -43,11 +43,7 @@ Public Class ClientEmailForm
 
         If Not AppointmentUtilities.CheckScreenAccess("frmEmail", Nothing) Then Exit Sub
         If MsgBox("Delete All?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            If AppState.CurrentSession Is Nothing Then AppState.CurrentSession = New SchedulerForm()
-            If AppState.CurrentSession.AutoRefresh = False Then
-                AppState.CurrentSession.Show()
-                AppState.CurrentSession.Hide()
-            End If
+            StartBookSession()
             AppState.CurrentSession.IsEditMode = True
             ' Rows stay in the grid during the loop; the table is only cleared and reloaded
             ' afterwards.
@@ -65,6 +61,16 @@ Public Class ClientEmailForm
 
     End Sub
 
+    ' The book's session is made when none is open; Show then Hide runs the scheduler's Load once without leaving
+    ' it on screen.
+    Private Sub StartBookSession()
+        If AppState.CurrentSession Is Nothing Then AppState.CurrentSession = New SchedulerForm()
+        If AppState.CurrentSession.AutoRefresh = False Then
+            AppState.CurrentSession.Show()
+            AppState.CurrentSession.Hide()
+        End If
+    End Sub
+
     Private Sub ApptEmailDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ApptEmailDataGridView.CellContentClick
         Dim du As Boolean
         If Not AppointmentUtilities.CheckScreenAccess("frmEmail", Nothing) Then Exit Sub
@@ -73,12 +79,7 @@ Public Class ClientEmailForm
         ' Column 0 is the Edit button and column 1 is Del, following the order the columns were
         ' added to the grid.
         If e.ColumnIndex() = 0 Then
-            If AppState.CurrentSession Is Nothing Then AppState.CurrentSession = New SchedulerForm()
-            If AppState.CurrentSession.AutoRefresh = False Then
-                ' Show then Hide runs the scheduler's Load once without leaving it on screen.
-                AppState.CurrentSession.Show()
-                AppState.CurrentSession.Hide()
-            End If
+            StartBookSession()
             du = AppState.CurrentSession.NavigateToAppointment(ApptEmailDataGridView.Rows(e.RowIndex).DataBoundItem("ApptID"))
 
             If du Then
@@ -88,11 +89,7 @@ Public Class ClientEmailForm
         End If
         If e.ColumnIndex() = 1 Then
             If Not AppointmentUtilities.CheckScreenAccess("frmEmail", Nothing) Then Exit Sub
-            If AppState.CurrentSession Is Nothing Then AppState.CurrentSession = New SchedulerForm()
-            If AppState.CurrentSession.AutoRefresh = False Then
-                AppState.CurrentSession.Show()
-                AppState.CurrentSession.Hide()
-            End If
+            StartBookSession()
             du = AppState.CurrentSession.DeleteAppointmentByTag(ApptEmailDataGridView.Rows(e.RowIndex).DataBoundItem("ApptID"))
             ' Removes only the clicked row instead of reloading the list.
             If du Then ApptEmailDataGridView.Rows.RemoveAt(e.RowIndex)
