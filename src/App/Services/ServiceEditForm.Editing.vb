@@ -102,7 +102,8 @@ Partial Public Class ServiceEditForm
 
         Dim sqlr As String
         Dim OleDbRecord As OleDbCommand
-        Dim id As String = Service_IDTextBox.Text
+        ' The key is read from the row: Mono's bound box still shows a new service's key from before its save.
+        Dim id As String = Me.ServiceBindingSource.Current("Service_ID")
         sqlr = "DELETE * FROM [Service] WHERE [Service].[Service_ID]=?"
 
         OleDbRecord = New OleDbCommand(sqlr, OleDbConnection1)
