@@ -257,6 +257,34 @@ Public Class StaffTests
         End Using
     End Sub
 
+    ' Services as above: two services are saved and the second is deleted (Delete Service, answered Yes); the save that
+    ' follows raises no error and keeps the first service's edit.
+    <Fact>
+    Public Sub ServicesADeletedServiceLeavesTheNextSaveWorking()
+        Using db As New TestDatabase()
+            OnServicesScreen(Sub(f)
+                                 AddService(f) : AddService(f)
+                                 Enter(f.Service_NumberTextBox, "10") : ClosingDialogs(Sub() f.btnOK.PerformClick())
+                                 AddService(f)
+                                 Enter(f.Service_NumberTextBox, "11") : ClosingDialogs(Sub() f.btnOK.PerformClick())
+                                 Dim others As Integer = 0
+                                 Dim t As New Timer With {.Interval = 100}
+                                 AddHandler t.Tick, Sub()
+                                                        For Each w As Form In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToList()
+                                                            Dim yes = w.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                                                            If yes Is Nothing Then others += 1 : w.Close() Else yes.PerformClick()
+                                                        Next
+                                                    End Sub
+                                 t.Start()
+                                 f.ToolStripButton1.PerformClick()
+                                 t.Dispose()
+                                 Enter(f.DescriptionTextBox, "Cut")
+                                 Assert.Equal(0, others + ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                             End Sub)
+            Assert.Equal("10:Cut", CStr(db.Scalar("SELECT group_concat(Service_Number || ':' || Description) FROM Service")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ServiceGroupsAreSavedWithTheirServicesInOrderAndCancelKeepsNothing()
         Using db As New TestDatabase()

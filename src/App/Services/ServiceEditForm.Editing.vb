@@ -96,8 +96,8 @@ Partial Public Class ServiceEditForm
         Me.ColorTextBox.Text = Drawing.Color.Blue.ToArgb
     End Sub
     Private Sub DeleteService()
-        ' The database row is deleted first, then the matching local row. Binding is suspended
-        ' around the local delete.
+        ' The database row is deleted first, then the matching local row is removed (not left as a
+        ' pending delete that the next save would send again). Binding is suspended around it.
         If OleDbConnection1.State <> ConnectionState.Open Then OleDbConnection1.Open()
 
         Dim sqlr As String
@@ -114,7 +114,7 @@ Partial Public Class ServiceEditForm
         Me.ServiceBindingSource.SuspendBinding()
         Dim choices() As SolvaRexDataSet.ServiceRow = Me.SolvaRex1.Service.Select("Service_ID=" + id)
         If choices.Length > 0 Then
-            choices(0).Delete()
+            Me.SolvaRex1.Service.Rows.Remove(choices(0))
         End If
         Me.ServiceBindingSource.ResumeBinding()
 
@@ -177,7 +177,8 @@ Partial Public Class ServiceEditForm
     Private Sub RefreshRowColorsAndUnitPrice(ByVal sender As Object, ByVal e As System.EventArgs) Handles ServiceBindingSource.CurrentChanged
         ' Mono raises this before the bound boxes show the service moved to; the package box is given its value before the save reads it.
         IsPackageCheckBox.DataBindings("Checked").ReadValue()
-        If Not SolvaRex1.Service.GetChanges Is Nothing Then
+        ' Mono raises this also while binding is suspended (a delete's local row), where .NET does not: nothing is saved then.
+        If Not SolvaRex1.Service.GetChanges Is Nothing AndAlso Not ServiceBindingSource.IsBindingSuspended Then
             If SolvaRex1.Service.GetChanges.Rows.Count > 0 Then
                 For i As Integer = 0 To ServiceDataGridView.RowCount - 1
                     ServiceDataGridView.Item(Me.ServiceDataGridView.Columns("Colorpix").Index, i).Style.BackColor = ToDisplayColor(Me.ServiceDataGridView.Item(Me.ServiceDataGridView.Columns("Color").Index, i).Value)
