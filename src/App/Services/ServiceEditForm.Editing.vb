@@ -150,10 +150,10 @@ Partial Public Class ServiceEditForm
 
     ''' <summary>
     ''' Cancel is set in both branches, so the grid never removes the row itself. Deletion only
-    ''' happens through DeleteService.
+    ''' happens through DeleteService, after the same access check as the Delete Service button.
     ''' </summary>
     Private Sub ConfirmRowDelete(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles ServiceDataGridView.UserDeletingRow
-        If MsgBox("Are you sure you want to delete this Service?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
+        If AppointmentUtilities.CheckScreenAccess("DeleteSrv", Nothing) AndAlso MsgBox("Are you sure you want to delete this Service?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
             DeleteService()
             e.Cancel = True
         Else
