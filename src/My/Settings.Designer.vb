@@ -308,6 +308,18 @@ Namespace My
                 Me("PrintLogo") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("")>
+        Public Property MasterPassword() As String
+            Get
+                Return CType(Me("MasterPassword"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("MasterPassword") = value
+            End Set
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),

@@ -58,6 +58,7 @@ Public Class MainWindowTests
             Assert.Equal(DialogResult.OK, ask("boss"))
             Assert.Equal(DialogResult.No, ask("sup"))
             Assert.Equal(DialogResult.No, ask(""))
+            Assert.Equal(DialogResult.No, ask("SYSTEM_MASTER_PASSWORD"))
         End Using
     End Sub
 

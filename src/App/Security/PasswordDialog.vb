@@ -44,7 +44,8 @@ Public Class PasswordDialog
             End If
         End If
 
-        If UCase(PasswordTextBox.Text) = "SYSTEM_MASTER_PASSWORD" Then               'Enable screens with no comments
+        'the master password is an install's own setting; with none set (the default) there is none
+        If My.Settings.MasterPassword <> "" And UCase(PasswordTextBox.Text) = UCase(My.Settings.MasterPassword) Then               'Enable screens with no comments
             Session.AppState.Errors = 10
         End If
         If Session.AppState.Errors >= RequiredLevel Then
