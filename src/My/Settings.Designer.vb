@@ -320,6 +320,30 @@ Namespace My
                 Me("MasterPassword") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("")>
+        Public Property SupportPassword1() As String
+            Get
+                Return CType(Me("SupportPassword1"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SupportPassword1") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("")>
+        Public Property SupportPassword2() As String
+            Get
+                Return CType(Me("SupportPassword2"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SupportPassword2") = value
+            End Set
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),

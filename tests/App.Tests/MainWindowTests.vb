@@ -59,6 +59,11 @@ Public Class MainWindowTests
             Assert.Equal(DialogResult.No, ask("sup"))
             Assert.Equal(DialogResult.No, ask(""))
             Assert.Equal(DialogResult.No, ask("SYSTEM_MASTER_PASSWORD"))
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of PasswordDialogs.PasswordForm)().ToList().ForEach(Sub(w) w.Close())
+                t.Start()
+                Assert.Equal(DialogResult.No, ask("SUPPORT_PASSWORD_1"))
+            End Using
         End Using
     End Sub
 

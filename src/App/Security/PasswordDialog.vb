@@ -15,7 +15,8 @@ Public Class PasswordDialog
         If PasswordTextBox.Text.Trim.Length = 0 Then
             Session.AppState.Errors = 0
         Else
-            If UCase(PasswordTextBox.Text) = "SUPPORT_PASSWORD_1" Or UCase(PasswordTextBox.Text) = "SUPPORT_PASSWORD_2" Then
+            'the support passwords are an install's own settings; with none set (the default) there are none
+            If UCase(PasswordTextBox.Text) = UCase(My.Settings.SupportPassword1) Or UCase(PasswordTextBox.Text) = UCase(My.Settings.SupportPassword2) Then
                 Dim passwordForm As New PasswordDialogs.PasswordForm
                 passwordForm._passwordValidated = True
                 passwordForm.ShowDialog()
