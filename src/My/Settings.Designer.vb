@@ -344,6 +344,18 @@ Namespace My
                 Me("SupportPassword2") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("OCTOPUS")>
+        Public Property VerificationCode() As String
+            Get
+                Return CType(Me("VerificationCode"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("VerificationCode") = value
+            End Set
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),

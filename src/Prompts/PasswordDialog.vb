@@ -1,8 +1,8 @@
 Namespace Prompts
 Public Class PasswordDialog
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' Letter case and surrounding spaces are ignored before comparing.
-        If TextBox1.Text.Trim.ToUpper = "OCTOPUS" Then
+        ' The code is a setting (OCTOPUS unless an install sets its own). Letter case and surrounding spaces are ignored before comparing.
+        If TextBox1.Text.Trim.ToUpper = My.Settings.VerificationCode.ToUpper Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Else
             ' A wrong code returns Cancel, so callers cannot tell it apart from pressing Cancel.

@@ -79,6 +79,26 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub TheCodePromptTakesTheCodeSetForTheInstall()
+        Dim settings As Object = GetType(Session.AppState).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing)
+        Dim code = settings.GetType().GetProperty("VerificationCode")
+        Dim given = code.GetValue(settings)
+        code.SetValue(settings, "Tulip")
+        Try
+            Dim ask = Function(entry As String)
+                          Return RunModal(New Prompts.PasswordDialog(), Sub(w)
+                                                                            DirectCast(w, Prompts.PasswordDialog).TextBox1.Text = entry
+                                                                            DirectCast(w, Prompts.PasswordDialog).OK_Button.PerformClick()
+                                                                        End Sub)
+                      End Function
+            Assert.Equal(DialogResult.OK, ask("tulip"))
+            Assert.Equal(DialogResult.Cancel, ask("octopus"))
+        Finally
+            code.SetValue(settings, given)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SystemOptionsAreSavedAndReadBack()
         Using db As New TestDatabase()
             db.Scalar("DELETE FROM SysVals") : db.Scalar("INSERT INTO SysVals (SysFlags, SysFlags2) VALUES ('FFFFFFFFFFFF', 'FFFFFFFFFFFF')")
