@@ -258,7 +258,7 @@ Public Class StaffTests
     End Sub
 
     ' Services as above: two services are saved and the second is deleted (Delete Service, answered Yes); the save that
-    ' follows raises no error and keeps the first service's edit.
+    ' follows raises no error and keeps the first service's edit. Then the last one is deleted, and OK saves nothing.
     <Fact>
     Public Sub ServicesADeletedServiceLeavesTheNextSaveWorking()
         Using db As New TestDatabase()
@@ -277,11 +277,14 @@ Public Class StaffTests
                                                     End Sub
                                  t.Start()
                                  f.ToolStripButton1.PerformClick()
-                                 t.Dispose()
                                  Enter(f.DescriptionTextBox, "Cut")
                                  Assert.Equal(0, others + ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                                 Assert.Equal("10:Cut", CStr(db.Scalar("SELECT group_concat(Service_Number || ':' || Description) FROM Service")))
+                                 f.ToolStripButton1.PerformClick()
+                                 Assert.Equal(0, others + ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                                 t.Dispose()
                              End Sub)
-            Assert.Equal("10:Cut", CStr(db.Scalar("SELECT group_concat(Service_Number || ':' || Description) FROM Service")))
+            Assert.Equal(0L, CLng(db.Scalar("SELECT count(*) FROM Service")))
         End Using
     End Sub
 

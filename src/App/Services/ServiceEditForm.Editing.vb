@@ -12,7 +12,8 @@ Partial Public Class ServiceEditForm
 
     Private Sub SaveService(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
-        If Not IsDBNull(Me.ServiceBindingSource.Current("Service_Number")) Then
+        ' With no service left (the last one deleted) there is nothing to save.
+        If Me.ServiceBindingSource.Current IsNot Nothing AndAlso Not IsDBNull(Me.ServiceBindingSource.Current("Service_Number")) Then
             If Me.ServiceBindingSource.Current("Service_Number").Trim.Length = 0 Then
                 MsgBox("Please enter a Service Number.")
                 Service_NumberTextBox.Focus()
