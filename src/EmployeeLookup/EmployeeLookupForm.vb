@@ -60,7 +60,8 @@ Public Class EmployeeLookupForm
     End Sub
 
     Private Sub Pass5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pass5.TextChanged
-        If Pass5.Text.Length = 1 Then
+        ' The double-click fills the boxes while the panel is hidden, so only a typed PIN is checked.
+        If Pass5.Text.Length = 1 AndAlso EntryPanel.Visible Then
             ' The PIN is checked and saved only when the fifth digit arrives; the OK button saves
             ' nothing itself.
             loginCode = Pass1.Text & Pass2.Text & Pass3.Text & Pass4.Text & Pass5.Text

@@ -66,12 +66,21 @@ Public Class StaffTests
             db.Scalar("INSERT INTO tbl_Salon_Employee_Specifics (iEmployeeCode, sEmpName, sLoginCode, iSalonCode) VALUES (2, 'Bob Ray', '12345', 1)")
             Using f As New EmployeeLookup.EmployeeLookupForm()
                 f.Show() : Application.DoEvents()
+                Dim open = Sub(index As Integer)
+                               f.NameListBox.SelectedIndex = index
+                               GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.NameListBox, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+                           End Sub
                 Dim key = Sub(pin As String)
-                              f.NameListBox.SelectedIndex = 0
-                              GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.NameListBox, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+                              open(0)
                               f.Pass1.Text = pin(0) : f.Pass2.Text = pin(1) : f.Pass3.Text = pin(2) : f.Pass4.Text = pin(3) : f.Pass5.Text = pin(4)
                           End Sub
                 Assert.Equal("Ann Lee", f.NameListBox.GetItemText(f.NameListBox.Items(0)))
+                ' Opening an employee shows the stored PIN (or 11111 for none) and neither checks nor saves it.
+                Assert.Equal(0, ClosingDialogs(Sub() open(1)))
+                f.Back_Button.PerformClick()
+                Assert.Equal(0, ClosingDialogs(Sub() open(0)))
+                f.Back_Button.PerformClick()
+                Assert.True(IsDBNull(db.Scalar("SELECT sLoginCode FROM tbl_Salon_Employee_Specifics WHERE iEmployeeCode = 1")))
                 Assert.Equal(1, ClosingDialogs(Sub() key("12345")))
                 Assert.Equal(1L, CLng(db.Scalar("SELECT COUNT(*) FROM tbl_Salon_Employee_Specifics WHERE sLoginCode = '12345'")))
                 Assert.Equal(0, ClosingDialogs(Sub() key("54321")))
