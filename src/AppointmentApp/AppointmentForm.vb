@@ -87,7 +87,7 @@ Public Class AppointmentForm
                         sr.StatMsg = "Appointment Date Has Passed -"
                     End If
                     'does client exist in database already
-                    If LookupClient(sr.Client_ID, sr.AREA_CODE1, sr.HM_PHONE1).Trim.Length = 0 Then
+                    If LookupClient(sr.Client_ID, sr.AREA_CODE1, sr.HM_PHONE1, sr("ID")).Trim.Length = 0 Then
                         If sr.StatValue <> 1 Then
                             sr.StatValue = 2
                         End If
@@ -350,9 +350,9 @@ Public Class AppointmentForm
     ''' <summary>
     ''' Matches on Client_ID unless it is 0. Otherwise it tries the area code and phone pairs in
     ''' this order: home, other, third. It returns "" when nothing matches, and callers treat that
-    ''' as a new client.
+    ''' as a new client. A phone match is written to the request whose ID is given.
     ''' </summary>
-    Private Function LookupClient(ByVal Client_ID As Integer, ByVal AreaCode As String, ByVal Phone As String) As String
+    Private Function LookupClient(ByVal Client_ID As Integer, ByVal AreaCode As String, ByVal Phone As String, ByVal ID As Integer) As String
         Dim res As String = ""
         Dim sClient As SolvaRexDataSet.ClientRow() = SolvaRex.Client.Select("Client_ID=" + CStr(Client_ID))
         If sClient.Length > 0 And Not Client_ID = 0 Then
@@ -379,7 +379,7 @@ Public Class AppointmentForm
                 End If
             End If
             If iClient_ID > 0 Then
-                DatabaseHelper.TryExecuteCommand("update inetappt set Client_ID=" + CStr(Client_ID) + " connected=true where ID=" + CStr(iClient_ID))
+                DatabaseHelper.TryExecuteCommand("update inetappt set Client_ID=" + CStr(iClient_ID) + ", connected=true where ID=" + CStr(ID))
             End If
         End If
         Return res
@@ -449,7 +449,7 @@ Public Class AppointmentForm
             If Not InetapptBindingSource.Current("HM_PHONE1") Is DBNull.Value Then
                 Phone1b = InetapptBindingSource.Current("HM_PHONE1")
             End If
-            Dim com As String = LookupClient(res, Phone1, Phone1b)
+            Dim com As String = LookupClient(res, Phone1, Phone1b, InetapptBindingSource.Current("ID"))
             If com.Trim = "" Then
                 FullNameComboBox.SelectedIndex = 0
             Else

@@ -219,7 +219,8 @@ Public Class SchedulingTests
         End Using
     End Sub
 
-    ' Job 11: the online inbox lists the requests of table inetappt with their checks, and a booked request leaves it.
+    ' Job 11: the online inbox lists the requests of table inetappt with their checks, and a booked request leaves it;
+    ' a request without a client id is linked to the client whose phone it gives.
     ' (The book's own load stops at its hidden Appt query, so the book is marked loaded here, as its Load would.)
     <Fact>
     Public Sub OnlineInboxListsRequestsAndDropsABookedOne()
@@ -227,6 +228,8 @@ Public Class SchedulingTests
             SeedBooking(db)
             Exec("INSERT INTO inetappt (deleted, Client_ID, APPT_NAME, ADDRESS, City, STATE, zip, EMAIL_ADDR, AREA_CODE1, HM_PHONE1, AREA_CODE2, OTH_PHONE, APPT_EMP, APPT_DATE, APPT_TIME, Service_ID, Service_Desc) VALUES (0, 1, 'Ann Lee', '1 Main', 'Town', 'ST', '11111', 'a@b.c', '555', '1234', '', '', 'Jo', ?, '9:45 AM', 3, 'Cut')", #3/1/2027#)
             Exec("INSERT INTO inetappt (deleted, APPT_NAME, APPT_DATE) VALUES (-1, 'Gone', ?)", #3/1/2027#)
+            Exec("UPDATE Client SET Area1 = '555', Phone1 = '9876' WHERE Client_ID = 4")
+            Exec("INSERT INTO inetappt (deleted, Client_ID, APPT_NAME, ADDRESS, City, STATE, zip, EMAIL_ADDR, AREA_CODE1, HM_PHONE1, AREA_CODE2, OTH_PHONE, APPT_EMP, APPT_DATE, APPT_TIME, Service_ID, Service_Desc) VALUES (0, 0, 'Bo Ray', '2 Main', 'Town', 'ST', '11111', 'b@b.c', '555', '9876', '', '', 'Jo', ?, '11:00 AM', 3, 'Cut')", #3/1/2027#)
             Dim onError As Threading.ThreadExceptionEventHandler = Sub(o, te) Console.WriteLine(te.Exception.Message)
             AddHandler Application.ThreadException, onError
             Dim book As New Scheduling3.SchedulerForm()
@@ -235,12 +238,13 @@ Public Class SchedulingTests
                 Session.AppState.CurrentSession = book
                 Dim inbox As New AppointmentApp.AppointmentForm()
                 RunModal(inbox, Sub()
-                                    Assert.Equal(1, inbox.InetapptBindingSource.Count)
+                                    Assert.Equal(2, inbox.InetapptBindingSource.Count)
                                     Assert.Contains("Schedule Conflict", CStr(inbox.InetapptBindingSource.Current("StatMsg")))
                                     inbox.DeleteCurrentAppointment()
-                                    Assert.Equal(0, inbox.InetapptBindingSource.Count)
+                                    Assert.Equal(1, inbox.InetapptBindingSource.Count)
                                 End Sub)
                 Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM inetappt WHERE deleted <> 0")))
+                Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM inetappt WHERE Client_ID = 4 AND connected <> 0 AND HM_PHONE1 = '9876'")))
             Finally
                 RemoveHandler Application.ThreadException, onError
                 Session.AppState.CurrentSession = Nothing
