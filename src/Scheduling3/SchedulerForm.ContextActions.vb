@@ -118,7 +118,13 @@ Partial Public Class SchedulerForm
         emt.cbRecur.Enabled = False
         If emt.ShowDialog = DialogResult.OK Then
             apptemp = emt.Record
-            DatabaseHelper.TryExecuteCommand("CreateEmpTimeOff " & apptemp.Emp_ID & "," & Format((apptemp.ApptDate), "M/d/yy h:mmtt") & "," & apptemp.duration & "," & apptemp.Notes & "," & "")
+            If AppState.SecondaryConnection.State <> ConnectionState.Open Then AppState.SecondaryConnection.Open()
+            Dim ins As New OleDb.OleDbCommand("INSERT INTO EmpSchedule (Emp_ID, ApptDate, duration, Notes, SchType) VALUES (?, ?, ?, ?, Null)", AppState.SecondaryConnection)
+            ins.Parameters.AddWithValue("Emp_ID", apptemp.Emp_ID)
+            ins.Parameters.AddWithValue("ApptDate", apptemp.ApptDate)
+            ins.Parameters.AddWithValue("duration", apptemp.duration)
+            ins.Parameters.AddWithValue("Notes", apptemp.Notes)
+            ins.ExecuteNonQuery()
             AppointmentUtilities.IncrementUpdateCounter("EmployeeSchedule")
 
             Dim NewAppt As Appointment = New Appointment
