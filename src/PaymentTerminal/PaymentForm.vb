@@ -107,7 +107,7 @@ Public Class PaymentForm
                 _authCode = MyDs.Tables(0).Rows(0).Item("Name") & ""
                 TextBox3.Text = _authCode
 
-                _referenceNumber = MyDs.Tables(0).Rows(0).Item("Track2Data") & ""
+                _referenceNumber = MyDs.Tables(0).Rows(0).Item("Invoice") & ""
                 TextBox4.Text = _referenceNumber
                 _cardNumber = MyDs.Tables(0).Rows(0).Item("ApprovalCode") & ""
                 myguid = MyDs.Tables(0).Rows(0).Item("Invoice") & ""
@@ -192,7 +192,7 @@ Public Class PaymentForm
             _authCode = MyDs.Tables(0).Rows(0).Item("Name") & ""
             TextBox3.Text = _authCode
 
-            _referenceNumber = MyDs.Tables(0).Rows(0).Item("Track2Data") & ""
+            _referenceNumber = MyDs.Tables(0).Rows(0).Item("Invoice") & ""
             TextBox4.Text = _referenceNumber
             _cardNumber = MyDs.Tables(0).Rows(0).Item("ApprovalCode") & ""
             myguid = MyDs.Tables(0).Rows(0).Item("Invoice") & ""

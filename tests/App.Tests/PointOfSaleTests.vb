@@ -93,6 +93,8 @@ Public Class PointOfSaleTests
                 ' The tender form saves _cardNumber as the approval code (TenderForm, terminal branch).
                 Assert.Equal("A12", approved._cardNumber)
                 Assert.Equal(20D, approved._amountPaid)
+                ' The reference shown is the transaction number, never the card's track data.
+                Assert.Equal("INV2", approved.TextBox4.Text)
             End Using
         End Using
     End Sub
