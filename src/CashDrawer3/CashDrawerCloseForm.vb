@@ -47,6 +47,13 @@ Public Class CashDrawerCloseForm
                 SolvaRex.CashDrawerMgt.Clear()
                 SolvaRex.Merge(AppointmentUtilities.LoadDailyTransactions(DateTimePicker1.Value).CashDrawerMgt)
             End If
+            ' A drawer still not opened (the dialog was cancelled) leaves nothing to count or
+            ' close, so the form closes as cancelled.
+            If SolvaRex.CashDrawerMgt.Rows.Count = 0 Then
+                DialogResult = Windows.Forms.DialogResult.Cancel
+                Me.Close()
+                Exit Sub
+            End If
         End If
         ' Only an open drawer goes through counting and closing; a closed one only shows its saved
         ' figures and the reopen button.

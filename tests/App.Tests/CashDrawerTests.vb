@@ -45,6 +45,20 @@ Public Class CashDrawerTests
     End Sub
 
     <Fact>
+    Public Sub CashRegisterStatusOfADayNotOpenedClosesWhenTheOpeningIsCancelled()
+        Using db As New TestDatabase()
+            Using f As New CashDrawer3.CashDrawerCloseForm()
+                f.DateTimePicker1.Value = Today
+                f.IsReviewOnly = True
+                WhenShown(Function(w) TypeOf w Is CashDrawer.CashDrawerForm, Sub(w) CType(w, CashDrawer.CashDrawerForm).Cancel_Button.PerformClick())
+                Assert.Equal(DialogResult.Cancel, RunModal(f, Sub()
+                                                              End Sub))
+            End Using
+            Assert.Equal(0L, CLng(db.Scalar("SELECT COUNT(*) FROM CashDrawerMgt")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OnAccountCashPaymentFromTheMainMenuOpensTheSerialDrawer()
         Dim port As String = Path.Combine(Path.GetTempPath(), "COM-" & Guid.NewGuid().ToString("N"))
         Using db As New TestDatabase()
