@@ -67,9 +67,16 @@ Public Class GiftCertificateTests
                     Handler(f, "btnOK_Click")
                 End Using
                 Assert.Equal(3, f.LastCertId)
+                Assert.Equal("Purchase|25", CStr(db.Scalar("SELECT Description || '|' || Purchase FROM Transactions WHERE IDX = 3")))
+                ' An edited transaction row is saved through the same adapter's update.
+                Dim adapter As Object = Member(f, "TransAdapter")
+                Dim ds As New SolvaRex.SolvaRexDataSet
+                adapter.Fill(ds)
+                ds.Transactions.Select("IDX = 3")(0)("Description") = "Gift"
+                Assert.Equal(1, adapter.Update(ds))
                 f.Close()
             End Using
-            Assert.Equal("Purchase|25", CStr(db.Scalar("SELECT Description || '|' || Purchase FROM Transactions WHERE IDX = 3")))
+            Assert.Equal("Gift|25", CStr(db.Scalar("SELECT Description || '|' || Purchase FROM Transactions WHERE IDX = 3")))
         End Using
     End Sub
 
