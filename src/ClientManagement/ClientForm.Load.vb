@@ -385,7 +385,7 @@ skipstep:
             Else
                 ' The row is written only when the date differs, so reselecting the same date does
                 ' not mark the client changed.
-                If Format(Me.BindingParent.Current.Item("BirthDate"), "m/d/yyyy") <> Format(CDate(bMonth.SelectedIndex & "/" & BDay.SelectedIndex & "/2000"), "m/d/yyyy") Then
+                If Format(Me.BindingParent.Current.Item("BirthDate"), "M/d/yyyy") <> Format(CDate(bMonth.SelectedIndex & "/" & BDay.SelectedIndex & "/2000"), "M/d/yyyy") Then
                     Me.BindingParent.Current.Item("BirthDate") = CDate(bMonth.SelectedIndex & "/" & BDay.SelectedIndex & "/2000")
                 End If
             End If

@@ -37,6 +37,9 @@ Public Class ClientTests
                 Handler(f, "SaveClientChanges")
                 Assert.Equal("Robert Ray", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 6")))
                 Assert.Equal(New Date(2000, 3, 7), CDate(db.Scalar("SELECT BirthDate FROM Client WHERE Client_ID = 6")))
+                f.bMonth.SelectedIndex = 4
+                Handler(f, "SaveClientChanges")
+                Assert.Equal(New Date(2000, 4, 7), CDate(db.Scalar("SELECT BirthDate FROM Client WHERE Client_ID = 6")))
                 Assert.Equal(6, Session.AppState.Warnings)
                 Assert.Equal("3 Sue", CStr(db.Scalar("SELECT Emp_ID || ' ' || EmpName FROM Client WHERE Client_ID = 5")))
             End Using
