@@ -323,14 +323,14 @@ Partial Public Class ClientForm
         PopV.ClientId = CInt(Client_IDTextBox.Text)
 
         If PopV.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' AcceptChanges marks every Client row unchanged, so the next ClientAdapter.Update
-            ' will not write this balance or any other unsaved edit still pending in the table.
+            ' The balance the dialog has stored is saved with any edit still pending in the table,
+            ' which Update then marks unchanged.
             AppState.Index = PopV.NewBalance
             PointBalanceTextBox.Text = AppState.Index
             ' Under Mono a value written to a bound box reaches the row only when written back.
             PointBalanceTextBox.DataBindings("Text").WriteValue()
             BindingParent.EndEdit()
-            mCerts.Client.AcceptChanges()
+            ClientAdapter.Update(mCerts)
         End If
 
     End Sub
