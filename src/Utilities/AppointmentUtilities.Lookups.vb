@@ -138,7 +138,7 @@ Partial Module AppointmentUtilities
         clientId = GetParentClientId(clientId)
 
 
-        Dim clientFilter As String = "Select * from account_Client where Reference_Id = " & clientId & " and ParentID = 0"
+        Dim clientFilter As String = "Reference_Id = " & clientId & " and ParentID = 0"
         Dim clientRow As SolvaRex.SolvaRexDataSet.ClientRow
         Dim certData As New SolvaRex.SolvaRexDataSet
         Dim clientAdapter As New OleDb.OleDbDataAdapter("Select * From dbo.account_Client Where ParentID = 0 AND Reference_ID = " & clientId, Session.AppState.SecondaryConnection)

@@ -97,7 +97,9 @@ Public Class DataSetTests
             Using f As New ClientManagement.ClientForm()
                 f.ClientID = 5
                 f.Show()
+                Exec("INSERT INTO account_Client (Client_ID, Reference_Id, ParentID) VALUES (9, 5, 0)")
                 Dim appname As String = Utilities.AppointmentUtilities.BuildClientIdList(5)
+                Assert.Equal(1L, CLng(db.Scalar("SELECT Count(*) FROM (" & appname & ")")))
                 Exec("INSERT INTO AppTXN (appname, TXNDate, Appt, Emp_ID, Service_ID) VALUES (?, ?, ?, 3, 7)", appname, Now, Now)
                 Exec("INSERT INTO AppTXN (appname, TXNDate, closed, Appt, Emp_ID, Service_ID) VALUES (?, ?, -1, ?, 3, 8)", appname, Now, Now)
                 ' The ticket list that New Sale then shows stops in its Load at hidden SQL (HasPendingRecords); that
