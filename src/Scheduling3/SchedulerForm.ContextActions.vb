@@ -119,11 +119,12 @@ Partial Public Class SchedulerForm
         If emt.ShowDialog = DialogResult.OK Then
             apptemp = emt.Record
             If AppState.SecondaryConnection.State <> ConnectionState.Open Then AppState.SecondaryConnection.Open()
-            Dim ins As New OleDb.OleDbCommand("INSERT INTO EmpSchedule (Emp_ID, ApptDate, duration, Notes, SchType) VALUES (?, ?, ?, ?, Null)", AppState.SecondaryConnection)
+            Dim ins As New OleDb.OleDbCommand("CreateEmpTimeOff", AppState.SecondaryConnection)
             ins.Parameters.AddWithValue("Emp_ID", apptemp.Emp_ID)
             ins.Parameters.AddWithValue("ApptDate", apptemp.ApptDate)
             ins.Parameters.AddWithValue("duration", apptemp.duration)
             ins.Parameters.AddWithValue("Notes", apptemp.Notes)
+            ins.Parameters.AddWithValue("SchType", DBNull.Value)
             ins.ExecuteNonQuery()
             AppointmentUtilities.IncrementUpdateCounter("EmployeeSchedule")
 

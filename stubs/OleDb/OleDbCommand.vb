@@ -88,7 +88,8 @@ Namespace System.Data.OleDb
 
         ' A saved query run by name, "Name v1,v2,...", as Access keeps them in its file: the SQL comes from table
         ' SavedQuery and the values, split on commas, stand for its "?" parameters in order ("" is Null, a date
-        ' text a date). Returns Nothing and leaves the text alone for anything else.
+        ' text a date); a name alone takes the command's own parameters. Returns Nothing and leaves the text alone
+        ' for anything else.
         Private Function SavedQuery(ByRef text As String) As Object()
             Dim m = System.Text.RegularExpressions.Regex.Match(text, "^\s*(\w+)(?:\s+(.*))?$", System.Text.RegularExpressions.RegexOptions.Singleline)
             If Not m.Success OrElse {"SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "DROP", "ALTER", "TRANSFORM", "PARAMETERS", "PRAGMA"}.Contains(m.Groups(1).Value.ToUpperInvariant()) Then Return Nothing
@@ -104,8 +105,9 @@ Namespace System.Data.OleDb
             End Using
             If sql Is Nothing OrElse sql Is DBNull.Value Then Return Nothing
             text = CStr(sql)
+            If Not m.Groups(2).Success Then Return Nothing
             Dim d As Date
-            Return If(m.Groups(2).Success, m.Groups(2).Value.Split(","c), New String() {}).Select(Function(v) If(v.Trim() = "", DBNull.Value,
+            Return m.Groups(2).Value.Split(","c).Select(Function(v) If(v.Trim() = "", DBNull.Value,
                 If(Not IsNumeric(v) AndAlso Date.TryParse(v.Trim(), d), CObj(d), v.Trim()))).ToArray()
         End Function
 
