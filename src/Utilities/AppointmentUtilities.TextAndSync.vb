@@ -18,7 +18,7 @@ Partial Module AppointmentUtilities
         Dim nextMonth As Integer = Month(headerDate.AddMonths(1))
 
         sql = "select cal_id,cal_day,cal_month,cal_year from sl_cal (nolock) where cal_day = 01 "
-        sql = sql & "and cal_month = " & Format(headerDate, "dd-MMM-yy") & "'"
+        sql = sql & "and cal_month = " & currentMonth
         Return sql
     End Function
 
