@@ -24,8 +24,8 @@ Partial Module AppointmentUtilities
 
     Function BuildDateRangeText(rangeDate As Date) As String
         Dim sql As String
-        sql = "select class_id,class_name from PRODUCT_CLASSES (nolock) where (Class_ID in (select ENT_ID from ent_calendar where CAL_ID in " + Format(rangeDate, "dd-MMM-yy") + "(select cal_id from cal_detail (nolock) where cal_date = '" + Format(rangeDate, "dd-MMM-yy") + "')))"
-        sql = sql + " or Class_ID NOT in (select ENT_ID from ENT_CALENDAR) " + Format(rangeDate, "dd-MMM-yy") + " order by class_name"
+        sql = "select class_id,class_name from PRODUCT_CLASSES (nolock) where (Class_ID in (select ENT_ID from ent_calendar where CAL_ID in (select cal_id from cal_detail (nolock) where cal_date = '" + Format(rangeDate, "dd-MMM-yy") + "')))"
+        sql = sql + " or Class_ID NOT in (select ENT_ID from ENT_CALENDAR) order by class_name"
         Return sql
     End Function
 
