@@ -413,7 +413,7 @@ Namespace Utilities
             duration = 0
             level = GetPricingLevel(empId)
             If level = 5 Then
-                durationDs = DatabaseHelper.FillPbDataSet(ResourceStrings.aced(425712) & empId, ResourceStrings.aced(425116))
+                durationDs = DatabaseHelper.FillPbDataSet(ResourceStrings.aced(425712) & empId & ResourceStrings.aced(425420) & serviceId, ResourceStrings.aced(425116))
                 If durationDs.EmpServicePriceLevel.Rows.Count > 0 Then
                     If Not durationDs.EmpServicePriceLevel.Rows(0).IsNull(ResourceStrings.aced(425830)) Then
                         duration = CInt(durationDs.EmpServicePriceLevel.Rows(0)(ResourceStrings.aced(425830)))
