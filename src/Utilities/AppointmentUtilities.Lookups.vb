@@ -182,7 +182,7 @@ Partial Module AppointmentUtilities
                 If Not certData.Client.Rows(0).IsNull("Birthdate") Then
                     If Not certData.Client.Rows(0).IsNull("Birthdate") Then
 
-                        Dim birthday As Date = Format(certData.Client.Rows(0)("Birthdate"), "MM/dd") & Format(Today, "/yyyy")
+                        Dim birthday As Date = DateSerial(Year(Today), Month(certData.Client.Rows(0)("Birthdate")), DateAndTime.Day(certData.Client.Rows(0)("Birthdate")))
                         ' The window is open at both ends. A birthday exactly 30 days before or
                         ' after today is not shown.
                         If DateAdd(DateInterval.Day, -30, Today) < birthday And DateAdd(DateInterval.Day, 30, Today) > birthday Then
