@@ -481,6 +481,7 @@ Partial Public Class ReportForm
                 AddedRow.Balance = 0
                 AddedRow.TxnID = 0
                 AddedRow.UsageMinutes = 0
+                AddedRow.ServiceQty = 0
                 TempBalance = 0
                 SolvaRex.PrePayTransactions.AddPrePayTransactionsRow(AddedRow)
             End If
