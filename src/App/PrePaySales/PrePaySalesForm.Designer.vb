@@ -295,6 +295,8 @@ Partial Class PrePaySalesForm
         'OleDbCommand6
         '
         Me.OleDbCommand6.CommandText = "INSERT INTO Client(FullName) VALUES (?)"
+        Me.OleDbCommand6.Connection = Me.dbconn
+        Me.OleDbCommand6.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("FullName", System.Data.OleDb.OleDbType.VarWChar, 0, "FullName")})
         '
         'OleDbCommand8
         '
