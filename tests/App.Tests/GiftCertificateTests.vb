@@ -211,7 +211,7 @@ Public Class GiftCertificateTests
                                                              Handler(g, "OKButton_Click")
                                                          End Sub))
                 sold = g.PrePaySales
-                ' The form's client adapter saves a new client.
+                ' The form's client adapter saves a new client and a renamed one.
                 Dim clients As Object = Member(g, "ClientAdapter")
                 Dim ds As New SolvaRex.SolvaRexDataSet
                 clients.Fill(ds)
@@ -219,8 +219,10 @@ Public Class GiftCertificateTests
                 added("FullName") = "Bo, Al"
                 ds.Client.Rows.Add(added)
                 Assert.Equal(1, clients.Update(ds))
+                ds.Client.Select("FullName = 'Lee, Ann'")(0)("FullName") = "Lee, Anne"
+                Assert.Equal(1, clients.Update(ds))
             End Using
-            Assert.Equal("Lee, Ann|Bo, Al", CStr(db.Scalar("SELECT group_concat(FullName, '|') FROM (SELECT FullName FROM Client ORDER BY Client_ID)")))
+            Assert.Equal("Lee, Anne|Bo, Al", CStr(db.Scalar("SELECT group_concat(FullName, '|') FROM (SELECT FullName FROM Client ORDER BY Client_ID)")))
             Dim cols = sold.Table.Columns.Cast(Of DataColumn).Where(Function(c) Not sold.IsNull(c)).ToArray()
             Exec("INSERT INTO PrePaySales (" & String.Join(", ", cols.Select(Function(c) c.ColumnName)) & ") VALUES (" & String.Join(", ", cols.Select(Function(c) "?")) & ")", cols.Select(Function(c) sold(c)).ToArray())
             Using f As New PrePayManagement.PrePayForm

@@ -306,7 +306,8 @@ Partial Class PrePaySalesForm
         'OleDbCommand9
         '
         Me.OleDbCommand9.CommandText = "UPDATE Client SET FullName = ? WHERE (Client_ID = ?) AND (FullName = ?)"
-        Me.OleDbCommand9.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("Original_Client_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Client_ID", System.Data.DataRowVersion.Original, Nothing)})
+        Me.OleDbCommand9.Connection = Me.dbconn
+        Me.OleDbCommand9.Parameters.AddRange(New System.Data.OleDb.OleDbParameter() {New System.Data.OleDb.OleDbParameter("FullName", System.Data.OleDb.OleDbType.VarWChar, 0, "FullName"), New System.Data.OleDb.OleDbParameter("Original_Client_ID", System.Data.OleDb.OleDbType.[Integer], 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Client_ID", System.Data.DataRowVersion.Original, Nothing), New System.Data.OleDb.OleDbParameter("Original_FullName", System.Data.OleDb.OleDbType.VarWChar, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FullName", System.Data.DataRowVersion.Original, Nothing)})
         '
         'Button5
         '
