@@ -89,8 +89,8 @@ Partial Public Class CertificateLookupForm
         ' _showOkButton.
         btnOK.Visible = (SolvaRex.CertQuery.Rows.Count > 0) And _showOkButton
         ' This must follow Fill, because the balance box only reflects the new current row after
-        ' the fill.
-        Label1.Text = "Current Balance: " & Format(CDec("$" & BalanceTextBox.Text), "Currency")
+        ' the fill. With no row there is no balance to read, and 0 is shown.
+        Label1.Text = "Current Balance: " & Format(If(SolvaRex.CertQuery.Rows.Count > 0, CDec("$" & BalanceTextBox.Text), 0), "Currency")
         CheckPrepaid()
     End Sub
 

@@ -53,6 +53,27 @@ Public Class GiftCertificateTests
         End Using
     End Sub
 
+    ' A lookup that finds no certificate shows a zero balance.
+    <Fact>
+    Public Sub LookupThatFindsNoCertificateShowsAZeroBalance()
+        Using db As New TestDatabase()
+            AddCertificate()
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+            Try
+                Using f As New GiftCertificates4.CertificateLookupForm
+                    f.Show()
+                    f._certId = 99
+                    f.LoadCertsById()
+                    Assert.Equal("Current Balance: $0.00", CType(Member(f, "Label1"), Label).Text)
+                    f.Close()
+                End Using
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub GiftCardScreenShowsTheRunningBalanceAndRecordsAPurchase()
         Using db As New TestDatabase()
