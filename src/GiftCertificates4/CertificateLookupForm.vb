@@ -103,7 +103,7 @@ Partial Public Class CertificateLookupForm
         CertQueryAdapter.SelectCommand.CommandText = _currentQuery
         CertQueryAdapter.Fill(Me.SolvaRex)
         btnOK.Visible = (SolvaRex.CertQuery.Rows.Count > 0) And _showOkButton
-        Label1.Text = "Current Balance: " & Format(CDec("$" & BalanceTextBox.Text), "Currency")
+        Label1.Text = "Current Balance: " & Format(If(SolvaRex.CertQuery.Rows.Count > 0, CDec("$" & BalanceTextBox.Text), 0), "Currency")
         CheckPrepaid()
     End Sub
 

@@ -66,6 +66,9 @@ Public Class GiftCertificateTests
                     f._certId = 99
                     f.LoadCertsById()
                     Assert.Equal("Current Balance: $0.00", CType(Member(f, "Label1"), Label).Text)
+                    CType(Member(f, "tbCardNumber"), TextBox).Text = "C999"
+                    Handler(f, "Button1_Click")
+                    Assert.Equal("Current Balance: $0.00", CType(Member(f, "Label1"), Label).Text)
                     f.Close()
                 End Using
             Finally
