@@ -187,6 +187,8 @@ Partial Public Class CertificateLookupForm
     End Sub
 
     Private Sub btnHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHistory.Click
+        ' A lookup that found no certificate leaves no certid to read, and no history to show.
+        If SolvaRex.CertQuery.Rows.Count = 0 Then Exit Sub
         SolvaRex.TransactionQuery.Clear()
         _currentQuery = "SELECT transactions.Account, transactions.line2, transactions.SaleDate, transactions.Purchase, transactions.Redeemed,transactions.id, transactions.certid, transactions.balance FROM " & _
         "Transactions WHERE certid = " & CertIDTextBox.Text & " "

@@ -53,7 +53,7 @@ Public Class GiftCertificateTests
         End Using
     End Sub
 
-    ' A lookup that finds no certificate shows a zero balance.
+    ' A lookup that finds no certificate shows a zero balance, and no history.
     <Fact>
     Public Sub LookupThatFindsNoCertificateShowsAZeroBalance()
         Using db As New TestDatabase()
@@ -69,6 +69,7 @@ Public Class GiftCertificateTests
                     CType(Member(f, "tbCardNumber"), TextBox).Text = "C999"
                     Handler(f, "Button1_Click")
                     Assert.Equal("Current Balance: $0.00", CType(Member(f, "Label1"), Label).Text)
+                    Handler(f, "btnHistory_Click")
                     f.Close()
                 End Using
             Finally
