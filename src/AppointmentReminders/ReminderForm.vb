@@ -872,7 +872,7 @@ Public Class ReminderForm
                             Catch ex As Exception
                                 If (xApptList.ApptDate.Month = 2) And (xApptList.ApptDate.Day > 28) Then
 
-                                    xApptList.ApptDate = CDate("02-28-xxx")
+                                    xApptList.ApptDate = DateSerial(xApptList.ApptDate.Year, 2, 28)
                                     xSaveDAte = CDate(Format(xApptList.ApptDate, "MM-dd-") & Year(Today))
                                 End If
                             End Try
