@@ -89,8 +89,8 @@ Partial Public Class CertificateLookupForm
         ' _showOkButton.
         btnOK.Visible = (SolvaRex.CertQuery.Rows.Count > 0) And _showOkButton
         ' This must follow Fill, because the balance box only reflects the new current row after
-        ' the fill.
-        Label1.Text = "Current Balance: " & Format(CDec("$" & BalanceTextBox.Text), "Currency")
+        ' the fill. With no row there is no balance to read, and 0 is shown.
+        Label1.Text = "Current Balance: " & Format(If(SolvaRex.CertQuery.Rows.Count > 0, CDec("$" & BalanceTextBox.Text), 0), "Currency")
         CheckPrepaid()
     End Sub
 
@@ -103,7 +103,7 @@ Partial Public Class CertificateLookupForm
         CertQueryAdapter.SelectCommand.CommandText = _currentQuery
         CertQueryAdapter.Fill(Me.SolvaRex)
         btnOK.Visible = (SolvaRex.CertQuery.Rows.Count > 0) And _showOkButton
-        Label1.Text = "Current Balance: " & Format(CDec("$" & BalanceTextBox.Text), "Currency")
+        Label1.Text = "Current Balance: " & Format(If(SolvaRex.CertQuery.Rows.Count > 0, CDec("$" & BalanceTextBox.Text), 0), "Currency")
         CheckPrepaid()
     End Sub
 
@@ -187,6 +187,8 @@ Partial Public Class CertificateLookupForm
     End Sub
 
     Private Sub btnHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHistory.Click
+        ' A lookup that found no certificate leaves no certid to read, and no history to show.
+        If SolvaRex.CertQuery.Rows.Count = 0 Then Exit Sub
         SolvaRex.TransactionQuery.Clear()
         _currentQuery = "SELECT transactions.Account, transactions.line2, transactions.SaleDate, transactions.Purchase, transactions.Redeemed,transactions.id, transactions.certid, transactions.balance FROM " & _
         "Transactions WHERE certid = " & CertIDTextBox.Text & " "
