@@ -266,6 +266,25 @@ Public Class StaffTests
         End Using
     End Sub
 
+    ' Services as above: a price typed into each price grid, its row not left, is saved by OK.
+    <Fact>
+    Public Sub ServicesAPriceTypedIntoAGridIsSavedByOK()
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Employee (Name, EmpCode) VALUES ('Ann Lee', '8')")
+            OnServicesScreen(Sub(f)
+                                 AddService(f) : AddService(f)
+                                 Enter(f.Service_NumberTextBox, "10") : ClosingDialogs(Sub() f.btnOK.PerformClick())
+                                 f.TabControl1.SelectedIndex = 1 : Application.DoEvents()
+                                 For Each g In {f.ServicePriceLevelDataGridView, f.EmpServicePriceLevelDataGridView}
+                                     g.CurrentCell = g.Rows(g.RowCount - 1).Cells(1) : g.CurrentCell.Value = 7D
+                                 Next
+                                 Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                             End Sub)
+            Assert.Equal("4:7", CStr(db.Scalar("SELECT group_concat(PricingLevel || ':' || Amount) FROM ServicePriceLevel WHERE Amount > 0")))
+            Assert.Equal("1:7", CStr(db.Scalar("SELECT group_concat(Emp_ID || ':' || Amount) FROM EmpServicePriceLevel")))
+        End Using
+    End Sub
+
     ' Services as above: two services are saved and the second is deleted (Delete Service, answered Yes); the save that
     ' follows raises no error and keeps the first service's edit. Then the last one is deleted, and OK saves nothing.
     <Fact>

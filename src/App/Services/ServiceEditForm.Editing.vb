@@ -345,17 +345,17 @@ Partial Public Class ServiceEditForm
         End If
     End Sub
     Private Sub SaveEmployeePrices()
+        Me.EmpServicePriceLevelBindingSource.EndEdit()
         If Not Me.EmpPriceDs.GetChanges Is Nothing Then
-            Me.EmpServicePriceLevelBindingSource.EndEdit()
             Dim ret As Integer = Me.EmpPriceDataAdapter.Update(Me.EmpPriceDs)
             AppointmentUtilities.LogMessage("Employee Service prices updated.")
         End If
     End Sub
     Private Sub SaveServicePriceLevels()
+        Me.ServicePriceLevelBindingSource.EndEdit()
         If Me.PriceDS.ServicePriceLevel.GetChanges Is Nothing Then
             Exit Sub
         Else
-            Me.ServicePriceLevelBindingSource.EndEdit()
             Dim s As String = ""
             For Each levelrow As SolvaRexDataSet.ServicePriceLevelRow In Me.PriceDS.ServicePriceLevel.Rows
                 ' UID 0 marks a level not yet in the database, so it gets an INSERT; any other UID
