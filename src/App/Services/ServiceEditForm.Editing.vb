@@ -661,7 +661,8 @@ Partial Public Class ServiceEditForm
             SaveAllChanges()
             LoadServiceDetails(ServiceBindingSource.Current.item("Service_ID"))
         Catch ex As Exception
-
+            ' A failed save or load is told, as OK tells it; with no service current (position -1) there is nothing to load.
+            If ServiceBindingSource.Position >= 0 Then MsgBox("Error occured when updating record")
         End Try
         ' _isLoading is reset after the Try, so a failed load still leaves it false.
         _isLoading = False
