@@ -523,7 +523,7 @@ Partial Public Class EmployeeScheduleForm
             oc.DurationTextBox.Text = dr.duration
             oc.ShowRecurrence = False
             oc.cbRecur.Enabled = False
-            Dim dw() As SolvaRexDataSet.EmpWorkScheduleRow = CType(SolvaRex.EmpWorkSchedule.Select("EmpId=" & oc.Record.Emp_ID & " AND DOW=" & oc.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.EmpWorkScheduleRow())
+            Dim dw() As SolvaRexDataSet.EmpWorkScheduleRow = CType(SolvaRex.EmpWorkSchedule.Select("Emp_ID=" & oc.Record.Emp_ID & " AND DOW=" & oc.ApptDateDateTimePicker.Value.DayOfWeek), SolvaRexDataSet.EmpWorkScheduleRow())
             If dw.Length > 0 Then
                 oc.StartTimeText = dw(0).StartMin
                 oc.EndTimeText = dw(0).EndMin
