@@ -345,17 +345,17 @@ Partial Public Class ServiceEditForm
         End If
     End Sub
     Private Sub SaveEmployeePrices()
+        Me.EmpServicePriceLevelBindingSource.EndEdit()
         If Not Me.EmpPriceDs.GetChanges Is Nothing Then
-            Me.EmpServicePriceLevelBindingSource.EndEdit()
             Dim ret As Integer = Me.EmpPriceDataAdapter.Update(Me.EmpPriceDs)
             AppointmentUtilities.LogMessage("Employee Service prices updated.")
         End If
     End Sub
     Private Sub SaveServicePriceLevels()
+        Me.ServicePriceLevelBindingSource.EndEdit()
         If Me.PriceDS.ServicePriceLevel.GetChanges Is Nothing Then
             Exit Sub
         Else
-            Me.ServicePriceLevelBindingSource.EndEdit()
             Dim s As String = ""
             For Each levelrow As SolvaRexDataSet.ServicePriceLevelRow In Me.PriceDS.ServicePriceLevel.Rows
                 ' UID 0 marks a level not yet in the database, so it gets an INSERT; any other UID
@@ -661,7 +661,8 @@ Partial Public Class ServiceEditForm
             SaveAllChanges()
             LoadServiceDetails(ServiceBindingSource.Current.item("Service_ID"))
         Catch ex As Exception
-
+            ' A failed save or load is told, as OK tells it; with no service current (position -1) there is nothing to load.
+            If ServiceBindingSource.Position >= 0 Then MsgBox("Error occured when updating record")
         End Try
         ' _isLoading is reset after the Try, so a failed load still leaves it false.
         _isLoading = False
