@@ -181,7 +181,7 @@ Public Class CashDrawerForm
     End Sub
     Private Sub Enable_Update()
         okButton.Enabled = EmployeeComboBox.Text.Trim.Length > 0 And ReasonTextBox.Text.Length > 0
-        btnAcctPayment.Enabled = EmployeeComboBox.Text.Trim.Length > 0
+        btnAcctPayment.Enabled = EmployeeComboBox.Text.Trim.Length > 0 And (AppState.IsHidden Or AppState.IsExpanded)
     End Sub
     Private Sub rbChange_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbChange.CheckedChanged
         Set_ReasonTextBox_Value()
