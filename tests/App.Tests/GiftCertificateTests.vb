@@ -35,9 +35,17 @@ Public Class GiftCertificateTests
             Dim culture = Threading.Thread.CurrentThread.CurrentCulture
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
             Using f As New GiftCertificates4.CertificateLookupForm
-                f._certId = 1
                 f._showOkButton = True
                 f.Show()
+                ' A lookup that finds no certificate shows a zero balance, and no history.
+                f._certId = 99
+                f.LoadCertsById()
+                Assert.Equal("Current Balance: $0.00", CType(Member(f, "Label1"), Label).Text)
+                CType(Member(f, "tbCardNumber"), TextBox).Text = "C999"
+                Handler(f, "Button1_Click")
+                Assert.Equal("Current Balance: $0.00", CType(Member(f, "Label1"), Label).Text)
+                Handler(f, "btnHistory_Click")
+                f._certId = 1
                 f.LoadCertsById()
                 Dim current As DataRowView = CType(CType(Member(f, "CertQueryBindingSource"), BindingSource).Current, DataRowView)
                 Assert.Equal(30D, CDec(current("Balance")))
@@ -50,31 +58,6 @@ Public Class GiftCertificateTests
                 f.Close()
             End Using
             Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Using
-    End Sub
-
-    ' A lookup that finds no certificate shows a zero balance, and no history.
-    <Fact>
-    Public Sub LookupThatFindsNoCertificateShowsAZeroBalance()
-        Using db As New TestDatabase()
-            AddCertificate()
-            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-            Try
-                Using f As New GiftCertificates4.CertificateLookupForm
-                    f.Show()
-                    f._certId = 99
-                    f.LoadCertsById()
-                    Assert.Equal("Current Balance: $0.00", CType(Member(f, "Label1"), Label).Text)
-                    CType(Member(f, "tbCardNumber"), TextBox).Text = "C999"
-                    Handler(f, "Button1_Click")
-                    Assert.Equal("Current Balance: $0.00", CType(Member(f, "Label1"), Label).Text)
-                    Handler(f, "btnHistory_Click")
-                    f.Close()
-                End Using
-            Finally
-                Threading.Thread.CurrentThread.CurrentCulture = culture
-            End Try
         End Using
     End Sub
 
