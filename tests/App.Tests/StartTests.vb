@@ -11,6 +11,7 @@ Public Class StartTests
         Next
         Dim psi As New ProcessStartInfo("mono", "App.exe") With {.WorkingDirectory = dir, .UseShellExecute = False}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        psi.EnvironmentVariables("TMPDIR") = dir ' single-instance: a copy already running on the machine must not take this start
         Dim p As Process = Process.Start(psi)
         Try
             Dim db As String = Path.Combine(dir, "uniquegift.mdb")
