@@ -250,7 +250,7 @@ Partial Public Class ReportForm
         DatePanel.Enabled = True
         Dim clientadaptercommandtext As String
         clientadaptercommandtext = ""
-        clientadaptercommandtext = "Select cr.Client_ID, Sum(cr.ReferredClients_ID) AS NumberReferred, c.Fname, c.Lname, c.Email1,"
+        clientadaptercommandtext = "Select cr.Client_ID, Count(cr.ReferredClients_ID) AS NumberReferred, c.Fname, c.Lname, c.Email1,"
         clientadaptercommandtext = clientadaptercommandtext + " cr.ReferredClients_ID, cc.Fname AS rFname, cc.Lname AS rLname, 00000000000 AS LastVisit From ((ClientReferrals cr INNER JOIN Client c ON c.Client_ID = cr.Client_ID) INNER JOIN Client cc ON cc.Client_ID = cr.ReferredClients_ID) "
         clientadaptercommandtext = clientadaptercommandtext + " Where (cr.EntryDate>= #" & Format(StartDate.Value, "MM/dd/yyyy") & "# AND cr.EntryDate < #" & Format(EndDate.Value.AddDays(1), "MM/dd/yyyy") & "#)"
         clientadaptercommandtext = clientadaptercommandtext + " GROUP BY cr.Client_ID, c.Fname, c.Lname, c.Email1, cr.ReferredClients_ID, cc.Fname, cc.Lname  ORDER BY c.Lname "
@@ -295,7 +295,7 @@ Partial Public Class ReportForm
         SolvaRex.ClientReferral.Clear()
         Dim clientadaptercommandtext As String
         clientadaptercommandtext = ""
-        clientadaptercommandtext = "Select cr.Client_ID, Sum(cr.ReferredClients_ID) AS NumberReferred, c.Fname, c.Lname, c.Email1, cr.ReferredClients_ID, cc.Fname AS rFname, cc.Lname AS rLname,"
+        clientadaptercommandtext = "Select cr.Client_ID, Count(cr.ReferredClients_ID) AS NumberReferred, c.Fname, c.Lname, c.Email1, cr.ReferredClients_ID, cc.Fname AS rFname, cc.Lname AS rLname,"
         clientadaptercommandtext = clientadaptercommandtext + " 00000000000 AS LastVisit, c.Emp_ID From ((ClientReferrals cr INNER JOIN Client c ON c.Client_ID = cr.Client_ID) INNER JOIN Client cc ON cc.Client_ID = cr.ReferredClients_ID)"
         clientadaptercommandtext = clientadaptercommandtext + " Where (cr.EntryDate>= #" & Format(StartDate.Value, "MM/dd/yyyy") & "# AND cr.EntryDate < #" & Format(EndDate.Value.AddDays(1), "MM/dd/yyyy") & "#)"
         clientadaptercommandtext = clientadaptercommandtext + " GROUP BY cr.Client_ID, c.Fname, c.Lname, c.Email1 , cr.ReferredClients_ID, cc.Fname, cc.Lname, c.Emp_ID ORDER BY c.Lname"

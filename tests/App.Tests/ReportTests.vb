@@ -106,6 +106,8 @@ Public Class ReportTests
                 f.ShowClientReferrals()
                 Dim shown As DataTable = CType(Member(f, "SolvaRex"), DataSet).Tables("ClientReferral")
                 Assert.Equal({"Ann Lee / Bob Ray"}, shown.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("ClientName")) & " / " & CStr(r("ReferredBy"))).ToArray())
+                ' One referral is counted as one, whatever the referred client's ID.
+                Assert.Equal(1, CInt(shown.Rows(0)("NumberReferred")))
             End Using
         End Using
     End Sub
