@@ -221,16 +221,15 @@ Partial Public Class ReportForm
         'by client's first in
         If Me.rbFirstIn.Checked Then
             SelectStr = SelectStr & My.Resources.And_
-            ' The email list widens both ends by a day. A 05/10 to 05/12 range sends 05/09 and
-            ' 05/13.
-            SelectStr = SelectStr & My.Resources.First_in_From & Format(Me.StartDate.Value.AddDays(-1), "MM/dd/yyyy") & "' "
+            ' The whole end day is included. A 05/10 to 05/12 range sends 05/10 and 05/13.
+            SelectStr = SelectStr & My.Resources.First_in__ & Format(Me.StartDate.Value, "MM/dd/yyyy") & "' "
             SelectStr = SelectStr & My.Resources.First_in_To & Format(Me.EndDate.Value.AddDays(1), "MM/dd/yyyy") & "' "
         End If
 
         'by client's last in
         If Me.rbLastIn.Checked Then
             SelectStr = SelectStr & My.Resources.And_
-            SelectStr = SelectStr & My.Resources.Last_Visit_From & Format(Me.StartDate.Value.AddDays(-1), "MM/dd/yyyy") & "' "
+            SelectStr = SelectStr & My.Resources.Last_Visit__ & Format(Me.StartDate.Value, "MM/dd/yyyy") & "' "
             SelectStr = SelectStr & My.Resources.Last_Visit_To & Format(Me.EndDate.Value.AddDays(1), "MM/dd/yyyy") & "' "
         End If
 

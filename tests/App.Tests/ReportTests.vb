@@ -187,6 +187,17 @@ Public Class ReportTests
                 Assert.Contains("Lee", text)
                 Assert.DoesNotContain("Old", text)
             End Using
+            ' The e-mail list keeps to the same range: a first visit on the afternoon before its start stays out.
+            Exec("INSERT INTO Client (Fname, Lname, Email, FirstInDate) VALUES (?, ?, ?, ?)", "Cy", "Early", "cy@example.com", Today.AddDays(-8).AddHours(15))
+            Exec("INSERT INTO Client (Fname, Lname, Email, FirstInDate) VALUES (?, ?, ?, ?)", "Di", "Kim", "di@example.com", Today.AddDays(-7).AddHours(9))
+            Using f As New Reports.ReportForm
+                f.rbFirstIn.Checked = True
+                f.StartDate.Value = Today.AddDays(-7)
+                f.EndDate.Value = Today
+                f.LoadClientEmailReport()
+                Dim listed = CType(Member(f, "SolvaRex"), DataSet).Tables("Client").Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) CStr(r("Lname"))).ToArray()
+                Assert.Equal({"Kim"}, listed)
+            End Using
         End Using
     End Sub
 
