@@ -115,7 +115,7 @@ Partial Module AppointmentUtilities
             adapter.UpdateCommand = builder.GetUpdateCommand(True)
             adapter.InsertCommand = builder.GetInsertCommand
             adapter.DeleteCommand = builder.GetDeleteCommand
-            adapter.Fill(appointments)
+            adapter.Fill(appointments, "inetappt")
 
             Dim mergedData As New DataSet
             Dim serverData As New DataSet
@@ -170,9 +170,9 @@ Partial Module AppointmentUtilities
                     Next
                     ' The count returned here decides the function result; the table is then
                     ' cleared and filled again so it matches the database after the write.
-                    updatedCount = adapter.Update(appointments, "Internet_Appointments")
+                    updatedCount = adapter.Update(appointments, "inetappt")
                     appointments.Clear()
-                    adapter.Fill(appointments)
+                    adapter.Fill(appointments, "inetappt")
                 End If
             End If
         End If
