@@ -292,6 +292,7 @@ Public Class AppointmentImportForm
             Next
 
         Catch ex As Exception
+            MsgBox("Invalid data in excel" & ex.Message)
         End Try
 
 
