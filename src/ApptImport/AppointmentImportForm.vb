@@ -299,6 +299,7 @@ Public Class AppointmentImportForm
         Try
             PostImportedAppointments()
         Catch ex As Exception
+            MsgBox("Imported appointments were not posted: " & ex.Message)
         End Try
 
 

@@ -156,6 +156,20 @@ Public Class SchedulingTests
         End Using
     End Sub
 
+    ' The import runs from the main window, and its posting ends by handing on to that window by name (FindOpenForm).
+    ' The window's Load is the program's whole start, so it is entered among the open forms as its Load would enter it.
+    Private Shared Sub WithMainWindow(act As Action)
+        Dim openForms = Sub(name As String, f As Form) GetType(Application).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {f})
+        Using main As New App.MainMenu.MainForm()
+            openForms("AddForm", main)
+            Try
+                act()
+            Finally
+                openForms("RemoveForm", main)
+            End Try
+        End Using
+    End Sub
+
     ' Job 12: a workbook row (Import Tickets) matches its employee and creates the new client (e-mail in Email) and
     ' the new service, priced from the sheet; today's ticket is posted (ApptStat 1). (LogAppointment's SQL is hidden, so
     ' posting writes no log row.)
@@ -168,7 +182,7 @@ Public Class SchedulingTests
             WriteWorkbook(file, {head, head, head, New String() {Format(Today, "yyyy-MM-dd"), "10:00:00 - 10:30:00", "Cut and Color", "Jo Smith", "ABCD",
                 "Ann Lee", "ann@example.com", "555-123-4567", "x", "APPT", "note", "2027-03-01", "x", "WEB", "25"}})
             Dim f As New ec.AppointmentImportForm()
-            RunModal(f, Sub() f.ImportWorkbook(file))
+            WithMainWindow(Sub() RunModal(f, Sub() f.ImportWorkbook(file)))
             Assert.Equal("Ann Lee 123-4567 ann@example.com", CStr(db.Scalar("SELECT Fname || ' ' || LName || ' ' || HPhone || ' ' || Email FROM Client")))
             Assert.Equal(1, f.myImp.ImportAppt(0).ApptStat)
             Assert.Equal("CUT AND COLOR 25", CStr(db.Scalar("SELECT Service_Name || ' ' || price0 FROM Service")))
@@ -190,7 +204,7 @@ Public Class SchedulingTests
                 "Ann Lee", "ann@example.com", "555-111-2222", "x", "APPT", "note", "2027-03-01", "x", "WEB", "25"},
                 New String() {"2027-03-01", "11:00:00 - 11:30:00", "Cut", "Jo Smith", "ABCD", "Annie L", "x@example.com", "555-987-6543", "x", "APPT", "", "2027-03-01", "x", "WEB", "25"}})
             Dim f As New ec.AppointmentImportForm()
-            RunModal(f, Sub() f.ImportWorkbook(file))
+            WithMainWindow(Sub() RunModal(f, Sub() f.ImportWorkbook(file)))
             Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Client")))
             Assert.Equal(5, f.myImp.ImportAppt(0).Client_ID)
             Assert.Equal(5, f.myImp.ImportAppt(1).Client_ID)
