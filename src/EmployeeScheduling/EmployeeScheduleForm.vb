@@ -493,8 +493,8 @@ Partial Public Class EmployeeScheduleForm
         ShowNewAppointmentDialog()
     End Sub
     ''' <summary>
-    ''' Edits the first selected appointment only. The row is found through the appointment's Tag.
-    ''' The employee is then taken from the calendar's selected resource, not from the row.
+    ''' Edits the first selected appointment only. The row is found through the appointment's Tag,
+    ''' and the entry keeps the row's employee, as a double click on it does.
     ''' </summary>
     Private Sub EditEmployeeAppointment()
         Dim a As ComponentGo.Calendars.Appointment
@@ -517,7 +517,7 @@ Partial Public Class EmployeeScheduleForm
             dr.SchType = 0
             oc.Record = dr
             oc.tbEmployee.Text = GetEmpName(dr.Emp_ID)
-            oc.Record.Emp_ID = GetIDFromResource(cal.SelectedResource)
+            oc.Record.Emp_ID = dr.Emp_ID
             oc.ApptDateDateTimePicker.Value = dr.ApptDate
             oc.NotesComboBox.Text = dr.Notes
             oc.DurationTextBox.Text = dr.duration
