@@ -507,7 +507,7 @@ Partial Module AppointmentUtilities
         For Each filePath In installerFiles
             ' Installers whose name date is more than seven days back are deleted; unparseable
             ' names are kept.
-            If DateTime.Compare(ParseFileDate(GetFileNameOnly(filePath)), Now.AddDays(-7)) < 0 Then Kill(filePath)
+            If DateTime.Compare(ParseFileDate(GetFileNameOnly(filePath).Substring(3)), Now.AddDays(-7)) < 0 Then Kill(filePath)
         Next
 
         DeleteStaleFiles()
