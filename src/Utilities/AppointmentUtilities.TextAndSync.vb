@@ -35,7 +35,7 @@ Partial Module AppointmentUtilities
         Dim unscheduledFlag As Integer = 0
         If includeUnscheduled Then unscheduledFlag = -1
         If classId.Length > 0 Then
-            sql = " or PRODUCT_ID not in (select ENT_ID from ENT_CALENDAR)" + CStr(unscheduledFlag) + ")" + CStr(includeAll) + " and CLASS_ID=" + classId + " and Class_ID in (select class_id from Product_classes (nolock) where Class_name='" + Format$(selectedDate, "dddd") + "'))"
+            sql = sql + " or PRODUCT_ID not in (select ENT_ID from ENT_CALENDAR)" + CStr(unscheduledFlag) + ")" + CStr(includeAll) + " and CLASS_ID=" + classId + " and Class_ID in (select class_id from Product_classes (nolock) where Class_name='" + Format$(selectedDate, "dddd") + "'))"
         End If
         sql = sql + " or Class_ID in (select Class_ID from PRODUCT_CLASSES (nolock) where class_id not in (select Ent_ID from ENT_CALENDAR))" + CStr(productId)
         Return sql
