@@ -69,7 +69,7 @@ Partial Module AppointmentUtilities
 
     Function EnsureWildcards(value As String) As String
         If InStr(value, "'") = 0 Then value = "'" + value
-        If InStr(value, "'") = 0 Then value = value + "'"
+        If InStrRev(value, "'") = 1 Then value = value + "'"
         EnsureWildcards = value
     End Function
 
