@@ -292,12 +292,14 @@ Public Class AppointmentImportForm
             Next
 
         Catch ex As Exception
+            MsgBox("Invalid data in excel" & ex.Message)
         End Try
 
 
         Try
             PostImportedAppointments()
         Catch ex As Exception
+            MsgBox("Imported appointments were not posted: " & ex.Message)
         End Try
 
 

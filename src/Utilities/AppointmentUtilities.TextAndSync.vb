@@ -35,7 +35,7 @@ Partial Module AppointmentUtilities
         Dim unscheduledFlag As Integer = 0
         If includeUnscheduled Then unscheduledFlag = -1
         If classId.Length > 0 Then
-            sql = " or PRODUCT_ID not in (select ENT_ID from ENT_CALENDAR)" + CStr(unscheduledFlag) + ")" + CStr(includeAll) + " and CLASS_ID=" + classId + " and Class_ID in (select class_id from Product_classes (nolock) where Class_name='" + Format$(selectedDate, "dddd") + "'))"
+            sql = sql + " or PRODUCT_ID not in (select ENT_ID from ENT_CALENDAR)" + CStr(unscheduledFlag) + ")" + CStr(includeAll) + " and CLASS_ID=" + classId + " and Class_ID in (select class_id from Product_classes (nolock) where Class_name='" + Format$(selectedDate, "dddd") + "'))"
         End If
         sql = sql + " or Class_ID in (select Class_ID from PRODUCT_CLASSES (nolock) where class_id not in (select Ent_ID from ENT_CALENDAR))" + CStr(productId)
         Return sql
@@ -69,7 +69,7 @@ Partial Module AppointmentUtilities
 
     Function EnsureWildcards(value As String) As String
         If InStr(value, "'") = 0 Then value = "'" + value
-        If InStr(value, "'") = 0 Then value = value + "'"
+        If InStrRev(value, "'") = 1 Then value = value + "'"
         EnsureWildcards = value
     End Function
 
@@ -115,7 +115,7 @@ Partial Module AppointmentUtilities
             adapter.UpdateCommand = builder.GetUpdateCommand(True)
             adapter.InsertCommand = builder.GetInsertCommand
             adapter.DeleteCommand = builder.GetDeleteCommand
-            adapter.Fill(appointments)
+            adapter.Fill(appointments, "inetappt")
 
             Dim mergedData As New DataSet
             Dim serverData As New DataSet
@@ -170,9 +170,9 @@ Partial Module AppointmentUtilities
                     Next
                     ' The count returned here decides the function result; the table is then
                     ' cleared and filled again so it matches the database after the write.
-                    updatedCount = adapter.Update(appointments, "Internet_Appointments")
+                    updatedCount = adapter.Update(appointments, "inetappt")
                     appointments.Clear()
-                    adapter.Fill(appointments)
+                    adapter.Fill(appointments, "inetappt")
                 End If
             End If
         End If
@@ -507,7 +507,7 @@ Partial Module AppointmentUtilities
         For Each filePath In installerFiles
             ' Installers whose name date is more than seven days back are deleted; unparseable
             ' names are kept.
-            If DateTime.Compare(ParseFileDate(GetFileNameOnly(filePath)), Now.AddDays(-7)) < 0 Then Kill(filePath)
+            If DateTime.Compare(ParseFileDate(GetFileNameOnly(filePath).Substring(3)), Now.AddDays(-7)) < 0 Then Kill(filePath)
         Next
 
         DeleteStaleFiles()
