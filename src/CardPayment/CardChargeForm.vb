@@ -153,7 +153,7 @@ Public Class CardChargeForm
                     End If
 
                 Catch ex As Exception
-
+                    MsgBox("Unable to complete the receipt or tip " & ex.Message)
                 End Try
                 If Not mw.PostAuthorize(Format(SaleAMount, "##,##0.00"), Invoice, mw.Token) Then MsgBox("Invalid Payment" & vbCrLf & mw.Result)
             End If

@@ -134,20 +134,35 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    ' An approved charge whose receipt or tip step fails says so before the post-authorization (here the stand-in's
+    ' reference, the invoice text, does not fit the receipt row's numeric TxnID).
     <Fact>
     Public Sub StandAloneCardChargeIsDeclinedAndTakesOneInvoiceNumber()
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Invoice (CurrentInvNo) VALUES ('100')")
             Session.AppState.NeedsRefresh = True
+            Dim shown As String = ""
             Try
                 Using f As New CardPayment.CardChargeForm()
                     f.CCTextBox.Text = "25"
                     f.ProcessCardPayment()
+                    Assert.Equal("101", CStr(db.Scalar("SELECT CurrentInvNo FROM Invoice")))
+                    MerchantWare.SalonMW.ApproveNext("M1")
+                    Dim tm As New Timer With {.Interval = 50}
+                    AddHandler tm.Tick, Sub()
+                                            For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Modal).ToList()
+                                                If d.GetType().Name = "MessageBoxForm" Then shown &= CStr(Member(d, "msgbox_text"))
+                                                d.Close()
+                                            Next
+                                        End Sub
+                    tm.Start()
+                    f.ProcessCardPayment()
+                    tm.Dispose()
                 End Using
             Finally
                 Session.AppState.NeedsRefresh = False
             End Try
-            Assert.Equal("101", CStr(db.Scalar("SELECT CurrentInvNo FROM Invoice")))
+            Assert.StartsWith("Unable to complete the receipt or tip ", shown)
         End Using
     End Sub
 
