@@ -147,7 +147,7 @@ Public Class CardChargeForm
 
                         Dim InputForm As New TipCalculator.TipCalculatorDialog
                         InputForm._billAmount = AppointmentUtilities.ParseDecimal(CCTextBox.Text)
-                        InputForm.ShowDialog()
+                        If InputForm.ShowDialog() = Windows.Forms.DialogResult.OK Then SaleAMount = InputForm._finalTotal
                         ' For example, 1234.5 is shown as "1,234.50".
                         CCTextBox.Text = Format(InputForm._finalTotal, "##,##0.00")
                     End If
