@@ -120,13 +120,16 @@ Partial Friend Module AppointmentUtilities
             dstickets.Tokens.AddTokensRow(DR)
         End If
 
+        ' A new ticket's key is read on the adapter's connection right after its insert, so its lines go to it
+        ' and not to another terminal's ticket saved in the same second.
+        AddHandler DAETickets.RowUpdated, Sub(s, e) If e.StatementType = StatementType.Insert Then e.Row("TxnID") = CInt(New OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
         Dim c As Integer = DAETickets.Update(dstickets.Tokens)
         If c > 0 Then
             If TicketNumber = 0 Then
-                Dim Sql = "select * from Tickets where Txndate > #" & Format(TxnDate.AddSeconds(-1), "MM/dd/yyyy HH:mm:ss") & "#"
-                Sql += " and Txndate < #" & Format(TxnDate.AddSeconds(1), "MM/dd/yyyy HH:mm:ss") & "# "
+                Dim Sql = "select * from Tickets where TxnID = ?"
                 dstickets = New SolvaRexDataSet
                 DAETickets = New OleDbDataAdapter(Sql, AppState.SecondaryConnection)
+                DAETickets.SelectCommand.Parameters.AddWithValue("TxnID", DR.TxnID)
                 DAETickets.Fill(dstickets, "Tokens")
                 If dstickets.Tokens.Rows.Count > 0 Then
                     DR = dstickets.Tokens.Rows(dstickets.Tokens.Rows.Count - 1)

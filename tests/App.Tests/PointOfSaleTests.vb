@@ -283,7 +283,8 @@ Public Class PointOfSaleTests
     End Sub
 
     ' Hold a ticket: the save below the level-6 password check (a hidden case in CheckScreenAccess), as SaveAndClose
-    ' runs it after that check; the held ticket and its line are stored, and the ticket list's query finds it.
+    ' runs it after that check; the held ticket and its line are stored under its own id though another terminal saves a
+    ' ticket in the same second, and the ticket list's query finds it.
     <Fact>
     Public Sub HeldTicketIsStoredWithItsLinesAndListedToday()
         Using db As New TestDatabase()
@@ -294,13 +295,15 @@ Public Class PointOfSaleTests
                 txn("Client_ID") = 5 : txn("Amount") = 40D : txn("Department") = "" : txn("Points") = 0D : txn("TicketNumber") = "0"
                 AddCut(f, "1")
                 f.TxnBindingSource.EndEdit()
+                ' Another terminal saves its own ticket in the same second, right after this one's insert.
+                db.Scalar("CREATE TRIGGER OtherTerminal AFTER INSERT ON tickets WHEN NEW.Client_ID = 5 BEGIN INSERT INTO tickets (Txndate, Client_ID, Amount) VALUES (NEW.Txndate, 9, 15); END")
                 Utilities.AppointmentUtilities.SaveTransaction(f.SolvaRex, 0)
             End Using
             Dim held As Integer = Utilities.AppointmentUtilities.LastTxnId
             Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM TicketsLine WHERE TxnID = " & held & " AND Description = 'Cut' AND Amount = 40"))
             Using l As New TicketManagement.TicketListForm()
                 l.ReloadTickets()
-                Assert.Equal(1, l.SolvaRex.Tokens.Rows.Count)
+                Assert.Equal(2, l.SolvaRex.Tokens.Rows.Count)
                 Assert.Equal(held, CInt(l.SolvaRex.Tokens.Rows(0)("TicketNbr")))
             End Using
         End Using
