@@ -147,13 +147,13 @@ Public Class CardChargeForm
 
                         Dim InputForm As New TipCalculator.TipCalculatorDialog
                         InputForm._billAmount = AppointmentUtilities.ParseDecimal(CCTextBox.Text)
-                        InputForm.ShowDialog()
+                        If InputForm.ShowDialog() = Windows.Forms.DialogResult.OK Then SaleAMount = InputForm._finalTotal
                         ' For example, 1234.5 is shown as "1,234.50".
                         CCTextBox.Text = Format(InputForm._finalTotal, "##,##0.00")
                     End If
 
                 Catch ex As Exception
-
+                    MsgBox("Unable to complete the receipt or tip " & ex.Message)
                 End Try
                 If Not mw.PostAuthorize(Format(SaleAMount, "##,##0.00"), Invoice, mw.Token) Then MsgBox("Invalid Payment" & vbCrLf & mw.Result)
             End If

@@ -134,20 +134,35 @@ Public Class PointOfSaleTests
         End Using
     End Sub
 
+    ' An approved charge whose receipt or tip step fails says so before the post-authorization (here the stand-in's
+    ' reference, the invoice text, does not fit the receipt row's numeric TxnID).
     <Fact>
     Public Sub StandAloneCardChargeIsDeclinedAndTakesOneInvoiceNumber()
         Using db As New TestDatabase()
             db.Scalar("INSERT INTO Invoice (CurrentInvNo) VALUES ('100')")
             Session.AppState.NeedsRefresh = True
+            Dim shown As String = ""
             Try
                 Using f As New CardPayment.CardChargeForm()
                     f.CCTextBox.Text = "25"
                     f.ProcessCardPayment()
+                    Assert.Equal("101", CStr(db.Scalar("SELECT CurrentInvNo FROM Invoice")))
+                    MerchantWare.SalonMW.ApproveNext("M1")
+                    Dim tm As New Timer With {.Interval = 50}
+                    AddHandler tm.Tick, Sub()
+                                            For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Modal).ToList()
+                                                If d.GetType().Name = "MessageBoxForm" Then shown &= CStr(Member(d, "msgbox_text"))
+                                                d.Close()
+                                            Next
+                                        End Sub
+                    tm.Start()
+                    f.ProcessCardPayment()
+                    tm.Dispose()
                 End Using
             Finally
                 Session.AppState.NeedsRefresh = False
             End Try
-            Assert.Equal("101", CStr(db.Scalar("SELECT CurrentInvNo FROM Invoice")))
+            Assert.StartsWith("Unable to complete the receipt or tip ", shown)
         End Using
     End Sub
 
@@ -268,7 +283,8 @@ Public Class PointOfSaleTests
     End Sub
 
     ' Hold a ticket: the save below the level-6 password check (a hidden case in CheckScreenAccess), as SaveAndClose
-    ' runs it after that check; the held ticket and its line are stored, and the ticket list's query finds it.
+    ' runs it after that check; the held ticket and its line are stored under its own id though another terminal saves a
+    ' ticket in the same second, and the ticket list's query finds it.
     <Fact>
     Public Sub HeldTicketIsStoredWithItsLinesAndListedToday()
         Using db As New TestDatabase()
@@ -279,13 +295,15 @@ Public Class PointOfSaleTests
                 txn("Client_ID") = 5 : txn("Amount") = 40D : txn("Department") = "" : txn("Points") = 0D : txn("TicketNumber") = "0"
                 AddCut(f, "1")
                 f.TxnBindingSource.EndEdit()
+                ' Another terminal saves its own ticket in the same second, right after this one's insert.
+                db.Scalar("CREATE TRIGGER OtherTerminal AFTER INSERT ON tickets WHEN NEW.Client_ID = 5 BEGIN INSERT INTO tickets (Txndate, Client_ID, Amount) VALUES (NEW.Txndate, 9, 15); END")
                 Utilities.AppointmentUtilities.SaveTransaction(f.SolvaRex, 0)
             End Using
             Dim held As Integer = Utilities.AppointmentUtilities.LastTxnId
             Assert.Equal(1L, db.Scalar("SELECT COUNT(*) FROM TicketsLine WHERE TxnID = " & held & " AND Description = 'Cut' AND Amount = 40"))
             Using l As New TicketManagement.TicketListForm()
                 l.ReloadTickets()
-                Assert.Equal(1, l.SolvaRex.Tokens.Rows.Count)
+                Assert.Equal(2, l.SolvaRex.Tokens.Rows.Count)
                 Assert.Equal(held, CInt(l.SolvaRex.Tokens.Rows(0)("TicketNbr")))
             End Using
         End Using
