@@ -292,8 +292,9 @@ Public Class ReminderForm
         Dim toWlst2 As String
 
         For Each xApptEmail In MessageX.Email.Rows
-            ' The lookup sits outside the per-row Try. A client id with no Clients row throws
-            ' here, which ends the whole pass, not just this row.
+            Try
+            ' The lookup sits inside the per-row Try. A client id with no Clients row throws
+            ' here and skips only this row; the rest of the pass still goes out.
             strMessage = CType(DatabaseHelper.FillPbDataSet("SELECT  * from Clients where clientid=" & xApptEmail.Client_ID, "Client").Client.Rows(0), SolvaRexDataSet.ClientRow)
             If xApptEmail.Isappt_timeNull() = False Then
                 ' Rebuilds the appointment as date plus the stored time text. The time text is
@@ -384,7 +385,6 @@ Public Class ReminderForm
 
             End If
 
-            Try
                 ' SysFlag0 turns off SMS only; the e-mail part can still go.
                 If (sms And AppState.SysFlag0 = False) Then
                     xnow = Now
