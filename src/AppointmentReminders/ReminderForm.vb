@@ -192,6 +192,7 @@ Public Class ReminderForm
     End Function
 
     Dim SMSMsg As String = ""
+    Dim SMSSingleMsg As String = "", SMSMultiMsg As String = ""
     Private Function GetService() As String
         Dim strMessage As String = SMSMsg
         ' Once SMSMsg holds text no query runs. The fallback text is not cached, so a missing row
@@ -210,12 +211,12 @@ Public Class ReminderForm
 
     End Function
     Private Function GetSingle() As String
-        Dim strMessage As String = SMSMsg
-        If SMSMsg.Length = 0 Then
+        Dim strMessage As String = SMSSingleMsg
+        If SMSSingleMsg.Length = 0 Then
             Dim EmailText As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblSMS where uid=15", "SMSText")
             If EmailText.SMSText.Rows.Count > 0 Then
                 strMessage = EmailText.SMSText.Rows(0).Item("sms")
-                SMSMsg = strMessage
+                SMSSingleMsg = strMessage
             Else
                 strMessage = "Please Call for an appointment"
             End If
@@ -226,13 +227,13 @@ Public Class ReminderForm
     End Function
 
     Private Function GetMulti() As String
-        Dim strMessage As String = SMSMsg
+        Dim strMessage As String = SMSMultiMsg
 
-        If SMSMsg.Length = 0 Then
+        If SMSMultiMsg.Length = 0 Then
             Dim EmailText As SolvaRexDataSet = DatabaseHelper.FillPbDataSet("SELECT  * from tblSMS where uid=16", "SMSText")
             If EmailText.SMSText.Rows.Count > 0 Then
                 strMessage = EmailText.SMSText.Rows(0).Item("sms")
-                SMSMsg = strMessage
+                SMSMultiMsg = strMessage
             Else
                 strMessage = "CP:Please Call for an appointment"
             End If
