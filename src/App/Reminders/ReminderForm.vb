@@ -106,11 +106,11 @@ Public Class ReminderForm
             ' The upper bound is the start date plus one day, and because the bound is inclusive,
             ' rows stamped exactly at the next midnight are included. Jet reads #...# literals as
             ' month/day/year, which is why the MM/dd order is used.
-            sql1 = "select * from emaIl where sdate >= #" & Format(Me.StartDate.Value, "MM/dd/yyyy") & "# and sdate <= #" & Format(Me.StartDate.Value.AddDays(1), "MM/dd/yyyy") & "# and id in (select id from (" & sql & ") as q)"
+            sql1 = "select * from emaIl where sdate >= #" & Me.StartDate.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and sdate <= #" & Me.StartDate.Value.AddDays(1).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and id in (select id from (" & sql & ") as q)"
         Else
-            ' Format drops the time of day, so adding one day to the end date keeps rows from any
-            ' hour of the end day.
-            sql1 = "select * from emaIl where sdate >= #" & Format(Me.StartDate.Value, "M/d/yyyy") & "# and sdate <= #" & Format(Me.EndDate.Value.AddDays(1), "MM/dd/yyyy") & "# and id in (select id from (" & sql & ") as q)"
+            ' The date-only text drops the time of day, so adding one day to the end date keeps rows
+            ' from any hour of the end day.
+            sql1 = "select * from emaIl where sdate >= #" & Me.StartDate.Value.ToString("M/d/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and sdate <= #" & Me.EndDate.Value.AddDays(1).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and id in (select id from (" & sql & ") as q)"
         End If
 
         ' The preview is detached before the report is cleared and rebuilt.
