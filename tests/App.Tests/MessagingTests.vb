@@ -207,26 +207,6 @@ Public Class MessagingTests
         End Using
     End Sub
 
-    ' The messaging report (Marketing, Messaging Reports) on a machine whose culture writes dates its own way (Thai,
-    ' with Buddhist years): the chosen days still find the unsent message of that day.
-    <Fact>
-    Public Sub TheMessagingReportFindsTheDaysMessagesWhateverTheMachinesCulture()
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Using db As New TestDatabase()
-            db.Scalar("INSERT INTO email (id, issent, EmailType, recipient, sdate) VALUES (1, 0, 1, 'ann@example.test', '" & Today.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) & " 10:00:00')")
-            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
-            Try
-                Using f As New App.Reminders.ReminderForm()
-                    Open(f)
-                    Answering("OK", Sub() f.Button1.PerformClick())
-                    Assert.Equal(1, f._reportData.Email.Rows.Count)
-                End Using
-            Finally
-                Threading.Thread.CurrentThread.CurrentCulture = culture
-            End Try
-        End Using
-    End Sub
-
     ' Job 8: the text button raises Clicked for a click on its label or itself.
     <Fact>
     Public Sub TheTextButtonRaisesClicked()

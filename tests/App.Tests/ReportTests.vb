@@ -149,6 +149,15 @@ Public Class ReportTests
                 Dim rows = CType(f._reportData, DataSet).Tables("Email").Rows.Cast(Of DataRow)()
                 Assert.Equal({"Ann Lee"}, rows.Select(Function(r) CStr(r("Name"))).ToArray())
                 Assert.Contains("1 Main St", Rendered(CType(Member(f, "C1Report1"), C1.C1Report.C1Report)))
+                ' A machine whose culture writes dates its own way (Thai, with Buddhist years) finds the same days.
+                Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
+                Try
+                    Handler(f, "Button1_Click")
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
+                End Try
+                Assert.Equal({"Ann Lee"}, CType(f._reportData, DataSet).Tables("Email").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Name"))).ToArray())
             End Using
         End Using
     End Sub
