@@ -54,7 +54,7 @@ Public Class PrePayForm
             Dim founds As Global.SolvaRex.SolvaRexDataSet.PrePaySalesRow()
             founds = SolvaRex1.PrePaySales.Select("PrePaySales_ID=" & row.PrePaySales_ID)
             If founds.Length > 0 Then
-                founds(0).LastDate = row.LastDate
+                founds(0)("LastDate") = row("LastDate")
             End If
         Next
         PrePaySalesAdapter.SelectCommand.CommandText = OrigComm

@@ -193,14 +193,23 @@ Public Class GiftCertificateTests
         Using db As New TestDatabase()
             Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P1", Today.AddDays(10))
             Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P2", Today.AddDays(60))
-            Using f As New PrePayManagement.PrePayForm
-                f.Show()
-                Run(f, "filter", 1)
-                Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)
-                Assert.Equal(1, bs.Count)
-                Assert.Equal("P1", CStr(CType(bs.Current, DataRowView)("PrePay_Number")))
-                f.Close()
-            End Using
+            ' Neither is used yet (no last date).
+            Dim errors As New List(Of String)
+            Dim onError As Threading.ThreadExceptionEventHandler = Sub(o, te) errors.Add(te.Exception.Message)
+            AddHandler Application.ThreadException, onError
+            Try
+                Using f As New PrePayManagement.PrePayForm
+                    f.Show()
+                    Assert.Empty(errors)
+                    Run(f, "filter", 1)
+                    Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)
+                    Assert.Equal(1, bs.Count)
+                    Assert.Equal("P1", CStr(CType(bs.Current, DataRowView)("PrePay_Number")))
+                    f.Close()
+                End Using
+            Finally
+                RemoveHandler Application.ThreadException, onError
+            End Try
         End Using
     End Sub
     ' The sale's save (ProcessPrePaySales) runs a hidden query, so the row the sale form hands back is written
