@@ -13,9 +13,9 @@ Public Class PrePayForm
     ''' the form stays open. The #...# literal is the date syntax used in DataView filter
     ''' expressions.
     ''' </summary>
-    Dim LastDate As String = vbCrLf & "ExpDate >= #" & Format(Now, "MM/dd/yyyy") & "#" & vbCrLf
-    Private OldDate As String = vbCrLf & "ExpDate < #" & Format(Now, "MM/dd/yyyy") & "#" & vbCrLf
-    Private twoRange As String = "ExpDate >= #" & Format(Now, "MM/dd/yyyy") & "# AND ExpDate <= #" & Format(Now.AddDays(30), "MM/dd/yyyy") & "#"
+    Dim LastDate As String = vbCrLf & "ExpDate >= #" & Now.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#" & vbCrLf
+    Private OldDate As String = vbCrLf & "ExpDate < #" & Now.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#" & vbCrLf
+    Private twoRange As String = "ExpDate >= #" & Now.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# AND ExpDate <= #" & Now.AddDays(30).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         DialogResult = Windows.Forms.DialogResult.OK

@@ -193,7 +193,9 @@ Public Class GiftCertificateTests
         Using db As New TestDatabase()
             Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P1", Today.AddDays(10))
             Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P2", Today.AddDays(60))
-            ' Neither is used yet (no last date).
+            ' Neither is used yet (no last date); the workstation's calendar is not the Gregorian one.
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
             Dim errors As New List(Of String)
             Dim onError As Threading.ThreadExceptionEventHandler = Sub(o, te) errors.Add(te.Exception.Message)
             AddHandler Application.ThreadException, onError
@@ -209,6 +211,7 @@ Public Class GiftCertificateTests
                 End Using
             Finally
                 RemoveHandler Application.ThreadException, onError
+                Threading.Thread.CurrentThread.CurrentCulture = culture
             End Try
         End Using
     End Sub
