@@ -147,6 +147,10 @@ Public Class GiftCertificateTests
             Assert.Equal(1, Utilities.AppointmentUtilities.GetGiftCertValue("C100"))
             Assert.Equal(30D, Utilities.AppointmentUtilities.GetAccountBalance("C100"))
             Assert.Equal(0, Utilities.AppointmentUtilities.GetGiftCertValue("C999"))
+            ' A certificate that never expires, checked as the tender checks it.
+            Exec("INSERT INTO GiftCerts (Client_ID, CardNumber, OrigAmount) VALUES (?, ?, ?)", 1, "C200", 40D)
+            Exec("INSERT INTO Transactions (IDAddress, IDMember, TxnDate, Purchase, Redeemed, Description) VALUES (?, ?, ?, ?, ?, ?)", 2, 1, Today, 40D, 0D, "Sold")
+            Assert.Equal(40D, Utilities.AppointmentUtilities.GetAccountBalance("C200", True))
         End Using
     End Sub
 
