@@ -424,7 +424,7 @@ Partial Module AppointmentUtilities
         If certData.Tables(0).Rows.Count > 0 Then
 
             If checkExpired = True Then
-                If Not IsDBNull(certData.Tables(0).Rows(0)("ExpireDate")) AndAlso certData.Tables(0).Rows(0)("ExpireDate") < CDate(Format(Today, "MM/dd/yyyy")) Then
+                If Not IsDBNull(certData.Tables(0).Rows(0)("ExpireDate")) AndAlso certData.Tables(0).Rows(0)("ExpireDate") < Today Then
                     MsgBox("Gift certificate " & certificateNumber & " expired on " & Format(certData.Tables(0).Rows(0)("ExpireDate"), "MM/dd/yyyy"), MsgBoxStyle.OkOnly)
                     ' Returns before Code and Quantity are set, so Code stays "".
                     Return 0

@@ -151,6 +151,17 @@ Public Class GiftCertificateTests
             Exec("INSERT INTO GiftCerts (Client_ID, CardNumber, OrigAmount) VALUES (?, ?, ?)", 1, "C200", 40D)
             Exec("INSERT INTO Transactions (IDAddress, IDMember, TxnDate, Purchase, Redeemed, Description) VALUES (?, ?, ?, ?, ?, ?)", 2, 1, Today, 40D, 0D, "Sold")
             Assert.Equal(40D, Utilities.AppointmentUtilities.GetAccountBalance("C200", True))
+            ' One on its last day, on a workstation that writes its dates with dots.
+            Exec("UPDATE GiftCerts SET ExpirationDate = ? WHERE CardNumber = ?", Today, "C100")
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Try
+                Using answer As Timer = AnswerDialogs()
+                    Assert.Equal(30D, Utilities.AppointmentUtilities.GetAccountBalance("C100", True))
+                End Using
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         End Using
     End Sub
 
