@@ -495,7 +495,7 @@ Partial Module AppointmentUtilities
         If certData.Tables.Count > 0 Then certData.Tables(0).TableName = "GiftCert"
         If certData.Tables(0).Rows.Count > 0 Then
             balance = certData.Tables(0).Rows(0)("TotalAmount")
-            Session.AppState.Code = certData.Tables(0).Rows(0)("Notes")
+            Session.AppState.Code = certData.Tables(0).Rows(0)("Notes") & ""
             Session.AppState.Quantity = certData.Tables(0).Rows(0)("SaleItemComp_ID")
         End If
         Return balance
