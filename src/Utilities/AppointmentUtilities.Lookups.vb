@@ -251,7 +251,7 @@ Partial Module AppointmentUtilities
         total = 0
         If Session.AppState.SecondaryConnection.State <> 1 Then Session.AppState.SecondaryConnection.Open()
         Dim sql As String = "Select Sum(Amount) as TOTAL from dbo.sale_Transaction where " & _
-                            " AddDate >=#" & Format(saleDate, "MM/dd/yyyy") & "# and AddDate < #" & Format(saleDate.AddDays(1), "MM/dd/yyyy") & "# "
+                            " AddDate >=#" & saleDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# and AddDate < #" & saleDate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# "
         If filter.Length > 0 Then sql += " and (" & filter & ") "
         If category.Length > 0 Then
             If UCase(category) = "COMMISSION" Then
@@ -283,7 +283,7 @@ Partial Module AppointmentUtilities
         txnData = New SolvaRex.SolvaRexDataSet
         ' TotalAmount is aliased as Amount so the typed table's Amount column gets filled. Rows
         ' come back in AddDate order.
-        Dim sql As String = "Select *,TotalAmount as Amount from dbo.sale_Transaction where txntype_id in (1,2,3,4,5) and AddDate >=#" & Format(saleDate, "MM/dd/yyyy") & "# and AddDate < #" & Format(saleDate.AddDays(1), "MM/dd/yyyy") & "# order by AddDate "
+        Dim sql As String = "Select *,TotalAmount as Amount from dbo.sale_Transaction where txntype_id in (1,2,3,4,5) and AddDate >=#" & saleDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# and AddDate < #" & saleDate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# order by AddDate "
         txnAdapter = New OleDb.OleDbDataAdapter(sql, Session.AppState.SecondaryConnection)
         txnAdapter.Fill(txnData, "Txn")
         ' The day's drawer row (written by the starting-cash form) comes with the day: the drawer close reads it here.
@@ -301,7 +301,7 @@ Partial Module AppointmentUtilities
         txnData = New SolvaRex.SolvaRexDataSet
         ' toDate is inclusive because the upper bound is midnight after it. If fromDate is later
         ' than toDate, the result is empty.
-        Dim sql As String = "Select *,TotalAmount as Amount from dbo.sale_Transaction where txntype_id in (1,2,3,4,5) and AddDate >=#" & Format(fromDate, "MM/dd/yyyy") & "# and AddDate < #" & Format(toDate.AddDays(1), "MM/dd/yyyy") & "# order by AddDate "
+        Dim sql As String = "Select *,TotalAmount as Amount from dbo.sale_Transaction where txntype_id in (1,2,3,4,5) and AddDate >=#" & fromDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# and AddDate < #" & toDate.AddDays(1).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# order by AddDate "
         txnAdapter = New OleDb.OleDbDataAdapter(sql, Session.AppState.SecondaryConnection)
         txnAdapter.Fill(txnData, "Txn")
         Return txnData
@@ -316,7 +316,7 @@ Partial Module AppointmentUtilities
         Dim result As Boolean = True
 
         Dim certData As New SolvaRex.SolvaRexDataSet
-        certData = DataAccess.DatabaseHelper.FillPbDataSet("Select * from lu_SalesItemType where SIType_Code = '" & itemCode.Trim.Replace("'", "''") & "' and FromDate <= '" & Format(Today, "MM/dd/yyyy") & "' ", "Txn")
+        certData = DataAccess.DatabaseHelper.FillPbDataSet("Select * from lu_SalesItemType where SIType_Code = '" & itemCode.Trim.Replace("'", "''") & "' and FromDate <= '" & Today.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "' ", "Txn")
         If certData.Txn.Rows.Count > 0 Then result = False
         Return result
     End Function
@@ -415,7 +415,7 @@ Partial Module AppointmentUtilities
             sql += "Certificate_Number = '" & Replace(certificateNumber, "'", "''") & "'"
         Else
             ' Expired certificates are filtered out silently and look the same as missing ones.
-            sql += "Certificate_Number = '" & Replace(certificateNumber, "'", "''") & "' and (ExpireDate is null or ExpireDate >='" & Format(Today, "MM/dd/yyyy") & "')"
+            sql += "Certificate_Number = '" & Replace(certificateNumber, "'", "''") & "' and (ExpireDate is null or ExpireDate >='" & Today.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "')"
         End If
         certAdapter = New OleDb.OleDbDataAdapter(sql, Session.AppState.SecondaryConnection)
         certData = New DataSet
@@ -488,7 +488,7 @@ Partial Module AppointmentUtilities
         balance = 0
         Session.AppState.Code = ""
         sql = "Select * from dbo.sale_GiftCertificate where "
-        sql = sql & "Status = 0 AND Client_ID = " & clientId & " and (ExpireDate is null or ExpireDate >='" & Format(Today, "MM/dd/yyyy") & "')"
+        sql = sql & "Status = 0 AND Client_ID = " & clientId & " and (ExpireDate is null or ExpireDate >='" & Today.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "')"
         certAdapter = New OleDb.OleDbDataAdapter(sql, Session.AppState.SecondaryConnection)
         certData = New DataSet
         certAdapter.Fill(certData)
@@ -514,7 +514,7 @@ Partial Module AppointmentUtilities
         If Session.AppState.SecondaryConnection.State <> 1 Then Session.AppState.SecondaryConnection.Open()
         result = New SolvaRex.SolvaRexDataSet
         sql = "Select * from dbo.sale_GiftCertificate where "
-        sql = sql & "Client_ID = " & clientId & " and (ExpireDate is null or ExpireDate >='" & Format(Today, "MM/dd/yyyy") & "')"
+        sql = sql & "Client_ID = " & clientId & " and (ExpireDate is null or ExpireDate >='" & Today.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "')"
         certAdapter = New OleDb.OleDbDataAdapter(sql, Session.AppState.SecondaryConnection)
         certData = New DataSet
         certAdapter.Fill(certData)

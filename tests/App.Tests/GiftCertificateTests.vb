@@ -159,6 +159,9 @@ Public Class GiftCertificateTests
                 Using answer As Timer = AnswerDialogs()
                     Assert.Equal(30D, Utilities.AppointmentUtilities.GetAccountBalance("C100", True))
                 End Using
+                ' Once they have expired, the client has no certificate balance left.
+                Exec("UPDATE GiftCerts SET ExpirationDate = ?", Today.AddDays(-1))
+                Assert.Equal(0D, Utilities.AppointmentUtilities.GetBalanceForClient(1))
             Finally
                 Threading.Thread.CurrentThread.CurrentCulture = culture
             End Try
