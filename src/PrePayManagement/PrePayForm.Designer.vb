@@ -139,7 +139,7 @@ Partial Class PrePayForm
         '
         'DataGridViewTextBoxColumn14
         '
-        Me.DataGridViewTextBoxColumn14.DataPropertyName = "PrePayNumber"
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "PrePay_Number"
         Me.DataGridViewTextBoxColumn14.HeaderText = "PrePaysNum"
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         Me.DataGridViewTextBoxColumn14.ReadOnly = True

@@ -269,6 +269,7 @@ Public Class GiftCertificateTests
                 Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)
                 Assert.Equal(1, bs.Count)
                 Assert.Equal("P300", CType(Member(f, "tbPrePayNumber"), TextBox).Text)
+                Assert.Equal("P300", CStr(CType(Member(f, "PrePaySalesDataGridView"), DataGridView).Rows(0).Cells("DataGridViewTextBoxColumn14").Value))
                 Handler(f, "PrePaySalesDataGridView_SelectionChanged")
                 Assert.Equal("P300", f._selectedNumber)
                 Application.DoEvents() ' the list's pending messages run while it is open, not in the next test's dialog
