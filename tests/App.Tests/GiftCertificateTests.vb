@@ -147,6 +147,24 @@ Public Class GiftCertificateTests
             Assert.Equal(1, Utilities.AppointmentUtilities.GetGiftCertValue("C100"))
             Assert.Equal(30D, Utilities.AppointmentUtilities.GetAccountBalance("C100"))
             Assert.Equal(0, Utilities.AppointmentUtilities.GetGiftCertValue("C999"))
+            ' A certificate that never expires, checked as the tender checks it.
+            Exec("INSERT INTO GiftCerts (Client_ID, CardNumber, OrigAmount) VALUES (?, ?, ?)", 1, "C200", 40D)
+            Exec("INSERT INTO Transactions (IDAddress, IDMember, TxnDate, Purchase, Redeemed, Description) VALUES (?, ?, ?, ?, ?, ?)", 2, 1, Today, 40D, 0D, "Sold")
+            Assert.Equal(40D, Utilities.AppointmentUtilities.GetAccountBalance("C200", True))
+            ' One on its last day, on a workstation that writes its dates with dots.
+            Exec("UPDATE GiftCerts SET ExpirationDate = ? WHERE CardNumber = ?", Today, "C100")
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Try
+                Using answer As Timer = AnswerDialogs()
+                    Assert.Equal(30D, Utilities.AppointmentUtilities.GetAccountBalance("C100", True))
+                End Using
+                ' Once they have expired, the client has no certificate balance left.
+                Exec("UPDATE GiftCerts SET ExpirationDate = ?", Today.AddDays(-1))
+                Assert.Equal(0D, Utilities.AppointmentUtilities.GetBalanceForClient(1))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         End Using
     End Sub
 
@@ -193,14 +211,26 @@ Public Class GiftCertificateTests
         Using db As New TestDatabase()
             Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P1", Today.AddDays(10))
             Exec("INSERT INTO PrePaySales (PrePay_Number, ExpDate) VALUES (?, ?)", "P2", Today.AddDays(60))
-            Using f As New PrePayManagement.PrePayForm
-                f.Show()
-                Run(f, "filter", 1)
-                Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)
-                Assert.Equal(1, bs.Count)
-                Assert.Equal("P1", CStr(CType(bs.Current, DataRowView)("PrePay_Number")))
-                f.Close()
-            End Using
+            ' Neither is used yet (no last date); the workstation's calendar is not the Gregorian one.
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
+            Dim errors As New List(Of String)
+            Dim onError As Threading.ThreadExceptionEventHandler = Sub(o, te) errors.Add(te.Exception.Message)
+            AddHandler Application.ThreadException, onError
+            Try
+                Using f As New PrePayManagement.PrePayForm
+                    f.Show()
+                    Assert.Empty(errors)
+                    Run(f, "filter", 1)
+                    Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)
+                    Assert.Equal(1, bs.Count)
+                    Assert.Equal("P1", CStr(CType(bs.Current, DataRowView)("PrePay_Number")))
+                    f.Close()
+                End Using
+            Finally
+                RemoveHandler Application.ThreadException, onError
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         End Using
     End Sub
     ' The sale's save (ProcessPrePaySales) runs a hidden query, so the row the sale form hands back is written
@@ -239,6 +269,7 @@ Public Class GiftCertificateTests
                 Dim bs As BindingSource = CType(Member(f, "PrePaySalesBindingSource"), BindingSource)
                 Assert.Equal(1, bs.Count)
                 Assert.Equal("P300", CType(Member(f, "tbPrePayNumber"), TextBox).Text)
+                Assert.Equal("P300", CStr(CType(Member(f, "PrePaySalesDataGridView"), DataGridView).Rows(0).Cells("DataGridViewTextBoxColumn14").Value))
                 Handler(f, "PrePaySalesDataGridView_SelectionChanged")
                 Assert.Equal("P300", f._selectedNumber)
                 Application.DoEvents() ' the list's pending messages run while it is open, not in the next test's dialog
