@@ -66,10 +66,10 @@ Public Class TimeClockForm
 
         For Each DetailRow In myDB.EmpTimeClock.Rows
             DetailRow.InTime = DetailRow.ClockTime
-            InOutTableSQL = "ClockTime >= #" & Format(DetailRow.ClockTime, "yyyy-MM-dd") & " 00:00#"
+            InOutTableSQL = "ClockTime >= #" & Format(DetailRow.ClockTime, "yyyy-MM-dd HH\:mm\:ss") & "#"
             InOutTableSQL = InOutTableSQL & " And ClockTime < #" & Format(DetailRow.ClockTime.AddDays(1.0#), "yyyy-MM-dd") & "#"
-            ' Only Outs on the same calendar day as this In are searched. The first match is the
-            ' earliest one not yet used.
+            ' Only Outs on the same calendar day as this In, from its time on, are searched. The
+            ' first match is the earliest one not yet used.
             foundRows = InOutDB.EmpTimeClock.Select(InOutTableSQL, "ClockTime")
             If foundRows.Length > 0 Then
                 DetailRow.OutTime = foundRows(0).ClockTime
