@@ -167,8 +167,17 @@ Public Class StaffTests
                 f.PriceDS.ServicePriceLevel.Select("PricingLevel=2")(0)("Amount") = 12.5D
                 f.EmpPriceDs.EmpServicePriceLevel.Rows(0)("Amount") = 20D : f.EmpPriceDs.EmpServicePriceLevel.Rows(0)("Duration") = 45
                 Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                ' A fractional price saved where the decimal separator is a comma keeps its value.
+                Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                Try
+                    f.PriceDS.ServicePriceLevel.Select("PricingLevel=3")(0)("Amount") = 7.25D
+                    Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
+                End Try
             End Using
-            Assert.Equal("1:0,2:12.5,3:0,4:0", CStr(db.Scalar("SELECT group_concat(PricingLevel || ':' || Amount) FROM (SELECT * FROM ServicePriceLevel ORDER BY PricingLevel)")))
+            Assert.Equal("1:0,2:12.5,3:7.25,4:0", CStr(db.Scalar("SELECT group_concat(PricingLevel || ':' || Amount) FROM (SELECT * FROM ServicePriceLevel ORDER BY PricingLevel)")))
             Assert.Equal("1:20:45", CStr(db.Scalar("SELECT group_concat(Emp_ID || ':' || Amount || ':' || Duration) FROM EmpServicePriceLevel")))
             Assert.Equal("1,2,3,4,5", CStr(db.Scalar("SELECT group_concat(Sequence) FROM (SELECT Sequence FROM PackagePart WHERE Service_ID = 1 ORDER BY PackagePart_ID)")))
             Assert.NotEqual(0L, CLng(db.Scalar("SELECT IsPackage FROM Service")))

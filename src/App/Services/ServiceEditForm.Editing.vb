@@ -360,17 +360,20 @@ Partial Public Class ServiceEditForm
             For Each levelrow As SolvaRexDataSet.ServicePriceLevelRow In Me.PriceDS.ServicePriceLevel.Rows
                 ' UID 0 marks a level not yet in the database, so it gets an INSERT; any other UID
                 ' gets an UPDATE. Every row is written, not only edited ones. For example, level 2
-                ' at 12.5 with UID 7 gives "UPDATE ServicePriceLevel SET [Amount]=12.5 WHERE
-                ' [UID]=7".
+                ' at 12.5 with UID 7 gives "UPDATE ServicePriceLevel SET [Amount]=? WHERE
+                ' [UID]=7", the amount going as a parameter whatever the decimal separator.
                 If levelrow.UID = 0 Then
 
                     s = "INSERT INTO ServicePriceLevel([Service_id],[PricingLevel],[Amount])" + _
-                        "VALUES(" + CStr(levelrow.Service_ID) + "," + CStr(levelrow.PricingLevel) + "," + CStr(levelrow.Amount) + ")"
+                        "VALUES(" + CStr(levelrow.Service_ID) + "," + CStr(levelrow.PricingLevel) + ",?)"
 
                 Else
-                    s = "UPDATE ServicePriceLevel SET [Amount]=" + CStr(levelrow.Amount) + " WHERE [UID]=" + CStr(levelrow.UID)
+                    s = "UPDATE ServicePriceLevel SET [Amount]=? WHERE [UID]=" + CStr(levelrow.UID)
                 End If
-                DatabaseHelper.TryExecuteCommand(s)
+                If OleDbConnection1.State <> ConnectionState.Open Then OleDbConnection1.Open()
+                Dim OleDbRecord As New OleDbCommand(s, OleDbConnection1)
+                OleDbRecord.Parameters.AddWithValue("@Amount", levelrow.Amount)
+                OleDbRecord.ExecuteNonQuery()
             Next
             AppointmentUtilities.LogMessage("Service prices updated.")
 
