@@ -275,6 +275,8 @@ Public Class StaffTests
                                  f.IsPackageCheckBox.Focus() : f.IsPackageCheckBox.Checked = True
                                  f.Service_NumberTextBox.Focus() : f.Service_NumberTextBox.Text = "10"
                                  f.btnOK.Focus() : ClosingDialogs(Sub() f.btnOK.PerformClick())
+                                 ' The new package's parts are saved under its key.
+                                 Assert.Equal("2,2,2,2,2", CStr(db.Scalar("SELECT group_concat(Service_ID) FROM PackagePart")))
                                  f.DescriptionTextBox.Focus() : f.DescriptionTextBox.Text = "Color"
                                  Try
                                      f.BindingNavigatorMovePreviousItem.PerformClick()

@@ -712,8 +712,13 @@ Partial Public Class ServiceEditForm
     End Sub
 
     Private Sub EmpAdapter_RowUpdated(sender As Object, e As OleDbRowUpdatedEventArgs) Handles EmpAdapter.RowUpdated
-        ' A new service's key is read back right after its insert (as ClientForm does), so a later save of it finds its row.
-        If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then e.Row("Service_ID") = CInt(New OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
+        ' A new service's key is read back right after its insert (as ClientForm does), so a later save of it finds its row;
+        ' package parts seeded under its temporary key are then saved under that key too.
+        If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then
+            Dim newId As Integer = CInt(New OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
+            If _currentServiceId = CInt(e.Row("Service_ID")) Then _currentServiceId = newId
+            e.Row("Service_ID") = newId
+        End If
     End Sub
 End Class
 End Namespace
