@@ -277,6 +277,11 @@ Public Class StaffTests
                                  f.btnOK.Focus() : ClosingDialogs(Sub() f.btnOK.PerformClick())
                                  ' The new package's parts are saved under its key.
                                  Assert.Equal("2,2,2,2,2", CStr(db.Scalar("SELECT group_concat(Service_ID) FROM PackagePart")))
+                                 ' A part only moved up, and saved, keeps its new place.
+                                 f.PackageList.Items(2).Selected = True
+                                 f.btnMoveUP.PerformClick()
+                                 f.btnOK.Focus() : ClosingDialogs(Sub() f.btnOK.PerformClick())
+                                 Assert.Equal("1,3,2,4,5", CStr(db.Scalar("SELECT group_concat(Sequence) FROM (SELECT Sequence FROM PackagePart ORDER BY PackagePart_ID)")))
                                  f.DescriptionTextBox.Focus() : f.DescriptionTextBox.Text = "Color"
                                  Try
                                      f.BindingNavigatorMovePreviousItem.PerformClick()

@@ -287,9 +287,9 @@ Partial Public Class ServiceEditForm
         Else
 
             Me.PackagePartBindingSource.EndEdit()
-            ' Reordering the list does not touch the table, so sequences are rewritten only when
-            ' some part row has also changed.
-            If Not Me.PackageDS.PackagePart.GetChanges Is Nothing Then
+            ' Reordering the list does not touch the table, so sequences are rewritten whenever
+            ' the service has parts (deleted ones included), changed or not.
+            If Me.PackageDS.PackagePart.Rows.Count > 0 Then
                 ' Sequence is renumbered 1..n from the current list order. This is the only place
                 ' the up/down moves are stored.
                 Dim i As Integer = 1
