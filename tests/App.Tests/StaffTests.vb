@@ -133,6 +133,16 @@ Public Class StaffTests
             End Using
             Assert.Equal("In,Out", CStr(db.Scalar("SELECT group_concat(INorOut) FROM (SELECT INorOut FROM EmpTimeClock WHERE ClockTime >= '2026-03-03' ORDER BY ClockTime)")))
             Assert.Equal(4L, CLng(db.Scalar("SELECT COUNT(*) FROM EmpTimeClock")))
+            ' A day whose morning In was missed: the In pairs with the Out after it, and the earlier Out stands alone.
+            db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-04 12:00:00', 'OUT')")
+            db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-04 13:00:00', 'IN')")
+            db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-04 17:00:00', 'OUT')")
+            Using f As New TimeClock2.TimeClockForm()
+                f.Show() : Application.DoEvents()
+                f.StartDate.Value = #3/4/2026# : f.EndDate.Value = #3/4/2026#
+                f.Button2.PerformClick()
+                Assert.Equal({"12:00-0", "13:00-4:00"}, f.SolvaRex.EmpTimeClock.Select("", "ClockTime").Select(Function(r) CDate(r("ClockTime")).ToString("HH:mm") & "-" & If(IsDBNull(r("TotalTimeDisplay")), "0", r("TotalTimeDisplay"))))
+            End Using
         End Using
     End Sub
 
@@ -157,8 +167,17 @@ Public Class StaffTests
                 f.PriceDS.ServicePriceLevel.Select("PricingLevel=2")(0)("Amount") = 12.5D
                 f.EmpPriceDs.EmpServicePriceLevel.Rows(0)("Amount") = 20D : f.EmpPriceDs.EmpServicePriceLevel.Rows(0)("Duration") = 45
                 Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                ' A fractional price saved where the decimal separator is a comma keeps its value.
+                Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                Try
+                    f.PriceDS.ServicePriceLevel.Select("PricingLevel=3")(0)("Amount") = 7.25D
+                    Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
+                End Try
             End Using
-            Assert.Equal("1:0,2:12.5,3:0,4:0", CStr(db.Scalar("SELECT group_concat(PricingLevel || ':' || Amount) FROM (SELECT * FROM ServicePriceLevel ORDER BY PricingLevel)")))
+            Assert.Equal("1:0,2:12.5,3:7.25,4:0", CStr(db.Scalar("SELECT group_concat(PricingLevel || ':' || Amount) FROM (SELECT * FROM ServicePriceLevel ORDER BY PricingLevel)")))
             Assert.Equal("1:20:45", CStr(db.Scalar("SELECT group_concat(Emp_ID || ':' || Amount || ':' || Duration) FROM EmpServicePriceLevel")))
             Assert.Equal("1,2,3,4,5", CStr(db.Scalar("SELECT group_concat(Sequence) FROM (SELECT Sequence FROM PackagePart WHERE Service_ID = 1 ORDER BY PackagePart_ID)")))
             Assert.NotEqual(0L, CLng(db.Scalar("SELECT IsPackage FROM Service")))
@@ -256,6 +275,13 @@ Public Class StaffTests
                                  f.IsPackageCheckBox.Focus() : f.IsPackageCheckBox.Checked = True
                                  f.Service_NumberTextBox.Focus() : f.Service_NumberTextBox.Text = "10"
                                  f.btnOK.Focus() : ClosingDialogs(Sub() f.btnOK.PerformClick())
+                                 ' The new package's parts are saved under its key.
+                                 Assert.Equal("2,2,2,2,2", CStr(db.Scalar("SELECT group_concat(Service_ID) FROM PackagePart")))
+                                 ' A part only moved up, and saved, keeps its new place.
+                                 f.PackageList.Items(2).Selected = True
+                                 f.btnMoveUP.PerformClick()
+                                 f.btnOK.Focus() : ClosingDialogs(Sub() f.btnOK.PerformClick())
+                                 Assert.Equal("1,3,2,4,5", CStr(db.Scalar("SELECT group_concat(Sequence) FROM (SELECT Sequence FROM PackagePart ORDER BY PackagePart_ID)")))
                                  f.DescriptionTextBox.Focus() : f.DescriptionTextBox.Text = "Color"
                                  Try
                                      f.BindingNavigatorMovePreviousItem.PerformClick()

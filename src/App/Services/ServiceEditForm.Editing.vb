@@ -287,9 +287,9 @@ Partial Public Class ServiceEditForm
         Else
 
             Me.PackagePartBindingSource.EndEdit()
-            ' Reordering the list does not touch the table, so sequences are rewritten only when
-            ' some part row has also changed.
-            If Not Me.PackageDS.PackagePart.GetChanges Is Nothing Then
+            ' Reordering the list does not touch the table, so sequences are rewritten whenever
+            ' the service has parts (deleted ones included), changed or not.
+            If Me.PackageDS.PackagePart.Rows.Count > 0 Then
                 ' Sequence is renumbered 1..n from the current list order. This is the only place
                 ' the up/down moves are stored.
                 Dim i As Integer = 1
@@ -360,17 +360,20 @@ Partial Public Class ServiceEditForm
             For Each levelrow As SolvaRexDataSet.ServicePriceLevelRow In Me.PriceDS.ServicePriceLevel.Rows
                 ' UID 0 marks a level not yet in the database, so it gets an INSERT; any other UID
                 ' gets an UPDATE. Every row is written, not only edited ones. For example, level 2
-                ' at 12.5 with UID 7 gives "UPDATE ServicePriceLevel SET [Amount]=12.5 WHERE
-                ' [UID]=7".
+                ' at 12.5 with UID 7 gives "UPDATE ServicePriceLevel SET [Amount]=? WHERE
+                ' [UID]=7", the amount going as a parameter whatever the decimal separator.
                 If levelrow.UID = 0 Then
 
                     s = "INSERT INTO ServicePriceLevel([Service_id],[PricingLevel],[Amount])" + _
-                        "VALUES(" + CStr(levelrow.Service_ID) + "," + CStr(levelrow.PricingLevel) + "," + CStr(levelrow.Amount) + ")"
+                        "VALUES(" + CStr(levelrow.Service_ID) + "," + CStr(levelrow.PricingLevel) + ",?)"
 
                 Else
-                    s = "UPDATE ServicePriceLevel SET [Amount]=" + CStr(levelrow.Amount) + " WHERE [UID]=" + CStr(levelrow.UID)
+                    s = "UPDATE ServicePriceLevel SET [Amount]=? WHERE [UID]=" + CStr(levelrow.UID)
                 End If
-                DatabaseHelper.TryExecuteCommand(s)
+                If OleDbConnection1.State <> ConnectionState.Open Then OleDbConnection1.Open()
+                Dim OleDbRecord As New OleDbCommand(s, OleDbConnection1)
+                OleDbRecord.Parameters.AddWithValue("@Amount", levelrow.Amount)
+                OleDbRecord.ExecuteNonQuery()
             Next
             AppointmentUtilities.LogMessage("Service prices updated.")
 
@@ -709,8 +712,13 @@ Partial Public Class ServiceEditForm
     End Sub
 
     Private Sub EmpAdapter_RowUpdated(sender As Object, e As OleDbRowUpdatedEventArgs) Handles EmpAdapter.RowUpdated
-        ' A new service's key is read back right after its insert (as ClientForm does), so a later save of it finds its row.
-        If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then e.Row("Service_ID") = CInt(New OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
+        ' A new service's key is read back right after its insert (as ClientForm does), so a later save of it finds its row;
+        ' package parts seeded under its temporary key are then saved under that key too.
+        If e.Status = UpdateStatus.Continue AndAlso e.StatementType = StatementType.Insert Then
+            Dim newId As Integer = CInt(New OleDbCommand("SELECT @@IDENTITY", e.Command.Connection).ExecuteScalar())
+            If _currentServiceId = CInt(e.Row("Service_ID")) Then _currentServiceId = newId
+            e.Row("Service_ID") = newId
+        End If
     End Sub
 End Class
 End Namespace
