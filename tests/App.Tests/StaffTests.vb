@@ -130,15 +130,12 @@ Public Class StaffTests
                 f.InTimeDateTimePicker.Value = #3/3/2026 9:00:00 AM# : f.OutTimeDateTimePicker.Value = #3/3/2026 1:00:00 PM#
                 f.Button5.PerformClick()
                 Assert.Equal(2, f.SolvaRex.EmpTimeClock.Rows.Count)
-            End Using
-            Assert.Equal("In,Out", CStr(db.Scalar("SELECT group_concat(INorOut) FROM (SELECT INorOut FROM EmpTimeClock WHERE ClockTime >= '2026-03-03' ORDER BY ClockTime)")))
-            Assert.Equal(4L, CLng(db.Scalar("SELECT COUNT(*) FROM EmpTimeClock")))
-            ' A day whose morning In was missed: the In pairs with the Out after it, and the earlier Out stands alone.
-            db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-04 12:00:00', 'OUT')")
-            db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-04 13:00:00', 'IN')")
-            db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-04 17:00:00', 'OUT')")
-            Using f As New TimeClock2.TimeClockForm()
-                f.Show() : Application.DoEvents()
+                Assert.Equal("In,Out", CStr(db.Scalar("SELECT group_concat(INorOut) FROM (SELECT INorOut FROM EmpTimeClock WHERE ClockTime >= '2026-03-03' ORDER BY ClockTime)")))
+                Assert.Equal(4L, CLng(db.Scalar("SELECT COUNT(*) FROM EmpTimeClock")))
+                ' A day whose morning In was missed: the In pairs with the Out after it, and the earlier Out stands alone.
+                db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-04 12:00:00', 'OUT')")
+                db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-04 13:00:00', 'IN')")
+                db.Scalar("INSERT INTO EmpTimeClock (Emp_ID, ClockTime, INorOut) VALUES (1, '2026-03-04 17:00:00', 'OUT')")
                 f.StartDate.Value = #3/4/2026# : f.EndDate.Value = #3/4/2026#
                 f.Button2.PerformClick()
                 Assert.Equal({"12:00-0", "13:00-4:00"}, f.SolvaRex.EmpTimeClock.Select("", "ClockTime").Select(Function(r) CDate(r("ClockTime")).ToString("HH:mm") & "-" & If(IsDBNull(r("TotalTimeDisplay")), "0", r("TotalTimeDisplay"))))
