@@ -47,13 +47,13 @@ Partial Public Class EmployeeScheduleForm
                     Do While d < dt.AddDays(365)
                         a = New ComponentGo.Calendars.Appointment
 
-                        ' The date is written month-first and then reparsed by CDate with the time
-                        ' text appended. This only works while the current culture reads
-                        ' month-first dates. A full day off runs from the Caption time to the
+                        ' The date is written in the current culture's short form and then
+                        ' reparsed by CDate with a space and the time text appended. A full day
+                        ' off runs from the Caption time to the
                         ' LastMessage time, the same values used for the work hours in
                         ' EmpGrid_Load.
-                        nDate = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "MM/dd/yyyy") & Session.AppState.Caption)
-                        dend = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "MM/dd/yyyy") & Session.AppState.LastMessage)
+                        nDate = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "d") & " " & Session.AppState.Caption)
+                        dend = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "d") & " " & Session.AppState.LastMessage)
                         a.Start = nDate
                         a.Text = "Off"
                         a.Duration = dend.Subtract(nDate)
@@ -69,8 +69,8 @@ Partial Public Class EmployeeScheduleForm
                         If t.StartMin.Length > 0 Then
                             d = dt
                             Do While d < dt.AddDays(365)
-                                nDate = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "MM/dd/yyyy") & Session.AppState.Caption)
-                                dend = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "MM/dd/yyyy") & t.StartMin)
+                                nDate = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "d") & " " & Session.AppState.Caption)
+                                dend = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "d") & " " & t.StartMin)
                                 ' Only adds a block when StartMin is later than the opening time.
                                 ' A start at or before opening adds nothing.
                                 If dend > nDate Then
@@ -94,8 +94,8 @@ Partial Public Class EmployeeScheduleForm
                             Do While d < dt.AddDays(365)
                                 ' Covers from EndMin to closing. It is skipped when EndMin is at
                                 ' or after closing.
-                                nDate = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "MM/dd/yyyy") & t.EndMin)
-                                dend = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "MM/dd/yyyy") & Session.AppState.LastMessage)
+                                nDate = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "d") & " " & t.EndMin)
+                                dend = CDate(Format(Utilities.AppointmentUtilities.NextDayOfWeek(d, t.DOW), "d") & " " & Session.AppState.LastMessage)
                                 If dend > nDate Then
                                     a = New ComponentGo.Calendars.Appointment
                                     a.Text = "Off"
@@ -361,7 +361,7 @@ Partial Public Class EmployeeScheduleForm
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' Formatting and reparsing drops the time, so the calendar starts at midnight. Setting the
         ' picker raises ValueChanged, which sets FirstDate again to the same day.
-        cal.FirstDate = CDate(Format(Today, "MM/dd/yyyy"))
+        cal.FirstDate = CDate(Format(Today, "d"))
         Me.DateTimePicker1.Value = Today
     End Sub
 
@@ -371,7 +371,7 @@ Partial Public Class EmployeeScheduleForm
 
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        cal.FirstDate = CDate(Format(DateTimePicker1.Value, "MM/dd/yyyy"))
+        cal.FirstDate = CDate(Format(DateTimePicker1.Value, "d"))
     End Sub
 #Region " Defaul Control Arguments "
     ''' <summary>
@@ -425,8 +425,8 @@ Partial Public Class EmployeeScheduleForm
         Dim nr As Integer
         ec = New Scheduling2.AppointmentForm
         ec.Record = SolvaRex.EmpSchedule.NewEmpScheduleRow()
-        If Format(cal.SelectedDateBegin, "MM/dd/yyyy") = "01/01/0001" Then
-            ec.ApptDateDateTimePicker.Value = CDate(Format(cal.FirstDate, "MM/dd/yyyy") & " 9:00 AM")
+        If cal.SelectedDateBegin.Date = Date.MinValue Then
+            ec.ApptDateDateTimePicker.Value = CDate(Format(cal.FirstDate, "d") & " 9:00 AM")
         Else
             ec.ApptDateDateTimePicker.Value = cal.SelectedDateBegin
         End If
