@@ -75,7 +75,7 @@ Public Class AppointmentForm
             Dim l As String
             For Each sr In .inetappt.Rows
                 If sr.RowState <> DataRowState.Deleted Then
-                    sr.ApptReqDate = Format(sr.APPT_DATE, "MM/dd/yyyy")
+                    sr.ApptReqDate = Format(sr.APPT_DATE, "d")
                     sr.FullAddress = sr.APPT_NAME + vbCrLf + sr.ADDRESS + vbCrLf + sr.City.Trim + ", " + sr.STATE + "  " + sr.zip + vbCrLf
                     sr.FullAddress = sr.FullAddress + sr.EMAIL_ADDR + vbCrLf + sr.AREA_CODE1 + "-" + sr.HM_PHONE1 + vbCrLf + sr.AREA_CODE2 + "-" + sr.OTH_PHONE
                     sr.StatValue = 0  '0-SUCCESS, 1-ERROR, 2-WARNING
@@ -93,10 +93,10 @@ Public Class AppointmentForm
                         End If
                         sr.StatMsg = sr.StatMsg + "  New Client-"
                     End If
-                    ' The date is written as month/day/year and the request time is appended.
-                    ' CDate then parses that text with the current culture's rules. The length
-                    ' comes from YYlServiceDuration, which defaults to 30 minutes.
-                    l = ScheduleService.GetAppointmentConflictText(CDate(Format(sr.APPT_DATE, "MM/dd/yyyy ") + sr.APPT_TIME), sr.EMP_ID, CInt(YYlServiceDuration(sr.Service_ID).TotalMinutes), 0)
+                    ' The date is written in the current culture's short form and the request
+                    ' time is appended. CDate then parses that text with the same culture's
+                    ' rules. The length comes from YYlServiceDuration, which defaults to 30 minutes.
+                    l = ScheduleService.GetAppointmentConflictText(CDate(Format(sr.APPT_DATE, "d") + " " + sr.APPT_TIME), sr.EMP_ID, CInt(YYlServiceDuration(sr.Service_ID).TotalMinutes), 0)
                     If l.Length > 0 Then
                         If sr.StatValue <> 1 Then
                             sr.StatValue = 2
@@ -104,13 +104,13 @@ Public Class AppointmentForm
                         sr.StatMsg = sr.StatMsg + "Schedule Conflict (" + l + ")-"
                     End If
                     ' Only the day of the week is checked, not the time.
-                    If ScheduleService.IsDayOff(sr.EMP_ID, CDate(Format(sr.APPT_DATE, "MM/dd/yyyy ")).DayOfWeek) Then
+                    If ScheduleService.IsDayOff(sr.EMP_ID, CDate(Format(sr.APPT_DATE, "d")).DayOfWeek) Then
                         If sr.StatValue <> 1 Then
                             sr.StatValue = 2
                         End If
                         sr.StatMsg = sr.StatMsg + sr.APPT_EMP + " is OFF That Day-"
                     End If
-                    If ScheduleService.IsSlotUnavailable(sr.EMP_ID, CDate(Format(sr.APPT_DATE, "MM/dd/yyyy ") + sr.APPT_TIME), 0) Then
+                    If ScheduleService.IsSlotUnavailable(sr.EMP_ID, CDate(Format(sr.APPT_DATE, "d") + " " + sr.APPT_TIME), 0) Then
                         If sr.StatValue <> 1 Then
                             sr.StatValue = 2
                         End If
@@ -499,8 +499,8 @@ Public Class AppointmentForm
         Try
             If InetapptBindingSource.Current("APPT_DATE") >= Today Then
                 AppState.CurrentSession.Calendar.FirstDate = InetapptBindingSource.Current("APPT_DATE")
-                AppState.CurrentSession.Calendar.EnsureVisible(CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "MM/dd/yyyy ") & InetapptBindingSource.Current("APPT_TIME")).AddHours(-2))
-                AppState.CurrentSession.Calendar.EnsureVisible(CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "MM/dd/yyyy ") & InetapptBindingSource.Current("APPT_TIME")).AddHours(2))
+                AppState.CurrentSession.Calendar.EnsureVisible(CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "d") & " " & InetapptBindingSource.Current("APPT_TIME")).AddHours(-2))
+                AppState.CurrentSession.Calendar.EnsureVisible(CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "d") & " " & InetapptBindingSource.Current("APPT_TIME")).AddHours(2))
             End If
         Catch ex As Exception
         End Try
@@ -590,7 +590,7 @@ Public Class AppointmentForm
         AppState.SettingsRow.Client_ID = Me.FullNameComboBox.SelectedValue
         AppState.SettingsRow.Service_ID = Service_Id
         AppState.SettingsRow.duration = YYlServiceDuration(Service_Id).TotalMinutes
-        AppState.SettingsRow.ApptDate = CDate(Format(Me.InetapptBindingSource.Current("APPT_DATE"), "MM/dd/yyyy ") & Me.InetapptBindingSource.Current("APPT_TIME")).AddMinutes(AddMin)
+        AppState.SettingsRow.ApptDate = CDate(Format(Me.InetapptBindingSource.Current("APPT_DATE"), "d") & " " & Me.InetapptBindingSource.Current("APPT_TIME")).AddMinutes(AddMin)
         AppState.SettingsRow.CreateDate = Now
         AppState.SettingsRow.EditDate = Now
         AppState.SettingsRow.ApptType = "APPT"
@@ -609,7 +609,7 @@ Public Class AppointmentForm
         Dim AddMin As Integer = 0
         If ComboBox1.SelectedIndex > 0 Then
             svc = ComboBox1.SelectedValue
-            s = s + ScheduleService.GetAppointmentConflictText(CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "MM/dd/yyyy ") & InetapptBindingSource.Current("APPT_TIME")).AddMinutes(AddMin),
+            s = s + ScheduleService.GetAppointmentConflictText(CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "d") & " " & InetapptBindingSource.Current("APPT_TIME")).AddMinutes(AddMin),
                         NameComboBox.SelectedValue, YYlServiceDuration(svc).TotalMinutes, 0)
             AddMin = AddMin + YYlServiceDuration(svc).TotalMinutes
         End If
@@ -630,11 +630,11 @@ Public Class AppointmentForm
         If ComboBox1.SelectedIndex > 0 Then
             svc = ComboBox1.SelectedValue
         End If
-        If ScheduleService.IsDayOff(NameComboBox.SelectedValue, CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "MM/dd/yyyy ")).DayOfWeek) Then
+        If ScheduleService.IsDayOff(NameComboBox.SelectedValue, CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "d")).DayOfWeek) Then
             res = MsgBox("The Employee " + NameComboBox.Text + " is off on this Day, Continue?", vbYesNo) = vbYes
         End If
 
-        If ScheduleService.IsSlotUnavailable(NameComboBox.SelectedValue, CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "MM/dd/yyyy ") & InetapptBindingSource.Current("APPT_TIME")), YYlServiceDuration(svc).TotalMinutes) Then
+        If ScheduleService.IsSlotUnavailable(NameComboBox.SelectedValue, CDate(Format(InetapptBindingSource.Current("APPT_DATE"), "d") & " " & InetapptBindingSource.Current("APPT_TIME")), YYlServiceDuration(svc).TotalMinutes) Then
             res = MsgBox("The Employee " + NameComboBox.Text + " is Blocked out at this time, Continue?", vbYesNo) = vbYes
         End If
 

@@ -285,7 +285,7 @@ Public Class AppointmentForm
         _appointment.Client_ID = CInt(FullNameComboBox.SelectedValue)
         _appointment.Service_ID = CInt(ServiceComboBox.SelectedValue)
         _appointment.Emp_ID = CInt(EmployeeComboBox.SelectedValue)
-        _appointment.ApptDate = CDate(Format(C1DateEdit1.Value, "MM/dd/yyyy") + " " + Format(DateTimePicker1.Value, ResourceStrings.GetString(19998)))
+        _appointment.ApptDate = CDate(Format(C1DateEdit1.Value, "d") + " " + Format(DateTimePicker1.Value, ResourceStrings.GetString(19998)))
 
         _appointment.Notes = NotesTextBox.Text
         If _isServiceMode Then

@@ -236,6 +236,7 @@ Public Class SchedulingTests
     ' Job 11: the online inbox lists the requests of table inetappt with their checks, and a booked request leaves it;
     ' a request without a client id is linked to the client whose phone it gives.
     ' (The book's own load stops at its hidden Appt query, so the book is marked loaded here, as its Load would.)
+    ' It runs under a culture that reads dates day-first, where the 1 March request still meets the 1 March booking.
     <Fact>
     Public Sub OnlineInboxListsRequestsAndDropsABookedOne()
         Using db As New TestDatabase()
@@ -246,6 +247,8 @@ Public Class SchedulingTests
             Exec("INSERT INTO inetappt (deleted, Client_ID, APPT_NAME, ADDRESS, City, STATE, zip, EMAIL_ADDR, AREA_CODE1, HM_PHONE1, AREA_CODE2, OTH_PHONE, APPT_EMP, APPT_DATE, APPT_TIME, Service_ID, Service_Desc) VALUES (0, 0, 'Bo Ray', '2 Main', 'Town', 'ST', '11111', 'b@b.c', '555', '9876', '', '', 'Jo', ?, '11:00 AM', 3, 'Cut')", #3/1/2027#)
             Dim onError As Threading.ThreadExceptionEventHandler = Sub(o, te) Console.WriteLine(te.Exception.Message)
             AddHandler Application.ThreadException, onError
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
             Dim book As New Scheduling3.SchedulerForm()
             Try
                 book.AutoRefresh = True
@@ -261,6 +264,7 @@ Public Class SchedulingTests
                 Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM inetappt WHERE Client_ID = 4 AND connected <> 0 AND HM_PHONE1 = '9876'")))
             Finally
                 RemoveHandler Application.ThreadException, onError
+                Threading.Thread.CurrentThread.CurrentCulture = culture
                 Session.AppState.CurrentSession = Nothing
                 book.ForceClose = True
                 book.Close()
