@@ -377,16 +377,16 @@ skipstep:
         If bMonth.SelectedIndex > 0 And BDay.SelectedIndex > 0 Then
             ' The year 2000 is a leap year, so Feb 29 is kept. Impossible days step back until
             ' valid, e.g. 4/31 becomes 4/30.
-            Do While IsDate(bMonth.SelectedIndex & "/" & BDay.SelectedIndex & "/2000") = False
+            Do While BDay.SelectedIndex > Date.DaysInMonth(2000, bMonth.SelectedIndex)
                 BDay.SelectedIndex = BDay.SelectedIndex - 1
             Loop
             If IsDBNull(Me.BindingParent.Current.Item("BirthDate")) Then
-                Me.BindingParent.Current.Item("BirthDate") = CDate(bMonth.SelectedIndex & "/" & BDay.SelectedIndex & "/2000")
+                Me.BindingParent.Current.Item("BirthDate") = DateSerial(2000, bMonth.SelectedIndex, BDay.SelectedIndex)
             Else
                 ' The row is written only when the date differs, so reselecting the same date does
                 ' not mark the client changed.
-                If Format(Me.BindingParent.Current.Item("BirthDate"), "M/d/yyyy") <> Format(CDate(bMonth.SelectedIndex & "/" & BDay.SelectedIndex & "/2000"), "M/d/yyyy") Then
-                    Me.BindingParent.Current.Item("BirthDate") = CDate(bMonth.SelectedIndex & "/" & BDay.SelectedIndex & "/2000")
+                If Format(Me.BindingParent.Current.Item("BirthDate"), "M/d/yyyy") <> Format(DateSerial(2000, bMonth.SelectedIndex, BDay.SelectedIndex), "M/d/yyyy") Then
+                    Me.BindingParent.Current.Item("BirthDate") = DateSerial(2000, bMonth.SelectedIndex, BDay.SelectedIndex)
                 End If
             End If
         Else
