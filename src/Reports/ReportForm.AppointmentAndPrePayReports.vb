@@ -126,7 +126,7 @@ Partial Public Class ReportForm
                 ' CreateDate and DelDate are selected as NULL and reused here. They hold the
                 ' appointment's date text and time text, which the export sorts by.
                 For Each myRow As SolvaRexDataSet.ApptEmailRow In SolvaRex.ApptEmail.Rows
-                    myRow.CreateDate = Format(myRow.ApptDate, "MM/dd/yyyy")
+                    myRow.CreateDate = Format(myRow.ApptDate, "d")
                     myRow.DelDate = Format(myRow.ApptDate, "hh:mm tt")
                 Next
                 Dim MyPrintableData As New SolvaRexDataSet
@@ -164,7 +164,7 @@ Partial Public Class ReportForm
         ' From here on, ApptReport refers to the ApptForExport report object.
         ApptReport = ApptForExport
         For Each currentappointment In SolvaRex.ApptEmail.Rows
-            currentappointment.CreateDate = Format(currentappointment.ApptDate, "MM/dd/yyyy")
+            currentappointment.CreateDate = Format(currentappointment.ApptDate, "d")
             currentappointment.DelDate = Format(currentappointment.ApptDate, "hh:mm tt")
         Next
         CountSummary = "Appts:" & CStr(SolvaRex.ApptEmail.Rows.Count)

@@ -85,14 +85,14 @@ Public Class AppointmentForm
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' use all day times
         If cbAllDay.Checked Then
-            Record.ApptDate = Format$(ApptDateDateTimePicker.Value, "MM/dd/yyyy") & " " & StartTimeText
+            Record.ApptDate = Format$(ApptDateDateTimePicker.Value, "d") & " " & StartTimeText
             ' All-day length is the minutes between the session end and start times parsed on the
             ' same date, e.g. 08:00 to 17:00 gives 540.
             Dim Str = (CDate("12/1/1999 " & EndTimeText) - CDate("12/1/1999 " & StartTimeText)).TotalMinutes.ToString
 
             Record.duration = Str
         Else
-            Record.ApptDate = Format$(ApptDateDateTimePicker.Value, "MM/dd/yyyy") & " " & Format$(DateTimePicker1.Value, "HH:mm")
+            Record.ApptDate = Format$(ApptDateDateTimePicker.Value, "d") & " " & Format$(DateTimePicker1.Value, "HH:mm")
             Record.duration = DurationTextBox.Text
         End If
         Record.Notes = NotesComboBox.Text
@@ -109,7 +109,7 @@ Public Class AppointmentForm
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' DateTimePicker1 holds the start time that Save writes.
-        DateTimePicker1.Value = Format(ApptDateDateTimePicker.Value, "MM/dd/yyyy") & " " & ComboBox1.Text
+        DateTimePicker1.Value = Format(ApptDateDateTimePicker.Value, "d") & " " & ComboBox1.Text
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click

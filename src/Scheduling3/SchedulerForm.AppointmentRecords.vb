@@ -39,7 +39,7 @@ Partial Public Class SchedulerForm
         Next
         If Not LocateAppt Is Nothing Then
             ' Formatting drops the time so the view starts at the day of that appointment.
-            Calendar.FirstDate = Format(LocateAppt.Start, "M/d/yyyy")
+            Calendar.FirstDate = Format(LocateAppt.Start, "d")
             EditAppointment(LocateAppt.Tag, LocateAppt, False)
             Success = True
         End If
@@ -239,7 +239,7 @@ Partial Public Class SchedulerForm
             cApp(col.ColumnName) = ApptR(col.ColumnName)
         Next
         ' Reformatting drops seconds, storing the time to the minute.
-        cApp.ApptDate = Format(cApp.ApptDate, "M/d/yyyy H:mm")
+        cApp.ApptDate = Format(cApp.ApptDate, "g")
         cApp.OrigEntryBy = CurrentUserId
         cApp.EdittedBy = CurrentUserId
         ' CurrentUserId is cleared after every save, so only the first record saved after it is
@@ -281,7 +281,7 @@ Partial Public Class SchedulerForm
         For Each col As DataColumn In SolvaRex.Appt.Columns
             selAppt(col.ColumnName) = ApptR(col.ColumnName)
         Next
-        selAppt.ApptDate = Format(selAppt.ApptDate, "M/d/yyyy H:mm")
+        selAppt.ApptDate = Format(selAppt.ApptDate, "g")
         selAppt.EditDate = Now
         ' Unlike a new save, an edit keeps the stored EdittedBy when no user id is pending.
         If Not CurrentUserId = 0 Then selAppt.EdittedBy = CurrentUserId
@@ -339,8 +339,8 @@ Partial Public Class SchedulerForm
         appb._appointment = SolvaRex.Appt.NewRow
 
         'the timeslot defaults to the start time of the selected timeslot.
-        If Microsoft.VisualBasic.Format(Calendar.SelectedDateBegin, "M/d/yyyy") = "1/1/0001" Then
-            appb.C1DateEdit1.Value = CDate(Microsoft.VisualBasic.Format(Calendar.FirstDate, "M/d/yyyy") + " 12:00 AM")
+        If Calendar.SelectedDateBegin.Date = Date.MinValue Then
+            appb.C1DateEdit1.Value = CDate(Microsoft.VisualBasic.Format(Calendar.FirstDate, "d") + " 12:00 AM")
         Else
             appb.C1DateEdit1.Value = Calendar.SelectedDateBegin
         End If
@@ -491,13 +491,13 @@ Partial Public Class SchedulerForm
                 End If
             End If
 
-            If (CDate(Format(ApptDate, "M/d/yyyy")) <> Calendar.FirstDate) Then
-                Calendar.FirstDate = Format(ApptDate, "M/d/yyyy")
+            If (CDate(Format(ApptDate, "d")) <> Calendar.FirstDate) Then
+                Calendar.FirstDate = Format(ApptDate, "d")
             End If
             If appb._appointment.IsApptDateNull() Then appb._appointment.ApptDate = ApptDate
 
             ' The view ends on the date of the first booked service.
-            Calendar.FirstDate = Format(fappt, "M/d/yyyy")
+            Calendar.FirstDate = Format(fappt, "d")
 
 
         End If
@@ -564,7 +564,7 @@ Partial Public Class SchedulerForm
     End Sub
 
     Private Sub GoToToday(sender As Object, e As EventArgs) Handles Button4.Click
-        Calendar.FirstDate = Format(Today, "M/d/yyyy")
+        Calendar.FirstDate = Format(Today, "d")
         C1DateEdit1.Value = Today
     End Sub
 

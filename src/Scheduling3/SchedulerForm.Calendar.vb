@@ -336,7 +336,7 @@ Partial Public Class SchedulerForm
 
                         ' The format round trip drops seconds, so 10:07:45 becomes 10:07, and the
                         ' trimmed value is written back to the row.
-                        appt.ApptDate = Format(appt.ApptDate, "M/dd/yyyy h:mm tt")
+                        appt.ApptDate = Format(appt.ApptDate, "g")
                         calAppt.Start = appt.ApptDate
                         ' A duration of 45 gives a 45-minute span.
                         calAppt.Duration = appt.ApptDate.AddMinutes(appt.duration).Subtract(appt.ApptDate)

@@ -34,7 +34,7 @@ Public Class TimeOffReportForm
         ' The default range starts 30 days back and ends one day short of a month later, so
         ' starting on the 10th ends on the 9th of the next month.
         StartDate.Value = CDate(Format(Today.AddDays(-30), "d"))
-        EndDate.Value = CDate(Format(StartDate.Value.AddMonths(1).AddDays(-1), DateTextFormat))
+        EndDate.Value = CDate(Format(StartDate.Value.AddMonths(1).AddDays(-1), "d"))
 
         m_DesignMode = True
         RefreshReport()
