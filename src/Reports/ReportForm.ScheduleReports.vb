@@ -223,8 +223,8 @@ Namespace Reports
             Dim AptDate As String
             Dim AptRcd As SolvaRexDataSet.EmpAptListingRow
             AptDate = Format(StartDate.Value, "yyyy-MM-dd")
-            Current = CDate(Format(StartDate.Value, "d") + AppState.Caption)
-            Till = CDate(Format(StartDate.Value, "d") + AppState.LastMessage)
+            Current = CDate(Format(StartDate.Value, "d") + " " + AppState.Caption)
+            Till = CDate(Format(StartDate.Value, "d") + " " + AppState.LastMessage)
             Dim IncrementValue As TimeSpan = New TimeSpan(0, 15, 0)
             Do While Current < Till
                 AptRcd = SolvaRex.EmpAptListing.NewEmpAptListingRow

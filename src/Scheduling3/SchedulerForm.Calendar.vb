@@ -565,11 +565,11 @@ Partial Public Class SchedulerForm
                     While weekDate < (RangeEnd.AddDays(14))
 
                         block = New Appointment
-                        ' Date text and time text are joined and parsed by CDate. Caption,
-                        ' LastMessage, StartMin and EndMin must hold times the current culture
-                        ' reads.
-                        blockStart = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & AppState.Caption)
-                        blockEnd = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & AppState.LastMessage)
+                        ' Date text and time text are joined after a space and parsed by CDate.
+                        ' Caption, LastMessage, StartMin and EndMin must hold times the current
+                        ' culture reads.
+                        blockStart = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & " " & AppState.Caption)
+                        blockEnd = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & " " & AppState.LastMessage)
                         block.Start = blockStart
                         If HasScheduleEntry(workDay.Emp_ID, blockStart, blockEnd) Then
                             block.Text = "(On Vacation) Do Not Schedule"
@@ -597,8 +597,8 @@ Partial Public Class SchedulerForm
                             weekDate = firstDay
                             While weekDate < (RangeEnd.AddDays(14))
 
-                                blockStart = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & AppState.Caption)
-                                blockEnd = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & workDay.StartMin)
+                                blockStart = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & " " & AppState.Caption)
+                                blockEnd = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & " " & workDay.StartMin)
 
                                 ' No block is made when StartMin is at or before opening time.
                                 ' Opening at 9:00 AM with StartMin 11:00 AM gives a two-hour
@@ -634,8 +634,8 @@ Partial Public Class SchedulerForm
                             weekDate = firstDay
                             While weekDate < (RangeEnd.AddDays(14))
 
-                                blockStart = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & workDay.EndMin)
-                                blockEnd = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & AppState.LastMessage)
+                                blockStart = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & " " & workDay.EndMin)
+                                blockEnd = CDate(Format(AppointmentUtilities.NextDayOfWeek(weekDate, workDay.DOW), "d") & " " & AppState.LastMessage)
 
                                 ' Likewise, no block is made when EndMin is at or after closing
                                 ' time.
