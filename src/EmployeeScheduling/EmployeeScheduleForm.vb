@@ -11,8 +11,7 @@ Partial Public Class EmployeeScheduleForm
     Dim lwas As Boolean = False 'set when the user saved schedule changes
     Public _suppressDeleteConfirm As Boolean = False
     ''' <summary>
-    ''' Returns 0 when no employee matches. Callers pass the result to CopyScheduleToAppointment,
-    ''' which treats 0 as "leave ResourceIndex as it is".
+    ''' Returns 0 when no employee matches.
     ''' </summary>
     Private Function empindex(ByVal nid As Integer) As Integer
         Dim r() As SolvaRexDataSet.EmployeeRow
@@ -321,14 +320,13 @@ Partial Public Class EmployeeScheduleForm
         Return retval
     End Function
     ''' <summary>
-    ''' An index of 0 leaves the appointment's current ResourceIndex untouched. This includes the
-    ''' first resource.
+    ''' An index of -1 (no employee found) leaves the appointment's current ResourceIndex untouched.
     ''' </summary>
-    Public Sub CopyScheduleToAppointment(ByVal drEmployee As SolvaRexDataSet.EmpScheduleRow, ByVal newAppt As ComponentGo.Calendars.Appointment, Optional ByVal nEmpIndex As Integer = 0)
+    Public Sub CopyScheduleToAppointment(ByVal drEmployee As SolvaRexDataSet.EmpScheduleRow, ByVal newAppt As ComponentGo.Calendars.Appointment, Optional ByVal nEmpIndex As Integer = -1)
         newAppt.Text = drEmployee.Notes
         newAppt.Start = drEmployee.ApptDate
         newAppt.Duration = drEmployee.ApptDate.AddMinutes(drEmployee.duration).Subtract(drEmployee.ApptDate)
-        If nEmpIndex > 0 Then newAppt.ResourceIndex = nEmpIndex
+        If nEmpIndex >= 0 Then newAppt.ResourceIndex = nEmpIndex
         newAppt.BackColor = Color.DarkGray
         newAppt.BusyColor = Color.Black
         newAppt.Tag = drEmployee.uid
@@ -407,7 +405,7 @@ Partial Public Class EmployeeScheduleForm
     End Function
     Private Function empindexb(ByVal nid As Integer) As Integer
         Dim r() As SolvaRexDataSet.EmployeeRow
-        Dim retval As Integer = 0
+        Dim retval As Integer = -1
         r = SolvaRex.Employee.Select("emp_id=" & nid)
         If r.Length > 0 Then
             retval = r(0).RefIndex
