@@ -120,6 +120,15 @@ Public Class ReportTests
             Exec("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-3).AddHours(9), 60, "Booked")
             Exec("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-90), 60, "Sick Day")
             Using f As New TimeOffReports.TimeOffReportForm
+                ' The load's default range, under a culture that reads dates day-first: 30 days back to a day short of a month.
+                Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                Try
+                    f.Show()
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
+                End Try
+                Assert.Equal(Today.AddDays(-30).AddMonths(1).AddDays(-1), CType(Member(f, "EndDate"), DateTimePicker).Value.Date)
                 CType(Member(f, "StartDate"), DateTimePicker).Value = Today.AddDays(-30)
                 CType(Member(f, "EndDate"), DateTimePicker).Value = Today
                 f.RefreshReport()
