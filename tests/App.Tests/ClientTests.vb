@@ -19,38 +19,32 @@ Public Class ClientTests
         Return t
     End Function
 
-    ' It runs under a culture that reads dates day-first: the birthday keeps its month and day whatever the culture.
+    ' The birthday is picked under a culture that reads dates day-first: it keeps its month and day whatever the culture.
     <Fact>
     Public Sub ClientFileShowsTheClientAndSavesAnEdit()
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
-        Try
-            Using db As New TestDatabase()
-                db.Scalar("INSERT INTO Employee (Emp_ID, Name) VALUES (3, 'Sue')")
-                db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Emp_ID, EmpName) VALUES (5, 'Ann', 'Lee', 3, 'Sue')")
-                db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Bob', 'Ray')")
-                Using f As New ClientManagement.ClientForm()
-                    f.ClientID = 6
-                    f.Show()
-                    Assert.Equal(2, f.mCerts.Tables("Client").Rows.Count)
-                    Assert.Equal("6", f.Client_IDTextBox.Text)
-                    f.tbFname.Text = "Robert"
-                    f.tbFname.DataBindings("Text").WriteValue()
-                    f.bMonth.SelectedIndex = 3
-                    f.BDay.SelectedIndex = 7
-                    Handler(f, "SaveClientChanges")
-                    Assert.Equal("Robert Ray", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 6")))
-                    Assert.Equal(New Date(2000, 3, 7), CDate(db.Scalar("SELECT BirthDate FROM Client WHERE Client_ID = 6")))
-                    f.bMonth.SelectedIndex = 4
-                    Handler(f, "SaveClientChanges")
-                    Assert.Equal(New Date(2000, 4, 7), CDate(db.Scalar("SELECT BirthDate FROM Client WHERE Client_ID = 6")))
-                    Assert.Equal(6, Session.AppState.Warnings)
-                    Assert.Equal("3 Sue", CStr(db.Scalar("SELECT Emp_ID || ' ' || EmpName FROM Client WHERE Client_ID = 5")))
-                End Using
+        Using db As New TestDatabase()
+            db.Scalar("INSERT INTO Employee (Emp_ID, Name) VALUES (3, 'Sue')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname, Emp_ID, EmpName) VALUES (5, 'Ann', 'Lee', 3, 'Sue')")
+            db.Scalar("INSERT INTO Client (Client_ID, Fname, Lname) VALUES (6, 'Bob', 'Ray')")
+            Using f As New ClientManagement.ClientForm()
+                f.ClientID = 6
+                f.Show()
+                Assert.Equal(2, f.mCerts.Tables("Client").Rows.Count)
+                Assert.Equal("6", f.Client_IDTextBox.Text)
+                f.tbFname.Text = "Robert"
+                f.tbFname.DataBindings("Text").WriteValue()
+                f.bMonth.SelectedIndex = 3
+                InCulture("en-GB", Sub() f.BDay.SelectedIndex = 7)
+                Handler(f, "SaveClientChanges")
+                Assert.Equal("Robert Ray", CStr(db.Scalar("SELECT FullName FROM Client WHERE Client_ID = 6")))
+                Assert.Equal(New Date(2000, 3, 7), CDate(db.Scalar("SELECT BirthDate FROM Client WHERE Client_ID = 6")))
+                InCulture("en-GB", Sub() f.bMonth.SelectedIndex = 4)
+                Handler(f, "SaveClientChanges")
+                Assert.Equal(New Date(2000, 4, 7), CDate(db.Scalar("SELECT BirthDate FROM Client WHERE Client_ID = 6")))
+                Assert.Equal(6, Session.AppState.Warnings)
+                Assert.Equal("3 Sue", CStr(db.Scalar("SELECT Emp_ID || ' ' || EmpName FROM Client WHERE Client_ID = 5")))
             End Using
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        End Using
     End Sub
 
     ' A loyalty card already held by another client is refused: the box goes back to the client's own card.

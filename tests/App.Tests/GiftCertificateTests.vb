@@ -153,18 +153,14 @@ Public Class GiftCertificateTests
             Assert.Equal(40D, Utilities.AppointmentUtilities.GetAccountBalance("C200", True))
             ' One on its last day, on a workstation that writes its dates with dots.
             Exec("UPDATE GiftCerts SET ExpirationDate = ? WHERE CardNumber = ?", Today, "C100")
-            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-            Try
-                Using answer As Timer = AnswerDialogs()
-                    Assert.Equal(30D, Utilities.AppointmentUtilities.GetAccountBalance("C100", True))
-                End Using
-                ' Once they have expired, the client has no certificate balance left.
-                Exec("UPDATE GiftCerts SET ExpirationDate = ?", Today.AddDays(-1))
-                Assert.Equal(0D, Utilities.AppointmentUtilities.GetBalanceForClient(1))
-            Finally
-                Threading.Thread.CurrentThread.CurrentCulture = culture
-            End Try
+            InCulture("de-DE", Sub()
+                                   Using answer As Timer = AnswerDialogs()
+                                       Assert.Equal(30D, Utilities.AppointmentUtilities.GetAccountBalance("C100", True))
+                                   End Using
+                                   ' Once they have expired, the client has no certificate balance left.
+                                   Exec("UPDATE GiftCerts SET ExpirationDate = ?", Today.AddDays(-1))
+                                   Assert.Equal(0D, Utilities.AppointmentUtilities.GetBalanceForClient(1))
+                               End Sub)
         End Using
     End Sub
 

@@ -121,13 +121,7 @@ Public Class ReportTests
             Exec("INSERT INTO EmpSchedule (Emp_Id, ApptDate, Duration, Status) VALUES (?, ?, ?, ?)", 1, Today.AddDays(-90), 60, "Sick Day")
             Using f As New TimeOffReports.TimeOffReportForm
                 ' The load's default range, under a culture that reads dates day-first: 30 days back to a day short of a month.
-                Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
-                Try
-                    f.Show()
-                Finally
-                    Threading.Thread.CurrentThread.CurrentCulture = culture
-                End Try
+                InCulture("en-GB", Sub() f.Show())
                 Assert.Equal(Today.AddDays(-30).AddMonths(1).AddDays(-1), CType(Member(f, "EndDate"), DateTimePicker).Value.Date)
                 CType(Member(f, "StartDate"), DateTimePicker).Value = Today.AddDays(-30)
                 CType(Member(f, "EndDate"), DateTimePicker).Value = Today
@@ -159,13 +153,7 @@ Public Class ReportTests
                 Assert.Equal({"Ann Lee"}, rows.Select(Function(r) CStr(r("Name"))).ToArray())
                 Assert.Contains("1 Main St", Rendered(CType(Member(f, "C1Report1"), C1.C1Report.C1Report)))
                 ' A machine whose culture writes dates its own way (Thai, with Buddhist years) finds the same days.
-                Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
-                Try
-                    Handler(f, "Button1_Click")
-                Finally
-                    Threading.Thread.CurrentThread.CurrentCulture = culture
-                End Try
+                InCulture("th-TH", Sub() Handler(f, "Button1_Click"))
                 Assert.Equal({"Ann Lee"}, CType(f._reportData, DataSet).Tables("Email").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Name"))).ToArray())
             End Using
         End Using

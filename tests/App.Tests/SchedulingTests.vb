@@ -67,15 +67,9 @@ Public Class SchedulingTests
                 Assert.Equal(1, f.ApptAdapter.Update(f.SolvaRex.Appt))
                 Assert.Equal(45, CInt(db.Scalar("SELECT duration FROM Appt WHERE Notes = 'online'")))
                 ' The book's own save, under a culture that reads dates day-first, keeps the day and cuts the seconds.
-                Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
-                Try
-                    Dim b = f.SolvaRex.Appt.NewApptRow()
-                    b.Client_ID = 1 : b.Emp_ID = 2 : b.Service_ID = 3 : b.ApptDate = #3/2/2027 11:00:30 AM# : b.duration = 30 : b.Notes = "saved"
-                    Run(f, "SaveAppointmentRecord", b)
-                Finally
-                    Threading.Thread.CurrentThread.CurrentCulture = culture
-                End Try
+                Dim b = f.SolvaRex.Appt.NewApptRow()
+                b.Client_ID = 1 : b.Emp_ID = 2 : b.Service_ID = 3 : b.ApptDate = #3/2/2027 11:00:30 AM# : b.duration = 30 : b.Notes = "saved"
+                InCulture("en-GB", Sub() Run(f, "SaveAppointmentRecord", b))
                 Assert.Equal(#3/2/2027 11:00 AM#, CDate(db.Scalar("SELECT ApptDate FROM Appt WHERE Notes = 'saved'")))
             End Using
         End Using

@@ -165,14 +165,8 @@ Public Class StaffTests
                 f.EmpPriceDs.EmpServicePriceLevel.Rows(0)("Amount") = 20D : f.EmpPriceDs.EmpServicePriceLevel.Rows(0)("Duration") = 45
                 Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
                 ' A fractional price saved where the decimal separator is a comma keeps its value.
-                Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-                Try
-                    f.PriceDS.ServicePriceLevel.Select("PricingLevel=3")(0)("Amount") = 7.25D
-                    Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick()))
-                Finally
-                    Threading.Thread.CurrentThread.CurrentCulture = culture
-                End Try
+                f.PriceDS.ServicePriceLevel.Select("PricingLevel=3")(0)("Amount") = 7.25D
+                InCulture("de-DE", Sub() Assert.Equal(0, ClosingDialogs(Sub() f.btnOK.PerformClick())))
             End Using
             Assert.Equal("1:0,2:12.5,3:7.25,4:0", CStr(db.Scalar("SELECT group_concat(PricingLevel || ':' || Amount) FROM (SELECT * FROM ServicePriceLevel ORDER BY PricingLevel)")))
             Assert.Equal("1:20:45", CStr(db.Scalar("SELECT group_concat(Emp_ID || ':' || Amount || ':' || Duration) FROM EmpServicePriceLevel")))

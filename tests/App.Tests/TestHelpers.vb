@@ -32,4 +32,15 @@ Public Module TestHelpers
     Public Sub Run(ByVal o As Object, ByVal name As String, ParamArray args As Object())
         o.GetType().GetMethod(name, AnyInstance).Invoke(o, args)
     End Sub
+
+    ' Runs act under the named culture, as a workstation set to it would, and puts the thread's culture back.
+    Public Sub InCulture(ByVal name As String, ByVal act As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            act()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
 End Module
